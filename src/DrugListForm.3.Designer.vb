@@ -1,0 +1,57 @@
+Partial Class DrugListForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents sprSk_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents optALLShow As System.Windows.Forms.RadioButton
+    Friend WithEvents optOK As System.Windows.Forms.RadioButton
+    Friend WithEvents optNotOK As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelEx8 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents dtiEymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnBatchCntSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtBatchCnt As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtWardMemo As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents ctmsList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 복약지도출력 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 복약지도출력퇴원약 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 복약지도출력원내 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkUsePrintYmd As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents cmbYaksa As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents chkOrderdaySet As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents 취소조제기록미적용 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 조제보고데이터전송 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents chkTe As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents pnlBar As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkOutdata As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkYakPrint_Sort As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents sprPState As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPState_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents btnAll As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkDCOrderDay As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkPrintSetting_Changeilto As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents 선택항목체크 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선택항목체크해제 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents chkPrintSetting_ShowToyak As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkPrintSetting_ToyakiltoShow As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkIndate As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkPrintSetting_YaksaSign As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chk진료실분리설정 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents UserCalendar1 As cspControls.UserCalendar
+    Friend WithEvents chk처방일구분제거 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtIbMent4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtIbMent3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtIbMent2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtIbMent1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtWeMent4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtWeMent3 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtWeMent2 As DevComponents.DotNetBar.Controls.TextBoxX
+End Class

@@ -1,0 +1,63 @@
+Partial Class DrugListForm
+    Inherits DevExpress.XtraEditors.XtraForm
+    Implements IYakukConditions
+
+    Friend WithEvents navPgMain As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents navPgBatch As DevExpress.XtraBars.Navigation.NavigationPage
+    Friend WithEvents pnlBatch As System.Windows.Forms.Panel
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Splitter4 As System.Windows.Forms.Splitter
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents Splitter3 As System.Windows.Forms.Splitter
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents Splitter6 As System.Windows.Forms.Splitter
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Splitter5 As System.Windows.Forms.Splitter
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnBack As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents StackPanel3 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents Splitter7 As Splitter
+    Friend WithEvents chk병원명만 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents FlowLayoutPanel2 As FlowLayoutPanel
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents defaultWeibControl As User환자리스트_입원외래설정
+    Friend WithEvents btnShowSelfMed As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupBox9 As GroupBox
+    Friend WithEvents dteEndDateSetting As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents FlowLayoutPanel3 As FlowLayoutPanel
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl4 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StackPanel4 As DevExpress.Utils.Layout.StackPanel
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents seDayTerm As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents bBtn처방바코드 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtHpTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents txtBarcodePrint As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBarcode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents chkBarcodeUse As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txtBarcodeMaesu As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents bBtn바코드출력 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents chkBarcodePrint As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkBarcodeYongbub As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents cmdMeditong As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupBox10 As GroupBox
+    Friend WithEvents chkYBTDrug As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkYBTHyangjung As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkYBTInPrint As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txtYakBongTuPrint As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkYakBongTuUse As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents bBtn약봉투만출력 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExit As DevExpress.XtraEditors.DropDownButton
+    Friend WithEvents bbtn화면저장 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents bbtn화면초기화 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents popExit As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents cmbMayag As DevComponents.DotNetBar.Controls.ComboBoxEx
+End Class

@@ -1,0 +1,57 @@
+Partial Public Class FrmBangJupsu
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents OrderDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents ReceiveButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdJupsuCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdJupsuUpdate As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblChart As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblSuname As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SexLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents AgeLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ExamDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbSebuGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtJSs As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents MinutesBox As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents HoursBox As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cmbBeep As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtSsuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSchart As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents txtBarCode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_접수대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprList_처리대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprList_처리완료 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents tabList As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents tabiIb As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents tabiWe As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents tabiAll As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents Splitter1 As Splitter
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents sprXrayList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprXrayList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents ctmsXray As ContextMenuStrip
+    Friend WithEvents 전체선택 As ToolStripMenuItem
+    Friend WithEvents 전체선택취소 As ToolStripMenuItem
+    Friend WithEvents btnSetting As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents 선택 As ToolStripMenuItem
+    Friend WithEvents 선택취소 As ToolStripMenuItem
+    Friend WithEvents sprPState As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPState_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+End Class

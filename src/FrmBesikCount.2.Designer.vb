@@ -1,0 +1,51 @@
+Partial Class FrmBesikCount
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents cmdExcel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdOk As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EndDongCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents StartDongCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents Line3 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents OkStatusCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SexCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX19 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx7 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EndBranchCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents StartBranchCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Line5 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents PanelEx6 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbENai As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbSNai As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents Line4 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EndYmdPicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents StartYmdPicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents Line2 As DevComponents.DotNetBar.Controls.Line
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmbEYs As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbSYs As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+End Class

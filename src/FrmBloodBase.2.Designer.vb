@@ -1,0 +1,52 @@
+Partial Class FrmBloodBase
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sTabLab As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem5 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem4 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents cmbTypeDanwi As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbTypeUnit As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtTypeMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtTypeBarcode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtBloodType As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprUnit As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprUnit_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents txtUnit As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprBloodType As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprBloodType_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprCharacter As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCharacter_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprDanwi As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprDanwi_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprABORhTyping As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprABORhTyping_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents txtDanwi As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtABOBarcode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtABORhTyping As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBloodType As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprYsCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprYsCode_Sheet1 As FarPoint.Win.Spread.SheetView
+End Class

@@ -1,0 +1,54 @@
+Imports FarPoint.Win.Spread
+Imports FarPoint.Win.Spread.CellType
+Imports FarPoint.Win
+Imports System.Threading
+Imports System.Math
+Imports modBlood
+Imports DevComponents.DotNetBar
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class FrmBloodOut
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    'Windows Form 디자이너에 필요합니다.
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents UserResizeControl1 As UserResizeControl.UserResizeControl
+
+    ''' <summary>
+    ''' Public, so code outside the form can set or read it; it starts as False.
+    ''' </summary>
+    Public TestOk As Boolean
+
+    Dim GKey As BoGdKey '그룹키 구조체
+    ''' <summary>
+    ''' Declared without bounds, so the array is Nothing until ReDim sizes it.
+    ''' </summary>
+    Dim CalendarDays() As CalendarCell
+    Dim BloodChk As Boolean = False
+
+    ''' <summary>
+    ''' InitializeComponent creates every control. Until it returns, the WithEvents fields are
+    ''' Nothing, so no code may use them before this call.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form은 Dispose를 재정의하여 구성 요소 목록을 정리합니다.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Try/Finally makes sure MyBase.Dispose still runs, releasing the form's handle and child
+        ' controls, even if disposing a component throws.
+        Try
+            ' Managed components are touched only when disposing is True; when called from a
+            ' finalizer they may already be finalized. components stays Nothing when the form has
+            ' no non-visual components, hence the check.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class

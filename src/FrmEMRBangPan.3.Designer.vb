@@ -1,0 +1,624 @@
+Partial Class FrmEMRBangPan
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart3()
+        Dim EnhancedScrollBarRenderer1 As FarPoint.Win.Spread.EnhancedScrollBarRenderer = New FarPoint.Win.Spread.EnhancedScrollBarRenderer()
+        Dim CheckBoxCellType1 As FarPoint.Win.Spread.CellType.CheckBoxCellType = New FarPoint.Win.Spread.CellType.CheckBoxCellType()
+        Dim EnhancedRowHeaderRenderer13 As FarPoint.Win.Spread.CellType.EnhancedRowHeaderRenderer = New FarPoint.Win.Spread.CellType.EnhancedRowHeaderRenderer()
+        Dim TextCellType2 As FarPoint.Win.Spread.CellType.TextCellType = New FarPoint.Win.Spread.CellType.TextCellType()
+        Dim EnhancedRowHeaderRenderer14 As FarPoint.Win.Spread.CellType.EnhancedRowHeaderRenderer = New FarPoint.Win.Spread.CellType.EnhancedRowHeaderRenderer()
+        Me.HistorySpread.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        CType(Me.HistorySpread.HorizontalScrollBar, FarPoint.Win.Spread.FpScrollBar).Buttons = New FarPoint.Win.Spread.FpScrollBarButtonCollection("BackwardLineButton,ThumbTrack,ForwardLineButton")
+        CType(Me.HistorySpread.HorizontalScrollBar, System.Windows.Forms.Control).Name = ""
+        CType(Me.HistorySpread.HorizontalScrollBar, FarPoint.Win.Spread.FpScrollBar).Renderer = EnhancedScrollBarRenderer1
+        Me.HistorySpread.HorizontalScrollBarPolicy = FarPoint.Win.Spread.ScrollBarPolicy.AsNeeded
+        Me.HistorySpread.Location = New System.Drawing.Point(0, 607)
+        Me.HistorySpread.Name = "HistorySpread"
+        Me.HistorySpread.Sheets.AddRange(New FarPoint.Win.Spread.SheetView() {Me.sprHis_처방내역, Me.sprHis_과거력})
+        Me.HistorySpread.Size = New System.Drawing.Size(432, 252)
+        Me.HistorySpread.Skin = FarPoint.Win.Spread.DefaultSpreadSkins.Office2007
+        Me.HistorySpread.TabIndex = 128
+        Me.HistorySpread.TabStripInsertTab = False
+        Me.HistorySpread.SetActiveViewport(1, -1, -1)
+        'sprHis_처방내역
+        Me.sprHis_처방내역.Reset()
+        Me.sprHis_처방내역.SheetName = "처방내역"
+        '  Formulas and custom names must be loaded with R1C1 reference style
+        Me.sprHis_처방내역.ReferenceStyle = FarPoint.Win.Spread.Model.ReferenceStyle.R1C1
+        Me.sprHis_처방내역.ColumnCount = 8
+        Me.sprHis_처방내역.RowCount = 0
+        Me.sprHis_처방내역.ActiveColumnIndex = -1
+        Me.sprHis_처방내역.ActiveRowIndex = -1
+        Me.sprHis_처방내역.ActiveSkin = FarPoint.Win.Spread.DefaultSkins.Default
+        Me.sprHis_처방내역.ColumnFooter.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.Locked = False
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.Parent = "ColumnFooterEnhanced"
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.ColumnFooter.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnFooter.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.Locked = False
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.Parent = "CornerEnhanced"
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.ColumnFooterSheetCornerStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 0).Value = "Chk"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 1).Value = "코드"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 2).Value = "명     칭"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 3).Value = "진 료 실 전 달 사 항"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 4).Value = "UserName"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 5).Value = "Dup"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 6).Value = "jyAuto"
+        Me.sprHis_처방내역.ColumnHeader.Cells.Get(0, 7).Value = "Num"
+        Me.sprHis_처방내역.ColumnHeader.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.Locked = False
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.Parent = "ColumnHeaderEnhanced"
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.ColumnHeader.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ColumnHeader.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        CheckBoxCellType1.TextAlign = FarPoint.Win.ButtonTextAlign.TextLeftPictureRight
+        Me.sprHis_처방내역.Columns.Get(0).CellType = CheckBoxCellType1
+        Me.sprHis_처방내역.Columns.Get(0).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(0).Label = "Chk"
+        Me.sprHis_처방내역.Columns.Get(0).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(0).Width = 30.0!
+        Me.sprHis_처방내역.Columns.Get(1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(1).Label = "코드"
+        Me.sprHis_처방내역.Columns.Get(1).Locked = True
+        Me.sprHis_처방내역.Columns.Get(1).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(1).Width = 70.0!
+        Me.sprHis_처방내역.Columns.Get(2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(2).Label = "명     칭"
+        Me.sprHis_처방내역.Columns.Get(2).Locked = True
+        Me.sprHis_처방내역.Columns.Get(2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(2).Width = 250.0!
+        Me.sprHis_처방내역.Columns.Get(3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(3).Label = "진 료 실 전 달 사 항"
+        Me.sprHis_처방내역.Columns.Get(3).Locked = True
+        Me.sprHis_처방내역.Columns.Get(3).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(3).Width = 200.0!
+        Me.sprHis_처방내역.Columns.Get(4).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(4).Label = "UserName"
+        Me.sprHis_처방내역.Columns.Get(4).Locked = True
+        Me.sprHis_처방내역.Columns.Get(4).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(4).Width = 70.0!
+        Me.sprHis_처방내역.Columns.Get(5).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(5).Label = "Dup"
+        Me.sprHis_처방내역.Columns.Get(5).Locked = True
+        Me.sprHis_처방내역.Columns.Get(5).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(5).Width = 50.0!
+        Me.sprHis_처방내역.Columns.Get(6).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(6).Label = "jyAuto"
+        Me.sprHis_처방내역.Columns.Get(6).Locked = True
+        Me.sprHis_처방내역.Columns.Get(6).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(7).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_처방내역.Columns.Get(7).Label = "Num"
+        Me.sprHis_처방내역.Columns.Get(7).Locked = True
+        Me.sprHis_처방내역.Columns.Get(7).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.Columns.Get(7).Width = 70.0!
+        Me.sprHis_처방내역.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.DefaultStyle.Locked = False
+        Me.sprHis_처방내역.DefaultStyle.Parent = "DataAreaDefault"
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.Locked = False
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.Parent = "FilterBarEnhanced"
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.FilterBar.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.FilterBarHeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.sprHis_처방내역.FilterBarHeaderStyle.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.sprHis_처방내역.FilterBarHeaderStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_처방내역.FilterBarHeaderStyle.Locked = False
+        Me.sprHis_처방내역.FilterBarHeaderStyle.Parent = "RowHeaderEnhanced"
+        EnhancedRowHeaderRenderer13.BackColor = System.Drawing.SystemColors.Control
+        EnhancedRowHeaderRenderer13.BackColor2 = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer13.DarkColor = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer13.Font = New System.Drawing.Font("굴림", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        EnhancedRowHeaderRenderer13.ForeColor = System.Drawing.SystemColors.ControlText
+        EnhancedRowHeaderRenderer13.HorizontalAlignment = FarPoint.Win.HorizontalAlignment.Left
+        EnhancedRowHeaderRenderer13.LightColor = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer13.Name = "EnhancedRowHeaderRenderer13"
+        EnhancedRowHeaderRenderer13.TextRotationAngle = 0.0R
+        EnhancedRowHeaderRenderer13.VerticalAlignment = FarPoint.Win.VerticalAlignment.Top
+        Me.sprHis_처방내역.FilterBarHeaderStyle.Renderer = EnhancedRowHeaderRenderer13
+        Me.sprHis_처방내역.FilterBarHeaderStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_처방내역.FilterBarHeaderStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.GrayAreaBackColor = System.Drawing.Color.White
+        Me.sprHis_처방내역.RowHeader.Columns.Default.Resizable = False
+        Me.sprHis_처방내역.RowHeader.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.Locked = False
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.Parent = "RowHeaderEnhanced"
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.RowHeader.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.RowHeader.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.SheetCornerStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.SheetCornerStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_처방내역.SheetCornerStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_처방내역.SheetCornerStyle.Locked = False
+        Me.sprHis_처방내역.SheetCornerStyle.Parent = "CornerEnhanced"
+        Me.sprHis_처방내역.SheetCornerStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_처방내역.SheetCornerStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_처방내역.ReferenceStyle = FarPoint.Win.Spread.Model.ReferenceStyle.A1
+        'sprHis_과거력
+        Me.sprHis_과거력.Reset()
+        Me.sprHis_과거력.SheetName = "과거력"
+        '  Formulas and custom names must be loaded with R1C1 reference style
+        Me.sprHis_과거력.ReferenceStyle = FarPoint.Win.Spread.Model.ReferenceStyle.R1C1
+        Me.sprHis_과거력.ColumnCount = 4
+        Me.sprHis_과거력.RowCount = 0
+        Me.sprHis_과거력.ActiveColumnIndex = -1
+        Me.sprHis_과거력.ActiveRowIndex = -1
+        Me.sprHis_과거력.ActiveSkin = FarPoint.Win.Spread.DefaultSkins.Default
+        Me.sprHis_과거력.ColumnFooter.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.Locked = False
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.Parent = "ColumnFooterEnhanced"
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.ColumnFooter.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnFooter.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.Locked = False
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.Parent = "CornerEnhanced"
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.ColumnFooterSheetCornerStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnHeader.Cells.Get(0, 0).Value = "연번호"
+        Me.sprHis_과거력.ColumnHeader.Cells.Get(0, 1).Value = "내 용"
+        Me.sprHis_과거력.ColumnHeader.Cells.Get(0, 2).Value = "발행일자"
+        Me.sprHis_과거력.ColumnHeader.Cells.Get(0, 3).Value = "처방일자"
+        Me.sprHis_과거력.ColumnHeader.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.Locked = False
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.Parent = "ColumnHeaderEnhanced"
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.ColumnHeader.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ColumnHeader.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.Columns.Get(0).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_과거력.Columns.Get(0).Label = "연번호"
+        Me.sprHis_과거력.Columns.Get(0).Locked = True
+        Me.sprHis_과거력.Columns.Get(0).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(0).Width = 80.0!
+        TextCellType2.Multiline = True
+        TextCellType2.WordWrap = True
+        Me.sprHis_과거력.Columns.Get(1).CellType = TextCellType2
+        Me.sprHis_과거력.Columns.Get(1).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Left
+        Me.sprHis_과거력.Columns.Get(1).Label = "내 용"
+        Me.sprHis_과거력.Columns.Get(1).Locked = True
+        Me.sprHis_과거력.Columns.Get(1).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(1).Width = 350.0!
+        Me.sprHis_과거력.Columns.Get(2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(2).Label = "발행일자"
+        Me.sprHis_과거력.Columns.Get(2).Locked = True
+        Me.sprHis_과거력.Columns.Get(2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(2).Width = 70.0!
+        Me.sprHis_과거력.Columns.Get(3).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(3).Label = "처방일자"
+        Me.sprHis_과거력.Columns.Get(3).Locked = True
+        Me.sprHis_과거력.Columns.Get(3).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_과거력.Columns.Get(3).Width = 70.0!
+        Me.sprHis_과거력.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.DefaultStyle.Locked = False
+        Me.sprHis_과거력.DefaultStyle.Parent = "DataAreaDefault"
+        Me.sprHis_과거력.FilterBar.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.FilterBar.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.FilterBar.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.FilterBar.DefaultStyle.Locked = False
+        Me.sprHis_과거력.FilterBar.DefaultStyle.Parent = "FilterBarEnhanced"
+        Me.sprHis_과거력.FilterBar.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.FilterBar.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.FilterBarHeaderStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(228, Byte), Integer), CType(CType(236, Byte), Integer), CType(CType(247, Byte), Integer))
+        Me.sprHis_과거력.FilterBarHeaderStyle.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.sprHis_과거력.FilterBarHeaderStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
+        Me.sprHis_과거력.FilterBarHeaderStyle.Locked = False
+        Me.sprHis_과거력.FilterBarHeaderStyle.Parent = "RowHeaderEnhanced"
+        EnhancedRowHeaderRenderer14.BackColor = System.Drawing.SystemColors.Control
+        EnhancedRowHeaderRenderer14.BackColor2 = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer14.DarkColor = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer14.Font = New System.Drawing.Font("굴림", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        EnhancedRowHeaderRenderer14.ForeColor = System.Drawing.SystemColors.ControlText
+        EnhancedRowHeaderRenderer14.HorizontalAlignment = FarPoint.Win.HorizontalAlignment.Left
+        EnhancedRowHeaderRenderer14.LightColor = System.Drawing.Color.Empty
+        EnhancedRowHeaderRenderer14.Name = "EnhancedRowHeaderRenderer14"
+        EnhancedRowHeaderRenderer14.TextRotationAngle = 0.0R
+        EnhancedRowHeaderRenderer14.VerticalAlignment = FarPoint.Win.VerticalAlignment.Top
+        Me.sprHis_과거력.FilterBarHeaderStyle.Renderer = EnhancedRowHeaderRenderer14
+        Me.sprHis_과거력.FilterBarHeaderStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
+        Me.sprHis_과거력.FilterBarHeaderStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.GrayAreaBackColor = System.Drawing.Color.White
+        Me.sprHis_과거력.OperationMode = FarPoint.Win.Spread.OperationMode.RowMode
+        Me.sprHis_과거력.RowHeader.Columns.Default.Resizable = False
+        Me.sprHis_과거력.RowHeader.Columns.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.RowHeader.DefaultStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.RowHeader.DefaultStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.RowHeader.DefaultStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.RowHeader.DefaultStyle.Locked = False
+        Me.sprHis_과거력.RowHeader.DefaultStyle.Parent = "RowHeaderEnhanced"
+        Me.sprHis_과거력.RowHeader.DefaultStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.RowHeader.DefaultStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.RowHeader.Rows.Default.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.SelectionPolicy = FarPoint.Win.Spread.Model.SelectionPolicy.Single
+        Me.sprHis_과거력.SelectionUnit = FarPoint.Win.Spread.Model.SelectionUnit.Row
+        Me.sprHis_과거력.SheetCornerStyle.BackColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.SheetCornerStyle.ForeColor = System.Drawing.Color.Empty
+        Me.sprHis_과거력.SheetCornerStyle.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.General
+        Me.sprHis_과거력.SheetCornerStyle.Locked = False
+        Me.sprHis_과거력.SheetCornerStyle.Parent = "CornerEnhanced"
+        Me.sprHis_과거력.SheetCornerStyle.VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.General
+        Me.sprHis_과거력.SheetCornerStyle.VisualStyles = FarPoint.Win.VisualStyles.Off
+        Me.sprHis_과거력.ReferenceStyle = FarPoint.Win.Spread.Model.ReferenceStyle.A1
+        'tabTki
+        Me.tabTki.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.tabTki.CanReorderTabs = True
+        Me.tabTki.Controls.Add(Me.TabControlPanel7)
+        Me.tabTki.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tabTki.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabTki.Location = New System.Drawing.Point(538, 0)
+        Me.tabTki.Name = "tabTki"
+        Me.tabTki.SelectedTabFont = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabTki.SelectedTabIndex = 0
+        Me.tabTki.Size = New System.Drawing.Size(75, 205)
+        Me.tabTki.TabIndex = 131
+        Me.tabTki.TabLayoutType = DevComponents.DotNetBar.eTabLayoutType.FixedWithNavigationBox
+        Me.tabTki.Tabs.Add(Me.TabItem7)
+        Me.tabTki.Text = "TabControl4"
+        'TabControlPanel7
+        Me.TabControlPanel7.Controls.Add(Me.RemarksTextBox)
+        Me.TabControlPanel7.DisabledBackColor = System.Drawing.Color.Empty
+        Me.TabControlPanel7.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControlPanel7.Location = New System.Drawing.Point(0, 26)
+        Me.TabControlPanel7.Name = "TabControlPanel7"
+        Me.TabControlPanel7.Padding = New System.Windows.Forms.Padding(1)
+        Me.TabControlPanel7.Size = New System.Drawing.Size(75, 179)
+        Me.TabControlPanel7.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.TabControlPanel7.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.TabControlPanel7.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.TabControlPanel7.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(156, Byte), Integer))
+        Me.TabControlPanel7.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+            Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
+        Me.TabControlPanel7.Style.GradientAngle = 90
+        Me.TabControlPanel7.TabIndex = 1
+        Me.TabControlPanel7.TabItem = Me.TabItem7
+        'RemarksTextBox
+        Me.RemarksTextBox.BackgroundStyle.Class = "RichTextBoxBorder"
+        Me.RemarksTextBox.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.RemarksTextBox.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RemarksTextBox.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.RemarksTextBox.Location = New System.Drawing.Point(1, 1)
+        Me.RemarksTextBox.Name = "RemarksTextBox"
+        Me.RemarksTextBox.ReadOnly = True
+        Me.RemarksTextBox.Rtf = "{\rtf1\ansi\deff0\nouicompat{\fonttbl{\f0\fnil\fcharset129 \'b5\'b8\'bf\'f2;}}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{\*\generator Riched20 10.0.26100}\viewkind4\uc1 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "\pard\f0\fs18\lang1042\'c6\'af\'c0\'cc\'bb\'e7\'c7\'d7\par" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.RemarksTextBox.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.RemarksTextBox.Size = New System.Drawing.Size(73, 177)
+        Me.RemarksTextBox.TabIndex = 2
+        Me.RemarksTextBox.Text = "특이사항"
+        'TabItem7
+        Me.TabItem7.AttachedControl = Me.TabControlPanel7
+        Me.TabItem7.Name = "TabItem7"
+        Me.TabItem7.Text = "특이사항"
+        'tabDayjung
+        Me.tabDayjung.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.tabDayjung.CanReorderTabs = True
+        Me.tabDayjung.Controls.Add(Me.TabControlPanel8)
+        Me.tabDayjung.Dock = System.Windows.Forms.DockStyle.Left
+        Me.tabDayjung.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabDayjung.Location = New System.Drawing.Point(269, 0)
+        Me.tabDayjung.Name = "tabDayjung"
+        Me.tabDayjung.SelectedTabFont = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabDayjung.SelectedTabIndex = 0
+        Me.tabDayjung.Size = New System.Drawing.Size(269, 205)
+        Me.tabDayjung.TabIndex = 130
+        Me.tabDayjung.TabLayoutType = DevComponents.DotNetBar.eTabLayoutType.FixedWithNavigationBox
+        Me.tabDayjung.Tabs.Add(Me.TabItem8)
+        Me.tabDayjung.Text = "TabControl3"
+        'TabControlPanel8
+        Me.TabControlPanel8.Controls.Add(Me.txtDayjung)
+        Me.TabControlPanel8.DisabledBackColor = System.Drawing.Color.Empty
+        Me.TabControlPanel8.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControlPanel8.Location = New System.Drawing.Point(0, 27)
+        Me.TabControlPanel8.Name = "TabControlPanel8"
+        Me.TabControlPanel8.Padding = New System.Windows.Forms.Padding(1)
+        Me.TabControlPanel8.Size = New System.Drawing.Size(269, 178)
+        Me.TabControlPanel8.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.TabControlPanel8.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.TabControlPanel8.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.TabControlPanel8.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(156, Byte), Integer))
+        Me.TabControlPanel8.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+            Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
+        Me.TabControlPanel8.Style.GradientAngle = 90
+        Me.TabControlPanel8.TabIndex = 1
+        Me.TabControlPanel8.TabItem = Me.TabItem8
+        'txtDayjung
+        Me.txtDayjung.BackgroundStyle.Class = "RichTextBoxBorder"
+        Me.txtDayjung.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.txtDayjung.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtDayjung.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.txtDayjung.Location = New System.Drawing.Point(1, 1)
+        Me.txtDayjung.Name = "txtDayjung"
+        Me.txtDayjung.ReadOnly = True
+        Me.txtDayjung.Rtf = "{\rtf1\ansi\deff0\nouicompat{\fonttbl{\f0\fnil\fcharset129 \'b5\'b8\'bf\'f2;}}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{\*\generator Riched20 10.0.26100}\viewkind4\uc1 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "\pard\f0\fs18\lang1042\'b4\'e7\'c0\'cf\'c1\'f5\'bb\'f3\par" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.txtDayjung.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.txtDayjung.Size = New System.Drawing.Size(267, 176)
+        Me.txtDayjung.TabIndex = 2
+        Me.txtDayjung.Text = "당일증상"
+        'TabItem8
+        Me.TabItem8.AttachedControl = Me.TabControlPanel8
+        Me.TabItem8.Name = "TabItem8"
+        Me.TabItem8.Text = "당일증상"
+        'tabJujung
+        Me.tabJujung.BackColor = System.Drawing.Color.FromArgb(CType(CType(207, Byte), Integer), CType(CType(221, Byte), Integer), CType(CType(238, Byte), Integer))
+        Me.tabJujung.CanReorderTabs = True
+        Me.tabJujung.Controls.Add(Me.TabControlPanel9)
+        Me.tabJujung.Dock = System.Windows.Forms.DockStyle.Left
+        Me.tabJujung.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabJujung.Location = New System.Drawing.Point(0, 0)
+        Me.tabJujung.Name = "tabJujung"
+        Me.tabJujung.SelectedTabFont = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.tabJujung.SelectedTabIndex = 0
+        Me.tabJujung.Size = New System.Drawing.Size(269, 205)
+        Me.tabJujung.TabIndex = 129
+        Me.tabJujung.TabLayoutType = DevComponents.DotNetBar.eTabLayoutType.FixedWithNavigationBox
+        Me.tabJujung.Tabs.Add(Me.TabItem9)
+        Me.tabJujung.Text = "TabControl2"
+        'TabControlPanel9
+        Me.TabControlPanel9.Controls.Add(Me.txtJujung)
+        Me.TabControlPanel9.DisabledBackColor = System.Drawing.Color.Empty
+        Me.TabControlPanel9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControlPanel9.Location = New System.Drawing.Point(0, 27)
+        Me.TabControlPanel9.Name = "TabControlPanel9"
+        Me.TabControlPanel9.Padding = New System.Windows.Forms.Padding(1)
+        Me.TabControlPanel9.Size = New System.Drawing.Size(269, 178)
+        Me.TabControlPanel9.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.TabControlPanel9.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(223, Byte), Integer), CType(CType(237, Byte), Integer), CType(CType(254, Byte), Integer))
+        Me.TabControlPanel9.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.TabControlPanel9.Style.BorderColor.Color = System.Drawing.Color.FromArgb(CType(CType(59, Byte), Integer), CType(CType(97, Byte), Integer), CType(CType(156, Byte), Integer))
+        Me.TabControlPanel9.Style.BorderSide = CType(((DevComponents.DotNetBar.eBorderSide.Left Or DevComponents.DotNetBar.eBorderSide.Right) _
+            Or DevComponents.DotNetBar.eBorderSide.Bottom), DevComponents.DotNetBar.eBorderSide)
+        Me.TabControlPanel9.Style.GradientAngle = 90
+        Me.TabControlPanel9.TabIndex = 1
+        Me.TabControlPanel9.TabItem = Me.TabItem9
+        'txtJujung
+        Me.txtJujung.BackgroundStyle.Class = "RichTextBoxBorder"
+        Me.txtJujung.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.txtJujung.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.txtJujung.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.txtJujung.Location = New System.Drawing.Point(1, 1)
+        Me.txtJujung.Name = "txtJujung"
+        Me.txtJujung.ReadOnly = True
+        Me.txtJujung.Rtf = "{\rtf1\ansi\deff0\nouicompat{\fonttbl{\f0\fnil\fcharset129 \'b5\'b8\'bf\'f2;}}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{\*\generator Riched20 10.0.26100}\viewkind4\uc1 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "\pard\f0\fs18\lang1042\'c1\'d6\'bf\'e4\'c1\'f5\'bb\'f3\par" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.txtJujung.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.txtJujung.Size = New System.Drawing.Size(267, 176)
+        Me.txtJujung.TabIndex = 2
+        Me.txtJujung.Text = "주요증상"
+        'TabItem9
+        Me.TabItem9.AttachedControl = Me.TabControlPanel9
+        Me.TabItem9.Name = "TabItem9"
+        Me.TabItem9.Text = "주요증상"
+        'ActionButton
+        Me.ActionButton.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.ActionButton.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.ActionButton.Enabled = False
+        Me.ActionButton.Location = New System.Drawing.Point(14, 6)
+        Me.ActionButton.Name = "ActionButton"
+        Me.ActionButton.Size = New System.Drawing.Size(83, 25)
+        Me.ActionButton.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.ActionButton.TabIndex = 138
+        Me.ActionButton.Text = "의사소견"
+        'cmdInputCMC
+        Me.cmdInputCMC.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdInputCMC.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.cmdInputCMC.ImagePosition = DevComponents.DotNetBar.eImagePosition.Right
+        Me.cmdInputCMC.Location = New System.Drawing.Point(103, 6)
+        Me.cmdInputCMC.Name = "cmdInputCMC"
+        Me.cmdInputCMC.Size = New System.Drawing.Size(38, 25)
+        Me.cmdInputCMC.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.cmdInputCMC.Symbol = Global.Microsoft.VisualBasic.ChrW(&HF0A4)
+        Me.cmdInputCMC.SymbolSize = 15.0!
+        Me.cmdInputCMC.TabIndex = 139
+        'LabelX1
+        Me.LabelX1.BackColor = System.Drawing.Color.Silver
+        Me.LabelX1.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.LabelX1.Font = New System.Drawing.Font("돋움", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.LabelX1.ForeColor = System.Drawing.Color.Black
+        Me.LabelX1.Location = New System.Drawing.Point(524, 5)
+        Me.LabelX1.Name = "LabelX1"
+        Me.LabelX1.Size = New System.Drawing.Size(109, 25)
+        Me.LabelX1.TabIndex = 140
+        Me.LabelX1.Text = "진단방사선과"
+        Me.LabelX1.TextAlignment = System.Drawing.StringAlignment.Center
+        'cmbBang
+        Me.cmbBang.DisplayMember = "Text"
+        Me.cmbBang.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
+        Me.cmbBang.Font = New System.Drawing.Font("돋움", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.cmbBang.FormattingEnabled = True
+        Me.cmbBang.ItemHeight = 20
+        Me.cmbBang.Location = New System.Drawing.Point(639, 4)
+        Me.cmbBang.Name = "cmbBang"
+        Me.cmbBang.Size = New System.Drawing.Size(157, 26)
+        Me.cmbBang.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.cmbBang.TabIndex = 141
+        'panReport
+        Me.panReport.CanvasColor = System.Drawing.SystemColors.Control
+        Me.panReport.ColorSchemeStyle = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.panReport.Controls.Add(Me.txtChReport)
+        Me.panReport.Controls.Add(Me.cmdIN)
+        Me.panReport.Controls.Add(Me.cmdOUT)
+        Me.panReport.DisabledBackColor = System.Drawing.Color.Empty
+        Me.panReport.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.panReport.Location = New System.Drawing.Point(0, 452)
+        Me.panReport.Name = "panReport"
+        Me.panReport.Size = New System.Drawing.Size(613, 347)
+        Me.panReport.Style.Alignment = System.Drawing.StringAlignment.Center
+        Me.panReport.Style.BackColor1.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.panReport.Style.BackColor2.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.panReport.Style.Border = DevComponents.DotNetBar.eBorderType.SingleLine
+        Me.panReport.Style.BorderColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBorder
+        Me.panReport.Style.ForeColor.ColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelText
+        Me.panReport.Style.GradientAngle = 90
+        Me.panReport.TabIndex = 142
+        Me.panReport.Text = "PanelEx2"
+        'txtChReport
+        Me.txtChReport.BackColorRichTextBox = System.Drawing.Color.White
+        Me.txtChReport.BackgroundStyle.Class = "RichTextBoxBorder"
+        Me.txtChReport.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.txtChReport.Font = New System.Drawing.Font("돋움", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.txtChReport.Location = New System.Drawing.Point(8, 8)
+        Me.txtChReport.Name = "txtChReport"
+        Me.txtChReport.Rtf = "{\rtf1\ansi\ansicpg949\deff0\nouicompat\deflang1033\deflangfe1042{\fonttbl{\f0\fnil\fcharset129 \'" &
+    "b5\'b8\'bf\'f2;}}" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "{\*\generator Riched20 10.0.26" &
+    "100}\viewkind4\uc1 " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "\pard\f0\fs18\lang1042\par" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "}" &
+    Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.txtChReport.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.ForcedVertical
+        Me.txtChReport.Size = New System.Drawing.Size(798, 309)
+        Me.txtChReport.TabIndex = 146
+        'cmdIN
+        Me.cmdIN.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdIN.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.cmdIN.Font = New System.Drawing.Font("돋움", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.cmdIN.Location = New System.Drawing.Point(681, 318)
+        Me.cmdIN.Name = "cmdIN"
+        Me.cmdIN.Size = New System.Drawing.Size(54, 27)
+        Me.cmdIN.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.cmdIN.TabIndex = 145
+        Me.cmdIN.Text = "입 력"
+        'cmdOUT
+        Me.cmdOUT.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
+        Me.cmdOUT.ColorTable = DevComponents.DotNetBar.eButtonColor.OrangeWithBackground
+        Me.cmdOUT.Font = New System.Drawing.Font("돋움", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.cmdOUT.Location = New System.Drawing.Point(741, 318)
+        Me.cmdOUT.Name = "cmdOUT"
+        Me.cmdOUT.Size = New System.Drawing.Size(54, 27)
+        Me.cmdOUT.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.cmdOUT.TabIndex = 144
+        Me.cmdOUT.Text = "취 소"
+        'PatientList1
+        Me.PatientList1.ActiveSheetIndex = 0
+        Me.PatientList1.Ctms = Nothing
+        Me.PatientList1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PatientList1.DtiYmd = Me.dtpTDBDate
+        Me.PatientList1.Kind = miteNo.PatientList.GallevelKind.방사선판독실
+        Me.PatientList1.Location = New System.Drawing.Point(0, 213)
+        Me.PatientList1.Name = "PatientList1"
+        Me.PatientList1.SelectedTabIndex = 0
+        Me.PatientList1.Size = New System.Drawing.Size(432, 394)
+        Me.PatientList1.TabIndex = 147
+        Me.PatientList1.Weibgu = "2"
+        'LabelX5
+        Me.LabelX5.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.LabelX5.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.LabelX5.Location = New System.Drawing.Point(3, 3)
+        Me.LabelX5.Name = "LabelX5"
+        Me.LabelX5.Size = New System.Drawing.Size(75, 22)
+        Me.LabelX5.TabIndex = 146
+        Me.LabelX5.Text = "촬영일자"
+        Me.LabelX5.TextAlignment = System.Drawing.StringAlignment.Center
+        'dtpChYmd
+        Me.dtpChYmd.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.dtpChYmd.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpChYmd.ButtonDropDown.Shortcut = DevComponents.DotNetBar.eShortcut.AltDown
+        Me.dtpChYmd.ButtonDropDown.Visible = True
+        Me.dtpChYmd.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.dtpChYmd.InputHorizontalAlignment = DevComponents.Editors.eHorizontalAlignment.Left
+        Me.dtpChYmd.IsPopupCalendarOpen = False
+        Me.dtpChYmd.Location = New System.Drawing.Point(84, 3)
+        Me.dtpChYmd.MonthCalendar.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpChYmd.MonthCalendar.CalendarDimensions = New System.Drawing.Size(1, 1)
+        Me.dtpChYmd.MonthCalendar.ClearButtonVisible = True
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BackColor2SchemePart = DevComponents.DotNetBar.eColorSchemePart.BarBackground2
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BackColorGradientAngle = 90
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BackColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarBackground
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BorderTop = DevComponents.DotNetBar.eStyleBorderType.Solid
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BorderTopColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.BorderTopWidth = 1
+        Me.dtpChYmd.MonthCalendar.CommandsBackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpChYmd.MonthCalendar.DisplayMonth = New Date(2017, 3, 1, 0, 0, 0, 0)
+        Me.dtpChYmd.MonthCalendar.NavigationBackgroundStyle.BackColor2SchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.dtpChYmd.MonthCalendar.NavigationBackgroundStyle.BackColorGradientAngle = 90
+        Me.dtpChYmd.MonthCalendar.NavigationBackgroundStyle.BackColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.dtpChYmd.MonthCalendar.NavigationBackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpChYmd.MonthCalendar.TodayButtonVisible = True
+        Me.dtpChYmd.Name = "dtpChYmd"
+        Me.dtpChYmd.Size = New System.Drawing.Size(130, 22)
+        Me.dtpChYmd.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.dtpChYmd.TabIndex = 147
+        Me.dtpChYmd.Value = New Date(2017, 3, 7, 0, 0, 0, 0)
+        'dtpPanYmd
+        Me.dtpPanYmd.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.dtpPanYmd.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpPanYmd.ButtonDropDown.Shortcut = DevComponents.DotNetBar.eShortcut.AltDown
+        Me.dtpPanYmd.ButtonDropDown.Visible = True
+        Me.dtpPanYmd.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.dtpPanYmd.InputHorizontalAlignment = DevComponents.Editors.eHorizontalAlignment.Left
+        Me.dtpPanYmd.IsPopupCalendarOpen = False
+        Me.dtpPanYmd.Location = New System.Drawing.Point(296, 3)
+        Me.dtpPanYmd.MonthCalendar.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpPanYmd.MonthCalendar.CalendarDimensions = New System.Drawing.Size(1, 1)
+        Me.dtpPanYmd.MonthCalendar.ClearButtonVisible = True
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BackColor2SchemePart = DevComponents.DotNetBar.eColorSchemePart.BarBackground2
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BackColorGradientAngle = 90
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BackColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarBackground
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BorderTop = DevComponents.DotNetBar.eStyleBorderType.Solid
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BorderTopColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.BarDockedBorder
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.BorderTopWidth = 1
+        Me.dtpPanYmd.MonthCalendar.CommandsBackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpPanYmd.MonthCalendar.DisplayMonth = New Date(2017, 3, 1, 0, 0, 0, 0)
+        Me.dtpPanYmd.MonthCalendar.NavigationBackgroundStyle.BackColor2SchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground2
+        Me.dtpPanYmd.MonthCalendar.NavigationBackgroundStyle.BackColorGradientAngle = 90
+        Me.dtpPanYmd.MonthCalendar.NavigationBackgroundStyle.BackColorSchemePart = DevComponents.DotNetBar.eColorSchemePart.PanelBackground
+        Me.dtpPanYmd.MonthCalendar.NavigationBackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpPanYmd.MonthCalendar.TodayButtonVisible = True
+        Me.dtpPanYmd.Name = "dtpPanYmd"
+        Me.dtpPanYmd.Size = New System.Drawing.Size(130, 22)
+        Me.dtpPanYmd.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2007
+        Me.dtpPanYmd.TabIndex = 158
+        Me.dtpPanYmd.Value = New Date(2017, 3, 7, 0, 0, 0, 0)
+        'LabelX6
+        Me.LabelX6.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.LabelX6.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.LabelX6.Location = New System.Drawing.Point(215, 3)
+        Me.LabelX6.Name = "LabelX6"
+        Me.LabelX6.Size = New System.Drawing.Size(75, 22)
+        Me.LabelX6.TabIndex = 157
+        Me.LabelX6.Text = "판독일자"
+        Me.LabelX6.TextAlignment = System.Drawing.StringAlignment.Center
+        'LabelX7
+        Me.LabelX7.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.LabelX7.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.LabelX7.Location = New System.Drawing.Point(442, 3)
+        Me.LabelX7.Name = "LabelX7"
+        Me.LabelX7.Size = New System.Drawing.Size(75, 22)
+        Me.LabelX7.TabIndex = 159
+        Me.LabelX7.Text = "판독시간"
+        Me.LabelX7.TextAlignment = System.Drawing.StringAlignment.Center
+        'dtpYmd
+        Me.dtpYmd.BackgroundStyle.Class = "DateTimeInputBackground"
+        Me.dtpYmd.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpYmd.ButtonDropDown.Shortcut = DevComponents.DotNetBar.eShortcut.AltDown
+        Me.dtpYmd.ButtonDropDown.Visible = True
+        Me.dtpYmd.Font = New System.Drawing.Font("돋움", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
+        Me.dtpYmd.InputHorizontalAlignment = DevComponents.Editors.eHorizontalAlignment.Left
+        Me.dtpYmd.IsPopupCalendarOpen = False
+        Me.dtpYmd.Location = New System.Drawing.Point(668, 3)
+        Me.dtpYmd.MonthCalendar.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+        Me.dtpYmd.MonthCalendar.CalendarDimensions = New System.Drawing.Size(1, 1)
+    End Sub
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmEMRBesik
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents DockSite4 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite5 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite6 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite7 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite8 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DotNetBarManager1 As DevComponents.DotNetBar.DotNetBarManager
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents pnlNewEat As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents MenuBar As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents mnuCountPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 집계출력 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents mnuEnding As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 처리완료 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 배식완료취소 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents tabFood As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents 아침 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents sprFood As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprFood_병실별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFood_미배식 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ExpandableSplitter1 As DevComponents.DotNetBar.ExpandableSplitter
+    Friend WithEvents sprFoodAll As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprFoodAll_병동별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFoodAll_병실별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFoodAll_식사별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents sprFood_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFood_Sheet2 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFood_Sheet3 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFood_Sheet4 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFoodAll_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFoodAll_Sheet2 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprFoodAll_Sheet3 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents btnSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbFontSize As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ControlContainerItem1 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents btnFormScan As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents WardComboBox As cspControls.ComboCheckList
+    Friend WithEvents lblMargin As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents cmbMargin As DevComponents.DotNetBar.ComboBoxItem
+    Friend WithEvents cchkSiki As cspControls.ComboCheckList
+    Friend WithEvents lblSiki As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btn미배식조회 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnViewer As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ExplorerBarGroupItem4 As DevComponents.DotNetBar.ExplorerBarGroupItem
+    Friend WithEvents btn화면저장 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btn화면초기화 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents chk출력시합계표시안함 As DevComponents.DotNetBar.CheckBoxItem
+End Class

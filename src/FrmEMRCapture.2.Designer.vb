@@ -1,0 +1,55 @@
+Partial Public Class FrmEMRCapture
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents PnlCam As Panel
+    Friend WithEvents TxtChamgo As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents CmbEtc As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DtpYmd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents txtNai As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbYuhyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtChartNum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtSuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSex As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtJuso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents CapCapture As VidGrab.VideoGrabber
+    Friend WithEvents PnlKwa As Panel
+    Friend WithEvents SprCap3 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents SprCap3_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PnlButton As Panel
+    Friend WithEvents BtnConnect As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnDisconnect As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnCapture As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnDel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnSetting As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnCapSet As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnEtcSet1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnEtcSet2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnPrintSet As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnFile As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnSogyon As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnCDWrite As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnMovieSave As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnMovieExit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BtnCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents BtnExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PnlDaegi As Panel
+    Friend WithEvents SprYkList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents SprYkList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sTabYk As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents StabEndo As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtJumin As DevComponents.DotNetBar.Controls.TextBoxX
+End Class

@@ -1,0 +1,56 @@
+Partial Class FrmEMRMulri
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents PanelEx5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents sprMulri As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprMulri_외래대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprMulri_외래진행 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprMulri_외래완료 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents TabMulri As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents stabitem As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents dtpTDBDate As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents cmbGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX29 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBeep As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents sprCal As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCal_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtBarcode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblJumin As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbYuhyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtNai As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSex As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtJuso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtChartNum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents 대장출력 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 지원실출력 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 경과기록리스트 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdNext As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSchedulelist As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx7 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtTki As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtJujung As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents pnlMemo As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtMemo As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents PanelEx6 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtDayJung As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents tabPT As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+End Class

@@ -1,0 +1,49 @@
+Partial Class FrmEMRMulri
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents cmdProcess As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents 보류 As ContextMenuStrip
+    Friend WithEvents 보류취소 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 임시보류 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 완전보류 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 처방팝업 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 모두선택 As ToolStripMenuItem
+    Friend WithEvents 모두선택해제 As ToolStripMenuItem
+    Friend WithEvents 해당코드선택 As ToolStripMenuItem
+    Friend WithEvents 해당코드해제 As ToolStripMenuItem
+    Friend WithEvents 시간삭제 As ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents DockSite2 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite1 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockContainerItem1 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents DockSite3 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite4 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite5 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite6 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite7 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DockSite8 As DevComponents.DotNetBar.DockSite
+    Friend WithEvents DotNetBarManager1 As DevComponents.DotNetBar.DotNetBarManager
+    Friend WithEvents SlidePanel1 As DevComponents.DotNetBar.Controls.SlidePanel
+    Friend WithEvents iPnlMenu As DevComponents.DotNetBar.ItemPanel
+    Friend WithEvents btnGumsaJo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnMGumsaJo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDemon As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnMessage As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtBase As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtCode As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtSchedule As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtSchedueStastics As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtPatientStastics As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtSickDateList As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtBaseSchedule As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPtScheduleDateList As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnGallevelGae As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnListPrint As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents sTabMenu As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents stiSearch As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents stiMsg As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents stiSchedule As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents stiEtc As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents stiForm As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents pnlMain As Panel
+End Class

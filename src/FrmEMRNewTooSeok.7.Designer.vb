@@ -1,0 +1,4 @@
+Partial Class FrmEMRNewTooSeok
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+End Class

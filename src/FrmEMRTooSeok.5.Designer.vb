@@ -1,0 +1,63 @@
+Imports ComPublic.Progress
+Partial Class FrmEMRTooSeok
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents PanelEx9 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtNai As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents lblJumin As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbYuhyung As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtChartNum As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtSuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSex As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtJuso As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtTel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents sprCal As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCal_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmbBeep As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DateInput As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents PanelEx7 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtTki As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents PanelEx5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtJujung As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents pnlMemo As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtMemo As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents PanelEx6 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtDayJung As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprList_완료 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx10 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnIb As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnWe As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sprOrder As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprOrder_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmbBD As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem13 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem14 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem16 As DevComponents.Editors.ComboItem
+    Friend WithEvents FlyouMemo As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents btnTsYk As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnLabbase As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnNext As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSetting As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlLeft As Panel
+    Friend WithEvents btnOrder As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnMsg As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnGallevelList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnGae As DevComponents.DotNetBar.ButtonX
+End Class

@@ -1,0 +1,6 @@
+Imports DevComponents.DotNetBar
+
+Partial Class FrmEMRTooSeokRes
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+End Class

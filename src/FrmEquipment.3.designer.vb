@@ -1,0 +1,4 @@
+Partial Class FrmEquipment
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+End Class

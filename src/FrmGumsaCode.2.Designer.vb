@@ -1,0 +1,55 @@
+Partial Class FrmGumsaCode
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents btnBase12 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase11 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase10 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase8 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase7 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase6 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase5 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase4 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase3 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase2 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase1 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmbCode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX15 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbEquip3 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX16 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SuperTabItem5 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprInterface As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprInterface_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmbIntfCode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbEquip2 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SuperTabItem4 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprReturn As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprReturn_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents lblReturn As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbEquip1 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprEqSub As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprEqSub_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnLoad As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbEquip As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel6 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem11 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents User코드색상등록1 As User코드색상등록
+    Friend WithEvents SuperTabControlPanel7 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem12 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents sprTAT As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprTAT_Sheet1 As FarPoint.Win.Spread.SheetView
+End Class

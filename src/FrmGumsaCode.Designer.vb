@@ -1,0 +1,53 @@
+Partial Class FrmGumsaCode
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtYsMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtYscode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents sTabLab As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents SuperTabItem6 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem7 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem8 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem9 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem10 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents sprYsLabCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprYsLabCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprLabCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprLabCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents sprMidCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprMidCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents sTabCode As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents cmbStat As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbLabs As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbBarType As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbSampleType As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbMidCode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtCode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprSubCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprSubCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents btnBackSpace As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtFormula As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX17 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnBase15 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase14 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBase13 As DevComponents.DotNetBar.ButtonX
+End Class

@@ -1,0 +1,50 @@
+Partial Class FrmLabMid
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents chkViewer As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkEnable As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txtMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtMidCode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtTypeName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtType As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtStatMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtStatCode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents chkOrder As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtBarTypeMyung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtBarType As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents chkAutoEnd As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtLabsName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtLabs As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprLabCode0 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprLabCode0_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprCharacter As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCharacter_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprUnit As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprUnit_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents txtUnit As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents tabLab As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents sprLabMid As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprLabMid_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel7 As DevComponents.DotNetBar.SuperTabControlPanel
+End Class

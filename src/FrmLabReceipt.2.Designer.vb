@@ -1,0 +1,54 @@
+Partial Class FrmLabReceipt
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprCal As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCal_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents dtpTDBDate As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdEqSend As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdBlCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdBarcode As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbBlooder As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents optAll As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optWe As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optIB As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabRefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents cmbBeep As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtSchart As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtSsuname As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents MenuBar As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents 채혈선택 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 전체선택 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 전체선택취소 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 채혈취소업무 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 채혈취소 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents 바코드재출력 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents txtBarcode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents sprLabReceipt As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprLabReceipt_채혈대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprLabReceipt_채혈완료 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sTabLabList As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents sprInList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprInList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents YmdPicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents cmbWard As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents btnSetting As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlSetting As Panel
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents chkSetting_부서별채혈설정 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents FlySetting As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents sprPState As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprPState_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ctms대기 As ContextMenuStrip
+End Class

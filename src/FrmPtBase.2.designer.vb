@@ -1,0 +1,53 @@
+Partial Class FrmPtBase
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents txtClassName4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtClass4 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents clpColor As DevComponents.DotNetBar.ColorPickerButton
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbCenter As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBase3 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbOperator As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBase2 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtBigo As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkClassEnable2 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbExBase As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents chkBatch As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkNotDuplicate3 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkNotDuplicate2 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkNotDuplicate1 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents cmbBase1 As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents txtClass1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkNotDuplicate As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkClassEnable1 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txtClassName1 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents chkNotSchedule As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkClassEnable As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents txtClassName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtClass As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents tabBase As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel5 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem5 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+End Class

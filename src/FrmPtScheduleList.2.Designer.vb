@@ -1,0 +1,55 @@
+Partial Class FrmPtScheduleList
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdJupsuCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdNotReason As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents JupsuButton As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbOperator As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBase As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents DateInput As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optWe As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optIb As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents _contextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 접수취소 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선택 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 선택취소 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 전체선택Sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 전체선택 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 전체선택취소 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_접수대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprList_접수완료 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents sprSchedule As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprSchedule_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents pnlBody As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents sprProgressHistory As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprProgressHistory_물리치료경과기록 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprProgressHistory_치료별경과기록 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprProgressHistory_환자경과기록 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprProgressHistory_의사지시기록 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprProgressHistory_간호기록 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents tabProgress As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem4 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabItem5 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents Splitter3 As System.Windows.Forms.Splitter
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmdBatch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sprCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents cmdDelete As DevComponents.DotNetBar.ButtonX
+End Class

@@ -1,0 +1,57 @@
+Partial Class GallevelForm
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents chkAmp As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkJoje As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkTong As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkDC As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents sprYs As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprYs_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents chkJinchal As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkOrderDay As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents chkList As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents PanelEx4 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents optGan2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optGan1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optGan0 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents WardTypeCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbSaup As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents pnlBs As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EndWardCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents StartWardCombo As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents optProcess2 As System.Windows.Forms.RadioButton
+    Friend WithEvents optProcess1 As System.Windows.Forms.RadioButton
+    Friend WithEvents optProcess0 As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents StartDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EndDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents cmbGubun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents PanelEx5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExcel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlHyang As System.Windows.Forms.Panel
+    Friend WithEvents cmbHyang As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblHyang As DevComponents.DotNetBar.LabelX
+    Friend WithEvents pnlJogunAmp As System.Windows.Forms.Panel
+    Friend WithEvents cmbJogun As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents lblJogun As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmdSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlPrn As System.Windows.Forms.Panel
+    Friend WithEvents cmbPRN As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents pnlPatient As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents ContextMenuBar1 As DevComponents.DotNetBar.ContextMenuBar
+End Class

@@ -1,0 +1,55 @@
+Partial Class frmSocialWork
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents sprItHis_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sPnlPsyThraphy As DevComponents.DotNetBar.Controls.SlidePanel
+    Friend WithEvents IPnlPsyTheraphy As DevComponents.DotNetBar.ItemPanel
+    Friend WithEvents btnPsychiatry_NN022 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPsychiatry_NN021 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPsychiatry_NN040 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPsychiatry_NN023 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnPsychiatry_History As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnViewer As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents pnlCounsel As System.Windows.Forms.Panel
+    Friend WithEvents FlowLayoutPanel2 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents btnCode As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnInsert As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtNeyong As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents sprCode As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCode_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents dtpWymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX12 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnPrint_list As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents tabList As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel8 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents optOrderWe As System.Windows.Forms.RadioButton
+    Friend WithEvents optOrderIb As System.Windows.Forms.RadioButton
+    Friend WithEvents dtiOrder As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX13 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprOrderList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprOrderList_대기 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents tabiOrderList As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel7 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem2 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents tabOrder As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel9 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem8 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel10 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents tabiOrder As DevComponents.DotNetBar.TabItem
+    Friend WithEvents sprOrder As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprOrder_처방내역 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprOrder_과거내역 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprOrder_DC처방 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents tmrOrderList As System.Windows.Forms.Timer
+    Friend WithEvents btnSetting As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents Flyout1 As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents UserFlyOutPanel1 As cspControls.UserFlyOutPanel
+    Friend WithEvents optSet_ibList As RadioCheck
+    Friend WithEvents optSet_orderList As RadioCheck
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents EmrFormContextMenuStrip1 As cspControls.EMRFormContextMenuStrip
+End Class
