@@ -1,5 +1,5 @@
 Imports miteNo.영양실.Model
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Public Class BixLabelPrintService
 

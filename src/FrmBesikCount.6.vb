@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports DevComponents.DotNetBar
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Partial Public Class FrmBesikCount
     Inherits OfficeForm

@@ -3,7 +3,7 @@ Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win
 Imports System.Threading
 Imports System.Math
-Imports modBlood
+Imports miteNo.modBlood
 Imports DevComponents.DotNetBar
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmBloodOut

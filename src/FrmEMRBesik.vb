@@ -1,6 +1,6 @@
-Imports pelnodexHerbs.Common.Enum
-Imports pelnodexHerbs.Common.Interface
-Imports pelnodexHerbs.Common.Service
+Imports cspHerbs.Common.Enum
+Imports cspHerbs.Common.Interface
+Imports cspHerbs.Common.Service
 Imports miteNo.Common.Service
 Imports miteNo.영양실.Controller
 Imports miteNo.영양실.DacApi

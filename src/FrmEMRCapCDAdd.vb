@@ -1,5 +1,5 @@
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComSpread.modComSpread
+Imports cspModCommon.modCommon
+Imports cspModComSpread.modComSpread
 
 Public Class FrmEMRCapCDAdd
     Dim FormLoadChk As Boolean = False

@@ -1,6 +1,6 @@
-Imports pelnodexModCommon
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComRecord.modComRecord
+Imports cspModCommon
+Imports cspModCommon.modCommon
+Imports cspModComRecord.modComRecord
 
 Partial Public Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -151,15 +151,15 @@ Partial Public Class FrmEMRJusa
     Friend Function JusaPrintOption(Optional inPrintName As String = "", Optional hyPrintName As String = "", Optional drugPrintName As String = "") As PrintOptionRecord
         ' An empty or Nothing printer name falls back to the workstation's configured printer.
         Return New PrintOptionRecord With {
-            .inTrue = pelnodexModCommon.modCommon.WSREC.JusaPrint_InTrue,
-            .inForm = pelnodexModCommon.modCommon.WSREC.JusaPrint_InForm,
-            .inPrintName = If(String.IsNullOrEmpty(inPrintName), pelnodexModCommon.modCommon.WSREC.JusaPrint_Printer, inPrintName),
-            .HyTrue = pelnodexModCommon.modCommon.WSREC.HyPrint_InTrue,
-            .HyForm = pelnodexModCommon.modCommon.WSREC.HyPrint_InForm,
-            .HyPrintName = If(String.IsNullOrEmpty(hyPrintName), pelnodexModCommon.modCommon.WSREC.HyPrint_Printer, hyPrintName),
-            .DrugTrue = pelnodexModCommon.modCommon.WSREC.DrugPrint_InTrue,
-            .DrugForm = pelnodexModCommon.modCommon.WSREC.DrugPrint_InForm,
-            .DrugPrintName = If(String.IsNullOrEmpty(drugPrintName), pelnodexModCommon.modCommon.WSREC.DrugPrint_Printer, drugPrintName)
+            .inTrue = cspModCommon.modCommon.WSREC.JusaPrint_InTrue,
+            .inForm = cspModCommon.modCommon.WSREC.JusaPrint_InForm,
+            .inPrintName = If(String.IsNullOrEmpty(inPrintName), cspModCommon.modCommon.WSREC.JusaPrint_Printer, inPrintName),
+            .HyTrue = cspModCommon.modCommon.WSREC.HyPrint_InTrue,
+            .HyForm = cspModCommon.modCommon.WSREC.HyPrint_InForm,
+            .HyPrintName = If(String.IsNullOrEmpty(hyPrintName), cspModCommon.modCommon.WSREC.HyPrint_Printer, hyPrintName),
+            .DrugTrue = cspModCommon.modCommon.WSREC.DrugPrint_InTrue,
+            .DrugForm = cspModCommon.modCommon.WSREC.DrugPrint_InForm,
+            .DrugPrintName = If(String.IsNullOrEmpty(drugPrintName), cspModCommon.modCommon.WSREC.DrugPrint_Printer, drugPrintName)
         }
     End Function
 

@@ -1,6 +1,6 @@
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
-Imports pelnodexControls
+Imports cspModCommon
+Imports cspModComSpread
+Imports cspControls
 
 Partial Class FrmEMRLab
     Inherits DevComponents.DotNetBar.OfficeForm

@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Partial Public Class FrmEMRMulri
     Inherits DevComponents.DotNetBar.OfficeForm

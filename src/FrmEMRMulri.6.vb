@@ -1,22 +1,22 @@
 Imports miteNo.modEMRGallevel
-Imports pelnodexControls
+Imports cspControls
 Imports System.Drawing.Printing
 Imports System.Net.Http
 Imports Newtonsoft.Json
 Imports CefSharp
 Imports CefSharp.JavascriptBinding
-Imports pelnodexModCommon
-Imports pelnodexModels
+Imports cspModCommon
+Imports cspModels
 
 
-Imports pelnodexCalculateStructure
+Imports cspCalculateStructure
 
 
-Imports pelnodexVarSetup
+Imports cspVarSetup
 Imports System.Net.Mime.MediaTypeNames
 Imports System.Drawing.Imaging
 
-Imports pelnodexModComSpread.clsMAIN
+Imports cspModComSpread.clsMAIN
 Imports GrapeCity.Win.PluginInputMan
 Imports MySql.Data.MySqlClient
 
@@ -462,7 +462,7 @@ Partial Public Class FrmEMRMulri
     End Sub
 
     Private Function GetJinchalText(ByVal Jinchal As String, Ymd As String) As String
-        Dim ai = pelnodexModCommon.clsKicho.GetDoctorInfo(Jinchal, Ymd, "doctor_code", "doctor_myung")
+        Dim ai = cspModCommon.clsKicho.GetDoctorInfo(Jinchal, Ymd, "doctor_code", "doctor_myung")
         Return ai.code & " " & ai.myung
     End Function
 

@@ -38,7 +38,7 @@ Partial Class FrmEMRNewTooSeok
         Me.FlyoutPanelControl1 = New DevExpress.Utils.FlyoutPanelControl()
         Me.GroupControl1 = New DevExpress.XtraEditors.GroupControl()
         Me.defaultWeibControl = New User환자리스트_입원외래설정()
-        Me.KichoGumsa1 = New pelnodexControls.KichoGumsa()
+        Me.KichoGumsa1 = New cspControls.KichoGumsa()
         Me.uHistory = New ComPublic.frmHistorys()
         Me.tabi과거력 = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.PanelControl3 = New DevExpress.XtraEditors.PanelControl()
@@ -90,7 +90,7 @@ Partial Class FrmEMRNewTooSeok
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.dtiYmd = New DevComponents.Editors.DateTimeAdv.DateTimeInput()
         Me.cmbBeep = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.uCalendar = New pelnodexControls.UserCalendar()
+        Me.uCalendar = New cspControls.UserCalendar()
         Me.cmbBD = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.pnlBody_Top = New System.Windows.Forms.Panel()
         Me.Splitter9 = New System.Windows.Forms.Splitter()
@@ -145,34 +145,34 @@ Partial Class FrmEMRNewTooSeok
         Me.pnlKichoBody = New DevExpress.XtraEditors.PanelControl()
         Me.pnlKicho = New DevExpress.XtraEditors.PanelControl()
         Me.btnGraph = New DevExpress.XtraEditors.SimpleButton()
-        Me.ToosukChart1 = New pelnodexControls.ToosukChart()
+        Me.ToosukChart1 = New cspControls.ToosukChart()
         Me.btnPrevKicho = New DevExpress.XtraEditors.SimpleButton()
-        Me.ToosukBaseKicho1 = New pelnodexControls.ToosukBaseKicho()
+        Me.ToosukBaseKicho1 = New cspControls.ToosukBaseKicho()
         Me.Splitter6 = New System.Windows.Forms.Splitter()
         Me.pnlKichoHistory = New System.Windows.Forms.Panel()
-        Me.ToosukBaseKichoHistory = New pelnodexControls.ToosukBaseKicho()
+        Me.ToosukBaseKichoHistory = New cspControls.ToosukBaseKicho()
         Me.Splitter1 = New System.Windows.Forms.Splitter()
         Me.Tab혈액투석과거력 = New DevExpress.XtraTab.XtraTabPage()
         Me.pnlRecordHistory = New DevExpress.XtraEditors.PanelControl()
-        Me.ToosukHistory1 = New pelnodexControls.ToosukHistory()
+        Me.ToosukHistory1 = New cspControls.ToosukHistory()
         Me.pnlBody_tooInfo = New System.Windows.Forms.Panel()
         Me.PanelControl1 = New DevExpress.XtraEditors.PanelControl()
-        Me.ToosukRecord1 = New pelnodexControls.ToosukRecord()
+        Me.ToosukRecord1 = New cspControls.ToosukRecord()
         Me.Splitter13 = New System.Windows.Forms.Splitter()
         Me.Panel9 = New System.Windows.Forms.Panel()
         Me.pnlBody_Bottom = New System.Windows.Forms.Panel()
         Me.pnlBody_Bottom_Right = New System.Windows.Forms.Panel()
         Me.GroupPanel8 = New DevComponents.DotNetBar.Controls.GroupPanel()
-        Me.uProHis = New pelnodexControls.userProgressNoteOnlyHistory()
+        Me.uProHis = New cspControls.userProgressNoteOnlyHistory()
         Me.Splitter7 = New System.Windows.Forms.Splitter()
         Me.pnlBody_Bottom_Left = New System.Windows.Forms.Panel()
         Me.GroupPanel7 = New DevComponents.DotNetBar.Controls.GroupPanel()
-        Me.uProgress = New pelnodexControls.userProgressNote()
+        Me.uProgress = New cspControls.userProgressNote()
         Me.Splitter12 = New System.Windows.Forms.Splitter()
         Me.Splitter11 = New System.Windows.Forms.Splitter()
         Me.Splitter8 = New System.Windows.Forms.Splitter()
         Me.Splitter3 = New System.Windows.Forms.Splitter()
-        Me.EmrFormContextMenuStrip1 = New pelnodexControls.EMRFormContextMenuStrip()
+        Me.EmrFormContextMenuStrip1 = New cspControls.EMRFormContextMenuStrip()
         Me.ComboItem16 = New DevComponents.Editors.ComboItem()
         Me.ComboItem15 = New DevComponents.Editors.ComboItem()
         Me.ComboItem14 = New DevComponents.Editors.ComboItem()
@@ -872,7 +872,7 @@ Partial Class FrmEMRNewTooSeok
     Friend WithEvents FlyoutPanelControl1 As DevExpress.Utils.FlyoutPanelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents defaultWeibControl As User환자리스트_입원외래설정
-    Friend WithEvents KichoGumsa1 As pelnodexControls.KichoGumsa
+    Friend WithEvents KichoGumsa1 As cspControls.KichoGumsa
     Friend WithEvents uHistory As ComPublic.frmHistorys
     Friend WithEvents tabi과거력 As DevComponents.DotNetBar.TabItem
     Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
@@ -923,7 +923,7 @@ Partial Class FrmEMRNewTooSeok
     Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents dtiYmd As DevComponents.Editors.DateTimeAdv.DateTimeInput
-    Friend WithEvents uCalendar As pelnodexControls.UserCalendar
+    Friend WithEvents uCalendar As cspControls.UserCalendar
     Friend WithEvents cmbBD As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents pnlBody_Top As System.Windows.Forms.Panel
     Friend WithEvents Splitter9 As System.Windows.Forms.Splitter
@@ -978,34 +978,34 @@ Partial Class FrmEMRNewTooSeok
     Friend WithEvents pnlKichoBody As DevExpress.XtraEditors.PanelControl
     Friend WithEvents pnlKicho As DevExpress.XtraEditors.PanelControl
     Friend WithEvents btnGraph As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ToosukChart1 As pelnodexControls.ToosukChart
+    Friend WithEvents ToosukChart1 As cspControls.ToosukChart
     Friend WithEvents btnPrevKicho As DevExpress.XtraEditors.SimpleButton
-    Friend WithEvents ToosukBaseKicho1 As pelnodexControls.ToosukBaseKicho
+    Friend WithEvents ToosukBaseKicho1 As cspControls.ToosukBaseKicho
     Friend WithEvents Splitter6 As System.Windows.Forms.Splitter
     Friend WithEvents pnlKichoHistory As System.Windows.Forms.Panel
-    Friend WithEvents ToosukBaseKichoHistory As pelnodexControls.ToosukBaseKicho
+    Friend WithEvents ToosukBaseKichoHistory As cspControls.ToosukBaseKicho
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
     Friend WithEvents Tab혈액투석과거력 As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents pnlRecordHistory As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents ToosukHistory1 As pelnodexControls.ToosukHistory
+    Friend WithEvents ToosukHistory1 As cspControls.ToosukHistory
     Friend WithEvents pnlBody_tooInfo As System.Windows.Forms.Panel
     Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents ToosukRecord1 As pelnodexControls.ToosukRecord
+    Friend WithEvents ToosukRecord1 As cspControls.ToosukRecord
     Friend WithEvents Splitter13 As System.Windows.Forms.Splitter
     Friend WithEvents Panel9 As System.Windows.Forms.Panel
     Friend WithEvents pnlBody_Bottom As System.Windows.Forms.Panel
     Friend WithEvents pnlBody_Bottom_Right As System.Windows.Forms.Panel
     Friend WithEvents GroupPanel8 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents uProHis As pelnodexControls.userProgressNoteOnlyHistory
+    Friend WithEvents uProHis As cspControls.userProgressNoteOnlyHistory
     Friend WithEvents Splitter7 As System.Windows.Forms.Splitter
     Friend WithEvents pnlBody_Bottom_Left As System.Windows.Forms.Panel
     Friend WithEvents GroupPanel7 As DevComponents.DotNetBar.Controls.GroupPanel
-    Friend WithEvents uProgress As pelnodexControls.userProgressNote
+    Friend WithEvents uProgress As cspControls.userProgressNote
     Friend WithEvents Splitter12 As System.Windows.Forms.Splitter
     Friend WithEvents Splitter11 As System.Windows.Forms.Splitter
     Friend WithEvents Splitter8 As System.Windows.Forms.Splitter
     Friend WithEvents Splitter3 As System.Windows.Forms.Splitter
-    Friend WithEvents EmrFormContextMenuStrip1 As pelnodexControls.EMRFormContextMenuStrip
+    Friend WithEvents EmrFormContextMenuStrip1 As cspControls.EMRFormContextMenuStrip
     Friend WithEvents ComboItem16 As DevComponents.Editors.ComboItem
     Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
     Friend WithEvents ComboItem14 As DevComponents.Editors.ComboItem

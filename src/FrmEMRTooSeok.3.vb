@@ -1,9 +1,9 @@
-Imports pelnodexChPrint
-Imports pelnodexControls
-Imports pelnodexHerbs
-Imports pelnodexModels
-Imports pelnodexModCommon
-Imports pelnodexModComRecord
+Imports cspChPrint
+Imports cspControls
+Imports cspHerbs
+Imports cspModels
+Imports cspModCommon
+Imports cspModComRecord
 Imports CefSharp
 Imports DevComponents.DotNetBar
 Imports DevComponents.Editors.DateTimeAdv

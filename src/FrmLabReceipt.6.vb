@@ -1,15 +1,15 @@
-Imports pelnodexChPrint
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComRecord
-Imports pelnodexModels
-Imports pelnodexModels.ChData
-Imports pelnodexRefInterface
+Imports cspChPrint
+Imports cspModCommon.modCommon
+Imports cspModComRecord
+Imports cspModels
+Imports cspModels.ChData
+Imports cspRefInterface
 Imports DevComponents.DotNetBar
 Imports DevExpress.Utils.Drawing
 Imports FarPoint.Win.Spread
-Imports pelnodexLogs.Log
-Imports pelnodexModComSpread
-Imports pelnodexModels.UserLogData
+Imports cspLogs.Log
+Imports cspModComSpread
+Imports cspModels.UserLogData
 
 Partial Public Class FrmLabReceipt
     Inherits DevComponents.DotNetBar.OfficeForm

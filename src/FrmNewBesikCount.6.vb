@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports miteNo.영양실.Controller
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModComSpread
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win
 Imports FarPoint.Win.Spread
@@ -426,7 +426,7 @@ Partial Public Class FrmNewBesikCount
         Dim sChart As String
         Dim sSuname As String
 
-        Dim ssClass As Object = DllReflection("pelnodexSeek.dll", "clsSeek")
+        Dim ssClass As Object = DllReflection("cspSeek.dll", "clsSeek")
         ssClass.InjukSearch(WSREC, myCon, "통합", Value)
 
         ' The first eight characters are the chart and the name starts at the eleventh; a blank

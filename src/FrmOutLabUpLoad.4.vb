@@ -1,25 +1,25 @@
 Imports System.Data.SqlClient
 Imports ConvenientLib
 Imports ConvenientLib.Databases
-Imports pelnodexCommon
-Imports pelnodexModCommon
-Imports pelnodexModCommon.modCommon
+Imports cspCommon
+Imports cspModCommon
+Imports cspModCommon.modCommon
 Imports FarPoint.Win.Spread
 Imports System.IO.Ports
 Imports System.Security.Cryptography
 Imports CefSharp
 Imports FarPoint.Excel
-Imports pelnodexDrawPrint.modPrint
+Imports cspDrawPrint.modPrint
 Imports System.Drawing.Printing
-Imports pelnodexCommon.modPublic
+Imports cspCommon.modPublic
 Imports FarPoint.Win
 Imports DevExpress.Utils.Extensions
 Imports miteNo.modEMRLab
 Imports DevExpress.CodeParser.Diagnostics
 Imports ConvenientLib.NTexts
-Imports pelnodexCommon.Interface
-Imports pelnodexModels.PELNODEX
-Imports pelnodexModels.Gallevel
+Imports cspCommon.Interface
+Imports cspModels.PELNODEX
+Imports cspModels.Gallevel
 
 Partial Public Class FrmOutLabUpLoad
     Inherits DevExpress.XtraEditors.XtraForm
@@ -115,7 +115,7 @@ Partial Public Class FrmOutLabUpLoad
             .Cells(row, .Columns("의사명").Index).Value = doctorNameSeek(gkey.Jinchal, gkey.Ymd)
             .Cells(row, .Columns("gdAuto").Index).Value = ch.gdauto
             .Cells(row, .Columns("외/입").Index).Value = gkey.Weibgu
-            Dim wjInfo As pelnodexModCommon.WjModel = pelnodexModCommon.WjData.GetModel(ch.chart, "wj_tel, wj_hptel, wj_birthday", Nothing, False)
+            Dim wjInfo As cspModCommon.WjModel = cspModCommon.WjData.GetModel(ch.chart, "wj_tel, wj_hptel, wj_birthday", Nothing, False)
             .Cells(row, .Columns("전화번호").Index).Value = If(wjInfo.hptel = "", wjInfo.tel, wjInfo.hptel)
             .Cells(row, .Columns("생년월일").Index).Value = wjInfo.birthday
         End With

@@ -47,7 +47,7 @@ Partial Class FrmPtProgressList
         Me.ProgressIndicator = New DevComponents.DotNetBar.Controls.ProgressBarX()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.LabelX4 = New DevComponents.DotNetBar.LabelX()
-        Me.txtChart = New pelnodexControls.txtChartH()
+        Me.txtChart = New cspControls.txtChartH()
         Me.LabelX2 = New DevComponents.DotNetBar.LabelX()
         Me.cmb분류 = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
@@ -660,7 +660,7 @@ Partial Class FrmPtProgressList
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
     Friend WithEvents cmb분류 As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents txtChart As pelnodexControls.txtChartH
+    Friend WithEvents txtChart As cspControls.txtChartH
     Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
     Friend WithEvents ProgressIndicator As DevComponents.DotNetBar.Controls.ProgressBarX
 End Class

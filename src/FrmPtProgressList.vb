@@ -1,5 +1,5 @@
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModComSpread
 
 Public Class FrmPtProgressList
     Sub New()

@@ -26,11 +26,11 @@ Partial Class Frm안과검사
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm안과검사))
         Me.PanelEx1 = New DevComponents.DotNetBar.PanelEx()
         Me.LabelX1 = New DevComponents.DotNetBar.LabelX()
-        Me.txtChart = New pelnodexControls.txtChartH()
+        Me.txtChart = New cspControls.txtChartH()
         Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
-        Me.btnExit = New pelnodexControls.ButtonXP()
-        Me.btnSetting = New pelnodexControls.ButtonXP()
-        Me.btnCancel = New pelnodexControls.ButtonXP()
+        Me.btnExit = New cspControls.ButtonXP()
+        Me.btnSetting = New cspControls.ButtonXP()
+        Me.btnCancel = New cspControls.ButtonXP()
         Me.btn검사저장 = New DevComponents.DotNetBar.ButtonX()
         Me.btn임시저장 = New DevComponents.DotNetBar.ButtonX()
         Me.btnScreenShot = New DevComponents.DotNetBar.ButtonX()
@@ -40,36 +40,36 @@ Partial Class Frm안과검사
         Me.btnWorkList = New DevComponents.DotNetBar.ButtonX()
         Me.dtiYmd = New DevComponents.Editors.DateTimeAdv.DateTimeInput()
         Me.LabelX5 = New DevComponents.DotNetBar.LabelX()
-        Me.txtBirthday = New pelnodexControls.LabeldTextBox()
-        Me.txtSex = New pelnodexControls.LabeldTextBox()
-        Me.txtAge = New pelnodexControls.LabeldTextBox()
-        Me.txtSuname = New pelnodexControls.LabeldTextBox()
+        Me.txtBirthday = New cspControls.LabeldTextBox()
+        Me.txtSex = New cspControls.LabeldTextBox()
+        Me.txtAge = New cspControls.LabeldTextBox()
+        Me.txtSuname = New cspControls.LabeldTextBox()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.User안과검사1 = New pelnodexControls.안과검사.User안과검사()
+        Me.User안과검사1 = New cspControls.안과검사.User안과검사()
         Me.Splitter1 = New System.Windows.Forms.Splitter()
         Me.Splitter2 = New System.Windows.Forms.Splitter()
         Me.pnlKichoGumsa = New System.Windows.Forms.Panel()
-        Me.btnSave_기초검사 = New pelnodexControls.ButtonXP()
+        Me.btnSave_기초검사 = New cspControls.ButtonXP()
         Me.LabelX4 = New DevComponents.DotNetBar.LabelX()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Splitter5 = New System.Windows.Forms.Splitter()
         Me.pnlList = New System.Windows.Forms.Panel()
-        Me.cclStatus = New pelnodexControls.ComboCheckList()
+        Me.cclStatus = New cspControls.ComboCheckList()
         Me.cmbBeep = New DevExpress.XtraEditors.ComboBoxEdit()
-        Me.UserOptometryList1 = New pelnodexControls.userOptometryList()
+        Me.UserOptometryList1 = New cspControls.userOptometryList()
         Me.LabelX3 = New DevComponents.DotNetBar.LabelX()
         Me.tab과거력 = New DevComponents.DotNetBar.TabControl()
         Me.TabControlPanel1 = New DevComponents.DotNetBar.TabControlPanel()
         Me.FrmHistorys1 = New ComPublic.frmHistorys()
         Me.tabi과거력 = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.TabControlPanel3 = New DevComponents.DotNetBar.TabControlPanel()
-        Me.UProHis = New pelnodexControls.userProgressNoteOnlyHistory()
+        Me.UProHis = New cspControls.userProgressNoteOnlyHistory()
         Me.tabiUProHis = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.tabpnlUProgress = New DevComponents.DotNetBar.TabControlPanel()
-        Me.UProgress = New pelnodexControls.userProgressNote()
+        Me.UProgress = New cspControls.userProgressNote()
         Me.tabiUProgress = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.TabControlPanel2 = New DevComponents.DotNetBar.TabControlPanel()
-        Me.u경과기록 = New pelnodexControls.userProgressNoteOnlyHistory()
+        Me.u경과기록 = New cspControls.userProgressNoteOnlyHistory()
         Me.tabi경과기록 = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.Splitter3 = New System.Windows.Forms.Splitter()
         Me.Splitter4 = New System.Windows.Forms.Splitter()
@@ -85,11 +85,11 @@ Partial Class Frm안과검사
         Me.ctmsTabSetting = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.tsmi탭기본설정 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Panel3 = New System.Windows.Forms.Panel()
-        Me.UserInputWithTab1 = New pelnodexControls.UserInputWithTab()
-        Me.EmrFormContextMenuStrip1 = New pelnodexControls.EMRFormContextMenuStrip()
+        Me.UserInputWithTab1 = New cspControls.UserInputWithTab()
+        Me.EmrFormContextMenuStrip1 = New cspControls.EMRFormContextMenuStrip()
         Me.User설정2 = New miteNo.User설정()
         Me.User기초검사1 = New miteNo.User기초검사()
-        Me.ToolStripDropDownControl1 = New pelnodexControls.ToolStripDropDownControl(Me.components)
+        Me.ToolStripDropDownControl1 = New cspControls.ToolStripDropDownControl(Me.components)
         Me.btnForum로그인 = New DevComponents.DotNetBar.ButtonItem()
         Me.PanelEx1.SuspendLayout()
         Me.FlowLayoutPanel1.SuspendLayout()
@@ -601,7 +601,7 @@ Partial Class Frm안과검사
         Me.cclStatus.Location = New System.Drawing.Point(349, 1)
         Me.cclStatus.Name = "cclStatus"
         Me.cclStatus.ReadOnly = True
-        Me.cclStatus.Set_AutoText = pelnodexControls.ComboCheckList.Set_AutoTextValues.Value2
+        Me.cclStatus.Set_AutoText = cspControls.ComboCheckList.Set_AutoTextValues.Value2
         Me.cclStatus.Set_DropDownHeight = 120
         Me.cclStatus.Set_TextSeparator = "/"
         Me.cclStatus.Size = New System.Drawing.Size(90, 20)
@@ -720,7 +720,7 @@ Partial Class Frm안과검사
         '
         Me.UProHis.Column1Width = 155
         Me.UProHis.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.UProHis.Kind_ProgressNote = pelnodexControls.userProgressNote.Kind.ViewOnly
+        Me.UProHis.Kind_ProgressNote = cspControls.userProgressNote.Kind.ViewOnly
         Me.UProHis.Location = New System.Drawing.Point(1, 1)
         Me.UProHis.Name = "UProHis"
         Me.UProHis.Size = New System.Drawing.Size(646, 495)
@@ -756,7 +756,7 @@ Partial Class Frm안과검사
         Me.UProgress.Dock = System.Windows.Forms.DockStyle.Fill
         Me.UProgress.HotkeyOfJinchalVislble = True
         Me.UProgress.InputBoxWidth = 290
-        Me.UProgress.Kind_ProgressNote = pelnodexControls.userProgressNote.Kind.ViewOnly
+        Me.UProgress.Kind_ProgressNote = cspControls.userProgressNote.Kind.ViewOnly
         Me.UProgress.Location = New System.Drawing.Point(1, 1)
         Me.UProgress.Name = "UProgress"
         Me.UProgress.Size = New System.Drawing.Size(646, 495)
@@ -790,7 +790,7 @@ Partial Class Frm안과검사
         '
         Me.u경과기록.Column1Width = 155
         Me.u경과기록.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.u경과기록.Kind_ProgressNote = pelnodexControls.userProgressNote.Kind.NurseRecode
+        Me.u경과기록.Kind_ProgressNote = cspControls.userProgressNote.Kind.NurseRecode
         Me.u경과기록.Location = New System.Drawing.Point(1, 1)
         Me.u경과기록.Name = "u경과기록"
         Me.u경과기록.Size = New System.Drawing.Size(646, 495)
@@ -1188,12 +1188,12 @@ Partial Class Frm안과검사
 
     End Sub
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents btnExit As pelnodexControls.ButtonXP
-    Friend WithEvents UserInputWithTab1 As pelnodexControls.UserInputWithTab
-    Friend WithEvents txtBirthday As pelnodexControls.LabeldTextBox
-    Friend WithEvents txtSex As pelnodexControls.LabeldTextBox
-    Friend WithEvents txtAge As pelnodexControls.LabeldTextBox
-    Friend WithEvents txtSuname As pelnodexControls.LabeldTextBox
+    Friend WithEvents btnExit As cspControls.ButtonXP
+    Friend WithEvents UserInputWithTab1 As cspControls.UserInputWithTab
+    Friend WithEvents txtBirthday As cspControls.LabeldTextBox
+    Friend WithEvents txtSex As cspControls.LabeldTextBox
+    Friend WithEvents txtAge As cspControls.LabeldTextBox
+    Friend WithEvents txtSuname As cspControls.LabeldTextBox
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Splitter1 As Splitter
     Friend WithEvents Splitter2 As Splitter
@@ -1201,23 +1201,23 @@ Partial Class Frm안과검사
     Friend WithEvents Panel2 As Panel
     Friend WithEvents pnlList As Panel
     Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents UserOptometryList1 As pelnodexControls.userOptometryList
+    Friend WithEvents UserOptometryList1 As cspControls.userOptometryList
     Friend WithEvents FrmHistorys1 As ComPublic.frmHistorys
     Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
     Friend WithEvents dtiYmd As DevComponents.Editors.DateTimeAdv.DateTimeInput
     Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
     Friend WithEvents User기초검사1 As miteNo.User기초검사
-    Friend WithEvents btnSave_기초검사 As pelnodexControls.ButtonXP
-    Friend WithEvents btnSetting As pelnodexControls.ButtonXP
-    Friend WithEvents btnCancel As pelnodexControls.ButtonXP
-    Friend WithEvents ToolStripDropDownControl1 As pelnodexControls.ToolStripDropDownControl
+    Friend WithEvents btnSave_기초검사 As cspControls.ButtonXP
+    Friend WithEvents btnSetting As cspControls.ButtonXP
+    Friend WithEvents btnCancel As cspControls.ButtonXP
+    Friend WithEvents ToolStripDropDownControl1 As cspControls.ToolStripDropDownControl
     Friend WithEvents User설정2 As miteNo.User설정
     Friend WithEvents Splitter5 As Splitter
     Friend WithEvents tab과거력 As DevComponents.DotNetBar.TabControl
     Friend WithEvents TabControlPanel1 As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents tabi과거력 As DevComponents.DotNetBar.TabItem
     Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
-    Friend WithEvents u경과기록 As pelnodexControls.userProgressNoteOnlyHistory
+    Friend WithEvents u경과기록 As cspControls.userProgressNoteOnlyHistory
     Friend WithEvents tabi경과기록 As DevComponents.DotNetBar.TabItem
     Friend WithEvents Splitter4 As Splitter
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
@@ -1231,12 +1231,12 @@ Partial Class Frm안과검사
     Friend WithEvents btnViewer As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnForum As DevComponents.DotNetBar.ButtonX
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents txtChart As pelnodexControls.txtChartH
+    Friend WithEvents txtChart As cspControls.txtChartH
     Friend WithEvents tabpnlUProgress As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents tabiUProgress As DevComponents.DotNetBar.TabItem
-    Friend WithEvents UProgress As pelnodexControls.userProgressNote
+    Friend WithEvents UProgress As cspControls.userProgressNote
     Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
-    Friend WithEvents UProHis As pelnodexControls.userProgressNoteOnlyHistory
+    Friend WithEvents UProHis As cspControls.userProgressNoteOnlyHistory
     Friend WithEvents tabiUProHis As DevComponents.DotNetBar.TabItem
     Friend WithEvents ctmsTabSetting As ContextMenuStrip
     Friend WithEvents tsmi탭기본설정 As ToolStripMenuItem
@@ -1247,11 +1247,11 @@ Partial Class Frm안과검사
     Friend WithEvents txtWjMemo As DevComponents.DotNetBar.Controls.RichTextBoxEx
     Friend WithEvents txtTki As DevComponents.DotNetBar.Controls.RichTextBoxEx
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
-    Friend WithEvents User안과검사1 As pelnodexControls.안과검사.User안과검사
+    Friend WithEvents User안과검사1 As cspControls.안과검사.User안과검사
     Friend WithEvents btnWorkList As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnEMRForm As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents EmrFormContextMenuStrip1 As pelnodexControls.EMRFormContextMenuStrip
+    Friend WithEvents EmrFormContextMenuStrip1 As cspControls.EMRFormContextMenuStrip
     Public WithEvents cmbBeep As DevExpress.XtraEditors.ComboBoxEdit
-    Friend WithEvents cclStatus As pelnodexControls.ComboCheckList
+    Friend WithEvents cclStatus As cspControls.ComboCheckList
     Friend WithEvents btnForum로그인 As DevComponents.DotNetBar.ButtonItem
 End Class

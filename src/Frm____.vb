@@ -1,12 +1,12 @@
-Imports pelnodexControls
-Imports pelnodexModels
+Imports cspControls
+Imports cspModels
 Imports DevComponents.DotNetBar
-Imports pelnodexModCommon
-Imports pelnodexVarSetup
-Imports pelnodexModComSpread
-Imports pelnodexDrawPrint
+Imports cspModCommon
+Imports cspVarSetup
+Imports cspModComSpread
+Imports cspDrawPrint
 Imports System.IO
-Imports pelnodexControls.안과검사
+Imports cspControls.안과검사
 Imports miteNo.Optometry.Common
 
 Public Class Frm안과검사
@@ -288,7 +288,7 @@ Public Class Frm안과검사
     End Sub
 
     Private Sub btnScreenShot_Click(sender As Object, e As EventArgs) Handles btnScreenShot.Click
-        commandExecute(IO.Path.Combine(Application.StartupPath, "pelnodexImage.exe"))
+        commandExecute(IO.Path.Combine(Application.StartupPath, "cspImage.exe"))
     End Sub
 
 

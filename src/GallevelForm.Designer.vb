@@ -1,4 +1,4 @@
-Imports pelnodexControls
+Imports cspControls
 Partial Class GallevelForm
     Inherits DevComponents.DotNetBar.OfficeForm
 

@@ -1,6 +1,6 @@
 Imports System.Linq
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModComSpread
 
 ''' <summary>
 ''' Lets the user step through SprCap2's images in ascending capture-number order and saves each
@@ -15,7 +15,7 @@ Class ImageEditorCallback
         caNoDict = New Dictionary(Of Integer, Image)
         Me.view = view
 
-        ImageEditor = DllRef("pelnodexEMRNewViewer.dll", "ImageEditor")
+        ImageEditor = DllRef("cspEMRNewViewer.dll", "ImageEditor")
 
         SetCaNoDict()
         ' An unknown caNo starts at the first image. With no images, index stays -1 and ShowEditor

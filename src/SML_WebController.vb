@@ -3,7 +3,7 @@ Imports System.Net.Http
 Imports Newtonsoft.Json
 Imports CefSharp
 Imports CefSharp.WinForms
-Imports pelnodexModCommon.modCommon
+Imports cspModCommon.modCommon
 
 
 Public Class SML_WebController

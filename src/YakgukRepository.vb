@@ -1,9 +1,9 @@
 Imports System.Globalization
 Imports MySql.Data.MySqlClient
-Imports pelnodexModComRecord.modComRecord
-Imports pelnodexModCommon.CommonConst
-Imports pelnodexModCommon
-Imports pelnodexModels.Cs2002
+Imports cspModComRecord.modComRecord
+Imports cspModCommon.CommonConst
+Imports cspModCommon
+Imports cspModels.Cs2002
 
 ''' <summary>
 ''' Builds one SELECT per monthly ch table, joins them with UNION ALL and groups the result to one

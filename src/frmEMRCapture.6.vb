@@ -1,9 +1,9 @@
-Imports pelnodexCalculateStructure
-Imports pelnodexDrawPrint
-Imports pelnodexModCommon
-Imports pelnodexModComRecord
-Imports pelnodexModComSpread
-Imports pelnodexVarSetup.clsVarSetup
+Imports cspCalculateStructure
+Imports cspDrawPrint
+Imports cspModCommon
+Imports cspModComRecord
+Imports cspModComSpread
+Imports cspVarSetup.clsVarSetup
 Imports DevComponents.DotNetBar
 Imports DevComponents.Editors
 Imports Newtonsoft.Json
@@ -431,7 +431,7 @@ Partial Public Class FrmEMRCapture
         Dim x As Object
 
         ' The viewer is loaded by reflection and called late-bound.
-        x = DllReflection("pelnodexEMRManagement.dll", "clsEMRManagement")
+        x = DllReflection("cspEMRManagement.dll", "clsEMRManagement")
 
         x.EMRViewer(WSREC, cusrR, Trim(txtChartNum.Text))
 

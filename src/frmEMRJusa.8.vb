@@ -1,5 +1,5 @@
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComRecord
+Imports cspModCommon.modCommon
+Imports cspModComRecord
 
 Partial Public Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm

@@ -1,7 +1,7 @@
-Imports pelnodexModCommon
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComRecord
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModCommon.modCommon
+Imports cspModComRecord
+Imports cspModComSpread
 Partial Public Class frmGallevelResultList
     Inherits DevComponents.DotNetBar.OfficeForm
 

@@ -1,9 +1,9 @@
 Imports System.ServiceModel.Dispatcher
-Imports pelnodexModCommon
-Imports pelnodexModCommon.Jinryo
-Imports pelnodexModCommon.model.IF
-Imports pelnodexModCommon.model.IF.CDSSResult
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModCommon.Jinryo
+Imports cspModCommon.model.IF
+Imports cspModCommon.model.IF.CDSSResult
+Imports cspModComSpread
 Imports CefSharp
 Imports DevComponents.DotNetBar.Controls
 Imports DevComponents.Editors.DateTimeAdv

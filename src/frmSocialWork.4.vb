@@ -1,7 +1,7 @@
 Option Strict Off
 Imports FarPoint.Win.Spread
-Imports pelnodexModCommon
-Imports pelnodexModComSpread
+Imports cspModCommon
+Imports cspModComSpread
 Imports DevComponents.DotNetBar
 
 Partial Public Class frmSocialWork
@@ -269,7 +269,7 @@ Partial Public Class frmSocialWork
     End Sub
 
     Private Sub btnPsyTongGye_Click(sender As Object, e As EventArgs) Handles btnPsyTongGye.Click
-        DllReflection("pelnodexPsyTheraphy.dll", "clsPsyTheraphy").PsyTongGye(_currentUser)
+        DllReflection("cspPsyTheraphy.dll", "clsPsyTheraphy").PsyTongGye(_currentUser)
     End Sub
 
     Private Sub cmdMeditong_Click(sender As Object, e As EventArgs) Handles cmdMeditong.Click

@@ -1,7 +1,7 @@
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win
-Imports pelnodexModCommon
-Imports pelnodexVarSetup.clsVarSetup
+Imports cspModCommon
+Imports cspVarSetup.clsVarSetup
 
 Partial Public Class frmhEMRMulri
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -391,7 +391,7 @@ Partial Public Class frmhEMRMulri
         Dim myJung As String
         ' The class is loaded by reflection and called late-bound through Object, so the name and
         ' signature of Jung are only checked at run time.
-        Dim ClsInst As Object = DllReflection("pelnodexKicho.dll", "clsKicho")
+        Dim ClsInst As Object = DllReflection("cspKicho.dll", "clsKicho")
         Dim TmpUser As New userRecord
         TmpUser = hmUsrR
         If authReadFromID(TmpUser, "증상등록", True) Then

@@ -1,7 +1,7 @@
 Imports miteNo.modEMRGallevel
-Imports pelnodexModCommon
-Imports pelnodexModels
-Imports pelnodexVarSetup.clsVarSetup
+Imports cspModCommon
+Imports cspModels
+Imports cspVarSetup.clsVarSetup
 Imports Newtonsoft.Json
 Imports MySql.Data.MySqlClient
 
@@ -28,7 +28,7 @@ Partial Public Class frmhEMRMulri
         Dim dt As DataTable = Nothing
 
         ' Opening the exam list requires the "s" permission for this room.
-        If pelnodexModCommon.modCommon.AuthChk(hmUsrR, "한방물리치료실", "s", True) = False Then Return
+        If cspModCommon.modCommon.AuthChk(hmUsrR, "한방물리치료실", "s", True) = False Then Return
 
         modEMRGallevel.JupYmd(dtpTDBDate, Query_Day)
 
@@ -105,14 +105,14 @@ Partial Public Class frmhEMRMulri
 
     Private Sub btnMsg_Click(sender As Object, e As EventArgs) Handles btnMsg.Click
         ' The object is late-bound, so clickmessageShow is resolved only at run time.
-        Dim cls As Object = DllReflection("pelnodexBojo.dll", "clsBojo")
+        Dim cls As Object = DllReflection("cspBojo.dll", "clsBojo")
 
         cls.clickmessageShow(True, hmUsrR.ID)
 
     End Sub
 
     Private Sub btnOrder_Click(sender As Object, e As EventArgs) Handles btnOrder.Click
-        Dim cls As Object = DllReflection("pelnodexBojo.dll", "clsBojo")
+        Dim cls As Object = DllReflection("cspBojo.dll", "clsBojo")
 
         cls.OrderChangeInquiry(hmUsrR)
     End Sub

@@ -3,14 +3,14 @@ Option Explicit On
 
 Imports VB = Microsoft.VisualBasic
 Imports System.Runtime.Caching
-Imports pelnodexCalculateStructure.clsCalculateStructure
-Imports pelnodexModCommon
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModComSpread.modComSpread
-Imports pelnodexModComRecord
+Imports cspCalculateStructure.clsCalculateStructure
+Imports cspModCommon
+Imports cspModCommon.modCommon
+Imports cspModComSpread.modComSpread
+Imports cspModComRecord
 Imports FarPoint.Win.Spread
-Imports pelnodexControls
-Imports pelnodexVarSetup
+Imports cspControls
+Imports cspVarSetup
 
 Partial Public Class frmhEMRTangJe
     Inherits DevComponents.DotNetBar.OfficeForm

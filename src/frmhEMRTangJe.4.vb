@@ -1,25 +1,25 @@
-Imports pelnodexControls.User_ResizeControl.pelnodexSize
+Imports cspControls.User_ResizeControl.cspSize
 Imports CefSharp
 Imports CefSharp.WinForms
-Imports pelnodexCalculateStructure.clsCalculateStructure
-Imports pelnodexCalculateStructure.clsCalculateStructure.hCheopDataRecord
-Imports pelnodexChPrint
-Imports pelnodexModCommon
-Imports pelnodexModCommon.cls매칭
-Imports pelnodexModCommon.cls열람
-Imports pelnodexModCommon.HerbsRxModel
-Imports pelnodexModCommon.JsonKeyValueBase
-Imports pelnodexModCommon.modCommon
-Imports pelnodexModCommonBase
-Imports pelnodexModComRecord.clsComRec
-Imports pelnodexModComRecord.modComRecord
+Imports cspCalculateStructure.clsCalculateStructure
+Imports cspCalculateStructure.clsCalculateStructure.hCheopDataRecord
+Imports cspChPrint
+Imports cspModCommon
+Imports cspModCommon.cls매칭
+Imports cspModCommon.cls열람
+Imports cspModCommon.HerbsRxModel
+Imports cspModCommon.JsonKeyValueBase
+Imports cspModCommon.modCommon
+Imports cspModCommonBase
+Imports cspModComRecord.clsComRec
+Imports cspModComRecord.modComRecord
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CalcEngine
 Imports FarPoint.Win.Spread.CRMSDefine
 Imports FarPoint.Win.Spread.DrawingSpace
 Imports FarPoint.Win.Spread.Model
-Imports pelnodexControls
+Imports cspControls
 
 Partial Public Class frmhEMRTangJe
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -161,7 +161,7 @@ Partial Public Class frmhEMRTangJe
                         ' CheopDataView, HerbsRxModel opens CheopDataViewSibeom, and any other tag
                         ' is ignored.
                         If Not TypeOf (.Sheet.Cells(e.Row, .Sheet.Columns("약수가명칭").Index).Tag) Is hCheopDataRecord Then
-                            If TypeOf (.Sheet.Cells(e.Row, .Sheet.Columns("약수가명칭").Index).Tag) Is pelnodexModCommon.HerbsRxModel Then
+                            If TypeOf (.Sheet.Cells(e.Row, .Sheet.Columns("약수가명칭").Index).Tag) Is cspModCommon.HerbsRxModel Then
                                 CheopDataViewSibeom(.Sheet.Cells(e.Row, .Sheet.Columns("약수가명칭").Index).Tag)
                                 Exit Sub
                             End If
@@ -279,7 +279,7 @@ Partial Public Class frmhEMRTangJe
         Dim Ymd As String
         Dim pDate As String
 
-        Dim chRec As pelnodexModComRecord.modComRecord.chRecord 'Chart 처방
+        Dim chRec As cspModComRecord.modComRecord.chRecord 'Chart 처방
         Dim Jrow As Integer
         Ymd = ""
         JupYmd(dtpTDBDate, Ymd)

@@ -1,6 +1,6 @@
-Imports pelnodexControls
-Imports pelnodexDrawPrint
-Imports pelnodexModCommon
+Imports cspControls
+Imports cspDrawPrint
+Imports cspModCommon
 Imports FarPoint.Win.Spread.CellType
 Imports Newtonsoft.Json
 Partial Module modEMRYakGuk

@@ -5,13 +5,12 @@ Imports System.Net.Http
 Imports System.Text
 Imports System.Xml
 Imports System.Xml.Serialization
-Imports BmlModel
+Imports miteNo.BmlModel
 Imports cspLogs.Exceptions
 Imports cspModCommon
 Imports cspModels
 Imports Newtonsoft.Json
 
-Namespace Global.EmrDrugList
 ''' <summary>
 ''' Static helpers that post JSON, encrypted JSON or SOAP XML, check replies for service errors and
 ''' turn them into typed results.
@@ -202,4 +201,3 @@ Public Class ApiBase
         End Try
     End Function
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class DrugListForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -792,4 +791,3 @@ Partial Class DrugListForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class DrugListForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -58,4 +57,3 @@ Partial Class DrugListForm
     Friend WithEvents ComboItem20 As DevComponents.Editors.ComboItem
     Friend WithEvents btnIb As DevComponents.DotNetBar.ButtonX
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class DrugListForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -59,4 +58,3 @@ Partial Class DrugListForm
     Friend WithEvents Splitter1 As Splitter
     Friend WithEvents navFrame As DevExpress.XtraBars.Navigation.NavigationFrame
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class DrugListForm
     Inherits DevExpress.XtraEditors.XtraForm
 
@@ -823,4 +822,3 @@ Partial Class DrugListForm
         Me.txtDayJung.ReadOnly = True
     End Sub
 End Class
-End Namespace

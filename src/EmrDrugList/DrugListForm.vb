@@ -2,8 +2,8 @@ Option Strict Off
 Option Explicit On
 
 Imports miteNo
-Imports EmrDrugList.modEMRGallevel
-Imports EmrDrugList.modEMRYakGuk
+Imports miteNo.modEMRGallevel
+Imports miteNo.modEMRYakGuk
 Imports cspModCommon.modCommon
 Imports cspModCommon.Models
 Imports cspModComRecord.modComRecord
@@ -13,7 +13,6 @@ Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports System.Data.SqlClient
 
-Namespace Global.EmrDrugList
 Partial Public Class DrugListForm
    Inherits DevExpress.XtraEditors.XtraForm
    Implements IYakukConditions
@@ -94,4 +93,3 @@ Partial Public Class DrugListForm
    End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmEMRBesik
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -56,4 +55,3 @@ Partial Class FrmEMRBesik
     Friend WithEvents DockContainerItem1 As DevComponents.DotNetBar.DockContainerItem
     Friend WithEvents DockSite3 As DevComponents.DotNetBar.DockSite
 End Class
-End Namespace

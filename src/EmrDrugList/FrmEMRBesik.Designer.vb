@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmEMRBesik
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -268,4 +267,3 @@ Partial Class FrmEMRBesik
 
 End Class
 
-End Namespace

@@ -1,7 +1,6 @@
 Imports miteNo
-Imports EmrDrugList.영양실.Model
+Imports miteNo.영양실.Model
 
-Namespace Global.EmrDrugList
     Partial Public Class FrmEMRBesik
         Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -58,4 +57,3 @@ Namespace Global.EmrDrugList
             Public svRow As Integer
         End Structure
     End Class
-End Namespace

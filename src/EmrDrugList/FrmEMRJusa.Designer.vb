@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -296,4 +295,3 @@ Partial Class FrmEMRJusa
 
     End Sub
 End Class
-End Namespace

@@ -4,7 +4,7 @@ Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
 Imports EmrDrugList.DbConnect
-Imports EmrDrugList.modEMRGallevel
+Imports miteNo.modEMRGallevel
 Imports cspModCommon.CodeUtility
 Imports cspModComRecord.modComRecord
 Imports Newtonsoft.Json
@@ -12,12 +12,11 @@ Imports System.IO
 Imports System.Net.Http
 Imports System.Runtime.Caching
 Imports cspModCommon
-Imports EmrDrugList.modEMRYakGuk
+Imports miteNo.modEMRYakGuk
 Imports GrapeCity.Win.Editors
 Imports ComPublic.Glossary
 Imports cspModels
 
-Namespace Global.EmrDrugList
 Partial Public Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -466,4 +465,3 @@ Partial Public Class FrmEMRJusa
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmEMRTooSeok
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -695,4 +694,3 @@ Partial Class FrmEMRTooSeok
 
 #End Region
 End Class
-End Namespace

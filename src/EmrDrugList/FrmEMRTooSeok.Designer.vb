@@ -1,19 +1,18 @@
 Imports miteNo
 Imports System.ComponentModel
-Imports pelnodexCalculateStructure
-Imports pelnodexControls
+Imports cspCalculateStructure
+Imports cspControls
 Imports EmrDrugList.eGallevel
-Imports pelnodexModCommon
-Imports pelnodexModComRecord.modComRecord
-Imports pelnodexModComSpread.modComSpread
-Imports pelnodexVarSetup.ModuleClass
+Imports cspModCommon
+Imports cspModComRecord.modComRecord
+Imports cspModComSpread.modComSpread
+Imports cspVarSetup.ModuleClass
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports DevComponents.DotNetBar.Controls
-Imports pelnodexChPrint.ModReturnValue
+Imports cspChPrint.ModReturnValue
 Imports ConvenientLib.ConvenientModule
 
-Namespace Global.EmrDrugList
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class FrmEMRTooSeok
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -110,7 +109,7 @@ Partial Class FrmEMRTooSeok
     Friend WithEvents btnViewer As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnOrderSend As DevComponents.DotNetBar.ButtonX
     Friend WithEvents pnlOrderSend As System.Windows.Forms.Panel
-    Friend WithEvents UserPickupActing1 As pelnodexControls.UserPickupActing
+    Friend WithEvents UserPickupActing1 As cspControls.UserPickupActing
     Friend WithEvents UserOrderSend1 As userOrderSend
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
@@ -128,8 +127,8 @@ Partial Class FrmEMRTooSeok
     Friend WithEvents Splitter7 As System.Windows.Forms.Splitter
     Friend WithEvents Splitter6 As System.Windows.Forms.Splitter
     Friend WithEvents BtnPastMemo1 As BtnPastMemo
-    Friend WithEvents ltxtBsCode As pelnodexControls.LabeldTextBox
-    Friend WithEvents EmrFormContextMenuStrip1 As pelnodexControls.EMRFormContextMenuStrip
+    Friend WithEvents ltxtBsCode As cspControls.LabeldTextBox
+    Friend WithEvents EmrFormContextMenuStrip1 As cspControls.EMRFormContextMenuStrip
     Friend WithEvents flyPnlSetting As DevExpress.Utils.FlyoutPanel
     Friend WithEvents FlyoutPanelControl1 As DevExpress.Utils.FlyoutPanelControl
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
@@ -152,4 +151,3 @@ Partial Class FrmEMRTooSeok
     Private _isToosuk As Boolean
     Private __toosukPickupActing As CustomPickupActing
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmEMRYakGukHistory
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -63,4 +62,3 @@ Partial Class FrmEMRYakGukHistory
     Friend WithEvents chk향정 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents txtYsCode As DevComponents.DotNetBar.Controls.TextBoxX
 End Class
-End Namespace

@@ -6,14 +6,13 @@ Imports FarPoint.Win.Spread.CellType
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports cspControls.GlobalVar
-Imports EmrDrugList.FrmEMRYakGukHistory.JegoCalculate
+Imports miteNo.FrmEMRYakGukHistory.JegoCalculate
 Imports cspModComSpread.modComSpread
 Imports DevExpress.Pdf.Drawing
 Imports DevExpress.XtraPrinting
 Imports ComPublic
 Imports CsPdf
 
-Namespace Global.EmrDrugList
 Partial Public Class FrmEMRYakGukHistory
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -304,4 +303,3 @@ Partial Public Class FrmEMRYakGukHistory
 
 
 End Class
-End Namespace

@@ -4,7 +4,6 @@ Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread
 Imports cspModCommon.JsonStringUtil
 
-Namespace Global.EmrDrugList
 Partial Public Class FrmLabReceiptTimeChaged
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -126,4 +125,3 @@ Partial Public Class FrmLabReceiptTimeChaged
 #End Region
 
 End Class
-End Namespace

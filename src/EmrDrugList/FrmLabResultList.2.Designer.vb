@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmLabResultList
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -853,4 +852,3 @@ Partial Class FrmLabResultList
     End Sub
 
 End Class
-End Namespace

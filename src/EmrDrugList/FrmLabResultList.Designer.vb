@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class FrmLabResultList
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -806,4 +805,3 @@ Partial Class FrmLabResultList
         InitializeComponentPart11()
     End Sub
 End Class
-End Namespace

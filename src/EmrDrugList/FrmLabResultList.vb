@@ -19,7 +19,6 @@ Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread
 
 
-Namespace Global.EmrDrugList
 Partial Public Class FrmLabResultList
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -124,4 +123,3 @@ Partial Public Class FrmLabResultList
 #End Region
 
 End Class
-End Namespace

@@ -17,7 +17,6 @@ Imports CefSharp
 Imports System.Security.Cryptography.X509Certificates
 Imports FarPoint.Win.Spread
 
-Namespace Global.EmrDrugList
     Partial Public Class FrmOutLabUpLoad
         Inherits DevExpress.XtraEditors.XtraForm
         Implements IOutLabUpload
@@ -46,4 +45,3 @@ Namespace Global.EmrDrugList
         End Sub
 
     End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class GallevelForm
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -165,4 +164,3 @@ Partial Class GallevelForm
     End Sub
 
 End Class
-End Namespace

@@ -1,5 +1,4 @@
 Imports miteNo
-Namespace Global.EmrDrugList
 Partial Class frmLabInResult
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -66,4 +65,3 @@ Partial Class frmLabInResult
     Friend WithEvents sprInResult As FarPoint.Win.Spread.FpSpread
     Friend WithEvents sprInResult_Sheet1 As FarPoint.Win.Spread.SheetView
 End Class
-End Namespace

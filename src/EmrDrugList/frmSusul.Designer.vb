@@ -1,7 +1,6 @@
 Imports miteNo
 Imports FarPoint.Win.Spread.CellType
 
-Namespace Global.EmrDrugList
 Partial Class frmSusul
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -508,4 +507,3 @@ Partial Class frmSusul
     End Sub
 
 End Class
-End Namespace

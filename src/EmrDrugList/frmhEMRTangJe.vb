@@ -4,7 +4,6 @@ Imports cspModCommon
 Imports cspModCommon.modCommon
 Imports cspModComRecord.modComRecord
 
-Namespace Global.EmrDrugList
 Partial Public Class frmhEMRTangJe
     Inherits DevComponents.DotNetBar.OfficeForm
 
@@ -432,4 +431,3 @@ Partial Public Class frmhEMRTangJe
 
 
 End Class
-End Namespace

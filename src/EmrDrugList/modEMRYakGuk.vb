@@ -3,7 +3,6 @@ Imports cspModCommon
 Imports cspModCommon.modCommon
 Imports MySql.Data.MySqlClient
 
-Namespace Global.EmrDrugList
 Partial Module modEMRYakGuk
     ''' <summary>
     ''' Evaluates strictly left to right with no operator precedence, and parentheses are skipped.
@@ -341,4 +340,3 @@ Partial Module modEMRYakGuk
         Return (result, isDCOrder, isOrderPrint, isJusaOrder, isPojang, isSuryang, isJoje, (isOutageOrder, isDan3, lockKind))
     End Function
 End Module
-End Namespace

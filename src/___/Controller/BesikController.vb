@@ -1,4 +1,4 @@
-Imports pelnodexModCommon
+Imports cspModCommon
 
 Namespace 영양실.Controller
 ''' <summary>
