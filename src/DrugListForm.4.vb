@@ -175,7 +175,7 @@ Partial Public Class DrugListForm
         UpdateJinryoChk_1(gdR)
 
         ' 처방 데이터 불러오기
-        SkQuery(sprSk, gdR, Format(selectedDate, "yyyyMMdd"), False)
+        modEMRGallevel.SkQuery(sprSk, gdR, Format(selectedDate, "yyyyMMdd"), False)
 
         chQuery()
 

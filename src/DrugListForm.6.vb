@@ -278,14 +278,6 @@ Partial Public Class DrugListForm
 
     End Function
 
-    ''' <summary>
-    ''' Backslashes and single quotes are doubled for MySQL string literals. This is only applied to
-    ''' values placed inside quotes; numeric fields are concatenated as they are.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal Value As String) As String
-        Return Replace(Replace(Value, "\", "\\"), "'", "''")
-    End Function
-
     Private Sub PhamsubInsert(PhR As PhamRecord)
 
         Dim JyYmd As String

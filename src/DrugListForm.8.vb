@@ -237,7 +237,7 @@ Partial Public Class DrugListForm
                     With sprOrder.Sheets(1)
                         Dim Row = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                         .RowCount = Row + 1
-                        .Cells(Row, 0).Value = Format(Val(dtChHis(0)("ch_ymd")), "0000년 00월 00일")
+                        .Cells(Row, 0).Value = Format(Val(dtChHis.Rows(0)("ch_ymd")), "0000년 00월 00일")
                         .Cells(Row, 0).Font = New Font("돋움", 11, FontStyle.Bold)
                         .Cells(Row, 0).ForeColor = Color.Blue
                         .Cells(Row, 0).HorizontalAlignment = CellHorizontalAlignment.Left
@@ -255,7 +255,7 @@ Partial Public Class DrugListForm
                             .RowCount = Row + 1
                             Dim cellType As New ButtonCellType() With {.Text = "↓↓↓  더 보기  ↓↓↓"}
                             .Cells(Row, 0).CellType = cellType
-                            .Cells(Row, 0).Tag = Trim(dtChHis(0)("ch_ymd") & "")
+                            .Cells(Row, 0).Tag = Trim(dtChHis.Rows(0)("ch_ymd") & "")
                             .AddSpanCell(Row, 0, 1, 15)
 
                         End If

@@ -69,7 +69,7 @@ Partial Public Class DrugListForm
 
     Private Sub SetDefaultWeibgu()
         Dim weib = SettingUtils.YakgukDefaultWeibgu
-        Me.defaultWeibControl.Weibgu = CInt(weib)
+        Me.defaultWeibControl.CheckedIndex = CInt(weib)
         ' For "2" the buttons are left in their designer state. Any value other than "1" or "2"
         ' falls through to the all-patients button. The value must be numeric text, or CInt above
         ' throws.

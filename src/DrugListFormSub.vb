@@ -27,7 +27,7 @@ Partial Public Class DrugListForm
         With New My.MySettings()
             ' This value is written through SettingUtils, not through the MySettings instance of
             ' this With block.
-            SettingUtils.YakgukDefaultWeibgu = defaultWeibControl.Weibgu.ToString()
+            SettingUtils.YakgukDefaultWeibgu = defaultWeibControl.CheckedIndex.ToString()
             .YakGuk_ChartPrint = chkChartPrint.Checked
             .YakGuk_BachCnt = intBatchCnt
             .YakGuk_UsePrintYmd = chkUsePrintYmd.Checked

@@ -225,7 +225,7 @@ Partial Public Class DrugListForm
         Me.defaultWeibControl.Name = "defaultWeibControl"
         Me.defaultWeibControl.Size = New System.Drawing.Size(217, 46)
         Me.defaultWeibControl.TabIndex = 353
-        Me.defaultWeibControl.Weibgu = 0
+        Me.defaultWeibControl.CheckedIndex = 0
         '
         'GroupBox9
         '

@@ -76,7 +76,7 @@ Public Class EndoController
         Dim title As String
 
         ' Plan prints the waiting grid. Any other type prints the completed grid.
-        If printType = EndoPrintType.Plan Then
+        If printType = EndoPrintType.WaitList Then
             spr = _view.Spr
             title = "내 시 경 대 기 자 리 스 트"
         Else

@@ -52,8 +52,8 @@ Public Class FormManager
         ' authReadFromID is called with the form name 물리치료실 before the schedule screen opens.
         authReadFromID(mUsrR, formName, False)
 
-        ' A new schedule form is created only when FormActing returns False for "FrmPtSchedule".
-        If FormActing("FrmPtSchedule") = False Then
+        ' A new schedule form is created only when FormActing returns False for "FrmPtSchedules".
+        If FormActing("FrmPtSchedules") = False Then
             Dim frmPtSchedule As New FrmPtSchedules(mUsrR)
             ComNameSeek()
             frmPtSchedule.Show()

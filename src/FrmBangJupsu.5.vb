@@ -210,7 +210,7 @@ Partial Public Class FrmBangJupsu
         Transaction(myCon, AddressOf JupUpdate)
     End Sub
 
-    Private Sub dtpYmd_ValueChanged(sender As Object, e As EventArgs) Handles dtpYmd.ValueChanged
+    Private Sub dtpYmd_ValueChanged(sender As Object, e As EventArgs) Handles OrderDatePicker.ValueChanged
         If FormLoadChk Then JupsuListLoad(sprList.ActiveSheetIndex, tabList.SelectedTabIndex, 0, 0)
     End Sub
 

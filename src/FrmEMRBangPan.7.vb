@@ -255,7 +255,7 @@ Partial Public Class FrmEMRBangPan
         Init()
     End Sub
 
-    Private Sub cmdCMC_Click(sender As Object, e As EventArgs) Handles cmdCMC.Click
+    Private Sub cmdCMC_Click(sender As Object, e As EventArgs)
         Dim bpCls = DllReflection("cspSeek.dll", "clsSeek")
         Call TableExist(myCon, "support", WSREC.DBDir, "so", True)
 

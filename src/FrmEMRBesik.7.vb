@@ -156,7 +156,7 @@ Partial Public Class FrmEMRBesik
             ' SaveIndex is captured before the transaction, so the tab that is saved is the one
             ' selected when saving started. newEAT decides between the besiklist path and the fd
             ' path.
-            Transaction(myCon, Sub() Save_leftsub(SaveIndex), True)
+            Transaction(myCon, Sub() NewSave(SaveIndex), True)
             ListLoad(False)
         Else
             Save()

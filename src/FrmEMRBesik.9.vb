@@ -12,7 +12,7 @@ Partial Public Class FrmEMRBesik
 
         If newEAT = True Then
             ChgFrmN = New FrmNewBesikCount
-            Call New miteNo.영양실.Controller.BesikCountController(ChgFrmN)
+            Dim countController As New miteNo.영양실.Controller.BesikCountController(ChgFrmN)
 
             If FormActing("FrmNewCount") = True Then
                 ChgFrmN.WindowState = FormWindowState.Normal
@@ -35,12 +35,12 @@ Partial Public Class FrmEMRBesik
 
     End Sub
 
-    Private Sub cmbBs_Set_ButtonClearClick(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles cmbBs.Set_ButtonClearClick
+    Private Sub cmbBs_Set_ButtonClearClick(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles WardComboBox.Set_ButtonClearClick
         Call ListLoad(False)
 
     End Sub
 
-    Private Sub cmbBs_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBs.Set_SelectedIndexChanged
+    Private Sub cmbBs_SelectedIndexChanged(sender As Object, e As EventArgs) Handles WardComboBox.Set_SelectedIndexChanged
         Call ListLoad(False)
 
     End Sub

@@ -5,14 +5,6 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class FrmEMRCapture
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    ''' <summary>
-    ''' Doubles each single quote so the value can sit inside a quoted SQL literal, e.g. O'Neil
-    ''' becomes O''Neil.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal value As String) As String
-        Return Replace(value, "'", "''")
-    End Function
-
     Private Sub 그림지우기ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles 그림지우기ToolStripMenuItem1.Click
         Dim CaNo As Integer
         Dim FileEtc As String

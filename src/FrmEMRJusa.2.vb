@@ -42,7 +42,7 @@ Partial Public Class FrmEMRJusa
 
     Private Sub SetDefaultWeibgu()
         Dim userWeibgu As String = SettingUtils.JusaDefaultWeibgu
-        Me.defaultWeibControl.Weibgu = userWeibgu
+        Me.defaultWeibControl.CheckedIndex = userWeibgu
 
         ' "2" keeps the designer's button state. Any other value, including empty, clears btnWe
         ' and selects inpatient for "1" or all otherwise.

@@ -229,7 +229,8 @@ Partial Public Class FrmEMRJusa
 
         dt = My_SELECT(cspModCommon.modCommon.myCon, sql, cspModCommon.modCommon.WSREC.DBDir)
 
-        Dim sheetFill = Sub(sheetRows As DataRow(), sheetIndex As Integer, sheetName As String) FillSheet(sheetRows, sheetIndex, sheetName, checkedCharts, wardStations)
+        Dim loadState As New ListLoadState(Nothing) With {.CheckedCharts = checkedCharts, .WardStations = wardStations, .Owner = Me}
+        Dim sheetFill = Sub(sheetRows As DataRow(), sheetIndex As Integer, sheetName As String) loadState.FillSheet(sheetRows, sheetIndex, sheetName)
 
         sortOrder = IIf(btnWe.Checked, "gd_time", "gd_spchk, gd_techk, gd_bscode, gd_juptime")
 
@@ -280,7 +281,7 @@ Partial Public Class FrmEMRJusa
         If ListGdData.Count <> 0 AndAlso Not Batch Then
             Dim gdR As modComRecord.gdRecord = ListGdData(0)
 
-            If Not CanReading(jUsrR, gdR.Chart, gdR.Weibgu, gdR.Ymd) Then
+            If Not cspModCommon.cls열람.CanReading(jUsrR, gdR.Chart, gdR.Weibgu, gdR.Ymd) Then
                 ListGdData.Clear()
                 Init()
                 Exit Sub

@@ -299,8 +299,8 @@ Partial Public Class FrmEMRJusa
                         If gr.Key <> Format(DateYmdInput.Value, "yyyyMMdd") Then Continue For
                         bChamgo = True
                     Else
-                        If jyAuto.Count > 0 Then UpdateJyCheck("Y", gdR, Join(jyAuto.ToArray, ","))
-                        If chAuto.Count > 0 Then UpdateChCheck("1", gdR, Join(chAuto.ToArray, ","))
+                        If jyAuto.Count > 0 Then Call New CheckUpdater(Nothing).UpdateJyCheck("Y", gdR, Join(jyAuto.ToArray, ","))
+                        If chAuto.Count > 0 Then Call New CheckUpdater(Nothing).UpdateChCheck("1", gdR, Join(chAuto.ToArray, ","))
                     End If
                     SQL = " UPDATE gd02, "
                     ' The derived table sets @chk when any live item of this gd row is checked and

@@ -257,7 +257,7 @@ Partial Public Class FrmEMRJusa
                             ' the sheet.
                             dt2Row = .GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
                             .RowCount = dt2Row + 1
-                            .Cells(dt2Row, 0).Value = Format(Val(dt2(0)("ch_ymd")), "0000년 00월 00일")
+                            .Cells(dt2Row, 0).Value = Format(Val(dt2.Rows(0)("ch_ymd")), "0000년 00월 00일")
                             .Cells(dt2Row, 0).Font = New Font("돋움", 11, FontStyle.Bold)
                             .Cells(dt2Row, 0).ForeColor = Color.Blue
                             .Cells(dt2Row, 0).HorizontalAlignment = CellHorizontalAlignment.Center
@@ -275,7 +275,7 @@ Partial Public Class FrmEMRJusa
                                 Dim bt As New ButtonCellType
                                 bt.Text = "↓↓↓  더 보기  ↓↓↓"
                                 .Cells(dt2Row, 0).CellType = bt
-                                .Cells(dt2Row, 0).Tag = Trim(dt2(0)("ch_ymd") & "")
+                                .Cells(dt2Row, 0).Tag = Trim(dt2.Rows(0)("ch_ymd") & "")
                                 .AddSpanCell(dt2Row, 0, 1, 15)
                             End If
                         End With

@@ -149,7 +149,7 @@ Partial Class FrmEMRLab
         Me.User환자리스트_입원외래설정1.Name = "User환자리스트_입원외래설정1"
         Me.User환자리스트_입원외래설정1.Size = New System.Drawing.Size(217, 46)
         Me.User환자리스트_입원외래설정1.TabIndex = 0
-        Me.User환자리스트_입원외래설정1.Weibgu = 0
+        Me.User환자리스트_입원외래설정1.CheckedIndex = 0
         '
         'btnSetting
         '

@@ -351,8 +351,8 @@ Partial Public Class FrmEMRLab
                     .Cells(nRow, .Columns("Auto").Index).Value = gRS.Auto
                     .Cells(nRow, .Columns("jrAuto").Index).Value = gRS.jrAuto
 
-                    If ccd.GetColorFromChart(gRS.Chart, gRS.Yuhyung, If(Blood, BloodDrawState.Blood, BloodDrawState.Default)) <> Nothing Then
-                        .Cells(nRow, .Columns("차트번호").Index).BackColor = ccd.GetColorFromChart(gRS.Chart, gRS.Yuhyung, If(Blood, BloodDrawState.Blood, BloodDrawState.Default))
+                    If ccd.GetColorFromChart(gRS.Chart, gRS.Yuhyung, If(Blood, BloodDrawState.미완료, BloodDrawState.완료)) <> Nothing Then
+                        .Cells(nRow, .Columns("차트번호").Index).BackColor = ccd.GetColorFromChart(gRS.Chart, gRS.Yuhyung, If(Blood, BloodDrawState.미완료, BloodDrawState.완료))
                     End If
 
                     nRow += 1

@@ -676,7 +676,7 @@ skipTrueSearched:
         ListRead(LabSpread.ActiveSheetIndex)
     End Sub
 
-    Private Sub cmbJin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbJin.SelectedIndexChanged
+    Private Sub cmbJin_SelectedIndexChanged(sender As Object, e As EventArgs) Handles JinComboBox.SelectedIndexChanged
         If loadChk = False Then Exit Sub
 
         ListRead(LabSpread.ActiveSheetIndex)
@@ -702,7 +702,7 @@ skipTrueSearched:
 
 
     Private Sub mySettingLoad()
-        User환자리스트_입원외래설정1.Weibgu = mySet.Gumsa_Weibgu
+        User환자리스트_입원외래설정1.CheckedIndex = mySet.Gumsa_Weibgu
         ' Only 0 and 1 select an option. Other values leave both unchecked.
         Select Case mySet.Gumsa_Weibgu
             Case 0

@@ -334,7 +334,6 @@ Partial Public Class FrmEMRMulri
 #End Region
 
 #Region "환자리스트"
-    Private Property _gdTag As String
     Private Sub sprMulri_ActiveSheetChanged(sender As Object, e As EventArgs) Handles sprMulri.ActiveSheetChanged
 
         ' Does nothing until FormLoad is True, so sheet changes made while the form is set up do

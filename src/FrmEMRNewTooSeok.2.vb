@@ -40,37 +40,37 @@ Partial Public Class FrmEMRNewTooSeok
         End Get
     End Property
 
-    Private ReadOnly Property SelectedSheet As ToosukSheetName
+    Private ReadOnly Property SelectedSheet As FrmEMRTooSeok.ToosukSheetName
         Get
-            Dim c As ToosukSheetName
+            Dim c As FrmEMRTooSeok.ToosukSheetName
             ' Only sheet indexes 0 and 1 are matched, so every other index, including a third or
             ' later sheet, reports 완료. Adding or reordering sheets in sprList changes this
             ' mapping.
             Select Case sprList.ActiveSheetIndex
                 Case 0
-                    c = ToosukSheetName.대기
+                    c = FrmEMRTooSeok.ToosukSheetName.대기
                 Case 1
-                    c = ToosukSheetName.처리
+                    c = FrmEMRTooSeok.ToosukSheetName.처리
                 Case Else
-                    c = ToosukSheetName.완료
+                    c = FrmEMRTooSeok.ToosukSheetName.완료
             End Select
             Return c
         End Get
     End Property
 
     Private Property _saveindex As Integer
-    Private ReadOnly Property SaveGubun As ToosukSheetName
+    Private ReadOnly Property SaveGubun As FrmEMRTooSeok.ToosukSheetName
         Get
-            Dim c As ToosukSheetName
+            Dim c As FrmEMRTooSeok.ToosukSheetName
             ' Same mapping as SelectedSheet but read from _saveindex, so SaveGubun does not follow
             ' the user switching sheets. Until _saveindex is assigned it holds 0 and reports 대기.
             Select Case _saveindex
                 Case 0
-                    c = ToosukSheetName.대기
+                    c = FrmEMRTooSeok.ToosukSheetName.대기
                 Case 1
-                    c = ToosukSheetName.처리
+                    c = FrmEMRTooSeok.ToosukSheetName.처리
                 Case Else
-                    c = ToosukSheetName.완료
+                    c = FrmEMRTooSeok.ToosukSheetName.완료
             End Select
             Return c
         End Get

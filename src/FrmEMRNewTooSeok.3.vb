@@ -14,7 +14,7 @@ Partial Public Class FrmEMRNewTooSeok
     Inherits DevComponents.DotNetBar.OfficeForm
 
     Private Sub DataLoad()
-        Dim nowColumn = 투석실오더사용여부 AndAlso SelectedSheet = ToosukSheetName.대기
+        Dim nowColumn = 투석실오더사용여부 AndAlso SelectedSheet = FrmEMRTooSeok.ToosukSheetName.대기
         sprOrder.Sheets(0).Columns("C").Label = If(투석실오더사용여부, "P", "C")
         sprOrder.Sheets(0).Columns("A").Locked = nowColumn
 
@@ -439,8 +439,8 @@ Partial Public Class FrmEMRNewTooSeok
                     If 투석실오더사용여부 Then
                         ' A blank start takes OrderTime only on the waiting sheet, and a blank end
                         ' only on the processed sheet. On any other sheet a blank stays blank.
-                        Dim vStartTime As String = If(SelectedSheet = ToosukSheetName.대기, OrderTime, time1)
-                        Dim vEndTime As String = If(SelectedSheet = ToosukSheetName.처리, OrderTime, time2)
+                        Dim vStartTime As String = If(SelectedSheet = FrmEMRTooSeok.ToosukSheetName.대기, OrderTime, time1)
+                        Dim vEndTime As String = If(SelectedSheet = FrmEMRTooSeok.ToosukSheetName.처리, OrderTime, time2)
                         model.Etc4 = If(String.IsNullOrEmpty(time1), vStartTime, time1)
                         model.Etc5 = If(String.IsNullOrEmpty(time2), vEndTime, time2)
                     Else

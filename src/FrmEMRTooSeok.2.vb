@@ -400,9 +400,11 @@ Partial Public Class FrmEMRTooSeok
         Dim GdAuto As Integer = CInt(gdR.Auto)
         Dim TDate As Date = Date.Now
 
-        Dim UpCh As New JyCheckAction(Of String, String, String, ToosukModel, String)(AddressOf UpdateJyRecords)
-        Dim InsCh As New ChSaveAction(Of String, String, ToosukModel, String, String, String)(AddressOf UpdateChRecords)
-        Dim InitCh As New ChRowAction(Of ToosukModel)(AddressOf ProcessToosukRecord)
+        Dim saveCtx As New ChSaveContext(Nothing) With {.OwnerForm = Me}
+        Dim UpCh As New JyCheckAction(Of String, String, String, ToosukModel, String)(AddressOf saveCtx.UpdateJyRecords)
+        Dim InsCh As New ChSaveAction(Of String, String, ToosukModel, String, String, String)(AddressOf saveCtx.UpdateChRecords)
+        Dim InitCh As New ChRowAction(Of ToosukModel)(AddressOf saveCtx.ProcessToosukRecord)
+        saveCtx._onJyUpdate = UpCh : saveCtx._onChUpdate = InsCh
 
         Dim ctSheet = sprOrder.Sheets(0)
         Dim chR As List(Of ToosukModel) = GetListChR(sprOrder.Sheets(0), AllCheck)

@@ -136,7 +136,7 @@ Partial Class FrmEMRTooSeok
         Me.defaultWeibControl.Name = "defaultWeibControl"
         Me.defaultWeibControl.Size = New System.Drawing.Size(217, 46)
         Me.defaultWeibControl.TabIndex = 354
-        Me.defaultWeibControl.Weibgu = 0
+        Me.defaultWeibControl.CheckedIndex = 0
         '
         'Splitter7
         '

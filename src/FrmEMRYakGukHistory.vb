@@ -138,7 +138,6 @@ Partial Class FrmEMRYakGukHistory
     ''' above it is not WithEvents, so no Handles clause can attach to its events.
     ''' </summary>
     Friend YakgukForm As DrugListForm
-    Dim jegoCalc As JegoCalculate
 
     Dim isProcessing As Boolean
 

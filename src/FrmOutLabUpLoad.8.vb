@@ -23,7 +23,6 @@ Partial Public Class FrmOutLabUpLoad
     Inherits DevExpress.XtraEditors.XtraForm
     Implements IOutLabUpload
 
-    Private Property SutakKiho As String
 
     Public Sub SetSpreadSCL(slList As List(Of SendLab), yoyangkiho As String, Optional juminAdd As String = "0") Implements IOutLabUpload.SetSpreadSCL
         Dim spd As SheetView = Me.sprSCL.ActiveSheet

@@ -83,7 +83,7 @@ Partial Public Class FrmOutLabUpLoad
     ''' count is read on every call, so the result follows the items loaded at that moment. Called
     ''' before the combo is filled, it returns False.
     ''' </summary>
-    Friend ReadOnly Property DIsplayYoyangKihoInExcelFile As Boolean
+    Friend ReadOnly Property DIsplayYoyangKihoInExcelFile As Boolean Implements IOutLabUpload.DIsplayYoyangKihoInExcelFile
         Get
             Return cmbSutakKiho.Items.Count > 1
         End Get
@@ -94,7 +94,7 @@ Partial Public Class FrmOutLabUpLoad
     ''' active sheet changes the answer. Any row counts, even a blank or unchecked one. A grid
     ''' cleared to zero rows reports False.
     ''' </summary>
-    Friend ReadOnly Property OutLabDataExists As Boolean
+    Friend ReadOnly Property OutLabDataExists As Boolean Implements IOutLabUpload.OutLabDataExists
         Get
             Return sprOutLab.ActiveSheet.RowCount > 0
         End Get

@@ -381,7 +381,4 @@ Partial Public Class GallevelForm
 
     End Sub
 
-    Private Function SqlText(ByVal value As String) As String
-        Return Replace(Replace(value, "\", "\\"), "'", "''")
-    End Function
 End Class

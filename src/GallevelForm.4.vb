@@ -454,8 +454,8 @@ Partial Public Class GallevelForm
         EnabledSetting(True, 1)
     End Sub
 
-    Private Sub cmbBs_Enter(sender As Object, e As EventArgs) Handles cmbEBs.Enter,
-        cmbSBs.Enter
+    Private Sub cmbBs_Enter(sender As Object, e As EventArgs) Handles EndWardCombo.Enter,
+        StartWardCombo.Enter
         ' Both code-range combos share this handler.
         ComboSet(sender)
     End Sub

@@ -192,6 +192,7 @@ Public Class clsEMRGallevel
 
         Frm.CurrentUser = tUsRR
         Frm.GdData.Gubun = "04"
+        hcUsrR = tUsRR
         Frm.LogAuto = LoginLogInsert(hcUsrR, "한방침구실")
         Frm.Show()
     End Sub
@@ -427,7 +428,7 @@ Public Class clsEMRGallevel
     End Sub
 
     Public Sub TooSeok(ByVal tCon As MySqlConnection, ByVal tWSREC As SuRec, ByVal tWKSREC() As KwaSuRec, Optional ByVal tUsrR As clsVarSetup.userRecord = Nothing, Optional ByVal tPath As String = "", Optional ByVal tLoadingHwnd As Integer = 0)
-        Dim fg = FormActing("FrmEMRTooSeok", True)
+        Dim fg = FormActing("FrmEMRNewTooSeok", True)
         If fg = True Then Exit Sub
 
         Dim Frm As New FrmEMRNewTooSeok

@@ -94,7 +94,8 @@ Partial Public Class frmLabInResult
             End With
             bbs = Nothing
 
-            Dim mySeek As EquipmentInterfaceFunc(Of Integer, String, String) = New EquipmentInterfaceFunc(Of Integer, String, String)(AddressOf LoadOutData)
+            Dim equip As New EquipQuery(Nothing)
+            Dim mySeek As EquipmentInterfaceFunc(Of Integer, String, String) = New EquipmentInterfaceFunc(Of Integer, String, String)(AddressOf equip.LoadOutData)
 
             ' Reply strings are loaded only for these device numbers or for HostSend "1" to "3";
             ' for other devices they keep their previous values.
@@ -331,12 +332,6 @@ Partial Public Class frmLabInResult
         ListRead(False, True)
 
         Return True
-    End Function
-
-    Private Shared Function SqlText(value As String) As String
-        ' Example: O'Ne\x becomes O''Ne\\x, so a quote cannot end the SQL string and a backslash
-        ' reaches the query as a literal character.
-        Return Replace(Replace(value & "", "\", "\\"), "'", "''")
     End Function
 
 End Class

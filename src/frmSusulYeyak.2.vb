@@ -27,7 +27,7 @@ Partial Public Class frmSusulYeyak
         cspModCommon.modCommon.ControlsSize_Load(Me, setting.SizeControl_SusulYeyak)
     End Sub
 
-    Friend Property mUsrR As cspVarSetup.clsVarSetup.userRecord
+    Friend Property mUsrR As cspVarSetup.clsVarSetup.userRecord Implements Op.Controller.IOp.mUsrR
         Get
             Return _userRecord
         End Get

@@ -8,7 +8,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frmhEMRChimGu
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Private Property Batch As Boolean
 
 #Region " 원내처방전 일괄 출력 "
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click

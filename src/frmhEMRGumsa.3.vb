@@ -259,13 +259,6 @@ Partial Public Class frmhEMRGumsa
         End Try
 
     End Sub
-    ''' <summary>
-    ''' Doubles quotes and backslashes so the value can sit inside a quoted SQL literal. For example
-    ''' a'b becomes a''b and a\b becomes a\\b. A null input becomes an empty string.
-    ''' </summary>
-    Private Function SqlText(value As String) As String
-        Return Replace(Replace(value & "", "\", "\\"), "'", "''")
-    End Function
 
     Private Sub kgsJungsangSeek(ysCode As String, subCode As String, ByRef kgsR As kgsRecord)
         Dim Gumsa As String

@@ -108,7 +108,7 @@ Partial Public Class frmhEMRTangJe
                 .Cells(i, 2).Value = myData.ysCode
                 .Cells(i, 3).Value = myData.Myung
                 .Cells(i, 4).Value = myData.Yongbup
-                .Cells(i, 5).Value = Me(myData.Jungsang)
+                .Cells(i, 5).Value = myData.Jungsang
                 .Cells(i, 6).Value = myData.Values
                 If GdState.Gubun = "01" Then
                     .Cells(i, 7).Value = myData.subCode

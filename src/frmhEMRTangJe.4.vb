@@ -24,14 +24,6 @@ Imports cspControls
 Partial Public Class frmhEMRTangJe
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    ''' <summary>
-    ''' Escapes backslashes and single quotes for a value placed inside a single-quoted SQL literal.
-    ''' The caller supplies the quotes.
-    ''' </summary>
-    Private Shared Function SqlText(ByVal value As String) As String
-        Return Replace(Replace(value, "\", "\\"), "'", "''")
-    End Function
-
     Private Sub MarkCalendarDays(ByVal gdChart As String, ByVal DateYmd As Date)
         Dim myCommand As Data.DataTable
         Dim sSQL As String = ""

@@ -132,7 +132,12 @@ Partial Module modEMRYakGuk
             ' beside the name cells at 74–82 and 86–94. The font must go back to 10pt before the
             ' "(인)" marks are drawn.
             prt.Font("굴림", 7, FontStyle.Regular, GraphicsUnit.Point, 1, False)
-            Dim myOnePrint As Action(Of String(), Single, Single) = AddressOf DrawValueRows
+            Dim myOnePrint As Action(Of String(), Single, Single) = Sub(chars As String(), x1 As Single, x2 As Single)
+                                                                        ' One character per 4-unit row of the block from +52 to +64.
+                                                                        For i As Integer = 0 To chars.Length - 1
+                                                                            prt.myCelText(chars(i), x1, BaseY + 52 + i * 4, x2, BaseY + 56 + i * 4, "C", 0, 0, Nothing, 0, False, 0.45F)
+                                                                        Next
+                                                                    End Sub
             myOnePrint({"조", "제", "전"}, 72, 74)
             myOnePrint({"조", "제", "후"}, 84, 86)
             prt.Font("굴림", 10, FontStyle.Regular, GraphicsUnit.Point, 1, False)

@@ -270,10 +270,4 @@ AND ch_etc1 <> '2'"
         End If
     End Function
 
-    Private Function EscapeSqlValue(ByVal value As String) As String
-        ' Nothing is returned unchanged; in string concatenation it counts as an empty string.
-        If value Is Nothing Then Return value
-        Return MySqlHelper.EscapeString(value)
-    End Function
-
 End Module

@@ -441,12 +441,4 @@ Partial Module modEMRYakGuk
         dTable = Nothing
     End Sub
 
-    ''' <summary>
-    ''' Nothing is treated as "", and the result is escaped for use inside single quotes in the
-    ''' built SQL.
-    ''' </summary>
-    Private Function SqlText(ByVal value As String) As String
-        Return Global.MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
-    End Function
-
 End Module

@@ -5,8 +5,6 @@ Imports miteNo.영양실.Model
         Inherits DevComponents.DotNetBar.OfficeForm
 
         Partial Public Class FoodAllDisplay
-            Private ReadOnly _sheetView As FarPoint.Win.Spread.SheetView
-            Private row As Integer
 
             Private Sub SetValue(value0 As String, value1 As String, Optional value2 As String = Nothing)
                 ' row and RowCount advance together, one row per call.

@@ -6,7 +6,6 @@ Imports FarPoint.Win.Spread.CellType
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports cspControls.GlobalVar
-Imports miteNo.FrmEMRYakGukHistory.JegoCalculate
 Imports cspModComSpread.modComSpread
 Imports DevExpress.Pdf.Drawing
 Imports DevExpress.XtraPrinting
@@ -16,30 +15,8 @@ Imports CsPdf
 Partial Public Class FrmEMRYakGukHistory
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Friend WithEvents btn초기재고등록 As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents Panel3 As Panel
-    Friend WithEvents cmb약수가Hy As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents chk마약 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents btn구입내역 As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents chk주사 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents btnExcel As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents chk일반 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents sprJoje_Sheet1 As FarPoint.Win.Spread.SheetView
-    Friend WithEvents chk재고현황 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents chk증감량포함조회 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents PBar As DevComponents.DotNetBar.Controls.ProgressBarX
-    Friend WithEvents spnlBottom As DevExpress.Utils.Layout.StackPanel
-    Friend WithEvents grp관리대장 As GroupBox
-    Friend WithEvents lb감량 As Label
-    Friend WithEvents lb폐기 As Label
-    Friend WithEvents lb반품 As Label
-    Friend WithEvents lb증량 As Label
 
     Private jegoCalc As New JegoCalculate(Me)
-    Private isProcessing As Boolean = False
     Private ReadOnly Property UseJegoYn As Boolean
         Get
             ' True unless the third character of Setup133 is "Y" in either case; the stock panel

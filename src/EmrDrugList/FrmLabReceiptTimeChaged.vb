@@ -7,55 +7,8 @@ Imports cspModCommon.JsonStringUtil
 Partial Public Class FrmLabReceiptTimeChaged
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Friend WithEvents cmdStart As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents cmdExcel As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents ExcludeOption1 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents ExcludeOption2 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents ExcludeOption As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents cmbByungDong As DevComponents.DotNetBar.Controls.ComboBoxEx
-    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents optProcess2 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents optProcess As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents optProcess1 As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents dtpSymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
-    Friend WithEvents dtpEymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
-    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents PanelEx3 As DevComponents.DotNetBar.PanelEx
-    Friend WithEvents Panel1 As Windows.Forms.Panel
-    Friend WithEvents Panel2 As Windows.Forms.Panel
-    Friend WithEvents Bar As DevComponents.DotNetBar.Controls.ProgressBarX
-    Friend WithEvents sprResult As FarPoint.Win.Spread.FpSpread
-    Friend WithEvents sprResult_Sheet1 As FarPoint.Win.Spread.SheetView
-    Friend WithEvents chkOverlap As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents sprResult_Sheet2 As FarPoint.Win.Spread.SheetView
-    Friend WithEvents pnlSelect As Windows.Forms.Panel
-    Friend WithEvents 화면저장 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents 화면초기화 As DevComponents.DotNetBar.ButtonItem
-    Friend WithEvents sprResult_Sheet3 As FarPoint.Win.Spread.SheetView
-    Friend WithEvents StackPanel1 As DevExpress.Utils.Layout.StackPanel
-    Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonX
-    Friend WithEvents dptYmd As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents CMSChanged As ContextMenuStrip
-    Friend WithEvents 범위선택ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents 범위취소ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents 전체선택ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents 전체취소ToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents dptTime As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents ppnlSave As DevExpress.XtraWaitForm.ProgressPanel
-    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
-    Friend WithEvents chkGubun As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents chkReTime As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents chkReYmd As DevComponents.DotNetBar.Controls.CheckBoxX
 
 #Region "전역변수"
-    Private _isLoaded As Boolean = False
 #End Region
 
 #Region "폼로드"
@@ -71,6 +24,12 @@ Partial Public Class FrmLabReceiptTimeChaged
     End Sub
 #End Region
 #Region ""
+    ''' <summary>The sheet shown, as the list code names it (the same sheet as CurrentSheet).</summary>
+    Private ReadOnly Property Sv As SheetView
+        Get
+            Return CurrentSheet
+        End Get
+    End Property
     Private ReadOnly Property CurrentSheet As SheetView
         Get
             ' Returns whichever sheet is active at the moment of the call, so the same code reads

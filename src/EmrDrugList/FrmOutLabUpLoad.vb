@@ -23,6 +23,8 @@ Imports FarPoint.Win.Spread
 
 #Region "--▣ Members ▣--"
 
+        Private components As System.ComponentModel.IContainer
+
         Private Delegate Function delg_sqlabReConnect(ByRef con As Odbc.OdbcConnection) As Object
         Private Structure SpreadDataStruct
             Dim gKey As GdKey

@@ -7,14 +7,6 @@ Imports cspModComRecord.modComRecord
 Partial Public Class frmhEMRTangJe
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Private FormLoadChk As Boolean
-    Friend GdState As GdStruct
-    Friend WithEvents txtChartNum As DevComponents.DotNetBar.Controls.TextBoxX
-    Friend WithEvents dtpTDBDate As DevComponents.Editors.DateTimeAdv.DateTimeInput
-    Friend WithEvents chkCheop As DevComponents.DotNetBar.Controls.CheckBoxX
-    Friend WithEvents HistorySheet As FarPoint.Win.Spread.FpSpread
-    Friend WithEvents PatientList1 As PatientList
-    Friend WithEvents EmrFormContextMenuStrip1 As cspControls.EMRFormContextMenuStrip
 
     ''' <summary>
     ''' oneChart = 1 limits the batch to the current patient. YakgukP = True prints at once without

@@ -250,7 +250,7 @@ Partial Module modEMRYakGuk
         Return chR.WriteGroup = "1" AndAlso chR.Extra3 = "0" AndAlso chR.Discount <> "1" AndAlso UCase(WSREC.Setup206 & WSREC.Setup177) = "YP"
     End Function
 
-    Private Function GetOrderTuple(ByVal idx As Integer, ByVal orderNumKey As String, ByVal dRarr As System.Data.DataRow(), ByVal dt As System.Data.DataTable) As (List(Of chYakgukRecord), Boolean, Boolean, Boolean, Boolean, Boolean, Boolean, (Boolean, Boolean, OrderLockKind))
+    Private Function GetOrderTuple(ByVal idx As Integer, ByVal orderNumKey As String, ByVal dRarr As System.Data.DataRow(), ByVal dt As System.Data.DataTable) As (List(Of chYakgukRecord), Boolean, Boolean, Boolean, Boolean, Boolean, Boolean, Boolean, Boolean, OrderLockKind)
         Dim isDCOrder As Boolean = False
         Dim isOrderPrint As Boolean = False
         Dim isJusaOrder As Boolean = False
@@ -337,6 +337,6 @@ Partial Module modEMRYakGuk
             lockKind = If(isExistPickuped, OrderLockKind.PartialLocked, OrderLockKind.FullLocked)
         End If
 
-        Return (result, isDCOrder, isOrderPrint, isJusaOrder, isPojang, isSuryang, isJoje, (isOutageOrder, isDan3, lockKind))
+        Return (result, isDCOrder, isOrderPrint, isJusaOrder, isPojang, isSuryang, isJoje, isOutageOrder, isDan3, lockKind)
     End Function
 End Module

@@ -16,7 +16,7 @@ Public Class FrmOpSub
         OpList.SelectOpName(susulMyung)
         SetOpName(susulMyung)
     End Sub
-    Public Sub SetOpName(opName As String)
+    Public Sub SetOpName(opName As String) Implements Controller.IOpSub.SetOpName
         ' Os is re-read for this operation and name, and SetTexts below fills the boxes from it,
         ' so it has to come first.
         Me.Os = cspModCommon.OperationSubData.GetModel("*", $"AND os_opauto = {Op.auto} AND os_opname = '{cspModCommon.modCommon.SqlStr(opName, 0)}'")

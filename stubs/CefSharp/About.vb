@@ -1,1 +1,0 @@
-' Stand-in for an outside library that can't be had here (see README.md).

@@ -1,0 +1,261 @@
+' Stands in for the maker's shared library cspModCommon, module modCommon: the globals the host
+' fills (connection, setup records, paths) and the database helpers on the real MariaDB
+' connection. Written from the callers in src/.
+Imports System.IO
+Imports System.Text
+Imports MySql.Data.MySqlClient
+
+Namespace cspModCommon
+
+    Partial Public Module modCommon
+
+        ''' <summary>The hospital setup row (table surec); the host fills WSREC from it.</summary>
+        Public Structure SuRec
+            Public CapEtc As String
+            Public DBDir As String
+            Public DrugBogoGubun As String
+            Public DrugPrint_InForm As String
+            Public DrugPrint_InTrue As Boolean
+            Public DrugPrint_Printer As String
+            Public DrugPrint_Weibgu As String
+            Public GanhoGubun As String
+            Public GumsasilPrt As String
+            Public HanbangYn As Boolean
+            Public HosName As String
+            Public HyPrint_InForm As String
+            Public HyPrint_InTrue As Boolean
+            Public HyPrint_Printer As String
+            Public HyPrint_Weibgu As String
+            Public IhakPrt As String
+            Public IsPickupSend As Boolean
+            Public JVMOnlyJusa As Boolean
+            Public JVMWeyong As Boolean
+            Public Jaboyn As Boolean
+            Public JinryoDir As String
+            Public JusaPrint_Printer As String
+            Public JusaPrint_Weibgu As String
+            Public JusasilPrt As String
+            Public KichoGum0 As String
+            Public KichoGum1 As String
+            Public KichoGum2 As String
+            Public KichoGum3 As String
+            Public KichoGum4 As String
+            Public KichoGum5 As String
+            Public KichoGum6 As String
+            Public KichoGum7 As String
+            Public KichoGum8 As String
+            Public KichoGum9 As String
+            Public MisDir As String
+            Public NewJinchal As String
+            Public PandokPrt As String
+            Public PandokYn As Boolean
+            Public PassYn As Boolean
+            Public SanjaeYn As Boolean
+            Public Setup102 As String
+            Public Setup103 As String
+            Public Setup108 As String
+            Public Setup109 As String
+            Public Setup111 As String
+            Public Setup114 As String
+            Public Setup117 As String
+            Public Setup123 As String
+            Public Setup133 As String
+            Public Setup136 As String
+            Public Setup138 As String
+            Public Setup139 As String
+            Public Setup140 As String
+            Public Setup143 As String
+            Public Setup144 As String
+            Public Setup145 As String
+            Public Setup153 As String
+            Public Setup165 As String
+            Public Setup167 As String
+            Public Setup175 As String
+            Public Setup176 As String
+            Public Setup177 As String
+            Public Setup183 As String
+            Public Setup188 As String
+            Public Setup19 As String
+            Public Setup194 As String
+            Public Setup20 As String
+            Public Setup202 As String
+            Public Setup203 As String
+            Public Setup204 As String
+            Public Setup206 As String
+            Public Setup21 As String
+            Public Setup225 As String
+            Public Setup232 As String
+            Public Setup233 As String
+            Public Setup237 As String
+            Public Setup240 As String
+            Public Setup241 As String
+            Public Setup244 As String
+            Public Setup30 As String
+            Public Setup32 As String
+            Public Setup42 As String
+            Public Setup60 As String
+            Public Setup75 As String
+            Public Setup8 As String
+            Public Setup64 As String
+            Public Setup142 As String
+            Public Setup84 As String
+            Public TangjePrt_Form As String
+            Public TangjePrt_Printer As String
+            Public TangjePrt_Use As Boolean
+            Public UseCommonForm As Boolean
+            Public WeekChurbang As String
+            Public XrayPrt As String
+            Public YakukPrint_InForm As String
+            Public YakukPrint_InTrue As Boolean
+            Public YakukPrint_Printer As String
+            Public YakukPrint_Weibgu As String
+            Public YakukPrt As String
+            Public notDrugInfo As Boolean
+            Public JusaPrint_InForm As String
+            Public JusaPrint_InTrue As String
+        End Structure
+
+        ''' <summary>The setup of one 사업장 (table kwasurec, one row per saup).</summary>
+        Public Structure KwaSuRec
+            Public Saup As String
+            Public SangHo As String
+            Public Yoyangno As String
+            Public Address As String
+            Public TelNo As String
+            Public FaxNo As String
+            Public kSetup10 As String
+            Public kSetup11 As String
+            Public kSetup28 As String
+        End Structure
+
+        ''' <summary>WKSREC: the KwaSuRec of every 사업장, indexed by the saup number.
+        ''' Reads like the host's KwaSuRec() array (WKSREC(i), WKSREC.Item(i)) and converts to and from it.</summary>
+        Public Class KwaSuRecList
+            Implements IEnumerable(Of KwaSuRec)
+            Private ReadOnly _items As KwaSuRec()
+
+            Public Sub New(items As KwaSuRec())
+                _items = If(items, New KwaSuRec() {})
+            End Sub
+
+            ''' <summary>The record of saup <paramref name="index"/>; an empty record past the end.</summary>
+            Default Public ReadOnly Property Item(index As Integer) As KwaSuRec
+                Get
+                    If index < 0 OrElse index >= _items.Length Then Return New KwaSuRec With {.Saup = Format(index, "00")}
+                    Return _items(index)
+                End Get
+            End Property
+
+            Public ReadOnly Property Length As Integer
+                Get
+                    Return _items.Length
+                End Get
+            End Property
+
+            Public Function ToArray() As KwaSuRec()
+                Return _items
+            End Function
+
+            Public Shared Widening Operator CType(items As KwaSuRec()) As KwaSuRecList
+                Return New KwaSuRecList(items)
+            End Operator
+
+            Public Shared Widening Operator CType(list As KwaSuRecList) As KwaSuRec()
+                Return If(list Is Nothing, Nothing, list._items)
+            End Operator
+
+            Public Function GetEnumerator() As IEnumerator(Of KwaSuRec) Implements IEnumerable(Of KwaSuRec).GetEnumerator
+                Return CType(_items, IEnumerable(Of KwaSuRec)).GetEnumerator()
+            End Function
+
+            Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
+                Return _items.GetEnumerator()
+            End Function
+        End Class
+
+        ' ---- globals the host fills -------------------------------------------------------------
+        ''' <summary>The open connection to the MariaDB server.</summary>
+        Public myCon As MySqlConnection
+        ''' <summary>The hospital setup (WSREC.DBDir = the database name).</summary>
+        Public WSREC As SuRec
+        ''' <summary>The setup of each 사업장, indexed by saup.</summary>
+        Public WKSREC As KwaSuRecList = New KwaSuRecList(Nothing)
+        ''' <summary>The program folder (ini files, logs, layouts).</summary>
+        Public BasePath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
+        ''' <summary>This computer's name (ComNameSeek).</summary>
+        Public COMNAME As String = ""
+
+        ' ---- program settings (db/database.conf beside the program) ----------------------------
+        Private _programSettings As Dictionary(Of String, String)
+
+        ''' <summary>A key=value setting from db/database.conf in the program folder ("" if absent).</summary>
+        Public Function ProgramSetting(key As String, Optional defaultValue As String = "") As String
+            If _programSettings Is Nothing Then
+                Dim d As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+                For Each p In New String() {Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "db", "database.conf"),
+                                            Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "database.conf")}
+                    If File.Exists(p) Then
+                        For Each line In File.ReadAllLines(p)
+                            Dim t = line.Trim()
+                            If t = "" OrElse t.StartsWith("#") Then Continue For
+                            Dim i = t.IndexOf("="c)
+                            If i > 0 Then d(t.Substring(0, i).Trim()) = t.Substring(i + 1).Trim()
+                        Next
+                        Exit For
+                    End If
+                Next
+                _programSettings = d
+            End If
+            Dim v As String = Nothing
+            If _programSettings.TryGetValue(key, v) Then Return v
+            Return defaultValue
+        End Function
+
+        ''' <summary>For the host: fills WSREC from the surec row and WKSREC from the kwasurec rows (indexed by saup)
+        ''' of database <paramref name="dbName"/>; WSREC.DBDir = <paramref name="dbName"/>. Columns carry the field names.</summary>
+        Public Sub SetupLoad(ByVal con As MySqlConnection, ByVal dbName As String)
+            myCon = con
+            Dim su As New SuRec()
+            Dim boxed As Object = su
+            Dim dt = My_SELECT(con, "SELECT * FROM surec LIMIT 1", dbName)
+            For Each f In GetType(SuRec).GetFields()
+                If dt.Rows.Count > 0 AndAlso dt.Columns.Contains(f.Name) Then
+                    f.SetValue(boxed, DapperMapper.ConvertTo(dt.Rows(0)(f.Name), f.FieldType))
+                ElseIf f.FieldType Is GetType(String) Then
+                    f.SetValue(boxed, "")
+                End If
+            Next
+            su = CType(boxed, SuRec)
+            su.DBDir = dbName
+            WSREC = su
+            Dim kt = My_SELECT(con, "SELECT * FROM kwasurec ORDER BY saup", dbName)
+            Dim count = If(kt.Rows.Count = 0, 1, kt.Rows.Cast(Of DataRow)().Max(Function(r) CInt(Val(Dtrim(r("saup"))))) + 1)
+            Dim arr(Math.Max(count, 2) - 1) As KwaSuRec
+            For i = 0 To arr.Length - 1
+                Dim k As Object = New KwaSuRec()
+                For Each f In GetType(KwaSuRec).GetFields()
+                    f.SetValue(k, If(f.Name = "Saup", Format(i, "00"), ""))
+                Next
+                arr(i) = CType(k, KwaSuRec)
+            Next
+            For Each r As DataRow In kt.Rows
+                Dim i = CInt(Val(Dtrim(r("saup"))))
+                Dim k As Object = arr(i)
+                For Each f In GetType(KwaSuRec).GetFields()
+                    If kt.Columns.Contains(f.Name) Then f.SetValue(k, Dtrim(r(f.Name)))
+                Next
+                arr(i) = CType(k, KwaSuRec)
+            Next
+            WKSREC = arr
+            If COMNAME = "" Then ComNameSeek()
+        End Sub
+
+        ''' <summary>A path under the program folder; "\" written by the callers is taken as the separator.</summary>
+        Friend Function LocalPath(p As String) As String
+            If p Is Nothing Then Return ""
+            Return p.Replace("\"c, Path.DirectorySeparatorChar)
+        End Function
+
+    End Module
+
+End Namespace
