@@ -9,6 +9,8 @@ Imports cspModCommon.ChData
 Public Class CodeColorData
     Public Const gubun As String = "코드색상등록_검사실"
     Private ReadOnly ymd As String
+    Private _chList As List(Of ChModel)
+    Private _cdcList As List(Of CodeColorModel)
     ''' <summary>
     ''' Write-once: a later assignment is ignored while the backing field is already set.
     ''' </summary>

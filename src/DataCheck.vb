@@ -37,7 +37,7 @@ Friend Class DataCheck
             Dim ch = $"ch{Left(group.Ymd, 6)}"
             Dim valueChar As String() =
                 (From x In group.Group.ToList
-                 Select x.Auto.ToString).ToArray()
+                 Select v = x.Auto.ToString).ToArray()
 
             Dim chList = ChData.GetList(ch,
                                         "ch_auto, ch_ilto, ch_haesu, ch_chongto, ch_yongbup, ch_outage, ch_dc, ch_etc9",
@@ -73,4 +73,12 @@ Friend Class DataCheck
         End If
         Return False
     End Function
+End Class
+
+''' <summary>Columns of DrugListForm's order spread (sprOrder).</summary>
+Friend Class Ord
+    Friend Enum col
+        ''' <summary>Column 1 holds the row's chYakgukRecord in its Tag.</summary>
+        LContents = 1
+    End Enum
 End Class

@@ -329,7 +329,7 @@ Partial Public Class DrugListForm
         txtDayJung.Text = "" ' 진료목록
         If Trim(WSREC.Setup60) = "J" Then
             '#2767 [EMR] 타진료비에서는 당일 최초 진료실 및 진료실 동 정보를 보지않아야 합니다. 이슈
-            jcSql = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Left(gdR.Ymd, 6)
+            jcSql = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Strings.Left(gdR.Ymd, 6)
             jcSql &= " WHERE jy_saup = '" & SqlText(gdR.Saup) & "' "
             jcSql &= " AND jy_weibgu = '" & SqlText(gdR.Weibgu) & "' "
             jcSql &= " AND jy_chart = '" & SqlText(gdR.Chart) & "' "
@@ -346,7 +346,7 @@ Partial Public Class DrugListForm
             jcSql &= " AND jy_gu = '' "
         Else
             '#2446 스마트심평원개발
-            jcSql = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Left(gdR.Ymd, 6)
+            jcSql = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Strings.Left(gdR.Ymd, 6)
             jcSql &= " WHERE jc_saup = '" & SqlText(gdR.Saup) & "' "
             jcSql &= " AND jc_weibgu = '" & SqlText(gdR.Weibgu) & "' "
             jcSql &= " AND jc_chart = '" & SqlText(gdR.Chart) & "' "

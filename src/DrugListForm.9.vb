@@ -324,7 +324,7 @@ Partial Public Class DrugListForm
                         If IsNumeric(num) Then
                             maxlen = Val(num)
                         End If
-                        returnVal.Add(Left(ysmyung, maxlen))
+                        returnVal.Add(Strings.Left(ysmyung, maxlen))
                     End If
                 Case "일투"
                     If Trim(chR.Ilto) <> "" Then
@@ -403,7 +403,7 @@ Partial Public Class DrugListForm
                         ' example, "1020305" gives "102/0305" for option 1, "102병동 305호" for
                         ' option 2 and "305호" for option 3.
                         If prtR.Bscode?.Trim() <> "" Then
-                            Dim Gddong = Val(Left(prtR.Bscode, 3))
+                            Dim Gddong = Val(Strings.Left(prtR.Bscode, 3))
                             Dim Gdho = Val(Mid(prtR.Bscode, 4, 4))
                             ' The 병실 token must carry an option after a colon, as in {병실:2}.
                             subValu = Replace(estr(1), "}", "")
@@ -456,7 +456,7 @@ Partial Public Class DrugListForm
                             tempValue = ""
                             Select Case subValu
                                 Case "0"
-                                    tempValue = Left(prtR.sYmd, 4)
+                                    tempValue = Strings.Left(prtR.sYmd, 4)
                                 Case "1"
                                     tempValue = Mid(prtR.sYmd, 3, 2)
                                 Case "2"
@@ -504,7 +504,7 @@ Partial Public Class DrugListForm
             Dim selectedFields As List(Of String) = ParseSelectedFields(np.text)
             Dim cnt As Integer = 0
             If TongRecordArray IsNot Nothing Then
-                For Each chR In TongRecordArray
+                For Each chR As chPrtRecord In TongRecordArray
                     Dim result As String = ExtractSelectedFields(chR, selectedFields)
                     returnVal += result & vbCrLf
                     cnt += 1

@@ -445,14 +445,14 @@ Partial Public Class FrmBangCount
         Dim dt As DataTable = Nothing
         Dim sql As String = ""
 
-        Dim sCode As String = Left(cmbGubun.Text, 2)
+        Dim sCode As String = Strings.Left(cmbGubun.Text, 2)
         ' A combo text whose first two characters are not a positive number, such as "00", means
         ' no filter.
         If Val(sCode) <= 0 Then
             sCode = ""
         End If
 
-        Dim sJinchal As String = Left(cmbJinchal.Text, 2)
+        Dim sJinchal As String = Strings.Left(cmbJinchal.Text, 2)
         If Val(sJinchal) <= 0 Then
             sJinchal = ""
         End If

@@ -33,7 +33,7 @@ Partial Public Class FrmBangCount
         ' Worked example: a leap-year February gives 29 and April gives 30. Cmm must be two
         ' digits, because a one-digit month such as "4" shifts the digits in the "0000-00-00"
         ' format and CDate fails.
-        Return Day(CDate(CStr(DateAdd("d", -1, DateAdd("m", 1, Year(CDate(tymd)) & "-" & Month(CDate(tymd)) & "-1")))))
+        Return DateAndTime.Day(CDate(CStr(DateAdd("d", -1, DateAdd("m", 1, Year(CDate(tymd)) & "-" & Month(CDate(tymd)) & "-1")))))
     End Function
 
     Private Function RowTotal(ByVal tSheet As Integer, ByVal MaxRow As Integer, ByVal Col As Integer) As Long

@@ -47,7 +47,7 @@ Partial Public Class FrmBangJupsu
         Dim SQL As String
         ' Monthly table name from the first six characters of Ymd, e.g. "YYYYMMDD" gives
         ' "chYYYYMM".
-        ChTable = "ch" + Left(gKey.Ymd, 6)
+        ChTable = "ch" + Strings.Left(gKey.Ymd, 6)
 
         SQL = String.Format(
         "
@@ -132,7 +132,7 @@ Partial Public Class FrmBangJupsu
         dbDir = WSREC.JinryoDir + gKey.Saup
         ' Monthly table: a Ymd of form YYYYMMDD selects "jyYYYYMM" in the database named by
         ' JinryoDir plus Saup.
-        jyTbl = String.Format("jy{0}", Left(gKey.Ymd, 6))
+        jyTbl = String.Format("jy{0}", Strings.Left(gKey.Ymd, 6))
         ' A missing monthly jy table means no cancellation is found, so the order is treated as
         ' active and received.
         If Not TableExists(dbDir, jyTbl) Then Return False
@@ -160,7 +160,7 @@ AND jy_dc = '1' ", jyTbl, jyAuto)
         If Trim(gKey.Chart) = "" Then Exit Sub
 
         gdTABLE = "gd" + gKey.Gubun
-        chTABLE = "ch" + Left(gKey.Ymd, 6)
+        chTABLE = "ch" + Strings.Left(gKey.Ymd, 6)
 
         With sprXrayList.ActiveSheet
             isOk = False
@@ -326,7 +326,7 @@ AND jy_dc = '1' ", jyTbl, jyAuto)
         ' and are matched by it in both later queries.
         Dim mSayu As String = gKey.SebuGubun
         gdTABLE = "gd05"
-        chTABLE = "ch" + Left(gKey.Ymd, 6)
+        chTABLE = "ch" + Strings.Left(gKey.Ymd, 6)
         Try
             SQLTTT = " UPDATE " + gdTABLE + " SET  "
             SQLTTT = SQLTTT + " gd_sebugubun = '" + SqlStr(SebuGubun) + "', "

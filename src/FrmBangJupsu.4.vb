@@ -411,7 +411,7 @@ Partial Public Class FrmBangJupsu
             lblSex.Text = .Sex
             lblNai.Text = .Nai
             dtpJYmd.Value = CDate(Format(Val(.Ymd), "0000-00-00"))
-            txtJHh.Text = Left(tempTime, 2)
+            txtJHh.Text = Strings.Left(tempTime, 2)
             txtJMm.Text = Mid(tempTime, 3, 2)
             txtJSs.Text = Mid(tempTime, 5, 2)
 
@@ -451,7 +451,7 @@ Partial Public Class FrmBangJupsu
                     SKey.Weibgu = "2"
                 End If
 
-                SKey.SebuGubun = Trim(Left(.GetText(Row, 6), 2))
+                SKey.SebuGubun = Trim(Strings.Left(.GetText(Row, 6), 2))
                 If Trim(SKey.Weibgu) = "1" Then SKey.bsCode = Trim(.GetText(Row, 25))
                 SKey.Time = Replace(Trim(.GetText(Row, 9)), ":", "")
 

@@ -103,7 +103,7 @@ Partial Public Class FrmBangJupsu
         Return True
     End Function
 
-    Private Sub cmdCancel_Click(sender As Object, e As EventArgs)
+    Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
         JupsuClear()
         JupsuListLoad(sprList.ActiveSheetIndex, tabList.SelectedTabIndex, 0, 0)
     End Sub
@@ -335,12 +335,12 @@ Partial Public Class FrmBangJupsu
         Timer1.Enabled = True
     End Sub
 
-    Private Sub txtJHh_GotFocus(sender As Object, e As EventArgs) Handles HoursBox.GotFocus
+    Private Sub txtJHh_GotFocus(sender As Object, e As EventArgs) Handles txtJHh.GotFocus
         HoursBox.SelectionStart = 0
         HoursBox.SelectionLength = 2
     End Sub
 
-    Private Sub txtJHh_KeyDown(sender As Object, e As KeyEventArgs) Handles HoursBox.KeyDown
+    Private Sub txtJHh_KeyDown(sender As Object, e As KeyEventArgs) Handles txtJHh.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 SendKeys.Send("{TAB}")
@@ -351,13 +351,13 @@ Partial Public Class FrmBangJupsu
         End Select
     End Sub
 
-    Private Sub txtJHh_Leave(sender As Object, e As EventArgs) Handles HoursBox.Leave
+    Private Sub txtJHh_Leave(sender As Object, e As EventArgs) Handles txtJHh.Leave
         Dim str As String
         str = Trim(HoursBox.Text)
         HoursBox.Text = Format(Clamp(Val(str), 0, 23), "00")
     End Sub
 
-    Private Sub txtJhh_TextChanged(sender As Object, e As EventArgs) Handles HoursBox.TextChanged
+    Private Sub txtJhh_TextChanged(sender As Object, e As EventArgs) Handles txtJHh.TextChanged
 
         If IsNumeric(HoursBox.Text) Then
         Else
@@ -366,12 +366,12 @@ Partial Public Class FrmBangJupsu
     End Sub
 
 
-    Private Sub txtJMm_GotFocus(sender As Object, e As EventArgs) Handles MinutesBox.GotFocus
+    Private Sub txtJMm_GotFocus(sender As Object, e As EventArgs) Handles txtJMm.GotFocus
         MinutesBox.SelectionStart = 0
         MinutesBox.SelectionLength = 2
     End Sub
 
-    Private Sub txtJMm_KeyDown(sender As Object, e As KeyEventArgs) Handles MinutesBox.KeyDown
+    Private Sub txtJMm_KeyDown(sender As Object, e As KeyEventArgs) Handles txtJMm.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
                 SendKeys.Send("{TAB}")
@@ -382,13 +382,13 @@ Partial Public Class FrmBangJupsu
         End Select
     End Sub
 
-    Private Sub txtJMm_Leave(sender As Object, e As EventArgs) Handles MinutesBox.Leave
+    Private Sub txtJMm_Leave(sender As Object, e As EventArgs) Handles txtJMm.Leave
         Dim str As String
         str = Trim(MinutesBox.Text)
         MinutesBox.Text = Format(Clamp(Val(str), 0, 59), "00")
     End Sub
 
-    Private Sub txtJMm_TextChanged(sender As Object, e As EventArgs) Handles MinutesBox.TextChanged
+    Private Sub txtJMm_TextChanged(sender As Object, e As EventArgs) Handles txtJMm.TextChanged
         If IsNumeric(MinutesBox.Text) Then
         Else
             SendKeys.Send("{BS}")

@@ -43,11 +43,11 @@ Partial Public Class FrmBangJupsu
         SS1 = Nothing
     End Sub
 
-    Private Sub btn화면저장_Click(sender As Object, e As EventArgs)
+    Private Sub btn화면저장_Click(sender As Object, e As EventArgs) Handles btn화면저장.Click
         PreprocessingSaveLayout(sprList, {"접수대기", "처리대기", "처리완료"}, Sub() SaveLayout(Me, LAYOUT_KEY))
     End Sub
 
-    Private Sub btn화면초기화_Click(sender As Object, e As EventArgs)
+    Private Sub btn화면초기화_Click(sender As Object, e As EventArgs) Handles btn화면초기화.Click
         ClearLayout(Me, LAYOUT_KEY)
     End Sub
 

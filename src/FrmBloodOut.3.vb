@@ -52,7 +52,7 @@ Partial Public Class FrmBloodOut
 
         ' Lab results live in one table per month, named "la" plus the first six characters of
         ' Ymd, its year and month. The name goes into the SQL as is.
-        labTable = "la" & Left(BKey.Ymd, 6)
+        labTable = "la" & Strings.Left(BKey.Ymd, 6)
 
         lbKey = BoKey & ",03,01"
 
@@ -254,14 +254,14 @@ Partial Public Class FrmBloodOut
         Dim Dtb As DataTable = Nothing
         Dim wkDate As String = Format(dtpTDBDate.Value, "yyyyMMdd")
         Dim Days As String
-        Dim wkDay As String = CStr(NalsuGaesan2(CInt(Left(wkDate, 4)), CInt(Mid(wkDate, 5, 2))))
+        Dim wkDay As String = CStr(NalsuGaesan2(CInt(Strings.Left(wkDate, 4)), CInt(Mid(wkDate, 5, 2))))
 
         Try
             ' bo_key is read at fixed 1-based positions: chart at 6–13, year and month at 21–26,
             ' day at 27–28. ListLoad relies on the same layout.
             Sql = " SELECT DISTINCT MID(bo_key, 27, 2) AS calday FROM bloodout "
             Sql = Sql & " WHERE MID(bo_key, 6, 8) = '" & MySqlHelper.EscapeString(GKey.Chart & "") & "' "
-            Sql = Sql & " AND MID(bo_key, 21, 6) = '" & Left(wkDate, 6) & "' "
+            Sql = Sql & " AND MID(bo_key, 21, 6) = '" & Strings.Left(wkDate, 6) & "' "
             Sql = Sql & " ORDER BY calday ASC "
 
             Dtb = My_SELECT(myCon, Sql, WSREC.DBDir)

@@ -43,7 +43,7 @@ Partial Public Class FrmEMRBang
             strMessage = ""
 
             If strMessage <> "" Then
-                strMessage = Format(Val(Left(strMessage, 7)), "000-0000")
+                strMessage = Format(Val(Strings.Left(strMessage, 7)), "000-0000")
             End If
         End If
 
@@ -138,7 +138,7 @@ Partial Public Class FrmEMRBang
 
                         ' Ymd is cut by position as yyyymmdd, so it must hold at least 8
                         ' characters for the year, month and day parts.
-                        clsDraw.myCelText(WKSREC(ChartData.Saup).SangHo & "  " + Left(.Ymd, 4) & "년 " & Mid(.Ymd, 5, 2) & "월 " & Mid(.Ymd, 7, 2) & "일", 1, 5, 20, 7, "C", 0, 0,, , , 0.45)
+                        clsDraw.myCelText(WKSREC(ChartData.Saup).SangHo & "  " + Strings.Left(.Ymd, 4) & "년 " & Mid(.Ymd, 5, 2) & "월 " & Mid(.Ymd, 7, 2) & "일", 1, 5, 20, 7, "C", 0, 0,, , , 0.45)
 
                     End With
                 End If
@@ -170,7 +170,7 @@ Partial Public Class FrmEMRBang
                 clsDraw.myCelText("성/나이", 10, 3, 15, 5, "C", 0, 0,, , , 0.45)
                 clsDraw.myCelText(Trim(.Sex) & "/" & Trim(.Nai), 15, 3, 20, 5, "C", 0, 0,, , , 0.45)
 
-                clsDraw.myCelText(WKSREC(ChartData.Saup).SangHo & "  " + Left(.Ymd, 4) & "년 " & Mid(.Ymd, 5, 2) & "월 " & Mid(.Ymd, 7, 2) & "일", 1, 5, 20, 7, "C", 0, 0,, , , 0.45)
+                clsDraw.myCelText(WKSREC(ChartData.Saup).SangHo & "  " + Strings.Left(.Ymd, 4) & "년 " & Mid(.Ymd, 5, 2) & "월 " & Mid(.Ymd, 7, 2) & "일", 1, 5, 20, 7, "C", 0, 0,, , , 0.45)
             End With
         End If
 

@@ -217,7 +217,7 @@ Partial Public Class FrmEMRBang
         Dim jupChk As String
         ' Charge rows sit in one table per month, e.g. Ymd "20240715" reads "ch202407". If that
         ' table is missing, nothing for this exam is saved.
-        ChartTable = "ch" & Left(gKey.Ymd, 6)
+        ChartTable = "ch" & Strings.Left(gKey.Ymd, 6)
         If TableExists(WSREC.DBDir, ChartTable) = False Then Exit Sub
 
         sSql = ""

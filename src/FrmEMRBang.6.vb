@@ -432,13 +432,13 @@ Partial Public Class FrmEMRBang
         ltxtBsCode.Text = ""
         BtnPastMemo1.Clear()
         btnPastMemo.Clear()
-        Call set_InfoSet(sprPState.Sheets(0), "환자정보", "")
-        Call set_InfoSet(sprPState.Sheets(0), "낙상", "")
-        Call set_InfoSet(sprPState.Sheets(0), "욕창", "")
-        Call set_InfoSet(sprPState.Sheets(0), "통증", "")
-        Call set_InfoSet(sprPState.Sheets(0), "MMSE", "")
-        Call set_InfoSet(sprPState.Sheets(0), "GDS", "")
-        Call set_InfoSet(sprPState.Sheets(0), "CDR", "")
+        InfoSet(sprPState.Sheets(0), "환자정보") = ""
+        InfoSet(sprPState.Sheets(0), "낙상") = ""
+        InfoSet(sprPState.Sheets(0), "욕창") = ""
+        InfoSet(sprPState.Sheets(0), "통증") = ""
+        InfoSet(sprPState.Sheets(0), "MMSE") = ""
+        InfoSet(sprPState.Sheets(0), "GDS") = ""
+        InfoSet(sprPState.Sheets(0), "CDR") = ""
         cmbYuhyung.Items.Clear()
 
         Dim tmpGubun As String = Strings.Left(cmbGubun.Text, 2)

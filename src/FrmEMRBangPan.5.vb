@@ -13,7 +13,7 @@ Partial Public Class FrmEMRBangPan
         dPrt.myCelText(Format(Val(Trim(GetStr(So.YearNum, 0))), "000000-0000"), 16, 28, 97, 32, "L", 0, 0, Nothing, -1, False, 0.45)
 
         ' The chart number is printed only when the print setting starts with "5".
-        If Left(WSREC.PandokPrt, 1) = "5" Then
+        If Strings.Left(WSREC.PandokPrt, 1) = "5" Then
             '''차트번호
             dPrt.myCelText(So.Chart, 45, 28, 68, 32, "L", 0, 0, Nothing, -1, False, 0.45)
         End If
@@ -26,7 +26,7 @@ Partial Public Class FrmEMRBangPan
         If Val(So.Jumin) = 0 Then
             gJumin = ""
         Else
-            gJumin = Left(So.Jumin, 6) & "-" & Right(So.Jumin, 7)
+            gJumin = Strings.Left(So.Jumin, 6) & "-" & Strings.Right(So.Jumin, 7)
         End If
 
         dPrt.myCelText(gJumin, 45, 32, 68, 36, "L", 0, 0, Nothing, -1, False, 0.45)
@@ -86,7 +86,7 @@ Partial Public Class FrmEMRBangPan
         Dim SQL As String = ""
         Dim Msg As String = ""
 
-        ComputerName = ComputerSeek("11", Left(bsCode, 1))
+        ComputerName = ComputerSeek("11", Strings.Left(bsCode, 1))
         ComputerJinchal = ComputerSeek("06", Jinchal)
 
         ' Only Gubun "03" and "09" produce a message. Any other value returns without writing
@@ -217,7 +217,7 @@ Partial Public Class FrmEMRBangPan
         ' message.
         Panymd = Replace(dtpYmd.Value, "-", "")
 
-        GubaItem = Left(cmbBang.Text, 2)
+        GubaItem = Strings.Left(cmbBang.Text, 2)
         Meonheo = txtMeonheo.Text
         DoctorName = txtDoctorName.Text
 
@@ -349,7 +349,7 @@ Partial Public Class FrmEMRBangPan
             ' Age is computed only for a 13-character number. Val keeps the leading digits of the
             ' first three characters returned by NaiGaesan.
             If Len(Jumin) = 13 Then
-                CJumin = Val(Left(NaiGaesan(CurrentPatient.Ymd, Jumin), 3))
+                CJumin = Val(Strings.Left(NaiGaesan(CurrentPatient.Ymd, Jumin), 3))
                 txtNai.Text = CJumin
             End If
 

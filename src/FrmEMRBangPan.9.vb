@@ -19,7 +19,7 @@ Partial Public Class FrmEMRBangPan
 
             PageCount()
             ' The first character of PandokPrt picks the print mode: "3", "2", or any other value.
-            If Left(WSREC.PandokPrt, 1) = "3" Then
+            If Strings.Left(WSREC.PandokPrt, 1) = "3" Then
                 MPage = 1
 
                 ' The For upper bound is fixed when the loop starts, so raising MPage inside it
@@ -32,7 +32,7 @@ Partial Public Class FrmEMRBangPan
                 For i As Integer = 1 To MPage
                     ' In mode "2" only the data is printed, with no page frame. Other modes draw
                     ' the frame before filling each page.
-                    If Left(WSREC.PandokPrt, 1) = "2" Then
+                    If Strings.Left(WSREC.PandokPrt, 1) = "2" Then
                         InputData()
                         DPrint(i, at)
                     Else
@@ -195,7 +195,7 @@ Partial Public Class FrmEMRBangPan
             ' for the date input.
             SelectedDay = Format(Val(SelectedDay), "00")
             sYmd = Format(dtpTDBDate.Value, "yyyyMMdd")
-            sYmd = Left(sYmd, 6) & SelectedDay
+            sYmd = Strings.Left(sYmd, 6) & SelectedDay
 
             dtpTDBDate.Value = Format(Val(sYmd), "0000-00-00")
             ' A cell in this blue only moves the date. The patient data below is not reloaded.
@@ -269,7 +269,7 @@ Partial Public Class FrmEMRBangPan
                     BR.Num = yeonNOSeek()
                     ' The number is split into its first 6 characters and the next 4. For example,
                     ' "1234567890" gives "123456" and "7890".
-                    txtNum1.Text = Left(BR.Num, 6)
+                    txtNum1.Text = Strings.Left(BR.Num, 6)
                     txtNum2.Text = Mid(BR.Num, 7, 4)
 
                     ChReportQuery(BR.jyAuto)
@@ -469,7 +469,7 @@ Partial Public Class FrmEMRBangPan
         End If
 
         BR.Num = yeonNOSeek()
-        txtNum1.Text = Left(BR.Num, 6)
+        txtNum1.Text = Strings.Left(BR.Num, 6)
         txtNum2.Text = Mid(BR.Num, 7, 4)
 
         ' Ward status is only loaded for Weibgu "1".

@@ -131,17 +131,17 @@ AND {fGubunCol} LIKE '{MySqlHelper.EscapeString(_besikController.SikiGubun & "")
 
                 ' bl_etc1 to bl_etc4 hold the change flag and bl_etc5 to bl_etc8 the previous
                 ' diet, one per meal. For example, dinner (tTab 2) reads bl_etc3 and bl_etc7.
-                a.Changed = Left(Trim(dr($"bl_etc{tTab + 1}") & ""), 1)
+                a.Changed = Strings.Left(Trim(dr($"bl_etc{tTab + 1}") & ""), 1)
                 a.prevChange = Trim(dr($"bl_etc{tTab + 5}") & "")
 
                 ' Bands alternate white and green whenever the first 7 characters of bscode
                 ' change, with a border line at each new group. The first group turns white
                 ' because the colour starts green. Leading rows with an empty bscode match the
                 ' empty preBs, so they stay green with no border.
-                If Trim(preBs) <> Left(a.BsCode, 7) Then
+                If Trim(preBs) <> Strings.Left(a.BsCode, 7) Then
                     buseColor = IIf(buseColor = Color.FromArgb(255, 255, 255), Color.FromArgb(222, 253, 206), Color.FromArgb(255, 255, 255))
                     .Cells(x, 0, x, .ColumnCount - 1).Border = MyCell
-                    preBs = Left(a.BsCode, 7)
+                    preBs = Strings.Left(a.BsCode, 7)
                 End If
 
                 ' GetBlListFromSpread reads this tag back to build the totals and food summary.

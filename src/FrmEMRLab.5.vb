@@ -30,7 +30,7 @@ Partial Public Class FrmEMRLab
         ' Character 1 switches printing on when it is "Y" in either case. Character 3 selects the
         ' page layout.
         vBuf = WSREC.GumsasilPrt
-        tmpCode = Left(vBuf, 1)
+        tmpCode = Strings.Left(vBuf, 1)
         tmpCase = Mid(vBuf, 3, 1)
         tmpDento = Mid(vBuf, 5)
 

@@ -150,7 +150,7 @@ Partial Public Class FrmEMRLab
 
         End If
 
-        Dim Sort As String = Left(cmbSort.Text, 1)
+        Dim Sort As String = Strings.Left(cmbSort.Text, 1)
         Sort = CStr(Val(Sort))
 
         Dim bleedingYn As Boolean = If(UCase(WSREC.Setup75) = "Y", True, False)
@@ -217,7 +217,7 @@ Partial Public Class FrmEMRLab
                     Case Else
                         SortQ = " gd_ymd DESC "
                 End Select
-                SortQ = SortQ & If(UCase(Left(WSREC.Setup75, 1)) = "Y", ", gd_jupchk DESC, gd_juptime ASC ", String.Empty)
+                SortQ = SortQ & If(UCase(Strings.Left(WSREC.Setup75, 1)) = "Y", ", gd_jupchk DESC, gd_juptime ASC ", String.Empty)
             End If
 
             Dim dRSelectAuto = mData.Select(QueryCond, SortQ)
@@ -309,7 +309,7 @@ Partial Public Class FrmEMRLab
 
                     Dim obj04 As FarPoint.Win.Spread.Cell = .Cells(nRow, .Columns("유형").Index)
                     If gRS.Weibgu = "1" Then
-                        .Cells(nRow, .Columns("병실").Index).Value = vbFormat(Left(gRS.bsCode, 7), "000동 0000호")
+                        .Cells(nRow, .Columns("병실").Index).Value = vbFormat(Strings.Left(gRS.bsCode, 7), "000동 0000호")
                         .Cells(nRow, .Columns("외/입").Index).Value = "입원"
 
                         If gRS.teChk = "1" Then

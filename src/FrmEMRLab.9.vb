@@ -25,7 +25,7 @@ Partial Class FrmEMRLab
         End Select
     End Sub
 
-    Private Sub sprLab_ActiveSheetChanged(sender As Object, e As EventArgs) Handles LabSpread.ActiveSheetChanged
+    Private Sub sprLab_ActiveSheetChanged(sender As Object, e As EventArgs) Handles sprLab.ActiveSheetChanged
         ' Skipped until loadChk is set, so sheet switches made while the form is still loading do
         ' not trigger a list read.
         If loadChk = False Then Exit Sub
@@ -36,7 +36,7 @@ Partial Class FrmEMRLab
         ListRead(LabSpread.ActiveSheetIndex)
     End Sub
 
-    Private Sub sprLab_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles LabSpread.CellClick
+    Private Sub sprLab_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprLab.CellClick
         If e.ColumnHeader Then
             Select Case e.Button
                 Case MouseButtons.Left
@@ -103,7 +103,7 @@ Partial Class FrmEMRLab
         mf.Show(LUsrR, gkey.Saup, gkey.Ymd, gkey.Suname, juMinNo)
     End Sub
 
-    Private Sub sprLab_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles LabSpread.CellDoubleClick
+    Private Sub sprLab_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprLab.CellDoubleClick
         ' Opening a patient requires aSelect = "1". Other users get a message, and nothing is
         ' loaded.
         If Trim(LUsrR.aSelect) <> "1" Then
@@ -118,7 +118,7 @@ Partial Class FrmEMRLab
 
     End Sub
 
-    Private Sub sprLab_KeyDown(sender As Object, e As KeyEventArgs) Handles LabSpread.KeyDown
+    Private Sub sprLab_KeyDown(sender As Object, e As KeyEventArgs) Handles sprLab.KeyDown
         If e.KeyCode = Keys.Enter Then
             ListDoubleClick(LabSpread.ActiveSheet.ActiveRowIndex)
         End If
@@ -359,8 +359,8 @@ Partial Class FrmEMRLab
         Dim cntX As Long = LabSpread.ActiveSheet.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
         Dim beepSet As Long
 
-        If IsNumeric(Left(cmbBeep.Text, 1)) Then
-            beepSet = Left(cmbBeep.Text, 1)
+        If IsNumeric(Strings.Left(cmbBeep.Text, 1)) Then
+            beepSet = Strings.Left(cmbBeep.Text, 1)
         Else
             beepSet = 0
         End If
@@ -578,7 +578,7 @@ skipTrueSearched:
         ListRead(LabSpread.ActiveSheetIndex)
     End Sub
 
-    Private Sub sprLab_Enter(sender As Object, e As EventArgs) Handles LabSpread.Enter
+    Private Sub sprLab_Enter(sender As Object, e As EventArgs) Handles sprLab.Enter
         ' The list refreshes every 60 s while it has focus and every 15 s otherwise. Stopping
         ' first makes the new interval count from now.
         ListLoadTimer.Stop()
@@ -586,7 +586,7 @@ skipTrueSearched:
         ListLoadTimer.Start()
     End Sub
 
-    Private Sub sprLab_Leave(sender As Object, e As EventArgs) Handles LabSpread.Leave
+    Private Sub sprLab_Leave(sender As Object, e As EventArgs) Handles sprLab.Leave
         ListLoadTimer.Stop()
         ListLoadTimer.Interval = 15000
         ListLoadTimer.Start()
@@ -611,7 +611,7 @@ skipTrueSearched:
             ' non-empty name. Otherwise they come from jc rows with jc_chgubun '3'. Both tables
             ' are chosen per Saup and per month, from the first six characters of Ymd.
             If Trim(WSREC.Setup60) = "J" Then
-                Dim JinDBCode As String = WSREC.JinryoDir & gKey.Saup & ".jy" & Left(gKey.Ymd, 6)
+                Dim JinDBCode As String = WSREC.JinryoDir & gKey.Saup & ".jy" & Strings.Left(gKey.Ymd, 6)
                 SQL = " SELECT jy_myung AS jcchamgo FROM " & JinDBCode & " "
                 SQL += " WHERE jy_saup = '" & SqlValue(gKey.Saup) & "' "
                 SQL += " AND jy_weibgu = '" & SqlValue(gKey.Weibgu) & "' "
@@ -627,7 +627,7 @@ skipTrueSearched:
 
                 SQL += " ORDER BY jy_dup ASC "
             Else
-                Dim JinDBCode As String = WSREC.JinryoDir & gKey.Saup & ".jc" & Left(gKey.Ymd, 6)
+                Dim JinDBCode As String = WSREC.JinryoDir & gKey.Saup & ".jc" & Strings.Left(gKey.Ymd, 6)
                 SQL = " SELECT jc_chamgo AS jcchamgo FROM " & JinDBCode & " "
                 SQL += " WHERE jc_saup = '" & SqlValue(gKey.Saup) & "' "
                 SQL += " AND jc_weibgu = '" & SqlValue(gKey.Weibgu) & "' "

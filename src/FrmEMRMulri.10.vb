@@ -522,7 +522,7 @@ Partial Public Class FrmEMRMulri
 
                     ' The first two characters of 구분 go to Gubun and the rest to SebuGubun: "AB12"
                     ' gives "AB" and "12".
-                    CurrentRecord.Gubun = Left(.GetText(nRow, .Columns("구분").Index), 2)
+                    CurrentRecord.Gubun = Strings.Left(.GetText(nRow, .Columns("구분").Index), 2)
                     CurrentRecord.SebuGubun = Mid(.GetText(nRow, .Columns("구분").Index), 3)
 
                     ' CDbl throws on a blank or non-numeric gdAuto cell.

@@ -195,7 +195,7 @@ Partial Public Class FrmEMRMulri
                 End If
 
                 For Each row As DataRow In rs.Rows
-                    YMDH = Left(row.Item("gd_ymd") & "", 6)
+                    YMDH = Strings.Left(row.Item("gd_ymd") & "", 6)
 
                     YmdOld = Trim(row.Item("gd_ymd") & "")
 
@@ -278,7 +278,7 @@ Partial Public Class FrmEMRMulri
                             ' With no ptlist rows, times come from ch_values: the first five
                             ' characters are the start and the rest is the end.
                             If Not String.IsNullOrEmpty(row1.Item("ch_values") & "") Then
-                                Values1 = Trim(Left(row1.Item("ch_values") & "", 5))
+                                Values1 = Trim(Strings.Left(row1.Item("ch_values") & "", 5))
                                 Values2 = Trim(Mid(row1.Item("ch_values") & "", 6))
 
                                 .Cells(SvRow, 8).Value = Values1
@@ -352,7 +352,7 @@ Partial Public Class FrmEMRMulri
 
         If rs.Rows.Count > 0 Then
             Dim row = rs.Rows(0)
-            GijunCode = Right(row("kt_code") & "", 2)
+            GijunCode = Strings.Right(row("kt_code") & "", 2)
         End If
 
         rs = Nothing

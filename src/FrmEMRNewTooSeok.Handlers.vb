@@ -329,12 +329,12 @@ Partial Public Class FrmEMRNewTooSeok
                           .chk = chk, .save = save, .etc3 = If(chk = "1", "1", ""), .stime = sTime, .etime = eTime, .user = tsUsrR.ID}
         Dim jySet = If(투석실오더사용여부, " jy_gschk = @gschk, jy_bs = @pick, jy_bilto = @act ", " jy_gschk = @gschk ")
         Dim jyWhere = " AND jy_saup = @saup AND jy_weibgu = @weibgu AND jy_chart = @chart AND jy_yuhyung = @yuhyung AND jy_jinchal = @jinchal AND jy_ymd = @ymd AND jy_dc <> '1' "
-        DpExecute(myCon, $"UPDATE jy{Left(m.Ymd, 6)} SET {jySet} WHERE jy_auto = @jyauto {jyWhere}", p, WSREC.JinryoDir & m.Saup)
+        DpExecute(myCon, $"UPDATE jy{Strings.Left(m.Ymd, 6)} SET {jySet} WHERE jy_auto = @jyauto {jyWhere}", p, WSREC.JinryoDir & m.Saup)
         If UCase(WSREC.Setup204) = "Y" AndAlso Trim(m.Weibgu) = "1" Then
-            DpExecute(myCon, $"UPDATE ji{Left(m.Ymd, 6)} SET {jySet} WHERE jy_oauto = @jyauto {jyWhere}", p, WSREC.JinryoDir & m.Saup)
+            DpExecute(myCon, $"UPDATE ji{Strings.Left(m.Ymd, 6)} SET {jySet} WHERE jy_oauto = @jyauto {jyWhere}", p, WSREC.JinryoDir & m.Saup)
         End If
         Dim chSave = If(투석실오더사용여부, " ch_savechk = @save, ch_etc3 = @etc3, ", " ch_savechk = '', ")
-        DpExecute(myCon, $"UPDATE ch{Left(m.Ymd, 6)} SET ch_chk = @chk, {chSave} ch_etc4 = @stime, ch_etc5 = @etime, " &
+        DpExecute(myCon, $"UPDATE ch{Strings.Left(m.Ymd, 6)} SET ch_chk = @chk, {chSave} ch_etc4 = @stime, ch_etc5 = @etime, " &
                   " ch_etc2 = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), ch_submyung = '', ch_sutakchk = '', ch_jungsang = '0', ch_values = '0', ch_opuser = @user " &
                   " WHERE ch_saup = @saup AND ch_weibgu = @weibgu AND ch_chart = @chart AND ch_yuhyung = @yuhyung AND ch_jinchal = @jinchal " &
                   " AND ch_gubun = '20' AND ch_sebugubun = @sebugubun AND ch_ymd = @ymd AND ch_auto = @auto ", p, WSREC.DBDir)

@@ -109,7 +109,7 @@ Partial Public Class FrmEMRTooSeok
         txtDayJung.Text = ""
 
         If Trim(WSREC.Setup60) = "J" Then
-            SQL = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Left(gdR.Ymd, 6)
+            SQL = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Strings.Left(gdR.Ymd, 6)
             SQL = SQL & " WHERE jy_saup = '" & gdR.Saup & "' "
             SQL = SQL & " AND jy_weibgu = '" & gdR.Weibgu & "' "
             SQL = SQL & " AND jy_chart = '" & gdR.Chart & "' "
@@ -124,7 +124,7 @@ Partial Public Class FrmEMRTooSeok
             SQL = SQL & " AND jy_mcode = '' "
             SQL = SQL & " AND jy_gu = '' "
         Else
-            SQL = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Left(gdR.Ymd, 6)
+            SQL = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Strings.Left(gdR.Ymd, 6)
             SQL = SQL & " WHERE jc_saup = '" & gdR.Saup & "' "
             SQL = SQL & " AND jc_weibgu = '" & gdR.Weibgu & "' "
             SQL = SQL & " AND jc_chart = '" & gdR.Chart & "' "

@@ -127,7 +127,7 @@ Partial Public Class FrmEMRTooSeok
                 Me.pnlBodyBottom.Controls.Add(_toosukPickupActing)
                 _toosukPickupActing.Dock = DockStyle.Fill
                 _toosukPickupActing.BringToFront()
-                _toosukPickupActing.Location = New Point(0, 0)
+                _toosukPickupActing.Location = New System.Drawing.Point(0, 0)
                 ' Created hidden, so the first access never changes what the user sees.
                 _toosukPickupActing.Visible = False
                 LockWindowUpdate(IntPtr.Zero)

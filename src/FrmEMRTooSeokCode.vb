@@ -431,7 +431,7 @@ Public Class FrmEMRTooSeokCode
     '인원 콤보박스 세팅
     '@Param   	:	콤보박스 이름(Cmb) 및 기준일자(DateT)
     '================================================================================================================
-    Private Sub MemberComboSet(ByVal Cmb As ComboBoxEx, ByVal DateT As Date)
+    Private Sub MemberComboSet(ByVal Cmb As DevComponents.DotNetBar.Controls.ComboBoxEx, ByVal DateT As Date)
 
         Dim SqlStr As String
         Cmb.Items.Clear()

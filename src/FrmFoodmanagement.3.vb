@@ -209,7 +209,7 @@ Partial Public Class FrmFoodmanagement
         ' The business code is the first two characters of the combo text. The load step builds
         ' each item as the code followed by " 사업자", so this only works while codes are two
         ' characters long.
-        yuSaup = Left(cmbSaup.Text, 2)
+        yuSaup = Strings.Left(cmbSaup.Text, 2)
         If Not IsNumeric(yuSaup) Then
             Msg("사업자를 선택하세요.!!", MessageBoxButtons.OK, 1, "")
             Return False
@@ -232,7 +232,7 @@ Partial Public Class FrmFoodmanagement
         End If
 
 
-        Dim yuWard As String = Left(cmbWard.Text, 2)
+        Dim yuWard As String = Strings.Left(cmbWard.Text, 2)
 
         ' Only the first space-separated word is used as the chart. Empty text gives "" and
         ' applies no chart filter.

@@ -125,7 +125,7 @@ Partial Public Class FrmGallevelPrint
             .Cells(Row, .Columns("병실").Index).Value = ""
             If jlR.bsCode <> "" Then
                 ' Only the first 7 characters are used. For example, 1010203 becomes "101동 0203호".
-                .Cells(Row, .Columns("병실").Index).Value = Format(Val(Left(jlR.bsCode, 7)), "000동 0000호")
+                .Cells(Row, .Columns("병실").Index).Value = Format(Val(Strings.Left(jlR.bsCode, 7)), "000동 0000호")
             End If
 
             .Cells(Row, .Columns("성").Index).Value = jlR.Sex

@@ -119,19 +119,19 @@ Partial Public Class FrmGallevelPrint
             jl.Sex = Trim$(GRow("gd_sex") & "")
             ' Val reads only the leading number of the first three characters. "045" gives 45, and
             ' a non-numeric value gives 0.
-            jl.Age = Val(Left(Trim$(GRow("gd_nai") & ""), 3))
+            jl.Age = Val(Strings.Left(Trim$(GRow("gd_nai") & ""), 3))
 
             ' Detail rows live in one table per month, named chTbl plus the first six characters
             ' of gd_ymd. Because headers are sorted by gd_ymd, the existence check runs only when
             ' the month changes.
-            If Trim(ChartYyyymm) <> Left(jl.Ymd, 6) Then
-                chTblReal = chTbl & Left(jl.Ymd, 6)
+            If Trim(ChartYyyymm) <> Strings.Left(jl.Ymd, 6) Then
+                chTblReal = chTbl & Strings.Left(jl.Ymd, 6)
                 If TableExist(myCon, "support", WSREC.DBDir, chTblReal, False) = False Then
                     ' ChartYyyymm is not updated for a missing table, so every header row of that
                     ' month is rechecked and skipped.
                     GoTo NextGRow
                 End If
-                ChartYyyymm = Left(jl.Ymd, 6)
+                ChartYyyymm = Strings.Left(jl.Ymd, 6)
             End If
 
             Sql = " SELECT * FROM " & chTblReal & " "
@@ -344,13 +344,13 @@ Partial Public Class FrmGallevelPrint
                     Dim sIpsu As String
                     ' The first 12 characters are read as yyyymmddhhmm. A value that does not form
                     ' a date leaves its cell empty.
-                    sIpsu = sFormat(Left(jlc.acDate, 12), "0000-00-00 00:00")
+                    sIpsu = sFormat(Strings.Left(jlc.acDate, 12), "0000-00-00 00:00")
 
                     Dim sBost As String
-                    sBost = sFormat(Left(jlc.opDate, 12), "0000-00-00 00:00")
+                    sBost = sFormat(Strings.Left(jlc.opDate, 12), "0000-00-00 00:00")
 
                     Dim sRet As String
-                    sRet = sFormat(Left(jlc.reDate, 12), "0000-00-00 00:00")
+                    sRet = sFormat(Strings.Left(jlc.reDate, 12), "0000-00-00 00:00")
 
                     If IsDate(sIpsu) Then
                         .Cells(mok, .Columns("접수시간").Index).Value = sIpsu

@@ -241,7 +241,7 @@ Public Class FrmLabCount
 
         Dim TmpTable As String = "labcount" & COMNAME
 
-        JinDB = "jinryo01.jy" & Left(Ym, 6)
+        JinDB = "jinryo01.jy" & Strings.Left(Ym, 6)
 
         intCodes = UBound(Codes)
 
@@ -415,30 +415,30 @@ Public Class FrmLabCount
 
         Dim DataExist As Boolean = False
 
-        jPeriod = Left(Symd, 6)
+        jPeriod = Strings.Left(Symd, 6)
         ' jPeriod and the bound are both six-digit yyyyMM strings, so text comparison follows
         ' calendar order. This holds only while jPeriod stays zero-padded.
-        Do While Trim(jPeriod) <= Left(Eymd, 6)
-            jYear = Left(jPeriod, 4)
+        Do While Trim(jPeriod) <= Strings.Left(Eymd, 6)
+            jYear = Strings.Left(jPeriod, 4)
             jMonth = Mid(jPeriod, 5, 2)
 
             ' Each month gets its own window. The first month starts at Symd, the last ends at
             ' Eymd, and months in between run from day 01 to the day NalsuGaesan2 returns for that
             ' year and month. Example: 20170115 to 20170310 gives 20170115 to end of January,
             ' 20170201 to end of February, and 20170301 to 20170310.
-            If Trim(jPeriod) = Left(Symd, 6) Then
+            If Trim(jPeriod) = Strings.Left(Symd, 6) Then
                 jFymd = Trim(Symd)
-                If Trim(jPeriod) = Left(Eymd, 6) Then
+                If Trim(jPeriod) = Strings.Left(Eymd, 6) Then
                     jLymd = Trim(Eymd)
                 Else
-                    jLymd = Trim(jPeriod) & NalsuGaesan2(CInt(Left(jPeriod, 4)), CInt(Mid(jPeriod, 5, 2)))
+                    jLymd = Trim(jPeriod) & NalsuGaesan2(CInt(Strings.Left(jPeriod, 4)), CInt(Mid(jPeriod, 5, 2)))
                 End If
-            ElseIf Trim(jPeriod) = Left(Eymd, 6) Then
+            ElseIf Trim(jPeriod) = Strings.Left(Eymd, 6) Then
                 jFymd = Trim(jPeriod) & "01"
                 jLymd = Trim(Eymd)
             Else
                 jFymd = Trim(jPeriod) & "01"
-                jLymd = Trim(jPeriod) & NalsuGaesan2(CInt(Left(jPeriod, 4)), CInt(Mid(jPeriod, 5, 2)))
+                jLymd = Trim(jPeriod) & NalsuGaesan2(CInt(Strings.Left(jPeriod, 4)), CInt(Mid(jPeriod, 5, 2)))
             End If
 
             ' Lab data is one table per month, "la" plus yyyyMM, e.g. la201710. A month whose
@@ -916,7 +916,7 @@ Public Class FrmLabCount
 
         ' The room code is the first two characters of the combo text. "00" turns off the room
         ' filter in LabCount and JinryoCount.
-        SJinchal = Left(cmbJinchal.Text, 2)
+        SJinchal = Strings.Left(cmbJinchal.Text, 2)
 
         ' These stay disabled during the run because DoEvents in the counting loops lets clicks
         ' through. pnlGubun is included because its options call ListLoad.

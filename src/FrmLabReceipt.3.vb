@@ -112,7 +112,7 @@ Partial Public Class FrmLabReceipt
         ' Without a chart there is nothing to print.
         If Trim(EKey.Chart) = "" Then Return
 
-        bAut = Left(WSREC.GumsasilPrt, 1)
+        bAut = Strings.Left(WSREC.GumsasilPrt, 1)
         bPort = Mid(WSREC.GumsasilPrt, 3, 1)
         bPrt = Mid(WSREC.GumsasilPrt, 5)
         ' This loop only ever returns or skips. GumsasilPrt is read by position: character 1 is

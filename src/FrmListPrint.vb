@@ -155,7 +155,7 @@ Public Class FrmListPrint
     Function nalsuGaesan(Cyy As String, Cmm As String) As String
         Dim Cymd As String
         Cymd = CDate(Format(Val(Cyy & Cmm & "01"), "0000-00-00"))
-        nalsuGaesan = CStr(Day(CDate(DateAdd("d", -1, _
+        nalsuGaesan = CStr(DateAndTime.Day(CDate(DateAdd("d", -1, _
                            DateAdd("m", 1, Year(CDate(Cymd)) & "-" & _
                            Month(CDate(Cymd)) & "-1")))))
     End Function
@@ -209,6 +209,69 @@ Public Class FrmListPrint
 
     Private Sub cmdAll_Click(sender As System.Object, e As System.EventArgs) Handles cmdAll.Click
         AllPrint(False)
+    End Sub
+
+    ''' <summary>
+    ''' 일괄출력: one print record per patient and date of the list (table rech) with its drug
+    ''' lines, sent to PrintStart. prtDialog False asks first, as SheetPrint does.
+    ''' </summary>
+    Private Sub AllPrint(Optional prtDialog As Boolean = False)
+        Dim myTable As DataTable
+        Dim SQL As String = " SELECT * FROM rech ORDER BY rech_ymd ASC, rech_chart ASC, rech_prn ASC, rech_dup ASC, rech_yscode ASC "
+
+        If Trim(tUsrR.aPrint) <> "1" Then
+            Msg(tUsrR.Name & "님은 `인쇄`권한이 없습니다.!!" & vbCrLf & vbCrLf & "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
+        If prtDialog = False Then
+            If sprCh.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data) = -1 Then
+                Msg("출력할자료가 없습니다.!!!", MessageBoxButtons.OK, 1, "")
+                Exit Sub
+            End If
+            If CStr(Msg("출력하시겠습니까?", MessageBoxButtons.OKCancel, 1, "")) = vbCancel Then Exit Sub
+        End If
+
+        Try
+            myTable = My_SELECT(myCon, SQL, WSREC.DBDir)
+        Catch ex As Exception
+            ErrLog2(SQL, True)
+            Exit Sub
+        End Try
+
+        ' Index 0 stays unused in both arrays: PrintStart and PageCount count from 1.
+        Dim PrtR(0) As PrintRecord
+        For Each myRow As DataRow In myTable.Rows
+            Dim n As Integer = UBound(PrtR)
+            If n = 0 OrElse PrtR(n).Chart <> Trim(myRow("rech_chart") & "") OrElse PrtR(n).Ymd <> Trim(myRow("rech_ymd") & "") Then
+                n += 1
+                ReDim Preserve PrtR(n)
+                With PrtR(n)
+                    .Chart = Trim(myRow("rech_chart") & "")
+                    .Yuhyung = Trim(myRow("rech_yuhyung") & "")
+                    .Jinchal = Trim(myRow("rech_jinchal") & "")
+                    .Ymd = Trim(myRow("rech_ymd") & "")
+                    .bsCode = Trim(myRow("rech_bscode") & "")
+                    .Suname = Trim(myRow("rech_etc2") & "")
+                    .Sex = Trim(myRow("rech_etc3") & "")
+                    .Nai = Trim(myRow("rech_etc4") & "")
+                    .Kwamok = Trim(myRow("rech_etc5") & "")
+                    ReDim .YakList(0)
+                End With
+            End If
+            Dim k As Integer = UBound(PrtR(n).YakList) + 1
+            ReDim Preserve PrtR(n).YakList(k)
+            With PrtR(n).YakList(k)
+                .Chk = Trim(myRow("rech_prn") & "")
+                .Code = Trim(myRow("rech_yscode") & "")
+                .Myung = Trim(myRow("rech_myung") & "")
+                .Ilto = myRow("rech_ilto") & ""
+                .Chongto = myRow("rech_chongto") & ""
+                .Haesu = Trim(myRow("rech_etc6") & "")
+                .Yongbup = Trim(myRow("rech_yongbup") & "")
+                .Ymd = Trim(myRow("rech_ymd") & "")
+            End With
+        Next
+        If UBound(PrtR) > 0 Then PrintStart(PrtR)
     End Sub
 
     Private Sub SheetPrint(Optional prtDialog As Boolean = False) '출력

@@ -12,7 +12,6 @@ Imports System.Data.SqlClient
 Imports ComPublic
 Imports cspDrawPrint
 
-Imports System.Runtime.Caching.ObjectCache
 
 Imports Newtonsoft.Json.Linq
 Imports Newtonsoft.Json

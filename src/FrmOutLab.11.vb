@@ -87,9 +87,9 @@ Partial Public Class FrmOutLab
 
             ' Month tables are named ch/la plus the first six characters of Ymd. If either table
             ' is missing, keys is cleared so the next row checks again.
-            If Trim(keys) <> Left(olRec.Ymd, 6) Then
-                chTable = "ch" + Left(olRec.Ymd, 6)
-                laTable = "la" + Left(olRec.Ymd, 6)
+            If Trim(keys) <> Strings.Left(olRec.Ymd, 6) Then
+                chTable = "ch" + Strings.Left(olRec.Ymd, 6)
+                laTable = "la" + Strings.Left(olRec.Ymd, 6)
                 If TableExist(myCon, "support", WSREC.DBDir, chTable, False) = False Then
                     keys = ""
                     Continue For
@@ -98,7 +98,7 @@ Partial Public Class FrmOutLab
                     keys = ""
                     Continue For
                 End If
-                keys = Left(olRec.Ymd, 6)
+                keys = Strings.Left(olRec.Ymd, 6)
             End If
 
             ' Rows sharing this key belong to one lab order, and their values are joined into

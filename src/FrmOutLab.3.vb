@@ -492,7 +492,7 @@ Partial Public Class FrmOutLab
         Dim tmpDb As String = ""
 
         tmpDb = "LC04_LABGE"
-        If Not MSSQLConnection(sCon, uURL, tmpDb, "<db-user>", "<db-password>") Then
+        If Not MSSQLConnection2(sCon, uURL, tmpDb, "<db-user>", "<db-password>") Then
             Msg("랩지노믹스 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If

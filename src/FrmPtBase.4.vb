@@ -88,8 +88,8 @@ Partial Public Class FrmPtBase
                 FnBig2 = Trim(sh.GetText(e.Row, 1))
                 ' The centre code is the first 2 characters and the base code the first 10,
                 ' matching the widths padded into the combo texts below.
-                FnActingDr = Left(sh.GetText(e.Row, 2), 2)
-                nBuildNo = Left(sh.GetText(e.Row, 3), 10)
+                FnActingDr = Strings.Left(sh.GetText(e.Row, 2), 2)
+                nBuildNo = Strings.Left(sh.GetText(e.Row, 3), 10)
                 FnFDate = Trim(sh.GetText(e.Row, 5))
 
                 ' The operator combo text puts the name first, padded to 20 characters, and the
@@ -99,8 +99,8 @@ Partial Public Class FrmPtBase
                 ' The cell must hold a numeric OLE colour in BGR order, so 255 gives red. Text
                 ' that does not convert to a number raises an exception.
                 clpColor.SelectedColor = ColorTranslator.FromOle(FnFDate)
-                cmbCenter.Text = Left(FnActingDr, 2) & " " & baseNameSeek("4", Trim(FnActingDr))
-                cmbBase3.Text = Left(nBuildNo, 10) & " " & baseNameSeek("0", Trim(nBuildNo))
+                cmbCenter.Text = Strings.Left(FnActingDr, 2) & " " & baseNameSeek("4", Trim(FnActingDr))
+                cmbBase3.Text = Strings.Left(nBuildNo, 10) & " " & baseNameSeek("0", Trim(nBuildNo))
                 '진료시간
             Case 4
                 FnGCode = Trim(sh.GetText(e.Row, 0))

@@ -52,7 +52,7 @@ Partial Public Class FrmPtPatientSchedule
             dtpYm.Value = Format(Now, "yyyy-MM")
         Else
             ' This takes yyyyMM from Ymd, e.g. "20240315" gives 202403, formatted as "2024-03".
-            dtpYm.Value = Format(Val(Left(Ymd, 6)), "0000-00")
+            dtpYm.Value = Format(Val(Strings.Left(Ymd, 6)), "0000-00")
         End If
         txtChart.Text = Chart
         txtSuname.Text = Suname

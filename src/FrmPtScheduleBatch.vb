@@ -187,7 +187,7 @@ Public Class FrmPtScheduleBatch
                 .Cells(i, 3).Value = ioR.Sex
                 .Cells(i, 4).Value = ioR.Age
                 ' Shows bsCode split 3/4/2, so "ABCDEFGHI" becomes "ABC/DEFG/HI".
-                .Cells(i, 5).Value = Left(ioR.bsCode, 3) & "/" & Mid(ioR.bsCode, 4, 4) & "/" & Mid(ioR.bsCode, 8, 2)
+                .Cells(i, 5).Value = Strings.Left(ioR.bsCode, 3) & "/" & Mid(ioR.bsCode, 4, 4) & "/" & Mid(ioR.bsCode, 8, 2)
                 .Cells(i, 6).Value = iolR.Ilto
                 .Cells(i, 7).Value = iolR.Auto
                 .Cells(i, 8).Value = ioR.Auto
@@ -495,7 +495,7 @@ Public Class FrmPtScheduleBatch
             Exit Sub
         End If
 
-        Dim operName As String = Trim(Left(cmbOperator.Text, 20))
+        Dim operName As String = Trim(Strings.Left(cmbOperator.Text, 20))
 
         Dim Ymd As String = Format(dtpYmd.Value, "yyyyMMdd")
         Dim Center As String = baseValueSeek("3", OPERATOR_, "lb_etc2")
@@ -629,7 +629,7 @@ Public Class FrmPtScheduleBatch
                     ' and two slots give six ScheduleAdd calls.
                     For n As Integer = 0 To UBound(splits)
 
-                        ymd1 = Left(splits(n), 8)
+                        ymd1 = Strings.Left(splits(n), 8)
                         sTime = Mid(splits(n), 9, 4)
                         eTime = Mid(splits(n), 13, 4)
 

@@ -89,7 +89,7 @@ Public Class FrmPtScheduleCancel
                     .Cells(R, GetColumnIndex("환자명")).Value = PtSchedule.Suname
                     ' The code is split by character position. For example, "ABC1234XY" becomes
                     ' "ABC/1234/XY".
-                    .Cells(R, GetColumnIndex("병실")).Value = IIf(PtSchedule.bsCode = "", "", Left(PtSchedule.bsCode, 3) + "/" + Mid(PtSchedule.bsCode, 4, 4) + "/" + Mid(PtSchedule.bsCode, 8, 2))
+                    .Cells(R, GetColumnIndex("병실")).Value = IIf(PtSchedule.bsCode = "", "", Strings.Left(PtSchedule.bsCode, 3) + "/" + Mid(PtSchedule.bsCode, 4, 4) + "/" + Mid(PtSchedule.bsCode, 8, 2))
                     .Cells(R, GetColumnIndex("성")).Value = PtSchedule.Sex
                     .Cells(R, GetColumnIndex("유형")).Value = PtSchedule.Yuhyung
                     .Cells(R, GetColumnIndex("진찰")).Value = PtSchedule.Jinchal

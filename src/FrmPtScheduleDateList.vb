@@ -160,7 +160,7 @@ Public Class FrmPtScheduleDateList
 
         ' The first 10 characters of the combo text are the code, and the rest is the name. An
         ' empty code becomes "0000", which means all categories.
-        nBase = Trim(Left(cmbBase.Text, 10))
+        nBase = Trim(Strings.Left(cmbBase.Text, 10))
         nBaseName = Trim(Mid(cmbBase.Text, 11))
 
         If Trim(nBase) = "" Then
@@ -170,7 +170,7 @@ Public Class FrmPtScheduleDateList
         Dim nDong As String
         Dim stationSql As String = ""
         Dim Process As Integer
-        nDong = Left(cmbDong.Text, 2)
+        nDong = Strings.Left(cmbDong.Text, 2)
 
         ' "  전체" or any text without a leading number gives 0, which means all wards.
         If Val(nDong) < 1 Then
@@ -194,14 +194,14 @@ Public Class FrmPtScheduleDateList
         Dim nWeibgu As String
         Dim nJinchal As String
 
-        nWeibgu = Left(cmbWeibgu.Text, 1)
+        nWeibgu = Strings.Left(cmbWeibgu.Text, 1)
 
         If Trim(nWeibgu) <> "1" And Trim(nWeibgu) <> "2" Then
             nWeibgu = "0"
         End If
 
         ' As with the ward, a non-numeric prefix gives "00", which means all rooms.
-        nJinchal = Left(cmbJinchal.Text, 2)
+        nJinchal = Strings.Left(cmbJinchal.Text, 2)
         If Val(nJinchal) < 1 Then
             nJinchal = "00"
         End If
@@ -326,7 +326,7 @@ Public Class FrmPtScheduleDateList
                 If Record.bsCode <> "" Then
                     ' Splits bsCode by position into 3, 4 and 2 characters. For example,
                     ' "123456789" becomes "123/4567/89".
-                    .Cells.Item(nCnt, .Columns("병실").Index).Value = Left(Record.bsCode, 3) & "/" & Mid(Record.bsCode, 4, 4) & "/" & Mid(Record.bsCode, 8, 2)
+                    .Cells.Item(nCnt, .Columns("병실").Index).Value = Strings.Left(Record.bsCode, 3) & "/" & Mid(Record.bsCode, 4, 4) & "/" & Mid(Record.bsCode, 8, 2)
                 End If
 
                 ' The room name is looked up per row, as of that row's date.

@@ -71,7 +71,7 @@ Public Class FrmPtScheduleExchange
         For Each dr As DataRow In dt.Rows
             ' lb_subcode holds start and end as two 4-digit times, e.g. "09000930" becomes "09:00
             ' ~ 09:30".
-            stStime = Left(Trim(dr("lb_subcode") & ""), 4)
+            stStime = Strings.Left(Trim(dr("lb_subcode") & ""), 4)
             stEtime = Mid(Trim(dr("lb_subcode") & ""), 5, 4)
             cmbTime.Items.Add(Format(Val(stStime), "00:00") + " ~ " + Format(Val(stEtime), "00:00"))
         Next
@@ -118,7 +118,7 @@ Public Class FrmPtScheduleExchange
 
         ' Expects the "name(20) + space + id" layout built in ptScheduleLoad; Mid from 21 includes
         ' the separating space, which Trim removes.
-        stOpername = Trim(Left(cmbOperator.Text, 20))
+        stOpername = Trim(Strings.Left(cmbOperator.Text, 20))
         stOperator = Trim(Mid(cmbOperator.Text, 21))
 
         stCenter = baseValueSeek("3", stOperator, "lb_etc2")
@@ -133,7 +133,7 @@ Public Class FrmPtScheduleExchange
 
         ' cmbTime text is "HH:mm ~ HH:mm": characters 1-5 are the start and 9-13 the end, e.g.
         ' "09:00 ~ 09:30" gives 0900 and 0930.
-        stStime = Replace(Left(cmbTime.Text, 5), ":", "")
+        stStime = Replace(Strings.Left(cmbTime.Text, 5), ":", "")
         stEtime = Replace(Mid(cmbTime.Text, 9, 5), ":", "")
 
         If UCase(Trim(stOperator)) = UCase(Trim(psR.ptOPERATOR)) And

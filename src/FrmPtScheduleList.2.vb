@@ -526,7 +526,7 @@ gotonext:
         Dim strSQL As String = ""
         ' The ch table is chosen per month from the first six characters of Ymd, so "YYYYMMDD"
         ' gives "chYYYYMM".
-        Dim tTable As String = "ch" & Left(psR.Ymd, 6)
+        Dim tTable As String = "ch" & Strings.Left(psR.Ymd, 6)
 
         ' Any error, including a missing monthly table, returns 0.
         On Error GoTo ErrorHandler

@@ -3,7 +3,7 @@ Public Class FrmQCBarcode
     Private ReadOnly Property MidGubun As Integer
         Get
             ' Every item starts with its group digit, so this gives 1 to 5.
-            Return Val(Left(cmbGubun.Text, 1))
+            Return Val(Strings.Left(cmbGubun.Text, 1))
         End Get
     End Property
     Private ReadOnly Property MidName As String
@@ -14,7 +14,7 @@ Public Class FrmQCBarcode
     End Property
     Private ReadOnly Property Level As Integer
         Get
-            Return Val(Left(cmbLevel.Text, 1))
+            Return Val(Strings.Left(cmbLevel.Text, 1))
         End Get
     End Property
 

@@ -107,7 +107,7 @@ Public Class FrmScheduleCheck
 
                     ' Prescriptions are kept in monthly tables: Ymd "20190509" gives "jy201905".
                     ' Months without a table are skipped.
-                    tbl = "jy" & Left(Ymd, 6)
+                    tbl = "jy" & Strings.Left(Ymd, 6)
 
                     Dim jyAuto As String() = Split(r("jyautolist"), ",")
                     Dim sName As String = Trim(r("wj_suname") & "")
@@ -189,7 +189,7 @@ Public Class FrmScheduleCheck
                                 If BS <> Bs1 Then
                                     ' Room code split 3/4/2: "123456789" becomes "123/4567/89".
                                     .Cells(k, .Columns("병실").Index).Value = _
-                                    Left(Bs1, 3) & "/" & Mid(Bs1, 4, 4) & "/" & Mid(Bs1, 8, 2)
+                                    Strings.Left(Bs1, 3) & "/" & Mid(Bs1, 4, 4) & "/" & Mid(Bs1, 8, 2)
                                 End If
 
                                 sYmd = Ymd
@@ -306,7 +306,7 @@ Public Class FrmScheduleCheck
                         ' through _jyauto. A missing month table is skipped.
                         Dim DC_Proc = Sub(Ftbl As String)
 
-                                          Dim Ft As String = Ftbl & Left(iYmd, 6)
+                                          Dim Ft As String = Ftbl & Strings.Left(iYmd, 6)
 
                                           If TableExist(myCon, "", iDB, Ft, False) Then
 

@@ -73,7 +73,7 @@ Public Class Frm안과검사
         ' double click, opens the search and keeps the first eight characters of the result.
         If onKeyDown = False OrElse WjData.GetList(chart, " * ").Count <> 1 Then
             CsRef.PelnodexSeek.ClsSeek.InjukSearch(chart)
-            chart = Left(chart, 8)
+            chart = Strings.Left(chart, 8)
             If Trim(chart) = "" Then
                 Exit Sub
             End If
@@ -147,7 +147,7 @@ Public Class Frm안과검사
             op.sex = wjModel.sex
             ' Only the leading number within the first three characters of the calculated age is
             ' kept. Val stops at the first non-digit.
-            op.age = Val(Left(modCommon.AgeCalculate(op.ymd, wjModel.birthday), 3))
+            op.age = Val(Strings.Left(modCommon.AgeCalculate(op.ymd, wjModel.birthday), 3))
         End If
 
         SetTitle(Me, "안과검사", mUsrR, op.chart, op.ymd, wjModel.juso, wjModel.hptel)

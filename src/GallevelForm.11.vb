@@ -223,7 +223,7 @@ Partial Public Class GallevelForm
         PrintSeek(True)
     End Sub
 
-    Private Sub SprColWidth(ByVal SprObj As FpSpread, ByVal nSheet As Integer, ByVal ParamArray PerArr() As Single)
+    Private Sub SprColWidth(ByVal SprObj As FpSpread, ByVal nSheet As Integer, ByVal ParamArray PerArr() As Double)
         Dim Kuntek, i, Vsize As Integer
         Dim o As SheetView = SprObj.Sheets(nSheet)
 

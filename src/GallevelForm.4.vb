@@ -90,7 +90,7 @@ Partial Public Class GallevelForm
                 ' Detail rows live in one table per year. For a start year Y, phamsub Y and
                 ' phamsub Y+1 are read. The first four characters of the start date must be
                 ' numeric.
-                For i = Left(pham_symd, 4) To Left(pham_symd, 4) + 1
+                For i = Strings.Left(pham_symd, 4) To Strings.Left(pham_symd, 4) + 1
                     '// 처방내역 테이블별 증투약 작성
                     tbl = "phamsub" & i
                     ' The loop stops at the first missing year table, so if year Y is missing,
@@ -293,7 +293,7 @@ Partial Public Class GallevelForm
                 rr.DC = Trim(dr.Item("rech_dc") & "")
 
                 ' Only the first three characters of the code are shown and compared.
-                rr.BsCode = Left(rr.BsCode, 3)
+                rr.BsCode = Strings.Left(rr.BsCode, 3)
                 '// 구분
                 If HyangCheck(rr.YsCode, "") Then
                     ' With DC set, etc3 values 2/4 count as returns, 3/5 as disposals, and

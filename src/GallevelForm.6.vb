@@ -98,8 +98,8 @@ Partial Public Class GallevelForm
                 ' Pre_Ymd starts as "", so the first visit always sets CHs. CHs is the ch prefix
                 ' plus the first six characters of gd_ymd.
                 If Trim(Pre_Ymd) <> GD.Ymd Then
-                    If Left(Pre_Ymd, 6) <> Left(GD.Ymd, 6) Then
-                        CHs = CaSql & Left(GD.Ymd, 6)
+                    If Strings.Left(Pre_Ymd, 6) <> Strings.Left(GD.Ymd, 6) Then
+                        CHs = CaSql & Strings.Left(GD.Ymd, 6)
                     End If
                     Pre_Ymd = GD.Ymd
                     Pre_Chart = ""
@@ -110,7 +110,7 @@ Partial Public Class GallevelForm
                 ' ends.
                 If Trim(sWeib) = "1" Then
                     BsCode = Trim(DtGdRow("bscode") & "")
-                    sBs = Left(BsCode, 3)
+                    sBs = Strings.Left(BsCode, 3)
                     If Trim(joR.SBs) <> "000" Then
                         If Not (sBs >= Trim(joR.SBs) And sBs <= Trim(joR.EBs)) Then
                             GoTo NextGD
@@ -132,7 +132,7 @@ Partial Public Class GallevelForm
                 SQL = " SELECT ch_auto,  ch_dup1, ch_dup, ch_yscode, ch_myung, "
                 ' Ilto is rounded up only when UseYangBang is True, cmbGubun starts with "02" and
                 ' chkAmp is checked.
-                If UseYangBang = True And Left(cmbGubun.Text, 2) = "02" And chkAmp.Checked = True Then
+                If UseYangBang = True And Strings.Left(cmbGubun.Text, 2) = "02" And chkAmp.Checked = True Then
                     SQL = SQL & " CEILING(ch_ilto) AS ch_ilto, "
                 Else
                     SQL = SQL & " ch_ilto , "

@@ -107,7 +107,7 @@ Partial Public Class GallevelForm
                     ' filled.
                     If Not joR.Jincheck Then rechR.Jinchal = ""
 
-                    rechR.BsCode = Left(rechR.BsCode, 3)
+                    rechR.BsCode = Strings.Left(rechR.BsCode, 3)
 
                     If rechR.DC = "1" Then
                         rechR.DC = "DC"
@@ -134,7 +134,7 @@ Partial Public Class GallevelForm
                             InjukSearch(rechR.Chart, Weib, injCode)
                             ' Age is computed against today's date, not the prescription date, and
                             ' only the first three characters of the result are kept.
-                            InjNai = Val(Left(modCommon.NaiGaesan(Format(Date.Now, "yyyyMMdd"), injCode), 3))
+                            InjNai = Val(Strings.Left(modCommon.NaiGaesan(Format(Date.Now, "yyyyMMdd"), injCode), 3))
                             ' The seventh character of injCode sets the sex. Odd digits give M;
                             ' anything else, including an empty code, gives F.
                             injBun = Mid(injCode, 7, 1)
@@ -194,7 +194,7 @@ Partial Public Class GallevelForm
                         .Cells(intI, 13).Value = Format(rechR.Somo, "#,##0.0###")
                         ' This keeps the first seven characters and masks the rest. For example,
                         ' "9001011234567" becomes "900101-1******".
-                        If Trim(injCode) <> "" Then .Cells(intI, 14).Value = Left(injCode, 6) & "-" & Mid(injCode, 7, 1) & "******"
+                        If Trim(injCode) <> "" Then .Cells(intI, 14).Value = Strings.Left(injCode, 6) & "-" & Mid(injCode, 7, 1) & "******"
                         .Cells(intI, 15).Value = injSex
                         .Cells(intI, 16).Value = InjNai
 

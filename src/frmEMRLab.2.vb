@@ -75,6 +75,7 @@ Partial Public Class FrmEMRLab
     Public Sub New()
         ' 이 호출은 디자이너에 필요합니다.
         InitializeComponent()
+        sprLab = LabSpread
         mySettingLoad()
         If Not WSREC.UseCommonForm Then
             Me.sprPState.Sheets(0).Rows(1).Visible = False

@@ -73,11 +73,11 @@ Partial Public Class FrmEMRYakGukHistory
         Dim cYear As String
         Dim fselFst As Boolean = True
 
-        cYear = Left(gdpR.sYmd, 4)
+        cYear = Strings.Left(gdpR.sYmd, 4)
         SQL = " SELECT *, CASE WHEN pl_outage > 0 THEN SUM(pl_ilto) ELSE pl_ilto END AS ilto, " &
               " CASE WHEN pl_outage > 0 THEN SUM(pl_haesu) ELSE pl_haesu END AS haesu, " &
               " SUM(pl_chongto) AS chongto FROM ("
-        Do While cYear <= Left(gdpR.eYmd, 4)
+        Do While cYear <= Strings.Left(gdpR.eYmd, 4)
             If fselFst = False Then SQL = SQL & vbCrLf & " UNION ALL " & vbCrLf
             SQL = SQL & " SELECT pl_ilto, pl_haesu, pl_chongto, pl_yscode, pl_ysmyung, "
             SQL = SQL & " pl_ymd, pl_dc, pl_yongbup, pl_hcode, pl_tewon, pl_outage, ys_etc2 "
@@ -155,7 +155,7 @@ Partial Public Class FrmEMRYakGukHistory
 
         DocIDSearch = ""
 
-        SQL = " SELECT jy_docuser FROM " & WSREC.JinryoDir & Saup & ".jy" & Left(chpR.Ymd, 6)
+        SQL = " SELECT jy_docuser FROM " & WSREC.JinryoDir & Saup & ".jy" & Strings.Left(chpR.Ymd, 6)
         SQL = SQL & " WHERE jy_chart = '" & gdR.Chart & "' "
         SQL = SQL & " AND jy_weibgu = '" & gdR.Weibgu & "' "
         SQL = SQL & " AND jy_yuhyung = '" & gdR.Yuhyung & "' "

@@ -106,8 +106,8 @@ Partial Public Class frmGallevelResultList
         Dim Eymd As String = Format(dt_Eymd.Value, "yyyyMMdd")
         ' The first two characters are the code. A non-numeric prefix, such as an "all" entry,
         ' takes the all-rooms label instead of a lookup.
-        Dim jinchal As String = Left(cmbJinchal.Text, 2)
-        Dim byungdong As String = Left(cmbByungDong.Text, 2)
+        Dim jinchal As String = Strings.Left(cmbJinchal.Text, 2)
+        Dim byungdong As String = Strings.Left(cmbByungDong.Text, 2)
 
         Dim jinchalNm As String
         If IsNumeric(jinchal) = False Then

@@ -85,9 +85,9 @@ Partial Public Class frmLabInResult
 
                 .upDir = Trim(bbs.Rows(0)("eq_updir") & "")
                 ' A trailing backslash is added so that file names can be appended directly.
-                If Trim(.upDir) <> "" And Right(.upDir, 1) <> "\" Then .upDir = .upDir & "\"
+                If Trim(.upDir) <> "" And Strings.Right(.upDir, 1) <> "\" Then .upDir = .upDir & "\"
                 .downDir = Trim(bbs.Rows(0)("eq_downdir") & "")
-                If Trim(.downDir) <> "" And Right(.downDir, 1) <> "\" Then .downDir = .downDir & "\"
+                If Trim(.downDir) <> "" And Strings.Right(.downDir, 1) <> "\" Then .downDir = .downDir & "\"
 
                 .Log = Trim(bbs.Rows(0)("eq_etc6") & "")        'LOG 사용유무
                 .StartCode = Trim(bbs.Rows(0)("eq_etc9") & "")  'ERROR수신시 로봇한테 Start Code 보내줄지 여부

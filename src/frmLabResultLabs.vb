@@ -97,7 +97,7 @@ Public Class FrmLabResultLabs
             'Font, FontSize, B_Bold, B_UnderL, 0, B_italic, 0, B_Size1, 
             Dim prtHead As String = "/c/fn""돋움""/fz""16""/fb1/fi0/fu1/fk0/fs1" & tTitle & "/n /n "  '굵게, 밑줄
             Dim prtHead2 As String = "/l/fn""돋움""/fz""10""/fb1/fi0/fu0/fk0/fs2 출력일자 : " & vbFormat(LUseSw, "0000년 00월 00일") &
-                "/c/fn""돋움""/fz""10""/fb1/fi0/fu0/fk0/fs2 검사종류 :  " & Trim(Left(cmbLabs.Text, 10)) &
+                "/c/fn""돋움""/fz""10""/fb1/fi0/fu0/fk0/fs2 검사종류 :  " & Trim(Strings.Left(cmbLabs.Text, 10)) &
                 "   출력기간 :  " & vbFormat(LUymd1, "0000년 00월 00일") & " ~" & vbFormat(LUymd2, "0000년 00월 00일") &
                 "/r/fn""돋움""/fz""10""/fb1/fi0/fu0/fk0/fs2 #Page :" &
                 "/p" &
@@ -176,7 +176,7 @@ Public Class FrmLabResultLabs
         End If
         ' Only the first 10 characters are taken as the test code, matching the padding in
         ' LabsLoad.
-        eLabs = Trim(Left(cmbLabs.Text, 10))
+        eLabs = Trim(Strings.Left(cmbLabs.Text, 10))
         If Trim(eLabs) = "" Then
             Call Msg("검사종류를 선택하세요.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
@@ -236,28 +236,28 @@ Public Class FrmLabResultLabs
         End With
 
         sprRow = -1
-        Tymd = Left(Symd, 6)
+        Tymd = Strings.Left(Symd, 6)
         ' yyyyMM strings have a fixed width, so comparing them as strings follows calendar order.
         ' For 20171025 to 20180105 the loop covers 201710, 201711, 201712 and 201801.
-        While Trim(Tymd) <= Left(Eymd, 6)
-            tYear = Left(Tymd, 4)
+        While Trim(Tymd) <= Strings.Left(Eymd, 6)
+            tYear = Strings.Left(Tymd, 4)
             tMon = Mid(Tymd, 5, 2)
             ' Only the first month starts at Symd and only the last month ends at Eymd. Every
             ' month in between runs from day 01 to the day NalsuGaesan2 gives for that month.
-            If Trim(Tymd) = Left(Symd, 6) Then
+            If Trim(Tymd) = Strings.Left(Symd, 6) Then
                 s1Symd = Trim(Symd)
-                If Trim(Tymd) = Left(Eymd, 6) Then
+                If Trim(Tymd) = Strings.Left(Eymd, 6) Then
                     s1Eymd = Trim(Eymd)
                 Else
-                    s1Eymd = Trim(Tymd) & NalsuGaesan2(Left(Tymd, 4), Mid(Tymd, 5, 2))
+                    s1Eymd = Trim(Tymd) & NalsuGaesan2(Strings.Left(Tymd, 4), Mid(Tymd, 5, 2))
                 End If
             Else
-                If Trim(Tymd) = Left(Eymd, 6) Then
+                If Trim(Tymd) = Strings.Left(Eymd, 6) Then
                     s1Symd = Trim(Tymd) & "01"
                     s1Eymd = Trim(Eymd)
                 Else
                     s1Symd = Trim(Tymd) & "01"
-                    s1Eymd = Trim(Tymd) & NalsuGaesan2(Left(Tymd, 4), Mid(Tymd, 5, 2))
+                    s1Eymd = Trim(Tymd) & NalsuGaesan2(Strings.Left(Tymd, 4), Mid(Tymd, 5, 2))
                 End If
             End If
             funTableName = "la" & Trim(Tymd)

@@ -439,7 +439,7 @@ Partial Public Class frmSocialWork
             ' The prescription table is chosen by month, from the first six characters of the
             ' date: 20240315 reads ch202403. History rows therefore come only from this month's
             ' table, dated before SGd.ymd.
-            Dim chTable As String = $"ch{Left(SGd.ymd, 6)}"
+            Dim chTable As String = $"ch{Strings.Left(SGd.ymd, 6)}"
             Dim where As String = $"
 AND ch_saup = '{SqlQuote(SGd.saup)}'
 AND ch_weibgu = '{SqlQuote(SGd.weibgu)}'

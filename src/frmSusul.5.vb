@@ -348,7 +348,7 @@ Partial Public Class frmSusul
                 PNR.Dup = dr.Item("prog_dup")
                 ' Only the first four characters (HHmm) are kept. When prog_time is blank,
                 ' characters 9 to 12 of prog_indate are taken as the hour and minute.
-                PNR.Time = Left(Trim(dr.Item("prog_time") & ""), 4)
+                PNR.Time = Strings.Left(Trim(dr.Item("prog_time") & ""), 4)
                 If Trim(PNR.Time) = "" Then
                     PNR.Time = Mid(Trim(dr.Item("prog_indate") & ""), 9, 4)
                 End If

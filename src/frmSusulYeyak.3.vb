@@ -126,7 +126,7 @@ Partial Public Class frmSusulYeyak
             txtIbymd.Text = Format(Val(_injukRecord.Ibymd), "0000-00-00")
             If _injukRecord.bsCode <> "" Then
                 ' bsCode is split 3/4/2, so "ABCDEFGHI" shows as "ABC/DEFG/HI".
-                txtBscode.Text = Left(_injukRecord.bsCode, 3) & "/" & Mid(_injukRecord.bsCode, 4, 4) & "/" & Mid(_injukRecord.bsCode, 8, 2)
+                txtBscode.Text = Strings.Left(_injukRecord.bsCode, 3) & "/" & Mid(_injukRecord.bsCode, 4, 4) & "/" & Mid(_injukRecord.bsCode, 8, 2)
             End If
         End If
     End Sub
@@ -379,7 +379,7 @@ Partial Public Class frmSusulYeyak
                         strSymd = or2.y_Symd
                     End If
 
-                    .Cells(rIdx, .Columns("Time").Index).Value = Left(or2.y_Stime, 2) & ":" & Mid(or2.y_Stime, 3, 2)
+                    .Cells(rIdx, .Columns("Time").Index).Value = Strings.Left(or2.y_Stime, 2) & ":" & Mid(or2.y_Stime, 3, 2)
                     .Cells(rIdx, .Columns("Chart").Index).Value = or2.Chart
                     .Cells(rIdx, .Columns("Name").Index).Value = or2.Suname
                     .Cells(rIdx, .Columns("Sex").Index).Value = or2.Sex & "/" & or2.Age

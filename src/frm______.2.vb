@@ -130,8 +130,8 @@ Public Class frm오더만전송취소
 
                     ' The tables come from the entry date, so "20200615" gives ch202006 and
                     ' jy202006.
-                    Dim sJinTable = $"ch{Left(myRData.Ymd, 6)}"
-                    Dim sJyTable = $"jy{Left(myRData.Ymd, 6)}"
+                    Dim sJinTable = $"ch{Strings.Left(myRData.Ymd, 6)}"
+                    Dim sJyTable = $"jy{Strings.Left(myRData.Ymd, 6)}"
                     ' The prescription table is looked up in a separate database for each saup
                     ' under JinryoDir.
                     Dim sJyDir = $"{WSREC.JinryoDir}{myRData.Saup}"

@@ -51,12 +51,12 @@ Public Class frm지시오더일괄종료
         dtiYmd.Value = Date.Now
         ' The room list is filled for today's date and is not refilled when the search date
         ' changes.
-        ComboSet_Doctor(cmbJinchal, Format(dtiYmd.Value, "yyyyMMdd"), False, False, False)
+        modCommon.ComboSet_Doctor(cmbJinchal, Format(dtiYmd.Value, "yyyyMMdd"), False, False, False)
 
         ' For users in group 06, their own room is preselected. The combo stays editable only if
         ' that room is not in the list.
         If mUsrR.Bu = "06" Then
-            set_SelectedValue(cmbJinchal, 0, mUsrR.Jinchal)
+            csCombo.SelectedValue(cmbJinchal, 0) = mUsrR.Jinchal
             cmbJinchal.Enabled = If(cmbJinchal.SelectedIndex = -1, True, False)
         End If
 
@@ -75,7 +75,7 @@ Public Class frm지시오더일괄종료
 
         Dim strYmd = Format(dtiYmd.Value, "yyyyMMdd")
         ' The room value is escaped because it is pasted into the SQL text.
-        Dim strJinchal = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Convert.ToString(get_SelectedValue(cmbJinchal, 0)))
+        Dim strJinchal = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Convert.ToString(csCombo.SelectedValue(cmbJinchal, 0)))
         Dim strSQL = " SELECT * FROM instrorder "
         strSQL &= " INNER JOIN instrorderlist "
         strSQL &= " ON io_auto = iol_ioauto "

@@ -157,7 +157,7 @@ Partial Public Class frmhEMRChimGu
 
         txtDayJung.Text = ""
         If Trim(WSREC.Setup60) = "J" Then
-            Q2 = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Left(gdR.Ymd, 6)
+            Q2 = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Strings.Left(gdR.Ymd, 6)
             Q2 = Q2 & " WHERE jy_saup = '" & gdR.Saup & "' "
             Q2 = Q2 & " AND jy_weibgu = '" & gdR.Weibgu & "' "
             Q2 = Q2 & " AND jy_chart = '" & gdR.Chart & "' "
@@ -174,7 +174,7 @@ Partial Public Class frmhEMRChimGu
             Q2 = Q2 & " AND jy_mcode = '' "
             Q2 = Q2 & " AND jy_gu = '' "
         Else
-            Q2 = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Left(gdR.Ymd, 6)
+            Q2 = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Strings.Left(gdR.Ymd, 6)
             Q2 += " WHERE jc_saup = '" & gdR.Saup & "' "
             Q2 += " AND jc_weibgu = '" & gdR.Weibgu & "' "
             Q2 += " AND jc_chart = '" & gdR.Chart & "' "

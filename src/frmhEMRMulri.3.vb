@@ -279,13 +279,13 @@ Partial Public Class frmhEMRMulri
         cmbYuhyung.Items.Clear()
 
         BtnPastMemo1.Clear()
-        set_InfoSet(sprPState.Sheets(0), "환자정보", "")
-        set_InfoSet(sprPState.Sheets(0), "낙상", "")
-        set_InfoSet(sprPState.Sheets(0), "욕창", "")
-        set_InfoSet(sprPState.Sheets(0), "통증", "")
-        set_InfoSet(sprPState.Sheets(0), "MMSE", "")
-        set_InfoSet(sprPState.Sheets(0), "GDS", "")
-        set_InfoSet(sprPState.Sheets(0), "CDR", "")
+        InfoSet(sprPState.Sheets(0), "환자정보") = ""
+        InfoSet(sprPState.Sheets(0), "낙상") = ""
+        InfoSet(sprPState.Sheets(0), "욕창") = ""
+        InfoSet(sprPState.Sheets(0), "통증") = ""
+        InfoSet(sprPState.Sheets(0), "MMSE") = ""
+        InfoSet(sprPState.Sheets(0), "GDS") = ""
+        InfoSet(sprPState.Sheets(0), "CDR") = ""
         tabHis.SelectedTabIndex = 0
         HistorySpread.ActiveSheetIndex = 0
 

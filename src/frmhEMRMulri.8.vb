@@ -61,7 +61,7 @@ Partial Public Class frmhEMRMulri
             ' Age is filled only for a 13-character Jumin. Otherwise txtNai keeps its previous
             ' value.
             If Len(Jumin) = 13 Then
-                Nai = Val(Left(NaiGaesan(CurrentRecord.Ymd, Jumin), 3))
+                Nai = Val(Strings.Left(NaiGaesan(CurrentRecord.Ymd, Jumin), 3))
                 txtNai.Text = Nai
             End If
             Dim Jik As String = ""
@@ -267,8 +267,8 @@ Partial Public Class frmhEMRMulri
 
         ' Only the first character of Setup109 counts. The whole page block is repeated that many
         ' times, "0" prints nothing, and a non-digit prints it once.
-        If IsNumeric(Left(WSREC.Setup109, 1)) Then
-            Lines = Left(WSREC.Setup109, 1)   '용지당 라인수 설정...
+        If IsNumeric(Strings.Left(WSREC.Setup109, 1)) Then
+            Lines = Strings.Left(WSREC.Setup109, 1)   '용지당 라인수 설정...
         Else
             Lines = 1
         End If
@@ -377,8 +377,8 @@ Partial Public Class frmhEMRMulri
             tao.SetPrinterAsDefault(PrinterName)
             FileOpen(1, PrinterName, OpenMode.Output)
         End If
-        If IsNumeric(Left(WSREC.Setup109, 1)) Then
-            Lines = Left(WSREC.Setup109, 1)   '용지당 라인수 설정...
+        If IsNumeric(Strings.Left(WSREC.Setup109, 1)) Then
+            Lines = Strings.Left(WSREC.Setup109, 1)   '용지당 라인수 설정...
         Else
             Lines = 1
         End If
@@ -443,7 +443,7 @@ Partial Public Class frmhEMRMulri
                 PrintLine(1, "")
                 PrintLine(1, "")
                 ' This assumes Ymd holds at least eight digits, split as year, month and day.
-                PrintLine(1, Chr(27) & "t024" & Left(.Ymd, 4) & Chr(27) & "t033" & Mid(.Ymd, 5, 2) & Chr(27) & "t041" & Mid(.Ymd, 7, 2))
+                PrintLine(1, Chr(27) & "t024" & Strings.Left(.Ymd, 4) & Chr(27) & "t033" & Mid(.Ymd, 5, 2) & Chr(27) & "t041" & Mid(.Ymd, 7, 2))
 
                 For I = 1 To 5
                     PrintLine(1, "")

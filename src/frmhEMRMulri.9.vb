@@ -277,7 +277,7 @@ Partial Public Class frmhEMRMulri
         If Rec.auto <> 0 Then
             ' The charge table is split by month: the name is "hch" plus the first six characters
             ' of the visit date, so a ymd starting 202403 targets hch202403.
-            Dim hch = "hch" & Left(Rec.ymd, 6)
+            Dim hch = "hch" & Strings.Left(Rec.ymd, 6)
             Dim rs = ChData.GetList(hch, "ch_auto", $"
 AND ch_gubun = '02' 
 AND ch_gdauto = {Rec.auto}

@@ -307,7 +307,7 @@ Partial Public Class frmhEMRTangJe
 
                 ' Prescriptions are kept in monthly tables named by the date's first six digits,
                 ' so a yyyyMMdd date reads table hchyyyyMM.
-                SQL = " SELECT * FROM hch" & Left(pDate, 6) & " "
+                SQL = " SELECT * FROM hch" & Strings.Left(pDate, 6) & " "
                 SQL += " WHERE  ch_ymd = " & "'" & pDate & "' "
                 SQL += " AND ch_chart = '" & SqlText(Chart) & "' "
                 SQL += " AND ch_gubun = " & "'00' "

@@ -23,16 +23,16 @@ Partial Public Class frmhEMRTangJe
         Me.sprCheopSibeom.Visible = False
 
         With sprCheop.Sheets(0)
-            Call set_InfoSet_(sprCheop.Sheets(0), "처방명칭", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, cdR.Myung)
-            Call set_InfoSet_(sprCheop.Sheets(0), "횟수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(cdR.Haesu))
-            Call set_InfoSet_(sprCheop.Sheets(0), "첩", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(cdR.Cheop))
-            Call set_InfoSet_(sprCheop.Sheets(0), "팩", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(cdR.Pack))
-            Call set_InfoSet_(sprCheop.Sheets(0), "CC", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(cdR.CC))
-            Call set_InfoSet_(sprCheop.Sheets(0), "총투", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(cdR.Chongto))
+            InfoSet_(sprCheop.Sheets(0), "처방명칭", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = cdR.Myung
+            InfoSet_(sprCheop.Sheets(0), "횟수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(cdR.Haesu)
+            InfoSet_(sprCheop.Sheets(0), "첩", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(cdR.Cheop)
+            InfoSet_(sprCheop.Sheets(0), "팩", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(cdR.Pack)
+            InfoSet_(sprCheop.Sheets(0), "CC", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(cdR.CC)
+            InfoSet_(sprCheop.Sheets(0), "총투", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(cdR.Chongto)
             ' 총량 is cleared first and only filled after the herb loop, so an exception inside the
             ' loop leaves it blank rather than showing the previous patient's total.
-            Call set_InfoSet_(sprCheop.Sheets(0), "총량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, "")
-            Call set_InfoSet_(sprCheop.Sheets(0), "지시사항", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, cdR.OrderChamgo)
+            InfoSet_(sprCheop.Sheets(0), "총량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = ""
+            InfoSet_(sprCheop.Sheets(0), "지시사항", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = cdR.OrderChamgo
 
 
             Dim totalVal As Decimal = 0
@@ -60,7 +60,7 @@ Partial Public Class frmhEMRTangJe
             Next
             ' Grand total is the summed volume times 첩, e.g. (4 + 6)g × 20 = 200g.
             totalVal *= cdR.Cheop
-            Call set_InfoSet_(sprCheop.Sheets(0), "총량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, totalVal & "g")
+            InfoSet_(sprCheop.Sheets(0), "총량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = totalVal & "g"
             ' The print handler passes this Tag to CheopLoad, so it must hold the record just
             ' shown.
             sprCheop.Sheets(0).Tag = cdR
@@ -107,18 +107,18 @@ Partial Public Class frmhEMRTangJe
         Me.sprCheop.Visible = False
         With sprCheopSibeom.Sheets(0)
             'My Self Rx data load
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "처방명칭", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, HerbsPresRepository.GetName(rx.Code, rx.Ymd) & vbCrLf & rx.Code)
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "1회투약량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, "1") '1일투여량 오류 수정 2019.12.05
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "1일투여횟수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(rx.Pack))
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "총투약일수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(rx.Chongto))
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "1일복용팩수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(rx.Pack))
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "팩당용량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, CStr(rx.Packcc) & "(cc)")
+            InfoSet_(sprCheopSibeom.Sheets(0), "처방명칭", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = HerbsPresRepository.GetName(rx.Code, rx.Ymd) & vbCrLf & rx.Code
+            InfoSet_(sprCheopSibeom.Sheets(0), "1회투약량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = "1" '1일투여량 오류 수정 2019.12.05
+            InfoSet_(sprCheopSibeom.Sheets(0), "1일투여횟수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(rx.Pack)
+            InfoSet_(sprCheopSibeom.Sheets(0), "총투약일수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(rx.Chongto)
+            InfoSet_(sprCheopSibeom.Sheets(0), "1일복용팩수", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(rx.Pack)
+            InfoSet_(sprCheopSibeom.Sheets(0), "팩당용량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = CStr(rx.Packcc) & "(cc)"
             ' Final output is pack count times cc per pack, e.g. 30 × 120 = 3600.
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "최종산출량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, rx.Packs * rx.Packcc)
+            InfoSet_(sprCheopSibeom.Sheets(0), "최종산출량", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = rx.Packs * rx.Packcc
             '한약사
             If rx.Pr_doctype = "5" Then '한약사체크일경우 
                 Call SetHanYaksaItemsInComboCelltype()
-                Call set_InfoSet_(sprCheopSibeom.Sheets(0), "한약사", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, rx.Pr_name)
+                InfoSet_(sprCheopSibeom.Sheets(0), "한약사", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = rx.Pr_name
             End If
             Dim totalVal As Decimal = 0
             Dim rowIndex As Integer = sprCheopSibeom.Sheets(0).GetCellFromTag(Nothing, "시작Header").Row.Index + 1
@@ -160,7 +160,7 @@ Partial Public Class frmhEMRTangJe
                 rowIndex += 1
             Next
             ' Net amount × Pack × Chongto, e.g. 20g × 2 × 15 = 600g.
-            Call set_InfoSet_(sprCheopSibeom.Sheets(0), "총계", CellHorizontalAlignment.Left, CellVerticalAlignment.Center, (totalVal * rx.Pack * rx.Chongto) & "g")
+            InfoSet_(sprCheopSibeom.Sheets(0), "총계", CellHorizontalAlignment.Left, CellVerticalAlignment.Center) = (totalVal * rx.Pack * rx.Chongto) & "g"
             sprCheopSibeom.Sheets(0).Tag = rx
             Dim rtl As Integer
             rtl = sprCheopSibeom.Sheets(0).GetCellFromTag(Nothing, "시작Header").Row.Index + 1

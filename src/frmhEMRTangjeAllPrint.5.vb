@@ -60,8 +60,8 @@ Partial Public Class frmhEMRTangjeAllPrint
 
                     ' Keeps only the first 8 characters (yyyyMMdd), so the 0000-00-00 formatting
                     ' and the string comparison below work.
-                    apR.Symd = Left(Trim(row("Symd") & ""), 8)
-                    apR.Eymd = Left(Trim(row("Eymd") & ""), 8)
+                    apR.Symd = Strings.Left(Trim(row("Symd") & ""), 8)
+                    apR.Eymd = Strings.Left(Trim(row("Eymd") & ""), 8)
 
                     aplR.Chk = Trim(row("apl_chk") & "")
                     aplR.ysCode = Trim(row("apl_yscode") & "")

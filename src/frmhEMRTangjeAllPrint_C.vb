@@ -80,10 +80,10 @@ Partial Public Class frmhEMRTangjeAllPrint
                 ' Rows are sorted by gd_ymd, so this check runs once per month. When the table is
                 ' missing, TempOld stays unchanged, so every later row of that month checks again
                 ' and is skipped.
-                If Trim(TempOld) <> Left(fAdd.Symd, 6) Then
-                    tabName = "hch" & Left(fAdd.Symd, 6)
+                If Trim(TempOld) <> Strings.Left(fAdd.Symd, 6) Then
+                    tabName = "hch" & Strings.Left(fAdd.Symd, 6)
                     If TableExist(myCon, "hsupport", WSREC.DBDir, tabName, False) = False Then GoTo printContinue
-                    TempOld = Left(fAdd.Symd, 6)
+                    TempOld = Strings.Left(fAdd.Symd, 6)
                 End If
 
                 SqlTxt = " SELECT * FROM " & _apTable
@@ -110,7 +110,7 @@ Partial Public Class frmhEMRTangjeAllPrint
                     My_EXECUTE(myCon, SqlTxt, "test")
                 End If
 
-                fAdd.Auto = apAutoSeek(_apTable, fAdd.Saup, fAdd.Weibgu, fAdd.Chart, Left(fAdd.Symd, 8), fAdd.sebuGubun, fAdd.Dc)
+                fAdd.Auto = apAutoSeek(_apTable, fAdd.Saup, fAdd.Weibgu, fAdd.Chart, Strings.Left(fAdd.Symd, 8), fAdd.sebuGubun, fAdd.Dc)
 
                 If WSREC.TangjePrt_Form <> "7" Then
                     SqlTxt = " SELECT * FROM " & tabName
@@ -259,7 +259,7 @@ Partial Public Class frmhEMRTangjeAllPrint
 
 
 printContinue:
-                lblInfo.Text = "데이터 검색중...(" & myInt & "/" & myCnt & ")" & " ==> " & fAdd.Suname & "(" & fAdd.Chart & ") " & Format(Val(Left(fAdd.Symd, 8)), "0000년 00월 00일")
+                lblInfo.Text = "데이터 검색중...(" & myInt & "/" & myCnt & ")" & " ==> " & fAdd.Suname & "(" & fAdd.Chart & ") " & Format(Val(Strings.Left(fAdd.Symd, 8)), "0000년 00월 00일")
                 ' myCnt is at least 1 here, because an empty result returned earlier. For example,
                 ' 37 of 120 rows gives 30, and the last row gives 100.
                 Bar.Value = Int(myInt / myCnt * 100)

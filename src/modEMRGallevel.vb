@@ -794,6 +794,7 @@ NoRTF:
     Friend mCertR As EMRCertRecord
     Friend bCertR As EMRCertRecord
     Friend bpCertR As EMRCertRecord
+    Friend certR As EMRCertRecord
     Friend eUsrR As userRecord
 
     Friend htUsrR As userRecord

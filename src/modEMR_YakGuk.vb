@@ -352,7 +352,7 @@ Public Module modMouse
     End Function
 
 
-    Public Structure Point
+    Private Structure Point
         Public x As Integer
         Public y As Integer
         Private xPoint As Integer
@@ -364,7 +364,7 @@ Public Module modMouse
         End Sub
     End Structure
 
-    Public Structure MouseHookStruct
+    Private Structure MouseHookStruct
         Public pt As Point
         Public hwnd As Integer
         Public wHitTestCode As Integer

@@ -66,11 +66,11 @@ Namespace FarPoint.Win.Spread
         Implements IFocusIndicatorRenderer
         Public Property Color As Color = Color.Black
         Public Property Thickness As Integer = 2
-        Public Property Style As Integer
+        Public Property InnerColor As Color
         Public Sub New()
         End Sub
-        Public Sub New(color As Color, thickness As Integer, style As Integer)
-            Me.Color = color : Me.Thickness = thickness : Me.Style = style
+        Public Sub New(thickness As Integer, color As Color, innerColor As Color)
+            Me.Thickness = thickness : Me.Color = color : Me.InnerColor = innerColor
         End Sub
     End Class
 

@@ -30,6 +30,7 @@ Namespace FarPoint.Win.Spread
         Private lastMouse As Point
         Private layoutBusy As Boolean
         Private layoutDirty As Boolean
+        Private paintPending As Boolean
         Private dragFrom As Tuple(Of Integer, Integer)
         Private resizeCol As Integer = -1, resizeStart As Integer, resizeOrig As Single
 
@@ -231,7 +232,11 @@ Namespace FarPoint.Win.Spread
             If inInit > 0 Then Return
             If sheet Is ActiveSheet Then
                 layoutDirty = True
-                Invalidate()
+                ' one repaint is enough for any number of store changes before it
+                If Not paintPending Then
+                    paintPending = True
+                    Invalidate()
+                End If
             End If
         End Sub
 
@@ -666,6 +671,7 @@ Namespace FarPoint.Win.Spread
         End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            paintPending = False
             EnsureLayout()
             Dim g = e.Graphics
             Dim inn = Inner
@@ -1159,14 +1165,21 @@ Namespace FarPoint.Win.Spread
             Return MyBase.IsInputKey(keyData)
         End Function
 
+        ''' <summary>Dialog keys pressed in the cell editor (Tab never reaches the editor's KeyDown) are the grid's.</summary>
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             Dim code = keyData And Keys.KeyCode
-            If code = Keys.Enter OrElse code = Keys.Tab OrElse code = Keys.Escape OrElse code = Keys.Up OrElse code = Keys.Down OrElse code = Keys.Left OrElse code = Keys.Right Then
-                Dim a As New DialogKeyEventArgs(keyData, False)
-                RaiseEvent DialogKey(Me, a)
-                If a.Handled Then Return True
+            If editor IsNot Nothing AndAlso (code = Keys.Enter OrElse code = Keys.Tab OrElse code = Keys.Escape OrElse code = Keys.Up OrElse code = Keys.Down) Then
+                Dim ke As New KeyEventArgs(keyData)
+                EditorKeyDown(editor, ke)
+                If ke.Handled Then Return True
             End If
             Return MyBase.ProcessDialogKey(keyData)
+        End Function
+
+        Private Function ActiveKey() As Tuple(Of SheetView, Integer, Integer)
+            Dim s = Sheet
+            If s Is Nothing Then Return Nothing
+            Return Tuple.Create(s, s.ActiveRowIndex, s.ActiveColumnIndex)
         End Function
 
         ''' <summary>Moves the active cell with LeaveCell/EnterCell; False when a handler cancels.</summary>
@@ -1207,11 +1220,14 @@ Namespace FarPoint.Win.Spread
         End Function
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            Dim before = ActiveKey()
             MyBase.OnKeyDown(e)
             If e.Handled Then Return
             Dim s = Sheet
             If s Is Nothing OrElse s.RowCount = 0 OrElse s.ColumnCount = 0 Then Return
             If editor IsNot Nothing Then Return
+            ' a handler that moved the active cell itself has taken over the key
+            If Not Object.Equals(before, ActiveKey()) Then Return
             Dim r = Math.Max(0, s.ActiveRowIndex), c = Math.Max(0, s.ActiveColumnIndex)
             Dim pageRows = RowsFitting(s, s.TopRow, CellsRect().Height)
             Select Case e.KeyCode
@@ -1341,10 +1357,31 @@ Namespace FarPoint.Win.Spread
             RaiseEvent EditChange(Me, New EditorNotifyEventArgs(GetRootWorkbook(), editor, editRow, editCol))
         End Sub
 
+        ''' <summary>Keys in the editor: Enter, Tab, Escape and the arrows are dialog keys of the grid (DialogKey is
+        ''' raised with the typed text already in the cell); a handler that moves the active cell takes over the key.</summary>
         Private Sub EditorKeyDown(sender As Object, e As KeyEventArgs)
-            OnKeyDown(e)
-            If e.Handled OrElse editor Is Nothing Then Return
+            If editor Is Nothing Then Return
             Dim multiline As Boolean = TypeOf editor Is TextBox AndAlso CType(editor, TextBox).Multiline
+            Dim isDialogKey As Boolean = e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.Tab OrElse e.KeyCode = Keys.Escape OrElse
+                ((e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down) AndAlso Not multiline AndAlso Not TypeOf editor Is ComboBox)
+            If Not isDialogKey Then Return
+            If e.KeyCode = Keys.Enter AndAlso TypeOf editor Is ComboBox AndAlso CType(editor, ComboBox).DroppedDown Then Return
+            If e.KeyCode = Keys.Enter AndAlso multiline AndAlso e.Alt Then Return
+            Dim s0 = Sheet
+            If e.KeyCode <> Keys.Escape AndAlso s0 IsNot Nothing AndAlso editor.Text <> editOriginal Then
+                s0.SuspendTouch()
+                s0.SetTextAt(SheetArea.Cells, editRow, editCol, editor.Text)
+                s0.ResumeTouch()
+            End If
+            Dim before = ActiveKey()
+            Dim a As New DialogKeyEventArgs(e.KeyData, False)
+            RaiseEvent DialogKey(Me, a)
+            If a.Handled OrElse Not Object.Equals(before, ActiveKey()) Then
+                EndEdit(e.KeyCode <> Keys.Escape)
+                e.Handled = True : e.SuppressKeyPress = True
+                Return
+            End If
+            If editor Is Nothing Then e.Handled = True : e.SuppressKeyPress = True : Return
             Select Case e.KeyCode
                 Case Keys.Escape
                     EndEdit(False) : e.Handled = True : e.SuppressKeyPress = True

@@ -1037,10 +1037,17 @@ Namespace FarPoint.Win.Spread
             Me.owner = owner
         End Sub
 
-        Default Public ReadOnly Property Item(index As Integer) As SheetView
+        Default Public Property Item(index As Integer) As SheetView
             Get
                 Return items(index)
             End Get
+            Set(value As SheetView)
+                If value Is Nothing OrElse items(index) Is value Then Return
+                items(index).Owner = Nothing
+                items(index) = value
+                value.Owner = owner
+                owner.SheetsChanged()
+            End Set
         End Property
 
         Default Public ReadOnly Property Item(name As String) As SheetView

@@ -44,10 +44,11 @@ Namespace FarPoint.Win.Spread
             Reset()
         End Sub
 
-        ''' <summary>Back to an empty sheet of 3 rows by 3 columns with default settings (as the designer expects).</summary>
+        ''' <summary>Back to an empty sheet of 500 rows by 500 columns with default settings (designer code sets only
+        ''' the counts that differ, and may write to row 494 of a sheet whose RowCount it never sets).</summary>
         Public Sub Reset()
             RowAxis.Count = 0 : ColAxis.Count = 0 : HeaderRowAxis.Count = 0 : RowHeaderColAxis.Count = 0 : FooterRowAxis.Count = 0
-            RowAxis.Count = 3 : ColAxis.Count = 3 : HeaderRowAxis.Count = 1 : RowHeaderColAxis.Count = 1
+            RowAxis.Count = 500 : ColAxis.Count = 500 : HeaderRowAxis.Count = 1 : RowHeaderColAxis.Count = 1
             CornerCells.Clear() : Spans.Clear() : Selections.Clear()
             _activeRow = 0 : _activeCol = 0
             DefaultStyle = New StyleInfo("DataAreaDefault")

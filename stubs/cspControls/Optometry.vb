@@ -1,5 +1,5 @@
 ' Stand-in for the maker's control library (cspControls): the optometry-room controls. The patient
-' list (userOptometryList) shows the day's optometry visits from the core library's
+' list (userOptometryList) shows the day's optometry visits (held ones too) from the core library's
 ' cspModCommon.OptometryData.GetList (found by name at run time); the exam inputs
 ' (UserInputWithTab, 안과검사.User안과검사) keep one value per exam item in table ctlinput
 ' (ci_chart, ci_ymd, ci_tab, ci_item, ci_value ...).
@@ -154,7 +154,7 @@ Namespace cspControls
                 Dim m = t.GetMethods(BindingFlags.Public Or BindingFlags.Static).FirstOrDefault(Function(x) x.Name = "GetList" AndAlso x.GetParameters().Length = 8)
                 If m Is Nothing Then Exit For
                 Try
-                    Dim list = TryCast(m.Invoke(Nothing, New Object() {Nothing, Nothing, ymd, Nothing, Nothing, "0", Nothing, "*"}), IEnumerable)
+                    Dim list = TryCast(m.Invoke(Nothing, New Object() {Nothing, Nothing, ymd, Nothing, Nothing, Nothing, Nothing, "*"}), IEnumerable)
                     If list IsNot Nothing Then result.AddRange(list.Cast(Of Object)())
                 Catch ex As Exception
                     Diagnostics.Trace.WriteLine("userOptometryList: " & ex.Message)

@@ -219,12 +219,10 @@ Namespace cspModCommon
             Return If(dt.Rows.Count = 0, Nothing, ImgLoad(dt.Rows(0)(0)))
         End Function
 
-        ''' <summary>Name, licence number and 진료과목 of doctor <paramref name="jinchal"/> on <paramref name="ymd"/>.</summary>
-        Public Shared Function GetDoctorInfo(jinchal As String, ymd As String, ByRef name As String, ByRef meonheo As String) As String
-            Dim m = DoctorData.GetModel("doctor_name, doctor_myung, doctor_meonheo, doctor_kwamok", DoctorData.GetWhereSql_InDoctor(ymd, jinchal))
-            name = If(String.IsNullOrEmpty(m.name), m.myung, m.name)
-            meonheo = m.meonheo
-            Return m.kwamok
+        ''' <summary>The doctor row (the columns named) of doctor <paramref name="jinchal"/> valid on <paramref name="ymd"/>.</summary>
+        Public Shared Function GetDoctorInfo(jinchal As String, ymd As String, ParamArray columns As String()) As DoctorModel
+            Dim cols = If(columns Is Nothing OrElse columns.Length = 0, "*", String.Join(", ", columns))
+            Return DoctorData.GetModel(cols, DoctorData.GetWhereSql_InDoctor(ymd, jinchal))
         End Function
     End Class
 

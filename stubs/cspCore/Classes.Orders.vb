@@ -131,7 +131,7 @@ End Namespace
 Namespace cspModCommon
 
     ''' <summary>Pick-up and acting records of medications (table md; one row per order and day).</summary>
-    Public NotInheritable Class clsPA
+    Partial Public NotInheritable Class clsPA
 
         ''' <summary>One acting record: the order it belongs to and, per acting number 1…, the check, time and user.</summary>
         Public Class mdRecord

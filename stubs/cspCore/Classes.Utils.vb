@@ -27,11 +27,16 @@ Namespace cspModCommon
         ''' <summary>Logs the rows of <paramref name="table"/> in <paramref name="dbName"/> matching <paramref name="where"/>
         ''' (SQL after WHERE, starting with AND) with who and what kind of change.</summary>
         Public Shared Sub Save(dbName As String, table As String, kind As SaveLogKind, userId As String, where As String)
+            Save(dbName, table, "", kind.ToString(), userId, where)
+        End Sub
+
+        ''' <summary>The same with the kind given as text (e.g. "A" add, "U" update) and the table's column prefix.</summary>
+        Public Shared Sub Save(dbName As String, table As String, prefix As String, kind As String, userId As String, where As String)
             Try
                 Dim rows = My_SELECT(myCon, $"SELECT * FROM {table} WHERE 1 = 1 {where}", dbName)
                 Dim json = JsonConvert.SerializeObject(rows)
                 ExecuteP("INSERT INTO cslog (cl_table, cl_kind, cl_user, cl_date, cl_where, cl_data) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", dbName,
-                         table, kind.ToString(), If(userId, ""), Date.Now.ToString("yyyyMMddHHmmss"), If(where, ""), json)
+                         table, If(kind, ""), If(userId, ""), Date.Now.ToString("yyyyMMddHHmmss"), If(where, ""), json)
             Catch ex As Exception
                 ErrLog2("CsLog.Save: " & ex.Message)
             End Try
@@ -87,7 +92,7 @@ Namespace cspModCommon
                 Dim v As Object = Nothing
                 If p.CanWrite AndAlso p.GetIndexParameters().Length = 0 AndAlso values.TryGetValue(p.Name, v) Then
                     Try
-                        p.SetValue(dest, DapperMapper.ConvertTo(v, p.PropertyType), Nothing)
+                        dest = DapperMapper.SetMember(dest, p, DapperMapper.ConvertTo(v, p.PropertyType))
                     Catch
                     End Try
                 End If
@@ -96,7 +101,7 @@ Namespace cspModCommon
                 Dim v As Object = Nothing
                 If values.TryGetValue(f.Name, v) Then
                     Try
-                        f.SetValue(dest, DapperMapper.ConvertTo(v, f.FieldType))
+                        dest = DapperMapper.SetMember(dest, f, DapperMapper.ConvertTo(v, f.FieldType))
                     Catch
                     End Try
                 End If

@@ -193,6 +193,18 @@ Namespace cspModComRecord
             Public opUser As String
         End Structure
 
+        ''' <summary>One base code (table cc): group (bunryu), code, name and its extra values.</summary>
+        Public Structure ccRecord
+            Public Bunryu As String
+            Public Code As String
+            Public Myung As String
+            Public Gubun As String
+            Public Jinchal As String
+            Public Etc1 As String
+            Public Etc2 As String
+            Public Etc3 As String
+        End Structure
+
     End Module
 
 End Namespace

@@ -71,6 +71,40 @@ Namespace cspModCommon
             Return plain.FirstOrDefault(Function(p) String.Equals(p.Name.Replace("_", ""), column.Replace("_", ""), StringComparison.OrdinalIgnoreCase))
         End Function
 
+        ''' <summary>The property, else the public field, that column <paramref name="column"/> fills.</summary>
+        Friend Shared Function FindMember(type As Type, column As String) As MemberInfo
+            Dim p = FindProperty(type, column)
+            If p IsNot Nothing Then Return p
+            Dim fields = type.GetFields(BindingFlags.Public Or BindingFlags.Instance)
+            Dim f = fields.FirstOrDefault(Function(x) String.Equals(x.Name, column, StringComparison.OrdinalIgnoreCase))
+            Dim i = column.IndexOf("_"c)
+            If f Is Nothing AndAlso i > 0 AndAlso i < column.Length - 1 Then
+                Dim rest = column.Substring(i + 1)
+                f = fields.FirstOrDefault(Function(x) String.Equals(x.Name, rest, StringComparison.OrdinalIgnoreCase))
+            End If
+            Return f
+        End Function
+
+        Friend Shared Function MemberType(m As MemberInfo) As Type
+            Return If(TypeOf m Is PropertyInfo, DirectCast(m, PropertyInfo).PropertyType, DirectCast(m, FieldInfo).FieldType)
+        End Function
+
+        ''' <summary>Sets member <paramref name="m"/> of <paramref name="target"/>; returns the target (a boxed structure is
+        ''' changed in its box, which an Object-typed argument would copy).</summary>
+        Friend Shared Function SetMember(target As Object, m As MemberInfo, value As Object) As Object
+            If TypeOf target Is ValueType Then
+                Dim vt As ValueType = DirectCast(target, ValueType)
+                SetOnBox(vt, m, value)
+                Return vt
+            End If
+            If TypeOf m Is PropertyInfo Then DirectCast(m, PropertyInfo).SetValue(target, value, Nothing) Else DirectCast(m, FieldInfo).SetValue(target, value)
+            Return target
+        End Function
+
+        Private Shared Sub SetOnBox(box As ValueType, m As MemberInfo, value As Object)
+            If TypeOf m Is PropertyInfo Then DirectCast(m, PropertyInfo).SetValue(box, value, Nothing) Else DirectCast(m, FieldInfo).SetValue(box, value)
+        End Sub
+
         Friend Shared Function IsScalar(t As Type) As Boolean
             Dim u = If(Nullable.GetUnderlyingType(t), t)
             Return u.IsPrimitive OrElse u.IsEnum OrElse u Is GetType(String) OrElse u Is GetType(Decimal) OrElse u Is GetType(Date) OrElse
@@ -123,14 +157,14 @@ Namespace cspModCommon
             Dim allNull = True
             Dim o = Activator.CreateInstance(t)
             For i = first To last
-                Dim p = FindProperty(t, r.GetName(i))
+                Dim p = FindMember(t, r.GetName(i))
                 If p Is Nothing Then Continue For
                 Dim v = r.GetValue(i)
                 If Not IsDBNull(v) Then allNull = False
                 Try
-                    p.SetValue(o, ConvertTo(v, p.PropertyType), Nothing)
+                    o = SetMember(o, p, ConvertTo(v, MemberType(p)))
                 Catch ex As Exception
-                    Throw New InvalidCastException($"Column {r.GetName(i)} does not fit {t.Name}.{p.Name} ({p.PropertyType.Name}): {ex.Message}", ex)
+                    Throw New InvalidCastException($"Column {r.GetName(i)} does not fit {t.Name}.{p.Name} ({MemberType(p).Name}): {ex.Message}", ex)
                 End Try
             Next
             Return o

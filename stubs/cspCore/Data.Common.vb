@@ -18,7 +18,7 @@ Namespace cspModCommon
             If GetType(T).GetConstructor(Type.EmptyTypes) Is Nothing AndAlso Not GetType(T).IsValueType Then Return Nothing
             Dim o = Activator.CreateInstance(GetType(T))
             For Each p In GetType(T).GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                If p.PropertyType Is GetType(String) AndAlso p.CanWrite AndAlso p.GetIndexParameters().Length = 0 Then p.SetValue(o, "", Nothing)
+                If p.PropertyType Is GetType(String) AndAlso p.CanWrite AndAlso p.GetIndexParameters().Length = 0 Then o = DapperMapper.SetMember(o, p, "")
             Next
             Return CType(o, T)
         End Function
@@ -81,7 +81,7 @@ Namespace cspModCommon
     End Class
 
     ''' <summary>Table bsh (ward/bed history).</summary>
-    Public Class BshData
+    Partial Public Class BshData
         Public Shared Function GetList(columns As String, where As String, Optional unused As Boolean = False) As List(Of BshModel)
             Return TableRows(Of BshModel)("bsh", columns, where)
         End Function
@@ -228,6 +228,25 @@ Namespace cspModCommon
 
     ''' <summary>Table it (inpatient stays).</summary>
     Public Class ItData
+        ''' <summary>The stays that cover <paramref name="ymd"/> with the given columns of their ich rows
+        ''' (joined on chart and admission day): (stay, ich row) pairs.</summary>
+        Public Shared Function GetIbwonList(ymd As String, ichColumns As String, where As String) As List(Of Tuple(Of ItModel, IchModel))
+            Dim d = SqlStr(Left(NumFormat(ymd), 8))
+            Dim cols = If(String.IsNullOrWhiteSpace(ichColumns), "ich.*", ichColumns)
+            Dim dt = My_SELECT(myCon, $"SELECT it.*, {cols} FROM it JOIN ich ON ch_chart = it_chart AND ch_ibymd = it_ibymd " &
+                                      $"WHERE it_ibymd <= '{d}' AND (it_teymd = '' OR it_teymd IS NULL OR it_teymd >= '{d}') {where}", WSREC.DBDir)
+            Dim firstCh = Enumerable.Range(0, dt.Columns.Count).FirstOrDefault(Function(i) dt.Columns(i).ColumnName.StartsWith("ch_", StringComparison.OrdinalIgnoreCase))
+            Dim list As New List(Of Tuple(Of ItModel, IchModel))
+            Using r = dt.CreateDataReader()
+                While r.Read()
+                    Dim itRow = CType(DapperMapper.MapRow(GetType(ItModel), r, 0, Math.Max(0, firstCh - 1)), ItModel)
+                    Dim chRow = CType(DapperMapper.MapRow(GetType(IchModel), r, firstCh, r.FieldCount - 1), IchModel)
+                    list.Add(Tuple.Create(itRow, chRow))
+                End While
+            End Using
+            Return list
+        End Function
+
         Public Shared Function GetModel(columns As String, where As String, Optional unused As Boolean = False) As ItModel
             Return TableFirst(Of ItModel)("it", columns, where)
         End Function
@@ -272,8 +291,8 @@ Namespace cspModCommon
             Public Sub SetCodeArray(codes As String())
                 _codes = If(codes, New String() {}).Where(Function(c) Not String.IsNullOrEmpty(c)).Distinct().ToArray()
             End Sub
-            ''' <summary>Reads the rows of the codes given.</summary>
-            Public Sub SetData()
+            ''' <summary>Reads the rows of the codes given (<paramref name="unused"/>: the caller's 비급여 choice; all rows are read).</summary>
+            Public Sub SetData(Optional unused As Boolean = False)
                 If _codes.Length = 0 Then _rows = New List(Of JkModel) : Return
                 Dim cols = _columns
                 If cols.Trim() <> "*" AndAlso Not cols.ToLower().Contains("jk_ymd") Then cols &= ", jk_ymd"
@@ -375,7 +394,7 @@ Namespace cspModCommon
             Return TableFirst(Of SjcModel)("sjc", columns, where)
         End Function
         ''' <summary>Stores the note of a patient (replacing the one of the same index).</summary>
-        Public Shared Sub Insert(m As SjcModel)
+        Public Shared Sub Insert(m As SjcModel, Optional unused As Boolean = False)
             ExecuteP("DELETE FROM sjc WHERE sjc_index = @p0 AND sjc_chart = @p1", WSREC.DBDir, If(m.index, ""), If(m.chart, ""))
             ExecuteP("INSERT INTO sjc (sjc_index, sjc_chart, sjc_jc, sjc_rtf) VALUES (@p0, @p1, @p2, @p3)", WSREC.DBDir,
                      If(m.index, ""), If(m.chart, ""), If(m.jc, ""), If(m.rtf, ""))
@@ -416,8 +435,8 @@ Namespace cspModCommon
     Public Class OptometryData
         ''' <summary>The visits matching the values given (Nothing/"" = any): row number, chart, day, 사업장, in/out,
         ''' state (bo), doctor; <paramref name="columns"/> to read. Cancelled rows (dc = '1') are left out.</summary>
-        Public Shared Function GetList(auto As Object, chart As String, ymd As String, saup As String, weibgu As String,
-                                       bo As String, jinchal As String, Optional columns As String = "*") As List(Of OptometryModel)
+        Public Shared Function GetList(auto As Object, chart As String, ymd As String, Optional saup As String = Nothing, Optional weibgu As String = Nothing,
+                                       Optional bo As String = Nothing, Optional jinchal As String = Nothing, Optional columns As String = "*") As List(Of OptometryModel)
             Dim w As New Text.StringBuilder("AND dc <> '1'")
             If auto IsNot Nothing AndAlso Val(auto) > 0 Then w.Append($" AND auto = {CLng(Val(auto))}")
             If Not String.IsNullOrEmpty(chart) Then w.Append($" AND chart = '{SqlStr(chart)}'")

@@ -683,17 +683,17 @@ Namespace cspModels.Cs2002
 
     ''' <summary>A row of the lab base (labbase) table.</summary>
     Partial Public Class Labbase
-        Public Property chamgo As String
-        Public Property code As String
-        Public Property dup As String
-        Public Property enable As String
-        Public Property etc1 As String
-        Public Property etc2 As String
-        Public Property etc3 As String
-        Public Property gubun As String
-        Public Property [index] As String
-        Public Property myung As String
-        Public Property subcode As String
+        Public Property lb_chamgo As String
+        Public Property lb_code As String
+        Public Property lb_dup As String
+        Public Property lb_enable As String
+        Public Property lb_etc1 As String
+        Public Property lb_etc2 As String
+        Public Property lb_etc3 As String
+        Public Property lb_gubun As String
+        Public Property lb_index As String
+        Public Property lb_myung As String
+        Public Property lb_subcode As String
     End Class
 
     ''' <summary>A row of the progress (ptprogress) table.</summary>
@@ -848,6 +848,27 @@ Namespace cspModels.Cs2002
         Public Property YStime As String
         Public Property YSymd As String
         Public Property Yuhyung As String
+    End Class
+
+    ''' <summary>A row of the order history (dd) table.</summary>
+    Partial Public Class Dd
+        Public Property chart As String
+        Public Property chojae As String
+        Public Property chongto As String
+        Public Property code As String
+        Public Property dup As String
+        Public Property gubun As String
+        Public Property gupyeo As String
+        Public Property haesu As String
+        Public Property ilto As String
+        Public Property jinchal As String
+        Public Property myung As String
+        Public Property saup As String
+        Public Property weibgu As String
+        Public Property yewe As String
+        Public Property ymd As String
+        Public Property yongbup As String
+        Public Property yuhyung As String
     End Class
 
 End Namespace

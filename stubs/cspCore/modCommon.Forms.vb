@@ -220,7 +220,7 @@ Namespace cspModCommon
         ' ---- column search on a grid header --------------------------------------------------------
         ''' <summary>Asks for a text and moves to the next row of column <paramref name="column"/> of sheet
         ''' <paramref name="sheetIndex"/> whose text contains it (searching on from the active row).</summary>
-        Public Sub SprSearchShow(ByVal spread As Object, ByVal sheetIndex As Integer, ByVal column As Integer, ByVal header As Object)
+        Public Sub SprSearchShow(ByVal spread As Object, ByVal sheetIndex As Integer, ByVal column As Integer, Optional ByVal header As Object = "")
             Try
                 Dim what = InputBox($"[{header}] 에서 찾을 내용을 입력하세요.", "찾기")
                 If String.IsNullOrEmpty(what) Then Return

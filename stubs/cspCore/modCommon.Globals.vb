@@ -220,9 +220,9 @@ Namespace cspModCommon
             Dim dt = My_SELECT(con, "SELECT * FROM surec LIMIT 1", dbName)
             For Each f In GetType(SuRec).GetFields()
                 If dt.Rows.Count > 0 AndAlso dt.Columns.Contains(f.Name) Then
-                    f.SetValue(boxed, DapperMapper.ConvertTo(dt.Rows(0)(f.Name), f.FieldType))
+                    boxed = DapperMapper.SetMember(boxed, f, DapperMapper.ConvertTo(dt.Rows(0)(f.Name), f.FieldType))
                 ElseIf f.FieldType Is GetType(String) Then
-                    f.SetValue(boxed, "")
+                    boxed = DapperMapper.SetMember(boxed, f, "")
                 End If
             Next
             su = CType(boxed, SuRec)
@@ -234,7 +234,7 @@ Namespace cspModCommon
             For i = 0 To arr.Length - 1
                 Dim k As Object = New KwaSuRec()
                 For Each f In GetType(KwaSuRec).GetFields()
-                    f.SetValue(k, If(f.Name = "Saup", Format(i, "00"), ""))
+                    k = DapperMapper.SetMember(k, f, If(f.Name = "Saup", Format(i, "00"), ""))
                 Next
                 arr(i) = CType(k, KwaSuRec)
             Next
@@ -242,7 +242,7 @@ Namespace cspModCommon
                 Dim i = CInt(Val(Dtrim(r("saup"))))
                 Dim k As Object = arr(i)
                 For Each f In GetType(KwaSuRec).GetFields()
-                    If kt.Columns.Contains(f.Name) Then f.SetValue(k, Dtrim(r(f.Name)))
+                    If kt.Columns.Contains(f.Name) Then k = DapperMapper.SetMember(k, f, Dtrim(r(f.Name)))
                 Next
                 arr(i) = CType(k, KwaSuRec)
             Next

@@ -41,10 +41,12 @@ Namespace cspModCommon
             End Try
         End Function
 
-        ''' <summary>The doctor's full name (doctor_name, else doctor_myung) of <paramref name="jinchal"/> on <paramref name="ymd"/>.</summary>
-        Public Function doctorNameSeek(ByVal jinchal As Object, Optional ByVal ymd As Object = "") As String
+        ''' <summary>The doctor's full name (doctor_name, else doctor_myung) of <paramref name="jinchal"/> on <paramref name="ymd"/>;
+        ''' his licence number goes to <paramref name="meonheo"/>.</summary>
+        Public Function doctorNameSeek(ByVal jinchal As Object, Optional ByVal ymd As Object = "", Optional ByRef meonheo As String = "") As String
             Try
                 Dim r = DoctorRow(If(jinchal, "").ToString(), If(ymd, "").ToString())
+                meonheo = RowText(r, "doctor_meonheo")
                 Dim n = RowText(r, "doctor_name")
                 Return If(n = "", RowText(r, "doctor_myung"), n)
             Catch ex As Exception

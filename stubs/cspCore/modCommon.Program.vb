@@ -384,6 +384,27 @@ Namespace cspModCommon
             Return value
         End Function
 
+        Public Function Clamp(ByVal value As Double, ByVal min As Double, ByVal max As Double) As Double
+            If value < min Then Return min
+            If value > max Then Return max
+            Return value
+        End Function
+
+        ''' <summary>The value kept between <paramref name="min"/> and <paramref name="max"/> (any comparable type).</summary>
+        Public Function Clamp(Of T As IComparable(Of T))(ByVal value As T, ByVal min As T, ByVal max As T) As T
+            If value.CompareTo(min) < 0 Then Return min
+            If value.CompareTo(max) > 0 Then Return max
+            Return value
+        End Function
+
+        ''' <summary>The whole number kept between <paramref name="min"/> and <paramref name="max"/> (also as n.Clamp(min, max)).</summary>
+        <Extension()>
+        Public Function Clamp(ByVal value As Integer, ByVal min As Integer, ByVal max As Integer) As Integer
+            If value < min Then Return min
+            If value > max Then Return max
+            Return value
+        End Function
+
 
     End Module
 
