@@ -1,6 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports FarPoint.Win.Spread
 
 ''' <summary>
 ''' Radiology reception (opened by FrmEMRBang's 접수 button): construction, load, the reception
@@ -181,7 +178,7 @@ Partial Public Class FrmBangJupsu
             For i = 0 To .RowCount - 1
                 If Trim(.GetText(i, 0)) = chart Then
                     .SetActiveCell(i, 0)
-                    sprList_CellDoubleClick(sprList, New CellClickEventArgs(sprList.GetRootWorkbook(), i, 0, 0, 0, MouseButtons.Left, False, False))
+                    sprList_CellDoubleClick(sprList, New FarPoint.Win.Spread.CellClickEventArgs(sprList.GetRootWorkbook(), i, 0, 0, 0, MouseButtons.Left, False, False))
                     Exit Sub
                 End If
             Next

@@ -1,4 +1,3 @@
-Imports cspModCommon.modCommon
 
 ''' <summary>예약현황 of the endoscopy booking tab: the front desk's reservation screen, as the surgery booking screen opens it.</summary>
 Partial Public Class FrmEMRCapture

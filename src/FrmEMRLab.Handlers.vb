@@ -1,5 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
 
 ''' <summary>The record-form buttons of the lab screen (as in the nutrition screen): the form list for the
 ''' opened patient, and the scanned-record viewer.</summary>

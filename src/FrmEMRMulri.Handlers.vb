@@ -1,4 +1,3 @@
-Imports cspModCommon
 
 ''' <summary>The MMSE button of the PT room opens the common MMSE-K form for the opened patient, as the lab screen does.</summary>
 Partial Public Class FrmEMRMulri

@@ -1,10 +1,3 @@
-Imports System.Text.RegularExpressions
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComRecord.modComRecord
-Imports DevComponents.DotNetBar
-Imports FarPoint.Win.Spread
-Imports FarPoint.Win.Spread.CellType
 
 ''' <summary>
 ''' The dialysis room's flow: load the gd20 work queue, open a patient, save (pick up / acting) the
@@ -57,7 +50,7 @@ Partial Public Class FrmEMRNewTooSeok
     Private ReadOnly Property OrderTime As String
         Get
             Dim input = mtxtT1.Text
-            If Regex.IsMatch(input, "^\d{2}:\d{2}$") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(input, "^\d{2}:\d{2}$") Then
                 Dim ts As TimeSpan
                 If TimeSpan.TryParse(input, ts) Then Return input
             End If
@@ -74,16 +67,16 @@ Partial Public Class FrmEMRNewTooSeok
         End Get
     End Property
 
-    Private ReadOnly Property ChkPickUpCell As CheckBoxCellType
+    Private ReadOnly Property ChkPickUpCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
         Get
-            If _chkCell Is Nothing Then _chkCell = New CheckBoxCellType() With {.ThreeState = False}
+            If _chkCell Is Nothing Then _chkCell = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
             Return _chkCell
         End Get
     End Property
 
-    Private ReadOnly Property ChkActingCell As CheckBoxCellType
+    Private ReadOnly Property ChkActingCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
         Get
-            If _chkCell2 Is Nothing Then _chkCell2 = New CheckBoxCellType() With {.ThreeState = False}
+            If _chkCell2 Is Nothing Then _chkCell2 = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
             Return _chkCell2
         End Get
     End Property
@@ -92,7 +85,7 @@ Partial Public Class FrmEMRNewTooSeok
         modEMRGallevel.Jujung(chart, txtJujung, txtWardMemo, False, True)
     End Sub
 
-    Private Sub Dayjung(gdR As gdRecord)
+    Private Sub Dayjung(gdR As cspModComRecord.modComRecord.gdRecord)
         modEMRGallevel.Dayjung(txtDayJung, gdR.Saup, gdR.Chart, gdR.Ymd)
     End Sub
 
@@ -137,7 +130,7 @@ Partial Public Class FrmEMRNewTooSeok
 
 #Region "Load, list and clear"
     Private Sub FrmEMRNewTooSeok_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ListGdData = New List(Of gdRecord)
+        ListGdData = New List(Of cspModComRecord.modComRecord.gdRecord)
         _isToosuk = True
         dtiYmd.Value = Date.Now
         modEMRYakGuk.WardComboset(cmbBD)
@@ -188,7 +181,7 @@ Partial Public Class FrmEMRNewTooSeok
 
     ''' <summary>The gd20 queue of the day: 대기 (nothing picked up), 처리 (picked up, not yet acted), 완료, and DC'd visits.</summary>
     Public Sub ListLoad()
-        If ListGdData Is Nothing Then ListGdData = New List(Of gdRecord)
+        If ListGdData Is Nothing Then ListGdData = New List(Of cspModComRecord.modComRecord.gdRecord)
         Dim wardStations = modEMRYakGuk.SetWardStation_Dictionary()
         Dim weibgu = SelectedWeibgu()
         Dim jin As String = Trim(cmbJin.SelectedValue & "")
@@ -226,7 +219,7 @@ Partial Public Class FrmEMRNewTooSeok
         Dim o As Integer = If(sheetIndex = 3, -1, 0)
         For i = 0 To rows.Count - 1
             Dim r = rows(i)
-            Dim gdR As New gdRecord With {
+            Dim gdR As New cspModComRecord.modComRecord.gdRecord With {
                 .Auto = r.gd_auto, .jrAuto = r.gd_jrauto, .Saup = Trim(r.gd_saup & ""), .Weibgu = Trim(r.gd_weibgu & ""),
                 .Chart = Trim(r.gd_chart & ""), .Yuhyung = Trim(r.gd_yuhyung & ""), .Jinchal = Trim(r.gd_jinchal & ""),
                 .Ymd = Trim(r.gd_ymd & ""), .Time = Trim(r.gd_time & ""), .Gubun = Trim(r.gd_gubun & ""), .sebuGubun = Trim(r.gd_sebugubun & ""),
@@ -271,10 +264,10 @@ Partial Public Class FrmEMRNewTooSeok
         End If
         With sprList.ActiveSheet
             If .RowCount = 0 OrElse .ActiveRowIndex < 0 Then Exit Sub
-            If Not TypeOf .Cells(.ActiveRowIndex, 0).Tag Is gdRecord Then Exit Sub
+            If Not TypeOf .Cells(.ActiveRowIndex, 0).Tag Is cspModComRecord.modComRecord.gdRecord Then Exit Sub
             Init()
             ListGdData.Clear()
-            ListGdData.Add(CType(.Cells(.ActiveRowIndex, 0).Tag, gdRecord))
+            ListGdData.Add(CType(.Cells(.ActiveRowIndex, 0).Tag, cspModComRecord.modComRecord.gdRecord))
         End With
         _saveindex = sprList.ActiveSheetIndex
         DataLoad()
@@ -421,7 +414,7 @@ Partial Public Class FrmEMRNewTooSeok
         If ListGdData Is Nothing OrElse ListGdData.Count = 0 Then Exit Sub
         Dim gdR = ListGdData(0)
         cspModComSpread.clsSpreadPrint.SpreadEasyPrint(sprOrder, 0, "투 석 실  처 방 내 역", $"차트번호 : {gdR.Chart}  수진자 : {gdR.Suname}",
-                                       $"처방일자 : {dtiYmd.Value:yyyy-MM-dd}", "Page: /p///pc", True, PrintHeader.Show, PrintHeader.Show, True)
+                                       $"처방일자 : {dtiYmd.Value:yyyy-MM-dd}", "Page: /p///pc", True, FarPoint.Win.Spread.PrintHeader.Show, FarPoint.Win.Spread.PrintHeader.Show, True)
     End Sub
 
     Private Sub btnListload_Click(sender As Object, e As EventArgs) Handles btnListload.Click
@@ -581,7 +574,7 @@ Partial Public Class FrmEMRNewTooSeok
         ListGdData.Clear()
         Init()
         If found Is Nothing Then Exit Sub
-        ListGdData.Add(New gdRecord With {.Auto = found.gd_auto, .jrAuto = found.gd_jrauto, .Saup = Trim(found.gd_saup & ""), .Weibgu = Trim(found.gd_weibgu & ""),
+        ListGdData.Add(New cspModComRecord.modComRecord.gdRecord With {.Auto = found.gd_auto, .jrAuto = found.gd_jrauto, .Saup = Trim(found.gd_saup & ""), .Weibgu = Trim(found.gd_weibgu & ""),
                                           .Chart = Trim(found.gd_chart & ""), .Yuhyung = Trim(found.gd_yuhyung & ""), .Jinchal = Trim(found.gd_jinchal & ""),
                                           .Ymd = Trim(found.gd_ymd & ""), .Time = Trim(found.gd_time & ""), .Gubun = "20", .sebuGubun = Trim(found.gd_sebugubun & ""),
                                           .Suname = Trim(found.gd_suname & ""), .Sex = Trim(found.gd_sex & ""), .Nai = Trim(found.gd_nai & ""), .bsCode = Trim(found.gd_bscode & "")})
@@ -621,7 +614,7 @@ Partial Public Class FrmEMRNewTooSeok
         Init()
     End Sub
 
-    Private Sub sprList_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprList.CellDoubleClick
+    Private Sub sprList_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprList.CellDoubleClick
         If e.ColumnHeader Then Exit Sub
         ListDblClickEvent()
     End Sub
@@ -636,16 +629,16 @@ Partial Public Class FrmEMRNewTooSeok
     End Sub
 
     ''' <summary>A button cell of the order grid (re)loads that order date's orders.</summary>
-    Private Sub sprOrder_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) Handles sprOrder.ButtonClicked
+    Private Sub sprOrder_ButtonClicked(sender As Object, e As FarPoint.Win.Spread.EditorNotifyEventArgs) Handles sprOrder.ButtonClicked
         If ListGdData Is Nothing OrElse ListGdData.Count <> 1 Then Exit Sub
         With sprOrder.ActiveSheet
             If e.Row < 0 OrElse e.Row >= .RowCount Then Exit Sub
-            If TypeOf .Cells(e.Row, e.Column).CellType Is ButtonCellType Then ChQuery()
+            If TypeOf .Cells(e.Row, e.Column).CellType Is FarPoint.Win.Spread.CellType.ButtonCellType Then ChQuery()
         End With
     End Sub
 
     ''' <summary>A header click on C/A checks or clears the whole column; a click on an A cell of a row not picked up picks it up as well.</summary>
-    Private Sub sprOrder_CellClick(sender As Object, e As CellClickEventArgs) Handles sprOrder.CellClick
+    Private Sub sprOrder_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprOrder.CellClick
         With sprOrder.Sheets(0)
             If .RowCount = 0 Then Exit Sub
             Dim colC = .Columns("C").Index

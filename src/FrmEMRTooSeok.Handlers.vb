@@ -1,8 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComRecord.modComRecord
-Imports FarPoint.Win.Spread
-Imports FarPoint.Win.Spread.CellType
 
 ''' <summary>
 ''' The older dialysis screen's flow: the gd20 queue (through SheetFiller), opening a patient,
@@ -58,7 +53,7 @@ Partial Public Class FrmEMRTooSeok
 
 #Region "Load, list, open"
     Private Sub FrmEMRTooSeok_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ListGdData = New List(Of gdRecord)
+        ListGdData = New List(Of cspModComRecord.modComRecord.gdRecord)
         DateInput.Value = Date.Now
         modEMRYakGuk.WardComboset(cmbBD)
         SetDefaultWeibgu()
@@ -83,7 +78,7 @@ Partial Public Class FrmEMRTooSeok
     End Sub
 
     Private Sub ListLoad()
-        If ListGdData Is Nothing Then ListGdData = New List(Of gdRecord)
+        If ListGdData Is Nothing Then ListGdData = New List(Of cspModComRecord.modComRecord.gdRecord)
         Dim weibgu = If(btnWe.Checked, "2", If(btnIb.Checked, "1", ""))
         Dim station As String = Trim(cmbBD.SelectedValue & "")
         Dim sql = " SELECT gd_auto, gd_jrauto, gd_ymd, gd_saup, gd_chart, gd_suname, gd_yuhyung, gd_sex, gd_nai, gd_time, gd_jinchal AS gdjinchal, " &
@@ -105,7 +100,7 @@ Partial Public Class FrmEMRTooSeok
             filler.FillSheet(dt.Select("gd_okchk = '1' OR gd_okchk = '2'"), 2, "완료")
         End If
         With sprList.ActiveSheet
-            .RowCount = .GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
+            .RowCount = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
         End With
     End Sub
 
@@ -136,10 +131,10 @@ Partial Public Class FrmEMRTooSeok
     Private Sub ListDblClickEvent()
         With sprList.ActiveSheet
             If .RowCount = 0 OrElse .ActiveRowIndex < 0 Then Exit Sub
-            If Not TypeOf .Cells(.ActiveRowIndex, 0).Tag Is gdRecord Then Exit Sub
+            If Not TypeOf .Cells(.ActiveRowIndex, 0).Tag Is cspModComRecord.modComRecord.gdRecord Then Exit Sub
             Init()
             ListGdData.Clear()
-            ListGdData.Add(CType(.Cells(.ActiveRowIndex, 0).Tag, gdRecord))
+            ListGdData.Add(CType(.Cells(.ActiveRowIndex, 0).Tag, cspModComRecord.modComRecord.gdRecord))
         End With
         _saveindex = sprList.ActiveSheetIndex
         DataLoad()
@@ -305,7 +300,7 @@ Partial Public Class FrmEMRTooSeok
 #End Region
 
 #Region "Grids"
-    Private Sub sprCal_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprCal.CellDoubleClick
+    Private Sub sprCal_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprCal.CellDoubleClick
         Dim col = If(e.Column Mod 2 = 0, e.Column + 1, e.Column)
         With sprCal.Sheets(0)
             e.Cancel = True
@@ -325,7 +320,7 @@ Partial Public Class FrmEMRTooSeok
         ListLoad()
     End Sub
 
-    Private Sub sprList_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprList.CellDoubleClick
+    Private Sub sprList_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprList.CellDoubleClick
         If e.ColumnHeader Then Exit Sub
         ListDblClickEvent()
     End Sub
@@ -339,16 +334,16 @@ Partial Public Class FrmEMRTooSeok
         If sprOrder.ActiveSheetIndex = 0 Then ChQuery()
     End Sub
 
-    Private Sub sprOrder_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) Handles sprOrder.ButtonClicked
+    Private Sub sprOrder_ButtonClicked(sender As Object, e As FarPoint.Win.Spread.EditorNotifyEventArgs) Handles sprOrder.ButtonClicked
         If ListGdData Is Nothing OrElse ListGdData.Count <> 1 Then Exit Sub
         With sprOrder.ActiveSheet
             If e.Row < 0 OrElse e.Row >= .RowCount Then Exit Sub
-            If TypeOf .Cells(e.Row, e.Column).CellType Is ButtonCellType Then ChQuery()
+            If TypeOf .Cells(e.Row, e.Column).CellType Is FarPoint.Win.Spread.CellType.ButtonCellType Then ChQuery()
         End With
     End Sub
 
     ''' <summary>A header click on C/A checks or clears the whole column.</summary>
-    Private Sub sprOrder_CellClick(sender As Object, e As CellClickEventArgs) Handles sprOrder.CellClick
+    Private Sub sprOrder_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprOrder.CellClick
         With sprOrder.Sheets(0)
             If .RowCount = 0 OrElse Not e.ColumnHeader Then Exit Sub
             Dim colC = .Columns("C").Index

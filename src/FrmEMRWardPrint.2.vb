@@ -99,10 +99,10 @@ Partial Public Class FrmEMRWardPrint
 
                     ' Quotes are doubled for the patient keys; Gubun goes in as is and is only
                     ' ever "01" or "02" here.
-                    sQuery.AppendLine(" WHERE A.ch_saup = '" & Replace(gdR.Saup, "'", "''") & "' ")
-                    sQuery.AppendLine(" AND A.ch_weibgu = '" & Replace(gdR.Weibgu, "'", "''") & "' ")
-                    sQuery.AppendLine(" AND A.ch_chart = '" & Replace(gdR.Chart, "'", "''") & "' ")
-                    sQuery.AppendLine(" AND A.ch_yuhyung = '" & Replace(gdR.Yuhyung, "'", "''") & "' ")
+                    sQuery.AppendLine(" WHERE A.ch_saup = '" & Strings.Replace(gdR.Saup, "'", "''") & "' ")
+                    sQuery.AppendLine(" AND A.ch_weibgu = '" & Strings.Replace(gdR.Weibgu, "'", "''") & "' ")
+                    sQuery.AppendLine(" AND A.ch_chart = '" & Strings.Replace(gdR.Chart, "'", "''") & "' ")
+                    sQuery.AppendLine(" AND A.ch_yuhyung = '" & Strings.Replace(gdR.Yuhyung, "'", "''") & "' ")
                     sQuery.AppendLine(" AND A.ch_ymd IN ('" & String.Join("','", aList_Date.ToArray) & "')")
 
                     sQuery.AppendLine(" AND A.ch_gubun = '" & Gubun & "' ")

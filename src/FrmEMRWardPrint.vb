@@ -66,7 +66,7 @@ Partial Public Class FrmEMRWardPrint
     ''' This starts as Nothing and has no initializer, so any read before the first assignment must
     ''' check for Nothing.
     ''' </summary>
-    Private ListGdData As List(Of modComRecord.gdRecord)
+    Private ListGdData As List(Of gdRecord)
 #Region "변수 선언 및 외부 참조"
     '20240410 Log 자동생성 추가
     Friend LogAuto As Int32

@@ -13,9 +13,9 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FrmGallevelPrint
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Dim Hanbang As Boolean = False '--> 한의원 : True / 일반 : False
+    Friend Hanbang As Boolean = False '--> 한의원 : True / 일반 : False
     Dim FormLoadChk As Boolean = False      '--> Form Loading 변수 초기화 True : 정상, False : 오류
-    Dim tUsrR As New clsVarSetup.userRecord
+    Friend tUsrR As New clsVarSetup.userRecord
     Dim GumsaJo As FrmGumsaJo = New FrmGumsaJo()
 
     Public Sub New()

@@ -1,6 +1,3 @@
-Imports cspModCommon
-Imports cspModComSpread.modComSpread
-Imports FarPoint.Win.Spread
 
 ''' <summary>
 ''' The TAT tab of the lab-code screen: the kind combo filters the code list (sprTAT), codes are added
@@ -18,7 +15,7 @@ Partial Public Class FrmGumsaCode
     End Sub
 
     ''' <summary>A right click on the code list offers 선택추가 for the selected rows.</summary>
-    Private Sub sprTAT_CellClick(sender As Object, e As CellClickEventArgs) Handles sprTAT.CellClick
+    Private Sub sprTAT_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprTAT.CellClick
         If e.ColumnHeader OrElse e.Button <> MouseButtons.Right Then Exit Sub
         With sprTAT.ActiveSheet
             If e.Row < 0 OrElse e.Row >= .RowCount Then Exit Sub
@@ -44,7 +41,7 @@ Partial Public Class FrmGumsaCode
     End Sub
 
     ''' <summary>A click on a row of the TAT list puts the cursor on its TAT cell.</summary>
-    Private Sub sprTatList_CellClick(sender As Object, e As CellClickEventArgs) Handles sprTatList.CellClick
+    Private Sub sprTatList_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprTatList.CellClick
         If e.ColumnHeader Then Exit Sub
         With sprTatList.ActiveSheet
             If e.Row < 0 OrElse e.Row >= .RowCount Then Exit Sub
@@ -86,12 +83,12 @@ Partial Public Class FrmGumsaCode
     End Sub
 
     ''' <summary>Makes the given column of the grid's last row the active cell and scrolls to it.</summary>
-    Private Shared Sub FocusOnLastRow(spread As FpSpread, columnName As String)
+    Private Shared Sub FocusOnLastRow(spread As FarPoint.Win.Spread.FpSpread, columnName As String)
         With spread.ActiveSheet
-            Dim last = .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
+            Dim last = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
             If last < 0 Then Exit Sub
             .SetActiveCell(last, .Columns(columnName).Index)
-            spread.ShowRow(0, last, VerticalPosition.Nearest)
+            spread.ShowRow(0, last, FarPoint.Win.Spread.VerticalPosition.Nearest)
         End With
         spread.Focus()
     End Sub

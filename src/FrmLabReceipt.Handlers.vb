@@ -1,7 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports FarPoint.Win.Spread
-Imports FarPoint.Win.Spread.CellType
 
 ''' <summary>
 ''' The blood-draw desk's list, search and menu handlers and the helpers its code calls (LaCall,
@@ -70,7 +66,7 @@ Partial Public Class FrmLabReceipt
             For row = 0 To .RowCount - 1
                 If Trim(.GetText(row, col)).IndexOf(Trim(value), StringComparison.OrdinalIgnoreCase) >= 0 Then
                     .SetActiveCell(row, col)
-                    sprLabReceipt.ShowRow(sprLabReceipt.ActiveSheetIndex, row, VerticalPosition.Center)
+                    sprLabReceipt.ShowRow(sprLabReceipt.ActiveSheetIndex, row, FarPoint.Win.Spread.VerticalPosition.Center)
                     ShowRow(row)
                     Exit Sub
                 End If
@@ -110,7 +106,7 @@ Partial Public Class FrmLabReceipt
         If sTabChk Then ListRead()
     End Sub
 
-    Private Sub sprLabReceipt_CellClick(sender As Object, e As CellClickEventArgs) Handles sprLabReceipt.CellClick
+    Private Sub sprLabReceipt_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprLabReceipt.CellClick
         If e Is Nothing Then
             ShowRow(sprLabReceipt.ActiveSheet.ActiveRowIndex)
             Exit Sub

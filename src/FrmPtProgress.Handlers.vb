@@ -1,6 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports miteNo.modEMRGallevel
 
 ''' <summary>
 ''' Saving PT progress notes (ptprogress) for a treatment item: ProgressSave for the note in the

@@ -1,7 +1,3 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports FarPoint.Win.Spread
-Imports miteNo.modEMRGallevel
 
 ''' <summary>
 ''' The PT schedule desk: loading a patient's schedules, receiving them (one, checked, or every
@@ -207,7 +203,7 @@ Partial Public Class FrmPtScheduleList
     End Sub
 
     ''' <summary>A booked schedule opens the schedule-change window; the list reloads when it was changed.</summary>
-    Private Sub sprSchedule_CellDoubleClick(sender As Object, e As CellClickEventArgs) Handles sprSchedule.CellDoubleClick
+    Private Sub sprSchedule_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprSchedule.CellDoubleClick
         If e.ColumnHeader OrElse sprList.ActiveSheetIndex <> 0 Then Exit Sub
         With sprSchedule.Sheets(0)
             If e.Row < 0 OrElse e.Row >= .RowCount OrElse Not IsNumeric(.GetText(e.Row, 7)) Then Exit Sub
@@ -229,7 +225,7 @@ Partial Public Class FrmPtScheduleList
 
 #Region "Progress notes"
     ''' <summary>Scrolling to the end of the note history loads the next (older) days.</summary>
-    Private Sub sprProgressHistory_TopChange(sender As Object, e As TopChangeEventArgs) Handles sprProgressHistory.TopChange
+    Private Sub sprProgressHistory_TopChange(sender As Object, e As FarPoint.Win.Spread.TopChangeEventArgs) Handles sprProgressHistory.TopChange
         Dim index = sprProgressHistory.ActiveSheetIndex
         If index > 1 OrElse Trim(_progressRecord.Chart) = "" Then Exit Sub
         With sprProgressHistory.Sheets(index)

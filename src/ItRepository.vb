@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 
 Public Class ItRepository
 
-    Public Shared Function GetIbTeState(chart As String, ymd As String) As (Boolean, Boolean)
+    Public Shared Function GetIbTeState(chart As String, ymd As String) As (입원 As Boolean, 퇴원 As Boolean)
         Dim sql = "
 SELECT it_ibymd, it_teymd FROM it 
 WHERE it_chart = @Chart

@@ -26,7 +26,7 @@ ORDER BY ls_auto DESC"
         Dim months = DateUtils.LoopMonthRange(startDate, endDate)
         Dim lsList = New List(Of LsModel) From {}
 
-        For Each month In months
+        For Each month As Date In months
             ' Table names are "ls" followed by a six-digit year and month. Months with no table
             ' are skipped, so a range can return rows from only some of its months.
             Dim lsTbl As String = $"ls{month:yyyyMM}"

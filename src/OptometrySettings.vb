@@ -19,7 +19,7 @@ Public Class OptometrySettings
         InitializeComponent()
 
         ' InitializeComponent() 호출 뒤에 초기화 코드를 추가하세요.
-        If LicenseManager.UsageMode = LicenseUsageMode.Designtime Then Exit Sub
+        If ComponentModel.LicenseManager.UsageMode = ComponentModel.LicenseUsageMode.Designtime Then Exit Sub
 
         '초진환자 초기 설정
         defaultWeibControl.CheckedIndex = CType(Val(SettingUtils.OptometryDefaultWeibgu), Integer)

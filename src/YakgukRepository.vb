@@ -214,7 +214,7 @@ AND ch_jgubun = '{0}'", JGubunStr)
             Dim gdD = gdRs(idxGd)
             If gdD.chMinYmd = "" Then gdD.chMinYmd = _ymd
             If gdD.chMaxYmd = "" Then gdD.chMaxYmd = _ymd
-            Dim chItm = chRepo.GetYakgukCheckedAllByOrderday(gdD.Saup, gdD.Chart, gdD.Weibgu, gdD.Yuhyung, gdD.OrderDays, gdD.chMinYmd, gdD.chMaxYmd)
+            Dim chItm As (투여체크 As String, 완료체크 As String) = chRepo.GetYakgukCheckedAllByOrderday(gdD.Saup, gdD.Chart, gdD.Weibgu, gdD.Yuhyung, (gdD.Orderday & "").Split(","c).Where(Function(x) x <> "").ToList, gdD.chMinYmd, gdD.chMaxYmd)
             gdD.Chk = chItm.투여체크
             gdD.okChk = chItm.완료체크
             ' The element is written back so the change sticks even if gdRecord is a value type.

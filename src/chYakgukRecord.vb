@@ -119,9 +119,8 @@ Public Structure chYakgukRecord
 
     Sub New(dRc As DataRow)
 
-        ' Resets every field to its default first. Fields this constructor never reads, such
-        ' as Extra2 and Extra8, stay Nothing or 0.
-        Me = New chYakgukRecord
+        ' Every field starts at its default (New of a structure). Fields this constructor never
+        ' reads, such as Extra2 and Extra8, stay Nothing or 0.
         ' Returns Nothing when the column is missing or DBNull, so a narrower query does not
         ' throw. Numeric fields then become 0 and the "& """ reads become empty strings.
         Dim dr As Func(Of String, Object) = Function(columnName As String)

@@ -137,7 +137,7 @@ Partial Public Class frmhEMRChimGu
         btnForm.Visible = CStr(UCase(WSREC.Setup153)) = "Y" Or CStr(UCase(WSREC.Setup244)) = "Y"
 
         ' Needs dtiYmd to have been set to today just above.
-        JinComboset(cmbJin, Format(dtiYmd.Value, "yyyyMMdd"), True)
+        JinComboset(cmbJin, Strings.Format(dtiYmd.Value, "yyyyMMdd"), True)
         WardComboset(cmbBD)
 
         With cmbBeep.Items

@@ -289,6 +289,68 @@ Partial Public Class frmhEMRChimGu
 
     End Sub
 
+    ''' <summary>
+    ''' ListLoad's filler of one list sheet (0 대기, 1 완료): the sheet name gets the row count, and
+    ''' the rows go into the sheet when it is the active one, each with its gdRecord in the Tag of
+    ''' column 0.
+    ''' </summary>
+    Private Sub sprSetListEnv(dR As DataRow(), SheetIndex As Integer, DaegiGubun As String)
+        sprList.Sheets(SheetIndex).SheetName = IIf(dR.Length = 0, DaegiGubun, DaegiGubun & "(" & dR.Length & ")")
+        If sprList.ActiveSheetIndex <> SheetIndex Then Exit Sub
+        Dim WardStations = modEMRYakGuk.SetWardStation_Dictionary()
+        With sprList.ActiveSheet
+            For row As Integer = 0 To UBound(dR)
+                Dim gdR As New gdRecord
+                gdR.Auto = dR(row).Item("gd_auto")
+                gdR.Ymd = VB.Trim(dR(row).Item("gd_ymd") & "")
+                gdR.Saup = VB.Trim(dR(row).Item("gd_saup") & "")
+                gdR.Chart = VB.Trim(dR(row).Item("gd_chart") & "")
+                gdR.Suname = VB.Trim(dR(row).Item("gd_suname") & "")
+                gdR.Yuhyung = VB.Trim(dR(row).Item("gd_yuhyung") & "")
+                gdR.Sex = VB.Trim(dR(row).Item("gd_sex") & "")
+                gdR.Nai = VB.Trim(dR(row).Item("gd_nai") & "")
+                gdR.Time = VB.Trim(dR(row).Item("gd_time") & "")
+                gdR.Jinchal = VB.Trim(dR(row).Item("gdjinchal") & "")
+                gdR.bsCode = VB.Trim(dR(row).Item("gd_bscode") & "")
+                gdR.Weibgu = VB.Trim(dR(row).Item("gd_weibgu") & "")
+                gdR.Gubun = VB.Trim(dR(row).Item("gd_gubun") & "")
+                gdR.sebuGubun = VB.Trim(dR(row).Item("gd_sebugubun") & "")
+                gdR.Chamgo = VB.Trim(dR(row).Item("gd_chamgo") & "")
+                gdR.jrAuto = dR(row).Item("gd_jrauto")
+                gdR.okChk = VB.Trim(dR(row).Item("gd_okchk") & "")
+                gdR.Orderday = VB.Trim(dR(row).Item("Orderday") & "")
+
+                If .RowCount <= row Then .RowCount += 100
+                .Cells(row, 0).Tag = gdR
+                .Cells(row, 1).Value = gdR.Suname
+                .Cells(row, 2).Value = gdR.Yuhyung
+                .Cells(row, 3).Value = gdR.Sex
+                .Cells(row, 4).Value = gdR.Nai
+                .Cells(row, 5).Value = gdR.Jinchal
+                .Cells(row, 6).Value = IIf(VB.Trim(dR(row).Item("gd_snchk") & "") = "1", "수납", "미수납")
+                .Cells(row, 7).Value = modEMRYakGuk.WardStationSeek(gdR.bsCode, WardStations)
+                If VB.Trim(dR(row).Item("gd_erchk") & "") = "1" Then .Cells(row, 8).Value = "ER 환자"
+                .Cells(row, 9).Value = gdR.Time
+                .Cells(row, 10).Value = gdR.Ymd
+                .Cells(row, 11).Value = gdR.Gubun & gdR.sebuGubun
+                .Cells(row, 12).Value = gdR.Chamgo
+                .Cells(row, 13).Value = VB.Trim(dR(row).Item("gd_username") & "")
+                .Cells(row, 14).Value = gdR.Auto
+                .Cells(row, 15).Value = gdR.Saup
+                .Cells(row, 16).Value = gdR.jrAuto
+                .Cells(row, 17).Value = gdR.Orderday
+                .Cells(row, 18).Value = gdR.Chart
+                If VB.Trim(dR(row).Item("gd_spchk") & "") = "1" Then
+                    .Cells(row, 0, row, 7).BackColor = Color.FromArgb(255, 128, 0)
+                ElseIf VB.Trim(dR(row).Item("gd_techk") & "") = "1" Then
+                    .Cells(row, 0, row, 7).BackColor = Color.FromArgb(255, 192, 192)
+                ElseIf gdR.okChk = "1" Then
+                    .Cells(row, 0, row, 5).ForeColor = Color.Blue
+                End If
+            Next
+        End With
+    End Sub
+
     Private Sub DataLoad()
         If VB.Trim(CurrentUser.aSelect) <> "1" Then
             Call Msg(CurrentUser.Name & "님은 `조회`권한이 없습니다.!!" _

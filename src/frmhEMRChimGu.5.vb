@@ -189,6 +189,19 @@ Partial Public Class frmhEMRChimGu
         End If
     End Sub
 
+    ''' <summary>
+    ''' Checks (True) or unchecks the order rows of the patient group whose "그룹" header row is
+    ''' the active row of sprHOrder sheet 0: column 1 of each row up to the next header.
+    ''' </summary>
+    Private Sub SetGroupDataIn(check As Boolean)
+        With sprHOrder.Sheets(0)
+            For r As Integer = .ActiveRowIndex + 1 To .RowCount - 1
+                If TypeOf .Cells(r, 0).Tag Is String AndAlso Strings.Left(CStr(.Cells(r, 0).Tag), 2) = "그룹" Then Exit For
+                .Cells(r, 1).Value = check
+            Next
+        End With
+    End Sub
+
     Private Sub dtiYmd_ValueChanged(sender As Object, e As EventArgs) Handles dtiYmd.ValueChanged
 
         ' The monthly "hch" table for the chosen month is ensured on every date change, even

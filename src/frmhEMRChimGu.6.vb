@@ -67,7 +67,7 @@ Partial Public Class frmhEMRChimGu
                             ' must be cleared before the first call.
                             Dim nRow As Integer = .GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
                             .RowCount = nRow + 1
-                            .Cells(nRow, 0).Value = Format(Val(dtChGuk(0).Item("ch_ymd")), "0000년 00월 00일")
+                            .Cells(nRow, 0).Value = Format(Val(dtChGuk.Rows(0).Item("ch_ymd")), "0000년 00월 00일")
                             .Cells(nRow, 0).Font = New Font("돋움", 11, FontStyle.Bold)
                             .Cells(nRow, 0).ForeColor = Color.Blue
                             .Cells(nRow, 0).HorizontalAlignment = CellHorizontalAlignment.Left
@@ -86,7 +86,7 @@ Partial Public Class frmhEMRChimGu
                                 Dim BtnCell As New FarPoint.Win.Spread.CellType.ButtonCellType
                                 BtnCell.Text = "↓↓↓  더 보기  ↓↓↓"
                                 .Cells(nRow, 0).CellType = BtnCell
-                                .Cells(nRow, 0).Tag = Trim(dtChGuk(0).Item("ch_ymd") & "")
+                                .Cells(nRow, 0).Tag = Trim(dtChGuk.Rows(0).Item("ch_ymd") & "")
                                 .AddSpanCell(nRow, 0, 1, 15)
                             End If
                         End With

@@ -880,4 +880,90 @@ Partial Module modEMRChimGu
 
     End Function
 
+    ''' <summary>The PrintDocument chinPrint_Laser is printing; a new one restarts the walk through
+    ''' ActivePrintOptions (Index, ChartPrintIndex, NowMaesu).</summary>
+    Private chinDoc As Object
+
+    ''' <summary>
+    ''' PrintPage handler of the acupuncture order sheet (ChimguInPrinting): one page holds up to
+    ''' MaxLine rows of the current patient's ChartPrintRows from ChartPrintIndex on, under the
+    ''' patient header, with the hospital at the foot. Patients without rows are skipped, and the
+    ''' whole run repeats TotalMaesu times.
+    ''' </summary>
+    Private Sub chinPrint_Laser(sender As Object, e As Printing.PrintPageEventArgs)
+        If sender IsNot chinDoc Then
+            chinDoc = sender
+            ActivePrintOptions.Index = 0 : ActivePrintOptions.ChartPrintIndex = 0 : ActivePrintOptions.NowMaesu = 1
+        End If
+        If Not SeekChinRows() Then e.HasMorePages = False : Exit Sub
+
+        Dim gdpR As gdPrtRecords = ActivePrintOptions.PatientRecords(ActivePrintOptions.Index)
+        Dim rows As chPrtRecords() = gdpR.ChartPrintRows
+        Dim MaxLine As Integer = ActivePrintOptions.MaxLine
+        Dim Term As Integer = Math.Max(1, Math.Min(4, 100 \ MaxLine))
+        Dim dPrt As New cspDrawPrint.clsDrawPrint
+        dPrt.Set_Position(e, 100, 140, 0, 0)
+        dPrt.Pen(Brushes.Black, 1, Drawing2D.DashStyle.Solid)
+
+        dPrt.Font("굴림", 18, FontStyle.Bold, GraphicsUnit.Point, 1, False)
+        dPrt.myCelText(If(Trim(ActivePrintOptions.JobTitle) <> "", ActivePrintOptions.JobTitle, "침 구 처 방 전"), 1, 1, 99, 6, "C", 0, 0, Nothing, -1, False, 0.45)
+        dPrt.Font("굴림", 10, FontStyle.Regular, GraphicsUnit.Point, 1, False)
+        dPrt.myCelText("Page : " & (ActivePrintOptions.ChartPrintIndex \ MaxLine + 1) & "/" & (UBound(rows) \ MaxLine + 1) &
+                       If(ActivePrintOptions.TotalMaesu > 1, "(" & ActivePrintOptions.NowMaesu & ")", ""), 60, 8, 99, 10, "R", 0, 0, Nothing, -1, False, 0.45)
+        dPrt.myCelText("차트번호 : " & gdpR.Chart & "-" & gdpR.InsuranceType, 1, 10, 28, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("수진자명 : " & Trim(gdpR.Suname), 28, 10, 52, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("성/나이 : " & gdpR.PatientSex & "/" & gdpR.PatientAge, 52, 10, 72, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("출력일시 : " & Format(Now, "yyyy-MM-dd HH:mm"), 72, 10, 99, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("처방기간 : " & Format(Val(gdpR.StartDate), "0000-00-00") & " ~ " & Format(Val(gdpR.EndDate), "0000-00-00"), 1, 12, 40, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("병실 : " & If(Val(gdpR.Bscode) = 0, "", Format(Val(gdpR.Bscode), "000/0000/00")), 40, 12, 62, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("진료과목 : " & gdpR.KwaMyung & "(" & gdpR.JinMyung & ")", 62, 12, 99, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myDrawBox(1, 15, 99, 15)
+        Dim heads As String() = {"DC", "코 드", "명 칭", "시 술", "혈 위", "1회", "일투", "횟수", "총투", "용 법"}
+        Dim cols As Integer() = {1, 5, 14, 40, 54, 72, 77, 82, 86, 90, 99}
+        For c As Integer = 0 To heads.Length - 1
+            dPrt.myCelText(heads(c), cols(c), 16, cols(c + 1), 21, "C", 0, 0, Nothing, -1, False, 0.45)
+        Next
+        dPrt.myDrawBox(1, 22, 99, 22)
+
+        Dim ts As Integer = 24
+        For k As Integer = 0 To MaxLine - 1
+            If ActivePrintOptions.ChartPrintIndex > UBound(rows) Then Exit For
+            With rows(ActivePrintOptions.ChartPrintIndex)
+                Dim hyul As String = String.Join(", ", {.Hyul01, .Hyul02, .Hyul03}.Where(Function(h) Trim(h & "") <> ""))
+                Dim vals As Object() = {.DcFlag, .ysCode, .ysMyung, .Chimsul, hyul, .Dispensing, .Ilto, .Haesu, .Chongto, .Yongbup}
+                For c As Integer = 0 To vals.Length - 1
+                    dPrt.myCelText(vals(c), cols(c), ts, cols(c + 1), ts + Term, If(c >= 5 AndAlso c <= 8, "R", "L"), 0, 0, Nothing, 1, False, 0.45)
+                Next
+            End With
+            ts += Term
+            ActivePrintOptions.ChartPrintIndex += 1
+        Next
+
+        Dim fy As Integer = 25 + MaxLine * Term
+        dPrt.myDrawBox(1, fy, 99, fy)
+        dPrt.myCelText("병원명 : " & WKSREC(gdpR.Saup).SangHo, 1, fy + 1, 60, fy + 4, "L", 0, 0, Nothing, 0, False, 0.45)
+
+        If ActivePrintOptions.ChartPrintIndex > UBound(rows) Then
+            ActivePrintOptions.ChartPrintIndex = 0
+            ActivePrintOptions.Index += 1
+        End If
+        e.HasMorePages = SeekChinRows()
+    End Sub
+
+    ''' <summary>Moves ActivePrintOptions.Index to the next patient with rows; past the last one the next
+    ''' copy starts until TotalMaesu. False when nothing is left to print.</summary>
+    Private Function SeekChinRows() As Boolean
+        With ActivePrintOptions
+            If .PatientRecords Is Nothing OrElse .MaxLine < 1 Then Return False
+            Do
+                Do While .Index <= UBound(.PatientRecords)
+                    If .PatientRecords(.Index).ChartPrintRows IsNot Nothing Then Return True
+                    .Index += 1
+                Loop
+                If .NowMaesu >= .TotalMaesu Then Return False
+                .NowMaesu += 1 : .Index = 0 : .ChartPrintIndex = 0
+            Loop
+        End With
+    End Function
+
 End Module

@@ -933,6 +933,19 @@ NextYmd:
     End Function
 
     ''' <summary>
+    ''' The IPv4 address of the computer named Computer (name resolution of the network), or ""
+    ''' when it cannot be resolved.
+    ''' </summary>
+    Public Function ComputerIPSeek(Computer As String) As String
+        Try
+            Dim ip = System.Net.Dns.GetHostAddresses(Trim(Computer)).FirstOrDefault(Function(a) a.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork)
+            Return If(ip Is Nothing, "", ip.ToString())
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+    ''' <summary>
     ''' EndChk "1" and "2" pick the wording with the same meaning as in LabEndCheck, and any other
     ''' value leaves the status word empty. The message is stamped with today's date, not TKey.Ymd.
     ''' </summary>
@@ -2067,6 +2080,37 @@ NextYmd:
         Return PrtTrue
 
     End Function
+
+    ''' <summary>
+    ''' Prints the sample label of bar number BarNO (barlist of LKey.Ymd and LKey.gdAuto) on the
+    ''' barcode printer of client setup 0002/81, as many copies as set there: patient, sample and
+    ''' tests, and the bar number as a barcode. PrtTrue True prints whatever the outpatient and
+    ''' inpatient print flags say (see SetupChecking); an unknown bar number prints nothing.
+    ''' </summary>
+    Public Sub BarCodePrint(BarNO As String, LKey As GdKey, Optional PrtTrue As Boolean = False)
+        Dim pMethod As Short, Maesu As Integer, barPrinter As String = ""
+        If Not SetupChecking(pMethod, Maesu, barPrinter, LKey.Weibgu, PrtTrue) Then Exit Sub
+
+        Dim Bar As BarPrt = DpQueryFirst(Of BarPrt)(myCon,
+            "SELECT bar_barno AS BarNO, bar_samplemyung AS SMyung, bar_midcode AS midMyung, bar_labs AS Slip FROM barlist " &
+            "WHERE bar_ymd = @ymd AND bar_gdauto = @gdauto AND bar_barno = @barno",
+            New With {.ymd = LKey.Ymd, .gdauto = LKey.gdAuto, .barno = BarNO}, WSREC.DBDir)
+        If Trim(Bar.BarNO) = "" Then Exit Sub
+        Dim Suname As String = If(Trim(LKey.Suname) <> "", Trim(LKey.Suname), SuNameSeek(LKey.Chart))
+
+        If Not ConnectPrinter(Trim(barPrinter)) Then Exit Sub
+        StartLabel()
+        SetPaper(0, 0, 400, 240, 0, 0, 0)
+        ClearBuffer()
+        PrintDeviceFont(10, 5, 100, 1, 1, 0, True, LKey.Chart & "  " & Suname & " " & (LKey.Sex & "/" & LKey.Nai).Trim("/"c))
+        PrintDeviceFont(10, 35, 99, 1, 1, 0, False, Trim(Bar.SMyung) & "  " & Trim(Bar.midMyung))
+        PrintBarcode(10, 60, 80, Trim(Bar.BarNO))
+        PrintDeviceFont(10, 145, 99, 1, 1, 0, False, Trim(Bar.BarNO) & "  " & Format(Val(LKey.Ymd), "0000-00-00"))
+        PrintDeviceFont(10, 170, 99, 1, 1, 0, False, Trim(Bar.Slip))
+        Prints(1, Math.Max(1, Maesu))
+        EndLabel()
+        DisconnectPrinter()
+    End Sub
 
     Public Function SuNameSeek(Chart As String) As String
 

@@ -311,4 +311,87 @@ Partial Module modEMRYakGuk
 
     End Sub
 
+    ''' <summary>The PrintDocument the laser page handlers are printing; a new one restarts the walk
+    ''' through PrintOptions (Inx, injGubun, chpInx, NowMaesu).</summary>
+    Private laserDoc As Object
+
+    ''' <summary>
+    ''' PrintPage handler of the laser forms of the prescription (chp03R) and the drug request
+    ''' (투약의뢰서, chp04R): one page holds up to MaxLine rows of the current array from chpInx on,
+    ''' under the patient header and the column header, with the hospital and pharmacist at the
+    ''' foot. The walk goes patient by patient, chp03R then chp04R, skipping missing arrays, and
+    ''' the whole run repeats TotalMaesu times.
+    ''' </summary>
+    Friend Sub inPrint_Laser(sender As Object, e As Printing.PrintPageEventArgs)
+        If sender IsNot laserDoc Then
+            laserDoc = sender
+            PrintOptions.Inx = 0 : PrintOptions.chpInx = 0 : PrintOptions.injGubun = False : PrintOptions.NowMaesu = 1
+        End If
+        If Not SeekInRows() Then e.HasMorePages = False : Exit Sub
+
+        Dim gdpR As gdPrtRecord = PrintOptions.gdpR(PrintOptions.Inx)
+        Dim rows As chPrtRecord() = If(PrintOptions.injGubun, gdpR.chp04R, gdpR.chp03R)
+        ' Rows are Term units tall from 24 down, so MaxLine rows fit above the foot (25 rows: 4).
+        Dim Term As Integer = Math.Max(1, Math.Min(4, 100 \ PrintOptions.MaxLine))
+        Dim dPrt As New clsDrawPrint
+        dPrt.Set_Position(e, 100, 140, 0, 0)
+        dPrt.Pen(Brushes.Black, 1, Drawing2D.DashStyle.Solid)
+
+        dPrt.Font("굴림", 18, FontStyle.Bold, GraphicsUnit.Point, 1, False)
+        dPrt.myCelText(If(PrintOptions.injGubun, "투 약 의 뢰 서", "처 방 전"), 1, 1, 99, 6, "C", 0, 0, Nothing, -1, False, 0.45)
+        dPrt.Font("굴림", 10, FontStyle.Regular, GraphicsUnit.Point, 1, False)
+        dPrt.myCelText(MentReturn(gdpR.Weibgu, PrintOptions), 60, 6, 99, 8, "R", 0, 0, Nothing, -1, False, 0.45)
+        dPrt.myCelText("Page : " & (PrintOptions.chpInx \ PrintOptions.MaxLine + 1) & "/" & (UBound(rows) \ PrintOptions.MaxLine + 1), 60, 8, 99, 10, "R", 0, 0, Nothing, -1, False, 0.45)
+        dPrt.myCelText("차트번호 : " & gdpR.Chart & "-" & gdpR.Yuhyung, 1, 10, 28, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("수진자명 : " & Trim(gdpR.Suname), 28, 10, 52, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("성/나이 : " & gdpR.Sex & "/" & gdpR.Nai, 52, 10, 72, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("출력일시 : " & Format(Now, "yyyy-MM-dd HH:mm"), 72, 10, 99, 12, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("처방기간 : " & Format(Val(gdpR.sYmd), "0000-00-00") & " ~ " & Format(Val(gdpR.eYmd), "0000-00-00"), 1, 12, 40, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText(If(gdpR.Weibgu = "1", "병실 : " & If(Val(gdpR.Bscode) = 0, "", Format(Val(gdpR.Bscode), "000/0000/00")), "외/입 : 외 래"), 40, 12, 62, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("진료과목 : " & gdpR.KwaMyung & "(" & gdpR.JinMyung & ")", 62, 12, 99, 14, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myDrawBox(1, 15, 99, 15)
+        DrawColumnHeader(dPrt, 0)
+        dPrt.myDrawBox(1, 22, 99, 22)
+
+        Dim spos As Integer = 0
+        For k As Integer = 0 To PrintOptions.MaxLine - 1
+            If PrintOptions.chpInx > UBound(rows) Then Exit For
+            Dim chR As chPrtRecord = rows(PrintOptions.chpInx)
+            SetDCData(chR)
+            DrawOutData(chR, dPrt, spos, Term)
+            DrawValues(gdpR, chR, dPrt, spos, Term)
+            spos += Term
+            PrintOptions.chpInx += 1
+        Next
+
+        Dim fy As Integer = 25 + PrintOptions.MaxLine * Term
+        dPrt.myDrawBox(1, fy, 99, fy)
+        dPrt.Font("굴림", 10, FontStyle.Regular, GraphicsUnit.Point, 1, False)
+        dPrt.myCelText("병원명 : " & WKSREC(gdpR.Saup).SangHo, 1, fy + 1, 55, fy + 4, "L", 0, 0, Nothing, 0, False, 0.45)
+        dPrt.myCelText("약 사 : " & If(PrintOptions.YaksaName <> "", PrintOptions.YaksaName, "___________________") & " ( 인 )", 55, fy + 1, 99, fy + 4, "R", 0, 0, Nothing, 0, False, 0.45)
+
+        If PrintOptions.chpInx > UBound(rows) Then
+            PrintOptions.chpInx = 0
+            If PrintOptions.injGubun Then PrintOptions.injGubun = False : PrintOptions.Inx += 1 Else PrintOptions.injGubun = True
+        End If
+        e.HasMorePages = SeekInRows()
+    End Sub
+
+    ''' <summary>Moves PrintOptions to the first array with rows from (Inx, injGubun) on: chp03R, then
+    ''' chp04R, then the next patient; past the last one the next copy starts until TotalMaesu.
+    ''' False when nothing is left to print.</summary>
+    Private Function SeekInRows() As Boolean
+        With PrintOptions
+            If .gdpR Is Nothing OrElse .MaxLine < 1 Then Return False
+            Do
+                Do While .Inx <= UBound(.gdpR)
+                    If If(.injGubun, .gdpR(.Inx).chp04R, .gdpR(.Inx).chp03R) IsNot Nothing Then Return True
+                    If .injGubun Then .injGubun = False : .Inx += 1 Else .injGubun = True
+                Loop
+                If .NowMaesu >= .TotalMaesu Then Return False
+                .NowMaesu += 1 : .Inx = 0 : .injGubun = False : .chpInx = 0
+            Loop
+        End With
+    End Function
+
 End Module

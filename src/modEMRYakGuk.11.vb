@@ -116,7 +116,7 @@ Partial Module modEMRYakGuk
             chR.Dc = "Out"
             ' Ilto is divided while Haesu still has its sign, and Abs removes the sign from the
             ' quotient, e.g. -3 / -3 = 1.
-            If PrintOptions.Change_ilto_Toyak Then chR.Ilto = Math.Abs(RoundD(chR.Ilto / chR.Haesu, 4)) Else chR.Ilto = Math.Abs(chR.Ilto)
+            If PrintOptions.Change_ilto_Toyak Then chR.Ilto = Math.Abs(CDbl(RoundD(chR.Ilto / chR.Haesu, 4))) Else chR.Ilto = Math.Abs(chR.Ilto)
             chR.Haesu = Math.Abs(chR.Haesu)
             chR.Chongto = Math.Abs(chR.Chongto)
         End If

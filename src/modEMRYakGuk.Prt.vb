@@ -48,7 +48,7 @@ Partial Module modEMRYakGuk
                         ' With Change_ilto_Toyak the daily amount becomes a per-dose amount, e.g.
                         ' Ilto -3, Haesu 2 gives 1.5. The division runs before Haesu is made
                         ' positive, and Abs covers the sign.
-                        chpR.Ilto = Abs(RoundD((chpR.Ilto / chpR.Haesu), 4))
+                        chpR.Ilto = Abs(CDbl(RoundD((chpR.Ilto / chpR.Haesu), 4)))
                     Else
                         chpR.Ilto = Abs(chpR.Ilto)
                     End If
@@ -119,7 +119,7 @@ Partial Module modEMRYakGuk
                 If chpR.Ilto < 0.0 Or chpR.Haesu < 0 Or chpR.Chongto < 0 Then
                     chpR.Dc = "Out"
                     If PrintOptions.Change_ilto_Toyak Then
-                        chpR.Ilto = Abs(RoundD((chpR.Ilto / chpR.Haesu), 4))
+                        chpR.Ilto = Abs(CDbl(RoundD((chpR.Ilto / chpR.Haesu), 4)))
                     Else
                         chpR.Ilto = Abs(chpR.Ilto)
                     End If
@@ -290,5 +290,55 @@ Partial Module modEMRYakGuk
             HyFormDraw_Base(dPrt, gdpR, dSpos)
         End If
     End Sub
+
+    ''' <summary>
+    ''' PrintPage handler of the 향정/마약 prescription forms 1, 3 and 4 (hyPrinting): one form per
+    ''' page with up to MaxLine rows of the current patient's chp03R from chpInx on. Patients without
+    ''' rows are skipped, and the whole run repeats TotalMaesu times (NowMaesu counts the copies).
+    ''' </summary>
+    Private Sub hyPrint_Laser1(sender As Object, e As PrintPageEventArgs)
+        If sender IsNot laserDoc Then
+            laserDoc = sender
+            PrintOptions.Inx = 0 : PrintOptions.chpInx = 0 : PrintOptions.NowMaesu = 1
+        End If
+        If Not SeekHyRows() Then e.HasMorePages = False : Exit Sub
+
+        Dim gdpR As gdPrtRecord = PrintOptions.gdpR(PrintOptions.Inx)
+        Dim dPrt As New clsDrawPrint
+        dPrt.Set_Position(e, 100, 140, 0, 0)
+        hyFormDraw(dPrt, gdpR, 0, PrintOptions.chpInx \ PrintOptions.MaxLine + 1)
+        ' Rows are 2 units apart from the dotted rule at 19 that hyFormDraw draws.
+        For k As Integer = 0 To PrintOptions.MaxLine - 1
+            If PrintOptions.chpInx > UBound(gdpR.chp03R) Then Exit For
+            hyFormDraw_Data(dPrt, gdpR, gdpR.chp03R(PrintOptions.chpInx), 2 * k)
+            PrintOptions.chpInx += 1
+        Next
+        If PrintOptions.chpInx > UBound(gdpR.chp03R) Then
+            PrintOptions.chpInx = 0
+            PrintOptions.Inx += 1
+        End If
+        e.HasMorePages = SeekHyRows()
+    End Sub
+
+    ''' <summary>PrintPage handler of the short form 2: hyFormDraw draws its own layout.</summary>
+    Private Sub hyPrint_Laser2(sender As Object, e As PrintPageEventArgs)
+        hyPrint_Laser1(sender, e)
+    End Sub
+
+    ''' <summary>Moves PrintOptions.Inx to the next patient with chp03R rows; past the last one the next
+    ''' copy starts until TotalMaesu. False when nothing is left to print.</summary>
+    Private Function SeekHyRows() As Boolean
+        With PrintOptions
+            If .gdpR Is Nothing OrElse .MaxLine < 1 Then Return False
+            Do
+                Do While .Inx <= UBound(.gdpR)
+                    If .gdpR(.Inx).chp03R IsNot Nothing Then Return True
+                    .Inx += 1
+                Loop
+                If .NowMaesu >= .TotalMaesu Then Return False
+                .NowMaesu += 1 : .Inx = 0 : .chpInx = 0
+            Loop
+        End With
+    End Function
 
 End Module

@@ -9,7 +9,7 @@ Partial Module modEMRYakGuk
     Friend PrintOptions As PrintOptionRecord
     Friend Win32_Printer As Object
 
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Integer
+    Friend Declare Function timeGetTime Lib "winmm.dll" () As Integer
 
     Friend Sub InitializeWin32Printer()
         Win32_Printer = GetObject("winmgmts:").InstancesOF("Win32_printer")

@@ -109,7 +109,7 @@ Partial Public Class FrmEMRYakGukHistory
         End If
     End Sub
     Private Sub ComboSet_Jinchal()
-        ComboSet_Doctor(cmbJinchal, Date.Now.ToString("yyyyMMdd"), True, False, False)
+        modCommon.ComboSet_Doctor(cmbJinchal, Date.Now.ToString("yyyyMMdd"), True, False, False)
         cmbJinchal.SelectedIndex = 0
     End Sub
 

@@ -32,15 +32,6 @@ Namespace FarPoint.Win.Spread
         Public Property DisplayBackgroundPaintBar As Boolean
         Public Property Flat As Boolean
         Public Property VisualStyles As FarPoint.Win.VisualStyles
-        Public Sub New()
-        End Sub
-        Public Sub New(arrowColor As Color, arrowHoveredColor As Color, arrowSelectedColor As Color, buttonBackgroundColor As Color, buttonBorderColor As Color, buttonHoveredBackgroundColor As Color, buttonHoveredBorderColor As Color, buttonSelectedBackgroundColor As Color, buttonSelectedBorderColor As Color, trackBarBackgroundColor As Color, trackBarSelectedBackgroundColor As Color)
-            Me.ArrowColor = arrowColor : Me.ArrowHoveredColor = arrowHoveredColor : Me.ArrowSelectedColor = arrowSelectedColor
-            Me.ButtonBackgroundColor = buttonBackgroundColor : Me.ButtonBorderColor = buttonBorderColor
-            Me.ButtonHoveredBackgroundColor = buttonHoveredBackgroundColor : Me.ButtonHoveredBorderColor = buttonHoveredBorderColor
-            Me.ButtonSelectedBackgroundColor = buttonSelectedBackgroundColor : Me.ButtonSelectedBorderColor = buttonSelectedBorderColor
-            Me.TrackBarBackgroundColor = trackBarBackgroundColor : Me.TrackBarSelectedBackgroundColor = trackBarSelectedBackgroundColor
-        End Sub
     End Class
 
     Public Class FlatScrollBarRenderer
@@ -145,17 +136,12 @@ Namespace FarPoint.Win.Spread
         Public Sub New(type As GridLineType, color As Color, highlightColor As Color, shadowColor As Color)
             Me.Type = type : Me.Color = color : Me.HighlightColor = highlightColor : Me.ShadowColor = shadowColor
         End Sub
-        Public Sub New(type As GridLineType, color As Color, highlightColor As Color, shadowColor As Color, width As Integer)
-            Me.New(type, color, highlightColor, shadowColor)
-        End Sub
     End Class
 
     Public Class TipAppearance
         Public Property BackColor As Color = SystemColors.Info
         Public Property ForeColor As Color = SystemColors.InfoText
         Public Property Font As Font
-        Public Sub New()
-        End Sub
         Public Sub New(backColor As Color, foreColor As Color, font As Font)
             Me.BackColor = backColor : Me.ForeColor = foreColor : Me.Font = font
         End Sub
@@ -170,11 +156,6 @@ Namespace FarPoint.Win.Spread
         Public Property ZoomSliderColor As Color
         Public Property ZoomSliderHoverColor As Color
         Public Property ZoomSliderTrackColor As Color
-        Public Sub New()
-        End Sub
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
     End Class
 
     ''' <summary>A look for the whole control: default styles of its parts and its renderers.</summary>
@@ -194,27 +175,16 @@ Namespace FarPoint.Win.Spread
         Public Property StatusBarSkin As StatusBarSkin
         Public Sub New()
         End Sub
-        Public Sub New(name As String)
+        Friend Sub New(name As String)
             Me.Name = name
-        End Sub
-        Public Sub Apply(spread As FpSpread)
-            If spread IsNot Nothing Then spread.Skin = Me
         End Sub
     End Class
 
     ''' <summary>A look for one sheet.</summary>
     Public Class SheetSkin
-        Public Property Name As String
-        Public Property BackColor As Color = Color.White
-        Public Property GridLineColor As Color = Color.FromArgb(208, 215, 229)
-        Public Property HeaderBackColor As Color = SystemColors.Control
-        Public Property HeaderForeColor As Color = SystemColors.ControlText
-        Public Property SelectionBackColor As Color = Color.FromArgb(80, 51, 153, 255)
-        Public Sub New(name As String)
+        Friend ReadOnly Name As String
+        Friend Sub New(name As String)
             Me.Name = name
-        End Sub
-        Public Sub Apply(sheet As SheetView)
-            If sheet IsNot Nothing Then sheet.ActiveSkin = Me
         End Sub
     End Class
 
@@ -222,13 +192,11 @@ Namespace FarPoint.Win.Spread
         Private Sub New()
         End Sub
         Public Shared ReadOnly Property [Default] As SheetSkin = New SheetSkin("Default")
-        Public Shared ReadOnly Property Classic As SheetSkin = New SheetSkin("Classic")
     End Class
 
     Public NotInheritable Class DefaultSpreadSkins
         Private Sub New()
         End Sub
-        Public Shared ReadOnly Property [Default] As SpreadSkin = New SpreadSkin("Default")
         Public Shared ReadOnly Property Office2007 As SpreadSkin = New SpreadSkin("Office2007")
         Public Shared ReadOnly Property Office2013 As SpreadSkin = New SpreadSkin("Office2013")
         Public Shared ReadOnly Property Office2016White As SpreadSkin = New SpreadSkin("Office2016White")
@@ -248,7 +216,6 @@ Namespace FarPoint.Win.Spread
         Public Property Border As FarPoint.Win.Border
         Public Property VisualStyles As FarPoint.Win.VisualStyles
         Public Property NoteIndicatorColor As Color
-        Public Property TextIndent As Integer
         Friend HAlign As CellHorizontalAlignment?
         Friend VAlign As CellVerticalAlignment?
 
@@ -319,10 +286,6 @@ Namespace FarPoint.Win.Spread
         Public Sub New(name As String)
             MyBase.New(name)
         End Sub
-        Public Sub New(name As String, parent As String)
-            MyBase.New(name)
-            Me.Parent = parent
-        End Sub
     End Class
 
     Public Class NamedStyleCollection
@@ -330,14 +293,9 @@ Namespace FarPoint.Win.Spread
         Public Overloads Sub AddRange(styles As NamedStyle())
             If styles IsNot Nothing Then MyBase.AddRange(styles)
         End Sub
-        Public Function Find(name As String) As NamedStyle
+        Friend Function Find(name As String) As NamedStyle
             Return Me.FirstOrDefault(Function(s) s.Name = name)
         End Function
-        Default Public Overloads ReadOnly Property Item(name As String) As NamedStyle
-            Get
-                Return Find(name)
-            End Get
-        End Property
     End Class
 
 End Namespace

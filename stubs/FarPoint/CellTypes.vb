@@ -26,25 +26,25 @@ Namespace FarPoint.Win.Spread.CellType
         End Function
 
         ''' <summary>The control used to edit the cell in place (Nothing = the cell is not edited as text).</summary>
-        Public Overridable Function CreateEditor() As Control
+        Protected Friend Overridable Function CreateEditor() As Control
             Dim tb As New TextBox With {.BorderStyle = BorderStyle.None}
             Return tb
         End Function
 
         ''' <summary>True when a click on the cell is answered by the type itself (check box, button).</summary>
-        Public Overridable ReadOnly Property ActsOnClick As Boolean
+        Protected Friend Overridable ReadOnly Property ActsOnClick As Boolean
             Get
                 Return False
             End Get
         End Property
 
         ''' <summary>Answers a click: returns the new value, or the old one when nothing changes.</summary>
-        Public Overridable Function OnClick(value As Object) As Object
+        Protected Friend Overridable Function OnClick(value As Object) As Object
             Return value
         End Function
 
         ''' <summary>Draws the cell's content (background and border are drawn by the grid).</summary>
-        Public Overridable Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overridable Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             DrawText(g, r, text, foreColor, font, hAlign, vAlign, WrapText, IsNumericValue(value))
         End Sub
 
@@ -58,7 +58,7 @@ Namespace FarPoint.Win.Spread.CellType
             Return TypeOf value Is Double OrElse TypeOf value Is Integer OrElse TypeOf value Is Decimal OrElse TypeOf value Is Single OrElse TypeOf value Is Long OrElse TypeOf value Is Short
         End Function
 
-        Public Shared Sub DrawText(g As Graphics, r As Rectangle, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, wrap As Boolean, numeric As Boolean)
+        Friend Shared Sub DrawText(g As Graphics, r As Rectangle, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, wrap As Boolean, numeric As Boolean)
             If String.IsNullOrEmpty(text) Then Return
             Dim flags As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.PreserveGraphicsClipping
             Select Case hAlign
@@ -105,8 +105,6 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property ShrinkToFit As Boolean
         Public Property MaxLength As Integer = 255
         Public Property ScrollBars As ScrollBars
-        Public Property CharacterCasing As CharacterCasing
-        Public Property PasswordChar As Char
 
         Protected Overrides ReadOnly Property WrapText As Boolean
             Get
@@ -114,16 +112,14 @@ Namespace FarPoint.Win.Spread.CellType
             End Get
         End Property
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             If [ReadOnly] Then Return Nothing
-            Dim tb As New TextBox With {.BorderStyle = BorderStyle.None, .Multiline = Multiline, .WordWrap = WordWrap, .CharacterCasing = CharacterCasing}
+            Dim tb As New TextBox With {.BorderStyle = BorderStyle.None, .Multiline = Multiline, .WordWrap = WordWrap}
             If MaxLength > 0 Then tb.MaxLength = MaxLength
-            If PasswordChar <> Nothing Then tb.PasswordChar = PasswordChar
             Return tb
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
-            If PasswordChar <> Nothing AndAlso text IsNot Nothing Then text = New String(PasswordChar, text.Length)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             DrawText(g, r, text, foreColor, font, hAlign, vAlign, WrapText, False)
         End Sub
     End Class
@@ -156,7 +152,7 @@ Namespace FarPoint.Win.Spread.CellType
             Return s
         End Function
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             If [ReadOnly] Then Return Nothing
             Dim tb As New TextBox With {.BorderStyle = BorderStyle.None, .Multiline = Multiline, .WordWrap = WordWrap}
             If MaxLength > 0 Then tb.MaxLength = MaxLength
@@ -172,7 +168,6 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property FixedPoint As Boolean = True
         Public Property Separator As String = ","
         Public Property ShowSeparator As Boolean
-        Public Property NullDisplay As String = ""
 
         Protected Overridable ReadOnly Property Prefix As String
             Get
@@ -181,7 +176,7 @@ Namespace FarPoint.Win.Spread.CellType
         End Property
 
         Public Overrides Function Format(value As Object) As String
-            If value Is Nothing OrElse TypeOf value Is DBNull Then Return NullDisplay
+            If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
             Dim d As Double
             If Not Double.TryParse(Convert.ToString(value, CultureInfo.CurrentCulture), NumberStyles.Any, CultureInfo.CurrentCulture, d) Then Return Convert.ToString(value)
             Dim places As Integer = Math.Max(0, DecimalPlaces)
@@ -212,11 +207,10 @@ Namespace FarPoint.Win.Spread.CellType
     Public Class CurrencyCellType
         Inherits NumberCellType
         Public Property ShowCurrencySymbol As Boolean = True
-        Public Property CurrencySymbol As String = CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol
 
         Protected Overrides ReadOnly Property Prefix As String
             Get
-                Return If(ShowCurrencySymbol, CurrencySymbol, "")
+                Return If(ShowCurrencySymbol, CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "")
             End Get
         End Property
     End Class
@@ -226,11 +220,8 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property Calendar As Calendar
         Public Property CalendarSurroundingDaysColor As Color
         Public Property MaximumTime As TimeSpan = TimeSpan.FromDays(1).Subtract(TimeSpan.FromTicks(1))
-        Public Property MinimumTime As TimeSpan
         Public Property MinimumDate As Date = New Date(1, 1, 1)
-        Public Property MaximumDate As Date = Date.MaxValue
         Public Property TimeDefault As Date
-        Public Property DateDefault As Date
         Public Property DateTimeFormat As DateTimeFormat = DateTimeFormat.ShortDate
         Public Property UserDefinedFormat As String
         Public Property NullDisplay As String = ""
@@ -276,12 +267,9 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property ThreeState As Boolean
         Public Property FocusRectangle As FarPoint.Win.FocusRectangle
         Public Property Caption As String
-        Public Property TextTrue As String
-        Public Property TextFalse As String
-        Public Property TextIndeterminate As String
 
         ''' <summary>0 = unchecked, 1 = checked, 2 = indeterminate.</summary>
-        Public Shared Function StateOf(value As Object) As Integer
+        Friend Shared Function StateOf(value As Object) As Integer
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return 0
             If TypeOf value Is Boolean Then Return If(CBool(value), 1, 0)
             Dim s As String = Convert.ToString(value).Trim()
@@ -309,17 +297,17 @@ Namespace FarPoint.Win.Spread.CellType
             Return st = 1
         End Function
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
 
-        Public Overrides ReadOnly Property ActsOnClick As Boolean
+        Protected Friend Overrides ReadOnly Property ActsOnClick As Boolean
             Get
                 Return True
             End Get
         End Property
 
-        Public Overrides Function OnClick(value As Object) As Object
+        Protected Friend Overrides Function OnClick(value As Object) As Object
             Dim st As Integer = StateOf(value)
             If ThreeState Then
                 Return If(st = 0, CObj(1), If(st = 1, CObj(2), CObj(0)))
@@ -327,11 +315,11 @@ Namespace FarPoint.Win.Spread.CellType
             Return st <> 1
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             Dim st As Integer = StateOf(value)
             Dim pic As Image = If(st = 1, Picture.True, If(st = 2, Picture.Indeterminate, Picture.False))
             Dim box As Integer = Math.Min(13, Math.Max(6, r.Height - 4))
-            Dim cap As String = If(st = 1 AndAlso TextTrue IsNot Nothing, TextTrue, If(st = 0 AndAlso TextFalse IsNot Nothing, TextFalse, Caption))
+            Dim cap As String = Caption
             Dim x As Integer
             If String.IsNullOrEmpty(cap) Then
                 x = r.Left + (r.Width - box) \ 2
@@ -359,21 +347,17 @@ Namespace FarPoint.Win.Spread.CellType
     Public Class ComboBoxCellType
         Inherits BaseCellType
         Public Property Items As String() = New String() {}
-        Public Property ItemData As String()
         Public Property Editable As Boolean
         Public Property AllowEditorVerticalAlign As Boolean
         Public Property ButtonAlign As FarPoint.Win.ButtonAlign
-        Public Property MaxDrop As Integer = 8
-        Public Property ListWidth As Integer
 
-        Public Overrides Function CreateEditor() As Control
-            Dim cb As New ComboBox With {.DropDownStyle = If(Editable, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList), .MaxDropDownItems = Math.Max(1, MaxDrop), .IntegralHeight = False}
+        Protected Friend Overrides Function CreateEditor() As Control
+            Dim cb As New ComboBox With {.DropDownStyle = If(Editable, ComboBoxStyle.DropDown, ComboBoxStyle.DropDownList), .IntegralHeight = False}
             If Items IsNot Nothing Then cb.Items.AddRange(Items.Select(Function(s) CObj(If(s, ""))).ToArray())
-            If ListWidth > 0 Then cb.DropDownWidth = ListWidth
             Return cb
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             Dim bw As Integer = If(isActive, Math.Min(16, r.Width \ 3), 0)
             If bw > 0 Then
                 Dim br As Rectangle = If(ButtonAlign = FarPoint.Win.ButtonAlign.Left, New Rectangle(r.Left, r.Top, bw, r.Height), New Rectangle(r.Right - bw - 1, r.Top, bw, r.Height - 1))
@@ -387,23 +371,21 @@ Namespace FarPoint.Win.Spread.CellType
     Public Class ButtonCellType
         Inherits BaseCellType
         Public Property Text As String
-        Public Property TextDown As String
         Public Property ButtonColor As Color = SystemColors.Control
         Public Property ButtonColor2 As Color
         Public Property TextColor As Color = SystemColors.ControlText
-        Public Property Picture As Image
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
 
-        Public Overrides ReadOnly Property ActsOnClick As Boolean
+        Protected Friend Overrides ReadOnly Property ActsOnClick As Boolean
             Get
                 Return True
             End Get
         End Property
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             Dim br As New Rectangle(r.Left + 1, r.Top + 1, Math.Max(1, r.Width - 3), Math.Max(1, r.Height - 3))
             Using b As New SolidBrush(If(ButtonColor.IsEmpty, SystemColors.Control, ButtonColor))
                 g.FillRectangle(b, br)
@@ -425,11 +407,11 @@ Namespace FarPoint.Win.Spread.CellType
             Return MyBase.Format(value)
         End Function
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             Dim img As Image = TryCast(value, Image)
             If img Is Nothing AndAlso TypeOf value Is Byte() Then
                 Try
@@ -452,11 +434,11 @@ Namespace FarPoint.Win.Spread.CellType
             Return ""
         End Function
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
         End Sub
     End Class
 
@@ -478,17 +460,17 @@ Namespace FarPoint.Win.Spread.CellType
             Return MyBase.Format(value)
         End Function
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
 
-        Public Overrides ReadOnly Property ActsOnClick As Boolean
+        Protected Friend Overrides ReadOnly Property ActsOnClick As Boolean
             Get
                 Return True
             End Get
         End Property
 
-        Public Overrides Function OnClick(value As Object) As Object
+        Protected Friend Overrides Function OnClick(value As Object) As Object
             Using dlg As New ColorDialog With {.AllowFullOpen = AllowFullOpen}
                 If TypeOf value Is Color Then dlg.Color = CType(value, Color)
                 If dlg.ShowDialog() = DialogResult.OK Then Return dlg.Color
@@ -496,7 +478,7 @@ Namespace FarPoint.Win.Spread.CellType
             Return value
         End Function
 
-        Public Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
+        Protected Friend Overrides Sub PaintCell(g As Graphics, r As Rectangle, value As Object, text As String, foreColor As Color, font As Font, hAlign As CellHorizontalAlignment, vAlign As CellVerticalAlignment, isActive As Boolean)
             Dim bw As Integer = If(BoxWidth > 0, BoxWidth, r.Height - 4)
             If TypeOf value Is Color Then
                 Using b As New SolidBrush(CType(value, Color))
@@ -512,7 +494,7 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits BaseCellType
         Public Property FormatString As String
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Friend Overrides Function CreateEditor() As Control
             Return Nothing
         End Function
     End Class

@@ -18,21 +18,6 @@ Namespace FarPoint.Win.Spread
         Friend Sub New(owner As FpSpread)
             Me.Owner = owner
         End Sub
-        Public ReadOnly Property Sheets As SheetViewCollection
-            Get
-                Return Owner.Sheets
-            End Get
-        End Property
-        Public ReadOnly Property ActiveSheet As SheetView
-            Get
-                Return Owner.ActiveSheet
-            End Get
-        End Property
-        Public ReadOnly Property Control As FpSpread
-            Get
-                Return Owner
-            End Get
-        End Property
         Public Property TextTipAppearance As TipAppearance
             Get
                 Return Owner.TextTipAppearance
@@ -58,11 +43,6 @@ Namespace FarPoint.Win.Spread
             Me.View = view : Me.Row = row : Me.Column = column : Me.X = x : Me.Y = y
             Me.Button = button : Me.ColumnHeader = columnHeader : Me.RowHeader = rowHeader
         End Sub
-        Public Sub New(view As SpreadView, row As Integer, column As Integer, x As Integer, y As Integer, button As MouseButtons, columnHeader As Boolean, rowHeader As Boolean, columnFooter As Boolean)
-            Me.New(view, row, column, x, y, button, columnHeader, rowHeader)
-            Me.ColumnFooter = columnFooter
-        End Sub
-        Public ReadOnly Property ColumnFooter As Boolean
     End Class
     Public Delegate Sub CellClickEventHandler(sender As Object, e As CellClickEventArgs)
 
@@ -124,17 +104,6 @@ Namespace FarPoint.Win.Spread
         End Sub
     End Class
     Public Delegate Sub TopChangeEventHandler(sender As Object, e As TopChangeEventArgs)
-
-    Public Class LeftChangeEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property ColumnViewportIndex As Integer
-        Public ReadOnly Property OldLeft As Integer
-        Public ReadOnly Property NewLeft As Integer
-        Public Sub New(columnViewportIndex As Integer, oldLeft As Integer, newLeft As Integer)
-            Me.ColumnViewportIndex = columnViewportIndex : Me.OldLeft = oldLeft : Me.NewLeft = newLeft
-        End Sub
-    End Class
-    Public Delegate Sub LeftChangeEventHandler(sender As Object, e As LeftChangeEventArgs)
 
     Public Class TextTipFetchEventArgs
         Inherits EventArgs

@@ -8,7 +8,6 @@ Namespace FarPoint.Win.Spread
 
     Public Class TabStripInfo
         Public Property ButtonPolicy As TabStripButtonPolicy
-        Public Property DefaultSheetTab As Object
     End Class
 
     <DefaultEvent("CellClick")>
@@ -62,20 +61,15 @@ Namespace FarPoint.Win.Spread
         Public Event ButtonClicked As EditorNotifyEventHandler
         Public Event EditChange As EditorNotifyEventHandler
         Public Event ComboCloseUp As EditorNotifyEventHandler
-        Public Event ComboDropDown As EditorNotifyEventHandler
-        Public Event ComboSelChange As EditorNotifyEventHandler
         Public Event Change As ChangeEventHandler
         Public Event EnterCell As EnterCellEventHandler
         Public Event LeaveCell As LeaveCellEventHandler
         Public Event ActiveSheetChanged As EventHandler
-        Public Event ActiveSheetChanging As EventHandler
         Public Event TopChange As TopChangeEventHandler
-        Public Event LeftChange As LeftChangeEventHandler
         Public Event TextTipFetch As TextTipFetchEventHandler
         Public Event SheetTabClick As SheetTabClickEventHandler
         Public Event SheetTabDoubleClick As SheetTabDoubleClickEventHandler
         Public Event DialogKey As DialogKeyEventHandler
-        Public Event EditModeOn As EventHandler
         Public Event EditModeOff As EventHandler
         Public Event SelectionChanged As SelectionChangedEventHandler
 #End Region
@@ -106,13 +100,8 @@ Namespace FarPoint.Win.Spread
         Public Property AllowDragDrop As Boolean
         Public Property AllowSheetMove As Boolean
         Public Property AllowUserFormulas As Boolean
-        Public Property AllowColumnMove As Boolean
-        Public Property AllowCellOverflow As Boolean
         Public Property PaintActiveCellInSelection As Boolean
         Public Property BorderCollapse As BorderCollapse
-        Public Property ScrollBarTrackPolicy As Integer
-        Public Property ColumnSplitBoxPolicy As Integer
-        Public Property RowSplitBoxPolicy As Integer
         Public Property TextTipDelay As Integer
             Get
                 Return tipTimer.Interval
@@ -178,11 +167,6 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Public ReadOnly Property HorizontalScrollBarHeight As Integer
-            Get
-                Return SystemInformation.HorizontalScrollBarHeight
-            End Get
-        End Property
 
 
         Public Property ActiveSheetIndex As Integer
@@ -193,7 +177,6 @@ Namespace FarPoint.Win.Spread
                 If value < 0 OrElse value >= _sheets.Count Then Return
                 If value = _activeIndex Then Return
                 EndEdit(True)
-                RaiseEvent ActiveSheetChanging(Me, EventArgs.Empty)
                 _activeIndex = value
                 RelayoutAndPaint()
                 RaiseEvent ActiveSheetChanged(Me, EventArgs.Empty)
@@ -559,7 +542,6 @@ Namespace FarPoint.Win.Spread
                 s.LeftColumn = Math.Max(0, Math.Min(left, Math.Max(0, s.ColumnCount - 1)))
                 UpdateScrollBars()
                 Invalidate()
-                If s.LeftColumn <> old Then RaiseEvent LeftChange(Me, New LeftChangeEventArgs(0, old, s.LeftColumn))
             End If
         End Sub
 
@@ -583,22 +565,12 @@ Namespace FarPoint.Win.Spread
             Return If(Sheet Is Nothing, 0, Sheet.TopRow)
         End Function
 
-        Public Function GetViewportLeftColumn(columnViewportIndex As Integer) As Integer
-            Return If(Sheet Is Nothing, 0, Sheet.LeftColumn)
-        End Function
 
         Public Function GetViewportBottomRow(rowViewportIndex As Integer) As Integer
             Dim s = Sheet
             If s Is Nothing Then Return 0
             Dim last = VisibleRows(s, CellsRect()).LastOrDefault()
             Return If(last Is Nothing, s.TopRow, last.Item1)
-        End Function
-
-        Public Function GetViewportRightColumn(columnViewportIndex As Integer) As Integer
-            Dim s = Sheet
-            If s Is Nothing Then Return 0
-            Dim last = VisibleColumns(s, CellsRect()).LastOrDefault()
-            Return If(last Is Nothing, s.LeftColumn, last.Item1)
         End Function
 
         ''' <summary>Only one viewport is kept; the call is accepted.</summary>
@@ -1277,13 +1249,13 @@ Namespace FarPoint.Win.Spread
 
 #Region "Editing"
         ''' <summary>True while a cell is being edited.</summary>
-        Public ReadOnly Property EditMode As Boolean
+        Friend ReadOnly Property EditMode As Boolean
             Get
                 Return editor IsNot Nothing
             End Get
         End Property
 
-        Public ReadOnly Property EditingControl As Control
+        Friend ReadOnly Property EditingControl As Control
             Get
                 Return editor
             End Get
@@ -1327,17 +1299,12 @@ Namespace FarPoint.Win.Spread
             Dim combo = TryCast(ed, ComboBox)
             If combo IsNot Nothing Then
                 AddHandler combo.DropDownClosed, AddressOf ComboClosed
-                AddHandler combo.SelectionChangeCommitted, Sub(o, ev) RaiseEvent ComboSelChange(Me, New EditorNotifyEventArgs(GetRootWorkbook(), editor, editRow, editCol))
             End If
             ed.Focus()
             If tb IsNot Nothing Then
                 If initial IsNot Nothing Then tb.SelectionStart = tb.Text.Length Else tb.SelectAll()
             End If
-            RaiseEvent EditModeOn(Me, EventArgs.Empty)
-            If combo IsNot Nothing Then
-                RaiseEvent ComboDropDown(Me, New EditorNotifyEventArgs(GetRootWorkbook(), combo, r, c))
-                combo.DroppedDown = True
-            End If
+            If combo IsNot Nothing Then combo.DroppedDown = True
             Invalidate()
         End Sub
 
@@ -1421,11 +1388,6 @@ Namespace FarPoint.Win.Spread
             RaiseEvent ComboCloseUp(Me, New EditorNotifyEventArgs(GetRootWorkbook(), ed, r, c))
         End Sub
 
-        ''' <summary>Ends cell editing; with commit the editor's text goes into the cell and Change is raised.</summary>
-        Public Sub StopCellEditing()
-            EndEdit(True)
-        End Sub
-
         Private Sub EndEdit(commit As Boolean, Optional fromCombo As Boolean = False)
             Dim ed = editor
             If ed Is Nothing Then Return
@@ -1495,14 +1457,6 @@ Namespace FarPoint.Win.Spread
             Return True
         End Function
 
-        Public Function OpenExcel(fileName As String) As Boolean
-            Dim s = ActiveSheet
-            If s Is Nothing Then
-                s = New SheetView()
-                _sheets.Add(s)
-            End If
-            Return s.OpenExcel(fileName, 0)
-        End Function
 #End Region
 
         Protected Overrides Sub OnFontChanged(e As EventArgs)

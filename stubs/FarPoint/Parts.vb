@@ -76,16 +76,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property Formula As String
-            Get
-                Dim o = Own
-                Return If(o Is Nothing, "", If(o.Formula, ""))
-            End Get
-            Set(value As String)
-                ForEachCell(Sub(cd) cd.Formula = value)
-            End Set
-        End Property
-
         Public Property Tag As Object
             Get
                 Dim o = Own
@@ -197,26 +187,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property StyleName As String
-            Get
-                Dim o = Own
-                Return If(o Is Nothing, Nothing, o.StyleName)
-            End Get
-            Set(value As String)
-                ForEachCell(Sub(cd) cd.StyleName = value)
-            End Set
-        End Property
-
-        Public Property VisualStyles As FarPoint.Win.VisualStyles
-            Get
-                Dim o = Own
-                Return If(o Is Nothing, FarPoint.Win.VisualStyles.Auto, o.VisualStyles)
-            End Get
-            Set(value As FarPoint.Win.VisualStyles)
-                ForEachCell(Sub(cd) cd.VisualStyles = value)
-            End Set
-        End Property
-
         Public Property ColumnSpan As Integer
             Get
                 Dim s = Sheet.AnchoredSpan(Area, R1, C1)
@@ -251,14 +221,6 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Public Property Value2 As Object
-            Get
-                Return Value
-            End Get
-            Set(value As Object)
-                Me.Value = value
-            End Set
-        End Property
     End Class
 
     Public Class Cells
@@ -396,16 +358,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property MergePolicy As MergePolicy
-            Get
-                Dim a = Data(I1, False)
-                Return If(a Is Nothing, MergePolicy.None, a.MergePolicy)
-            End Get
-            Set(value As MergePolicy)
-                Each_(Sub(a) a.MergePolicy = value)
-            End Set
-        End Property
-
         Public Property CellType As ICellType
             Get
                 Dim s = OwnStyle
@@ -508,27 +460,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        ''' <summary>Width the column needs to show its longest text (header included).</summary>
-        Public Function GetPreferredWidth() As Single
-            If I1 < 0 Then Return Width
-            Dim w As Integer = 10
-            Using bmp As New Bitmap(1, 1), g As Graphics = Graphics.FromImage(bmp)
-                Dim f As Font = If(Sheet.Owner IsNot Nothing, Sheet.Owner.Font, Control.DefaultFont)
-                For r As Integer = 0 To Sheet.RowCount - 1
-                    Dim t As String = Sheet.TextAt(SheetArea.Cells, r, I1)
-                    If t <> "" Then w = Math.Max(w, TextRenderer.MeasureText(g, t, If(Sheet.EffectiveFont(SheetArea.Cells, r, I1), f)).Width + 4)
-                Next
-                For r As Integer = 0 To Sheet.HeaderRowAxis.Count - 1
-                    Dim t As String = Sheet.ColumnHeaderText(r, I1)
-                    If t <> "" Then w = Math.Max(w, TextRenderer.MeasureText(g, t, f).Width + 4)
-                Next
-            End Using
-            Return w
-        End Function
-
-        Public Sub Remove()
-            If I1 >= 0 Then Sheet.RemoveColumns(I1, I2 - I1 + 1)
-        End Sub
     End Class
 
     Public Class Columns
@@ -586,26 +517,12 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Public Property Count As Integer
+        Public ReadOnly Property Count As Integer
             Get
                 Return sheet.ColsOf(area).Count
             End Get
-            Set(value As Integer)
-                If area = SheetArea.RowHeader Then
-                    sheet.RowHeader.ColumnCount = value
-                Else
-                    sheet.ColumnCount = value
-                End If
-            End Set
         End Property
 
-        Public Sub Add(index As Integer, count As Integer)
-            sheet.AddColumns(index, count)
-        End Sub
-
-        Public Sub Remove(index As Integer, count As Integer)
-            sheet.RemoveColumns(index, count)
-        End Sub
 
         Public Function GetEnumerator() As IEnumerator(Of Column) Implements IEnumerable(Of Column).GetEnumerator
             Return Enumerable.Range(0, Count).Select(Function(i) New Column(sheet, area, i, i)).GetEnumerator()
@@ -684,23 +601,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property Label As String
-            Get
-                If I1 < 0 Then Return ""
-                Return Sheet.RowHeaderText(I1, Sheet.RowHeaderColAxis.Count - 1)
-            End Get
-            Set(value As String)
-                Each_(Sub(a) a.Label = value)
-                If I1 >= 0 AndAlso Sheet.RowHeaderColAxis.Count > 0 Then
-                    Dim labelCol As Integer = If(Sheet.RowHeader.AutoTextIndex >= 0, Sheet.RowHeader.AutoTextIndex, Sheet.RowHeaderColAxis.Count - 1)
-                    For i As Integer = I1 To Math.Min(I2, Sheet.RowAxis.Count - 1)
-                        Dim cd = Sheet.CellAt(SheetArea.RowHeader, i, labelCol, False)
-                        If cd IsNot Nothing Then cd.Value = Nothing
-                    Next
-                End If
-            End Set
-        End Property
-
         Public Property Tag As Object
             Get
                 Dim a = Data(I1, False)
@@ -708,26 +608,6 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(value As Object)
                 Each_(Sub(a) a.Tag = value)
-            End Set
-        End Property
-
-        Public Property Resizable As Boolean
-            Get
-                Dim a = Data(I1, False)
-                Return a Is Nothing OrElse a.Resizable
-            End Get
-            Set(value As Boolean)
-                Each_(Sub(a) a.Resizable = value)
-            End Set
-        End Property
-
-        Public Property CellType As ICellType
-            Get
-                Dim s = OwnStyle
-                Return If(s Is Nothing, Nothing, s.CellType)
-            End Get
-            Set(value As ICellType)
-                EachStyle(Sub(s) s.CellType = value)
             End Set
         End Property
 
@@ -813,24 +693,11 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property StyleName As String
-            Get
-                Dim s = OwnStyle
-                Return If(s Is Nothing, Nothing, s.StyleName)
-            End Get
-            Set(value As String)
-                EachStyle(Sub(s) s.StyleName = value)
-            End Set
-        End Property
-
         Public Function GetPreferredHeight() As Single
             If Area <> SheetArea.Cells OrElse I1 < 0 Then Return Height
             Return Sheet.GetPreferredRowHeight(I1)
         End Function
 
-        Public Sub Remove()
-            If I1 >= 0 Then Sheet.RemoveRows(I1, I2 - I1 + 1)
-        End Sub
     End Class
 
     Public Class Rows
@@ -881,13 +748,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Sub Add(index As Integer, count As Integer)
-            sheet.AddRows(index, count)
-        End Sub
-
-        Public Sub Remove(index As Integer, count As Integer)
-            sheet.RemoveRows(index, count)
-        End Sub
 
         Public Function GetEnumerator() As IEnumerator(Of Row) Implements IEnumerable(Of Row).GetEnumerator
             Return Enumerable.Range(0, Count).Select(Function(i) New Row(sheet, area, i, i)).GetEnumerator()
@@ -914,7 +774,7 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Property AutoText As HeaderAutoText = HeaderAutoText.Letters
-        Public Property AutoTextIndex As Integer = -1
+        Friend AutoTextIndex As Integer = -1
         Public Property RowCount As Integer
             Get
                 Return sheet.HeaderRowAxis.Count
@@ -956,7 +816,7 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Property AutoText As HeaderAutoText = HeaderAutoText.Numbers
-        Public Property AutoTextIndex As Integer = -1
+        Friend AutoTextIndex As Integer = -1
         Public Property ColumnCount As Integer
             Get
                 Return sheet.RowHeaderColAxis.Count
@@ -989,7 +849,7 @@ Namespace FarPoint.Win.Spread
         End Sub
         Public Property DefaultStyle As StyleInfo
         Private _visible As Boolean
-        Public Property Visible As Boolean
+        Friend Property Visible As Boolean
             Get
                 Return _visible
             End Get
@@ -997,18 +857,13 @@ Namespace FarPoint.Win.Spread
                 _visible = value : sheet.Touch()
             End Set
         End Property
-        Public Property RowCount As Integer
+        Friend Property RowCount As Integer
             Get
                 Return sheet.FooterRowAxis.Count
             End Get
             Set(value As Integer)
                 sheet.FooterRowAxis.Count = Math.Max(0, value) : sheet.Touch()
             End Set
-        End Property
-        Public ReadOnly Property Cells As Cells
-            Get
-                Return New Cells(sheet, SheetArea.ColumnFooter)
-            End Get
         End Property
         Public ReadOnly Property Rows As Rows
             Get
@@ -1024,7 +879,6 @@ Namespace FarPoint.Win.Spread
 
     Public Class FilterBar
         Public Property DefaultStyle As StyleInfo
-        Public Property Visible As Boolean
     End Class
 
     ''' <summary>The sheets of a control.</summary>
@@ -1050,24 +904,10 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Default Public ReadOnly Property Item(name As String) As SheetView
-            Get
-                Return items.FirstOrDefault(Function(s) s.SheetName = name)
-            End Get
-        End Property
-
-        Public Property Count As Integer
+        Public ReadOnly Property Count As Integer
             Get
                 Return items.Count
             End Get
-            Set(value As Integer)
-                While items.Count < value
-                    Add(New SheetView("Sheet" & (items.Count + 1).ToString()))
-                End While
-                While items.Count > value
-                    RemoveAt(items.Count - 1)
-                End While
-            End Set
         End Property
 
         Public Function Add(sheet As SheetView) As Integer
@@ -1082,38 +922,15 @@ Namespace FarPoint.Win.Spread
             Next
         End Sub
 
-        Public Sub Insert(index As Integer, sheet As SheetView)
+        Friend Sub Insert(index As Integer, sheet As SheetView)
             If sheet Is Nothing Then Return
             items.Insert(Math.Max(0, Math.Min(index, items.Count)), sheet)
             sheet.Owner = owner
             owner.SheetsChanged()
         End Sub
 
-        Public Sub Remove(sheet As SheetView)
-            If items.Remove(sheet) Then
-                sheet.Owner = Nothing
-                owner.SheetsChanged()
-            End If
-        End Sub
-
-        Public Sub RemoveAt(index As Integer)
-            Remove(items(index))
-        End Sub
-
-        Public Sub Clear()
-            For Each s In items
-                s.Owner = Nothing
-            Next
-            items.Clear()
-            owner.SheetsChanged()
-        End Sub
-
-        Public Function IndexOf(sheet As SheetView) As Integer
+        Friend Function IndexOf(sheet As SheetView) As Integer
             Return items.IndexOf(sheet)
-        End Function
-
-        Public Function Contains(sheet As SheetView) As Boolean
-            Return items.Contains(sheet)
         End Function
 
         Public Function GetEnumerator() As IEnumerator(Of SheetView) Implements IEnumerable(Of SheetView).GetEnumerator

@@ -43,14 +43,6 @@ Namespace FarPoint.Win.Spread
         End Sub
     End Class
 
-    Public Class BestFitColumnRule
-        Inherits SmartPrintRule
-        Public Property ResetOption As ResetOption
-        Public Sub New(resetOption As ResetOption)
-            Me.ResetOption = resetOption
-        End Sub
-    End Class
-
     Public Class SmartPrintRulesCollection
         Inherits List(Of SmartPrintRule)
     End Class
@@ -60,7 +52,6 @@ Namespace FarPoint.Win.Spread
         Public Property HardMarginX As Single
         Public Property HardMarginY As Single
         Public Property SupportColor As Boolean
-        Public Property PaperSize As PaperSize
     End Class
 
     Public Class PrintInfo
@@ -81,7 +72,7 @@ Namespace FarPoint.Win.Spread
         Public Property ShowPrintDialog As Boolean
         Public Property Centering As Centering
         Public Property ShowColumnHeader As PrintHeader = PrintHeader.Show
-        Public Property ShowRowHeader As PrintHeader = PrintHeader.Hide
+        Public Property ShowRowHeader As PrintHeader = PrintHeader.Show
         Public Property ColumnHeader As PrintHeader
             Get
                 Return ShowColumnHeader
@@ -107,15 +98,6 @@ Namespace FarPoint.Win.Spread
         Public Property NoPrinterSetting As NoPrinterPrintInfo
         Public Property PageOrder As PrintPageOrder
         Public Property PdfSecurity As Object
-        Public Property JobName As String
-        Public Property ColStart As Integer
-        Public Property ColEnd As Integer
-        Public Property RowStart As Integer
-        Public Property RowEnd As Integer
-        Public Property PageStart As Integer = -1
-        Public Property PageEnd As Integer = -1
-        Public Property Opacity As Integer = 255
-        Public Property PaperSize As PaperSize
     End Class
 
     ''' <summary>Prints one sheet: paginates rows (and columns when they don't fit) and draws the cells.</summary>
@@ -135,12 +117,24 @@ Namespace FarPoint.Win.Spread
 
         Public Sub Print(showDialog As Boolean)
             Using doc As New PrintDocument()
-                doc.DocumentName = If(info.JobName, sheet.SheetName)
+                doc.DocumentName = sheet.SheetName
                 If Not String.IsNullOrEmpty(info.Printer) Then doc.PrinterSettings.PrinterName = info.Printer
                 If info.Orientation = PrintOrientation.Landscape Then doc.DefaultPageSettings.Landscape = True
                 If info.Orientation = PrintOrientation.Portrait Then doc.DefaultPageSettings.Landscape = False
-                If info.PaperSize IsNot Nothing Then doc.DefaultPageSettings.PaperSize = info.PaperSize
                 doc.DefaultPageSettings.Margins = New Margins(info.Margin.Left, info.Margin.Right, info.Margin.Top, info.Margin.Bottom)
+                ' smart print: turn the page when the columns don't fit its width upright
+                If info.UseSmartPrint AndAlso info.Orientation <> PrintOrientation.Portrait AndAlso info.SmartPrintRules.OfType(Of LandscapeRule)().Any() Then
+                    Dim totalW As Integer = 0
+                    For c As Integer = 0 To sheet.ColumnCount - 1
+                        totalW += sheet.ColAxis.ShownSize(c)
+                    Next
+                    Try
+                        Dim ps = doc.DefaultPageSettings.PaperSize
+                        Dim upright As Integer = Math.Min(ps.Width, ps.Height) - info.Margin.Left - info.Margin.Right
+                        If totalW > upright Then doc.DefaultPageSettings.Landscape = True
+                    Catch ex As InvalidPrinterException
+                    End Try
+                End If
                 If showDialog OrElse info.ShowPrintDialog Then
                     Using dlg As New PrintDialog With {.Document = doc, .UseEXDialog = True}
                         If dlg.ShowDialog() <> DialogResult.OK Then Return
@@ -160,6 +154,15 @@ Namespace FarPoint.Win.Spread
 
         Private Function HeaderRows() As Integer
             Return If(sheet.ColumnHeader.Visible AndAlso info.ShowColumnHeader <> PrintHeader.Hide, sheet.HeaderRowAxis.Count, 0)
+        End Function
+
+        Private Function RowHeaderWidth() As Integer
+            If Not sheet.RowHeader.Visible OrElse info.ShowRowHeader = PrintHeader.Hide Then Return 0
+            Dim w As Integer = 0
+            For c As Integer = 0 To sheet.RowHeaderColAxis.Count - 1
+                w += sheet.RowHeaderColAxis.ShownSize(c)
+            Next
+            Return w
         End Function
 
         Private Function HeaderHeight() As Single
@@ -186,7 +189,7 @@ Namespace FarPoint.Win.Spread
             scale = info.ZoomFactor
             If info.UseSmartPrint AndAlso totalW > 0 Then
                 Dim sr = info.SmartPrintRules.OfType(Of ScaleRule)().FirstOrDefault()
-                Dim fit As Single = bounds.Width * Math.Max(1, info.SmartPrintPagesWide) / totalW
+                Dim fit As Single = bounds.Width * Math.Max(1, info.SmartPrintPagesWide) / (totalW + RowHeaderWidth())
                 If sr IsNot Nothing Then
                     scale = Math.Min(sr.StartFactor, Math.Max(sr.EndFactor, fit))
                 Else
@@ -195,7 +198,7 @@ Namespace FarPoint.Win.Spread
             End If
             If scale <= 0 Then scale = 1
             Dim availH As Single = bounds.Height / scale - HeaderHeight() - PageHeaderHeight(g) / scale
-            Dim availW As Single = bounds.Width / scale
+            Dim availW As Single = bounds.Width / scale - RowHeaderWidth()
             ' column bands
             Dim bands As New List(Of Tuple(Of Integer, Integer))
             Dim c0 As Integer = 0, w As Single = 0
@@ -292,7 +295,8 @@ Namespace FarPoint.Win.Spread
             DrawPageHeader(g, bounds, pageIndex + 1, pages.Count)
             Dim top As Single = bounds.Top + PageHeaderHeight(g)
             Dim state = g.Save()
-            Dim totalW As Single = 0
+            Dim rhw As Integer = RowHeaderWidth()
+            Dim totalW As Single = rhw
             For c As Integer = p.Item3 To p.Item4
                 totalW += sheet.ColAxis.ShownSize(c)
             Next
@@ -304,7 +308,11 @@ Namespace FarPoint.Win.Spread
             For hr As Integer = 0 To HeaderRows() - 1
                 Dim h As Integer = sheet.HeaderRowAxis.ShownSize(hr)
                 If h = 0 Then Continue For
-                Dim x As Integer = 0
+                If rhw > 0 Then
+                    g.FillRectangle(Brushes.Gainsboro, 0, y, rhw, h)
+                    g.DrawRectangle(Pens.Gray, 0, y, rhw, h)
+                End If
+                Dim x As Integer = rhw
                 For c As Integer = p.Item3 To p.Item4
                     Dim w As Integer = sheet.ColAxis.ShownSize(c)
                     If w = 0 Then Continue For
@@ -319,7 +327,19 @@ Namespace FarPoint.Win.Spread
             For r As Integer = p.Item1 To p.Item2
                 Dim h As Integer = sheet.RowAxis.ShownSize(r)
                 If h = 0 Then Continue For
-                Dim x As Integer = 0
+                If rhw > 0 Then
+                    Dim hx As Integer = 0
+                    For hc As Integer = 0 To sheet.RowHeaderColAxis.Count - 1
+                        Dim hw As Integer = sheet.RowHeaderColAxis.ShownSize(hc)
+                        If hw = 0 Then Continue For
+                        Dim hrc As New Rectangle(hx, y, hw, h)
+                        g.FillRectangle(Brushes.Gainsboro, hrc)
+                        g.DrawRectangle(Pens.Gray, hrc)
+                        CellType.BaseCellType.DrawText(g, hrc, sheet.RowHeaderText(r, hc), Color.Black, font, CellHorizontalAlignment.Center, CellVerticalAlignment.Center, False, False)
+                        hx += hw
+                    Next
+                End If
+                Dim x As Integer = rhw
                 For c As Integer = p.Item3 To p.Item4
                     Dim w As Integer = sheet.ColAxis.ShownSize(c)
                     If w = 0 Then Continue For

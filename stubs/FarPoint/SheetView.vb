@@ -94,9 +94,7 @@ Namespace FarPoint.Win.Spread
         Public Property FrozenColumnCount As Integer
         Public Property FrozenRowCount As Integer
         Public Property PrintInfo As New PrintInfo()
-        Public Property SelectionBackColor As Color = Color.FromArgb(100, 153, 201, 239)
-        Public Property LockBackColor As Color = Color.Empty
-        Public Property LockForeColor As Color = Color.Empty
+        Friend SelectionBackColor As Color = Color.FromArgb(100, 153, 201, 239)
         Public Property TextTipAppearance As TipAppearance
 
         Public Property DefaultStyle As StyleInfo
@@ -190,11 +188,6 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Public ReadOnly Property NonEmptyColumnCount As Integer
-            Get
-                Return GetLastNonEmptyColumn(NonEmptyItemFlag.Data) + 1
-            End Get
-        End Property
 #End Region
 
 #Region "Collections"
@@ -406,7 +399,7 @@ Namespace FarPoint.Win.Spread
         End Function
 
         Friend Function EffectiveTextIndent(area As SheetArea, r As Integer, c As Integer) As Integer
-            Dim v = Resolve(area, r, c, Function(sd) If(sd.TextIndent.HasValue, CObj(sd.TextIndent.Value), Nothing), Function(si) If(si.TextIndent > 0, CObj(si.TextIndent), Nothing))
+            Dim v = Resolve(area, r, c, Function(sd) If(sd.TextIndent.HasValue, CObj(sd.TextIndent.Value), Nothing), Function(si) Nothing)
             Return If(v Is Nothing, 0, CInt(v))
         End Function
 
@@ -491,38 +484,11 @@ Namespace FarPoint.Win.Spread
             SetValueAt(SheetArea.Cells, row, column, value)
         End Sub
 
-        Public Sub SetValue(row As Integer, column As Integer, value As Object, ignoreFormulas As Boolean)
-            SetValueAt(SheetArea.Cells, row, column, value)
-        End Sub
 
         Public Function GetTag(row As Integer, column As Integer) As Object
             Dim cd = CellAt(SheetArea.Cells, row, column, False)
             Return If(cd Is Nothing, Nothing, cd.Tag)
         End Function
-
-        Public Sub SetTag(row As Integer, column As Integer, value As Object)
-            Dim cd = CellAt(SheetArea.Cells, row, column, True)
-            If cd IsNot Nothing Then cd.Tag = value
-        End Sub
-
-        Public Function GetNote(row As Integer, column As Integer) As String
-            Dim cd = CellAt(SheetArea.Cells, row, column, False)
-            Return If(cd Is Nothing, Nothing, cd.Note)
-        End Function
-
-        Public Sub SetNote(row As Integer, column As Integer, value As String)
-            Dim cd = CellAt(SheetArea.Cells, row, column, True)
-            If cd IsNot Nothing Then cd.Note = value : Touch()
-        End Sub
-
-        Public Function GetCellType(row As Integer, column As Integer) As ICellType
-            Return EffectiveCellType(SheetArea.Cells, row, column)
-        End Function
-
-        Public Sub SetCellType(row As Integer, column As Integer, value As ICellType)
-            Dim cd = CellAt(SheetArea.Cells, row, column, True)
-            If cd IsNot Nothing Then cd.CellType = value : Touch()
-        End Sub
 
         Public Sub SetStyleInfo(row As Integer, column As Integer, style As StyleInfo)
             Dim cd = CellAt(SheetArea.Cells, row, column, True)
@@ -617,9 +583,6 @@ Namespace FarPoint.Win.Spread
             Touch()
         End Sub
 
-        Public Sub ClearRange(row As Integer, column As Integer, rowCount As Integer, columnCount As Integer)
-            ClearRange(row, column, rowCount, columnCount, False)
-        End Sub
 
         ''' <summary>The first cell after startCell (or from the start) whose Tag equals the tag; Nothing when none.</summary>
         Public Function GetCellFromTag(startCell As Cell, tag As String) As Cell
@@ -683,7 +646,7 @@ Namespace FarPoint.Win.Spread
             Touch()
         End Sub
 
-        Public Sub RemoveColumns(column As Integer, count As Integer)
+        Friend Sub RemoveColumns(column As Integer, count As Integer)
             If count <= 0 OrElse column < 0 OrElse column >= ColAxis.Count Then Return
             count = Math.Min(count, ColAxis.Count - column)
             ColAxis.Remove(column, count)
@@ -727,23 +690,10 @@ Namespace FarPoint.Win.Spread
             If ax IsNot Nothing Then ax.Size = width : Touch()
         End Sub
 
-        Public Function GetRowHeight(row As Integer) As Integer
-            Return CInt(RowAxis.Size(row))
-        End Function
-
-        Public Function GetColumnWidth(column As Integer) As Integer
-            Return CInt(ColAxis.Size(column))
-        End Function
-
         Public Sub SetColumnMerge(column As Integer, policy As MergePolicy)
             Dim ax = ColAxis.Item(column, True)
             If ax IsNot Nothing Then ax.MergePolicy = policy : Touch()
         End Sub
-
-        Public Function GetColumnMerge(column As Integer) As MergePolicy
-            Dim ax = ColAxis.Item(column, False)
-            Return If(ax Is Nothing, MergePolicy.None, ax.MergePolicy)
-        End Function
 
         Public Sub SetRowPageBreak(row As Integer, value As Boolean)
             Dim ax = RowAxis.Item(row, True)
@@ -875,7 +825,7 @@ Namespace FarPoint.Win.Spread
             SetSpan(SheetArea.RowHeader, row, column, rowCount, columnCount)
         End Sub
 
-        Public Sub RemoveSpanCell(row As Integer, column As Integer)
+        Friend Sub RemoveSpanCell(row As Integer, column As Integer)
             SpanList(SheetArea.Cells).RemoveAll(Function(s) s.Row = row AndAlso s.Column = column)
             Touch()
         End Sub
@@ -917,13 +867,6 @@ Namespace FarPoint.Win.Spread
             Get
                 If ActiveRowIndex < 0 Then Return Nothing
                 Return New Row(Me, SheetArea.Cells, _activeRow, _activeRow)
-            End Get
-        End Property
-
-        Public ReadOnly Property ActiveColumn As Column
-            Get
-                If ActiveColumnIndex < 0 Then Return Nothing
-                Return New Column(Me, SheetArea.Cells, _activeCol, _activeCol)
             End Get
         End Property
 

@@ -156,9 +156,6 @@ Namespace FarPoint.Win.Spread
         Nearest = 3
     End Enum
 
-    Public Enum SheetTabPolicy
-        AsNeeded = 0
-    End Enum
 End Namespace
 
 Namespace FarPoint.Win.Spread.Model

@@ -141,6 +141,7 @@ Namespace FarPoint.Win
             Me.Width = width
         End Sub
 
+
         Friend ReadOnly Property Visible As Boolean
             Get
                 Return Style <> ComplexBorderSideStyle.None AndAlso Style <> ComplexBorderSideStyle.NoBorder AndAlso Style <> ComplexBorderSideStyle.Empty
@@ -212,10 +213,6 @@ Namespace FarPoint.Win
         Public Property Right As Boolean = True
         Public Property Bottom As Boolean = True
 
-        Public Sub New(color As Color)
-            Me.Color = color
-        End Sub
-
         Public Sub New(color As Color, thickness As Integer)
             Me.Color = color : Me.Thickness = thickness
         End Sub
@@ -242,10 +239,6 @@ Namespace FarPoint.Win
     Public Class DoubleLineBorder
         Inherits LineBorder
 
-        Public Sub New(color As Color)
-            MyBase.New(color)
-        End Sub
-
         Public Sub New(color As Color, left As Boolean, top As Boolean, right As Boolean, bottom As Boolean)
             MyBase.New(color, 1, left, top, right, bottom)
         End Sub
@@ -267,14 +260,6 @@ Namespace FarPoint.Win
         Public Property AlignVert As VerticalAlignment
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(image As Image)
-            Me.Image = image
-        End Sub
-
-        Public Sub New(image As Image, style As RenderStyle)
-            Me.Image = image : Me.Style = style
         End Sub
 
         Public Sub New(image As Image, style As RenderStyle, transparencyColor As Color, transparencyTolerance As Integer, alignHorz As HorizontalAlignment, alignVert As VerticalAlignment)

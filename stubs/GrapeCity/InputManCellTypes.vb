@@ -6,10 +6,8 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
 
     ''' <summary>A key and the name of the action it runs while the cell is edited.</summary>
     Public Class ShortcutDictionaryEntry
-        Public Property Key As Keys
-        Public Property Value As String
-        Public Sub New()
-        End Sub
+        Friend ReadOnly Key As Keys
+        Friend ReadOnly Value As String
         Public Sub New(key As Keys, value As String)
             Me.Key = key : Me.Value = value
         End Sub
@@ -20,7 +18,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         Public Overloads Sub AddRange(entries As ShortcutDictionaryEntry())
             If entries IsNot Nothing Then MyBase.AddRange(entries)
         End Sub
-        Public Function ActionFor(key As Keys) As String
+        Friend Function ActionFor(key As Keys) As String
             Dim e = Me.FirstOrDefault(Function(x) x.Key = key)
             Return If(e Is Nothing, Nothing, e.Value)
         End Function
@@ -50,7 +48,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         Public Property ClearCollection As Boolean
         Public ReadOnly Property ShortcutKeys As New ShortcutDictionary()
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Overrides Function CreateEditor() As Control
             Dim ed = MyBase.CreateEditor()
             ShortcutRunner.Attach(ed, ShortcutKeys, Nothing)
             Return ed
@@ -72,7 +70,7 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
             End Get
         End Property
 
-        Public Overrides Function CreateEditor() As Control
+        Protected Overrides Function CreateEditor() As Control
             Dim ed = MyBase.CreateEditor()
             ShortcutRunner.Attach(ed, ShortcutKeys, Function() Format(Date.Now))
             Return ed
@@ -86,33 +84,6 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType.Fields
     ''' <summary>One part of a date/time display (hour, minute, a literal...).</summary>
     Public MustInherit Class DateFieldInfo
         Friend MustOverride ReadOnly Property Pattern As String
-    End Class
-
-    Public Class DateYearFieldInfo
-        Inherits DateFieldInfo
-        Friend Overrides ReadOnly Property Pattern As String
-            Get
-                Return "yyyy"
-            End Get
-        End Property
-    End Class
-
-    Public Class DateMonthFieldInfo
-        Inherits DateFieldInfo
-        Friend Overrides ReadOnly Property Pattern As String
-            Get
-                Return "MM"
-            End Get
-        End Property
-    End Class
-
-    Public Class DateDayFieldInfo
-        Inherits DateFieldInfo
-        Friend Overrides ReadOnly Property Pattern As String
-            Get
-                Return "dd"
-            End Get
-        End Property
     End Class
 
     Public Class DateHourFieldInfo
@@ -129,15 +100,6 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType.Fields
         Friend Overrides ReadOnly Property Pattern As String
             Get
                 Return "mm"
-            End Get
-        End Property
-    End Class
-
-    Public Class DateSecondFieldInfo
-        Inherits DateFieldInfo
-        Friend Overrides ReadOnly Property Pattern As String
-            Get
-                Return "ss"
             End Get
         End Property
     End Class

@@ -87,6 +87,13 @@ Namespace cspChPrint
             _items.Add(Sub(g) g.FillRectangle(Brushes.Black, r))
         End Sub
 
+        ''' <summary>A Code 39 barcode of data at (x, y), height dots tall, 2 dots a narrow bar.</summary>
+        Public Sub PrintBarcode(x As Integer, y As Integer, height As Integer, data As String)
+            Dim d As String = data & ""
+            Dim w As Single = (d.Length + 2) * 16 * 2
+            _items.Add(Sub(g) Code39.Draw(g, d, New RectangleF(x, y, w, height)))
+        End Sub
+
         ''' <summary>The image file path drawn at (x, y) in a width x height box; the file is read at once
         ''' (callers delete it right after). Dithering and compression are not used.</summary>
         Public Sub PrintImageLibWithSize_x86(x As Integer, y As Integer, width As Integer, height As Integer, path As String,

@@ -208,7 +208,8 @@ Namespace cspModCommon
         End Function
 
         ''' <summary>Requests the signature of a record (written to the error/work log); True when requested.</summary>
-        Public Shared Function RequestE(usr As clsVarSetup.userRecord, kind As SaveLogKind, request As RequestKind, key As Cert.RequestKey) As Boolean
+        Public Shared Function RequestE(usr As clsVarSetup.userRecord, kind As SaveLogKind, request As RequestKind, key As Cert.RequestKey,
+                                        Optional extra1 As Object = Nothing, Optional extra2 As Object = Nothing) As Boolean
             ErrLog2($"sign request {request} {kind}: chart {key.chart} ymd {key.ymd} code {key.ysCode} by {usr.ID}")
             Return True
         End Function
@@ -217,8 +218,37 @@ Namespace cspModCommon
     ''' <summary>Drives a DotNetBar progress bar (the same as CsBarController).</summary>
     Public Class CsProgressBarXController
         Inherits CsBarController
+        Private ReadOnly _ctl As Object
+        Private _done As Integer
+
         Public Sub New(bar As Object)
             MyBase.New(bar)
+            _ctl = bar
+        End Sub
+
+        ''' <summary>Shows or hides the bar (and starts counting again when shown).</summary>
+        Public Sub Visible(show As Boolean)
+            If show Then _done = 0 : per = 0
+            If show Then Me.Show() Else Me.Hide()
+        End Sub
+
+        ''' <summary>The percentage done after the last SetValue.</summary>
+        Public Property per As Integer
+
+        ''' <summary>Counts one more step of <paramref name="total"/>.</summary>
+        Public Sub SetValue(total As Integer)
+            _done += 1
+            per = If(total <= 0, 100, Math.Min(100, CInt(_done * 100 \ total)))
+            Progress(per, 100, $"{per}%")
+        End Sub
+
+        Public Sub SetText(text As String)
+            If _ctl Is Nothing Then Return
+            Try
+                _ctl.Text = If(text, "")
+            Catch ex As Exception
+                ErrLog2("CsProgressBarXController.SetText: " & ex.Message)
+            End Try
         End Sub
     End Class
 

@@ -259,7 +259,7 @@ Namespace cspModCommon
         Public Property spongecount As String
         Public Property stime As String
         Public Property suname As String
-        Public Property SusulList As String
+        Public Property SusulList As List(Of String)
         Public Property susulmyung As String
         Public Property susulposition As String
         Public Property susulpositionname As String
@@ -300,7 +300,7 @@ Namespace cspModCommon
         Public Property preDiagnosis As String
         Public Property procedure As String
         Public Property scrubnurse As String
-        Public Property [sign] As String
+        Public Property [sign] As Byte()
         Public Property signDate As String
         Public Property signName As String
         Public Property signUser As String
@@ -603,7 +603,7 @@ Namespace cspModCommon
         Public Property myung As String
         Public Property [name] As String
         Public Property saup As String
-        Public Property [sign] As String
+        Public Property [sign] As Byte()
         Public Property ymd As String
     End Class
 
@@ -762,7 +762,7 @@ Namespace cspModCommon
         Public Property [date] As String
         Public Property pd As String
         Public Property prism As String
-        Public Property [sign] As String
+        Public Property [sign] As Byte()
         Public Property SignImage As Image
         Public Property sph As String
         Public Property ymd As String
@@ -881,7 +881,7 @@ Namespace cspModCommon
         Public Property dc As String
         Public Property eymd As String
         Public Property [name] As String
-        Public Property [sign] As String
+        Public Property [sign] As Byte()
         Public Property userid As String
         Public Property ymd As String
     End Class
@@ -1091,7 +1091,7 @@ Namespace cspModCommon
         Public Property jungji As String
         Public Property [name] As String
         Public Property ResizeControl As String
-        Public Property [sign] As String
+        Public Property [sign] As Byte()
     End Class
 
     ''' <summary>A row of table djl.</summary>

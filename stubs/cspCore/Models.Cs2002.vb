@@ -4,113 +4,16 @@
 
 Namespace cspModels.Cs2002
 
-    ''' <summary>A row of the order line (ch) table.</summary>
+    ''' <summary>A row of the order line (ch) table (the same as Ch).</summary>
     Partial Public Class ChartRecord
-        Public Property accert As String
-        Public Property AcDate As String
-        Public Property acsign As String
-        Public Property acuser As String
-        Public Property AddOrder As String
-        Public Property [Auto] As Long
-        Public Property BubCode As String
-        Public Property BuChk As String
-        Public Property budate As String
-        Public Property buuser As String
-        Public Property Chamgo As String
-        Public Property Chart As String
-        Public Property Chk As String
-        Public Property chongto As String
-        Public Property Dc As String
-        Public Property dup As String
-        Public Property Dup1 As String
-        Public Property durnumber As String
-        Public Property dursend As String
-        Public Property endymd As String
-        Public Property Etc1 As String
-        Public Property etc10 As String
-        Public Property etc11 As String
-        Public Property etc12 As String
-        Public Property etc13 As String
-        Public Property etc14 As String
-        Public Property etc15 As String
-        Public Property etc16 As String
-        Public Property etc17 As String
-        Public Property etc18 As String
-        Public Property etc19 As String
-        Public Property etc2 As String
-        Public Property etc20 As String
-        Public Property etc3 As String
-        Public Property Etc4 As String
-        Public Property Etc5 As String
-        Public Property etc6 As String
-        Public Property etc7 As String
-        Public Property etc8 As String
-        Public Property etc9 As String
-        Public Property gdauto As Long
-        Public Property Gubun As String
-        Public Property GubunG As String
-        Public Property gumymd As String
-        Public Property Haesu As String
-        Public Property HCode As String
-        Public Property ibymd As String
-        Public Property Ilto As String
-        Public Property InDate As String
-        Public Property itauto As Long
-        Public Property jabo As String
-        Public Property jgubun As String
-        Public Property jinchal As String
-        Public Property joje As String
-        Public Property jr04FirstDay As String
-        Public Property jrauto As Long
-        Public Property jungsang As String
-        Public Property jupymd As String
-        Public Property JyAuto As Long
-        Public Property kwamok As String
-        Public Property maxymd As String
-        Public Property MCodeGubun As String
-        Public Property Memo As String
-        Public Property minymd As String
-        Public Property Myung As String
-        Public Property ochongto As String
-        Public Property OHaesu As String
-        Public Property OIlto As String
-        Public Property opcert As String
-        Public Property opdate As String
-        Public Property opsign As String
-        Public Property opuser As String
-        Public Property orderchongto As String
-        Public Property ordercount As String
-        Public Property OrderDay As String
-        Public Property ordernumber As String
-        Public Property osutak As String
-        Public Property outage As String
-        Public Property oyongbup As String
-        Public Property progress As String
-        Public Property progressrtf As String
-        Public Property PsyMedi As String
-        Public Property pulv As String
-        Public Property Saup As String
-        Public Property SaveChk As String
-        Public Property sebugubun As String
-        Public Property startymd As String
-        Public Property subcode As String
-        Public Property submyung As String
-        Public Property sutakchk As String
-        Public Property TechK As String
-        Public Property Username As String
-        Public Property values As String
-        Public Property weibgu As String
-        Public Property Ymd As String
-        Public Property Yongbup As String
-        Public Property YsCode As String
-        Public Property yuhyung As String
+        Inherits Ch
     End Class
 
     ''' <summary>A row of the visit (gd) table.</summary>
     Partial Public Class VisitRecord
         Public Property Accert As String
         Public Property Acdate As String
-        Public Property Acsign As String
+        Public Property Acsign As Byte()
         Public Property Acuser As String
         Public Property [Auto] As Long
         Public Property Birthday As String
@@ -155,7 +58,7 @@ Namespace cspModels.Cs2002
         Public Property okchk As String
         Public Property Opcert As String
         Public Property Opdate As String
-        Public Property Opsign As String
+        Public Property Opsign As Byte()
         Public Property Opuser As String
         Public Property Ordergubun As String
         Public Property Progress As String
@@ -331,26 +234,26 @@ Namespace cspModels.Cs2002
     ''' <summary>A row of the order line (ch) table.</summary>
     Partial Public Class Ch
         Public Property accert As String
-        Public Property acdate As String
+        Public Property AcDate As String
         Public Property acsign As String
         Public Property acuser As String
-        Public Property addorder As String
-        Public Property [auto] As Long
-        Public Property bubcode As String
-        Public Property buchk As String
+        Public Property AddOrder As String
+        Public Property [Auto] As Long
+        Public Property BubCode As String
+        Public Property BuChk As String
         Public Property budate As String
         Public Property buuser As String
-        Public Property chamgo As String
-        Public Property chart As String
-        Public Property chk As String
+        Public Property Chamgo As String
+        Public Property Chart As String
+        Public Property Chk As String
         Public Property chongto As String
-        Public Property dc As String
+        Public Property Dc As String
         Public Property dup As String
-        Public Property dup1 As String
+        Public Property Dup1 As String
         Public Property durnumber As String
         Public Property dursend As String
         Public Property endymd As String
-        Public Property etc1 As String
+        Public Property Etc1 As String
         Public Property etc10 As String
         Public Property etc11 As String
         Public Property etc12 As String
@@ -364,21 +267,21 @@ Namespace cspModels.Cs2002
         Public Property etc2 As String
         Public Property etc20 As String
         Public Property etc3 As String
-        Public Property etc4 As String
-        Public Property etc5 As String
+        Public Property Etc4 As String
+        Public Property Etc5 As String
         Public Property etc6 As String
         Public Property etc7 As String
         Public Property etc8 As String
         Public Property etc9 As String
         Public Property gdauto As Long
-        Public Property gubun As String
+        Public Property Gubun As String
         Public Property GubunG As String
         Public Property gumymd As String
-        Public Property haesu As String
-        Public Property hcode As String
+        Public Property Haesu As String
+        Public Property HCode As String
         Public Property ibymd As String
-        Public Property ilto As String
-        Public Property indate As String
+        Public Property Ilto As String
+        Public Property InDate As String
         Public Property itauto As Long
         Public Property jabo As String
         Public Property jgubun As String
@@ -388,7 +291,7 @@ Namespace cspModels.Cs2002
         Public Property jrauto As Long
         Public Property jungsang As String
         Public Property jupymd As String
-        Public Property jyauto As Long
+        Public Property JyAuto As Long
         Public Property kwamok As String
         Public Property maxymd As String
         Public Property MCodeGubun As String
@@ -396,36 +299,36 @@ Namespace cspModels.Cs2002
         Public Property minymd As String
         Public Property Myung As String
         Public Property ochongto As String
-        Public Property ohaesu As String
-        Public Property oilto As String
+        Public Property OHaesu As String
+        Public Property OIlto As String
         Public Property opcert As String
         Public Property opdate As String
         Public Property opsign As String
         Public Property opuser As String
         Public Property orderchongto As String
         Public Property ordercount As String
-        Public Property orderday As String
+        Public Property OrderDay As String
         Public Property ordernumber As String
         Public Property osutak As String
         Public Property outage As String
         Public Property oyongbup As String
         Public Property progress As String
         Public Property progressrtf As String
-        Public Property psymedi As String
+        Public Property PsyMedi As String
         Public Property pulv As String
-        Public Property saup As String
-        Public Property savechk As String
+        Public Property Saup As String
+        Public Property SaveChk As String
         Public Property sebugubun As String
         Public Property startymd As String
         Public Property subcode As String
         Public Property submyung As String
         Public Property sutakchk As String
         Public Property TechK As String
-        Public Property username As String
+        Public Property Username As String
         Public Property values As String
         Public Property weibgu As String
-        Public Property ymd As String
-        Public Property yongbup As String
+        Public Property Ymd As String
+        Public Property Yongbup As String
         Public Property YsCode As String
         Public Property yuhyung As String
     End Class
@@ -738,6 +641,32 @@ Namespace cspModels.Cs2002
         Public Property ymd As String
         Public Property yscode As String
         Public Property ysmyung As String
+    End Class
+
+    ''' <summary>A row of the inpatient stay (it) table.</summary>
+    Partial Public Class It
+        Public Property [auto] As Long
+        Public Property birthday As String
+        Public Property bscode As String
+        Public Property chamgo As String
+        Public Property chart As String
+        Public Property chojae As String
+        Public Property dc As String
+        Public Property etc10 As String
+        Public Property fymd As String
+        Public Property gongsang As String
+        Public Property guardianname As String
+        Public Property gubun As String
+        Public Property ibtime As String
+        Public Property ibymd As String
+        Public Property jinchal As String
+        Public Property PatientStatus As String
+        Public Property saup As String
+        Public Property sex As String
+        Public Property suname As String
+        Public Property tedaegi As String
+        Public Property tetime As String
+        Public Property teymd As String
     End Class
 
     ''' <summary>A row of the operation table.</summary>

@@ -184,6 +184,8 @@ Namespace cspModCommon
         Public BasePath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd("\"c, "/"c)
         ''' <summary>This computer's name (ComNameSeek).</summary>
         Public COMNAME As String = ""
+        ''' <summary>The name of the user signed in last (LogIn).</summary>
+        Public USERNAME As String = ""
 
         ' ---- program settings (db/database.conf beside the program) ----------------------------
         Private _programSettings As Dictionary(Of String, String)

@@ -118,6 +118,7 @@ Namespace cspModCommon
                 Msg("사용자 정보를 읽을 수 없습니다." & vbCrLf & ex.Message, MessageBoxButtons.OK, 3, "")
                 Return False
             End Try
+            USERNAME = If(usr.Name, "")
             Return authReadFromID(usr, formName, True)
         End Function
 

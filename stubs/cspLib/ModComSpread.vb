@@ -213,6 +213,34 @@ Namespace cspModComSpread
             sheet.SetActiveCell(t, Math.Max(0, sheet.ActiveColumnIndex))
         End Sub
 
+        ''' <summary>Finds text in column col of the active sheet: the first row whose cell text starts with
+        ''' it (equals it when wholeMatch), searching after the active row when fromNext. The row found
+        ''' becomes active and is shown; returns it, or -1.</summary>
+        Public Function SpreadSeek(spread As FpSpread, col As Integer, text As String, Optional wholeMatch As Boolean = False,
+                                   Optional fromNext As Boolean = False) As Integer
+            If spread Is Nothing OrElse spread.ActiveSheet Is Nothing Then Return -1
+            Dim sheet = spread.ActiveSheet
+            Dim want = Trim(text & "")
+            For r = If(fromNext, Math.Max(0, sheet.ActiveRowIndex + 1), 0) To sheet.RowCount - 1
+                Dim t = Trim(sheet.GetText(r, col) & "")
+                If If(wholeMatch, t = want, t.StartsWith(want, StringComparison.CurrentCultureIgnoreCase)) Then
+                    sheet.SetActiveCell(r, col)
+                    spread.ShowRow(0, r, VerticalPosition.Center)
+                    Return r
+                End If
+            Next
+            Return -1
+        End Function
+
+        ''' <summary>Prints the active sheet of spread: sTitle centred as a title, sSubTitle under it on the
+        ''' left and the page number on the right.</summary>
+        Public Sub PrtSet(spread As FpSpread, sTitle As String, sSubTitle As String)
+            If spread Is Nothing OrElse spread.ActiveSheet Is Nothing Then Exit Sub
+            spread.ActiveSheet.PrintInfo.Header = "/c" & clsSpreadPrint.TitleFont & sTitle & " /n /n" &
+                "/l" & clsSpreadPrint.HeaderFont & sSubTitle & "/r" & clsSpreadPrint.HeaderFont & "Page : /p /n"
+            spread.PrintSheet(spread.ActiveSheetIndex)
+        End Sub
+
         Private ReadOnly _savedWidths As New ConditionalWeakTable(Of FpSpread, List(Of Single()))
 
         ''' <summary>Around a print: True keeps the column widths of every sheet, False puts the kept

@@ -1,0 +1,141 @@
+' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #9, 17, 28, 31, 47),
+' called as the host calls them; the effect is read back from the database. Rows carry a fresh chart number and are
+' deleted after; the monthly tables of January 1999 are made from the schema as the code makes them.
+Imports cspModCommon.modCommon
+
+Public Class DataJobs
+    Friend Const Ymd = "19990105"
+
+    Friend Shared Sub MonthTables()
+        For Each t In {"ch199901", "la199901"}
+            TableCreate(myCon, "", WSREC.DBDir, t)
+        Next
+        TableCreate(myCon, "", WSREC.MisDir & "01", "jr199901")
+    End Sub
+
+    Friend Shared Function InstrOrder(chart As String, ymd As String, lymd As String) As (io As Long, iol As Long)
+        Dim io = Exec("INSERT INTO instrorder (io_chart, io_ymd, io_lymd) VALUES (@p0, @p1, @p2)", chart, ymd, lymd)
+        Dim iol = Exec("INSERT INTO instrorderlist (iol_ioauto, iol_ymd, iol_lymd) VALUES (@p0, @p1, @p2)", io, ymd, lymd)
+        Return (io, iol)
+    End Function
+
+    Friend Shared Sub DeleteChart(chart As String)
+        Exec("DELETE FROM instrorderlist WHERE iol_ioauto IN (SELECT io_auto FROM instrorder WHERE io_chart = @p0)", chart)
+        For Each t In {"instrorder:io", "ptschedule:ps", "gd01:gd", "gd03:gd", "ch199901:ch", "phamilyun:pi", "hcheopdata:cd", "wj:wj"}
+            Dim p = t.Split(":"c)
+            If TableExists(WSREC.DBDir, p(0)) Then Exec($"DELETE FROM `{p(0)}` WHERE {p(1)}_chart = @p0", chart)
+        Next
+        If TableExists(WSREC.DBDir, "la199901") Then Exec("DELETE FROM la199901 WHERE la_key LIKE @p0", "%," & chart & ",%")
+        If TableExists(WSREC.MisDir & "01", "jr199901") Then Exec($"DELETE FROM `{WSREC.MisDir}01`.jr199901 WHERE jr_chart = @p0", chart)
+    End Sub
+
+    ' Ends the open PT order and its line at the discharge date and cancels the schedules after it.
+    <Fact>
+    Public Sub PtScheduleEndEndsThePatientsPtOrders()
+        Start()
+        Dim chart = NewChart()
+        Try
+            Dim o = InstrOrder(chart, "20260101", "99991231")
+            Exec("INSERT INTO ptschedule (ps_chart, ps_ioauto, ps_iolauto, ps_ymd, ps_chk) VALUES (@p0, @p1, @p2, '20260301', '0'), (@p0, @p1, @p2, '20260310', '0')", chart, o.io, o.iol)
+            Dim run = OnScreen(Function() Plugin().PtScheduleEnd(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, "20260305", User()))
+            Assert.True(CBool(run.Result))
+            Assert.Equal("20260305", Scalar("SELECT io_lymd FROM instrorder WHERE io_auto = @p0", o.io))
+            Assert.Equal("20260305", Scalar("SELECT iol_lymd FROM instrorderlist WHERE iol_auto = @p0", o.iol))
+            Dim ps = Rows("SELECT ps_ymd, ps_dc FROM ptschedule WHERE ps_chart = @p0 ORDER BY ps_ymd", chart)
+            Assert.Equal({"20260301:", "20260310:1"}, ps.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & ":" & r(1)))
+        Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number.
+    <Fact>
+    Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser()
+        Start()
+        MonthTables()
+        Dim chart = NewChart(), saved = WSREC
+        Try
+            Exec("DELETE FROM phamilyun WHERE pi_ymd = @p0", Ymd)
+            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
+                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '3', '3', '3')", chart, Ymd)
+            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1"
+            OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", Ymd, "01", "1", "", "", tUser:=User().ID))
+            Dim pi = Rows("SELECT pi_no, pi_weibgu, pi_jinchal, pi_gubun FROM phamilyun WHERE pi_chart = @p0", chart)
+            Assert.Equal(1, pi.Rows.Count)
+            Assert.Equal(CDec(Ymd & "00001"), CDec(pi.Rows(0)("pi_no")))
+            Assert.Equal("2,J1,01", pi.Rows(0)("pi_weibgu") & "," & pi.Rows(0)("pi_jinchal") & "," & pi.Rows(0)("pi_gubun"))
+        Finally
+            WSREC = saved
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Reads a herbal prescription row: the visit and patient come from jr*/wj, the herbs in their order.
+    <Fact>
+    Public Sub CheopDataReadFromDRMapsAHerbalPrescription()
+        Start()
+        MonthTables()
+        Dim chart = NewChart()
+        Try
+            Dim jr = Exec($"INSERT INTO `{WSREC.MisDir}01`.jr199901 (jr_chart, jr_jinchal, jr_saup, jr_weibgu, jr_ymd, jr_yuhyung) VALUES (@p0, 'J1', '01', '2', @p1, '03')", chart, Ymd)
+            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday, wj_juso) VALUES (@p0, '시험', 'F', '19600101', '서울')", chart)
+            Dim cd = Exec("INSERT INTO hcheopdata (cd_chart, cd_saup, cd_ymd, cd_jrauto, cd_myung, cd_cheop) VALUES (@p0, '01', @p1, @p2, '쌍화탕', '20')", chart, Ymd, jr)
+            Exec("INSERT INTO hcheopdatalist (cdl_cdauto, cdl_dup, cdl_yakje, cdl_code, cdl_sungbun) VALUES (@p0, 2, '감초', 'H2', 's2'), (@p0, 1, '당귀', 'H1', 's1')", cd)
+            Dim row = Rows("SELECT * FROM hcheopdata WHERE cd_auto = @p0", cd).Rows(0)
+            Dim rec = Plugin().CheopDataReadFromDR(row)
+            Assert.Equal("쌍화탕", rec.Myung)
+            Assert.Equal("J1|2|03|F|서울", String.Join("|", rec.Jinchal, rec.Weibgu, rec.Yuhyung, rec.Sex, rec.Juso))
+            Assert.Equal(39, CInt(rec.Age))
+            Dim herbs = CType(rec.cheopList, IEnumerable).Cast(Of Object)().Select(Function(h) h.Yakjae & "/" & h.Sungbun).ToArray()
+            Assert.Equal({"당귀/s1", "감초/s2"}, herbs)
+            Exec("DELETE FROM hcheopdatalist WHERE cdl_cdauto = @p0", cd)
+        Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Makes the lab rows of one lab visit from its order lines: a code unknown to kgs gets one "미등록" row with a barcode.
+    <Fact>
+    Public Sub LabCodeMakingBuildsTheLabRowsOfAVisit()
+        Start()
+        MonthTables()
+        Dim chart = NewChart()
+        Try
+            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '1', 'J1', @p1, '03', '1')", chart, Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_ymd, ch_gubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES ('01', '2', @p0, @p1, '03', @p2, 'J', 'ZZTEST', '시험검사', 1)", chart, Ymd, gd)
+            OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
+            Dim la = Rows("SELECT la_key, la_yscode, la_labs, la_barno FROM la199901 WHERE la_gdauto = @p0", gd)
+            Assert.Equal(1, la.Rows.Count)
+            Assert.Equal($"01,2,{chart},1,J1,{Ymd},03,1,1", la.Rows(0)("la_key"))
+            Assert.Equal("미등록", la.Rows(0)("la_labs"))
+            Assert.NotEqual(0D, CDec(la.Rows(0)("la_barno")))
+        Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Renders a herbal prescription into the caller's sheet, which keeps its name and Tag.
+    <Fact>
+    Public Sub CheopLoadPutsThePrescriptionSheetInTheCallersSpread()
+        Dim g = Plugin()
+        Dim rec = g.CheopDataReadFromDR(New DataTable().NewRow())
+        OnScreen(Sub()
+                     Dim spread As New FarPoint.Win.Spread.FpSpread()
+                     Dim old As New FarPoint.Win.Spread.SheetView() With {.SheetName = "처방", .Tag = "t"}
+                     spread.Sheets.Add(old)
+                     g.CheopLoad(spread, 0, rec)
+                     Assert.NotSame(old, spread.Sheets(0))
+                     Assert.Equal("처방|t", spread.Sheets(0).SheetName & "|" & spread.Sheets(0).Tag)
+                 End Sub)
+    End Sub
+
+    ' The rights the host's record receives for PtScheduleEnd and the ledger print.
+    <Fact>
+    Public Sub UsrAuthSettingGivesTheCallersRecordEveryRight()
+        Dim usr = User()
+        usr.aSelect = "0" : usr.aDelete = "0" : usr.authIndex = "000000"
+        Plugin().usrAuthSetting(usr)
+        Assert.Equal("111111|111111", usr.All & usr.aSelect & usr.aInsert & usr.aUpdate & usr.aDelete & usr.aPrint & "|" & usr.authIndex)
+    End Sub
+End Class

@@ -1,0 +1,124 @@
+' One test a job for the entries that open a screen (jobs.md §1a-1c), called as the host calls them: the screen opens.
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class ScreenJobs
+    Private Shared Sub Opens(form As String, work As Action)
+        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim run = OnScreen(work)
+            Assert.Contains(form, run.Opened.Concat(run.Messages))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+        End Try
+    End Sub
+
+    ' Lab
+    <Fact> Public Sub LabResultOpensTheResultEntryList()
+        Opens("frmLabInResult", Sub() Plugin().LabResult(User(), "", ""))
+    End Sub
+    <Fact> Public Sub LabHistoryOpensTheHistoryOfAChart()
+        Opens("FrmLabHistory", Sub() Plugin().LabHistory(User(), NewChart(), Format(Date.Today, "yyyyMMdd")))
+    End Sub
+    <Fact> Public Sub LabReceiptShowOpensTheBloodDrawList()
+        Opens("FrmLabReceipt", Sub() Plugin().LabReceiptShow(User()))
+    End Sub
+    <Fact> Public Sub LabReceiptTimeChagedShowOpensTheTimeCorrection()
+        Opens("FrmLabReceiptTimeChaged", Sub() Plugin().LabReceiptTimeChagedShow(User()))
+    End Sub
+    <Fact> Public Sub LabResultListOpensTheDailyResultList()
+        Opens("FrmLabResultList", Sub() Plugin().LabResultList(User()))
+    End Sub
+    <Fact> Public Sub OutLabDownLoadOpensTheOutsideLabResults()
+        Opens("FrmOutLab", Sub() Plugin().OutLabDownLoad(WSREC, myCon, User()))
+    End Sub
+    <Fact> Public Sub OutLabUpLoadOpensTheOutsideLabSending()
+        Opens("FrmOutLabUpLoad", Sub() Plugin().OutLabUpLoad(WSREC, myCon, User()))
+    End Sub
+
+    ' Physical therapy
+    <Fact> Public Sub InstrOrderEntryOpensThePatientsInstructionOrder()
+        Opens("FrmPtOrder", Sub() Plugin().InstrOrderEntry(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", NewChart(), "1", "", Format(Date.Today, "yyyyMMdd"), "", "시험", "M", "40", "", "", User()))
+    End Sub
+    <Fact> Public Sub InstrOrderListOpensTheOrderDesk()
+        Opens("FrmPtOrderList", Sub() Plugin().InstrOrderList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User()))
+    End Sub
+    <Fact> Public Sub PtScheduleListOpensTheScheduleStatus()
+        Opens("FrmPtSchedules", Sub() Plugin().PtScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User()))
+    End Sub
+    <Fact> Public Sub PtPatientScheduleListOpensOnePatientsCalendar()
+        Opens("FrmPtPatientSchedule", Sub() Plugin().PtPatientScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), NewChart(), "시험", Format(Date.Today, "yyyyMMdd"), "M", "40", "", "", User()))
+    End Sub
+    <Fact> Public Sub PtPatientStasticsOpensTheWardStatistics()
+        Opens("FrmPtPatientStastics", Sub() Plugin().PtPatientStastics(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", User()))
+    End Sub
+    <Fact> Public Sub PtSickDateListOpensTheOnsetDates()
+        Opens("FrmPtSickDateList", Sub() Plugin().PtSickDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", User()))
+    End Sub
+    <Fact> Public Sub PtScheduleDateListOpensTheSchedulesByDate()
+        Opens("FrmPtScheduleDateList", Sub() Plugin().ptScheduleDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", "", User()))
+    End Sub
+    <Fact> Public Sub ScheduleCheckOpensForTheAdministrator()
+        Opens("FrmScheduleCheck", Sub() Plugin().ScheduleCheck(User()))
+    End Sub
+    <Fact> Public Sub BulkEndingOfInstructionOrdersOpensForTheAdministrator()
+        Opens("frm지시오더일괄종료", Sub() Plugin().지시오더일괄종료(User()))
+    End Sub
+
+    ' Pharmacy, dialysis, capture, eyes, social work, results
+    <Fact> Public Sub HyangJungPrintOpensTheWardNarcoticPrintAndLogsIt()
+        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim title As String = ""
+            Dim run = OnScreen(Function()
+                                   Plugin().HyangJungPrint(myCon, WSREC, CType(WKSREC, KwaSuRec()), Format(Date.Today, "yyyyMMdd"), User())
+                                   title = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "FrmEMRWardPrint").Text
+                                   Return Nothing
+                               End Function)
+            Assert.Equal("병동[마약/향정 출력]", title)
+            Assert.Equal(User().ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '병동[마약/향정]출력'", before))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+        End Try
+    End Sub
+    <Fact> Public Sub TooSeokBaseShowsTheDialysisSettingsModal()
+        Opens("FrmTooSeokBase", Sub() Plugin().TooSeokBase(User(), "1"))
+    End Sub
+    <Fact> Public Sub CaptureOpensTheCaptureScreenForAPatient()
+        Opens("FrmEMRCapture", Sub() Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", NewChart(), "1", "", Format(Date.Today, "yyyyMMdd")))
+    End Sub
+    <Fact> Public Sub ShowVideoCaptureOpensTheCaptureScreenThroughTheGallevelClass()
+        Opens("FrmEMRCapture", Sub() Plugin("FormManager").ShowVideoCapture())
+    End Sub
+    <Fact> Public Sub ShowEndoOpensTheEndoscopyDesk()
+        Opens("frmEndo", Sub() Plugin().ShowEndo(User()))
+    End Sub
+    <Fact> Public Sub OptometryOpensTheOptometryRoom()
+        Opens("frmOptometry", Sub() Plugin().Optometry(User()))
+    End Sub
+    <Fact> Public Sub ShowRecentEyeGlassOpensTheGlassesPrescription()
+        Opens("Frm안경처방전", Sub() Plugin().ShowRecentEyeGlass(User(), NewChart()))
+    End Sub
+    <Fact> Public Sub ShowForumLoginShowsTheViewerLoginModal()
+        Opens("FrmForumLogin", Sub() Plugin().ShowForumLogin())
+    End Sub
+    <Fact> Public Sub SocialWorkLoadOpensTheCounselling()
+        Opens("frmSocialWork", Sub() Plugin().SocialWorkLoad(User()))
+    End Sub
+    <Fact> Public Sub GallevelGaeOpensTheOrderStatistics()
+        Opens("GallevelForm", Sub() Plugin().GallevelGae(User()))
+    End Sub
+    <Fact> Public Sub GallevelResultOpensTheResultsViewer()
+        Dim usr = User()
+        usr.aSelect = "1"
+        Opens("frmGallevelResult", Sub() Plugin().GallevelResult(usr, False, "03", Format(Date.Today, "yyyyMMdd"), "", Nothing, Nothing, Nothing))
+    End Sub
+    <Fact> Public Sub GallevelResultListOpensTheResultsList()
+        Opens("frmGallevelResultList", Sub() Plugin().GallevelResultList(User(), False, ""))
+    End Sub
+
+    ' Surgery
+    <Fact> Public Sub SusulLoadOpensTheOperatingRoom()
+        Opens("frmSusul", Sub() Plugin("clsSusul").SusulLoad(User(), 0, "", "", Format(Date.Today, "yyyyMMdd")))
+    End Sub
+End Class
