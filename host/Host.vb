@@ -19,15 +19,8 @@ Public Module Host
         End If
         If Not myConLoad(myCon, ProgramSetting("server"), ProgramSetting("port"), ProgramSetting("database"),
                          ProgramSetting("user"), ProgramSetting("password")) Then Return 1
-        WSREC = ReadRecord(Of SuRec)("SELECT * FROM surec LIMIT 1", Nothing)
-        WSREC.DBDir = ProgramSetting("database")
-        Dim saups = CInt(Val(New MySqlCommand("SELECT IFNULL(MAX(saup), 0) FROM kwasurec", myCon).ExecuteScalar()))
-        WKSREC = Enumerable.Range(0, saups + 1).Select(
-            Function(i) ReadRecord(Of KwaSuRec)("SELECT * FROM kwasurec WHERE saup = @key", Format(i, "00"))).ToArray()
-        Dim user = ReadRecord(Of clsVarSetup.userRecord)(
-            "SELECT user_id AS ID, user_name AS Name, user_bu AS Bu, user_jinchal AS Jinchal, user_part AS Part FROM member WHERE user_id = @key",
-            ProgramSetting("login"))
-        ComNameSeek()
+        SetupLoad(myCon, ProgramSetting("database"))
+        Dim user = ReadUser(ProgramSetting("login"))
 
         Dim entry = args(0).Split("."c)
         Dim plugin As Object = DllReflection("miteNo.dll", If(entry.Length > 1, entry(0), "clsEMRGallevel"))
@@ -55,21 +48,20 @@ Public Module Host
         Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
     End Function
 
-    ' One row into a record: each column fills the field of the same name.
-    Private Function ReadRecord(Of T As Structure)(sql As String, key As String) As T
-        Dim rec As Object = New T
-        Using cmd As New MySqlCommand(sql, myCon)
-            cmd.Parameters.AddWithValue("@key", key)
+    ' The signed-in user from table member.
+    Private Function ReadUser(id As String) As clsVarSetup.userRecord
+        Dim user As ValueType = New clsVarSetup.userRecord
+        Using cmd As New MySqlCommand("SELECT user_id AS ID, user_name AS Name, user_bu AS Bu, user_jinchal AS Jinchal, user_part AS Part FROM member WHERE user_id = @id", myCon)
+            cmd.Parameters.AddWithValue("@id", id)
             Using r = cmd.ExecuteReader()
                 If r.Read() Then
                     For i = 0 To r.FieldCount - 1
-                        Dim f = GetType(T).GetField(r.GetName(i), BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-                        If f IsNot Nothing AndAlso Not r.IsDBNull(i) Then f.SetValue(rec, Convert.ChangeType(r.GetValue(i), f.FieldType))
+                        GetType(clsVarSetup.userRecord).GetField(r.GetName(i)).SetValue(user, r.GetValue(i).ToString())
                     Next
                 End If
             End Using
         End Using
-        Return CType(rec, T)
+        Return CType(user, clsVarSetup.userRecord)
     End Function
 
     ' Ends the message loop when the last open form is closed.

@@ -109,4 +109,18 @@ Public Class FormManager
         Return True
     End Function
 
+    ''' <summary>
+    ''' 결과 문구를 직접 입력하는 편집 화면. 확인을 누르면 입력한 문구를 callback으로 넘겨준다.
+    ''' </summary>
+    Public Shared Sub ShowCsTextEditor(text As String, callback As Action(Of String))
+        Using frm As New Form With {.Text = "결과 입력", .Size = New Size(420, 300), .StartPosition = FormStartPosition.CenterParent,
+                                    .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
+            Dim editor As New TextBox With {.Multiline = True, .Dock = DockStyle.Fill, .ScrollBars = ScrollBars.Vertical, .Text = text}
+            Dim btnOk As New Button With {.Text = "확인", .Dock = DockStyle.Bottom, .DialogResult = DialogResult.OK}
+            frm.Controls.Add(editor)
+            frm.Controls.Add(btnOk)
+            If frm.ShowDialog() = DialogResult.OK Then callback(editor.Text)
+        End Using
+    End Sub
+
 End Class

@@ -330,7 +330,7 @@ Partial Public Class FrmBangJupsu
         Dim dtToday As String
         dtToday = CDate(Format(Val(Cyy & Cmm & "01"), "0000-00-00"))
 
-        nalsuGaesan = Day(CDate(CStr(DateAdd("d", -1, DateAdd("m", 1, Year(CDate(dtToday)) & "-" & Month(CDate(dtToday)) & "-1")))))
+        nalsuGaesan = DateAndTime.Day(CDate(CStr(DateAdd("d", -1, DateAdd("m", 1, Year(CDate(dtToday)) & "-" & Month(CDate(dtToday)) & "-1")))))
     End Function
 
     ''' <summary>

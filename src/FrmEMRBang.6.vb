@@ -431,7 +431,6 @@ Partial Public Class FrmEMRBang
         txtWardMemo.Text = ""
         ltxtBsCode.Text = ""
         BtnPastMemo1.Clear()
-        btnPastMemo.Clear()
         InfoSet(sprPState.Sheets(0), "환자정보") = ""
         InfoSet(sprPState.Sheets(0), "낙상") = ""
         InfoSet(sprPState.Sheets(0), "욕창") = ""

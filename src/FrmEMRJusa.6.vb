@@ -66,7 +66,6 @@ Partial Public Class FrmEMRJusa
         sprOrder.Sheets(0).RowCount = 0
         sprOrder.Sheets(1).RowCount = 0
         sprSk.Sheets(0).RowCount = 0
-        ReDim ht(0)
         btnSave.Enabled = True
         btnNext.Enabled = True
         Call TextClear(lblJumin, txtChartNum, txtSuname, txtNai, txtSex, txtTel, txtHpTel,

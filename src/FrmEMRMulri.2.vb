@@ -50,7 +50,7 @@ Partial Public Class FrmEMRMulri
     ''' 사각형 박스 기본 환경 설정값을 불러와서 보여준다.
     ''' </summary>
     Private Sub SetDefaultWeibgu()
-        Dim value As String = ComPlusDll.Common.SettingUtils.MuliDefaultWeibgu
+        Dim value As String = SettingUtils.MuliDefaultWeibgu
         ' A non-numeric setting throws here, before any tab is selected.
         Me.defaultWeibControl.CheckedIndex = CInt(value)
 
@@ -106,7 +106,7 @@ Partial Public Class FrmEMRMulri
         SetR.ChkNotAnother = cspModCommon.clsBaseList.Exists("JW", "m_1")
     End Sub
 
-    Private WithEvents myTimer As New Timer With {.Interval = 1500}
+    Private WithEvents myTimer As New System.Windows.Forms.Timer With {.Interval = 1500}
 
     ''' <summary>
     ''' 다중 : 환자 환자리스트에 있는 시간표시

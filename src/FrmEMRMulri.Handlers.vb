@@ -19,4 +19,9 @@ Partial Public Class FrmEMRMulri
                                     })
     End Sub
 
+    ''' <summary>The room name in the window title (the same name the login log and the rights use).</summary>
+    Private Shared Function GetMuliTitle(usr As cspVarSetup.clsVarSetup.userRecord) As String
+        Return "물리치료실"
+    End Function
+
 End Class

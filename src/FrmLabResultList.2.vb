@@ -133,4 +133,27 @@ Partial Public Class FrmLabResultList
         Call SpreadToExcel(sprResult, "검사결과리스트")
     End Sub
 
+    ''' <summary>
+    ''' The group columns (처방일자 up to 처방코드) of the row just added to the result sheet get
+    ''' the white-on-dark colours of the group header rows, so a visit reads as one block.
+    ''' </summary>
+    Private Sub LeftFontColor()
+        LeftColumnsColor(ResultSheet)
+    End Sub
+
+    ''' <summary>
+    ''' The same for the row just added to the print sheet (sheet 2).
+    ''' </summary>
+    Private Sub FontSet()
+        LeftColumnsColor(sprResult.Sheets(2))
+    End Sub
+
+    Private Sub LeftColumnsColor(sv As SheetView)
+        Dim row As Integer = sv.RowCount - 1
+        Dim lastCol As Integer = sv.Columns("처방코드").Index - 1
+        If row < 0 Or lastCol < 0 Then Exit Sub
+        sv.Cells(row, 0, row, lastCol).BackColor = System.Drawing.Color.FromArgb(45, 53, 111)
+        sv.Cells(row, 0, row, lastCol).ForeColor = System.Drawing.Color.White
+    End Sub
+
 End Class

@@ -46,8 +46,8 @@ Partial Public Class FrmOutLabUpLoad
             ' The selection changes only when the value matches an item; an unknown value leaves
             ' the current selection as it was.
             For Each xItem As csCombo.ComboStructure In cmbSutakKiho.Items
-                If modCommon.Format(xItem.Value, 0) = value Then
-                    csCombo.SelectedValue(cmbSutakKiho, 0) = modCommon.Format(xItem.Value, 0)
+                If xItem.Value(0) = value Then
+                    csCombo.SelectedValue(cmbSutakKiho, 0) = xItem.Value(0)
                     Exit Property
                 End If
             Next

@@ -110,16 +110,16 @@ Partial Public Class FrmPtScheduleList
             If TypeOf sprList.Sheets(0).Cells(r, 0).Tag Is PtScheduleRecord Then ioAutos.Add(CType(sprList.Sheets(0).Cells(r, 0).Tag, PtScheduleRecord).ioAuto)
         Next
         ButtonEnabled(PtScheduleJupsuKind.일괄접수, False)
-        _progressBar.Maximum = ioAutos.Count
-        _progressBar.Value = 0
-        _progressBar.Visible = True
+        Bar.Maximum = ioAutos.Count
+        Bar.Value = 0
+        Bar.Visible = True
         For Each ioAuto In ioAutos
             ScheduleLoad(ioAuto)
             Transaction(myCon, Sub() Save_Jupsu(ListYmd, PtScheduleJupsuKind.일괄접수))
-            _progressBar.Value += 1
+            Bar.Value += 1
             Application.DoEvents()
         Next
-        _progressBar.Visible = False
+        Bar.Visible = False
         ButtonEnabled(PtScheduleJupsuKind.일괄접수, True)
         sprSchedule.Sheets(0).RowCount = 0
         ListLoad()

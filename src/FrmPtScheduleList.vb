@@ -56,7 +56,7 @@ Partial Public Class FrmPtScheduleList
     Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
     Friend WithEvents btnBatch As DevComponents.DotNetBar.ButtonX
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    Friend WithEvents _progressBar As DevComponents.DotNetBar.Controls.ProgressBarX
+    Friend WithEvents Bar As DevComponents.DotNetBar.Controls.ProgressBarX
     Friend WithEvents ctmsList As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 환자기록보기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 

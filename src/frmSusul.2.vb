@@ -38,7 +38,7 @@ Partial Public Class frmSusul
     Private Sub UserControlAdd(uCtrl As UserControl, pnl As Control, PublicMainLink As Boolean)
         ' Adding the control to the form first, then to pnl, leaves pnl as its parent, because a
         ' WinForms control has only one parent.
-        If PublicMainLink Then uCtrl.Public_Main = Me
+        If PublicMainLink Then CObj(uCtrl).Public_Main = Me
         uCtrl.Dock = DockStyle.Fill
         Controls.Add(uCtrl)
         pnl.Controls.Add(uCtrl)

@@ -1955,7 +1955,7 @@ Partial Class frmhEMRGumsa
         Me.defaultWeibControl.Name = "defaultWeibControl"
         Me.defaultWeibControl.Size = New System.Drawing.Size(217, 46)
         Me.defaultWeibControl.TabIndex = 354
-        Me.defaultWeibControl.CheckedIndex = miteNo.User환자리스트_입원외래설정._Weibgu.외래
+        Me.defaultWeibControl.CheckedIndex = 2
         '
         'HistorySheet
         '

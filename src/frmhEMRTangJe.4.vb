@@ -367,7 +367,7 @@ Partial Public Class frmhEMRTangJe
                     Sh.Cells(Jrow, 3).Value = chRec.ysCode '약품분리, 코드, 병원코드
                     Sh.Cells(Jrow, 4).Value = chRec.Myung   '수가명칭
                     Sh.Cells(Jrow, 5).Value = chRec.Yongbup
-                    Sh.Cells(Jrow, 6).Value = htJrs(chRec.Jungsang)
+                    Sh.Cells(Jrow, 6).Value = JungsangStr(chRec.Jungsang)
                     Sh.Cells(Jrow, 7).Value = chRec.Values '금액
                     ' The per-dose amount is shown only when GdState.Gubun is "01".
                     If GdState.Gubun = "01" Then '주사

@@ -152,8 +152,14 @@ Public Module Hosted
 
     Private Sub AnswerDialogs(run As ScreenRun, answer As DialogResult)
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(w) w.Modal).ToList()
+            ' A message box is answered; a modal screen of the code's own is listed and closed untouched.
             Dim textField = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            run.Messages.Add(If(textField IsNot Nothing, CStr(textField.GetValue(f)), f.GetType().Name))
+            If textField Is Nothing Then
+                run.Messages.Add(f.GetType().Name)
+                f.Close()
+                Continue For
+            End If
+            run.Messages.Add(CStr(textField.GetValue(f)))
             Dim button = AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.DialogResult = answer)
             If button IsNot Nothing Then
                 button.PerformClick()

@@ -194,6 +194,8 @@ Namespace cspModCommon
 
         ' ---- busy bar -----------------------------------------------------------------------------
         Private _bar As Form
+        Private _barLabel As Label
+        Private _barProgress As ProgressBar
 
         ''' <summary>Shows a small "working" window with <paramref name="text"/> over <paramref name="owner"/> until BarDispose.</summary>
         Public Sub BarShow(ByVal owner As Object, ByVal text As String)
@@ -201,10 +203,23 @@ Namespace cspModCommon
             Dim ctl = TryCast(owner, Control)
             _bar = New Form() With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .TopMost = True,
                                     .StartPosition = FormStartPosition.Manual, .Width = 320, .Height = 60, .BackColor = Color.White}
-            _bar.Controls.Add(New Label() With {.Text = text, .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .BorderStyle = BorderStyle.FixedSingle})
+            _barLabel = New Label() With {.Text = text, .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter, .BorderStyle = BorderStyle.FixedSingle}
+            _barProgress = New ProgressBar() With {.Dock = DockStyle.Bottom, .Height = 14, .Minimum = 0, .Maximum = 1, .Value = 0}
+            _bar.Controls.Add(_barLabel)
+            _bar.Controls.Add(_barProgress)
             Dim area = If(ctl IsNot Nothing AndAlso ctl.IsHandleCreated, ctl.RectangleToScreen(ctl.ClientRectangle), Screen.PrimaryScreen.WorkingArea)
             _bar.Location = New Point(area.Left + (area.Width - _bar.Width) \ 2, area.Top + (area.Height - _bar.Height) \ 2)
             _bar.Show()
+            Application.DoEvents()
+        End Sub
+
+        ''' <summary>Moves the window of BarShow to <paramref name="value"/> of <paramref name="max"/> and shows
+        ''' <paramref name="text"/>; does nothing when no bar is shown.</summary>
+        Public Sub BarValue(ByVal value As Integer, ByVal max As Integer, ByVal text As String)
+            If _bar Is Nothing Then Return
+            _barProgress.Maximum = Math.Max(1, max)
+            _barProgress.Value = Math.Max(0, Math.Min(value, _barProgress.Maximum))
+            _barLabel.Text = text
             Application.DoEvents()
         End Sub
 
@@ -214,6 +229,8 @@ Namespace cspModCommon
                 _bar.Close()
                 _bar.Dispose()
                 _bar = Nothing
+                _barLabel = Nothing
+                _barProgress = Nothing
             End If
         End Sub
 

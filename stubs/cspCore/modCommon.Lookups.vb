@@ -72,6 +72,35 @@ Namespace cspModCommon
             End Try
         End Function
 
+        ''' <summary>True when doctor <paramref name="jinchal"/> works on <paramref name="ymd"/> (a doctor row from that day
+        ''' on, not stopped before it). His 사업장 (doctor_saup, when set) goes to <paramref name="saup"/> and his name
+        ''' to <paramref name="myung"/>; with <paramref name="showMsg"/> "1" a failed check is told to the user.</summary>
+        Public Function JinchalCheck3(ByVal jinchal As Object, ByVal ymd As Object, ByRef saup As String, Optional ByRef myung As String = "",
+                                      Optional ByVal showMsg As String = "0") As Boolean
+            Dim j = Trim(If(jinchal, "").ToString())
+            Dim ok = False
+            Try
+                If j <> "" Then
+                    Dim d = Left(NumFormat(Trim(If(ymd, "").ToString())), 8)
+                    If d = "" Then d = Date.Today.ToString("yyyyMMdd")
+                    Dim dt = SelectP("SELECT * FROM doctor WHERE doctor_code = @p0 AND doctor_ymd <= @p1 " &
+                                     "AND (doctor_jungji = '' OR doctor_jungji IS NULL OR doctor_jungji >= @p1) ORDER BY doctor_ymd DESC LIMIT 1",
+                                     WSREC.DBDir, j, d)
+                    If dt.Rows.Count > 0 Then
+                        Dim r = dt.Rows(0)
+                        If RowText(r, "doctor_saup") <> "" Then saup = RowText(r, "doctor_saup")
+                        myung = RowText(r, "doctor_myung")
+                        If myung = "" Then myung = RowText(r, "doctor_name")
+                        ok = True
+                    End If
+                End If
+            Catch ex As Exception
+                ErrLog2("JinchalCheck3: " & ex.Message)
+            End Try
+            If Not ok AndAlso Trim(showMsg) = "1" Then Msg($"진료의 [{j}] 는 해당 일자에 진료하지 않습니다.", MessageBoxButtons.OK, 2, "")
+            Return ok
+        End Function
+
         ' ---- code table kt ----------------------------------------------------------------------
         ''' <summary>The 2-digit group of the code table whose header row (item '00') is named <paramref name="groupName"/>.</summary>
         Private Function CodeGroup(groupName As String) As String

@@ -157,3 +157,27 @@ Namespace cspModCommon
     End Class
 
 End Namespace
+
+Namespace cspModCommon
+
+    Partial Public Module modCommon
+        ''' <summary>Fills a combo with the doctors working on <paramref name="ymd"/> ("code name", values code and name),
+        ''' after an "전체" item (value "") when <paramref name="withAll"/>.</summary>
+        Public Sub ComboSet_Doctor(ByVal combo As Object, ByVal ymd As String, Optional ByVal withAll As Boolean = False,
+                                   Optional ByVal unused1 As Boolean = False, Optional ByVal unused2 As Boolean = False)
+            csCombo.ItemsClear(combo)
+            If withAll Then csCombo.ItemsAdd(combo, "▒ 전체 ▒", "", "")
+            Try
+                Dim seen As New HashSet(Of String)
+                For Each d In DoctorData.GetList("doctor_code, doctor_myung, doctor_name, doctor_ymd", DoctorData.GetWhereSql_InDoctor(If(ymd, Date.Today.ToString("yyyyMMdd")), Nothing))
+                    If Not seen.Add(d.code) Then Continue For
+                    Dim name = If(String.IsNullOrEmpty(d.myung), d.name, d.myung)
+                    csCombo.ItemsAdd(combo, $"{d.code} {name}", d.code, name)
+                Next
+            Catch ex As Exception
+                ErrLog2("ComboSet_Doctor: " & ex.Message)
+            End Try
+        End Sub
+    End Module
+
+End Namespace

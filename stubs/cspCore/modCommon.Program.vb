@@ -18,6 +18,7 @@ Namespace cspModCommon
                 Case 2 : Return MessageBoxIcon.Warning
                 Case 3 : Return MessageBoxIcon.Error
                 Case 4 : Return MessageBoxIcon.Question
+                Case 16, 32, 48, 64 : Return CType(icon, MessageBoxIcon) ' a MessageBoxIcon passed as it is
                 Case Else : Return MessageBoxIcon.None
             End Select
         End Function

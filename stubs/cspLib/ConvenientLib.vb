@@ -1,5 +1,6 @@
 ' Stand-in for the maker's utility library ConvenientLib (Utils: DateTimeUtils, DapperUtil,
-' DbUtil/SqlUtil helpers; Common.Sqls.DataReaderEx; Common.Utils.LogUtils; Caches.CacheManager;
+' DbUtil/SqlUtil helpers; Common.Sqls.DataReaderEx; Common.Extensions (IDataReader.Get);
+' Common.Utils.LogUtils; Caches.CacheManager;
 ' WinForm.Controls.FlowLayoutPanelEx). Written from the calls in src/, not from the original.
 Imports System.Reflection
 Imports MySql.Data.MySqlClient
@@ -119,6 +120,19 @@ Namespace ConvenientLib.Common.Sqls
             Return Convert.ChangeType(v, u, Globalization.CultureInfo.InvariantCulture)
         End Function
     End Class
+
+End Namespace
+
+Namespace ConvenientLib.Common.Extensions
+
+    Public Module DataReaderExtensions
+        ''' <summary>The value of column name in the current row of dr; Nothing for NULL.</summary>
+        <Runtime.CompilerServices.Extension>
+        Public Function [Get](dr As IDataReader, name As String) As Object
+            Dim v = dr(name)
+            Return If(IsDBNull(v), Nothing, v)
+        End Function
+    End Module
 
 End Namespace
 

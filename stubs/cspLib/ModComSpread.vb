@@ -1,6 +1,6 @@
 ' Stand-in for the maker's grid helper library cspModComSpread (modComSpread, clsSpreadPrint):
 ' small helpers over the FarPoint Spread stand-in (cell lookup by column name, header sort,
-' check-all, tree nodes, Excel save, print). Written from the calls in src/, not from the original.
+' check-all, tree nodes, Excel save, print; FrmSpreadSearch's search kinds). Written from the calls in src/, not from the original.
 Imports System.Runtime.CompilerServices
 Imports FarPoint.Win.Spread
 
@@ -497,6 +497,16 @@ Namespace cspModComSpread
             pi.UseSmartPrint = bSmart
             spread.PrintSheet(sheetIndex)
         End Sub
+    End Class
+
+    ''' <summary>The column search window of a grid; SelectInfo names what a search looks at.</summary>
+    Public Class FrmSpreadSearch
+        Inherits Form
+
+        Public Enum SelectInfo
+            ''' <summary>The text of the cells.</summary>
+            SearchText
+        End Enum
     End Class
 
 End Namespace

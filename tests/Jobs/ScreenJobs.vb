@@ -3,11 +3,13 @@ Imports System.Windows.Forms
 Imports cspModCommon.modCommon
 
 Public Class ScreenJobs
-    Private Shared Sub Opens(form As String, work As Action)
+    ' The screen opened (a modal one is listed with the messages); with a room, the opening is logged under the user.
+    Private Shared Sub Opens(form As String, work As Action, Optional room As String = Nothing)
         Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
         Try
             Dim run = OnScreen(work)
             Assert.Contains(form, run.Opened.Concat(run.Messages))
+            If room IsNot Nothing Then Assert.Equal(User().ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = @p1", before, room))
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
         End Try
@@ -118,7 +120,17 @@ Public Class ScreenJobs
     End Sub
 
     ' Surgery
-    <Fact> Public Sub SusulLoadOpensTheOperatingRoom()
-        Opens("frmSusul", Sub() Plugin("clsSusul").SusulLoad(User(), 0, "", "", Format(Date.Today, "yyyyMMdd")))
+    <Fact> Public Sub SusulLoadOpensTheOperatingRoomAndLogsTheUser()
+        Opens("frmSusul", Sub() Plugin("clsSusul").SusulLoad(User(), 0, "", "", Format(Date.Today, "yyyyMMdd")), "수술실")
+    End Sub
+    <Fact> Public Sub SusulYeyakLoadWithoutASurgeryReservationItemAsksForOne()
+        Dim run = OnScreen(Sub() Plugin("clsSusul").SusulYeyakLoad(User(), 0, "", ""))
+        Assert.Contains(run.Messages, Function(m) m.Contains("`2 수술`"))
+        Assert.DoesNotContain("frmSusulYeyak", run.Opened)
+    End Sub
+    <Fact> Public Sub EyeExamHistoryWithoutPastExamsSaysSoAndOpensNothing()
+        Dim run = OnScreen(Sub() Plugin("Cls안과검사").HistoryFormLoad(NewChart(), Nothing))
+        Assert.Contains(run.Messages, Function(m) m.Contains("과거력이 존재하지 않습니다"))
+        Assert.Empty(run.Opened)
     End Sub
 End Class
