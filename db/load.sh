@@ -2,8 +2,8 @@
 # Creates the databases and the user named in database.conf and loads db/schema.sql.
 # Usage: db/load.sh [conf-file]      (runs the client as: ${MYSQL:-mysql -uroot})
 # Databases: <database> (all tables), test (scratch tables, empty), emr, and
-# <jinryodir><saup> / <misdir><saup> (the visit databases), each loaded with the same schema,
-# and cs2002 (views onto <database>, for the two queries that name that database).
+# <jinryodir><saup> / <misdir><saup> (the visit databases), each loaded with the same schema.
+# The code names the clinic database cs2002 outright in places, so database.conf names it so.
 set -e
 here=$(cd "$(dirname "$0")" && pwd)
 conf=${1:-$here/database.conf}
@@ -46,14 +46,6 @@ for d in $dbs; do
     done | $MYSQL "$d"
   fi
 done
-# Two queries in src name the database cs2002 outright (cs2002.kgs, cs2002.besikcode): views onto <database>.
-{
-  echo "CREATE DATABASE IF NOT EXISTS \`cs2002\` CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;"
-  for t in kgs besikcode; do
-    echo "CREATE OR REPLACE VIEW \`cs2002\`.\`$t\` AS SELECT * FROM \`$db\`.\`$t\`;"
-  done
-  for h in localhost 127.0.0.1 %; do echo "GRANT ALL PRIVILEGES ON \`cs2002\`.* TO '$user'@'$h';"; done
-} | $MYSQL
 if [ -n "$jin$mis" ]; then
   echo "UPDATE surec SET JinryoDir = '$jin', MisDir = '$mis';" | $MYSQL "$db"
 fi

@@ -2398,7 +2398,37 @@ CREATE TABLE IF NOT EXISTS `herbsrx` (
   `rx_saup` VARCHAR(20) NULL DEFAULT '',
   `rx_weibgu` VARCHAR(20) NULL DEFAULT '',
   `rx_ymd` VARCHAR(20) NULL DEFAULT '',
+  `rx_code` VARCHAR(50) NULL DEFAULT '',
+  `rx_pr_name` VARCHAR(255) NULL DEFAULT '',
+  `rx_pr_doctype` VARCHAR(255) NULL DEFAULT '',
+  `rx_pack` VARCHAR(20) NULL DEFAULT '',
+  `rx_packs` VARCHAR(20) NULL DEFAULT '',
+  `rx_packcc` VARCHAR(20) NULL DEFAULT '',
+  `rx_chongto` VARCHAR(20) NULL DEFAULT '',
+  `rx_etc2` VARCHAR(255) NULL DEFAULT '',
   PRIMARY KEY (`rx_auto`)
+);
+
+-- herbsrxl / herbspres / herbsmed: the herbs of a prescription, prescription names by date, herb names (cspHerbs stand-in)
+CREATE TABLE IF NOT EXISTS `herbsrxl` (
+  `rxl_auto` BIGINT NOT NULL AUTO_INCREMENT,
+  `rxl_rxauto` BIGINT NOT NULL DEFAULT 0,
+  `rxl_code` VARCHAR(50) NULL DEFAULT '',
+  `rxl_sungbun` VARCHAR(50) NULL DEFAULT '',
+  `rxl_amount` DOUBLE NOT NULL DEFAULT 0,
+  `rxl_gagam` VARCHAR(10) NULL DEFAULT '',
+  PRIMARY KEY (`rxl_auto`)
+);
+
+CREATE TABLE IF NOT EXISTS `herbspres` (
+  `pres_code` VARCHAR(50) NULL DEFAULT '',
+  `pres_ymd` VARCHAR(8) NULL DEFAULT '',
+  `pres_name` VARCHAR(255) NULL DEFAULT ''
+);
+
+CREATE TABLE IF NOT EXISTS `herbsmed` (
+  `med_sungbun` VARCHAR(50) NULL DEFAULT '',
+  `med_name` VARCHAR(255) NULL DEFAULT ''
 );
 
 -- hgd01: oriental-medicine work queues (hgd01..hgd04)
@@ -5111,6 +5141,37 @@ CREATE FUNCTION IF NOT EXISTS `usf_bsh_conv`(pfield VARCHAR(20), pdata TEXT)
   RETURN IFNULL(SUBSTRING_INDEX(SUBSTRING_INDEX(pdata, CHAR(9),
            CASE LOWER(pfield) WHEN 'bscode' THEN 1 WHEN 'jinchal' THEN 2 WHEN 'ymd' THEN 3 WHEN 'ibymd' THEN 4 ELSE 0 END),
            CHAR(9), -1), '');
+
+-- optometry: the optometry queue (OptometryData); eyeexam: eye exams of a visit (EyeExamData)
+CREATE TABLE IF NOT EXISTS `optometry` (
+  `auto` BIGINT NOT NULL AUTO_INCREMENT,
+  `saup` VARCHAR(10) NULL DEFAULT '',
+  `chart` VARCHAR(20) NULL DEFAULT '',
+  `suname` VARCHAR(100) NULL DEFAULT '',
+  `ymd` VARCHAR(8) NULL DEFAULT '',
+  `weibgu` VARCHAR(10) NULL DEFAULT '',
+  `yuhyung` VARCHAR(10) NULL DEFAULT '',
+  `jinchal` VARCHAR(20) NULL DEFAULT '',
+  `kind` VARCHAR(20) NULL DEFAULT '',
+  `chk` VARCHAR(10) NULL DEFAULT '',
+  `userid` VARCHAR(50) NULL DEFAULT '',
+  `gd_auto` BIGINT NOT NULL DEFAULT 0,
+  `bo` VARCHAR(10) NULL DEFAULT '',
+  `autocheck` VARCHAR(10) NULL DEFAULT '',
+  `sex` VARCHAR(10) NULL DEFAULT '',
+  `age` VARCHAR(10) NULL DEFAULT '',
+  `dc` VARCHAR(1) NULL DEFAULT '0',
+  `indate` VARCHAR(14) NULL DEFAULT '',
+  PRIMARY KEY (`auto`)
+);
+
+CREATE TABLE IF NOT EXISTS `eyeexam` (
+  `ee_auto` BIGINT NOT NULL AUTO_INCREMENT,
+  `ee_chart` VARCHAR(20) NULL DEFAULT '',
+  `ee_ymd` VARCHAR(8) NULL DEFAULT '',
+  `ee_chk` VARCHAR(10) NULL DEFAULT '',
+  PRIMARY KEY (`ee_auto`)
+);
 
 -- Tables of the cspControls / late-loaded module stand-ins: user phrases, staff messages, EMR record texts,
 -- exam item inputs.

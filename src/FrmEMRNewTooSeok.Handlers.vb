@@ -147,6 +147,10 @@ Partial Public Class FrmEMRNewTooSeok
         LoadLayout(Me, LAYOUT_KEY)
         Init()
         ListLoad()
+        ' prevTab.SelectedPageChanged is joined by name: the tab control's stand-in does not declare that event yet.
+        Dim pageChanged = prevTab.GetType().GetEvent("SelectedPageChanged")
+        Dim handler = Me.GetType().GetMethod(NameOf(prevTab_SelectedPageChanged), System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
+        If pageChanged IsNot Nothing Then pageChanged.AddEventHandler(prevTab, [Delegate].CreateDelegate(pageChanged.EventHandlerType, Me, handler))
         yTimer = New Timer(components) With {.Interval = 10000}
         yTimer.Start()
         _isLoaded = True
@@ -374,12 +378,26 @@ Partial Public Class FrmEMRNewTooSeok
         End If
     End Sub
 
+    ''' <summary>Saves with every order done, then opens the patient that takes the saved one's place in the list.</summary>
     Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
         If Not SaveAllowed() Then Exit Sub
+        Dim q As Integer = 0
+        With sprList.ActiveSheet
+            For i = 0 To .RowCount - 1
+                If TypeOf .Cells(i, 0).Tag Is cspModComRecord.modComRecord.gdRecord AndAlso
+                   CType(.Cells(i, 0).Tag, cspModComRecord.modComRecord.gdRecord).Auto = ListGdData(0).Auto Then q = i : Exit For
+            Next
+        End With
         If Not Ch1Save(True) Then Exit Sub
         ListGdData.Clear()
         Init()
         ListLoad()
+        With sprList.ActiveSheet
+            If q < .RowCount AndAlso TypeOf .Cells(q, 0).Tag Is cspModComRecord.modComRecord.gdRecord Then
+                .SetActiveCell(q, 1)
+                ListDblClickEvent()
+            End If
+        End With
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
@@ -519,7 +537,7 @@ Partial Public Class FrmEMRNewTooSeok
         ToosukBaseKichoHistory.ListLoad(ListGdData(0).Chart, tsUsrR, "", "")
     End Sub
 
-    Private Sub prevTab_SelectedPageChanged(sender As Object, e As EventArgs) Handles prevTab.SelectedPageChanged
+    Private Sub prevTab_SelectedPageChanged(sender As Object, e As EventArgs)
         If Not _isLoaded OrElse ListGdData Is Nothing OrElse ListGdData.Count = 0 Then Exit Sub
         Dim gdR = ListGdData(0)
         If prevTab.SelectedTabPage Is Tab기초검사 Then

@@ -23,9 +23,9 @@ Public Class clsSusul
 
     ''' <summary>
     ''' Reuses an already open booking form by name, so only one instance exists. Nothing opens
-    ''' unless the surgery-room read check passes.
+    ''' unless the surgery-room read check passes. Returns True when the booking form was shown.
     ''' </summary>
-    Sub SusulYeyakLoad(tUsrR As VS.userRecord, EMRSIGN As Integer, EMRSignFile As String, EMRSignAuto As String, Optional Chart As String = "", Optional Jinchal As String = "")
+    Function SusulYeyakLoad(tUsrR As VS.userRecord, EMRSIGN As Integer, EMRSignFile As String, EMRSignAuto As String, Optional Chart As String = "", Optional Jinchal As String = "") As Boolean
         Dim nForm As FORM
         Dim frmChk As FORM = Application.OpenForms("frmSusulYeyak")
 
@@ -42,7 +42,7 @@ Public Class clsSusul
             If Get_ykGubun() = "" Then
                 Msg("▷ 예약관리 설정" & vbNewLine & vbNewLine & " - 세부구분이 `2 수술`로 등록된 항목이 없습니다." & vbNewLine & " - 등록 후 사용해주세요.", MessageBoxButtons.OK, 1, "")
                 DllReflection("cspWonmu.dll", "clsWonmu").ReserveLoad(Nothing, Nothing, Nothing, tUsrR, , , , , , , , "설정")
-                Exit Sub
+                Exit Function
             Else
                 With CType(nForm, frmSusulYeyak)
                     .mUsrR = tUsrR
@@ -55,10 +55,11 @@ Public Class clsSusul
                     .Show()
                     .Activate()
                 End With
+                Return True
             End If
 
         End If
-    End Sub
+    End Function
 
     Sub SusulLoad(tUsrR As VS.userRecord, EMRSIGN As Integer, EMRSignFile As String, EMRSignAuto As String, Ymd As String, Optional PJinchal As String = "")
         Dim nForm As FORM

@@ -199,6 +199,14 @@ Partial Public Class frmGallevelResult
         End With
     End Sub
 
+    ''' <summary>Appends the reading phrase (so, group 1) the phrase search returned to the reading text, as the reading room does.</summary>
+    Private Sub JNSOResult(code As String)
+        If Trim(code & "") = "" Then Exit Sub
+        Dim phrase = DpQuery(Of String)(myCon, " SELECT so_myung FROM so WHERE so_code = @code AND so_gubun = '1' LIMIT 1 ", New With {.code = Trim(code)}, WSREC.DBDir).FirstOrDefault()
+        If Trim(phrase & "") = "" Then Exit Sub
+        txt_Reading.Text = If(Trim(txt_Reading.Text) = "", Trim(phrase), txt_Reading.Text & vbCrLf & vbCrLf & Trim(phrase))
+    End Sub
+
     Private Class BloodRow
         Public Property bo_key As String
         Public Property bo_outymd As String

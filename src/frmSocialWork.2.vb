@@ -124,7 +124,7 @@ Partial Public Class frmSocialWork
         Tab1.SelectedTabIndex = 0
 
         _patientInfo = Nothing
-        _currentOrder.SGd = Nothing
+        _currentOrder.SGd = New GdModel
         CounselList()
 
         ' The order tab lists orders through _currentOrder; every other tab lists patients through

@@ -407,15 +407,13 @@ Partial Public Class frmSusul
     Private Sub btnSusulYeyak_Click(sender As Object, e As EventArgs) Handles btnSusulYeyak.Click '수술예약
 
         Dim cls As clsSusul = New clsSusul
-        Dim mRet As Boolean = cls.SusulYeyakLoad(mUsrR, EMRSIGN, EMRSignFile, EMRSIGNAUTO, PJinchal, InjukData.Chart)
+        Dim mRet As Boolean = cls.SusulYeyakLoad(mUsrR, EMRSIGN, EMRSignFile, EMRSIGNAUTO, InjukData.Chart, PJinchal)
 
         If mRet = False Then
-            cls.Dispose()
             cls = Nothing
             Exit Sub
         End If
 
-        cls.Dispose()
         cls = Nothing
 
     End Sub
@@ -501,7 +499,6 @@ Partial Public Class frmSusul
 
         cls.HyangJungPrint(myCon, WSREC, WKSREC, Ymd, mUsrR, BasePath, 0, InjukData.Chart, InjukData.Weibgu = "2", "", "수술")
 
-        cls.Dispose()
         cls = Nothing
 
     End Sub

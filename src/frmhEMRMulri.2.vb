@@ -620,7 +620,7 @@ Partial Class frmhEMRMulri
         Me.HistorySpread.HorizontalScrollBar.Name = ""
         EnhancedScrollBarRenderer1.DisplayBackgroundPaintBar = True
         EnhancedScrollBarRenderer1.Flat = False
-        EnhancedScrollBarRenderer1.VisualStyles = System.Windows.Forms.VisualStyleState.UseDefaultColorsAndSizes
+        EnhancedScrollBarRenderer1.VisualStyles = FarPoint.Win.VisualStyles.Auto
         Me.HistorySpread.HorizontalScrollBar.Renderer = EnhancedScrollBarRenderer1
         Me.HistorySpread.Location = New System.Drawing.Point(0, 0)
         Me.HistorySpread.Name = "sprHis"
@@ -634,7 +634,7 @@ Partial Class frmhEMRMulri
         Me.HistorySpread.VerticalScrollBar.Name = ""
         EnhancedScrollBarRenderer2.DisplayBackgroundPaintBar = True
         EnhancedScrollBarRenderer2.Flat = False
-        EnhancedScrollBarRenderer2.VisualStyles = System.Windows.Forms.VisualStyleState.UseDefaultColorsAndSizes
+        EnhancedScrollBarRenderer2.VisualStyles = FarPoint.Win.VisualStyles.Auto
         Me.HistorySpread.VerticalScrollBar.Renderer = EnhancedScrollBarRenderer2
         'sprHis_처방내역
         Me.sprHis_처방내역.Reset()

@@ -89,9 +89,9 @@ Public Module Hosted
         Return If(dt.Rows.Count = 0, Nothing, dt.Rows(0)(0))
     End Function
 
-    ''' <summary>A chart number no other test or data uses.</summary>
+    ''' <summary>A chart number no other test or data uses, 8 characters wide as the code's keys expect.</summary>
     Public Function NewChart() As String
-        Return "T" & Format(Date.Now, "HHmmssfff") & Format(Interlocked.Increment(chartSeq) Mod 100, "00")
+        Return "T" & Format((Date.Now.Ticks \ 100000 + Interlocked.Increment(chartSeq)) Mod 10000000, "0000000")
     End Function
     Private chartSeq As Integer
 

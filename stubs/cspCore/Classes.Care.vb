@@ -81,16 +81,14 @@ Namespace cspModCommon
                 Dim gds = SelectP($"SELECT gd_auto FROM gd{g} WHERE gd_saup = @p0 AND gd_chart = @p1 AND gd_weibgu = @p2 AND gd_yuhyung = @p3 " &
                                   "AND gd_jinchal = @p4 AND gd_ymd = @p5 AND gd_dc <> '1'", WSREC.DBDir,
                                   Trim(If(saup, "")), Trim(If(chart, "")), Trim(If(weibgu, "")), Trim(If(yuhyung, "")), Trim(If(jinchal, "")), d)
-                Dim hasCh = TableExists(WSREC.DBDir, chTbl)
+                If Not TableExists(WSREC.DBDir, chTbl) Then Return True ' no order lines that month: nothing to count
                 For Each r As DataRow In gds.Rows
                     Dim gdAuto = r("gd_auto")
                     Dim total = 0, checked = 0
-                    If hasCh Then
-                        Dim c = SelectP($"SELECT COUNT(*), COALESCE(SUM(ch_chk = '1'), 0) FROM {chTbl} WHERE ch_gdauto = @p0 AND ch_gubun = @p1 AND ch_dc <> '1'",
-                                        WSREC.DBDir, gdAuto, g)
-                        total = CInt(Val(Dtrim(c.Rows(0)(0))))
-                        checked = CInt(Val(Dtrim(c.Rows(0)(1))))
-                    End If
+                    Dim c = SelectP($"SELECT COUNT(*), COALESCE(SUM(ch_chk = '1'), 0) FROM {chTbl} WHERE ch_gdauto = @p0 AND ch_gubun = @p1 AND ch_dc <> '1'",
+                                    WSREC.DBDir, gdAuto, g)
+                    total = CInt(Val(Dtrim(c.Rows(0)(0))))
+                    checked = CInt(Val(Dtrim(c.Rows(0)(1))))
                     Dim okChk = If(checked = 0, "0", If(checked = total, "2", "1"))
                     Dim chk = If(checked > 0, "1", "0")
                     If stampTime Then

@@ -13,10 +13,20 @@ Public Class DataJobs
         TableCreate(myCon, "", WSREC.MisDir & "01", "jr199901")
     End Sub
 
+    ' The numeric columns of a herbal prescription row (times, total, cc, cheop, pack, amount, seq, bseq).
+    Friend Const Numbers = "cd_haesu, cd_chongto, cd_cc, cd_cheop, cd_pack, cd_kumak, cd_seq, cd_bseq"
+
     Friend Shared Function InstrOrder(chart As String, ymd As String, lymd As String) As (io As Long, iol As Long)
         Dim io = Exec("INSERT INTO instrorder (io_chart, io_ymd, io_lymd) VALUES (@p0, @p1, @p2)", chart, ymd, lymd)
         Dim iol = Exec("INSERT INTO instrorderlist (iol_ioauto, iol_ymd, iol_lymd) VALUES (@p0, @p1, @p2)", io, ymd, lymd)
         Return (io, iol)
+    End Function
+
+    ' The folder the dispensing machine reads (Setup145), empty.
+    Friend Shared Function DispenserFolder() As String
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "miteNo-tests-jvm")
+        If IO.Directory.Exists(dir) Then IO.Directory.Delete(dir, True)
+        Return dir
     End Function
 
     Friend Shared Sub DeleteChart(chart As String)
@@ -59,8 +69,9 @@ Public Class DataJobs
             Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, Ymd)
             Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
                  "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '3', '3', '3')", chart, Ymd)
-            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1"
+            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DispenserFolder()
             OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", Ymd, "01", "1", "", "", tUser:=User().ID))
+            Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & Ymd & ".txt"))
             Dim pi = Rows("SELECT pi_no, pi_weibgu, pi_jinchal, pi_gubun FROM phamilyun WHERE pi_chart = @p0", chart)
             Assert.Equal(1, pi.Rows.Count)
             Assert.Equal(CDec(Ymd & "00001"), CDec(pi.Rows(0)("pi_no")))
@@ -80,8 +91,8 @@ Public Class DataJobs
         Try
             Dim jr = Exec($"INSERT INTO `{WSREC.MisDir}01`.jr199901 (jr_chart, jr_jinchal, jr_saup, jr_weibgu, jr_ymd, jr_yuhyung) VALUES (@p0, 'J1', '01', '2', @p1, '03')", chart, Ymd)
             Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday, wj_juso) VALUES (@p0, '시험', 'F', '19600101', '서울')", chart)
-            Dim cd = Exec("INSERT INTO hcheopdata (cd_chart, cd_saup, cd_ymd, cd_jrauto, cd_myung, cd_cheop) VALUES (@p0, '01', @p1, @p2, '쌍화탕', '20')", chart, Ymd, jr)
-            Exec("INSERT INTO hcheopdatalist (cdl_cdauto, cdl_dup, cdl_yakje, cdl_code, cdl_sungbun) VALUES (@p0, 2, '감초', 'H2', 's2'), (@p0, 1, '당귀', 'H1', 's1')", cd)
+            Dim cd = Exec("INSERT INTO hcheopdata (cd_chart, cd_saup, cd_ymd, cd_jrauto, cd_myung, " & Numbers & ") VALUES (@p0, '01', @p1, @p2, '쌍화탕', '2', '20', '0', '20', '0', '30000', '1', '0')", chart, Ymd, jr)
+            Exec("INSERT INTO hcheopdatalist (cdl_cdauto, cdl_dup, cdl_yakje, cdl_code, cdl_volumn, cdl_sungbun) VALUES (@p0, 2, '감초', 'H2', '4', 's2'), (@p0, 1, '당귀', 'H1', '8', 's1')", cd)
             Dim row = Rows("SELECT * FROM hcheopdata WHERE cd_auto = @p0", cd).Rows(0)
             Dim rec = Plugin().CheopDataReadFromDR(row)
             Assert.Equal("쌍화탕", rec.Myung)
@@ -102,15 +113,38 @@ Public Class DataJobs
         MonthTables()
         Dim chart = NewChart()
         Try
-            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '1', 'J1', @p1, '03', '1')", chart, Ymd)
+            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '01', 'J1', @p1, '03', '1')", chart, Ymd)
             Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_ymd, ch_gubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES ('01', '2', @p0, @p1, '03', @p2, 'J', 'ZZTEST', '시험검사', 1)", chart, Ymd, gd)
             OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
             Dim la = Rows("SELECT la_key, la_yscode, la_labs, la_barno FROM la199901 WHERE la_gdauto = @p0", gd)
             Assert.Equal(1, la.Rows.Count)
-            Assert.Equal($"01,2,{chart},1,J1,{Ymd},03,1,1", la.Rows(0)("la_key"))
+            Assert.Equal($"01,2,{chart},01,J1,{Ymd},03,1,1", la.Rows(0)("la_key"))
             Assert.Equal("미등록", la.Rows(0)("la_labs"))
             Assert.NotEqual(0D, CDec(la.Rows(0)("la_barno")))
         Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' PT progress notes open for a visit with PT lines (ptlist); a visit without any opens nothing and answers False.
+    <Fact>
+    Public Sub ShowPtProgressOpensTheNotesOfAVisitWithPtLines()
+        Start()
+        MonthTables()
+        Dim chart = NewChart()
+        Try
+            Dim dto = Plugin("ShowPtProgressDto")
+            dto.GdAuto = 990000001L : dto.Saup = "01" : dto.Weibgu = "2" : dto.Chart = chart : dto.Ymd = Ymd
+            Dim run = OnScreen(Function() Plugin("FormManager").ShowPtProgress(dto))
+            Assert.False(CBool(run.Result))
+            Assert.Empty(run.Opened.Concat(run.Messages))
+            Dim ch = Exec("INSERT INTO ch199901 (ch_chart, ch_ymd, ch_gdauto, ch_yscode, ch_myung) VALUES (@p0, @p1, 990000001, 'PT01', '온열')", chart, Ymd)
+            Exec("INSERT INTO ptlist (pl_chauto, pl_ymd, pl_chart) VALUES (@p0, @p1, @p2)", ch, Ymd, chart)
+            run = OnScreen(Function() Plugin("FormManager").ShowPtProgress(dto))
+            Assert.True(CBool(run.Result))
+            Assert.Contains("FrmPtProgress", run.Messages)
+        Finally
+            Exec("DELETE FROM ptlist WHERE pl_chart = @p0", chart)
             DeleteChart(chart)
         End Try
     End Sub

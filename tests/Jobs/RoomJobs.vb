@@ -47,8 +47,8 @@ Public Class RoomJobs
     ' Lab prepares the blood-bank tables before its screen opens.
     <Fact>
     Public Sub LabCreatesTheBloodBankTables()
-        Dim db = WSREC.DBDir
         Start()
+        Dim db = WSREC.DBDir
         For Each t In {"bloodbase", "bloodin", "bloodout"}
             If CLng(Scalar($"SELECT COUNT(*) FROM `{t}`")) = 0 Then Exec($"DROP TABLE `{t}`")
         Next
@@ -60,6 +60,9 @@ Public Class RoomJobs
             Next
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            For Each t In {"bloodbase", "bloodin", "bloodout"}
+                TableCreate(myCon, "", db, t)
+            Next
         End Try
     End Sub
 

@@ -57,7 +57,7 @@ Public Class DispensingNumberRules
                 Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, @p1, '01', '1')", c, ymd)
                 Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode) VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS')", c, ymd)
             Next
-            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1"
+            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DataJobs.DispenserFolder()
             For Each c In {a, b, a}
                 OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", c, "1", "J1", ymd, "01", "1", "", "", tUser:="ADMIN"))
             Next
@@ -77,10 +77,10 @@ Public Class LabRowRules
     Public Sub AKnownCodeGetsARowPerSubTestOnce()
         Start()
         DataJobs.MonthTables()
-        Dim chart = NewChart(), code = "ZK" & chart.Substring(chart.Length - 6)
+        Dim chart = NewChart(), code = "Z" & chart
         Try
             Exec("INSERT INTO kgs (gs_code, gs_dup, gs_subcode, gs_submyung, gs_bartype) VALUES (@p0, 1, 'S1', '혈색소', 'EDTA'), (@p0, 2, '', '', 'EDTA')", code)
-            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '1', 'J1', @p1, '03', '1')", chart, DataJobs.Ymd)
+            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '01', 'J1', @p1, '03', '1')", chart, DataJobs.Ymd)
             Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_ymd, ch_gubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES ('01', '2', @p0, @p1, '03', @p2, 'J', @p3, '일반혈액', 1)", chart, DataJobs.Ymd, gd, code)
             OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
             OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
@@ -104,7 +104,7 @@ Public Class HerbalPrescriptionRules
             Dim jr = Exec($"INSERT INTO `{WSREC.MisDir}01`.jr199901 (jr_chart, jr_saup, jr_weibgu, jr_ymd, jr_yuhyung) VALUES (@p0, '01', '1', @p1, '03')", chart, ymd)
             Exec("INSERT INTO wj (wj_chart, wj_birthday) VALUES (@p0, '19600101')", chart)
             Exec("INSERT INTO bsh (bsh_chart, bsh_ibymd, bsh_ymd, bsh_bscode) VALUES (@p0, '19981201', '19981201', '1010101'), (@p0, '19981201', '19990103', '2020202'), (@p0, '19981201', '19990110', '3030303')", chart)
-            Dim cd = Exec("INSERT INTO hcheopdata (cd_chart, cd_saup, cd_ymd, cd_jrauto) VALUES (@p0, '01', @p1, @p2)", chart, ymd, jr)
+            Dim cd = Exec("INSERT INTO hcheopdata (cd_chart, cd_saup, cd_ymd, cd_jrauto, " & DataJobs.Numbers & ") VALUES (@p0, '01', @p1, @p2, '2', '1', '0', '20', '0', '0', '1', '0')", chart, ymd, jr)
             Dim rec = Plugin().CheopDataReadFromDR(Rows("SELECT * FROM hcheopdata WHERE cd_auto = @p0", cd).Rows(0))
             Assert.Equal("2020202", rec.bsCode)
         Finally
