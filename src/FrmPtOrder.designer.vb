@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class FrmPtOrder
     Inherits DevExpress.XtraEditors.XtraForm
 
