@@ -29,6 +29,12 @@ Partial Public Class FrmBangJupsu
         OrderDatePicker.Value = Date.Now
         ExamDatePicker.Value = Date.Now
         SebuGubunLoad()
+        ' The waiting-alarm choices, as the radiology room (FrmEMRBang) lists them; Timer1_Tick reads the leading digit.
+        With cmbBeep.Items
+            .Clear()
+            .AddRange(New Object() {" 해당없음", "0 추가시마다", "1 명대기시", "2 명대기시", "3 명대기시", "4 명대기시",
+                                    "5 명이상 대기시", "7 추가(입원)시메세지", "8 추가(외래)시메세지", "9 추가(전체)시메세지"})
+        End With
         BeepIndexSetting()
         LoadLayout(Me, LAYOUT_KEY)
         If UCase(WSREC.Setup8) = "Y" Then txtBarCode.Visible = True

@@ -539,8 +539,8 @@ Partial Public Class FrmEMRLab
 
     Private Sub optAll_CheckedChanged(sender As Object, e As EventArgs) Handles optIB.CheckedChanged, optWe.CheckedChanged, optAll.CheckedChanged
         ' The label and combo are hidden only while optWe is checked.
-        lblBD.Visible = Not optWe.Checked
-        cmbBD.Visible = Not optWe.Checked
+        BdLabel.Visible = Not optWe.Checked
+        BdComboBox.Visible = Not optWe.Checked
         ' Both the option being unchecked and the one being checked raise this event, so the
         ' Checked test makes the work run once per switch. loadChk blocks it during seekLoad.
         If loadChk AndAlso sender.Checked <> False Then

@@ -670,7 +670,7 @@ skipTrueSearched:
 
     End Sub
 
-    Private Sub cmbBD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBD.SelectedIndexChanged
+    Private Sub cmbBD_SelectedIndexChanged(sender As Object, e As EventArgs) Handles BdComboBox.SelectedIndexChanged
         If loadChk = False Then Exit Sub
 
         ListRead(LabSpread.ActiveSheetIndex)

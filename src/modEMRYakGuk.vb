@@ -12,7 +12,7 @@ Partial Module modEMRYakGuk
     Friend Declare Function timeGetTime Lib "winmm.dll" () As Integer
 
     Friend Sub InitializeWin32Printer()
-        Win32_Printer = GetObject("winmgmts:").InstancesOF("Win32_printer")
+        Win32_Printer = CreateObject("WbemScripting.SWbemLocator").ConnectServer().InstancesOF("Win32_printer")
     End Sub
 
     ''' <summary>

@@ -92,13 +92,46 @@ Namespace DevComponents.Editors.DateTimeAdv
         Inherits DateTimePicker
         Implements ISupportInitialize
 
-        ''' <summary>Designer start of initialisation.</summary>
+        ''' <summary>Designer start of initialisation: until EndInit the value is set without ValueChanged.</summary>
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
 
         ''' <summary>Designer end of initialisation.</summary>
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _initializing = False
         End Sub
+        Private _initializing As Boolean
+        Private _minDate As Date = DateTimePicker.MinimumDateTime, _maxDate As Date = Date.MaxValue.Date
+
+        ''' <summary>Earliest date accepted; the picker underneath keeps its own narrower range.</summary>
+        Public Shadows Property MinDate As Date
+            Get
+                Return _minDate
+            End Get
+            Set(value As Date)
+                _minDate = value
+                MyBase.MinDate = Clamp(value)
+            End Set
+        End Property
+
+        ''' <summary>Latest date accepted (up to the last day of year 9999).</summary>
+        Public Shadows Property MaxDate As Date
+            Get
+                Return _maxDate
+            End Get
+            Set(value As Date)
+                _maxDate = value
+                MyBase.MaxDate = Clamp(value)
+            End Set
+        End Property
+
+        ''' <summary>A date brought into the range the picker underneath can show.</summary>
+        Private Shared Function Clamp(value As Date) As Date
+            If value < DateTimePicker.MinimumDateTime Then Return DateTimePicker.MinimumDateTime
+            If value > DateTimePicker.MaximumDateTime Then Return DateTimePicker.MaximumDateTime
+            Return value
+        End Function
         Public Event ButtonCustomClick As EventHandler
         Public Event PopupClose As EventHandler
         Private ReadOnly _bg As New BoxStyle
@@ -199,6 +232,7 @@ Namespace DevComponents.Editors.DateTimeAdv
                 End If
                 If value < MinDate Then value = MinDate
                 If value > MaxDate Then value = MaxDate
+                value = Clamp(value)
                 Dim wasEmpty = _empty
                 _empty = False
                 ApplyFormat()
@@ -243,6 +277,7 @@ Namespace DevComponents.Editors.DateTimeAdv
                 _empty = False
                 ApplyFormat()
             End If
+            If _initializing Then Return
             MyBase.OnValueChanged(eventargs)
         End Sub
 

@@ -66,7 +66,7 @@ Namespace DevComponents.DotNetBar
         Inherits Panel
         Private ReadOnly _style As New PanelStyle
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.SupportsTransparentBackColor, True)
             AddHandler _style.Changed, Sub() Invalidate()
         End Sub
         Public ReadOnly Property Style As PanelStyle
@@ -330,7 +330,7 @@ Namespace DevComponents.DotNetBar
         Private _alignment As eTabStripAlignment
 
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.SupportsTransparentBackColor, True)
             _core = New TabCore(Me)
             AddHandler _core.SelectionChanged, Sub(o, n) RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(o, n))
             UpdatePadding()
@@ -471,7 +471,7 @@ Namespace DevComponents.DotNetBar
         Private _alignment As eTabStripAlignment
 
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.SupportsTransparentBackColor, True)
             _core = New TabCore(Me)
             AddHandler _core.SelectionChanged, Sub(o, n) RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(o, n))
             AddHandler _core.ItemClicked, Sub(it) RaiseEvent ItemClick(it, EventArgs.Empty)
@@ -618,7 +618,7 @@ Namespace DevComponents.DotNetBar
         Private _alignment As eTabStripAlignment
 
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.SupportsTransparentBackColor, True)
             _core = New TabCore(Me)
             AddHandler _core.SelectionChanged, Sub(o, n) RaiseEvent SelectedTabChanged(Me, New TabStripTabChangedEventArgs(TryCast(o, TabItem), TryCast(n, TabItem)))
             AddHandler _scheme.Changed, Sub() Invalidate()
@@ -765,7 +765,7 @@ Namespace DevComponents.DotNetBar
         Private _alignment As eTabStripAlignment
 
         Public Sub New()
-            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
+            SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.SupportsTransparentBackColor, True)
             _core = New TabCore(Me)
             AddHandler _core.SelectionChanged, Sub(o, n) RaiseEvent SelectedTabChanged(Me, New TabStripTabChangedEventArgs(TryCast(o, TabItem), TryCast(n, TabItem)))
             AddHandler _scheme.Changed, Sub() Invalidate()

@@ -171,7 +171,7 @@ Namespace cspModCommon
     End Class
 
     ''' <summary>A row of table optometry.</summary>
-    Partial Public Class OptometryModel
+    Partial Public Structure OptometryModel
         Public Property age As String
         Public Property [auto] As Long
         Public Property autocheck As String
@@ -190,7 +190,7 @@ Namespace cspModCommon
         Public Property weibgu As String
         Public Property ymd As String
         Public Property yuhyung As String
-    End Class
+    End Structure
 
     ''' <summary>A row of table op.</summary>
     Partial Public Class OperationModel
