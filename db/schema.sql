@@ -1160,6 +1160,13 @@ CREATE TABLE IF NOT EXISTS `employee` (
   `emp_name` VARCHAR(255) NULL DEFAULT '',
   `emp_bu` VARCHAR(20) NULL DEFAULT '',
   `emp_etc1` VARCHAR(255) NULL DEFAULT '',
+  `emp_code` VARCHAR(20) NULL DEFAULT '',
+  `emp_userid` VARCHAR(50) NULL DEFAULT '',
+  `emp_sign` LONGBLOB NULL,
+  `emp_bcode` VARCHAR(10) NULL DEFAULT '',
+  `emp_ymd` VARCHAR(8) NULL DEFAULT '',
+  `emp_eymd` VARCHAR(8) NULL DEFAULT '',
+  `emp_dc` VARCHAR(1) NULL DEFAULT '',
   PRIMARY KEY (`emp_id`)
 );
 
@@ -2068,6 +2075,69 @@ CREATE TABLE IF NOT EXISTS `gd09` (
 );
 
 CREATE TABLE IF NOT EXISTS `gd20` (
+  `gd_auto` BIGINT NOT NULL AUTO_INCREMENT,
+  `gd_accert` VARCHAR(255) NULL DEFAULT '',
+  `gd_acdate` VARCHAR(20) NULL DEFAULT '',
+  `gd_acsign` TEXT NULL DEFAULT '',
+  `gd_acuser` VARCHAR(50) NULL DEFAULT '',
+  `gd_birthday` VARCHAR(20) NULL DEFAULT '',
+  `gd_bscode` VARCHAR(50) NULL DEFAULT '',
+  `gd_chamgo` TEXT NULL DEFAULT '',
+  `gd_chart` VARCHAR(50) NULL DEFAULT '',
+  `gd_chk` VARCHAR(20) NULL DEFAULT '',
+  `gd_ctime` VARCHAR(20) NULL DEFAULT '',
+  `gd_cusername` VARCHAR(255) NULL DEFAULT '',
+  `gd_cymd` VARCHAR(20) NULL DEFAULT '',
+  `gd_dc` VARCHAR(20) NULL DEFAULT '',
+  `gd_erchk` VARCHAR(20) NULL DEFAULT '',
+  `gd_etc1` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc10` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc11` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc2` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc3` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc4` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc5` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc6` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc7` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc8` VARCHAR(255) NULL DEFAULT '',
+  `gd_etc9` VARCHAR(255) NULL DEFAULT '',
+  `gd_gubun` VARCHAR(20) NULL DEFAULT '',
+  `gd_indate` VARCHAR(20) NULL DEFAULT '',
+  `gd_jinchal` VARCHAR(20) NULL DEFAULT '',
+  `gd_jinryochk` VARCHAR(20) NULL DEFAULT '',
+  `gd_joje` VARCHAR(255) NULL DEFAULT '',
+  `gd_jrauto` BIGINT NOT NULL DEFAULT 0,
+  `gd_jumin` VARCHAR(255) NULL DEFAULT '',
+  `gd_jupchk` VARCHAR(20) NULL DEFAULT '',
+  `gd_juptime` VARCHAR(20) NULL DEFAULT '',
+  `gd_jupymd` VARCHAR(20) NULL DEFAULT '',
+  `gd_jusername` VARCHAR(255) NULL DEFAULT '',
+  `gd_nai` VARCHAR(50) NULL DEFAULT '',
+  `gd_okchk` VARCHAR(50) NULL DEFAULT '0',
+  `gd_opcert` VARCHAR(255) NULL DEFAULT '',
+  `gd_opdate` VARCHAR(20) NULL DEFAULT '',
+  `gd_opsign` TEXT NULL DEFAULT '',
+  `gd_opuser` VARCHAR(50) NULL DEFAULT '',
+  `gd_progress` TEXT NULL DEFAULT '',
+  `gd_progressrtf` TEXT NULL DEFAULT '',
+  `gd_saup` VARCHAR(20) NULL DEFAULT '',
+  `gd_sebugubun` VARCHAR(20) NULL DEFAULT '',
+  `gd_sex` VARCHAR(20) NULL DEFAULT '',
+  `gd_snchk` VARCHAR(20) NULL DEFAULT '',
+  `gd_spchk` VARCHAR(20) NULL DEFAULT '',
+  `gd_suname` VARCHAR(255) NULL DEFAULT '',
+  `gd_techk` VARCHAR(20) NULL DEFAULT '',
+  `gd_time` VARCHAR(20) NULL DEFAULT '',
+  `gd_username` VARCHAR(255) NULL DEFAULT '',
+  `gd_weibgu` VARCHAR(20) NULL DEFAULT '',
+  `gd_yakgubun` VARCHAR(20) NULL DEFAULT '',
+  `gd_ymd` VARCHAR(20) NULL DEFAULT '',
+  `gd_yuhyung` VARCHAR(20) NULL DEFAULT '',
+  PRIMARY KEY (`gd_auto`)
+);
+
+-- gd22: the social-work queue (same columns as the other gd queues)
+CREATE TABLE IF NOT EXISTS `gd22` (
   `gd_auto` BIGINT NOT NULL AUTO_INCREMENT,
   `gd_accert` VARCHAR(255) NULL DEFAULT '',
   `gd_acdate` VARCHAR(20) NULL DEFAULT '',
@@ -5171,6 +5241,21 @@ CREATE TABLE IF NOT EXISTS `eyeexam` (
   `ee_ymd` VARCHAR(8) NULL DEFAULT '',
   `ee_chk` VARCHAR(10) NULL DEFAULT '',
   PRIMARY KEY (`ee_auto`)
+);
+
+-- psytheraphy: psychotherapy records per chart, day and kind (cspPsyTheraphy stand-in)
+CREATE TABLE IF NOT EXISTS `psytheraphy` (
+  `ps_auto` INT NOT NULL AUTO_INCREMENT,
+  `ps_chart` VARCHAR(20) NULL DEFAULT '',
+  `ps_suname` VARCHAR(50) NULL DEFAULT '',
+  `ps_ymd` VARCHAR(8) NULL DEFAULT '',
+  `ps_jinchal` VARCHAR(20) NULL DEFAULT '',
+  `ps_kind` VARCHAR(20) NULL DEFAULT '',
+  `ps_neyong` TEXT NULL,
+  `ps_userid` VARCHAR(20) NULL DEFAULT '',
+  `ps_username` VARCHAR(50) NULL DEFAULT '',
+  `ps_indate` VARCHAR(14) NULL DEFAULT '',
+  PRIMARY KEY (`ps_auto`)
 );
 
 -- Tables of the cspControls / late-loaded module stand-ins: user phrases, staff messages, EMR record texts,

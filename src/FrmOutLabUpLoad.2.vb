@@ -9,10 +9,6 @@ Partial Public Class FrmOutLabUpLoad
     Friend loadChk As Boolean
     Private mySet As My.MySettings = New My.MySettings
 
-    Private Sub FrmOutLabUpLoad_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        MyBase.Dispose()
-    End Sub
-
     Public Sub New()
 
         ' 이 호출은 디자이너에 필요합니다.

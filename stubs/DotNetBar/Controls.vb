@@ -571,6 +571,23 @@ Namespace DevComponents.DotNetBar.Controls
             End If
             MyBase.OnCheckedChanged(e)
         End Sub
+
+        ''' <summary>Paints the box (a round one in the RadioButton style) and the text after it.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            Dim size = 13
+            Dim glyph As New Rectangle(1, Math.Max(0, (ClientSize.Height - size) \ 2), size, size)
+            Dim state = If(Checked, ButtonState.Checked, ButtonState.Normal) Or If(Enabled, ButtonState.Normal, ButtonState.Inactive) Or ButtonState.Flat
+            If _checkStyle = eCheckBoxStyle.RadioButton Then
+                ControlPaint.DrawRadioButton(e.Graphics, glyph, state)
+            ElseIf CheckState = CheckState.Indeterminate Then
+                ControlPaint.DrawMixedCheckBox(e.Graphics, glyph, state)
+            Else
+                ControlPaint.DrawCheckBox(e.Graphics, glyph, state)
+            End If
+            Dim textRect As New Rectangle(glyph.Right + 3, 0, Math.Max(0, ClientSize.Width - glyph.Right - 3), ClientSize.Height)
+            TextRenderer.DrawText(e.Graphics, Text, Font, textRect, If(Enabled, ForeColor, SystemColors.GrayText),
+                                  TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.WordBreak)
+        End Sub
     End Class
 
     ''' <summary>Rich text box with a box style.</summary>

@@ -1,7 +1,8 @@
 ' Stands in for DevComponents.Editors: ComboItem (a combo entry showing its Text), IntegerInput (a
 ' NumericUpDown with an Integer Value) and DateTimeAdv.DateTimeInput (a DateTimePicker with its input
 ' buttons and the drop-down calendar's settings kept). Value, Text and ValueChanged are the WinForms
-' control's own.
+' control's own, except that ValueChanged is not raised between BeginInit and EndInit, and MinDate /
+' MaxDate accept the whole calendar (to 9999-12-31) while the picker underneath keeps its narrower range.
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 

@@ -904,6 +904,13 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
+        ''' <summary>The sheet whose SheetName is <paramref name="name"/> (ignoring case); Nothing when none is.</summary>
+        Default Public ReadOnly Property Item(name As String) As SheetView
+            Get
+                Return items.FirstOrDefault(Function(s) String.Equals(s.SheetName, name, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
+
         Public ReadOnly Property Count As Integer
             Get
                 Return items.Count

@@ -60,7 +60,7 @@ Public Class SusulmyungControl
 
     Public Overrides Property Text As String
         Get
-            Return Join(GetOpNameList().ToArray(), vbCrLf)
+            Return Join(GetOpNameList().ToArray(), vbCrLf) & ""
         End Get
         Set(value As String)
 

@@ -30,6 +30,10 @@ Namespace DevExpress.Utils
         ''' <summary>Shows the panel as a pop-up under OwnerControl (or at the mouse).</summary>
         Public Sub ShowBeakForm()
             If _dropDown Is Nothing Then
+                ' Once hosted in the pop-up the panel is no longer among its form's controls, so the form's
+                ' Dispose would not reach it: it (and the pop-up) go with the form instead of being left over.
+                Dim form = If(OwnerControl?.FindForm(), FindForm())
+                If form IsNot Nothing Then AddHandler form.Disposed, Sub() Dispose()
                 Dim size As Size = Me.Size
                 _dropDown = New ToolStripDropDown() With {.AutoSize = False, .Padding = Padding.Empty, .Margin = Padding.Empty}
                 _host = New ToolStripControlHost(Me) With {.AutoSize = False, .Margin = Padding.Empty, .Padding = Padding.Empty}

@@ -24,6 +24,21 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Appearance As New PageAppearance()
     End Class
 
+    ''' <summary>The page left (PrevPage) and the page now selected (Page).</summary>
+    Public Class TabPageChangedEventArgs
+        Inherits EventArgs
+
+        Public Sub New(prevPage As XtraTabPage, page As XtraTabPage)
+            Me.PrevPage = prevPage
+            Me.Page = page
+        End Sub
+
+        Public ReadOnly Property PrevPage As XtraTabPage
+        Public ReadOnly Property Page As XtraTabPage
+    End Class
+
+    Public Delegate Sub TabPageChangedEventHandler(sender As Object, e As TabPageChangedEventArgs)
+
     ''' <summary>Tab headers are drawn by the control so header appearances show.</summary>
     Public Class XtraTabControl
         Inherits TabControl
@@ -31,6 +46,10 @@ Namespace DevExpress.XtraTab
 
         Private ReadOnly _appearance As New AppearanceObject()
         Private _headerAutoFill As DefaultBoolean = DefaultBoolean.Default
+        Private _lastPage As XtraTabPage
+
+        ''' <summary>Raised when another page becomes the selected one.</summary>
+        Public Event SelectedPageChanged As TabPageChangedEventHandler
 
         Public Sub New()
             _appearance.Bind(Me)
@@ -75,6 +94,15 @@ Namespace DevExpress.XtraTab
             ElseIf SizeMode = TabSizeMode.Fixed Then
                 SizeMode = TabSizeMode.Normal
             End If
+        End Sub
+
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            Dim page = SelectedTabPage
+            If page Is _lastPage Then Return
+            Dim prev = _lastPage
+            _lastPage = page
+            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, page))
         End Sub
 
         Protected Overrides Sub OnResize(e As EventArgs)
