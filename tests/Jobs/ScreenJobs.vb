@@ -108,12 +108,19 @@ Public Class ScreenJobs
         Opens("frmSocialWork", Sub() Plugin().SocialWorkLoad(User()))
     End Sub
     <Fact> Public Sub GallevelGaeOpensTheOrderStatistics()
-        Opens("GallevelForm", Sub() Plugin().GallevelGae(User()))
+        ' The statistics screen lists the sites of the registered doctors.
+        Dim code = NewChart()
+        Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '20000101', '', '01', '시험의사')", code)
+        Try
+            Opens("GallevelForm", Sub() Plugin().GallevelGae(User()))
+        Finally
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", code)
+        End Try
     End Sub
     <Fact> Public Sub GallevelResultOpensTheResultsViewer()
         Dim usr = User()
         usr.aSelect = "1"
-        Opens("frmGallevelResult", Sub() Plugin().GallevelResult(usr, False, "03", Format(Date.Today, "yyyyMMdd"), "", Nothing, Nothing, Nothing))
+        Opens("frmGallevelResult", Sub() Plugin().GallevelResult(usr, False, "03", Format(Date.Today, "yyyyMMdd"), "False", Nothing, Nothing, Nothing))
     End Sub
     <Fact> Public Sub GallevelResultListOpensTheResultsList()
         Opens("frmGallevelResultList", Sub() Plugin().GallevelResultList(User(), False, ""))
