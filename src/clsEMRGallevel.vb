@@ -192,8 +192,6 @@ Public Class clsEMRGallevel
 
         Frm.CurrentUser = tUsRR
         Frm.GdData.Gubun = "04"
-        hcUsrR = tUsRR
-        Frm.LogAuto = LoginLogInsert(hcUsrR, "한방침구실")
         Frm.Show()
     End Sub
 

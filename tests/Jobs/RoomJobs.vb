@@ -23,11 +23,9 @@ Public Class RoomJobs
             Dim run = OnScreen(Function() CallByName(g, entry, CallType.Method, myCon, WSREC, CType(WKSREC, KwaSuRec()), usr, BasePath, 0))
             Assert.Contains(form, run.Opened)
             Dim log = Rows("SELECT ll_id, ll_name FROM loginlog WHERE ll_auto > @p0 AND ll_form = @p1", before, room)
-            Assert.NotEmpty(log.Rows)
-            For Each row As DataRow In log.Rows
-                Assert.Equal(usr.ID, row("ll_id"))
-                Assert.Equal(usr.Name, row("ll_name"))
-            Next
+            Assert.Equal(1, log.Rows.Count)
+            Assert.Equal(usr.ID, log.Rows(0)("ll_id"))
+            Assert.Equal(usr.Name, log.Rows(0)("ll_name"))
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
         End Try
