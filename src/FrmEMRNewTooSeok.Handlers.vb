@@ -147,10 +147,6 @@ Partial Public Class FrmEMRNewTooSeok
         LoadLayout(Me, LAYOUT_KEY)
         Init()
         ListLoad()
-        ' prevTab.SelectedPageChanged is joined by name: the tab control's stand-in does not declare that event yet.
-        Dim pageChanged = prevTab.GetType().GetEvent("SelectedPageChanged")
-        Dim handler = Me.GetType().GetMethod(NameOf(prevTab_SelectedPageChanged), System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic)
-        If pageChanged IsNot Nothing Then pageChanged.AddEventHandler(prevTab, [Delegate].CreateDelegate(pageChanged.EventHandlerType, Me, handler))
         yTimer = New Timer(components) With {.Interval = 10000}
         yTimer.Start()
         _isLoaded = True
@@ -537,7 +533,7 @@ Partial Public Class FrmEMRNewTooSeok
         ToosukBaseKichoHistory.ListLoad(ListGdData(0).Chart, tsUsrR, "", "")
     End Sub
 
-    Private Sub prevTab_SelectedPageChanged(sender As Object, e As EventArgs)
+    Private Sub prevTab_SelectedPageChanged(sender As Object, e As EventArgs) Handles prevTab.SelectedPageChanged
         If Not _isLoaded OrElse ListGdData Is Nothing OrElse ListGdData.Count = 0 Then Exit Sub
         Dim gdR = ListGdData(0)
         If prevTab.SelectedTabPage Is Tab기초검사 Then
