@@ -24,6 +24,7 @@ sqlpass=$(printf '%s' "$pass" | sed "s/'/''/g")
 {
   for d in $dbs test; do
     echo "CREATE DATABASE IF NOT EXISTS \`$d\` CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;"
+    echo "ALTER DATABASE \`$d\` CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;"
   done
   for h in localhost 127.0.0.1 %; do
     echo "CREATE USER IF NOT EXISTS '$user'@'$h' IDENTIFIED BY '$sqlpass';"

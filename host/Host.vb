@@ -5,6 +5,7 @@
 '   Host.exe Lab                       clsEMRGallevel.Lab(myCon, WSREC, WKSREC, user, path, 0)
 '   Host.exe LabHistory 00001234       further command-line words fill the entry's remaining String parameters in order
 '   Host.exe FormManager.ShowLsHistory 20261214
+Imports System.Globalization
 Imports MySql.Data.MySqlClient
 
 Imports cspModCommon
@@ -17,12 +18,15 @@ Public Module Host
             Console.Error.WriteLine("usage: Host.exe [Class.]Entry [string arguments...]")
             Return 2
         End If
+        ' The EMR's machines run under the Korean culture; the code builds its dates from its short date.
+        CultureInfo.DefaultThreadCurrentCulture = CultureInfo.GetCultureInfo("ko-KR")
+        Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
         If Not myConLoad(myCon, ProgramSetting("server"), ProgramSetting("port"), ProgramSetting("database"),
                          ProgramSetting("user"), ProgramSetting("password")) Then Return 1
         SetupLoad(myCon, ProgramSetting("database"))
-        Dim user = ReadUser(ProgramSetting("login"))
-
         Dim entry = args(0).Split("."c)
+        Dim user = ReadUser(ProgramSetting("login"), entry.Last())
+
         Dim plugin As Object = DllReflection("miteNo.dll", If(entry.Length > 1, entry(0), "clsEMRGallevel"))
         Dim method = plugin.GetType().GetMethods().First(Function(m) m.Name = entry.Last())
         Dim words As New Queue(Of String)(args.Skip(1))
@@ -48,8 +52,8 @@ Public Module Host
         Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
     End Function
 
-    ' The signed-in user from table member.
-    Private Function ReadUser(id As String) As clsVarSetup.userRecord
+    ' The signed-in user from table member, with the rights on the entry's screen from memberauth.
+    Private Function ReadUser(id As String, formName As String) As clsVarSetup.userRecord
         Dim user As ValueType = New clsVarSetup.userRecord
         Using cmd As New MySqlCommand("SELECT user_id AS ID, user_name AS Name, user_bu AS Bu, user_jinchal AS Jinchal, user_part AS Part FROM member WHERE user_id = @id", myCon)
             cmd.Parameters.AddWithValue("@id", id)
@@ -61,7 +65,9 @@ Public Module Host
                 End If
             End Using
         End Using
-        Return CType(user, clsVarSetup.userRecord)
+        Dim record = CType(user, clsVarSetup.userRecord)
+        authReadFromID(record, formName, False)
+        Return record
     End Function
 
     ' Ends the message loop when the last open form is closed.

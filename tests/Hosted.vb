@@ -1,6 +1,7 @@
 ' The host's part, done once for all tests: the connection from db/database.conf, the hospital setup (WSREC, WKSREC)
 ' and the signed-in user read from member, as host/Host.vb does. Screens run on an STA thread; a message box or other
 ' modal window they raise is answered (and its text kept) so nothing waits for a person; every form is closed after.
+Imports System.Globalization
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
@@ -17,6 +18,8 @@ Public Module Hosted
     Public Sub Start()
         SyncLock gate
             If started Then Return
+            CultureInfo.DefaultThreadCurrentCulture = CultureInfo.GetCultureInfo("ko-KR")
+            Thread.CurrentThread.CurrentCulture = CultureInfo.DefaultThreadCurrentCulture
             If Not myConLoad(myCon, ProgramSetting("server"), ProgramSetting("port"), ProgramSetting("database"),
                              ProgramSetting("user"), ProgramSetting("password")) Then
                 Throw New InvalidOperationException("The database of db/database.conf cannot be opened (bash db/load.sh).")
@@ -27,14 +30,16 @@ Public Module Hosted
         End SyncLock
     End Sub
 
-    ''' <summary>The user of member <paramref name="id"/> (default: the "login" setting, ADMIN) as the host hands it in.</summary>
-    Public Function User(Optional id As String = Nothing) As clsVarSetup.userRecord
+    ''' <summary>The user of member <paramref name="id"/> (default: the "login" setting, ADMIN) with the rights on screen
+    ''' <paramref name="formName"/> from memberauth, as the host hands it in.</summary>
+    Public Function User(Optional id As String = Nothing, Optional formName As String = "") As clsVarSetup.userRecord
         Start()
         Dim u As New clsVarSetup.userRecord With {.ID = If(id, ProgramSetting("login"))}
         Dim dt = Rows("SELECT user_name, user_bu, user_jinchal, user_part FROM member WHERE user_id = @p0", u.ID)
         If dt.Rows.Count > 0 Then
             u.Name = dt.Rows(0)(0) & "" : u.Bu = dt.Rows(0)(1) & "" : u.Jinchal = dt.Rows(0)(2) & "" : u.Part = dt.Rows(0)(3) & ""
         End If
+        authReadFromID(u, formName, False)
         Return u
     End Function
 
