@@ -101,10 +101,12 @@ Namespace cspModCommon
             Return CodeMyungSeek("초재진", chojae, True)
         End Function
 
-        ''' <summary>The order-history table of a patient: dd + the last two digits of the chart number.</summary>
+        ''' <summary>The order-history table of a patient's block of a thousand charts: dd + the chart rounded up to the next
+        ''' thousand, 8 digits (chart 1234 -> dd00002000); "dd" for a chart that is not a number.</summary>
         Public Function HistoryTableNameSeek(ByVal chart As Object, Optional ByVal unused As Boolean = False) As String
-            Dim n = NumFormat(Dtrim(chart))
-            Return "dd" & Right("00" & n, 2)
+            Dim c = Trim(chart & "")
+            If Not IsNumeric(c) Then Return "dd"
+            Return "dd" & Format((CLng(c) \ 1000 + 1) * 1000, "00000000")
         End Function
 
         ' ---- images and blobs ---------------------------------------------------------------------
