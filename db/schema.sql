@@ -4108,6 +4108,7 @@ CREATE TABLE IF NOT EXISTS `outlablist` (
   `ol_ymd` VARCHAR(20) NULL DEFAULT '',
   `ol_yscode` VARCHAR(50) NULL DEFAULT '',
   `ol_ysmyung` VARCHAR(255) NULL DEFAULT '',
+  `result_date` VARCHAR(20) NULL DEFAULT '',
   `update_check` VARCHAR(255) NULL DEFAULT '',
   UNIQUE KEY `uk1` (`ol_date`, `ol_no`, `ol_acptno`, `ol_testcd`)
 );

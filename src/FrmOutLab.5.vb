@@ -382,7 +382,7 @@ SELECT * FROM gd03 WHERE gd_auto = {gdAuto} "
 
         Dim upSql As String = ""
 
-        If Not myConLoad(ocsCon, "203.0.113.10", "33060", "OCSCLICK", "labuser", "YOUR_PASSWORD") Then
+        If Not myConLoad(ocsCon, My.Settings.Gumsa_SinwonServer, "33060", "OCSCLICK", "labuser", "YOUR_PASSWORD") Then
             Msg("신원의학연구소 서버에 연결할 수 없습니다.!!")
             Exit Sub
         End If

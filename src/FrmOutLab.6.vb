@@ -187,7 +187,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
         Dim hosPlace As String = ""
 
         ' If the connection fails, the user is shown a message and nothing is read or marked.
-        If Not msConLoad(oraCon, "203.0.113.10", "KCL", "outlab_user", "YOUR_PASSWORD") Then
+        If Not msConLoad(oraCon, My.Settings.Gumsa_WunkyungServer, "KCL", "outlab_user", "YOUR_PASSWORD") Then
             Msg("운경병리과 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Return
         End If
@@ -321,7 +321,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
 
         Dim hosPlace As String = ""
 
-        If Not msConLoad(oraCon, "203.0.113.11", "", "outlab_user", "YOUR_PASSWORD") Then
+        If Not msConLoad(oraCon, My.Settings.Gumsa_YujinServer, "", "outlab_user", "YOUR_PASSWORD") Then
             Msg("유진진단검사의학과 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Return
         End If

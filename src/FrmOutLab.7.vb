@@ -256,7 +256,7 @@ ErrLine:
         Dim updateSQL As String = ""
         Dim cucd As String = ""
 
-        If MSSQLConnection(sqlConn, "203.0.113.10", "CLICK", "1433", "<SEEGENE_DB_USER>", "<SEEGENE_DB_PASSWORD>") = False Then
+        If MSSQLConnection(sqlConn, My.Settings.Gumsa_SeegeneServer, "CLICK", "1433", "<SEEGENE_DB_USER>", "<SEEGENE_DB_PASSWORD>") = False Then
             Msg("씨젠 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
@@ -358,7 +358,7 @@ ErrLine:
         Dim sSQL As String
         Dim rec As modOutLab.outLabRecord
 
-        If MSSQLConnection2(sqlConn, "203.0.113.20,1486", "ocs", "ocs", "<SML_DB_PASSWORD>") = False Then
+        If MSSQLConnection2(sqlConn, My.Settings.Gumsa_SmlResultServer & ",1486", "ocs", "ocs", "<SML_DB_PASSWORD>") = False Then
             MsgBox("삼광의료재단 서버에 연결할 수 없습니다.!!", MsgBoxStyle.Information, "샘플정보기술 (주)")
             Exit Sub
         End If
@@ -413,7 +413,7 @@ ErrLine:
 
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs)
         Dim sqlConn As SqlConnection = Nothing
-        If MSSQLConnection(sqlConn, "203.0.113.20", "OCS", "1486", "OCS", "<SML_DB_PASSWORD>") = False Then
+        If MSSQLConnection(sqlConn, My.Settings.Gumsa_SmlResultServer, "OCS", "1486", "OCS", "<SML_DB_PASSWORD>") = False Then
             MsgBox("삼광의료재단 서버에 연결할 수 없습니다.!!", MsgBoxStyle.Information, "샘플정보기술 (주)")
         End If
     End Sub

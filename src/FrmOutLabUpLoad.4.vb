@@ -134,7 +134,7 @@ Partial Public Class FrmOutLabUpLoad
                 Return False
             End If
 
-            If MSSQLConnection(msCon, "203.0.113.10", "CLICK", "1433", "uploaduser", "YOUR_PASSWORD") = False Then
+            If MSSQLConnection(msCon, My.Settings.Gumsa_SeegeneServer, "CLICK", "1433", "uploaduser", "YOUR_PASSWORD") = False Then
                 Msg("씨젠의료재단 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
                 Return False
             End If
@@ -374,7 +374,7 @@ Partial Public Class FrmOutLabUpLoad
     Private Function SpreadToType(Row As Integer, Optional barNOMake As Boolean = False,
         Optional ysCodeSeparation As Boolean = True,
         Optional isChangedMyung As Boolean = True) As SendLab
-        Dim g As SendLab
+        Dim g As New SendLab
         With sprOutLab.ActiveSheet
             If TypeOf .Cells(Row, 0).Tag Is GdKey Then
                 Dim gdInfo As GdKey

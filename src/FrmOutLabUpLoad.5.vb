@@ -520,7 +520,7 @@ EndPoint:
         If sprOutLab.ActiveSheet.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) = -1 Then
             sinwonUpLoad = False : Exit Function
         End If
-        If myConLoad(Scon, "203.0.113.10", "33060", "OCSCLICK", "labuser", "YOUR_PASSWORD") = False Then
+        If myConLoad(Scon, My.Settings.Gumsa_SinwonServer, "33060", "OCSCLICK", "labuser", "YOUR_PASSWORD") = False Then
             sinwonUpLoad = False
             Msg("신원의학연구소 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Function

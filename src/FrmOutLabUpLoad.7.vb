@@ -26,7 +26,7 @@ Partial Public Class FrmOutLabUpLoad
 
 
         If sprOutLab.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data) = -1 Then Return False
-        If msConLoad(msCon, "203.0.113.10", "KCL", "ixnenex", "<db-password>") = False Then
+        If msConLoad(msCon, My.Settings.Gumsa_WunkyungServer, "KCL", "ixnenex", "<db-password>") = False Then
             wunkyungUpLoad = False
             Msg("운경병리과 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Function
@@ -161,7 +161,7 @@ Partial Public Class FrmOutLabUpLoad
 
         If sprOutLab.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data) = -1 Then Return False
 
-        If msConLoad(msCon, "203.0.113.11", "", "ixnenex", "<db-password>") = False Then
+        If msConLoad(msCon, My.Settings.Gumsa_YujinServer, "", "ixnenex", "<db-password>") = False Then
             yujinUpLoad = False
             Msg("유진진단검사의학과 서버에 연결할 수 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Function
@@ -305,7 +305,7 @@ Partial Public Class FrmOutLabUpLoad
         Dim sSQL As String = "", yujinTable As String = ""
         Dim smlExistCheck As String
         If sprOutLab.Sheets(0).GetLastNonEmptyRow(NonEmptyItemFlag.Data) < 0 Then Return False
-        If MSSQLConnection2(msCon, "203.0.113.12,1486", "ocs", "ocs", "<db-password>") = False Then
+        If MSSQLConnection2(msCon, My.Settings.Gumsa_SmlOrderServer & ",1486", "ocs", "ocs", "<db-password>") = False Then
             SMLUpLoad = False
             MsgBox("삼광의료재단 서버에 연결할 수 없습니다.!!", MsgBoxStyle.Information, "에 이 씨 엠 (주)")
             Exit Function

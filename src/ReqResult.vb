@@ -17,7 +17,7 @@ AND cust_item_code = '{1}'
 AND labseq = '{2}' ", Replace(reqNo, "'", "''"), Replace(custItemCode, "'", "''"), Replace(labSeq, "'", "''"))
 
         Try
-            Using db As New OracleDatabase("203.0.113.10", "orcl", uid, pwd, 1521)
+            Using db As New OracleDatabase(My.Settings.Gumsa_SqLabServer, "orcl", uid, pwd, 1521)
                 db.Execute(sql)
             End Using
         Catch ex As Exception

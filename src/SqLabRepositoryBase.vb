@@ -15,6 +15,6 @@ Public Class SqLabRepositoryBase
     ''' gets its own connection.
     ''' </summary>
     Protected Function GetDb() As OracleDatabase
-        Return New OracleDatabase("203.0.113.10", "orcl", _id, _pwd, 1521)
+        Return New OracleDatabase(My.Settings.Gumsa_SqLabServer, "orcl", _id, _pwd, 1521)
     End Function
 End Class

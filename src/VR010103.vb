@@ -91,7 +91,7 @@ AND hospi_down_yn = 'Y' "
         End Select
 
         Try
-            Using db = New OracleDatabase("203.0.113.10", "orcl", uid, pwd, 1521)
+            Using db = New OracleDatabase(My.Settings.Gumsa_SqLabServer, "orcl", uid, pwd, 1521)
                 Using dr = db.GetDataReader(sqlstr)
                     Dim rtn As New List(Of VR010103)
                     While dr.Read

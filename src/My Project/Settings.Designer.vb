@@ -224,6 +224,66 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_SeegeneServer() As String
+            Get
+                Return CType(Me("Gumsa_SeegeneServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_SeegeneServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_SinwonServer() As String
+            Get
+                Return CType(Me("Gumsa_SinwonServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_SinwonServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_SmlOrderServer() As String
+            Get
+                Return CType(Me("Gumsa_SmlOrderServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_SmlOrderServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_SmlResultServer() As String
+            Get
+                Return CType(Me("Gumsa_SmlResultServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_SmlResultServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_SqLabServer() As String
+            Get
+                Return CType(Me("Gumsa_SqLabServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_SqLabServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property Gumsa_Weibgu() As Integer
             Get
@@ -231,6 +291,30 @@ Namespace My
             End Get
             Set(value As Integer)
                 Me("Gumsa_Weibgu") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_WunkyungServer() As String
+            Get
+                Return CType(Me("Gumsa_WunkyungServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_WunkyungServer") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public Property Gumsa_YujinServer() As String
+            Get
+                Return CType(Me("Gumsa_YujinServer"), String)
+            End Get
+            Set(value As String)
+                Me("Gumsa_YujinServer") = value
             End Set
         End Property
 

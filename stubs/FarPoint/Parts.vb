@@ -98,7 +98,8 @@ Namespace FarPoint.Win.Spread
 
         Public Property CellType As ICellType
             Get
-                Return Sheet.EffectiveCellType(Area, R1, C1)
+                Dim o = Own
+                Return If(o Is Nothing, Nothing, o.CellType)
             End Get
             Set(value As ICellType)
                 ForEachCell(Sub(cd) cd.CellType = value)
