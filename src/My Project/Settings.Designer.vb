@@ -222,64 +222,49 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_SeegeneServer() As String
+        Public ReadOnly Property Gumsa_SeegeneServer() As String
             Get
                 Return CType(Me("Gumsa_SeegeneServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_SeegeneServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_SinwonServer() As String
+        Public ReadOnly Property Gumsa_SinwonServer() As String
             Get
                 Return CType(Me("Gumsa_SinwonServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_SinwonServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_SmlOrderServer() As String
+        Public ReadOnly Property Gumsa_SmlOrderServer() As String
             Get
                 Return CType(Me("Gumsa_SmlOrderServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_SmlOrderServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_SmlResultServer() As String
+        Public ReadOnly Property Gumsa_SmlResultServer() As String
             Get
                 Return CType(Me("Gumsa_SmlResultServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_SmlResultServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_SqLabServer() As String
+        Public ReadOnly Property Gumsa_SqLabServer() As String
             Get
                 Return CType(Me("Gumsa_SqLabServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_SqLabServer") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
@@ -294,28 +279,22 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_WunkyungServer() As String
+        Public ReadOnly Property Gumsa_WunkyungServer() As String
             Get
                 Return CType(Me("Gumsa_WunkyungServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_WunkyungServer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
-        Public Property Gumsa_YujinServer() As String
+        Public ReadOnly Property Gumsa_YujinServer() As String
             Get
                 Return CType(Me("Gumsa_YujinServer"), String)
             End Get
-            Set(value As String)
-                Me("Gumsa_YujinServer") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
