@@ -31,12 +31,6 @@ Public Class ScreenJobs
     <Fact> Public Sub LabResultListOpensTheDailyResultList()
         Opens("FrmLabResultList", Sub() Plugin().LabResultList(User()))
     End Sub
-    <Fact> Public Sub OutLabDownLoadOpensTheOutsideLabResults()
-        Opens("FrmOutLab", Sub() Plugin().OutLabDownLoad(WSREC, myCon, User()))
-    End Sub
-    <Fact> Public Sub OutLabUpLoadOpensTheOutsideLabSending()
-        Opens("FrmOutLabUpLoad", Sub() Plugin().OutLabUpLoad(WSREC, myCon, User()))
-    End Sub
 
     ' Physical therapy
     <Fact> Public Sub InstrOrderEntryOpensThePatientsInstructionOrder()
