@@ -14,7 +14,7 @@ SELECT 1 FROM blwait
  WHERE bw_key = @LaKey  
 "
         Dim parameters = New With {.LaKey = laKey}
-        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters)
+        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters, WSREC.DBDir)
     End Function
 
     Public Shared Function Exists(gdauto as Long) As Boolean
@@ -23,7 +23,7 @@ SELECT 1 FROM blwait
  WHERE bw_gdauto = @Gdauto  
 "
         Dim parameters = New With {.Gdauto = gdauto}
-        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters)
+        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters, WSREC.DBDir)
     End Function
 
     Public Shared Function Exists(gdauto as Long, laKey as String) As Boolean
@@ -33,7 +33,7 @@ SELECT 1 FROM blwait
 AND bw_key = @LaKey  
 "
         Dim parameters = New With {.Gdauto = gdauto, .LaKey = laKey}
-        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters)
+        Return DpQueryFirst(Of Boolean )(myCon, sSql, parameters, WSREC.DBDir)
     End Function
 
     ''' <summary>
@@ -45,7 +45,7 @@ SELECT * FROM blwait
  WHERE bw_gdauto = @Gdauto  
 "
         Dim parameters = New With {.Gdauto = gdauto}
-        Return DpQueryFirst(Of Blwait )(myCon, sSql, parameters)
+        Return DpQueryFirst(Of Blwait )(myCon, sSql, parameters, WSREC.DBDir)
     End Function
 
     Public Shared Function Find(gdauto as Long) As List(Of Blwait)
@@ -54,7 +54,7 @@ SELECT * FROM blwait
  WHERE bw_gdauto = @Gdauto  
 "
         Dim parameters = New With {.Gdauto = gdauto}
-        Return DpQuery(Of Blwait )(myCon, sSql, parameters)
+        Return DpQuery(Of Blwait )(myCon, sSql, parameters, WSREC.DBDir)
     End Function
 
     ''' <summary>
@@ -72,7 +72,7 @@ SELECT * FROM blwait
         ' laKey is matched as a prefix, so every key starting with it is updated, e.g. "A12" also
         ' hits "A123".
         Dim parameters = New With {.GdAuto = gdAuto, .BlYmd = blYmd, .BlTime = blTime, .LaKey = laKey + "%", .Bartype = bartype, .UserName = LUsrR.ID}
-        DpExecute(myCon, sSql, parameters)
+        DpExecute(myCon, sSql, parameters, WSREC.DBDir)
     End Sub
 
 End Class

@@ -50,8 +50,12 @@ Partial Public Class FrmLabReceipt
         Dim nSheet = sprLabReceipt.ActiveSheetIndex
         If row < 0 OrElse row >= sprLabReceipt.Sheets(nSheet).RowCount Then Exit Sub
         BlClear()
-        If Not modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet) Then Exit Sub
-        LaCall(nSheet, sTabLabList.SelectedTabIndex = 1)
+        If nSheet = 1 Then
+            If Not modEMRLab.gdCheck(Val(sprLabReceipt.Sheets(1).Cells(row, sprLabReceipt.Sheets(1).Columns("gdAuto").Index).Value), gKey) Then Exit Sub
+        ElseIf Not modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet) Then
+            Exit Sub
+        End If
+        LaCall(nSheet)
     End Sub
 
     ''' <summary>Selects the first row of the shown list whose column text is the value, and opens it.</summary>

@@ -24,7 +24,7 @@ Friend Class 특정기간체크
     Public Sub SetCell(cell As Cell, chart As String, yuhyung As String)
         ' A record loaded at construction must match both chart and yuhyung; the first value fills
         ' the cell, the second colours it.
-        Dim vals = ComPublic.frmJdIb.IchEtc4ToArray(chList.Find(Function(x) x.chart = chart AndAlso x.yuhyung = yuhyung).etc4)
+        Dim vals = ComPublic.frmJdIb.IchEtc4ToArray(chList.Find(Function(x) x.chart = chart AndAlso x.yuhyung = yuhyung)?.etc4)
         cell.Value = vals(0)
         cell.BackColor = vals(1)
     End Sub

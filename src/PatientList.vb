@@ -174,6 +174,7 @@ Public Class PatientList
     Private ReadOnly Property VisitTable As String
         Get
             Select Case _kind
+                Case GallevelKind.방사선판독실 : Return "gd09"
                 Case GallevelKind.탕제실 : Return "hgd01"
                 Case GallevelKind.한방물리치료실 : Return "hgd02"
                 Case GallevelKind.한방검사실 : Return "hgd03"

@@ -528,6 +528,7 @@ KISACert:
             Exit Sub
         End If
 
+        LUsrR = tusrR
         ComNameSeek()
         ' The lab tables are created before the form opens, so its first reads find them.
         TableCreate(myCon, "", WSREC.DBDir, "kgs")
@@ -755,6 +756,7 @@ KISACert:
     Public Sub LabReceiptTimeChagedShow(ByVal tUsrR As clsVarSetup.userRecord, Optional ByVal opt As Integer = 0, Optional ByVal byLoad As Boolean = False, Optional ByVal isbusetting As Boolean = False)
         If FormActing("FrmLabReceiptTimeChaged", True) = True Then Exit Sub
 
+        LUsrR = tUsrR
         Dim form = New FrmLabReceiptTimeChaged()
         form.Left = 0
         form.Top = 0
@@ -941,8 +943,7 @@ KISACert:
         If gdCheck(gdAuto, tGdkey) = False Then Return False
         ' The order and lab tables are named by the yyyyMM of the key's Ymd.
         labOrderSeek(tGdkey, "ch" & Left(tGdkey.Ymd, 6), "la" & Left(tGdkey.Ymd, 6), True)
-        ' Returns False on both paths.
-        Return False
+        Return True
     End Function
     Public Sub LabResultList(ByVal tUsrR As clsVarSetup.userRecord)
         Dim Frm As New FrmLabResultList
