@@ -50,11 +50,7 @@ Partial Public Class FrmLabReceipt
         Dim nSheet = sprLabReceipt.ActiveSheetIndex
         If row < 0 OrElse row >= sprLabReceipt.Sheets(nSheet).RowCount Then Exit Sub
         BlClear()
-        If nSheet = 1 Then
-            If Not modEMRLab.gdCheck(Val(sprLabReceipt.Sheets(1).Cells(row, sprLabReceipt.Sheets(1).Columns("gdAuto").Index).Value), gKey) Then Exit Sub
-        ElseIf Not modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet) Then
-            Exit Sub
-        End If
+        If Not If(nSheet = 1, modEMRLab.selectedBwKey(sprLabReceipt, row, gKey, nSheet), modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet)) Then Exit Sub
         LaCall(nSheet)
     End Sub
 

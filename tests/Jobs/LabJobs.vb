@@ -1,0 +1,219 @@
+' The lab and radiology jobs (jobs.md §1a #1-9, 1b ShowLsHistory), started as the host starts them, on two patients'
+' rows made as the EMR writes them (wj, gd03/gd05/gd09, ch, la, kgs, blwait): each job's result is read back from
+' the database or the screen. The rows carry fresh chart numbers and the lab codes ZT*; all are deleted after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class LabJobs
+    Private Const Ymd = DataJobs.Ymd
+
+    ' Two lab codes with one sub item each and their own sample tubes, so a visit has two barcodes.
+    Private Shared Sub LabCodes()
+        Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+        Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_danwi, gs_malelow, gs_malehigh, gs_bartype, gs_labs, gs_midcode, gs_equipno) VALUES " &
+             "('ZTGLU', 1, '혈당', 'ZTGLU', '혈당', 'mg/dL', '70', '110', 'ZTB1', '생화학', 'ZTM', 0), " &
+             "('ZTHB', 1, '혈색소', 'ZTHB', '혈색소', 'g/dL', '13', '17', 'ZTB2', '혈액', 'ZTM', 0)")
+    End Sub
+
+    ''' <summary>A patient and a lab visit of Ymd (weibgu 1 inpatient, 2 outpatient) with the orders ZTGLU and ZTHB,
+    ''' as the doctor's order writes them: wj, gd03 and the ch lines of gubun 03.</summary>
+    Private Shared Function LabVisit(chart As String, weibgu As String, Optional name As String = "검사환자") As Long
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'M', '19800101')", chart, name)
+        Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
+                      "VALUES ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'M', '19', '0900', CONCAT(@p2, '090000'), '0')", chart, weibgu, Ymd, name)
+        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+             "('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTGLU', '혈당', 1), ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTHB', '혈색소', 2)", chart, weibgu, Ymd, gd)
+        Return gd
+    End Function
+
+    ' A user of its own (part 9, all rights), so a job that keeps the previous user shows another ID.
+    Private Shared Function LabUser() As String
+        Dim id = NewChart()
+        Exec("INSERT INTO member (user_id, user_name, user_part) VALUES (@p0, '검사기사', '9')", id)
+        Return id
+    End Function
+
+    ' The visit's lab rows as labCodeMaking builds them, each sample then drawn at 09:30 of Ymd as the blood-draw
+    ' desk writes it (blwait under the visit key, la_etc4 1 and la_acdate).
+    Private Shared Sub Drawn(gd As Long, chart As String, weibgu As String)
+        OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
+        Dim key = $"01,{weibgu},{chart},01,01,{Ymd},03,1"
+        Exec("INSERT INTO blwait (bw_ymd, bw_barno, bw_gdauto, bw_chk, bw_end, bw_bartype, bw_suname, bw_key, bw_beginymd, bw_begintime, bw_username) " &
+             "SELECT DISTINCT @p1, la_barno, la_gdauto, '0', '0', la_bartype, '검사환자', @p2, @p1, '093000', 'ADMIN' FROM la199901 WHERE la_gdauto = @p0", gd, Ymd, key)
+        Exec("UPDATE la199901 SET la_etc4 = '1', la_acdate = CONCAT(@p1, '093000'), la_acuser = 'ADMIN' WHERE la_gdauto = @p0", gd, Ymd)
+        Exec("UPDATE gd03 SET gd_jupchk = '2', gd_jupymd = @p1, gd_juptime = '093000' WHERE gd_auto = @p0", gd, Ymd)
+    End Sub
+
+    Private Shared Sub Clean(ParamArray charts As String())
+        For Each chart In charts
+            Exec("DELETE FROM blwait WHERE bw_key LIKE @p0", "%," & chart & ",%")
+            Exec("DELETE FROM barlist WHERE bar_gdauto IN (SELECT gd_auto FROM gd03 WHERE gd_chart = @p0)", chart)
+            For Each t In {"gd05", "gd09"}
+                Exec($"DELETE FROM {t} WHERE gd_chart = @p0", chart)
+            Next
+            DataJobs.DeleteChart(chart)
+        Next
+        Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+    End Sub
+
+    Private Shared Sub DropUser(id As String)
+        Exec("DELETE FROM member WHERE user_id = @p0", id)
+        Exec("DELETE FROM loginlog WHERE ll_id = @p0", id)
+    End Sub
+
+    Private Shared Sub Tables()
+        DataJobs.MonthTables()
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy199901")
+    End Sub
+
+    Private Shared Function OpenForm(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = name)
+    End Function
+
+    ' A control or field of the form (a WithEvents control is a property).
+    Private Shared Function Field(form As Object, name As String) As Object
+        Const flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p = form.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(form), form.GetType().GetField(name, flags).GetValue(form))
+    End Function
+
+    Private Shared Function Handler(form As Object, name As String, ParamArray args As Object()) As Object
+        Return form.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(form, args)
+    End Function
+
+    ' The row of the sheet whose column shows the chart.
+    Private Shared Function RowOf(sheet As FarPoint.Win.Spread.SheetView, column As Integer, chart As String) As Integer
+        For r = 0 To sheet.RowCount - 1
+            If Trim(sheet.GetText(r, column)) = chart Then Return r
+        Next
+        Return -1
+    End Function
+
+    ' The blood-draw desk: an outpatient and an inpatient (no ich row) wait; the first one's samples are drawn
+    ' (blwait, la_etc4, gd03 reception), then picked on the 채혈완료 tab and the draw cancelled.
+    <Fact>
+    Public Sub LabReceiptShowDrawsAndCancelsASample()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim gd = LabVisit(c1, "2", "채혈환자")
+            LabVisit(c2, "1", "입원환자")
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabReceiptShow(User())
+                                   Dim f = OpenForm("FrmLabReceipt")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "optAll").Checked = True
+                                   Handler(f, "ListRead")
+                                   Dim spr = CType(Field(f, "sprLabReceipt"), FarPoint.Win.Spread.FpSpread)
+                                   Dim sv = spr.Sheets(0)
+                                   Dim row = RowOf(sv, sv.Columns("차트번호").Index, c1)
+                                   Assert.True(row >= 0, "waiting list")
+                                   Assert.True(RowOf(sv, sv.Columns("차트번호").Index, c2) >= 0, "inpatient in the waiting list")
+                                   sv.SetActiveCell(row, 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Dim inList = CType(Field(f, "sprInList"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To inList.RowCount - 1
+                                       If TypeOf inList.Cells(r, 0).CellType Is FarPoint.Win.Spread.CellType.CheckBoxCellType Then inList.Cells(r, 0).Value = True
+                                   Next
+                                   Field(f, "cmdEqSend").PerformClick()
+                                   Assert.Equal("2", Scalar("SELECT gd_jupchk FROM gd03 WHERE gd_auto = @p0", gd))
+                                   Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM blwait WHERE bw_gdauto = @p0", gd)))
+                                   Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_etc4 <> '1'", gd)))
+
+                                   Field(f, "sTabLabList").SelectedTabIndex = 1
+                                   Dim done = spr.Sheets(1)
+                                   row = RowOf(done, 1, c1)
+                                   Assert.True(row >= 0, "done list")
+                                   done.SetActiveCell(row, 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Field(f, "cmdBlCancel").PerformClick()
+                               End Sub)
+            Assert.DoesNotContain(run.Messages, Function(m) m.Contains("취소할 대기자"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM blwait WHERE bw_gdauto = @p0", gd)))
+            Assert.Equal("0", Scalar("SELECT gd_jupchk FROM gd03 WHERE gd_auto = @p0", gd))
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+    ' The draw-time correction: both patients' drawn samples are listed, all ticked and moved to 10:20:30 of the
+    ' next day; every sample's blwait and la rows take the new time under the user who made the change.
+    <Fact>
+    Public Sub LabReceiptTimeChagedShowChangesEveryTickedSample()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabReceiptTimeChagedShow(User(id))
+                                   Dim f = OpenForm("FrmLabReceiptTimeChaged")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "cmdStart").PerformClick()
+                                   Field(f, "chkReYmd").Checked = True
+                                   Field(f, "chkReTime").Checked = True
+                                   Field(f, "dptYmd").EditValue = day.AddDays(1)
+                                   Field(f, "dptTime").EditValue = day.AddHours(10).AddMinutes(20).AddSeconds(30)
+                                   Handler(f, "CheckAll", True)
+                                   Field(f, "btnSave").PerformClick()
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Dim times = Rows("SELECT bw_beginymd, bw_begintime, bw_username FROM blwait WHERE bw_gdauto IN (@p0, @p1)", g1, g2)
+            Assert.Equal(4, times.Rows.Count)
+            For Each r As DataRow In times.Rows
+                Assert.Equal("19990106/102030/" & id, $"{r(0)}/{r(1)}/{r(2)}")
+            Next
+            Dim la = Rows("SELECT la_acdate, la_acuser FROM la199901 WHERE la_gdauto IN (@p0, @p1)", g1, g2)
+            Assert.Equal(4, la.Rows.Count)
+            For Each r As DataRow In la.Rows
+                Assert.Equal("19990106102030/" & id, $"{r(0)}/{r(1)}")
+            Next
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+    ' Result entry for one drawn visit, opened by the host with the visit's key: the results typed in are saved as
+    ' done (완료) with the user in la/ch/gd03 opuser; the other patient's rows stay untouched.
+    <Fact>
+    Public Sub LabResultSavesTheResultsWithTheUser()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "2")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "2")
+            Dim title = ""
+            OnScreen(Sub()
+                         Plugin().LabResult(User(id), "ZTM", "시험검사", CInt(g1), c1, "01", "2", "01", "01", Ymd, "03", "1", "", "", "검사환자", "M", "19", "19800101", "")
+                         Dim f = OpenForm("frmLabInResult")
+                         title = f.Text
+                         Dim sv = CType(Field(f, "sprInResult"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If Trim(sv.GetText(r, sv.Columns("검사명칭").Index)) = "혈당" Then sv.Cells(r, 2).Value = "95"
+                             If Trim(sv.GetText(r, sv.Columns("검사명칭").Index)) = "혈색소" Then sv.Cells(r, 2).Value = "14.2"
+                         Next
+                         Field(f, "cmbTester").Text = "검사기사"
+                         Field(f, "btnAllSave").PerformClick()
+                     End Sub)
+            Assert.Contains(id & "-검사기사", title)
+            Dim la = Rows("SELECT la_subcode, la_values, la_chk, la_opuser FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({"ZTGLU/95/1/" & id, "ZTHB/14.2/1/" & id}, la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_chk = '1' AND ch_opuser = @p1", g1, id)))
+            Assert.Equal($"1/{id}", $"{Scalar("SELECT gd_chk FROM gd03 WHERE gd_auto = @p0", g1)}/{Scalar("SELECT gd_opuser FROM gd03 WHERE gd_auto = @p0", g1)}")
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND (la_values <> '' OR la_opuser <> '')", g2)))
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+End Class
