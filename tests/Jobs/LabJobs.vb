@@ -45,6 +45,18 @@ Public Class LabJobs
         Exec("UPDATE gd03 SET gd_jupchk = '2', gd_jupymd = @p1, gd_juptime = '093000' WHERE gd_auto = @p0", gd, Ymd)
     End Sub
 
+    ' The results of a drawn visit as the lab room saves them (la values done, ch_chk, gd03 chk/okchk).
+    Private Shared Sub Resulted(gd As Long, glu As String, hb As String)
+        Exec("UPDATE la199901 SET la_values = IF(la_subcode = 'ZTGLU', @p1, @p2), la_chk = '1', la_finishymd = @p3, la_opdate = CONCAT(@p3, '110000'), la_opuser = 'ADMIN' WHERE la_gdauto = @p0", gd, glu, hb, Ymd)
+        Exec("UPDATE ch199901 SET ch_chk = '1', ch_opuser = 'ADMIN' WHERE ch_gdauto = @p0", gd)
+        Exec("UPDATE gd03 SET gd_chk = '1', gd_okchk = '2', gd_opuser = 'ADMIN', gd_opdate = CONCAT(@p1, '110000') WHERE gd_auto = @p0", gd, Ymd)
+    End Sub
+
+    ' Every text of a sheet, one line a row.
+    Private Shared Function SheetText(sheet As FarPoint.Win.Spread.SheetView) As String
+        Return String.Join(vbLf, Enumerable.Range(0, sheet.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(0, sheet.ColumnCount).Select(Function(c) Trim(sheet.GetText(r, c))))))
+    End Function
+
     Private Shared Sub Clean(ParamArray charts As String())
         For Each chart In charts
             Exec("DELETE FROM blwait WHERE bw_key LIKE @p0", "%," & chart & ",%")
@@ -214,6 +226,118 @@ Public Class LabJobs
         Finally
             Clean(c1, c2)
             DropUser(id)
+        End Try
+    End Sub
+    ' The lab room: the day's list shows both patients; the first one is opened, its two results typed in and ticked
+    ' done, and 저장 writes them (la values, ch_chk, gd03 chk/okchk) while the other patient stays waiting.
+    <Fact>
+    Public Sub LabSavesTheResultsOfAPatient()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim row = RowOf(sv, sv.Columns("차트번호").Index, c1)
+                         Assert.True(row >= 0, "lab list")
+                         Assert.True(RowOf(sv, sv.Columns("차트번호").Index, c2) >= 0, "inpatient in the lab list")
+                         Handler(f, "ListDoubleClick", row)
+                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim typed = 0
+                         For r = 0 To res.RowCount - 1
+                             Dim v = ResultOf(Trim(res.GetText(r, 12)))
+                             If v = "" Then Continue For
+                             res.Cells(r, 7).Value = v
+                             res.Cells(r, 0).Value = True
+                             res.Cells(r, 4).Value = True
+                             typed += 1
+                         Next
+                         Assert.Equal(2, typed)
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Dim la = Rows("SELECT la_subcode, la_values, la_chk, la_opuser FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({"ZTGLU/95/1/" & id, "ZTHB/14.2/1/" & id}, la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_chk = '1'", g1)))
+            Dim gd = Rows("SELECT gd_chk, gd_okchk, gd_opuser FROM gd03 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto", g1, g2)
+            Assert.Equal($"1/2/{id}", $"{gd.Rows(0)(0)}/{gd.Rows(0)(1)}/{gd.Rows(0)(2)}")
+            Assert.Equal("0", gd.Rows(1)(1) & "")
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '검사실'", id)))
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+
+    ' The result typed in for a sub code.
+    Private Shared Function ResultOf(subCode As String) As String
+        Return If(subCode = "ZTGLU", "95", If(subCode = "ZTHB", "14.2", ""))
+    End Function
+    ' The history of one patient (opened by the host with the chart): its results of the day are listed, the other
+    ' patient's are not.
+    <Fact>
+    Public Sub LabHistoryListsThePatientsResults()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2") : Resulted(g1, "95", "14.2")
+            Drawn(g2, c2, "1") : Resulted(g2, "250", "9.1")
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabHistory(User(), c1, Ymd, "01")
+                                   Dim f = OpenForm("FrmLabHistory")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "optList").Checked = True
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprHistory"), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Assert.Contains("|ZTGLU|혈당|혈당||95|", text)
+            Assert.Contains("|ZTHB|혈색소|혈색소||14.2|", text)
+            Assert.DoesNotContain("250", text)
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+
+    ' The day's result list: both patients' visits with their results.
+    <Fact>
+    Public Sub LabResultListListsTheDaysResults()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2") : Resulted(g1, "95", "14.2")
+            Drawn(g2, c2, "1") : Resulted(g2, "250", "9.1")
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabResultList(User())
+                                   Dim f = OpenForm("FrmLabResultList")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet)
+                               End Sub)
+            Assert.Empty(run.Messages)
+            For Each want In {c1, c2, "95", "14.2", "250", "9.1"}
+                Assert.Contains(want, text)
+            Next
+        Finally
+            Clean(c1, c2)
         End Try
     End Sub
 End Class
