@@ -1,4 +1,4 @@
-' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #9, 17, 28, 31, 47),
+' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #17, 28, 31, 47; #9 is in LabJobs),
 ' called as the host calls them; the effect is read back from the database. Rows carry a fresh chart number and are
 ' deleted after; the monthly tables of January 1999 are made from the schema as the code makes them.
 Imports cspModCommon.modCommon
@@ -101,26 +101,6 @@ Public Class DataJobs
             Dim herbs = CType(rec.cheopList, IEnumerable).Cast(Of Object)().Select(Function(h) h.Yakjae & "/" & h.Sungbun).ToArray()
             Assert.Equal({"당귀/s1", "감초/s2"}, herbs)
             Exec("DELETE FROM hcheopdatalist WHERE cdl_cdauto = @p0", cd)
-        Finally
-            DeleteChart(chart)
-        End Try
-    End Sub
-
-    ' Makes the lab rows of one lab visit from its order lines: a code unknown to kgs gets one "미등록" row with a barcode.
-    <Fact>
-    Public Sub LabCodeMakingBuildsTheLabRowsOfAVisit()
-        Start()
-        MonthTables()
-        Dim chart = NewChart()
-        Try
-            Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun) VALUES ('01', '2', @p0, '01', 'J1', @p1, '03', '1')", chart, Ymd)
-            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_ymd, ch_gubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES ('01', '2', @p0, @p1, '03', @p2, 'J', 'ZZTEST', '시험검사', 1)", chart, Ymd, gd)
-            OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
-            Dim la = Rows("SELECT la_key, la_yscode, la_labs, la_barno FROM la199901 WHERE la_gdauto = @p0", gd)
-            Assert.Equal(1, la.Rows.Count)
-            Assert.Equal($"01,2,{chart},01,J1,{Ymd},03,1,1", la.Rows(0)("la_key"))
-            Assert.Equal("미등록", la.Rows(0)("la_labs"))
-            Assert.NotEqual(0D, CDec(la.Rows(0)("la_barno")))
         Finally
             DeleteChart(chart)
         End Try

@@ -60,6 +60,7 @@ Public Class LabJobs
     Private Shared Sub Clean(ParamArray charts As String())
         For Each chart In charts
             Exec("DELETE FROM blwait WHERE bw_key LIKE @p0", "%," & chart & ",%")
+            Exec("DELETE FROM ls199901 WHERE ls_key LIKE @p0", "%," & chart & ",%")
             Exec("DELETE FROM barlist WHERE bar_gdauto IN (SELECT gd_auto FROM gd03 WHERE gd_chart = @p0)", chart)
             For Each t In {"gd05", "gd09"}
                 Exec($"DELETE FROM {t} WHERE gd_chart = @p0", chart)
@@ -77,6 +78,7 @@ Public Class LabJobs
     Private Shared Sub Tables()
         DataJobs.MonthTables()
         TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy199901")
+        TableCreate(myCon, "", WSREC.DBDir, "ls199901")
     End Sub
 
     Private Shared Function OpenForm(name As String) As Form
@@ -336,6 +338,61 @@ Public Class LabJobs
             For Each want In {c1, c2, "95", "14.2", "250", "9.1"}
                 Assert.Contains(want, text)
             Next
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+    ' labCodeMaking builds the lab rows of a visit from its order lines (one a kgs sub item, each with a barcode of
+    ' its tube) and answers True; an unknown visit answers False and builds nothing.
+    <Fact>
+    Public Sub LabCodeMakingBuildsTheLabRowsOfAVisit()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Dim run = OnScreen(Function() Plugin().labCodeMaking(CDbl(g1)))
+            Assert.True(CBool(run.Result))
+            Dim la = Rows("SELECT la_key, la_subcode, la_bartype, la_barno FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({$"01,2,{c1},01,01,{Ymd},03,1,1/ZTGLU/ZTB1", $"01,2,{c1},01,01,{Ymd},03,1,2/ZTHB/ZTB2"},
+                         la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}").ToArray())
+            Assert.NotEqual(la.Rows(0)("la_barno"), la.Rows(1)("la_barno"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0", g2)))
+            run = OnScreen(Function() Plugin().labCodeMaking(CDbl(g2 + 1000000)))
+            Assert.False(CBool(run.Result))
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+
+    ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
+    ' patient's name; the other patient's history is not shown.
+    <Fact>
+    Public Sub ShowLsHistoryListsTheChangesOfALabRow()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2", "이력환자"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            Dim la1 = CLng(Scalar("SELECT la_auto FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", g1))
+            Dim la2 = CLng(Scalar("SELECT la_auto FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", g2))
+            For Each v In {(la1, "90", "R", "19990105110000"), (la1, "95", "A", "19990105120000"), (la2, "250", "A", "19990105110000")}
+                Exec("INSERT INTO ls199901 (ls_laauto, ls_key, ls_dup, ls_gubun, ls_time, ls_yscode, ls_subcode, ls_submyung, ls_chk, ls_values, ls_danwi, ls_username, ls_etc5) " &
+                     "SELECT la_auto, la_key, la_dup, @p2, @p3, la_yscode, la_subcode, la_submyung, '1', @p1, la_danwi, 'ADMIN', '70|110||||' FROM la199901 WHERE la_auto = @p0", v.Item1, v.Item2, v.Item3, v.Item4)
+            Next
+            Dim text = ""
+            Dim run = OnScreen(Function()
+                                   Dim ok = Plugin("FormManager").ShowLsHistory(Ymd, la1)
+                                   text = SheetText(CType(Field(OpenForm("FrmLsHistory"), "sprList"), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                                   Return ok
+                               End Function)
+            Assert.True(CBool(run.Result))
+            Assert.Equal({$"1999-01-05|19990105120000|{c1}|이력환자|ZTGLU|혈당|95|mg/dL||1||ADMIN",
+                          $"1999-01-05|19990105110000|{c1}|이력환자|ZTGLU|혈당|90|mg/dL||1||ADMIN"}, text.Split(CChar(vbLf)))
         Finally
             Clean(c1, c2)
         End Try

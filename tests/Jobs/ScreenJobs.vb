@@ -16,21 +16,6 @@ Public Class ScreenJobs
     End Sub
 
     ' Lab
-    <Fact> Public Sub LabResultOpensTheResultEntryList()
-        Opens("frmLabInResult", Sub() Plugin().LabResult(User(), "", ""))
-    End Sub
-    <Fact> Public Sub LabHistoryOpensTheHistoryOfAChart()
-        Opens("FrmLabHistory", Sub() Plugin().LabHistory(User(), NewChart(), Format(Date.Today, "yyyyMMdd")))
-    End Sub
-    <Fact> Public Sub LabReceiptShowOpensTheBloodDrawList()
-        Opens("FrmLabReceipt", Sub() Plugin().LabReceiptShow(User()))
-    End Sub
-    <Fact> Public Sub LabReceiptTimeChagedShowOpensTheTimeCorrection()
-        Opens("FrmLabReceiptTimeChaged", Sub() Plugin().LabReceiptTimeChagedShow(User()))
-    End Sub
-    <Fact> Public Sub LabResultListOpensTheDailyResultList()
-        Opens("FrmLabResultList", Sub() Plugin().LabResultList(User()))
-    End Sub
     <Fact> Public Sub OutLabDownLoadOpensTheOutsideLabResults()
         Opens("FrmOutLab", Sub() Plugin().OutLabDownLoad(WSREC, myCon, User()))
     End Sub
