@@ -57,6 +57,16 @@ Public Class LabJobs
         Return String.Join(vbLf, Enumerable.Range(0, sheet.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(0, sheet.ColumnCount).Select(Function(c) Trim(sheet.GetText(r, c))))))
     End Function
 
+    ''' <summary>A patient and a radiology visit of Ymd (gd05, gd_jupchk 0) with two X-ray orders (ch lines of gubun 05).</summary>
+    Private Shared Function XrayVisit(chart As String, weibgu As String, name As String) As Long
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'F', '19700101')", chart, name)
+        Dim gd = Exec("INSERT INTO gd05 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_chk, gd_jupchk) " &
+                      "VALUES ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'F', '29', '1000', CONCAT(@p2, '100000'), '0', '0')", chart, weibgu, Ymd, name)
+        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+             "('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'M', 'ZTX01', '흉부 정면', 1), ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'M', 'ZTX02', '흉부 측면', 2)", chart, weibgu, Ymd, gd)
+        Return gd
+    End Function
+
     Private Shared Sub Clean(ParamArray charts As String())
         For Each chart In charts
             Exec("DELETE FROM blwait WHERE bw_key LIKE @p0", "%," & chart & ",%")
@@ -395,6 +405,61 @@ Public Class LabJobs
                           $"1999-01-05|19990105110000|{c1}|이력환자|ZTGLU|혈당|90|mg/dL||1||ADMIN"}, text.Split(CChar(vbLf)))
         Finally
             Clean(c1, c2)
+        End Try
+    End Sub
+    ' The radiology room of a hospital with the reading desk (Setup20 2): reception (접수) of the first patient's two
+    ' X-rays in FrmBangJupsu, then the patient opened from the room's list, the exams ticked done with 판독 and saved:
+    ' the orders received and done under the user, gd05 done, a reading row in gd09; the other patient still waits.
+    <Fact>
+    Public Sub BangsaReceivesAndSavesAnExam()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser(), setup20 = WSREC.Setup20
+        Try
+            Dim g1 = XrayVisit(c1, "2", "촬영환자"), g2 = XrayVisit(c2, "2", "대기환자")
+            WSREC.Setup20 = "2"
+            Dim run = OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBang")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Handler(f, "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                                   Dim j = OpenForm("FrmBangJupsu")
+                                   Field(j, "tabList").SelectedTabIndex = 1
+                                   Field(j, "OrderDatePicker").Value = day
+                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                                   Dim row = RowOf(list.Sheets(0), 0, c1)
+                                   Assert.True(row >= 0, "reception list")
+                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
+                                   Dim xr = CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                                   Assert.Equal(2, xr.RowCount)
+                                   For r = 0 To xr.RowCount - 1
+                                       xr.Cells(r, 0).Value = True
+                                   Next
+                                   Field(j, "ReceiveButton").PerformClick()
+                                   Assert.Equal("1", Scalar("SELECT gd_jupchk FROM gd05 WHERE gd_auto = @p0", g1))
+
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   row = RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1)
+                                   Assert.True(row >= 0, "room list")
+                                   pl.CallCellDoubleClick(row)
+                                   Dim his = CType(Field(f, "sprHis"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To his.RowCount - 1
+                                       his.Cells(r, 0).Value = True
+                                   Next
+                                   Field(f, "chkPan").Checked = True
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Dim ch = Rows("SELECT ch_yscode, ch_sutakchk, ch_chk, ch_acuser, ch_opuser FROM ch199901 WHERE ch_gdauto = @p0 ORDER BY ch_dup1", g1)
+            Assert.Equal({$"ZTX01/1/1/{id}/{id}", $"ZTX02/1/1/{id}/{id}"}, ch.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}/{r(4)}").ToArray())
+            Assert.Equal($"1/{id}", $"{Scalar("SELECT gd_chk FROM gd05 WHERE gd_auto = @p0", g1)}/{Scalar("SELECT gd_opuser FROM gd05 WHERE gd_auto = @p0", g1)}")
+            Assert.Equal("09/0/촬영환자", $"{Scalar("SELECT gd_gubun FROM gd09 WHERE gd_chart = @p0", c1)}/{Scalar("SELECT gd_chk FROM gd09 WHERE gd_chart = @p0", c1)}/{Scalar("SELECT gd_suname FROM gd09 WHERE gd_chart = @p0", c1)}")
+            Assert.Equal("0/0", $"{Scalar("SELECT gd_jupchk FROM gd05 WHERE gd_auto = @p0", g2)}/{Scalar("SELECT COUNT(*) FROM gd09 WHERE gd_chart = @p0", c2)}")
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '방사선실'", id)))
+        Finally
+            WSREC.Setup20 = setup20
+            Clean(c1, c2)
+            DropUser(id)
         End Try
     End Sub
 End Class
