@@ -62,9 +62,18 @@ Public Class LabJobs
         Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'F', '19700101')", chart, name)
         Dim gd = Exec("INSERT INTO gd05 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_chk, gd_jupchk) " &
                       "VALUES ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'F', '29', '1000', CONCAT(@p2, '100000'), '0', '0')", chart, weibgu, Ymd, name)
-        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
-             "('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'M', 'ZTX01', '흉부 정면', 1), ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'M', 'ZTX02', '흉부 측면', 2)", chart, weibgu, Ymd, gd)
+        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jyauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+             "('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, @p3 * 10 + 1, 'M', 'ZTX01', '흉부 정면', 1), ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, @p3 * 10 + 2, 'M', 'ZTX02', '흉부 측면', 2)", chart, weibgu, Ymd, gd)
         Return gd
+    End Function
+
+    ' The exams of a radiology visit done and handed to reading as the radiology room saves them: gd05 and its lines
+    ' done, a gd09 row (gubun 09, waiting) for the reading desk.
+    Private Shared Function Taken(gd As Long, chart As String, weibgu As String, name As String) As Long
+        Exec("UPDATE gd05 SET gd_chk = '1', gd_okchk = '2', gd_jupchk = '1', gd_jupymd = @p1 WHERE gd_auto = @p0", gd, Ymd)
+        Exec("UPDATE ch199901 SET ch_chk = '1', ch_sutakchk = '1', ch_savechk = '1', ch_opuser = 'ADMIN' WHERE ch_gdauto = @p0", gd)
+        Return Exec("INSERT INTO gd09 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_time, gd_gubun, gd_sebugubun, gd_chk, gd_jupymd, gd_juptime, gd_jupchk, gd_suname, gd_sex, gd_nai, gd_okchk, gd_username) " &
+                    "VALUES ('01', @p1, @p0, '01', '01', @p2, '110000', '09', '09', '0', @p2, '110000', '1', @p3, 'F', '29', '0', 'ADMIN')", chart, weibgu, Ymd, name)
     End Function
 
     Private Shared Sub Clean(ParamArray charts As String())
@@ -75,6 +84,7 @@ Public Class LabJobs
             For Each t In {"gd05", "gd09"}
                 Exec($"DELETE FROM {t} WHERE gd_chart = @p0", chart)
             Next
+            Exec("DELETE FROM breport WHERE bre_chart = @p0", chart)
             DataJobs.DeleteChart(chart)
         Next
         Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
@@ -458,6 +468,43 @@ Public Class LabJobs
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '방사선실'", id)))
         Finally
             WSREC.Setup20 = setup20
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+    ' The reading desk lists the reading queue gd09: the first patient is opened, a reading written for the chest
+    ' X-ray (입력) and saved: the report is in breport and the patient's own gd09 row is read (chk 1, okchk 2); the
+    ' other patient's row still waits.
+    <Fact>
+    Public Sub BangPanWritesTheReadingOnThePatientsOwnRow()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            Dim g2 = XrayVisit(c2, "2", "판독대기"), g1 = XrayVisit(c1, "2", "판독환자")
+            Dim r2 = Taken(g2, c2, "2", "판독대기"), r1 = Taken(g1, c1, "2", "판독환자")
+            Dim run = OnScreen(Sub()
+                                   Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBangPan")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   Dim row = RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1)
+                                   Assert.True(row >= 0, "reading list")
+                                   pl.CallCellDoubleClick(row)
+                                   Dim his = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
+                                   row = RowOf(his.Sheets(0), 1, "ZTX01")
+                                   Assert.True(row >= 0, "exams")
+                                   Handler(f, "sprHis_CellDoubleClick", his, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 1, 0, 0, MouseButtons.Left, False, False))
+                                   Field(f, "txtChReport").Text = "【흉부 정면】" & vbCrLf & "이상 소견 없음"
+                                   Field(f, "cmdIN").PerformClick()
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Assert.Equal("흉부 정면/ZTX01/" & id, $"{Scalar("SELECT bre_myung FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_yscode FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_opuser FROM breport WHERE bre_chart = @p0", c1)}")
+            Assert.Contains("이상 소견 없음", CStr(Scalar("SELECT bre_result FROM breport WHERE bre_chart = @p0", c1)))
+            Dim gd = Rows("SELECT gd_auto, gd_chk, gd_okchk, gd_opuser FROM gd09 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto = @p0 DESC", r1, r2)
+            Assert.Equal({$"{r1}/1/2/{id}", $"{r2}/0/0/"}, gd.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+        Finally
             Clean(c1, c2)
             DropUser(id)
         End Try
