@@ -163,6 +163,7 @@ Public Class LabJobs
                                    Assert.True(row >= 0, "done list")
                                    done.SetActiveCell(row, 0)
                                    Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Assert.Equal(2, Enumerable.Range(0, inList.RowCount).Count(Function(r) TypeOf inList.Cells(r, 0).CellType Is FarPoint.Win.Spread.CellType.CheckBoxCellType AndAlso CBool(inList.Cells(r, 0).Value)))
                                    Field(f, "cmdBlCancel").PerformClick()
                                End Sub)
             Assert.DoesNotContain(run.Messages, Function(m) m.Contains("취소할 대기자"))
