@@ -429,7 +429,7 @@ Public Class LabJobs
         Try
             Dim g1 = XrayVisit(c1, "2", "촬영환자"), g2 = XrayVisit(c2, "2", "대기환자")
             WSREC.Setup20 = "2"
-            Dim run = OnScreen(Sub()
+            OnScreen(Sub()
                                    Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
                                    Dim f = OpenForm("FrmEMRBang")
                                    Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
@@ -484,7 +484,7 @@ Public Class LabJobs
         Try
             Dim g2 = XrayVisit(c2, "2", "판독대기"), g1 = XrayVisit(c1, "2", "판독환자")
             Dim r2 = Taken(g2, c2, "2", "판독대기"), r1 = Taken(g1, c1, "2", "판독환자")
-            Dim run = OnScreen(Sub()
+            OnScreen(Sub()
                                    Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
                                    Dim f = OpenForm("FrmEMRBangPan")
                                    Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
