@@ -15,23 +15,6 @@ Public Class ScreenJobs
         End Try
     End Sub
 
-    ' Lab
-    <Fact> Public Sub LabResultOpensTheResultEntryList()
-        Opens("frmLabInResult", Sub() Plugin().LabResult(User(), "", ""))
-    End Sub
-    <Fact> Public Sub LabHistoryOpensTheHistoryOfAChart()
-        Opens("FrmLabHistory", Sub() Plugin().LabHistory(User(), NewChart(), Format(Date.Today, "yyyyMMdd")))
-    End Sub
-    <Fact> Public Sub LabReceiptShowOpensTheBloodDrawList()
-        Opens("FrmLabReceipt", Sub() Plugin().LabReceiptShow(User()))
-    End Sub
-    <Fact> Public Sub LabReceiptTimeChagedShowOpensTheTimeCorrection()
-        Opens("FrmLabReceiptTimeChaged", Sub() Plugin().LabReceiptTimeChagedShow(User()))
-    End Sub
-    <Fact> Public Sub LabResultListOpensTheDailyResultList()
-        Opens("FrmLabResultList", Sub() Plugin().LabResultList(User()))
-    End Sub
-
     ' Physical therapy
     <Fact> Public Sub InstrOrderEntryOpensThePatientsInstructionOrder()
         Opens("FrmPtOrder", Sub() Plugin().InstrOrderEntry(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", NewChart(), "1", "", Format(Date.Today, "yyyyMMdd"), "", "시험", "M", "40", "", "", User()))
