@@ -503,6 +503,8 @@ Public Class LabJobs
                                End Sub)
             Assert.Equal("흉부 정면/ZTX01/" & id, $"{Scalar("SELECT bre_myung FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_yscode FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_opuser FROM breport WHERE bre_chart = @p0", c1)}")
             Assert.Contains("이상 소견 없음", CStr(Scalar("SELECT bre_result FROM breport WHERE bre_chart = @p0", c1)))
+            ' The film and reading dates are written yyyyMMdd, as the Korean short date gives them.
+            Assert.Matches("^\d{8}/\d{8}$", CStr(Scalar("SELECT CONCAT(bre_etc1, '/', bre_etc2) FROM breport WHERE bre_chart = @p0", c1)))
             Dim gd = Rows("SELECT gd_auto, gd_chk, gd_okchk, gd_opuser FROM gd09 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto = @p0 DESC", r1, r2)
             Assert.Equal({$"{r1}/1/2/{id}", $"{r2}/0/0/"}, gd.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
         Finally
