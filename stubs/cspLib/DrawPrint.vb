@@ -15,12 +15,16 @@ Namespace cspDrawPrint
         Private _offY As Single
         Private _font As Drawing.Font = New Drawing.Font("돋움", 9, FontStyle.Regular, GraphicsUnit.Point)
         Private _pen As Drawing.Pen = New Drawing.Pen(Brushes.Black, 1)
+        Private _textInPoints As Boolean
 
         ''' <summary>Lays the page of e out as nCols columns by nRows rows; offX/offY shift
         ''' everything (in 1/100 inch).</summary>
         Public Sub Set_Position(e As PrintPageEventArgs, nCols As Single, nRows As Single,
                                 Optional offX As Single = 0, Optional offY As Single = 0)
             _g = e.Graphics
+            ' On Mono's printer page (libgdiplus on PostScript) DrawString places the layout box and sizes the font
+            ' as if 1/100 inch were a point (lines and clips are right): there text is drawn at 0.72 of both.
+            _textInPoints = _g.DpiX = e.PageSettings.PrinterResolution.X
             _area = New RectangleF(e.PageBounds.X, e.PageBounds.Y, e.PageBounds.Width, e.PageBounds.Height)
             If nCols > 0 Then _cols = nCols
             If nRows > 0 Then _rows = nRows
@@ -127,7 +131,14 @@ Namespace cspDrawPrint
                 Dim layout As New RectangleF(r.X + xGap, top + yGap, r.Width, Math.Max(r.Height, sz.Height))
                 Dim old = _g.Clip
                 If clip Then _g.SetClip(New RectangleF(r.X, r.Y - 1, r.Width, layout.Bottom - r.Y + 1), CombineMode.Intersect)
-                _g.DrawString(s, f, If(oBrush, Brushes.Black), layout, sf)
+                If _textInPoints Then
+                    Using pf As New Drawing.Font(f.FontFamily, f.SizeInPoints * 0.72F, f.Style, GraphicsUnit.Point), pt As New StringFormat(sf)
+                        pt.FormatFlags = pt.FormatFlags Or StringFormatFlags.NoClip
+                        _g.DrawString(s, pf, If(oBrush, Brushes.Black), New RectangleF(layout.X * 0.72F, layout.Y * 0.72F, layout.Width * 0.72F, layout.Height * 0.72F), pt)
+                    End Using
+                Else
+                    _g.DrawString(s, f, If(oBrush, Brushes.Black), layout, sf)
+                End If
                 If clip Then _g.Clip = old
             End Using
         End Sub

@@ -1,0 +1,61 @@
+' Prints started through the project's own code land as PDF pages of the default CUPS printer (~/PDF); the page's text,
+' read back with pdftotext (poppler-utils), must hold what the code drew.
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class PrintJobs
+    ''' <summary>The text of the PDF page printed since <paramref name="since"/> that holds <paramref name="key"/>
+    ''' (other prints may land in the same folder meanwhile).</summary>
+    Private Shared Function PrintedText(since As Date, key As String) As String
+        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 60
+            For Each f In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                    Dim text = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                    If text.Contains(key) Then Return text
+                End Using
+            Next
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
+    ' Lab's 출력 (LabPrint, layout 4 of GumsasilPrt) on a patient and a result row: the page carries the patient's
+    ' chart and name and the result with its unit and range.
+    <Fact>
+    Public Sub LabPrintGivesAPageWithThePatientAndTheResults()
+        Start()
+        Dim chart = NewChart(), setting = WSREC.GumsasilPrt
+        Dim since = Date.UtcNow.AddSeconds(-1)
+        Try
+            WSREC.GumsasilPrt = "Y 4"
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim frm = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "FrmEMRLab")
+                         Dim field = frm.GetType().GetField("gKey", BindingFlags.Instance Or BindingFlags.NonPublic)
+                         Dim key As ValueType = CType(field.GetValue(frm), ValueType)
+                         For Each kv In {("Saup", "0"), ("Weibgu", "2"), ("Chart", chart), ("Yuhyung", "01"), ("Suname", "김검사"),
+                                         ("Sex", "M"), ("Nai", "41"), ("Ymd", "20261215"), ("Jinchal", "01")}
+                             key.GetType().GetField(kv.Item1).SetValue(key, kv.Item2)
+                         Next
+                         field.SetValue(frm, key)
+                         Dim sheet = CType(frm.Controls.Find("sprResult", True)(0), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         sheet.RowCount = 1
+                         For Each cv In {(1, "L101"), (2, "혈색소"), (5, "Hb"), (6, "WB"), (7, "13.7"), (8, "g/dL"), (9, "13~17")}
+                             sheet.SetText(0, cv.Item1, cv.Item2)
+                         Next
+                         frm.GetType().GetMethod("LabPrint", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
+                     End Sub)
+            Dim page = PrintedText(since, chart)
+            Assert.Contains("김검사", page)
+            For Each v In {"혈색소", "13.7", "g/dL", "13~17"}
+                Assert.Contains(v, page)
+            Next
+        Finally
+            WSREC.GumsasilPrt = setting
+        End Try
+    End Sub
+End Class
