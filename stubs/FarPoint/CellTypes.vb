@@ -74,6 +74,10 @@ Namespace FarPoint.Win.Spread.CellType
             End Select
             If wrap Then flags = flags Or TextFormatFlags.WordBreak Else flags = flags Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis
             Dim inner As New Rectangle(r.Left + 1, r.Top + 1, Math.Max(0, r.Width - 3), Math.Max(0, r.Height - 2))
+            If g Is SheetPrinter.PrinterPage Then
+                SheetPrinter.DrawString(g, text, If(font, Control.DefaultFont), If(foreColor.IsEmpty, Color.Black, foreColor), inner, flags)
+                Return
+            End If
             TextRenderer.DrawText(g, text, If(font, Control.DefaultFont), inner, If(foreColor.IsEmpty, Color.Black, foreColor), flags)
         End Sub
 

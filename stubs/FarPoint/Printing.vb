@@ -108,6 +108,22 @@ Namespace FarPoint.Win.Spread
         Private pages As List(Of Tuple(Of Integer, Integer, Integer, Integer))
         Private pageIndex As Integer
         Private scale As Single = 1
+        ' Mono's printer page (libgdiplus on PostScript) shows no TextRenderer text, and places and sizes DrawString text
+        ' as if 1/100 inch were a point (lines and clips are right): text on the printer's own page goes through DrawString.
+        Friend Shared PrinterPage As Graphics
+
+        ''' <summary>Text in r on the printer page: drawn at 0.72 of the box and of the font's size, clipped to r.</summary>
+        Friend Shared Sub DrawString(g As Graphics, text As String, font As Font, color As Color, r As RectangleF, flags As TextFormatFlags)
+            Using sf As New StringFormat(StringFormatFlags.NoClip), pf As New Font(font.FontFamily, font.SizeInPoints * 0.72F, font.Style, GraphicsUnit.Point), b As New SolidBrush(color)
+                sf.Alignment = If((flags And TextFormatFlags.HorizontalCenter) <> 0, StringAlignment.Center, If((flags And TextFormatFlags.Right) <> 0, StringAlignment.Far, StringAlignment.Near))
+                sf.LineAlignment = If((flags And TextFormatFlags.VerticalCenter) <> 0, StringAlignment.Center, If((flags And TextFormatFlags.Bottom) <> 0, StringAlignment.Far, StringAlignment.Near))
+                If (flags And TextFormatFlags.SingleLine) <> 0 Then sf.FormatFlags = sf.FormatFlags Or StringFormatFlags.NoWrap
+                Dim st = g.Save()
+                g.SetClip(r, Drawing2D.CombineMode.Intersect)
+                g.DrawString(text, pf, b, New RectangleF(r.X * 0.72F, r.Y * 0.72F, r.Width * 0.72F, r.Height * 0.72F), sf)
+                g.Restore(st)
+            End Using
+        End Sub
 
         Public Sub New(sheet As SheetView, font As Font)
             Me.sheet = sheet
@@ -280,7 +296,11 @@ Namespace FarPoint.Win.Spread
                     Dim x As Single = bounds.Left
                     If kv.Key = "c"c Then x = bounds.Left + (bounds.Width - sz.Width) / 2
                     If kv.Key = "r"c Then x = bounds.Right - sz.Width
-                    g.DrawString(t, font, Brushes.Black, x, y)
+                    If g Is PrinterPage Then
+                        DrawString(g, t, font, Color.Black, New RectangleF(x, y, sz.Width + 1, sz.Height), TextFormatFlags.SingleLine)
+                    Else
+                        g.DrawString(t, font, Brushes.Black, x, y)
+                    End If
                 Next
                 If any Then y += lh
             Next
@@ -291,6 +311,7 @@ Namespace FarPoint.Win.Spread
             Dim bounds As Rectangle = e.MarginBounds
             If pages Is Nothing Then Paginate(g, bounds)
             If pages.Count = 0 Then e.HasMorePages = False : Return
+            PrinterPage = If(g.DpiX = e.PageSettings.PrinterResolution.X, g, Nothing)
             Dim p = pages(pageIndex)
             DrawPageHeader(g, bounds, pageIndex + 1, pages.Count)
             Dim top As Single = bounds.Top + PageHeaderHeight(g)
@@ -382,6 +403,7 @@ Namespace FarPoint.Win.Spread
             Next
             If info.ShowBorder Then g.DrawRectangle(Pens.Black, 0, 0, CInt(totalW), y)
             g.Restore(state)
+            PrinterPage = Nothing
             pageIndex += 1
             e.HasMorePages = pageIndex < pages.Count
         End Sub
