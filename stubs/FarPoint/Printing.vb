@@ -297,7 +297,7 @@ Namespace FarPoint.Win.Spread
                     If kv.Key = "c"c Then x = bounds.Left + (bounds.Width - sz.Width) / 2
                     If kv.Key = "r"c Then x = bounds.Right - sz.Width
                     If g Is PrinterPage Then
-                        DrawString(g, t, font, Color.Black, New RectangleF(x, y, sz.Width + 1, sz.Height), TextFormatFlags.SingleLine)
+                        DrawString(g, t, font, Color.Black, New RectangleF(bounds.Left, y, bounds.Width, lh), TextFormatFlags.SingleLine Or If(kv.Key = "c"c, TextFormatFlags.HorizontalCenter, If(kv.Key = "r"c, TextFormatFlags.Right, TextFormatFlags.Left)))
                     Else
                         g.DrawString(t, font, Brushes.Black, x, y)
                     End If
