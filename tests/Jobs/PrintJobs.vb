@@ -58,4 +58,34 @@ Public Class PrintJobs
             WSREC.GumsasilPrt = setting
         End Try
     End Sub
+
+    ' The X-ray room's support-room list (Bangsa 출력 → FrmGallevelPrint, 조회 then 출력) prints its FarPoint sheet: the page
+    ' carries the list's title and the patient's row with the order.
+    <Fact>
+    Public Sub BangsaWardListPrintGivesAPageWithThePatientRow()
+        Start()
+        Dim chart = "9" & Mid(NewChart(), 2), ymd = Format(Date.Today, "yyyyMMdd"), ch = "ch" & Strings.Left(ymd, 6)
+        Dim since = Date.UtcNow.AddSeconds(-1)
+        TableCreate(myCon, "", WSREC.DBDir, ch)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_myung) VALUES (@p0, '01', '시험의사')", chart)
+            Dim gd = Exec("INSERT INTO gd05 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_dc) VALUES ('01', '2', @p0, '01', '01', @p1, '05', '1', '정촬영', 'F', '47', '0')", chart, ymd)
+            Exec($"INSERT INTO {ch} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_yscode, ch_myung, ch_dup1, ch_dc) VALUES ('01', '2', @p0, '01', '01', @p1, '05', '1', @p2, 'XR01', '흉부 촬영', 1, '0')", chart, ymd, gd)
+            OnScreen(Sub()
+                         Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim click = Sub(formName As String, button As String) CallByName(Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = formName).Controls.Find(button, True)(0), "PerformClick", CallType.Method)
+                         click("FrmEMRBang", "cmdPrint")
+                         click("FrmGallevelPrint", "cmdOk")
+                         click("FrmGallevelPrint", "cmdPrint")
+                     End Sub, DialogResult.Yes)
+            Dim page = PrintedText(since, chart)
+            For Each v In {"방사선실환자명부", "정촬영", "XR01", "흉부촬영"}
+                Assert.Contains(v, page.Replace(" ", ""))
+            Next
+        Finally
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", chart)
+            Exec("DELETE FROM gd05 WHERE gd_chart = @p0", chart)
+            Exec($"DELETE FROM {ch} WHERE ch_chart = @p0", chart)
+        End Try
+    End Sub
 End Class
