@@ -23,7 +23,7 @@ Public Class PrintJobs
         Return ""
     End Function
 
-    ' Lab's 출력 (LabPrint, layout 4 of GumsasilPrt) on a patient and a result row: the page carries the patient's
+    ' Lab's 출력 (LabPrint, layout 4 of GumsasilPrt) for the open patient and a result row on the screen: the page carries the patient's
     ' chart and name and the result with its unit and range.
     <Fact>
     Public Sub LabPrintGivesAPageWithThePatientAndTheResults()
