@@ -22,9 +22,7 @@ Namespace cspDrawPrint
         Public Sub Set_Position(e As PrintPageEventArgs, nCols As Single, nRows As Single,
                                 Optional offX As Single = 0, Optional offY As Single = 0)
             _g = e.Graphics
-            ' On Mono's printer page (libgdiplus on PostScript) DrawString places the layout box and sizes the font
-            ' as if 1/100 inch were a point (lines and clips are right): there text is drawn at 0.72 of both.
-            _textInPoints = _g.DpiX = e.PageSettings.PrinterResolution.X
+            _textInPoints = PageText.OnPrinter(e)
             _area = New RectangleF(e.PageBounds.X, e.PageBounds.Y, e.PageBounds.Width, e.PageBounds.Height)
             If nCols > 0 Then _cols = nCols
             If nRows > 0 Then _rows = nRows
@@ -131,14 +129,7 @@ Namespace cspDrawPrint
                 Dim layout As New RectangleF(r.X + xGap, top + yGap, r.Width, Math.Max(r.Height, sz.Height))
                 Dim old = _g.Clip
                 If clip Then _g.SetClip(New RectangleF(r.X, r.Y - 1, r.Width, layout.Bottom - r.Y + 1), CombineMode.Intersect)
-                If _textInPoints Then
-                    Using pf As New Drawing.Font(f.FontFamily, f.SizeInPoints * 0.72F, f.Style, GraphicsUnit.Point), pt As New StringFormat(sf)
-                        pt.FormatFlags = pt.FormatFlags Or StringFormatFlags.NoClip
-                        _g.DrawString(s, pf, If(oBrush, Brushes.Black), New RectangleF(layout.X * 0.72F, layout.Y * 0.72F, layout.Width * 0.72F, layout.Height * 0.72F), pt)
-                    End Using
-                Else
-                    _g.DrawString(s, f, If(oBrush, Brushes.Black), layout, sf)
-                End If
+                PageText.DrawString(_g, _textInPoints, s, f, If(oBrush, Brushes.Black), layout, sf)
                 If clip Then _g.Clip = old
             End Using
         End Sub
@@ -153,5 +144,27 @@ Namespace cspDrawPrint
                          Math.Max(1, r.Height - padTop - padBottom))
         End Sub
     End Class
+
+    ''' <summary>Text on a page of a PrintDocument. On Mono's printer page (libgdiplus on PostScript) DrawString places the
+    ''' layout box and sizes the font as if 1/100 inch were a point, while lines and clips are right: there the text is
+    ''' drawn at 0.72 of both, not clipped to the box (a caller clips).</summary>
+    Friend Module PageText
+        ''' <summary>True on the printer's own page (not a preview's).</summary>
+        Friend Function OnPrinter(e As PrintPageEventArgs) As Boolean
+            Return e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
+        End Function
+
+        Friend Sub DrawString(g As Graphics, onPrinter As Boolean, s As String, f As Drawing.Font, b As Brush, layout As RectangleF,
+                              Optional sf As StringFormat = Nothing)
+            If Not onPrinter Then
+                g.DrawString(s, f, b, layout, sf)
+                Exit Sub
+            End If
+            Using pf As New Drawing.Font(f.FontFamily, f.Size * 0.72F, f.Style, f.Unit), pt As New StringFormat(If(sf, StringFormat.GenericDefault))
+                pt.FormatFlags = pt.FormatFlags Or StringFormatFlags.NoClip
+                g.DrawString(s, pf, b, New RectangleF(layout.X * 0.72F, layout.Y * 0.72F, layout.Width * 0.72F, layout.Height * 0.72F), pt)
+            End Using
+        End Sub
+    End Module
 
 End Namespace

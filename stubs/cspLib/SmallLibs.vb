@@ -83,13 +83,14 @@ Namespace cspHerbs
                     AddHandler doc.PrintPage,
                         Sub(sender As Object, e As PrintPageEventArgs)
                             Dim y As Single = e.MarginBounds.Top
+                            Dim onPrinter = cspDrawPrint.PageText.OnPrinter(e)
                             Using tf As New Font("돋움", 16, FontStyle.Bold), f As New Font("돋움", 10)
                                 If pos = 0 Then
-                                    e.Graphics.DrawString("첩약처방전", tf, Brushes.Black, e.MarginBounds.Left, y)
+                                    cspDrawPrint.PageText.DrawString(e.Graphics, onPrinter, "첩약처방전", tf, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, 0, 0))
                                     y += tf.GetHeight(e.Graphics) * 2
                                 End If
                                 Do While pos < lines.Count AndAlso y + f.GetHeight(e.Graphics) < e.MarginBounds.Bottom
-                                    e.Graphics.DrawString(lines(pos), f, Brushes.Black, e.MarginBounds.Left, y)
+                                    cspDrawPrint.PageText.DrawString(e.Graphics, onPrinter, lines(pos), f, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, 0, 0))
                                     y += f.GetHeight(e.Graphics)
                                     pos += 1
                                 Loop
