@@ -138,8 +138,9 @@ Namespace cspChPrint
                     doc.OriginAtMargins = True
                     AddHandler doc.PrintPage,
                         Sub(sender As Object, e As PrintPageEventArgs)
-                            e.Graphics.PageUnit = GraphicsUnit.Display
-                            e.Graphics.ScaleTransform(100 / Dpi, 100 / Dpi)
+                            ' Dots to points: Mono's printer page places DrawString text in points whatever the page unit.
+                            e.Graphics.PageUnit = GraphicsUnit.Point
+                            e.Graphics.ScaleTransform(72 / Dpi, 72 / Dpi)
                             draw(e.Graphics)
                             n += 1
                             e.HasMorePages = n < pages
