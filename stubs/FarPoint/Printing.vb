@@ -311,7 +311,7 @@ Namespace FarPoint.Win.Spread
             Dim bounds As Rectangle = e.MarginBounds
             If pages Is Nothing Then Paginate(g, bounds)
             If pages.Count = 0 Then e.HasMorePages = False : Return
-            PrinterPage = If(g.DpiX = e.PageSettings.PrinterResolution.X, g, Nothing)
+            PrinterPage = If(Environment.OSVersion.Platform = PlatformID.Unix AndAlso g.DpiX = e.PageSettings.PrinterResolution.X, g, Nothing)
             Dim p = pages(pageIndex)
             DrawPageHeader(g, bounds, pageIndex + 1, pages.Count)
             Dim top As Single = bounds.Top + PageHeaderHeight(g)

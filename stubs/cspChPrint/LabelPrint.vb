@@ -111,9 +111,9 @@ Namespace cspChPrint
     ''' layout box and sizes the font as if 1/100 inch were a point, while lines and bars are right: there the text is
     ''' drawn at 0.72 of both.</summary>
     Friend Module PageText
-        ''' <summary>True on the printer's own page (not a preview's).</summary>
+        ''' <summary>True on the printer's own page (not a preview's) drawn by libgdiplus (Unix).</summary>
         Friend Function OnPrinter(e As PrintPageEventArgs) As Boolean
-            Return e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
+            Return Environment.OSVersion.Platform = PlatformID.Unix AndAlso e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
         End Function
 
         Friend Sub DrawString(g As Graphics, onPrinter As Boolean, s As String, f As Font, b As Brush, layout As RectangleF)

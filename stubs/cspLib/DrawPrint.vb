@@ -149,9 +149,9 @@ Namespace cspDrawPrint
     ''' layout box and sizes the font as if 1/100 inch were a point, while lines and clips are right: there the text is
     ''' drawn at 0.72 of both, not clipped to the box (a caller clips).</summary>
     Friend Module PageText
-        ''' <summary>True on the printer's own page (not a preview's).</summary>
+        ''' <summary>True on the printer's own page (not a preview's) drawn by libgdiplus (Unix).</summary>
         Friend Function OnPrinter(e As PrintPageEventArgs) As Boolean
-            Return e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
+            Return Environment.OSVersion.Platform = PlatformID.Unix AndAlso e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
         End Function
 
         Friend Sub DrawString(g As Graphics, onPrinter As Boolean, s As String, f As Drawing.Font, b As Brush, layout As RectangleF,
