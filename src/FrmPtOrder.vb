@@ -65,12 +65,8 @@ Partial Public Class FrmPtOrder
     ''' </summary>
     Dim PtOrderChk As Boolean
 
-    Private Sub FrmPtOrder_Load(sender As Object, e As EventArgs)
+    Private Sub FrmPtOrder_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PtOrderChk = True
-
-        ' One call caps all three date inputs at year 9999, so a new date input on this form must
-        ' be added here to get the same limit.
-        Call modCommon.dtiSetMaxYear9999(dtpYmd, dtpDate, dtpLymd)
 
         ' All three grids get the same "-f" tag, and they get it before SpreadSetCursor(Me) runs,
         ' so anything that call reads from a grid's Tag already sees it.

@@ -225,9 +225,9 @@ Partial Public Class FrmPtPatientSchedule
                         '해당달 출력......
                         .Cells(sRowCount, sWeek).Font = New Font("돋움", 10, FontStyle.Bold)
 
-                        If arrHoRangeDate.Contains(CalTitleDate.Day) OrElse sWeek = 1 Then
+                        If arrHoRangeDate.Contains(CalTitleDate.Day) OrElse sWeek = 0 Then
                             .Cells(sRowCount, sWeek).ForeColor = Color.Red
-                        ElseIf sWeek = 13 Then
+                        ElseIf sWeek = 24 Then
                             .Cells(sRowCount, sWeek).ForeColor = Color.Blue
                         Else
                             .Cells(sRowCount, sWeek).ForeColor = Color.Black

@@ -1,8 +1,7 @@
 
 ''' <summary>
 ''' Saving PT progress notes (ptprogress) for a treatment item: ProgressSave for the note in the
-''' editor and cmdBatch, which writes the same text for every treated item that has no note yet.
-''' SaveProgressRecord is also used by FrmPtScheduleList.
+''' editor (SaveProgressRecord is also used by FrmPtScheduleList); cmdBatch opens all phrase codes.
 ''' </summary>
 Partial Public Class FrmPtProgress
 
@@ -68,51 +67,15 @@ Partial Public Class FrmPtProgress
         Transaction(myCon, Sub() SaveProgressRecord(_progressRecord, text, rtf, mUsrR))
     End Sub
 
-    ''' <summary>Writes the text in the editor as the note of every treated item (checked) that has no note yet.</summary>
+    ''' <summary>일괄조회: opens every category of the phrase codes (sprCode) at once, as ticking each header's box does.</summary>
     Private Sub cmdBatch_Click(sender As Object, e As EventArgs) Handles cmdBatch.Click
-        Dim text = Trim(txtProgress.Text)
-        If text = "" Then
-            Msg("일괄 등록할 경과기록 내용을 입력하세요.!!", MessageBoxButtons.OK, 1, "")
-            Exit Sub
-        End If
-        Dim records As New List(Of PtProgressRecord)
-        With sprList.ActiveSheet
+        With sprCode.ActiveSheet
             For row = 0 To .RowCount - 1
-                If .Cells(row, 0).Value <> True Then Continue For
-                If .Cells(row, 1).ForeColor = Color.Green Then Continue For
-                Dim plR As New PtListRecord
-                If Not IsNumeric(.GetText(row, 6)) OrElse Not modEMRMulri.ptListReadFromAuto(CDbl(.GetText(row, 6)), plR) Then Continue For
-                plR.Chart = CurrentPatient.Chart
-                plR.Suname = CurrentPatient.Suname
-                plR.Sex = If(Trim(CurrentPatient.Sex) = "남", "M", "F")
-                plR.Age = CurrentPatient.Nai
-                plR.bsCode = CurrentPatient.bsCode
-                If IsNumeric(.GetText(row, 9)) AndAlso CDbl(.GetText(row, 9)) > 0 Then
-                    Dim psR As New PtScheduleRecord
-                    If modEMRMulri.ptScheduleReadFromAuto(CDbl(.GetText(row, 9)), psR) Then
-                        plR.Base = psR.Base : plR.baseName = psR.baseName : plR.baseEtc = psR.baseEtc : plR.etcName = psR.etcName
-                    End If
-                End If
-                Dim ppR As New PtProgressRecord
-                recordCopy(plR, ppR)
-                records.Add(ppR)
+                If IsNumeric(.GetText(row, 3)) Then Continue For
+                .Cells(row, 0).Value = True
+                subItemVisible(row, True)
             Next
         End With
-        If records.Count = 0 Then
-            Msg("경과기록을 일괄 등록할 치료항목이 없습니다.!!", MessageBoxButtons.OK, 1, "")
-            Exit Sub
-        End If
-        If Msg($"{records.Count}건의 치료항목에 경과기록을 일괄 등록하시겠습니까?", MessageBoxButtons.YesNo, 1, "") <> DialogResult.Yes Then Exit Sub
-        If Not CanSaveProgress(True, CurrentPatient.Ymd) Then Exit Sub
-        Dim rtf = txtProgress.Rtf
-        Transaction(myCon, Sub()
-                               For i = 0 To records.Count - 1
-                                   Dim r = records(i)
-                                   SaveProgressRecord(r, text, rtf, mUsrR)
-                               Next
-                           End Sub)
-        ProgressClear()
-        ptListLoad()
     End Sub
 
 End Class

@@ -257,6 +257,10 @@ Public Class FrmPtScheduleDateList
             nSql &= " AND ps_base = '" & MySqlHelper.EscapeString(sBase) & "' "
         End If
 
+        If Trim(stationSql) <> "" Then
+            nSql &= " AND LEFT(ps_bscode, 3) IN ( " & stationSql & " ) "
+        End If
+
         Select Case sProcess
             Case 0 ' 미처리
                 nSql &= " AND NOT(ps_chk = '1' OR ps_chk = '2') "

@@ -113,6 +113,13 @@ Public Class FrmPtSickDateList
             ' Rows whose io_dc is '1' are never listed.
             SQL = SQL & " AND io_dc <> '1' "
 
+            ' The ward the form was opened for keeps only its rooms, as in PtPatientStastics.
+            Dim stationSql As String = ""
+            If Trim(bDong) <> "" Then stationSql = stationSeek(bDong)
+            If Trim(stationSql) <> "" Then
+                SQL = SQL & " AND LEFT(io_bscode, 3) IN ( " & stationSql & " ) "
+            End If
+
             SQL = SQL & " ORDER BY io_auto ASC "
 
             Rs = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, SQL, cspModCommon.modCommon.WSREC.DBDir)

@@ -17,7 +17,7 @@ Public Class FrmptNotReason
     ''' Cancel leaves Reason as Nothing, which callers read as no reason.
     ''' </summary>
     Private Sub cmdCancel_Click(sender As Object, e As EventArgs) Handles cmdCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
@@ -25,7 +25,7 @@ Public Class FrmptNotReason
         ' Blank or space-only text keeps the dialog open and leaves Reason unset.
         If Trim(cmbReason.Text) <> "" Then
             Reason = Trim(Me.cmbReason.Text)
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
     Private Sub reasonComboSet()

@@ -154,6 +154,10 @@ Partial Public Class FrmPtOrder
                               ByVal bCode As String, ByVal Suname As String, ByVal Sex As String, ByVal Age As String, ByVal bsCode As String,
                               ByVal Orders As String)
 
+        ' One call caps all three date inputs at year 9999, before the dates below are set, so a new
+        ' date input on this form must be added here to get the same limit.
+        Call modCommon.dtiSetMaxYear9999(dtpYmd, dtpDate, dtpLymd)
+
         InstrOrderRecordClear(_instrOrder)
 
         With _instrOrder

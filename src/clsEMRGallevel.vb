@@ -260,6 +260,7 @@ Public Class clsEMRGallevel
     Public Function PtScheduleEnd(ByVal tCon As MySqlConnection, ByVal tWSREC As SuRec, ByVal tWKSREC() As KwaSuRec, ByVal Chart As String, ByVal Lymd As String, Optional ByVal tUsrR As clsVarSetup.userRecord = Nothing, Optional TewonTrue As Boolean = False, Optional nonMsgShow As Boolean = False) As Boolean
         ' Full rights are written into the record passed in before the order ending runs.
         usrAuthSetting(tUsrR)
+        mUsrR = tUsrR
         PtScheduleEnd = instrOrderEnding(Chart, Lymd, TewonTrue, nonMsgShow)
     End Function
 

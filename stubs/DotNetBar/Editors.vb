@@ -2,7 +2,8 @@
 ' NumericUpDown with an Integer Value) and DateTimeAdv.DateTimeInput (a DateTimePicker with its input
 ' buttons and the drop-down calendar's settings kept). Value, Text and ValueChanged are the WinForms
 ' control's own, except that ValueChanged is not raised between BeginInit and EndInit, and MinDate /
-' MaxDate accept the whole calendar (to 9999-12-31) while the picker underneath keeps its narrower range.
+' MaxDate accept the whole calendar (MaxDate starts at the picker's 9998-12-31 and may be raised to 9999-12-31; Value
+' keeps a date past the picker's range) while the picker underneath keeps its narrower range.
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 
@@ -103,7 +104,8 @@ Namespace DevComponents.Editors.DateTimeAdv
             _initializing = False
         End Sub
         Private _initializing As Boolean
-        Private _minDate As Date = DateTimePicker.MinimumDateTime, _maxDate As Date = Date.MaxValue.Date
+        Private _minDate As Date = DateTimePicker.MinimumDateTime, _maxDate As Date = DateTimePicker.MaximumDateTime
+        Private _held As Date
 
         ''' <summary>Earliest date accepted; the picker underneath keeps its own narrower range.</summary>
         Public Shadows Property MinDate As Date
@@ -216,6 +218,7 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Shadows Property Value As Date
             Get
                 If _empty Then Return Date.MinValue
+                If _held <> Date.MinValue AndAlso MyBase.Value = DateTimePicker.MaximumDateTime Then Return _held
                 Return MyBase.Value
             End Get
             Set(value As Date)
@@ -233,6 +236,7 @@ Namespace DevComponents.Editors.DateTimeAdv
                 End If
                 If value < MinDate Then value = MinDate
                 If value > MaxDate Then value = MaxDate
+                _held = If(value > DateTimePicker.MaximumDateTime, value, Date.MinValue)
                 value = Clamp(value)
                 Dim wasEmpty = _empty
                 _empty = False

@@ -224,10 +224,12 @@ Namespace cspModCommon
 
     ''' <summary>Opens screens of the other libraries.</summary>
     Public NotInheritable Class FormManager
-        ''' <summary>Opens the common EMR form <paramref name="dto"/>.Gubun for the patient (EMR viewer library).</summary>
+        ''' <summary>Opens the EMR form list for the patient of <paramref name="dto"/> (EMR viewer library), its arguments in the
+        ''' order the project's own EMRFormList calls hand them.</summary>
         Public Shared Sub Show공통서식(dto As Show공통서식Dto)
-            DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer").EMRFormList(dto.MUsrR, myCon, WSREC, dto.Chart, dto.Ymd, dto.Weibgu, dto.Jinchal,
-                                                                               dto.Gubun, dto.EmrSignAuto, BasePath, dto.Owner, "")
+            Dim wj = WjData.GetList(dto.Chart, "wj_suname, wj_sex").FirstOrDefault()
+            DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer").EMRFormList(WSREC, WKSREC, myCon, dto.MUsrR, dto.Chart, dto.Ymd, If(wj?.suname, ""),
+                                                                               If(wj?.sex, ""), "", "", Nothing, BasePath)
         End Sub
 
         ''' <summary>Prints the prescription barcode labels of a patient (label library).</summary>
