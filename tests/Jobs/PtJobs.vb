@@ -1,0 +1,267 @@
+' The physical-therapy jobs (issue 20), each started as the host starts it and driven as its users drive it, on orders,
+' order items and schedules (instrorder, instrorderlist, ptschedule) and wards (bsbase, it) the tests make; prints land
+' as PDF pages of the default CUPS printer (~/PDF) and are read back with pdftotext.
+Imports System.Drawing
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class PtJobs
+    Private Shared ReadOnly Today As String = Format(Date.Today, "yyyyMMdd")
+
+    ' Two wards of their own (stations 97 and 98, wards 971 and 981), so that a ward's list can be told from the other's.
+    Private Shared Sub Wards()
+        Exec("DELETE FROM bsbase WHERE bsb_station IN ('97', '98')")
+        Exec("INSERT INTO bsbase (bsb_index, bsb_station, bsb_stationname, bsb_ward) VALUES ('1', '97', '시험97병동', ''), ('1', '98', '시험98병동', ''), " &
+             "('2', '97', '', '971'), ('2', '98', '', '981')")
+    End Sub
+
+    ''' <summary>An order of the chart from today with one item (온열 B1 / 핫팩 E1) and its schedule today 09:00-09:30, as
+    ''' InstrOrderEntry and the schedule desk write them; an inpatient (weibgu 1) also gets its admission row (it).</summary>
+    Private Shared Function Order(chart As String, name As String, weibgu As String, bscode As String, Optional onset As String = "") As Long
+        Dim io = Exec("INSERT INTO instrorder (io_saup, io_weibgu, io_chart, io_yuhyung, io_jinchal, io_ymd, io_lymd, io_suname, io_sex, io_age, io_bscode, " &
+                      "io_orders, io_dc, io_dup, io_count, io_inuser, io_etc1) VALUES ('01', @p1, @p0, '1', '01', @p2, '99991231', @p3, 'M', '40', @p4, '핫팩', '0', 1, 1, 'ADMIN', @p5)",
+                      chart, weibgu, Today, name, bscode, onset)
+        Dim iol = Exec("INSERT INTO instrorderlist (iol_ioauto, iol_base, iol_baseetc, iol_basename, iol_etcname, iol_ilto, iol_ymd, iol_lymd, iol_dc, iol_dup, iol_inuser) " &
+                       "VALUES (@p0, 'B1', 'E1', '온열치료', '핫팩', 1, @p1, '99991231', '0', 1, 'ADMIN')", io, Today)
+        Exec("INSERT INTO ptschedule (ps_ioauto, ps_iolauto, ps_saup, ps_weibgu, ps_chart, ps_yuhyung, ps_jinchal, ps_ymd, ps_stime, ps_etime, ps_suname, ps_sex, " &
+             "ps_age, ps_bscode, ps_base, ps_baseetc, ps_basename, ps_etcname, ps_chk, ps_dc, ps_dup, ps_ilto, ps_inuser) VALUES (@p0, @p1, '01', @p2, @p3, '1', '01', @p4, " &
+             "'0900', '0930', @p5, 'M', '40', @p6, 'B1', 'E1', '온열치료', '핫팩', '0', '0', 1, 1, 'ADMIN')", io, iol, weibgu, chart, Today, name, bscode)
+        If weibgu = "1" Then
+            Exec("INSERT INTO it (it_chart, it_suname, it_sex, it_saup, it_jinchal, it_ibymd, it_teymd, it_bscode, it_gubun) VALUES (@p0, @p1, 'M', '01', '01', @p2, '', @p3, '1')",
+                 chart, name, Today, bscode)
+        End If
+        Return io
+    End Function
+
+    Private Shared Sub Remove(ParamArray charts As String())
+        For Each c In charts
+            Exec("DELETE FROM instrorderlist WHERE iol_ioauto IN (SELECT io_auto FROM instrorder WHERE io_chart = @p0)", c)
+            For Each t In {"instrorder:io", "ptschedule:ps", "it:it", "ptprogress:pp", "ptlist:pl", "wj:wj"}
+                Dim p = t.Split(":"c)
+                Exec($"DELETE FROM {p(0)} WHERE {p(1)}_chart = @p0", c)
+            Next
+        Next
+    End Sub
+
+    Private Shared Function OpenForm(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
+    End Function
+
+    Private Shared Function Grid(frm As Form, name As String) As FarPoint.Win.Spread.SheetView
+        Return CType(frm.Controls.Find(name, True)(0), FarPoint.Win.Spread.FpSpread).ActiveSheet
+    End Function
+
+    Private Shared Function Click(frm As Form, button As String) As Form
+        CType(frm.Controls.Find(button, True)(0), DevComponents.DotNetBar.ButtonX).PerformClick()
+        Return frm
+    End Function
+
+    Private Shared Sub Tick(frm As Form, name As String)
+        Dim box As Object = frm.Controls.Find(name, True)(0)
+        box.Checked = True
+    End Sub
+
+    Private Shared Function Run(target As Object, method As String, ParamArray args As Object()) As Object
+        Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(target, args)
+    End Function
+
+    ''' <summary>All the texts of a sheet's cells, a line a row.</summary>
+    Private Shared Function Texts(sheet As FarPoint.Win.Spread.SheetView) As String
+        Dim sb As New System.Text.StringBuilder()
+        For r = 0 To sheet.RowCount - 1
+            For c = 0 To sheet.ColumnCount - 1
+                sb.Append(sheet.GetText(r, c)).Append(" "c)
+            Next
+            sb.AppendLine()
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>The text of the PDF printed since <paramref name="since"/> that holds <paramref name="key"/> ("" when none
+    ''' came; other prints may land in the same folder meanwhile).</summary>
+    Private Shared Function Printed(since As Date, key As String) As String
+        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 60
+            If Directory.Exists(dir) Then
+                For Each f In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
+                    Using p = Process.Start(New ProcessStartInfo("pdftotext", $"-layout ""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                        Dim text = p.StandardOutput.ReadToEnd()
+                        p.WaitForExit()
+                        If text.Contains(key) Then Return text
+                    End Using
+                Next
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
+    ' PtScheduleEnd ends a chart's open orders, their items and the schedules after the end date, with the user the host
+    ' handed in recorded on each.
+    <Fact>
+    Public Sub PtScheduleEndEndsTheOrdersWithTheUserRecorded()
+        Dim chart = NewChart()
+        Try
+            Dim io = Order(chart, "종료환자", "2", "")
+            Exec("UPDATE ptschedule SET ps_ymd = @p1 WHERE ps_chart = @p0", chart, Format(Date.Today.AddDays(3), "yyyyMMdd"))
+            Dim ended = OnScreen(Function() Plugin().PtScheduleEnd(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, Today, User())).Result
+            Assert.True(CBool(ended))
+            Dim o = Rows("SELECT io_lymd, io_upuser FROM instrorder WHERE io_auto = @p0", io).Rows(0)
+            Assert.Equal({Today, "ADMIN"}, {o(0).ToString(), o(1).ToString()})
+            Dim l = Rows("SELECT iol_lymd, iol_upuser FROM instrorderlist WHERE iol_ioauto = @p0", io).Rows(0)
+            Assert.Equal({Today, "ADMIN"}, {l(0).ToString(), l(1).ToString()})
+            Dim s = Rows("SELECT ps_dc, ps_dcuser FROM ptschedule WHERE ps_chart = @p0", chart).Rows(0)
+            Assert.Equal({"1", "ADMIN"}, {s(0).ToString(), s(1).ToString()})
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
+
+    ' An order that ended before the date is not touched.
+    <Fact>
+    Public Sub PtScheduleEndLeavesAnEndedOrderAlone()
+        Dim chart = NewChart()
+        Try
+            Dim io = Order(chart, "종료환자", "2", "")
+            Exec("UPDATE instrorder SET io_lymd = @p1 WHERE io_auto = @p0", io, Today)
+            Dim ended = OnScreen(Function() Plugin().PtScheduleEnd(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, Today, User())).Result
+            Assert.False(CBool(ended))
+            Assert.Equal("", Scalar("SELECT io_upuser FROM instrorder WHERE io_auto = @p0", io).ToString())
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
+
+    ' InstrOrderEntry lists the PT codes; a double-clicked code joins the order, and 저장 writes the order and its item
+    ' with dates yyyyMMdd and the open end date 99991231.
+    <Fact>
+    Public Sub InstrOrderEntrySavesAnOrderWithItsCodesAndTheOpenEndDate()
+        Dim chart = NewChart(), code = "Z" & chart.Substring(4)
+        Try
+            Exec("INSERT INTO labbase (lb_index, lb_code, lb_myung, lb_subcode, lb_gubun, lb_enable) VALUES ('0', @p0, '시험분류', '0', '1', '1'), ('1', @p1, '시험치료', @p0, '1', '1')",
+                 code & "B", code & "E")
+            Exec("INSERT INTO ptcodelist (pcl_base, pcl_baseetc, pcl_code, pcl_name) VALUES (@p0, @p1, @p2, '시험치료')", code & "B", code & "E", code)
+            OnScreen(Sub()
+                         Plugin().InstrOrderEntry(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "01", Today, "", "지시환자", "M", "40", "", "", User())
+                         Dim frm = OpenForm("FrmPtOrder")
+                         Dim codes = Grid(frm, "sprSeek")
+                         Dim row = Enumerable.Range(0, codes.RowCount).First(Function(r) codes.GetText(r, 3) = code & "E")
+                         Run(frm, "sprSeek_CellDoubleClick", Nothing, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 2, 0, 0, MouseButtons.Left, False, False))
+                         Click(frm, "cmdSave")
+                     End Sub)
+            Dim o = Rows("SELECT io_auto, io_ymd, io_lymd, io_inuser, io_weibgu FROM instrorder WHERE io_chart = @p0", chart)
+            Assert.Equal(1, o.Rows.Count)
+            Assert.Equal({Today, "99991231", "ADMIN", "2"}, {o.Rows(0)(1).ToString(), o.Rows(0)(2).ToString(), o.Rows(0)(3).ToString(), o.Rows(0)(4).ToString()})
+            Dim l = Rows("SELECT iol_base, iol_baseetc, iol_etcname, iol_ymd, iol_lymd FROM instrorderlist WHERE iol_ioauto = @p0", o.Rows(0)(0))
+            Assert.Equal(1, l.Rows.Count)
+            Assert.Equal({code & "B", code & "E", "시험치료", Today, "99991231"}, l.Rows(0).ItemArray.Select(Function(x) x.ToString()).ToArray())
+        Finally
+            Remove(chart)
+            Exec("DELETE FROM labbase WHERE lb_code IN (@p0, @p1)", code & "B", code & "E")
+            Exec("DELETE FROM ptcodelist WHERE pcl_code = @p0", code)
+        End Try
+    End Sub
+
+    ' PtSickDateList opened for a ward lists the onset dates of that ward's inpatients only, and prints them.
+    <Fact>
+    Public Sub PtSickDateListListsAndPrintsOnlyTheWardAskedFor()
+        Dim inWard = NewChart(), other = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Wards()
+            Order(inWard, "병동환자", "1", "9710101", Today)
+            Order(other, "딴병동", "1", "9810101", Today)
+            Dim listed = ""
+            OnScreen(Sub()
+                         Plugin().PtSickDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "97", User())
+                         Dim frm = Click(OpenForm("FrmPtSickDateList"), "cmdStart")
+                         listed = Texts(Grid(frm, "sprList"))
+                         Click(frm, "cmdPrint")
+                     End Sub)
+            Assert.Contains(inWard, listed)
+            Assert.DoesNotContain(other, listed)
+            Assert.Contains(Format(Date.Today, "yyyy년 MM월 dd일"), Printed(since, "발병일자리스트"))
+        Finally
+            Remove(inWard, other)
+        End Try
+    End Sub
+
+    ' ptScheduleDateList opened for a ward lists that ward's schedules of the day only, and prints them.
+    <Fact>
+    Public Sub PtScheduleDateListListsAndPrintsOnlyTheWardAskedFor()
+        Dim inWard = NewChart(), other = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Wards()
+            Order(inWard, "병동환자", "1", "9710101")
+            Order(other, "딴병동", "1", "9810101")
+            Dim listed = ""
+            OnScreen(Sub()
+                         Plugin().ptScheduleDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", "97", User())
+                         Dim frm = OpenForm("FrmPtScheduleDateList")
+                         Tick(frm, "optProcess3")
+                         Click(frm, "cmdStart")
+                         listed = Texts(Grid(frm, "sprList"))
+                         Click(frm, "cmdPrint")
+                     End Sub)
+            Assert.Contains(inWard, listed)
+            Assert.DoesNotContain(other, listed)
+            Assert.Contains("97 병동", Printed(since, "일자별 물리치료 스케줄"))
+        Finally
+            Remove(inWard, other)
+        End Try
+    End Sub
+
+    ' PtPatientStastics opened for a ward counts that ward's schedules only (a row a patient, by name), and prints the counts.
+    <Fact>
+    Public Sub PtPatientStasticsCountsAndPrintsOnlyTheWardAskedFor()
+        Dim inWard = NewChart(), other = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Wards()
+            Order(inWard, "병동환자", "1", "9710101")
+            Order(other, "딴병동", "1", "9810101")
+            Dim listed = ""
+            OnScreen(Sub()
+                         Plugin().PtPatientStastics(myCon, WSREC, CType(WKSREC, KwaSuRec()), "97", User())
+                         Dim frm = OpenForm("FrmPtPatientStastics")
+                         Tick(frm, "optProcess3")
+                         Click(frm, "cmdStart")
+                         listed = Texts(Grid(frm, "sprSchedule"))
+                         Click(frm, "cmdPrint")
+                     End Sub)
+            Assert.Contains(inWard, listed)
+            Assert.DoesNotContain(other, listed)
+            Assert.Contains(Format(Date.Today, "yyyy"), Printed(since, "97 병동"))
+        Finally
+            Remove(inWard, other)
+        End Try
+    End Sub
+
+    ' PtPatientScheduleList shows the patient's month with the day's schedule, Sundays in red and Saturdays in blue, and
+    ' prints it.
+    <Fact>
+    Public Sub PtPatientScheduleListShowsTheMonthWithWeekendsColouredAndPrints()
+        Dim chart = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Order(chart, "달력환자", "2", "")
+            Dim listed = "", sunday As Color, saturday As Color
+            OnScreen(Sub()
+                         Plugin().PtPatientScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, "달력환자", Today, "M", "40", "", "01", User())
+                         Dim frm = OpenForm("FrmPtPatientSchedule")
+                         Dim sheet = CType(frm.Controls.Find("sprSchedule", True)(0), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         listed = Texts(sheet)
+                         ' The second week (row 8) lies inside the month whatever day the month starts on.
+                         sunday = sheet.Cells(8, 0).ForeColor
+                         saturday = sheet.Cells(8, 24).ForeColor
+                         Click(frm, "cmdPrint")
+                     End Sub)
+            Assert.Contains("핫팩", listed)
+            Assert.Contains("09:00~09:30", listed)
+            Assert.Equal(Color.Red, sunday)
+            Assert.Equal(Color.Blue, saturday)
+            Assert.Contains("달력환자", Printed(since, chart))
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
+End Class
