@@ -327,10 +327,8 @@ Public Class FrmPtSchedules
                         Exit Function
                     End If
 
-                    If i = .RowCount - 1 Then
-                        Exit For
-                    End If
-                    sTemp2 = Trim(.Rows(i + 1).Tag)
+                    ' The last slot of the day is followed by no slot: it gets its new row as well.
+                    sTemp2 = If(i = .RowCount - 1, "", Trim(.Rows(i + 1).Tag))
                     Dim sStime2 As String = ""
                     Dim sEtime2 As String = ""
                     Call GetComboValue(sTemp2, sStime2, sEtime2, "/")

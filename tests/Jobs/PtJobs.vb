@@ -63,7 +63,7 @@ Public Class PtJobs
         box.Checked = True
     End Sub
 
-    Private Shared Function Run(target As Object, method As String, ParamArray args As Object()) As Object
+    Private Shared Function Act(target As Object, method As String, ParamArray args As Object()) As Object
         Return target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(target, args)
     End Function
 
@@ -148,7 +148,7 @@ Public Class PtJobs
                          Dim frm = OpenForm("FrmPtOrder")
                          Dim codes = Grid(frm, "sprSeek")
                          Dim row = Enumerable.Range(0, codes.RowCount).First(Function(r) codes.GetText(r, 3) = code & "E")
-                         Run(frm, "sprSeek_CellDoubleClick", Nothing, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 2, 0, 0, MouseButtons.Left, False, False))
+                         Act(frm, "sprSeek_CellDoubleClick", Nothing, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 2, 0, 0, MouseButtons.Left, False, False))
                          Click(frm, "cmdSave")
                      End Sub)
             Dim o = Rows("SELECT io_auto, io_ymd, io_lymd, io_inuser, io_weibgu FROM instrorder WHERE io_chart = @p0", chart)
@@ -262,6 +262,80 @@ Public Class PtJobs
             Assert.Contains("달력환자", Printed(since, chart))
         Finally
             Remove(chart)
+        End Try
+    End Sub
+    ' InstrOrderList lists the day's outpatient orders; picking a patient shows the schedules of the order, and 스케줄취소
+    ' on one cancels it (ps_dc '1') with the user recorded.
+    <Fact>
+    Public Sub InstrOrderListShowsAPatientsSchedulesAndCancelsOne()
+        Dim chart = NewChart()
+        Try
+            Order(chart, "오더환자", "2", "")
+            Dim listed = "", shown = ""
+            OnScreen(Sub()
+                         Plugin().InstrOrderList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User())
+                         Dim frm = OpenForm("FrmPtOrderList")
+                         Tick(frm, "optWe")
+                         Dim orders = Grid(frm, "sprList")
+                         listed = Texts(orders)
+                         Act(frm, "PtListRead", Enumerable.Range(0, orders.RowCount).First(Function(r) orders.GetText(r, 1) = chart))
+                         Dim schedules = Grid(frm, "sprSchedule")
+                         shown = Texts(schedules)
+                         schedules.SetActiveCell(0, 0)
+                         Act(frm, "pt스케줄취소_Click", Nothing, EventArgs.Empty)
+                     End Sub, DialogResult.Yes)
+            Assert.Contains("오더환자", listed)
+            Assert.Contains("핫팩", shown)
+            Dim s = Rows("SELECT ps_dc, ps_dcuser FROM ptschedule WHERE ps_chart = @p0", chart).Rows(0)
+            Assert.Equal({"1", "ADMIN"}, {s(0).ToString(), s(1).ToString()})
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
+
+    ' A treated schedule (ps_chk '1') is not cancelled: the desk says so and the row stays.
+    <Fact>
+    Public Sub InstrOrderListKeepsATreatedSchedule()
+        Dim chart = NewChart()
+        Try
+            Order(chart, "오더환자", "2", "")
+            Exec("UPDATE ptschedule SET ps_chk = '1' WHERE ps_chart = @p0", chart)
+            Dim run = OnScreen(Sub()
+                                   Plugin().InstrOrderList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User())
+                                   Dim frm = OpenForm("FrmPtOrderList")
+                                   Tick(frm, "optWe")
+                                   Dim orders = Grid(frm, "sprList")
+                                   Act(frm, "PtListRead", Enumerable.Range(0, orders.RowCount).First(Function(r) orders.GetText(r, 1) = chart))
+                                   Grid(frm, "sprSchedule").SetActiveCell(0, 0)
+                                   Act(frm, "pt스케줄취소_Click", Nothing, EventArgs.Empty)
+                               End Sub, DialogResult.Yes)
+            Assert.Contains(run.Messages, Function(m) m.Contains("취소할 수 없습니다"))
+            Assert.Equal("0", Scalar("SELECT ps_dc FROM ptschedule WHERE ps_chart = @p0", chart).ToString())
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
+
+    ' PtScheduleList (the schedule status) lays the day's schedules into their time slots, a second patient of a full
+    ' slot (here the day's last) on a row of its own.
+    <Fact>
+    Public Sub PtScheduleListShowsTheSchedulesInTheirTimeSlots()
+        Dim chart = NewChart(), second = NewChart()
+        Try
+            Order(chart, "일정환자", "2", "")
+            Order(second, "같은시간", "2", "")
+            Exec("INSERT INTO labbase (lb_index, lb_code, lb_subcode, lb_myung, lb_enable) VALUES ('2', '0000', '09000930', @p0, '0')", chart)
+            Dim shown = ""
+            OnScreen(Sub()
+                         Plugin().PtScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User())
+                         Dim frm = Click(OpenForm("FrmPtSchedules"), "cmdStart")
+                         shown = Texts(CType(frm.Controls.Find("sprSchedule", True)(0), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                     End Sub)
+            Assert.Contains("일정환자", shown)
+            Assert.Contains("같은시간", shown)
+        Finally
+            Remove(chart, second)
+            Exec("DELETE FROM labbase WHERE lb_index = '2' AND lb_myung = @p0", chart)
         End Try
     End Sub
 End Class
