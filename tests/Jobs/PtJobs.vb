@@ -338,4 +338,162 @@ Public Class PtJobs
             Exec("DELETE FROM labbase WHERE lb_index = '2' AND lb_myung = @p0", chart)
         End Try
     End Sub
+    ''' <summary>A PT visit of today as reception and the doctor's order leave it: the patient (wj), the PT room's queue row
+    ''' (gd04, received), the order line (ch) and its PT line (ptlist), untreated or treated; the month's tables are made as
+    ''' the EMR makes them. Returns the gd04 row.</summary>
+    Private Shared Function Visit(chart As String, name As String, Optional treated As Boolean = False) As Long
+        Dim ym = Today.Substring(0, 6), chk = If(treated, "1", "0")
+        TableCreate(myCon, "", WSREC.DBDir, "ch" & ym)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy" & ym)
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_jumin, wj_birthday) VALUES (@p0, @p1, 'M', '8001011234567', '19800101')", chart, name)
+        Dim gd = Exec("INSERT INTO gd04 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_jupchk, gd_chk, gd_dc, gd_okchk, " &
+                      "gd_time, gd_suname, gd_sex, gd_nai, gd_jumin, gd_birthday, gd_etc3) VALUES ('01', '2', @p0, '01', '01', @p1, '04', '1', '1', @p3, '0', '0', '0900', @p2, " &
+                      "'M', '46', '8001011234567', '19800101', '')", chart, Today, name, chk)
+        Dim ch = Exec($"INSERT INTO ch{ym} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_yscode, ch_myung, " &
+                      "ch_mcodegubun, ch_dup, ch_dup1, ch_ilto, ch_haesu, ch_chongto, ch_dc, ch_etc3, ch_chk) VALUES ('01', '2', @p0, '01', '01', @p1, '04', '1', @p2, 'MM101', " &
+                      "'온열치료(핫팩)', 'M', 1, 1, 1, 1, 1, '0', '1', @p3)", chart, Today, gd, chk)
+        Exec("INSERT INTO ptlist (pl_chauto, pl_ymd, pl_chart, pl_saup, pl_weibgu, pl_yuhyung, pl_jinchal, pl_gdauto, pl_yscode, pl_myung, pl_chk, pl_dc, pl_ilto, " &
+             "pl_haesu, pl_chongto) VALUES (@p0, @p1, @p2, '01', '2', '01', '01', @p3, 'MM101', '온열치료(핫팩)', @p4, '0', 1, 1, 1)", ch, Today, chart, gd, chk)
+        Return gd
+    End Function
+
+    Private Shared Sub RemoveVisit(ParamArray charts As String())
+        For Each c In charts
+            Exec("DELETE FROM gd04 WHERE gd_chart = @p0", c)
+            Exec($"DELETE FROM ch{Today.Substring(0, 6)} WHERE ch_chart = @p0", c)
+            Exec($"DELETE FROM {WSREC.JinryoDir}01.jy{Today.Substring(0, 6)} WHERE jy_chart = @p0", c)
+        Next
+        Remove(charts)
+    End Sub
+
+    ''' <summary>Mulri (the PT room) with the patient of <paramref name="chart"/> opened from the day's list of waiting
+    ''' (sheet 0) or treated (sheet 2) patients.</summary>
+    Private Shared Function Room(chart As String, Optional sheet As Integer = 0) As Form
+        Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+        Dim frm = OpenForm("FrmEMRMulri")
+        CType(frm.Controls.Find("sprMulri", True)(0), FarPoint.Win.Spread.FpSpread).ActiveSheetIndex = sheet
+        Dim list = Grid(frm, "sprMulri")
+        list.SetActiveCell(Enumerable.Range(0, list.RowCount).First(Function(r) list.GetText(r, list.Columns("차트번호").Index) = chart), 0)
+        Act(frm, "MulriDoubleClick")
+        Return frm
+    End Function
+
+    ' Mulri: the therapist opens the waiting patient, ticks the treatment line and saves: the queue row, the order line
+    ' and the PT line are marked treated by the user; 대장출력 then prints the patient's ledger.
+    <Fact>
+    Public Sub MulriSavesATreatmentAndPrintsItsLedger()
+        Start()
+        Dim chart = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Dim gd = Visit(chart, "물리환자")
+            OnScreen(Sub()
+                         Dim frm = Room(chart)
+                         Dim lines = Grid(frm, "sprHis")
+                         lines.Cells(Enumerable.Range(0, lines.RowCount).First(Function(r) lines.GetText(r, 1) = "MM101"), 0).Value = True
+                         Click(frm, "cmdSave")
+                         Act(frm, "대장출력_Click", Nothing, EventArgs.Empty)
+                         Dim ledger = OpenForm("frmPhysicalTherapy")
+                         ledger.Controls.Find("txtChart", True)(0).Text = chart
+                         CType(ledger.Controls.Find("optGain", True)(0), RadioButton).Checked = True
+                         Act(ledger, "cmdStart_Click", Nothing, EventArgs.Empty)
+                         Act(ledger, "cmdPrint_Click", Nothing, EventArgs.Empty)
+                     End Sub)
+            Dim g = Rows("SELECT gd_chk, gd_opuser FROM gd04 WHERE gd_auto = @p0", gd).Rows(0)
+            Assert.Equal({"1", "ADMIN"}, {g(0).ToString(), g(1).ToString()})
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Today.Substring(0, 6)} WHERE ch_gdauto = @p0", gd).ToString())
+            Assert.Equal("1", Scalar("SELECT pl_chk FROM ptlist WHERE pl_gdauto = @p0", gd).ToString())
+            Assert.Contains("PHYSICAL", Printed(since, chart))
+        Finally
+            RemoveVisit(chart)
+        End Try
+    End Sub
+
+    ' UmuMulriPrt prints the ledger of one chart for a date range, without the other patients of those days.
+    <Fact>
+    Public Sub UmuMulriPrtPrintsOneChartsLedger()
+        Start()
+        Dim chart = NewChart(), other = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Try
+            Visit(chart, "대장환자", True)
+            Visit(other, "딴환자", True)
+            OnScreen(Sub() Plugin().UmuMulriPrt(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, Today, Today))
+            Dim page = Printed(since, chart)
+            Assert.Contains("PHYSICAL", page)
+            Assert.DoesNotContain(other, page)
+        Finally
+            RemoveVisit(chart, other)
+        End Try
+    End Sub
+
+    ' ShowPtProgress from the PT room: on the treated line of the opened patient the therapist writes a note and saves
+    ' it; the note is kept (ptprogress) and the line marked as having one (pl_pchk).
+    <Fact>
+    Public Sub ShowPtProgressSavesANoteFromThePtRoom()
+        Start()
+        Dim chart = NewChart()
+        Try
+            Dim gd = Visit(chart, "경과환자", True)
+            OnScreen(Sub()
+                         Dim frm = Room(chart, 2)
+                         ' 경과 (cmdProcess) opens the notes of the room's patient as FormManager.ShowPtProgress does; as a modal
+                         ' window the test host would close them unanswered, so they are shown modeless here.
+                         Dim notes As New FrmPtProgress With {.CurrentPatient = CType(frm.GetType().GetField("CurrentRecord", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm), GdStruct)}
+                         Assert.True(notes.ptProgress())
+                         notes.Show()
+                         Act(notes, "sprList_CellClick", Nothing, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, 0, 1, 0, 0, MouseButtons.Left, False, False))
+                         notes.Controls.Find("txtProgress", True)(0).Text = "온열치료 후 통증 감소"
+                         Click(notes, "cmdSave")
+                     End Sub)
+            Dim n = Rows("SELECT pp_progress, pp_inuser, pp_yscode FROM ptprogress WHERE pp_chart = @p0", chart)
+            Assert.Equal(1, n.Rows.Count)
+            Assert.Equal({"온열치료 후 통증 감소", "ADMIN", "MM101"}, n.Rows(0).ItemArray.Select(Function(x) x.ToString()).ToArray())
+            Assert.Equal("1", Scalar("SELECT pl_pchk FROM ptlist WHERE pl_gdauto = @p0", gd).ToString())
+        Finally
+            RemoveVisit(chart)
+        End Try
+    End Sub
+
+    ' 일괄조회 on the notes opens every category of the phrase codes at once (each category alone opens by its own box).
+    <Fact>
+    Public Sub ShowPtProgressBatchLookUpOpensEveryPhraseCategory()
+        Start()
+        Dim chart = NewChart(), shown As New List(Of String), hidden As New List(Of String)
+        Try
+            Dim gd = Visit(chart, "경과환자", True)
+            Exec("INSERT INTO cc (cc_gubun, cc_jinchal, cc_bunryu, cc_code, cc_myung) VALUES ('05', '00', 'Y1', @p0, '통증 감소'), ('05', '00', 'Y2', @p1, '부종 감소')",
+                 chart & "1", chart & "2")
+            OnScreen(Sub()
+                         Dim notes As New FrmPtProgress With {.CurrentPatient = New GdStruct With {.Auto = gd, .Saup = "01", .Weibgu = "2", .Chart = chart, .Ymd = Today, .SebuGubun = "1"}}
+                         notes.ptProgress()
+                         notes.Show()
+                         Dim codes = Grid(notes, "sprCode")
+                         Dim rows = Enumerable.Range(0, codes.RowCount).Where(Function(r) codes.GetText(r, 1).StartsWith(chart)).ToList()
+                         hidden.AddRange(rows.Where(Function(r) codes.Rows(r).Visible).Select(Function(r) codes.GetText(r, 2)))
+                         Click(notes, "cmdBatch")
+                         shown.AddRange(rows.Where(Function(r) codes.Rows(r).Visible).Select(Function(r) codes.GetText(r, 2)))
+                     End Sub)
+            Assert.Empty(hidden)
+            Assert.Equal({"통증 감소", "부종 감소"}, shown)
+        Finally
+            Exec("DELETE FROM cc WHERE cc_code IN (@p0, @p1)", chart & "1", chart & "2")
+            RemoveVisit(chart)
+        End Try
+    End Sub
+
+    ' MMSE in the PT room opens the EMR form list of the opened patient, titled with the chart and the name.
+    <Fact>
+    Public Sub MulriMmseOpensTheFormListOfThePatient()
+        Start()
+        Dim chart = NewChart(), title = ""
+        Try
+            Visit(chart, "검사환자")
+            OnScreen(Sub()
+                         Act(Room(chart), "btnMMSE_Click", Nothing, EventArgs.Empty)
+                         title = OpenForm("FormListForm").Text
+                     End Sub)
+            Assert.Contains(chart & " 검사환자", title)
+        Finally
+            RemoveVisit(chart)
+        End Try
+    End Sub
 End Class
