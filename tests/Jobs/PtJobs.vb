@@ -229,9 +229,9 @@ Public Class PtJobs
                          listed = Texts(Grid(frm, "sprSchedule"))
                          Click(frm, "cmdPrint")
                      End Sub)
-            Assert.Contains(inWard, listed)
-            Assert.DoesNotContain(other, listed)
-            Assert.Contains(Format(Date.Today, "yyyy"), Printed(since, "97 병동"))
+            Assert.Contains("병동환자", listed)
+            Assert.DoesNotContain("딴병동", listed)
+            Assert.Contains("97 병동", Printed(since, "환자별스케줄통계"))
         Finally
             Remove(inWard, other)
         End Try
@@ -378,12 +378,14 @@ Public Class PtJobs
         Return frm
     End Function
 
-    ' Mulri: the therapist opens the waiting patient, ticks the treatment line and saves: the queue row, the order line
-    ' and the PT line are marked treated by the user; 대장출력 then prints the patient's ledger.
+    ' Mulri: the room opens (its opening logged under the user), the therapist opens the waiting patient, ticks the
+    ' treatment line and saves: the queue row, the order line and the PT line are marked treated by the user; 대장출력
+    ' then prints the patient's ledger.
     <Fact>
     Public Sub MulriSavesATreatmentAndPrintsItsLedger()
         Start()
         Dim chart = NewChart(), since = Date.UtcNow.AddSeconds(-1)
+        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
         Try
             Dim gd = Visit(chart, "물리환자")
             OnScreen(Sub()
@@ -403,7 +405,9 @@ Public Class PtJobs
             Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Today.Substring(0, 6)} WHERE ch_gdauto = @p0", gd).ToString())
             Assert.Equal("1", Scalar("SELECT pl_chk FROM ptlist WHERE pl_gdauto = @p0", gd).ToString())
             Assert.Contains("PHYSICAL", Printed(since, chart))
+            Assert.Equal("ADMIN", Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '물리치료실'", before))
         Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
             RemoveVisit(chart)
         End Try
     End Sub

@@ -8,7 +8,6 @@ Public Class RoomJobs
     <InlineData("Bangsa", "FrmEMRBang", "방사선실")>
     <InlineData("BangPan", "FrmEMRBangPan", "방사선판독실")>
     <InlineData("Lab", "FrmEMRLab", "검사실")>
-    <InlineData("Mulri", "FrmEMRMulri", "물리치료실")>
     <InlineData("hTangJe", "frmhEMRTangJe", "탕제실")>
     <InlineData("hMulri", "frmhEMRMulri", "한방물리치료실")>
     <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>

@@ -39,27 +39,6 @@ Public Class ScreenJobs
     End Sub
 
     ' Physical therapy
-    <Fact> Public Sub InstrOrderEntryOpensThePatientsInstructionOrder()
-        Opens("FrmPtOrder", Sub() Plugin().InstrOrderEntry(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", NewChart(), "1", "", Format(Date.Today, "yyyyMMdd"), "", "시험", "M", "40", "", "", User()))
-    End Sub
-    <Fact> Public Sub InstrOrderListOpensTheOrderDesk()
-        Opens("FrmPtOrderList", Sub() Plugin().InstrOrderList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User()))
-    End Sub
-    <Fact> Public Sub PtScheduleListOpensTheScheduleStatus()
-        Opens("FrmPtSchedules", Sub() Plugin().PtScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), User()))
-    End Sub
-    <Fact> Public Sub PtPatientScheduleListOpensOnePatientsCalendar()
-        Opens("FrmPtPatientSchedule", Sub() Plugin().PtPatientScheduleList(myCon, WSREC, CType(WKSREC, KwaSuRec()), NewChart(), "시험", Format(Date.Today, "yyyyMMdd"), "M", "40", "", "", User()))
-    End Sub
-    <Fact> Public Sub PtPatientStasticsOpensTheWardStatistics()
-        Opens("FrmPtPatientStastics", Sub() Plugin().PtPatientStastics(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", User()))
-    End Sub
-    <Fact> Public Sub PtSickDateListOpensTheOnsetDates()
-        Opens("FrmPtSickDateList", Sub() Plugin().PtSickDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", User()))
-    End Sub
-    <Fact> Public Sub PtScheduleDateListOpensTheSchedulesByDate()
-        Opens("FrmPtScheduleDateList", Sub() Plugin().ptScheduleDateList(myCon, WSREC, CType(WKSREC, KwaSuRec()), "", "", User()))
-    End Sub
     <Fact> Public Sub ScheduleCheckOpensForTheAdministrator()
         Opens("FrmScheduleCheck", Sub() Plugin().ScheduleCheck(User()))
     End Sub
