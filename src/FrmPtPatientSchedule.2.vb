@@ -337,7 +337,7 @@ Partial Public Class FrmPtPatientSchedule
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click

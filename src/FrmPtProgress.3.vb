@@ -522,7 +522,7 @@ Partial Public Class FrmPtProgress
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdFont_Click(sender As Object, e As EventArgs) Handles cmdFont.Click

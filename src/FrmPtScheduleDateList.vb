@@ -471,7 +471,7 @@ Public Class FrmPtScheduleDateList
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
-        Dispose()
+        Close()
     End Sub
 
     Private Sub cmdExcel_Click(sender As Object, e As EventArgs) Handles cmdExcel.Click

@@ -88,7 +88,7 @@ Public Class FrmPtScheduleExchange
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub ScheduleExchange()
@@ -212,7 +212,7 @@ Public Class FrmPtScheduleExchange
         ' Set only after the update succeeds; on failure the form stays open and exChanged stays
         ' False.
         exChanged = True
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
