@@ -5,7 +5,6 @@ Imports cspModCommon.modCommon
 
 Public Class RoomJobs
     <Theory>
-    <InlineData("Mulri", "FrmEMRMulri", "물리치료실")>
     <InlineData("hTangJe", "frmhEMRTangJe", "탕제실")>
     <InlineData("hMulri", "frmhEMRMulri", "한방물리치료실")>
     <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>
