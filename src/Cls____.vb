@@ -14,6 +14,7 @@ Imports cspRefInterface
 Public Class Cls안과검사
   Public Event ChartSelected()
   Public Sub FormLoad(mUsrR As userRecord, parentForm As Form, programName As String, chart As String, ymd As String, jinchal As String)
+    modEMRGallevel.mUsrR = mUsrR
     If BaseListR.검안실.안과검사환자연동 Then
       Dim formName = "Frm안과검사"
       Dim listForm = Application.OpenForms.Cast(Of Form).Where(Function(s) s.Name = formName)

@@ -23,6 +23,7 @@ Public Class clsEMRGallevel
             Return
         End If
 
+        modEMRGallevel.mUsrR = mUsrR
         Dim 안경갯수세기폼 As New frmOptometry(mUsrR) With {
             .WindowState = FormWindowState.Maximized
         }

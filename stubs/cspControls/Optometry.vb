@@ -140,6 +140,10 @@ Namespace cspControls
             MyBase.OnHandleCreated(e)
             tmr.Start()
         End Sub
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            tmr.Stop()
+            MyBase.OnHandleDestroyed(e)
+        End Sub
 
         Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
             RaiseEvent TimerTicked()
@@ -319,7 +323,6 @@ Namespace cspControls.안과검사
             If _chart = "" Then Exit Sub
             Dim v = page.Values()
             Using doc As New PrintDocument
-                If Not String.IsNullOrEmpty(printerName) Then doc.PrinterSettings.PrinterName = printerName
                 AddHandler doc.PrintPage, Sub(s, e)
                                               Dim y = 40.0F
                                               Using f As New Font("Gulim", 11)
@@ -331,6 +334,7 @@ Namespace cspControls.안과검사
                                               End Using
                                           End Sub
                 Try
+                    If Not String.IsNullOrEmpty(printerName) Then doc.PrinterSettings.PrinterName = printerName
                     doc.Print()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "출력")

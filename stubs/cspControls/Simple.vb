@@ -239,8 +239,10 @@ Namespace cspControls
         Public Sub Show()
             If _content Is Nothing Then Exit Sub
             If _dropDown Is Nothing Then
-                _dropDown = New ToolStripDropDown With {.Padding = Padding.Empty}
+                _dropDown = New ToolStripDropDown With {.Padding = Padding.Empty, .Font = _content.Font}
                 _content.Visible = True
+                _content.Location = Point.Empty
+                _content.Size = ContentSize(_content)
                 _dropDown.Items.Add(New ToolStripControlHost(_content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = _content.Size})
             End If
             If TargetControl Is Nothing Then
@@ -253,12 +255,25 @@ Namespace cspControls
                 Case Enums.PopupPosition.LeftTop : y = -_content.Height
                 Case Enums.PopupPosition.RightTop : x = TargetControl.Width - _content.Width : y = -_content.Height
             End Select
-            _dropDown.Show(TargetControl, New Point(x, y))
+            ' Kept on the screen, as a drop-down is.
+            Dim area = Screen.FromControl(TargetControl).WorkingArea
+            Dim p = TargetControl.PointToScreen(New Point(x, y))
+            _dropDown.Show(New Point(Math.Max(area.Left, Math.Min(p.X, area.Right - _content.Width)), Math.Max(area.Top, Math.Min(p.Y, area.Bottom - _content.Height))))
         End Sub
 
         Public Sub Hide()
             _dropDown?.Close()
         End Sub
+
+        ''' <summary>The size that holds <paramref name="c"/> and every control inside it (its controls may be laid out past it).</summary>
+        Private Shared Function ContentSize(c As Control) As Size
+            Dim w = c.Width, h = c.Height
+            For Each child As Control In c.Controls
+                Dim s = ContentSize(child)
+                w = Math.Max(w, child.Left + s.Width) : h = Math.Max(h, child.Top + s.Height)
+            Next
+            Return New Size(w, h)
+        End Function
     End Class
 
     Public Class ClipboardChangedEventArgs

@@ -750,8 +750,8 @@ Namespace cspModCommon
         Public Property username As String
     End Class
 
-    ''' <summary>A row of table gl.</summary>
-    Partial Public Class GlassesModel
+    ''' <summary>A row of table gl (a value: a copy is a prescription of its own).</summary>
+    Partial Public Structure GlassesModel
         Public Property [add] As String
         Public Property [auto] As Long
         Public Property axis As String
@@ -763,10 +763,18 @@ Namespace cspModCommon
         Public Property pd As String
         Public Property prism As String
         Public Property [sign] As Byte()
+        ''' <summary>The sign as an image: read from and written to <see cref="sign"/> (PNG).</summary>
         Public Property SignImage As Image
+            Get
+                Return ImgLoad(sign)
+            End Get
+            Set(value As Image)
+                sign = Image2Byte(value)
+            End Set
+        End Property
         Public Property sph As String
         Public Property ymd As String
-    End Class
+    End Structure
 
     ''' <summary>A row of table jk.</summary>
     Partial Public Class JkModel

@@ -39,7 +39,7 @@ Namespace cspModCommon
         End Property
     End Class
 
-    Partial Public Class GlassesModel
+    Partial Public Structure GlassesModel
         ''' <summary>The right-eye and left-eye parts of a stored value "right/left".</summary>
         Public Shared Function GetRightAndLeft(value As Object) As String()
             Dim s = If(value Is Nothing, "", value.ToString())
@@ -55,7 +55,6 @@ Namespace cspModCommon
 
         ''' <summary>True when both prescriptions hold the same values (row number and sign aside).</summary>
         Public Shared Function IsEqual(a As GlassesModel, b As GlassesModel) As Boolean
-            If a Is Nothing OrElse b Is Nothing Then Return a Is b
             For Each p In GetType(GlassesModel).GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 If p.GetIndexParameters().Length > 0 OrElse p.Name = "SignImage" OrElse p.Name.Equals("auto", StringComparison.OrdinalIgnoreCase) Then Continue For
                 If p.PropertyType IsNot GetType(String) Then Continue For
@@ -63,7 +62,7 @@ Namespace cspModCommon
             Next
             Return True
         End Function
-    End Class
+    End Structure
 
 End Namespace
 
