@@ -15,17 +15,21 @@ Namespace cspDrawPrint
         Private _offY As Single
         Private _font As Drawing.Font = New Drawing.Font("돋움", 9, FontStyle.Regular, GraphicsUnit.Point)
         Private _pen As Drawing.Pen = New Drawing.Pen(Brushes.Black, 1)
+        ' Lengths given in 1/100 inch are drawn in points: a printer's page under Mono places text in points whatever
+        ' its PageUnit, so lines, pictures and text all go in points.
+        Private Const K As Single = 0.72F
 
         ''' <summary>Lays the page of e out as nCols columns by nRows rows; offX/offY shift
         ''' everything (in 1/100 inch).</summary>
         Public Sub Set_Position(e As PrintPageEventArgs, nCols As Single, nRows As Single,
                                 Optional offX As Single = 0, Optional offY As Single = 0)
             _g = e.Graphics
-            _area = New RectangleF(e.PageBounds.X, e.PageBounds.Y, e.PageBounds.Width, e.PageBounds.Height)
+            _g.PageUnit = GraphicsUnit.Point
+            _area = New RectangleF(e.PageBounds.X * K, e.PageBounds.Y * K, e.PageBounds.Width * K, e.PageBounds.Height * K)
             If nCols > 0 Then _cols = nCols
             If nRows > 0 Then _rows = nRows
-            _offX = offX
-            _offY = offY
+            _offX = offX * K
+            _offY = offY * K
         End Sub
 
         ''' <summary>Sets the font for the following text (same arguments as a Font).</summary>
@@ -38,7 +42,7 @@ Namespace cspDrawPrint
         ''' <summary>Sets the pen for the following lines and boxes.</summary>
         Public Sub Pen(brush As Brush, width As Single, Optional dash As DashStyle = DashStyle.Solid,
                        Optional dashPattern As Object = Nothing)
-            _pen = New Drawing.Pen(If(brush, Brushes.Black), width)
+            _pen = New Drawing.Pen(If(brush, Brushes.Black), width * K)
             _pen.DashStyle = dash
             If dash = DashStyle.Custom AndAlso TypeOf dashPattern Is Single() Then _pen.DashPattern = CType(dashPattern, Single())
         End Sub
@@ -124,7 +128,7 @@ Namespace cspDrawPrint
                 End If
                 Dim sz = _g.MeasureString(s, f, CInt(Math.Max(1, r.Width)), sf)
                 Dim top = r.Y + Math.Max(0, r.Height - sz.Height) * vRatio
-                Dim layout As New RectangleF(r.X + xGap, top + yGap, r.Width, Math.Max(r.Height, sz.Height))
+                Dim layout As New RectangleF(r.X + xGap * K, top + yGap * K, r.Width, Math.Max(r.Height, sz.Height))
                 Dim old = _g.Clip
                 If clip Then _g.SetClip(New RectangleF(r.X, r.Y - 1, r.Width, layout.Bottom - r.Y + 1), CombineMode.Intersect)
                 _g.DrawString(s, f, If(oBrush, Brushes.Black), layout, sf)
@@ -138,8 +142,8 @@ Namespace cspDrawPrint
                              Optional padRight As Single = 0, Optional padBottom As Single = 0)
             If _g Is Nothing OrElse img Is Nothing Then Exit Sub
             Dim r = CellRect(x1, y1, x2, y2)
-            _g.DrawImage(img, r.X + padLeft, r.Y + padTop, Math.Max(1, r.Width - padLeft - padRight),
-                         Math.Max(1, r.Height - padTop - padBottom))
+            _g.DrawImage(img, r.X + padLeft * K, r.Y + padTop * K, Math.Max(1, r.Width - (padLeft + padRight) * K),
+                         Math.Max(1, r.Height - (padTop + padBottom) * K))
         End Sub
     End Class
 
