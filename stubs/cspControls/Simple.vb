@@ -265,14 +265,20 @@ Namespace cspControls
             _dropDown?.Close()
         End Sub
 
+        ' The drop-down (and the content it holds) goes with the form that owns this component.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _dropDown?.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         ''' <summary>The size that holds <paramref name="c"/> and every control inside it (its controls may be laid out past it).</summary>
         Private Shared Function ContentSize(c As Control) As Size
-            Dim w = c.Width, h = c.Height
+            Dim w = c.ClientSize.Width, h = c.ClientSize.Height
             For Each child As Control In c.Controls
                 Dim s = ContentSize(child)
                 w = Math.Max(w, child.Left + s.Width) : h = Math.Max(h, child.Top + s.Height)
             Next
-            Return New Size(w, h)
+            Return New Size(w + c.Width - c.ClientSize.Width, h + c.Height - c.ClientSize.Height)
         End Function
     End Class
 

@@ -122,6 +122,152 @@ Public Class EyeJobs
         End Try
     End Sub
 
+    ' Cls안과검사.FormLoad (the eye exam linked with the optometry room): the exam window opens on the patient under the
+    ' user, AdminCheck answers for that user (ADMIN holds part 9), and the exam saved there is done under the user.
+    <Fact>
+    Public Sub EyeExamFormLoadOpensThePatientForTheUser()
+        Dim chart = NewChart()
+        Try
+            Patient(chart, "안과검사환자")
+            clsBaseList.Replace("검안실", "안과검사환자연동", "1")
+            Dim run = OnScreen(Function()
+                                   Dim ee = Plugin("Cls안과검사")
+                                   ee.FormLoad(User(), Nothing, "검안실", chart, Today, "01")
+                                   Dim frm = Form("Frm안과검사")
+                                   Assert.Equal(chart, CType(Member(frm, "op"), OptometryModel).chart)
+                                   Assert.Equal("안과검사환자", CType(Member(frm, "txtSuname"), Control).Text)
+                                   AllTextBoxes(CType(Member(frm, "UserInputWithTab1"), Control)).First().Text = "0.6"
+                                   CType(Member(frm, "btn검사저장"), Button).PerformClick()
+                                   Return ee.AdminCheck()
+                               End Function)
+            Assert.True(CBool(run.Result))
+            Assert.Equal(User().ID, Scalar("SELECT userid FROM optometry WHERE chart = @p0", chart))
+            Assert.Equal("0.6", Scalar("SELECT ci_value FROM ctlinput WHERE ci_chart = @p0 AND ci_item = '나안시력 OD'", chart))
+        Finally
+            clsBaseList.Delete("검안실", "안과검사환자연동")
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' The eye exam's 출력 with a printer name saved that this machine has not: the print says so and the program goes on.
+    <Fact>
+    Public Sub EyeExamPrintOnAMissingPrinterSaysSo()
+        Dim chart = NewChart()
+        Dim settings As Object = Activator.CreateInstance(GetType(miteNo.Frm안과검사).Assembly.GetType("miteNo.My.MySettings"), True)
+        Dim saved = settings.EyeExam_Printer
+        Try
+            Patient(chart, "출력환자")
+            clsBaseList.Replace("검안실", "안과검사환자연동", "1")
+            settings.EyeExam_Printer = "NoSuchPrinter" : settings.Save()
+            Dim run = OnScreen(Sub()
+                                   Plugin("Cls안과검사").FormLoad(User(), Nothing, "검안실", chart, Today, "01")
+                                   Dim exam = CType(Member(Form("Frm안과검사"), "User안과검사1"), Control)
+                                   AllTextBoxes(exam).First().Text = "1.0"
+                                   AllControls(exam).OfType(Of Button)().First(Function(b) b.Text = "출력").PerformClick()
+                               End Sub)
+            Assert.Single(run.Messages)
+            Assert.Contains("Frm안과검사", run.Opened)
+        Finally
+            settings.EyeExam_Printer = saved : settings.Save()
+            clsBaseList.Delete("검안실", "안과검사환자연동")
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Cls안과검사.HistoryFormLoad with a past exam opens the history; its 반복 hands the picked exam to the caller.
+    <Fact>
+    Public Sub EyeExamHistoryHandsThePickedExamBack()
+        Dim chart = NewChart()
+        Try
+            Exec("INSERT INTO ctlinput (ci_chart, ci_ymd, ci_tab, ci_item, ci_value, ci_user) VALUES (@p0, '20261201', '안과검사', '시력 OD', '0.5', 'ADMIN')", chart)
+            Dim picked As Object = Nothing
+            Dim back As New cspControls.Controller.안과검사.안과검사Controller.delgDataLoad(Sub(ee) picked = ee)
+            Dim run = OnScreen(Sub() Plugin("Cls안과검사").HistoryFormLoad(chart, back))
+            Assert.Contains("Frm안과검사과거력", run.Messages)
+            OnScreen(Sub()
+                         Dim frm As New miteNo.Frm안과검사과거력(chart, back)
+                         frm.Show()
+                         CType(Member(frm, "btn반복"), Button).PerformClick()
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("20261201", CType(picked, EyeExamModel).ymd)
+            Assert.Equal(chart, CType(picked, EyeExamModel).chart)
+        Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Without past exams HistoryFormLoad says so and opens nothing.
+    <Fact>
+    Public Sub EyeExamHistoryWithoutPastExamsSaysSoAndOpensNothing()
+        Dim run = OnScreen(Sub() Plugin("Cls안과검사").HistoryFormLoad(NewChart(), Nothing))
+        Assert.Contains(run.Messages, Function(m) m.Contains("과거력이 존재하지 않습니다"))
+        Assert.Empty(run.Opened)
+    End Sub
+
+    ' The eye exam's 설정 drop-down shows its whole content at its place, on the screen, and the printer named there is kept.
+    <Fact>
+    Public Sub EyeExamSettingsShowWholeAndKeepThePrinter()
+        Dim chart = NewChart()
+        Dim settings As Object = Activator.CreateInstance(GetType(miteNo.Frm안과검사).Assembly.GetType("miteNo.My.MySettings"), True)
+        Dim saved = settings.EyeExam_Printer
+        Try
+            Patient(chart, "설정환자")
+            clsBaseList.Replace("검안실", "안과검사환자연동", "1")
+            OnScreen(Sub()
+                         Plugin("Cls안과검사").FormLoad(User(), Nothing, "검안실", chart, Today, "01")
+                         Dim frm = Form("Frm안과검사")
+                         CType(Member(frm, "btnSetting"), Button).PerformClick()
+                         Dim content = CType(Member(frm, "User설정2"), Control)
+                         Assert.Equal(Drawing.Point.Empty, content.Location)
+                         For Each c As Control In content.Controls
+                             Assert.True(content.ClientRectangle.Contains(c.Bounds), c.Name)
+                         Next
+                         Assert.True(Screen.FromControl(frm).Bounds.Contains(content.RectangleToScreen(content.ClientRectangle)))
+                         CType(Member(content, "cmbPrinter"), Control).Text = "PDF"
+                         CType(Member(content, "btnPrintSave"), Button).PerformClick()
+                     End Sub)
+            Assert.Equal("PDF", Activator.CreateInstance(settings.GetType(), True).EyeExam_Printer)
+        Finally
+            settings.EyeExam_Printer = saved : settings.Save()
+            clsBaseList.Delete("검안실", "안과검사환자연동")
+            DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' ShowForumLogin opens the viewer login; what is typed there is kept for the viewer as ID and password.
+    <Fact>
+    Public Sub ShowForumLoginKeepsTheViewerLogin()
+        Dim id = SettingsText.ForumId, pwd = SettingsText.ForumPwd
+        Try
+            SettingsText.ForumId = "oldid"
+            Dim run = OnScreen(Sub() Plugin().ShowForumLogin())
+            Assert.Contains("FrmForumLogin", run.Messages)
+            OnScreen(Sub()
+                         Dim frm As New miteNo.FrmForumLogin()
+                         frm.Show()
+                         Dim user = CType(Member(frm, "txtUserID"), Control)
+                         Assert.Equal("oldid", user.Text)
+                         user.Text = "newid"
+                         CType(Member(frm, "txtPassword"), Control).Text = "newpw"
+                         CType(Member(frm, "btnOk"), Button).PerformClick()
+                         Assert.True(frm.IsDisposed OrElse Not frm.Visible)
+                     End Sub)
+            Assert.Equal("newid", SettingsText.ForumId)
+            Assert.Equal("newpw", SettingsText.ForumPwd)
+        Finally
+            SettingsText.ForumId = id : SettingsText.ForumPwd = pwd
+        End Try
+    End Sub
+
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grand In AllControls(child)
+                Yield grand
+            Next
+        Next
+    End Function
+
     Private Shared Iterator Function AllTextBoxes(c As Control) As IEnumerable(Of TextBox)
         For Each child As Control In c.Controls
             If TypeOf child Is TextBox Then Yield CType(child, TextBox)

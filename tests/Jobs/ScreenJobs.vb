@@ -95,15 +95,6 @@ Public Class ScreenJobs
     <Fact> Public Sub ShowEndoOpensTheEndoscopyDesk()
         Opens("frmEndo", Sub() Plugin().ShowEndo(User()))
     End Sub
-    <Fact> Public Sub OptometryOpensTheOptometryRoom()
-        Opens("frmOptometry", Sub() Plugin().Optometry(User()))
-    End Sub
-    <Fact> Public Sub ShowRecentEyeGlassOpensTheGlassesPrescription()
-        Opens("Frm안경처방전", Sub() Plugin().ShowRecentEyeGlass(User(), NewChart()))
-    End Sub
-    <Fact> Public Sub ShowForumLoginShowsTheViewerLoginModal()
-        Opens("FrmForumLogin", Sub() Plugin().ShowForumLogin())
-    End Sub
     <Fact> Public Sub SocialWorkLoadOpensTheCounselling()
         Opens("frmSocialWork", Sub() Plugin().SocialWorkLoad(User()))
     End Sub
@@ -134,10 +125,5 @@ Public Class ScreenJobs
         Dim run = OnScreen(Sub() Plugin("clsSusul").SusulYeyakLoad(User(), 0, "", ""))
         Assert.Contains(run.Messages, Function(m) m.Contains("`2 수술`"))
         Assert.DoesNotContain("frmSusulYeyak", run.Opened)
-    End Sub
-    <Fact> Public Sub EyeExamHistoryWithoutPastExamsSaysSoAndOpensNothing()
-        Dim run = OnScreen(Sub() Plugin("Cls안과검사").HistoryFormLoad(NewChart(), Nothing))
-        Assert.Contains(run.Messages, Function(m) m.Contains("과거력이 존재하지 않습니다"))
-        Assert.Empty(run.Opened)
     End Sub
 End Class
