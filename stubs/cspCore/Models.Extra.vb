@@ -53,14 +53,14 @@ Namespace cspModCommon
             Return $"{If(right, "").ToString().Trim()}/{If(left, "").ToString().Trim()}"
         End Function
 
-        ''' <summary>True when both prescriptions hold the same values (row number and sign aside).</summary>
+        ''' <summary>True when both prescriptions hold the same values and sign (the row number aside).</summary>
         Public Shared Function IsEqual(a As GlassesModel, b As GlassesModel) As Boolean
             For Each p In GetType(GlassesModel).GetProperties(BindingFlags.Public Or BindingFlags.Instance)
                 If p.GetIndexParameters().Length > 0 OrElse p.Name = "SignImage" OrElse p.Name.Equals("auto", StringComparison.OrdinalIgnoreCase) Then Continue For
                 If p.PropertyType IsNot GetType(String) Then Continue For
                 If Not String.Equals(If(CStr(p.GetValue(a, Nothing)), ""), If(CStr(p.GetValue(b, Nothing)), "")) Then Return False
             Next
-            Return True
+            Return If(a.sign, New Byte() {}).SequenceEqual(If(b.sign, New Byte() {}))
         End Function
     End Structure
 

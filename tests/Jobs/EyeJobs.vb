@@ -98,6 +98,31 @@ Public Class EyeJobs
         End Try
     End Sub
 
+    ' A doctor's sign put on a saved prescription, and nothing else, is a change: it is saved.
+    <Fact>
+    Public Sub ShowRecentEyeGlassSavesASignPickedAlone()
+        Dim chart = NewChart()
+        Try
+            Patient(chart, "서명환자")
+            Exec("INSERT INTO glasses (gl_chart, gl_ymd, gl_sph, gl_cyl, gl_axis, gl_add, gl_prism, gl_base, gl_pd, gl_chamgo) " &
+                 "VALUES (@p0, '20261201', '-1.00/-0.75', '/', '/', '/', '/', '/', '64', '')", chart)
+            Dim run = OnScreen(Sub()
+                                   Plugin().ShowRecentEyeGlass(User(), chart)
+                                   Dim frm = Form("Frm안경처방전")
+                                   Dim sheet = CType(Member(frm, "spr"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   Using sign As New Drawing.Bitmap(40, 20)
+                                       sheet.GetCellFromTag(Nothing, "Sign").Value = New Drawing.Bitmap(sign)
+                                   End Using
+                                   CType(Member(frm, "btnSave"), Button).PerformClick()
+                               End Sub)
+            Assert.Contains(run.Messages, Function(m) m.Contains("저장되었습니다"))
+            Dim bytes = CType(Scalar("SELECT gl_sign FROM glasses WHERE gl_chart = @p0", chart), Byte())
+            Assert.Equal(New Drawing.Size(40, 20), ImgLoad(bytes).Size)
+        Finally
+            DeleteChart(chart)
+        End Try
+    End Sub
+
     ' The glasses prescription print (Cls안경처방전출력.Print, as the form's 출력 calls it): the page names the patient
     ' and holds the values of both eyes and the PD.
     <Fact>
