@@ -16,12 +16,19 @@ Public Class EyeJobs
              "VALUES ('01', @p0, @p1, @p2, '1', '04', '01', '기본', '0', '', '0', 'M', '46', '0')", chart, name, Today)
     End Sub
 
-    Private Shared Sub DeleteChart(chart As String)
+    ' The chart's rows, and the log rows the jobs wrote for it (the glasses log and the room's sign-ins since the test began).
+    Private Sub DeleteChart(chart As String)
+        For Each auto In Rows("SELECT gl_auto FROM glasses WHERE gl_chart = @p0", chart).Rows.Cast(Of DataRow)()
+            Exec("DELETE FROM cslog WHERE cl_table = 'glasses' AND cl_where = @p0", "AND gl_auto = " & auto(0).ToString())
+        Next
+        Exec("DELETE FROM cslog WHERE cl_table = 'glasses' AND cl_where = 'AND gl_auto = 0' AND cl_date >= @p0", Started.ToString("yyyyMMddHHmmss"))
+        Exec("DELETE FROM loginlog WHERE ll_form = '검안실' AND ll_indate >= @p0", Started.ToString("yyyyMMddHHmmss"))
         For Each t In {"optometry:chart", "wj:wj_chart", "glasses:gl_chart", "ctlinput:ci_chart", "eyeexam:ee_chart"}
             Dim p = t.Split(":"c)
             Exec($"DELETE FROM `{p(0)}` WHERE {p(1)} = @p0", chart)
         Next
     End Sub
+    Private ReadOnly Started As Date = Date.Now.AddSeconds(-1)
 
     ' A control or other member the form keeps to itself (WithEvents controls are properties).
     Private Shared Function Member(owner As Object, name As String) As Object
