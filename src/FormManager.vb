@@ -99,13 +99,12 @@ Public Class FormManager
     ''' <param name="dto"></param>
     ''' <returns></returns>
     Public Shared Function ShowVideoCapture(Optional dto As VideoCaptureDto = Nothing) As Boolean
-        ' Returns False when the component cannot be loaded. With no dto, the ?. operator passes
-        ' Nothing for every patient argument.
+        ' Returns False when the component cannot be loaded. With no dto (or a field left unset) the patient argument is "".
         Dim obj = DllReflection("miteNo.dll", "clsEMRGallevel")
 
         If obj Is Nothing Then Return False
         obj.Capture(myCon, WSREC, WKSREC, cUsrR, BasePath,
-                    tSaup:=dto?.Saup, tWeibgu:=dto?.Weibgu, tChart:=dto?.Chart, tYuhyung:=dto?.Yuhyung, tJinchal:=dto?.Jinchal, tYmd:=dto?.Ymd)
+                    tSaup:=If(dto?.Saup, ""), tWeibgu:=If(dto?.Weibgu, ""), tChart:=If(dto?.Chart, ""), tYuhyung:=If(dto?.Yuhyung, ""), tJinchal:=If(dto?.Jinchal, ""), tYmd:=If(dto?.Ymd, ""))
         Return True
     End Function
 

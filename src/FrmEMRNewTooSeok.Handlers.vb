@@ -304,7 +304,7 @@ Partial Public Class FrmEMRNewTooSeok
         If 투석실오더사용여부 Then
             If m.MyChk = "1" AndAlso m.MyActChk = "1" Then
                 gschk = "Y" : pick = "1" : act = "1" : chk = "1" : save = "1"
-                sTime = $"{ymdDash} {m.Etc4}:00"
+                sTime = $"{ymdDash} {If(String.IsNullOrEmpty(m.Etc4), nowTime, m.Etc4)}:00"
                 eTime = $"{ymdDash} {If(String.IsNullOrEmpty(m.Etc5), nowTime, m.Etc5)}:00"
             ElseIf m.MyChk = "1" Then
                 pick = "1" : act = "0" : chk = "1" : save = "0"

@@ -24,7 +24,7 @@ Public Class StringUtils
 
         If Not String.IsNullOrWhiteSpace(birth) Then
             Dim age = CStr(AgeCalculate2(CStr(nowTime), birth))
-            Dim sex = sexSeek(birth)
+            Dim sex = sexSeek(wjJuminSeek(chart, ""))
 
             Return (age, sex)
         Else

@@ -760,7 +760,7 @@ Namespace FarPoint.Win.Spread
             If editor IsNot Nothing AndAlso r = editRow AndAlso c = editCol Then Return
             Dim ct = s.FormatterOf(SheetArea.Cells, r, c)
             Dim fore = s.EffectiveForeColor(SheetArea.Cells, r, c)
-            If fore.IsEmpty Then fore = ForeColor
+            If fore.IsEmpty Then fore = SystemColors.WindowText
             Dim f = If(s.EffectiveFont(SheetArea.Cells, r, c), ctlFont)
             Dim indent As Integer = s.EffectiveTextIndent(SheetArea.Cells, r, c)
             Dim textRect As Rectangle = If(indent > 0, New Rectangle(rect.Left + indent, rect.Top, Math.Max(0, rect.Width - indent), rect.Height), rect)

@@ -1,4 +1,4 @@
-' Stand-in for FarPoint Spread: SheetView, one sheet of the grid. It keeps the cells, rows, columns, headers,
+﻿' Stand-in for FarPoint Spread: SheetView, one sheet of the grid. It keeps the cells, rows, columns, headers,
 ' spans, active cell and selection in the store (Store.vb) and does the row/column/range work on it.
 Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread.Model
@@ -75,6 +75,12 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(value As Boolean)
                 _visible = value
+                ' a hidden sheet is not shown: the control shows the next visible sheet (or else the one before) instead
+                If Not value AndAlso Owner IsNot Nothing AndAlso Owner.ActiveSheet Is Me Then
+                    Dim i = Owner.Sheets.IndexOf(Me)
+                    Dim shown = Owner.Sheets.Skip(i + 1).Concat(Owner.Sheets.Take(i).Reverse()).FirstOrDefault(Function(v) v.Visible)
+                    If shown IsNot Nothing Then Owner.ActiveSheet = shown
+                End If
                 Touch()
             End Set
         End Property

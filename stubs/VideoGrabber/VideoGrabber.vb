@@ -1,6 +1,7 @@
 ' Stand-in for the VideoGrabber capture control (VidGrab.VideoGrabber). No capture device driver
-' is rebuilt: no devices are found, previews show an empty picture, and nothing is captured or
-' recorded, so the capture events are never raised. The licence string is only kept.
+' is rebuilt: no devices are found and previews show an empty picture. A frame asked for is a blank
+' placeholder frame, saved to the file and told by OnFrameCaptureCompleted; nothing is recorded.
+' The licence string is only kept.
 
 Namespace VidGrab
 
@@ -66,9 +67,17 @@ Namespace VidGrab
             Invalidate()
         End Sub
 
-        ''' <summary>Captures the current frame to a file; False, as there is no frame.</summary>
+        ''' <summary>Captures the current frame to a file: with no device the frame is a blank placeholder of the
+        ''' control's size, written as BMP or JPEG; OnFrameCaptureCompleted then tells the file's name.</summary>
         Public Function CaptureFrameTo(dest As TFrameCaptureDest, fileName As String) As Boolean
-            Return False
+            Using frame As New Bitmap(Math.Max(1, Width), Math.Max(1, Height)), fs As New IO.FileStream(fileName, IO.FileMode.Create)
+                Using g = Graphics.FromImage(frame)
+                    g.Clear(BackColor)
+                End Using
+                frame.Save(fs, If(dest = TFrameCaptureDest.fc_BmpFile, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg))
+            End Using
+            RaiseEvent OnFrameCaptureCompleted(Me, New TOnFrameCaptureCompletedEventArgs(fileName))
+            Return True
         End Function
 
         ''' <summary>Switches recording to a new file; False, as nothing is recorded.</summary>
