@@ -124,7 +124,8 @@ Partial Public Class FrmEMRBesik
 
     Private Sub sprFood_TextTipFetch(sender As Object, e As TextTipFetchEventArgs) Handles sprFood.TextTipFetch
         With sprFood.ActiveSheet
-            If .RowCount = 0 Then Exit Sub
+            ' The tips read the room, note and previous-diet columns of the besiklist sheets; the fd (구) sheets have none.
+            If .RowCount = 0 Or Not newEAT Then Exit Sub
             Dim TT As String
             e.ShowTip = False
 

@@ -1,0 +1,123 @@
+' Job tests of the injection, nutrition, dialysis, capture and endoscopy entries (jobs.md §1a, issue 22): each entry is
+' called as the host calls it, the screen is driven as a user would, and the rows it writes or lists are checked.
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports FarPoint.Win.Spread
+Imports cspModCommon.modCommon
+
+Public Class CareJobs
+    Private Shared ReadOnly Today As String = Format(Date.Today, "yyyyMMdd")
+
+    Private Shared Function Open(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = name)
+    End Function
+
+    ''' <summary>A control or other field of the form, by its name in the designer.</summary>
+    Private Shared Function Part(Of T)(form As Object, name As String) As T
+        Dim f = form.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase)
+        If f IsNot Nothing Then Return CType(f.GetValue(form), T)
+        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase).GetValue(form), T)
+    End Function
+
+    Private Shared Sub Click(form As Object, button As String)
+        Dim b = Part(Of Object)(form, button)
+        b.PerformClick()
+    End Sub
+
+    ''' <summary>The row of <paramref name="sheet"/> whose column <paramref name="col"/> shows <paramref name="text"/> (-1: none).</summary>
+    Private Shared Function RowOf(sheet As SheetView, col As Integer, text As String) As Integer
+        For r = 0 To sheet.RowCount - 1
+            If Trim(sheet.GetText(r, col)) = text Then Return r
+        Next
+        Return -1
+    End Function
+
+    Private Shared Function Pdfs() As Integer
+        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
+    End Function
+
+    ''' <summary>Waits a little for CUPS to write the printed page as a PDF file.</summary>
+    Private Shared Function PrintedSince(count As Integer) As Boolean
+        For i = 1 To 50
+            If Pdfs() > count Then Return True
+            Threading.Thread.Sleep(200)
+        Next
+        Return False
+    End Function
+
+    Private Shared Sub Patient(chart As String, name As String, jumin As String)
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday, wj_jumin) VALUES (@p0, @p1, @p2, @p3, @p4)",
+             chart, name, sexSeek(jumin), If(jumin.Substring(6, 1) < "3", "19", "20") & jumin.Substring(0, 6), jumin)
+    End Sub
+
+    ' ShowEndo: a reservation received for a patient is listed with the patient's own sex and completed.
+    <Fact>
+    Public Sub ShowEndoReceivesAndCompletesAReservationWithThePatientsSex()
+        Dim male = NewChart(), female = NewChart()
+        Patient(male, "내시남", "7001011234567")
+        Patient(female, "내시녀", "7202022234567")
+        Try
+            Dim sexes As New List(Of String)
+            OnScreen(Sub()
+                         Plugin().ShowEndo(User())
+                         Dim frm = Open("frmEndo")
+                         For Each c In {male, female}
+                             Part(Of TextBox)(frm, "txtChart").Text = c
+                             Click(frm, "btnReceipt")
+                         Next
+                         Dim sv = Part(Of SheetView)(frm, "Sv")
+                         For Each c In {male, female}
+                             sexes.Add(sv.GetText(RowOf(sv, sv.Columns("차트번호").Index, c), sv.Columns("성별").Index))
+                         Next
+                         sv.SetActiveCell(RowOf(sv, sv.Columns("차트번호").Index, male), 0)
+                         Click(frm, "btnComplete")
+                     End Sub, DialogResult.Yes)
+            Assert.Equal({"M", "F"}, sexes.ToArray())
+            Assert.Equal("1", Scalar("SELECT endo_check FROM endo WHERE endo_chart = @p0", male))
+            Assert.Equal("0", Scalar("SELECT endo_check FROM endo WHERE endo_chart = @p0", female))
+        Finally
+            For Each c In {male, female}
+                Exec("DELETE FROM endo WHERE endo_chart = @p0", c)
+                Exec("DELETE FROM yk WHERE yk_chart = @p0", c)
+                Exec("DELETE FROM wj WHERE wj_chart = @p0", c)
+            Next
+        End Try
+    End Sub
+
+    ' Besik: the day's meal orders show on opening (on the sheets the user sees); a meal check is saved and printed.
+    <Fact>
+    Public Sub BesikShowsTheDaysMealsSavesACheckAndPrints()
+        Dim a = NewChart(), b = NewChart()
+        For Each c In {a, b}
+            Exec("INSERT INTO fd (fd_saup, fd_ymd, fd_chart, fd_yscode, fd_bscode, fd_suname, fd_sex, fd_age, fd_brcode, fd_bchk) VALUES ('01', @p0, @p1, 'FTEST', '901-1', '영양시험', 'M', '70', '1', '0')", Today, c)
+        Next
+        Dim pdf = Pdfs()
+        Try
+            Dim shown As New List(Of String), sheetName As String = ""
+            OnScreen(Sub()
+                         Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim frm = Open("FrmEMRBesik")
+                         Dim spr = Part(Of FpSpread)(frm, "sprFood")
+                         Dim s = spr.ActiveSheet
+                         sheetName = s.SheetName
+                         For r = 0 To s.RowCount - 1
+                             shown.Add(Trim(s.GetText(r, 4)))
+                         Next
+                         s.Cells(RowOf(s, 4, a), 0).Value = True
+                         Click(frm, "cmdSave")
+                         Click(frm, "cmdPrint")
+                     End Sub)
+            Assert.Contains(a, shown) : Assert.Contains(b, shown)
+            Assert.True(sheetName.EndsWith("(구)"), sheetName)
+            Assert.Equal("1", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", a))
+            Assert.Equal("0", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", b))
+            Assert.True(PrintedSince(pdf), "no PDF printed")
+        Finally
+            For Each c In {a, b}
+                Exec("DELETE FROM fd WHERE fd_chart = @p0", c)
+            Next
+        End Try
+    End Sub
+End Class
