@@ -120,4 +120,100 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Capture: 캡쳐 stores the device's frame for the patient, the finding is saved on the capture's header row, the page
+    ' prints, and 삭제 removes both.
+    <Fact>
+    Public Sub CaptureStoresAFrameAndAFindingPrintsAndDeletes()
+        Dim chart = NewChart()
+        Patient(chart, "캡쳐시험", "6505051234567")
+        Dim pdf = Pdfs()
+        Dim capTable = "cap" & Left(Today, 4)
+        Try
+            Dim stored As Long, finding As Object = Nothing
+            OnScreen(Sub()
+                                   Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
+                                   Dim frm = Open("FrmEMRCapture")
+                                   Click(frm, "BtnCapture")
+                                   stored = CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0 AND cap_ymd = @p1 AND cap_image IS NOT NULL", chart, Today))
+                                   Part(Of Control)(frm, "TxtChamgo").Text = "위염 소견"
+                                   Click(frm, "BtnSave")
+                                   finding = Scalar("SELECT ca_chamgo FROM ca WHERE ca_chart = @p0 AND ca_ymd = @p1", chart, Today)
+                                   Click(frm, "BtnPrint")
+                                   Click(frm, "BtnDel")
+                               End Sub, DialogResult.Yes)
+            Assert.Equal(1L, stored)
+            Assert.Equal("위염 소견", finding)
+            Assert.True(PrintedSince(pdf), "no PDF printed")
+            Assert.Equal(0L, CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0", chart)))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM ca WHERE ca_chart = @p0", chart)))
+        Finally
+            Exec($"DELETE FROM {capTable} WHERE cap_chart = @p0", chart)
+            Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
+            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+        End Try
+    End Sub
+
+    ' ShowVideoCapture (called by the endoscopy desk) opens the capture screen on the patient of its dto, and with no dto
+    ' on no patient.
+    <Fact>
+    Public Sub ShowVideoCaptureOpensWithAndWithoutAPatient()
+        Dim chart = NewChart()
+        Patient(chart, "영상시험", "6606061234567")
+        Try
+            Dim charts As New List(Of String)
+            For Each dto In {New VideoCaptureDto With {.Saup = "01", .Weibgu = "2", .Chart = chart, .Yuhyung = "01", .Jinchal = "", .Ymd = Today}, Nothing}
+                OnScreen(Sub()
+                             Assert.True(CBool(Plugin("FormManager").ShowVideoCapture(dto)))
+                             charts.Add(Part(Of Control)(Open("FrmEMRCapture"), "txtChartNum").Text)
+                         End Sub)
+            Next
+            Assert.Equal({chart, ""}, charts.ToArray())
+        Finally
+            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+        End Try
+    End Sub
+    ' TooSeok: a picked-up dialysis patient (처리) opens with the day's order rows; 다음 saves every order as acted, with
+    ' the start and end time of the moment when none was typed, and opens the next patient of the sheet.
+    <Fact>
+    Public Sub TooSeokSavesAndMovesToTheNextPatient()
+        Start()
+        Dim month = Left(Today, 6), first = NewChart(), second = NewChart()
+        TableCreate(myCon, "", WSREC.DBDir, "ch" & month)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy" & month)
+        Dim n = 0
+        For Each c In {first, second}
+            Patient(c, "투석" & n, "5" & n & "01011234567")
+            Exec("INSERT INTO gd20 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_okchk, gd_juptime) VALUES ('01', '2', @p0, '01', 'J1', @p1, '20', '1', @p2, '1', @p3)", c, Today, "투석" & n, "09000" & n)
+            Exec($"INSERT INTO ch{month} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_oilto, ch_ohaesu, ch_chk, ch_dc) VALUES ('01', '2', @p0, '01', 'J1', @p1, '20', '1', 'HD001', '혈액투석', '1', '1', '1', '1', '1', '0')", c, Today)
+            n += 1
+        Next
+        Try
+            Dim orders As New List(Of String), opened As String = ""
+            OnScreen(Sub()
+                         CallByName(Plugin(), "TooSeok", CallType.Method, myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim frm = Open("FrmEMRNewTooSeok")
+                         Dim list = Part(Of FpSpread)(frm, "sprList")
+                         list.ActiveSheetIndex = 1
+                         list.ActiveSheet.SetActiveCell(RowOf(list.ActiveSheet, 1, first), 1)
+                         frm.GetType().GetMethod("ListDblClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, Nothing)
+                         Dim o = Part(Of FpSpread)(frm, "sprOrder").Sheets(0)
+                         orders.Add(Trim(o.GetText(0, o.Columns("코드").Index)) & " " & Trim(o.GetText(0, o.Columns("명칭").Index)))
+                         Click(frm, "btnNext")
+                         opened = Part(Of Control)(frm, "txtChart").Text
+                     End Sub, DialogResult.Yes)
+            Assert.Equal({"HD001 혈액투석"}, orders.ToArray())
+            Assert.Equal(second, opened)
+            Dim ch = Rows($"SELECT ch_chk, ch_savechk, ch_etc4, ch_etc5 FROM ch{month} WHERE ch_chart = @p0", first).Rows(0)
+            Assert.Equal("1", ch("ch_chk")) : Assert.Equal("1", ch("ch_savechk"))
+            Assert.Matches("^" & Format(Date.Today, "yyyy-MM-dd") & " \d\d:\d\d:00$", CStr(ch("ch_etc4")))
+            Assert.Matches("^" & Format(Date.Today, "yyyy-MM-dd") & " \d\d:\d\d:00$", CStr(ch("ch_etc5")))
+            Assert.Equal("2", Scalar("SELECT gd_okchk FROM gd20 WHERE gd_chart = @p0", first))
+        Finally
+            For Each c In {first, second}
+                Exec("DELETE FROM gd20 WHERE gd_chart = @p0", c)
+                Exec($"DELETE FROM ch{month} WHERE ch_chart = @p0", c)
+                Exec("DELETE FROM wj WHERE wj_chart = @p0", c)
+            Next
+        End Try
+    End Sub
 End Class
