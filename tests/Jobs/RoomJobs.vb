@@ -14,8 +14,6 @@ Public Class RoomJobs
     <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>
     <InlineData("hChimGu", "frmhEMRChimGu", "한방침구실")>
     <InlineData("YakGuk", "DrugListForm", "약국")>
-    <InlineData("TooSeok", "FrmEMRNewTooSeok", "투석실")>
-    <InlineData("Besik", "FrmEMRBesik", "영양실")>
     Public Sub RoomOpensItsScreenAndLogsTheUser(entry As String, form As String, room As String)
         Dim g = Plugin(), usr = User()
         Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))

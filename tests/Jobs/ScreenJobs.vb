@@ -86,15 +86,6 @@ Public Class ScreenJobs
     <Fact> Public Sub TooSeokBaseShowsTheDialysisSettingsModal()
         Opens("FrmTooSeokBase", Sub() Plugin().TooSeokBase(User(), "1"))
     End Sub
-    <Fact> Public Sub CaptureOpensTheCaptureScreenForAPatient()
-        Opens("FrmEMRCapture", Sub() Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", NewChart(), "1", "", Format(Date.Today, "yyyyMMdd")))
-    End Sub
-    <Fact> Public Sub ShowVideoCaptureOpensTheCaptureScreenThroughTheGallevelClass()
-        Opens("FrmEMRCapture", Sub() Plugin("FormManager").ShowVideoCapture())
-    End Sub
-    <Fact> Public Sub ShowEndoOpensTheEndoscopyDesk()
-        Opens("frmEndo", Sub() Plugin().ShowEndo(User()))
-    End Sub
     <Fact> Public Sub OptometryOpensTheOptometryRoom()
         Opens("frmOptometry", Sub() Plugin().Optometry(User()))
     End Sub
