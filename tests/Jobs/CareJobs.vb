@@ -216,4 +216,64 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ''' <summary>Runs <paramref name="entry"/>, which shows the modal window <paramref name="name"/>, and works that window
+    ''' with <paramref name="act"/> once it is shown.</summary>
+    Private Shared Sub OnModal(name As String, entry As Action, act As Action(Of Form))
+        Dim acted = False, seen = False
+        Dim watch As New Threading.Thread(
+            Sub()
+                Do Until seen
+                    Dim f = Application.OpenForms.Cast(Of Form)().ToList().FirstOrDefault(Function(x) x.GetType().Name = name AndAlso x.IsHandleCreated)
+                    If f Is Nothing Then Threading.Thread.Sleep(1) : Continue Do
+                    seen = True
+                    ' The host's answering of modal windows closes it: it stays open until worked.
+                    f.BeginInvoke(Sub()
+                                      AddHandler f.FormClosing, Sub(s, e) e.Cancel = Not acted
+                                      acted = True
+                                      act(f)
+                                  End Sub)
+                Loop
+            End Sub) With {.IsBackground = True}
+        watch.Start()
+        Try
+            entry()
+        Finally
+            seen = True
+        End Try
+    End Sub
+
+    Private Shared Iterator Function Controls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grand In Controls(child)
+                Yield grand
+            Next
+        Next
+    End Function
+
+    ' TooSeokBase and TooSukKichoBase: the dialysis base settings typed in the modal dialog are saved for its kind.
+    <Fact>
+    Public Sub TooSeokBaseAndKichoBaseSaveTheDialysisSettings()
+        Start()
+        Dim kind = NewChart()
+        Dim kept = Rows("SELECT * FROM ctlinput WHERE ci_chart = '' AND ci_ymd = '' AND ci_tab = '투석기초설정_'")
+        Try
+            For Each c In {New With {.Form = "FrmTooSeokBase", .Kind = kind, .Entry = CType(Sub() Plugin().TooSeokBase(User(), kind), Action)},
+                           New With {.Form = "FrmToosukKichoBase", .Kind = "", .Entry = CType(Sub() Plugin().TooSukKichoBase(User()), Action)}}
+                OnScreen(Sub() OnModal(c.Form, c.Entry,
+                                       Sub(f)
+                                           Controls(f).OfType(Of TextBox)().First().Text = "AK-200 " & c.Kind
+                                           Controls(f).OfType(Of Button)().First(Function(b) b.Text = "저장").PerformClick()
+                                           Controls(f).OfType(Of Button)().First(Function(b) b.Text = "닫기").PerformClick()
+                                       End Sub))
+                Assert.Equal(Trim("AK-200 " & c.Kind), Scalar("SELECT ci_value FROM ctlinput WHERE ci_chart = '' AND ci_ymd = '' AND ci_tab = @p0 AND ci_item = '투석기'", "투석기초설정_" & c.Kind))
+            Next
+        Finally
+            Exec("DELETE FROM ctlinput WHERE ci_chart = '' AND ci_ymd = '' AND ci_tab IN (@p0, '투석기초설정_')", "투석기초설정_" & kind)
+            For Each r As DataRow In kept.Rows
+                Exec("INSERT INTO ctlinput (" & String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)) & ") VALUES (" &
+                     String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) "@p" & k.Ordinal)) & ")", r.ItemArray)
+            Next
+        End Try
+    End Sub
 End Class

@@ -83,9 +83,6 @@ Public Class ScreenJobs
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
         End Try
     End Sub
-    <Fact> Public Sub TooSeokBaseShowsTheDialysisSettingsModal()
-        Opens("FrmTooSeokBase", Sub() Plugin().TooSeokBase(User(), "1"))
-    End Sub
     <Fact> Public Sub OptometryOpensTheOptometryRoom()
         Opens("frmOptometry", Sub() Plugin().Optometry(User()))
     End Sub
