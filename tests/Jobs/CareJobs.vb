@@ -276,4 +276,43 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Jusa: a waiting patient's injection, checked as given, is saved on the order and the patient's queue row, and the
+    ' injection room's prescription prints.
+    <Fact>
+    Public Sub JusaGivesAndSavesAPatientsInjectionAndPrints()
+        Start()
+        Dim month = Left(Today, 6), chart = NewChart(), name = "주사" & Right(chart, 4)
+        TableCreate(myCon, "", WSREC.DBDir, "ch" & month)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy" & month)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jc" & month)
+        Patient(chart, name, "6101011234567")
+        Dim gd = Exec("INSERT INTO gd02 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_okchk, gd_time, gd_snchk) VALUES ('01', '2', @p0, '01', 'J1', @p1, '02', '1', @p2, '0', '0900', '1')", chart, Today, name)
+        Exec($"INSERT INTO ch{month} (ch_gdauto, ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_oilto, ch_ohaesu, ch_ochongto, ch_ordercount, ch_chk, ch_dc, ch_orderday) VALUES (@p0, '01', '2', @p1, '01', 'J1', @p2, '02', '1', 'INJTEST', '생리식염수', '1', '1', '1', '1', '1', '1', '0', '0', @p2)", gd, chart, Today)
+        Dim pdf = Pdfs()
+        Try
+            Dim orders = 0
+            OnScreen(Sub()
+                         CallByName(Plugin(), "Jusa", CallType.Method, User(), BasePath, 0)
+                         Dim frm = Open("FrmEMRJusa")
+                         Click(frm, "btnAll")
+                         Dim list = Part(Of FpSpread)(frm, "sprList")
+                         list.ActiveSheetIndex = 0
+                         list.ActiveSheet.SetActiveCell(RowOf(list.ActiveSheet, 1, name), 1)
+                         frm.GetType().GetMethod("ListDblClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {False})
+                         Dim o = Part(Of FpSpread)(frm, "sprOrder").Sheets(0)
+                         orders = o.GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
+                         o.Cells(0, 1).Value = True
+                         Click(frm, "btnSave")
+                         Click(frm, "btnPrint")
+                     End Sub, DialogResult.Yes)
+            Assert.Equal(1, orders)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{month} WHERE ch_chart = @p0", chart))
+            Assert.Equal("2", Scalar("SELECT gd_okchk FROM gd02 WHERE gd_auto = @p0", gd))
+            Assert.True(PrintedSince(pdf), "no PDF printed")
+        Finally
+            Exec("DELETE FROM gd02 WHERE gd_chart = @p0", chart)
+            Exec($"DELETE FROM ch{month} WHERE ch_chart = @p0", chart)
+            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+        End Try
+    End Sub
 End Class

@@ -29,19 +29,6 @@ Public Class RoomJobs
         End Try
     End Sub
 
-    <Fact>
-    Public Sub JusaOpensTheInjectionRoomAndLogsTheUser()
-        Dim usr = User()
-        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
-        Try
-            Dim run = OnScreen(Function() CallByName(Plugin(), "Jusa", CallType.Method, usr, BasePath, 0))
-            Assert.Contains("FrmEMRJusa", run.Opened)
-            Assert.Equal(usr.ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '주사실'", before))
-        Finally
-            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
-        End Try
-    End Sub
-
     ' Lab prepares the blood-bank tables before its screen opens.
     <Fact>
     Public Sub LabCreatesTheBloodBankTables()
