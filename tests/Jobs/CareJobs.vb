@@ -33,15 +33,21 @@ Public Class CareJobs
         Return -1
     End Function
 
-    Private Shared Function Pdfs() As Integer
+    ''' <summary>Waits a little for CUPS to write a page printed since <paramref name="since"/> (the PDF folder is the
+    ''' machine's, shared by every print) and tells whether a line of one of them begins with <paramref name="text"/>.</summary>
+    Private Shared Function Printed(since As Date, text As String) As Boolean
         Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Return If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf").Length, 0)
-    End Function
-
-    ''' <summary>Waits a little for CUPS to write the printed page as a PDF file.</summary>
-    Private Shared Function PrintedSince(count As Integer) As Boolean
         For i = 1 To 50
-            If Pdfs() > count Then Return True
+            If Directory.Exists(dir) Then
+                For Each f In Directory.GetFiles(dir, "*.pdf").Where(Function(p) File.GetLastWriteTime(p) >= since)
+                    Dim psi As New ProcessStartInfo("pdftotext", """" & f & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+                    Using p = Process.Start(psi)
+                        Dim t = p.StandardOutput.ReadToEnd()
+                        p.WaitForExit()
+                        If t.Split(ChrW(10)).Any(Function(l) l.Replace(" ", "").StartsWith(text.Replace(" ", ""))) Then Return True
+                    End Using
+                Next
+            End If
             Threading.Thread.Sleep(200)
         Next
         Return False
@@ -93,7 +99,7 @@ Public Class CareJobs
         For Each c In {a, b}
             Exec("INSERT INTO fd (fd_saup, fd_ymd, fd_chart, fd_yscode, fd_bscode, fd_suname, fd_sex, fd_age, fd_brcode, fd_bchk) VALUES ('01', @p0, @p1, 'FTEST', '901-1', '영양시험', 'M', '70', '1', '0')", Today, c)
         Next
-        Dim pdf = Pdfs()
+        Dim since = Date.Now.AddSeconds(-1)
         Try
             Dim shown As New List(Of String), sheetName As String = ""
             OnScreen(Sub()
@@ -108,12 +114,12 @@ Public Class CareJobs
                          s.Cells(RowOf(s, 4, a), 0).Value = True
                          Click(frm, "cmdSave")
                          Click(frm, "cmdPrint")
-                     End Sub)
+                     End Sub, DialogResult.Yes)
             Assert.Contains(a, shown) : Assert.Contains(b, shown)
             Assert.True(sheetName.EndsWith("(구)"), sheetName)
             Assert.Equal("1", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", a))
             Assert.Equal("0", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", b))
-            Assert.True(PrintedSince(pdf), "no PDF printed")
+            Assert.True(Printed(since, "배식명단"), "no PDF printed")
         Finally
             For Each c In {a, b}
                 Exec("DELETE FROM fd WHERE fd_chart = @p0", c)
@@ -126,7 +132,7 @@ Public Class CareJobs
     Public Sub CaptureStoresAFrameAndAFindingPrintsAndDeletes()
         Dim chart = NewChart()
         Patient(chart, "캡쳐시험", "6505051234567")
-        Dim pdf = Pdfs()
+        Dim since = Date.Now.AddSeconds(-1)
         Dim capTable = "cap" & Left(Today, 4)
         Try
             Dim stored As Long, finding As Object = Nothing
@@ -143,7 +149,7 @@ Public Class CareJobs
                                End Sub, DialogResult.Yes)
             Assert.Equal(1L, stored)
             Assert.Equal("위염 소견", finding)
-            Assert.True(PrintedSince(pdf), "no PDF printed")
+            Assert.True(Printed(since, "Findings"), "no PDF printed")
             Assert.Equal(0L, CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0", chart)))
             Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM ca WHERE ca_chart = @p0", chart)))
         Finally
@@ -276,8 +282,8 @@ Public Class CareJobs
             Next
         End Try
     End Sub
-    ' Jusa: a waiting patient's injection, checked as given, is saved on the order and the patient's queue row, and the
-    ' injection room's prescription prints.
+    ' Jusa: a waiting patient's injection, checked as given, is saved on the order and the patient's queue row; checked
+    ' again, the injection room's prescription prints.
     <Fact>
     Public Sub JusaGivesAndSavesAPatientsInjectionAndPrints()
         Start()
@@ -288,13 +294,15 @@ Public Class CareJobs
         Patient(chart, name, "6101011234567")
         Dim gd = Exec("INSERT INTO gd02 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_okchk, gd_time, gd_snchk) VALUES ('01', '2', @p0, '01', 'J1', @p1, '02', '1', @p2, '0', '0900', '1')", chart, Today, name)
         Exec($"INSERT INTO ch{month} (ch_gdauto, ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_oilto, ch_ohaesu, ch_ochongto, ch_ordercount, ch_chk, ch_dc, ch_orderday) VALUES (@p0, '01', '2', @p1, '01', 'J1', @p2, '02', '1', 'INJTEST', '생리식염수', '1', '1', '1', '1', '1', '1', '0', '0', @p2)", gd, chart, Today)
-        Dim pdf = Pdfs()
+        Dim since = Date.Now.AddSeconds(-1)
+        ' The hospital prints the injection room's prescriptions on a laser form (its setup; empty on a new install).
+        Dim setup = (WSREC.JusaPrint_InTrue, WSREC.JusaPrint_InForm)
+        WSREC.JusaPrint_InTrue = "Y" : WSREC.JusaPrint_InForm = "6"
         Try
             Dim orders = 0
-            OnScreen(Sub()
+            Dim run = OnScreen(Sub()
                          CallByName(Plugin(), "Jusa", CallType.Method, User(), BasePath, 0)
                          Dim frm = Open("FrmEMRJusa")
-                         Click(frm, "btnAll")
                          Dim list = Part(Of FpSpread)(frm, "sprList")
                          list.ActiveSheetIndex = 0
                          list.ActiveSheet.SetActiveCell(RowOf(list.ActiveSheet, 1, name), 1)
@@ -303,13 +311,15 @@ Public Class CareJobs
                          orders = o.GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
                          o.Cells(0, 1).Value = True
                          Click(frm, "btnSave")
+                         o.Cells(0, 1).Value = True
                          Click(frm, "btnPrint")
                      End Sub, DialogResult.Yes)
             Assert.Equal(1, orders)
             Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{month} WHERE ch_chart = @p0", chart))
             Assert.Equal("2", Scalar("SELECT gd_okchk FROM gd02 WHERE gd_auto = @p0", gd))
-            Assert.True(PrintedSince(pdf), "no PDF printed")
+            Assert.True(Printed(since, "처 방 전"), String.Join("|", run.Messages))
         Finally
+            WSREC.JusaPrint_InTrue = setup.Item1 : WSREC.JusaPrint_InForm = setup.Item2
             Exec("DELETE FROM gd02 WHERE gd_chart = @p0", chart)
             Exec($"DELETE FROM ch{month} WHERE ch_chart = @p0", chart)
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
