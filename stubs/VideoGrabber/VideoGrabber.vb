@@ -76,8 +76,22 @@ Namespace VidGrab
                 End Using
                 frame.Save(fs, If(dest = TFrameCaptureDest.fc_BmpFile, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg))
             End Using
-            RaiseEvent OnFrameCaptureCompleted(Me, New TOnFrameCaptureCompletedEventArgs(fileName))
+            RaiseEvent OnFrameCaptureCompleted(Me, New TOnFrameCaptureCompletedEventArgs(OnDisk(fileName)))
             Return True
+        End Function
+
+        ''' <summary>The name of the file as it lies on disk: a Windows name (backslashes, any letter case) is mapped by
+        ''' the system when the file is written, and the frame's file is told by the name it got there.</summary>
+        Private Shared Function OnDisk(fileName As String) As String
+            If IO.Path.DirectorySeparatorChar = "\"c Then Return fileName
+            Dim path = If(fileName.StartsWith("/"), "/", "")
+            For Each part In fileName.Split("\"c, "/"c).Where(Function(x) x <> "")
+                Dim exact = IO.Path.Combine(path, part)
+                Dim found = If(IO.File.Exists(exact) OrElse IO.Directory.Exists(exact) OrElse Not IO.Directory.Exists(path), Nothing,
+                               IO.Directory.GetFileSystemEntries(path).FirstOrDefault(Function(e) String.Equals(IO.Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase)))
+                path = If(found, exact)
+            Next
+            Return path
         End Function
 
         ''' <summary>Switches recording to a new file; False, as nothing is recorded.</summary>

@@ -22,7 +22,9 @@ Public Class CareJobs
 
     Private Shared Sub Click(form As Object, button As String)
         Dim b = Part(Of Object)(form, button)
-        b.PerformClick()
+        ' A DotNetBar item (ButtonItem) is clicked as a user's click on it does.
+        Dim m = If(b.GetType().GetMethod("PerformClick"), b.GetType().GetMethod("DoClick", BindingFlags.Instance Or BindingFlags.NonPublic))
+        m.Invoke(b, Nothing)
     End Sub
 
     ''' <summary>The row of <paramref name="sheet"/> whose column <paramref name="col"/> shows <paramref name="text"/> (-1: none).</summary>
@@ -126,36 +128,55 @@ Public Class CareJobs
             Next
         End Try
     End Sub
-    ' Capture: 캡쳐 stores the device's frame for the patient, the finding is saved on the capture's header row, the page
-    ' prints, and 삭제 removes both.
+    ' Capture: the device set-up (설정) is saved for this computer; 캡쳐 stores the device's frame for the patient under its
+    ' kind, the finding is saved on the capture's header row, the page prints, and 삭제 removes both.
     <Fact>
-    Public Sub CaptureStoresAFrameAndAFindingPrintsAndDeletes()
+    Public Sub CaptureStoresTheSetUpAFrameAndAFindingPrintsAndDeletes()
+        Start()
         Dim chart = NewChart()
         Patient(chart, "캡쳐시험", "6505051234567")
         Dim since = Date.Now.AddSeconds(-1)
         Dim capTable = "cap" & Left(Today, 4)
+        ' The hospital's capture kinds (its setup; empty on a new install).
+        Dim kinds = WSREC.CapEtc
+        WSREC.CapEtc = "위내시경,대장내시경"
+        Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
         Try
-            Dim stored As Long, finding As Object = Nothing
+            Dim stored As Long, finding As Object = Nothing, setUp As DataTable = Nothing
             OnScreen(Sub()
-                                   Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
-                                   Dim frm = Open("FrmEMRCapture")
-                                   Click(frm, "BtnCapture")
-                                   stored = CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0 AND cap_ymd = @p1 AND cap_image IS NOT NULL", chart, Today))
-                                   Part(Of Control)(frm, "TxtChamgo").Text = "위염 소견"
-                                   Click(frm, "BtnSave")
-                                   finding = Scalar("SELECT ca_chamgo FROM ca WHERE ca_chart = @p0 AND ca_ymd = @p1", chart, Today)
-                                   Click(frm, "BtnPrint")
-                                   Click(frm, "BtnDel")
-                               End Sub, DialogResult.Yes)
+                         Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
+                         Dim frm = Open("FrmEMRCapture")
+                         OnModal("FrmEMRCapdeviceSet", Sub() Click(frm, "BtnCapSet"),
+                                 Sub(f)
+                                     Part(Of Object)(f, "CmbEtc").SelectedItem = "대장내시경"
+                                     Part(Of Object)(f, "CmbType").SelectedItem = "JPG"
+                                     Click(f, "BtnSave")
+                                 End Sub)
+                         setUp = Rows("SELECT caset_etc, caset_type, caset_etc1 FROM caset WHERE caset_comname = @p0", COMNAME)
+                         Click(frm, "BtnCapture")
+                         stored = CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0 AND cap_ymd = @p1 AND cap_etc = '대장내시경' AND cap_image IS NOT NULL", chart, Today))
+                         Part(Of Control)(frm, "TxtChamgo").Text = "위염 소견"
+                         Click(frm, "BtnSave")
+                         finding = Scalar("SELECT ca_chamgo FROM ca WHERE ca_chart = @p0 AND ca_ymd = @p1", chart, Today)
+                         Click(frm, "BtnPrint")
+                         Click(frm, "BtnDel")
+                     End Sub, DialogResult.Yes)
+            Assert.Equal({"대장내시경", "JPG", "1"}, setUp.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
             Assert.Equal(1L, stored)
             Assert.Equal("위염 소견", finding)
-            Assert.True(Printed(since, "Findings"), "no PDF printed")
+            Assert.True(Printed(since, "대장내시경 Findings"), "no PDF printed")
             Assert.Equal(0L, CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0", chart)))
             Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM ca WHERE ca_chart = @p0", chart)))
         Finally
+            WSREC.CapEtc = kinds
             Exec($"DELETE FROM {capTable} WHERE cap_chart = @p0", chart)
             Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+            Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
+            For Each r As DataRow In kept.Rows
+                Exec("INSERT INTO caset (" & String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)) & ") VALUES (" &
+                     String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) "@p" & k.Ordinal)) & ")", r.ItemArray)
+            Next
         End Try
     End Sub
 
