@@ -1,6 +1,7 @@
 ' Stand-in for the VideoGrabber capture control (VidGrab.VideoGrabber). No capture device driver
-' is rebuilt: no devices are found, previews show an empty picture, and nothing is captured or
-' recorded, so the capture events are never raised. The licence string is only kept.
+' is rebuilt: no devices are found and previews show an empty picture. A frame asked for is a blank
+' placeholder frame, saved to the file and told by OnFrameCaptureCompleted; nothing is recorded.
+' The licence string is only kept.
 
 Namespace VidGrab
 
@@ -66,9 +67,31 @@ Namespace VidGrab
             Invalidate()
         End Sub
 
-        ''' <summary>Captures the current frame to a file; False, as there is no frame.</summary>
+        ''' <summary>Captures the current frame to a file: with no device the frame is a blank placeholder of the
+        ''' control's size, written as BMP or JPEG; OnFrameCaptureCompleted then tells the file's name.</summary>
         Public Function CaptureFrameTo(dest As TFrameCaptureDest, fileName As String) As Boolean
-            Return False
+            Using frame As New Bitmap(Math.Max(1, Width), Math.Max(1, Height)), fs As New IO.FileStream(fileName, IO.FileMode.Create)
+                Using g = Graphics.FromImage(frame)
+                    g.Clear(BackColor)
+                End Using
+                frame.Save(fs, If(dest = TFrameCaptureDest.fc_BmpFile, Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg))
+            End Using
+            RaiseEvent OnFrameCaptureCompleted(Me, New TOnFrameCaptureCompletedEventArgs(OnDisk(fileName)))
+            Return True
+        End Function
+
+        ''' <summary>The name of the file as it lies on disk: a Windows name (backslashes, any letter case) is mapped by
+        ''' the system when the file is written, and the frame's file is told by the name it got there.</summary>
+        Private Shared Function OnDisk(fileName As String) As String
+            If IO.Path.DirectorySeparatorChar = "\"c Then Return fileName
+            Dim path = If(fileName.StartsWith("/"), "/", "")
+            For Each part In fileName.Split("\"c, "/"c).Where(Function(x) x <> "")
+                Dim exact = IO.Path.Combine(path, part)
+                Dim found = If(IO.File.Exists(exact) OrElse IO.Directory.Exists(exact) OrElse Not IO.Directory.Exists(path), Nothing,
+                               IO.Directory.GetFileSystemEntries(path).FirstOrDefault(Function(e) String.Equals(IO.Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase)))
+                path = If(found, exact)
+            Next
+            Return path
         End Function
 
         ''' <summary>Switches recording to a new file; False, as nothing is recorded.</summary>

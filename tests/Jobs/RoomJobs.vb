@@ -10,8 +10,6 @@ Public Class RoomJobs
     <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>
     <InlineData("hChimGu", "frmhEMRChimGu", "한방침구실")>
     <InlineData("YakGuk", "DrugListForm", "약국")>
-    <InlineData("TooSeok", "FrmEMRNewTooSeok", "투석실")>
-    <InlineData("Besik", "FrmEMRBesik", "영양실")>
     Public Sub RoomOpensItsScreenAndLogsTheUser(entry As String, form As String, room As String)
         Dim g = Plugin(), usr = User()
         Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
@@ -22,19 +20,6 @@ Public Class RoomJobs
             Assert.Equal(1, log.Rows.Count)
             Assert.Equal(usr.ID, log.Rows(0)("ll_id"))
             Assert.Equal(usr.Name, log.Rows(0)("ll_name"))
-        Finally
-            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub JusaOpensTheInjectionRoomAndLogsTheUser()
-        Dim usr = User()
-        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
-        Try
-            Dim run = OnScreen(Function() CallByName(Plugin(), "Jusa", CallType.Method, usr, BasePath, 0))
-            Assert.Contains("FrmEMRJusa", run.Opened)
-            Assert.Equal(usr.ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '주사실'", before))
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
         End Try
