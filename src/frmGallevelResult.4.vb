@@ -1,8 +1,6 @@
 Partial Public Class frmGallevelResult
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Friend JR As cspCalculateStructure.clsCalculateStructure.jrRecord
-
 #Region "기타 버튼클릭"
     Private Sub btn_ReadingSeek_Click(sender As Object, e As EventArgs) Handles btn_ReadingSeek.Click
         Dim strJumin As String = ""
@@ -234,7 +232,7 @@ Partial Public Class frmGallevelResult
                 If opt_List.CheckState = CheckState.Checked Then
                     LabInterface(Eymd, "03", True, Symd, Eymd)
                 Else
-                    HistoryData(JR.Chart, Symd, Eymd, LabKind, _cmbLabKindList)
+                    HistoryData(ExamInfo.Chart, Symd, Eymd, LabKind, _cmbLabKindList)
                 End If
             End If
 
@@ -252,7 +250,7 @@ Partial Public Class frmGallevelResult
                 pandokResult(Ymd, "09", True, Symd, Eymd)
             End If
         ElseIf Tab_Main.SelectedTab.Text = "혈액출고" Then
-            BloodCombo(JR.Saup, JR.Chart)
+            BloodCombo(ExamInfo.Saup, ExamInfo.Chart)
             bloodList(Ymd, False)
         End If
         EnabledControls(True)
@@ -316,9 +314,9 @@ Partial Public Class frmGallevelResult
         strSql &= vbLf & "SELECT DISTINCT gd_ymd, gd_gubun, gd_sebugubun"
         strSql &= vbLf & "     , (CASE WHEN gd_weibgu = '1' then '입원' else '외래' end) as WEIBGU"
         strSql &= vbLf & "FROM gd09 "
-        strSql &= vbLf & "WHERE gd_chart = '" & JR.Chart & "' "
+        strSql &= vbLf & "WHERE gd_chart = '" & ExamInfo.Chart & "' "
         If Hanbang = False Then
-            strSql &= vbLf & "  AND gd_saup = '" & JR.Saup & "' "
+            strSql &= vbLf & "  AND gd_saup = '" & ExamInfo.Saup & "' "
         End If
         strSql &= vbLf & "  AND gd_gubun = '" & Gubun & "' "
         If TermTrue = True Then
@@ -350,9 +348,9 @@ Partial Public Class frmGallevelResult
                     .Cells(Ro, 1).Value = Trim(dr("WEIBGU") & "")
                     strSql = ""
                     strSql &= vbLf & "SELECT * FROM breport "
-                    strSql &= vbLf & "WHERE bre_chart = '" & JR.Chart & "' "
+                    strSql &= vbLf & "WHERE bre_chart = '" & ExamInfo.Chart & "' "
                     If Hanbang = False Then
-                        strSql &= vbLf & "  AND bre_saup = '" & JR.Saup & "' "
+                        strSql &= vbLf & "  AND bre_saup = '" & ExamInfo.Saup & "' "
                     End If
                     strSql &= vbLf & "  AND bre_ymd = '" & Trim(dr("gd_ymd") & "") & "' "
                     If Trim(Parts) <> "00" Then

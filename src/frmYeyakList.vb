@@ -78,7 +78,7 @@ Public Class frm예약리스트
             Dim yk = rows(r).yk
             Dim wj = rows(r).wj
             sv.Cells(r, 0).Value = Format(Val(yk.ykymd), "0000-00-00")
-            sv.Cells(r, 1).Value = Format(Val(yk.yktime), "00:00")
+            sv.Cells(r, 1).Value = Format(Val(Strings.Left(yk.yktime, 4)), "00:00")
             sv.Cells(r, 2).Value = yk.chart
             sv.Cells(r, 3).Value = yk.suname
             sv.Cells(r, 4).Value = wj.birthday

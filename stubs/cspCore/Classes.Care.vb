@@ -38,7 +38,7 @@ Namespace cspModCommon
         Private Sub AddNames(sql As String, key As String)
             Try
                 For Each r As DataRow In SelectP(sql, WSREC.DBDir, key).Rows
-                    Dim n = Dtrim(r(0))
+                    Dim n = TrimStr(r(0))
                     If n <> "" AndAlso Not _names.Contains(n, StringComparer.OrdinalIgnoreCase) Then _names.Add(n)
                 Next
             Catch ex As Exception
@@ -87,8 +87,8 @@ Namespace cspModCommon
                     Dim total = 0, checked = 0
                     Dim c = SelectP($"SELECT COUNT(*), COALESCE(SUM(ch_chk = '1'), 0) FROM {chTbl} WHERE ch_gdauto = @p0 AND ch_gubun = @p1 AND ch_dc <> '1'",
                                     WSREC.DBDir, gdAuto, g)
-                    total = CInt(Val(Dtrim(c.Rows(0)(0))))
-                    checked = CInt(Val(Dtrim(c.Rows(0)(1))))
+                    total = CInt(Val(TrimStr(c.Rows(0)(0))))
+                    checked = CInt(Val(TrimStr(c.Rows(0)(1))))
                     Dim okChk = If(checked = 0, "0", If(checked = total, "2", "1"))
                     Dim chk = If(checked > 0, "1", "0")
                     If stampTime Then
@@ -151,12 +151,12 @@ Namespace cspModCommon
             Dim d = Left(NumFormat(Trim(If(ymd, ""))), 8)
             If d = "" Then d = Date.Today.ToString("yyyyMMdd")
             Dim row = table.Rows.Cast(Of DataRow)().
-                Where(Function(r) Dtrim(r("er_chart")) = Trim(If(chart, "")) AndAlso Dtrim(r("er_ymd")) <= d AndAlso
-                                  Dtrim(r("er_formname")).IndexOf(Trim(formName), StringComparison.OrdinalIgnoreCase) >= 0).
-                OrderByDescending(Function(r) Dtrim(r("er_ymd"))).ThenByDescending(Function(r) Dtrim(r("er_indate"))).FirstOrDefault()
+                Where(Function(r) TrimStr(r("er_chart")) = Trim(If(chart, "")) AndAlso TrimStr(r("er_ymd")) <= d AndAlso
+                                  TrimStr(r("er_formname")).IndexOf(Trim(formName), StringComparison.OrdinalIgnoreCase) >= 0).
+                OrderByDescending(Function(r) TrimStr(r("er_ymd"))).ThenByDescending(Function(r) TrimStr(r("er_indate"))).FirstOrDefault()
             If row Is Nothing Then Return
-            Dim ry = Dtrim(row("er_ymd"))
-            Dim m = Regex.Match(Dtrim(row("er_text")), "-?\d+(\.\d+)?")
+            Dim ry = TrimStr(row("er_ymd"))
+            Dim m = Regex.Match(TrimStr(row("er_text")), "-?\d+(\.\d+)?")
             score = If(m.Success, Val(m.Value), 0)
             Dim wd As Date
             If Date.TryParseExact(ry, "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, wd) Then

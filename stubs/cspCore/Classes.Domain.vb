@@ -73,7 +73,7 @@ Namespace cspModCommon
         Public Shared Function getBshData(chart As String, ymd As String, column As String, Optional unused As String = "") As String
             Dim d = SqlStr(Left(NumFormat(ymd), 8))
             Dim dt = My_SELECT(myCon, $"SELECT {column} FROM bsh WHERE bsh_chart = '{SqlStr(chart)}' AND bsh_ymd <= '{d}' ORDER BY bsh_ymd DESC LIMIT 1", WSREC.DBDir)
-            Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+            Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
         End Function
 
         ''' <summary>The bed code of <paramref name="chart"/> on <paramref name="ymd"/> (bed history, else the stay).</summary>
@@ -97,7 +97,7 @@ Namespace cspModCommon
         ''' <summary>The wards of nursing station <paramref name="station"/> (table bsbase, index 2).</summary>
         Public Shared Function getWards(station As String) As List(Of String)
             Return SelectP("SELECT bsb_ward FROM bsbase WHERE bsb_index = '2' AND bsb_station = @p0 ORDER BY bsb_ward", WSREC.DBDir, If(station, "")).
-                Rows.Cast(Of DataRow)().Select(Function(r) Dtrim(r(0))).ToList()
+                Rows.Cast(Of DataRow)().Select(Function(r) TrimStr(r(0))).ToList()
         End Function
     End Class
 
@@ -112,8 +112,8 @@ Namespace cspModCommon
         End Function
 
         Private Shared Function StatusText(r As DataRow) As String
-            Dim s = Dtrim(r("pst_status"))
-            Return If(s = "2", "청구 마감된 기록입니다.", "작성 완료된 기록입니다.") & $" ({Dtrim(r("pst_user"))} {sFormat(Left(Dtrim(r("pst_date")), 8), "0000-00-00")})"
+            Dim s = TrimStr(r("pst_status"))
+            Return If(s = "2", "청구 마감된 기록입니다.", "작성 완료된 기록입니다.") & $" ({TrimStr(r("pst_user"))} {sFormat(Left(TrimStr(r("pst_date")), 8), "0000-00-00")})"
         End Function
 
         ''' <summary>(True, why) when the record of the chart/day is closed; (False, "") when it may be changed.</summary>
@@ -150,7 +150,7 @@ Namespace cspModCommon
                     Dim e = If(eymd, symd)
                     For Each r As DataRow In SelectP("SELECT pst_saup, pst_chart, pst_ymd FROM pstatus WHERE pst_ymd BETWEEN @p0 AND @p1 " &
                                                      "AND pst_status <> '' AND pst_status <> '0'", WSREC.DBDir, If(symd, ""), If(e, "")).Rows
-                        _closed.Add($"{Dtrim(r(0))}|{Dtrim(r(1))}|{Dtrim(r(2))}")
+                        _closed.Add($"{TrimStr(r(0))}|{TrimStr(r(1))}|{TrimStr(r(2))}")
                     Next
                 Catch ex As Exception
                     ErrLog2("PStatusData.Complete: " & ex.Message)
@@ -206,7 +206,7 @@ Namespace cspModCommon
                     Case Else
                         dt = SelectP("SELECT cc_myung FROM cc WHERE cc_gubun = @p0 AND cc_bunryu = @p1 AND cc_etc2 = @p2 AND cc_etc3 = @p3 AND cc_code = '00' LIMIT 1", WSREC.DBDir, gubun, If(parent1, ""), If(parent2, ""), If(code, ""))
                 End Select
-                Return If(dt.Rows.Count = 0, If(code, ""), Dtrim(dt.Rows(0)(0)))
+                Return If(dt.Rows.Count = 0, If(code, ""), TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("clsKicho.getGroupBaseName: " & ex.Message)
                 Return If(code, "")

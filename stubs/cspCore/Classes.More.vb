@@ -47,8 +47,8 @@ Namespace cspModCommon
             Public Sub New(Optional ymd As String = "")
                 Try
                     For Each r As DataRow In My_SELECT(myCon, "SELECT bc_gubun, bc_secode, bc_etc2 FROM besikcode", WSREC.DBDir).Rows
-                        Dim c = Dtrim(r("bc_etc2"))
-                        If c <> "" Then _colors(Dtrim(r("bc_secode"))) = ColorFromArgb_Str(c)
+                        Dim c = TrimStr(r("bc_etc2"))
+                        If c <> "" Then _colors(TrimStr(r("bc_secode"))) = ColorFromArgb_Str(c)
                     Next
                 Catch ex As Exception
                     ErrLog2("BesikCodeData.Display: " & ex.Message)
@@ -79,9 +79,9 @@ Namespace cspModCommon
         Friend Shared Function ReadRows(chart As String) As List(Of KcModel)
             Dim list As New List(Of KcModel)
             For Each r As DataRow In SelectP("SELECT * FROM kc WHERE kc_chart = @p0 ORDER BY kc_ymd DESC, kc_kctime DESC", WSREC.DBDir, If(chart, "")).Rows
-                Dim m As New KcModel With {.chart = Dtrim(r("kc_chart")), .ymd = Dtrim(r("kc_ymd")), .kctime = Dtrim(r("kc_kctime")), .username = Dtrim(r("kc_username"))}
+                Dim m As New KcModel With {.chart = TrimStr(r("kc_chart")), .ymd = TrimStr(r("kc_ymd")), .kctime = TrimStr(r("kc_kctime")), .username = TrimStr(r("kc_username"))}
                 For i = 1 To 10
-                    m.Values(i) = Dtrim(r("kc_" & i))
+                    m.Values(i) = TrimStr(r("kc_" & i))
                 Next
                 list.Add(m)
             Next

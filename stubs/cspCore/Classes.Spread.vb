@@ -182,7 +182,7 @@ Namespace cspModCommon
         Private Function WeCodes() As IEnumerable(Of String)
             Try
                 Return SelectP("SELECT lb_code, lb_myung FROM labbase WHERE lb_index = 'S' AND lb_gubun = '0' ORDER BY lb_code", WSREC.DBDir).
-                    Rows.Cast(Of DataRow)().Select(Function(r) $"{Dtrim(r(0))} {Dtrim(r(1))}").ToList()
+                    Rows.Cast(Of DataRow)().Select(Function(r) $"{TrimStr(r(0))} {TrimStr(r(1))}").ToList()
             Catch ex As Exception
                 ErrLog2("Event_SpreadCodeSearch.WeCodes: " & ex.Message)
                 Return New String() {}
@@ -278,11 +278,11 @@ Namespace cspModCommon
                                  "FROM ys WHERE ys_code = @p0 LIMIT 1", WSREC.DBDir, If(code, ""), day)
                 If dt.Rows.Count = 0 Then Return d
                 Dim r = dt.Rows(0)
-                Dim jungji = Dtrim(r("ys_jungji"))
+                Dim jungji = TrimStr(r("ys_jungji"))
                 If jungji <> "" AndAlso jungji <= day Then Return d
-                d.Code = Dtrim(r("ys_code"))
-                d.Myung = If(Dtrim(r("kormyung")) <> "", Dtrim(r("kormyung")), Dtrim(r("ys_myung")))
-                d.Gu = Dtrim(r("ys_yakgu"))
+                d.Code = TrimStr(r("ys_code"))
+                d.Myung = If(TrimStr(r("kormyung")) <> "", TrimStr(r("kormyung")), TrimStr(r("ys_myung")))
+                d.Gu = TrimStr(r("ys_yakgu"))
             Catch ex As Exception
                 ErrLog2("Event_SpreadCodeSearch.YsCheck: " & ex.Message)
             End Try

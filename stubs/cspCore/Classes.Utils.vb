@@ -66,7 +66,7 @@ Namespace cspModCommon
             Dim dt = SelectP("SELECT COLUMN_TYPE FROM information_schema.COLUMNS WHERE TABLE_SCHEMA = @p0 AND TABLE_NAME = @p1 AND COLUMN_NAME = @p2",
                              "", dbName, table, column)
             If dt.Rows.Count = 0 Then Return False
-            Return String.Equals(Dtrim(dt.Rows(0)(0)).Replace(" ", ""), If(columnType, "").Replace(" ", ""), StringComparison.OrdinalIgnoreCase)
+            Return String.Equals(TrimStr(dt.Rows(0)(0)).Replace(" ", ""), If(columnType, "").Replace(" ", ""), StringComparison.OrdinalIgnoreCase)
         End Function
 
         ''' <summary>The AUTO_INCREMENT id of the last INSERT on the shared connection.</summary>

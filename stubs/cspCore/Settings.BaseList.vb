@@ -43,7 +43,7 @@ Namespace cspModCommon
             Dim r = ""
             Try
                 Dim dt = SelectP($"SELECT {column} FROM baselist WHERE bl_gubun = @p0 AND bl_code = @p1 LIMIT 1", WSREC.DBDir, group, name)
-                If dt.Rows.Count > 0 Then r = Dtrim(dt.Rows(0)(0))
+                If dt.Rows.Count > 0 Then r = TrimStr(dt.Rows(0)(0))
             Catch ex As Exception
                 ErrLog2("BaseListOptions.Text: " & ex.Message)
             End Try
@@ -58,7 +58,7 @@ Namespace cspModCommon
             Dim d As New Dictionary(Of String, String)
             Try
                 For Each r As DataRow In SelectP("SELECT bl_code, bl_myung FROM baselist WHERE bl_gubun = @p0 ORDER BY bl_code", WSREC.DBDir, group).Rows
-                    d(Dtrim(r(0))) = Dtrim(r(1))
+                    d(TrimStr(r(0))) = TrimStr(r(1))
                 Next
             Catch ex As Exception
                 ErrLog2("BaseListOptions.Items: " & ex.Message)

@@ -43,9 +43,9 @@ Namespace cspModCommon
                                  WSREC.DBDir, g)
                 Dim byNo As New Dictionary(Of Integer, String)
                 For Each r As DataRow In dt.Rows
-                    Dim code = Dtrim(r("kt_code"))
+                    Dim code = TrimStr(r("kt_code"))
                     If code.Length <> 4 OrElse Not IsNumeric(Right(code, 2)) Then Continue For
-                    byNo(CInt(Right(code, 2))) = Dtrim(r("kt_myung"))
+                    byNo(CInt(Right(code, 2))) = TrimStr(r("kt_myung"))
                 Next
                 If byNo.Count = 0 Then Return New String() {}
                 Dim arr(byNo.Keys.Max()) As String
@@ -72,7 +72,7 @@ Namespace cspModCommon
                                  WSREC.DBDir, Trim(If(chart, "")), PStateGroupName, Left(NumFormat(Trim(If(ibymd, ""))), 8), d)
                 Dim named As New HashSet(Of String)
                 If dt.Rows.Count > 0 Then
-                    For Each part In Dtrim(dt.Rows(0)(0)).Split({","c, vbCr(0), vbLf(0), "/"c}, StringSplitOptions.RemoveEmptyEntries)
+                    For Each part In TrimStr(dt.Rows(0)(0)).Split({","c, vbCr(0), vbLf(0), "/"c}, StringSplitOptions.RemoveEmptyEntries)
                         If Trim(part) <> "" Then named.Add(Trim(part))
                     Next
                 End If

@@ -54,7 +54,7 @@ Namespace cspModCommon
         Public Function bsBaseNameSeek(ByVal index As Object, ByVal code As String) As String
             Try
                 Dim dt = SelectP("SELECT bsb_stationname FROM bsbase WHERE bsb_index = @p0 AND bsb_station = @p1 LIMIT 1", WSREC.DBDir, If(index, "").ToString(), If(code, ""))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("bsBaseNameSeek: " & ex.Message)
                 Return ""

@@ -160,7 +160,7 @@ Namespace cspModCommon
         ' ---- ward / room ------------------------------------------------------------------------
         ''' <summary>The ward (part 0: the first 3 characters) or the room (part 1: the rest) of a bed code.</summary>
         Public Function Bstrim(ByVal bsCode As Object, ByVal part As Integer) As String
-            Dim s = Dtrim(bsCode).Replace("-", "")
+            Dim s = TrimStr(bsCode).Replace("-", "")
             If part = 0 Then Return Left(s, 3)
             Return If(s.Length > 3, s.Substring(3).Trim(), "")
         End Function
@@ -180,13 +180,13 @@ Namespace cspModCommon
                 Dim d = Left(NumFormat(Dtrim(ymd)), 8)
                 If d = "" Then d = Date.Today.ToString("yyyyMMdd")
                 Dim dt = SelectP("SELECT wb_myung, wb_memo FROM wjbunryu WHERE wb_chart = @p0 AND (wb_symd = '' OR wb_symd <= @p1) " &
-                                 "AND (wb_eymd = '' OR wb_eymd >= @p1) ORDER BY wb_symd", WSREC.DBDir, Dtrim(chart), d)
+                                 "AND (wb_eymd = '' OR wb_eymd >= @p1) ORDER BY wb_symd", WSREC.DBDir, TrimStr(chart), d)
                 If dt.Rows.Count = 0 Then Return
                 Dim sb As New StringBuilder()
                 For Each r As DataRow In dt.Rows
-                    sb.AppendLine($"[{Dtrim(r("wb_myung"))}] {Dtrim(r("wb_memo"))}".TrimEnd())
+                    sb.AppendLine($"[{TrimStr(r("wb_myung"))}] {TrimStr(r("wb_memo"))}".TrimEnd())
                 Next
-                Msg(sb.ToString(), MessageBoxButtons.OK, 2, $"수진자 분류 ({Dtrim(chart)})")
+                Msg(sb.ToString(), MessageBoxButtons.OK, 2, $"수진자 분류 ({TrimStr(chart)})")
             Catch ex As Exception
                 ErrLog2("PopUp_WjBunryu: " & ex.Message)
             End Try

@@ -231,7 +231,7 @@ Namespace cspModCommon
             su.DBDir = dbName
             WSREC = su
             Dim kt = My_SELECT(con, "SELECT * FROM kwasurec ORDER BY saup", dbName)
-            Dim count = If(kt.Rows.Count = 0, 1, kt.Rows.Cast(Of DataRow)().Max(Function(r) CInt(Val(Dtrim(r("saup"))))) + 1)
+            Dim count = If(kt.Rows.Count = 0, 1, kt.Rows.Cast(Of DataRow)().Max(Function(r) CInt(Val(TrimStr(r("saup"))))) + 1)
             Dim arr(Math.Max(count, 2) - 1) As KwaSuRec
             For i = 0 To arr.Length - 1
                 Dim k As Object = New KwaSuRec()
@@ -241,10 +241,10 @@ Namespace cspModCommon
                 arr(i) = CType(k, KwaSuRec)
             Next
             For Each r As DataRow In kt.Rows
-                Dim i = CInt(Val(Dtrim(r("saup"))))
+                Dim i = CInt(Val(TrimStr(r("saup"))))
                 Dim k As Object = arr(i)
                 For Each f In GetType(KwaSuRec).GetFields()
-                    If kt.Columns.Contains(f.Name) Then k = DapperMapper.SetMember(k, f, Dtrim(r(f.Name)))
+                    If kt.Columns.Contains(f.Name) Then k = DapperMapper.SetMember(k, f, TrimStr(r(f.Name)))
                 Next
                 arr(i) = CType(k, KwaSuRec)
             Next

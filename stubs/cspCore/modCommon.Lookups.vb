@@ -26,7 +26,7 @@ Namespace cspModCommon
 
         Private Function RowText(r As DataRow, name As String) As String
             If r Is Nothing OrElse Not r.Table.Columns.Contains(name) Then Return ""
-            Return Dtrim(r(name))
+            Return TrimStr(r(name))
         End Function
 
         ''' <summary>The name (doctor_myung) of doctor <paramref name="jinchal"/> on <paramref name="ymd"/>; "" if unknown.</summary>
@@ -106,7 +106,7 @@ Namespace cspModCommon
         Private Function CodeGroup(groupName As String) As String
             If groupName.Length = 2 AndAlso IsNumeric(groupName) Then Return groupName
             Dim dt = SelectP("SELECT kt_code FROM kt WHERE RIGHT(kt_code, 2) = '00' AND kt_myung = @p0 ORDER BY kt_code LIMIT 1", WSREC.DBDir, groupName)
-            Return If(dt.Rows.Count = 0, "", Left(Dtrim(dt.Rows(0)(0)), 2))
+            Return If(dt.Rows.Count = 0, "", Left(TrimStr(dt.Rows(0)(0)), 2))
         End Function
 
         ''' <summary>The name of code <paramref name="code"/> in code group <paramref name="groupName"/> (e.g. "유형");
@@ -119,7 +119,7 @@ Namespace cspModCommon
                 Dim g = CodeGroup(Trim(If(groupName, "")))
                 If g <> "" Then
                     Dim dt = SelectP("SELECT kt_myung FROM kt WHERE kt_code = @p0", WSREC.DBDir, g & c)
-                    If dt.Rows.Count > 0 Then Return Dtrim(dt.Rows(0)(0))
+                    If dt.Rows.Count > 0 Then Return TrimStr(dt.Rows(0)(0))
                 End If
             Catch ex As Exception
                 ErrLog2("CodeMyungSeek: " & ex.Message)
@@ -133,7 +133,7 @@ Namespace cspModCommon
             If k = "" Then Return ""
             Try
                 Dim dt = SelectP("SELECT kt_myung FROM kt WHERE kt_code = @p0", WSREC.DBDir, "16" & Right("00" & k, 2))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("KwamokNameSeek: " & ex.Message)
                 Return ""
@@ -151,7 +151,7 @@ Namespace cspModCommon
             Try
                 Dim dt = SelectP("SELECT " & Decryptsql("wj_jumin", "wj_jumin") & ", wj_enctype FROM wj WHERE wj_chart = @p0", WSREC.DBDir, Trim(If(chart, "").ToString()))
                 If dt.Rows.Count = 0 Then Return ""
-                Return DecryptValue(Dtrim(dt.Rows(0)("wj_jumin")), Dtrim(dt.Rows(0)("wj_enctype")))
+                Return DecryptValue(TrimStr(dt.Rows(0)("wj_jumin")), TrimStr(dt.Rows(0)("wj_enctype")))
             Catch ex As Exception
                 ErrLog2("wjJuminSeek: " & ex.Message)
                 Return ""
@@ -162,7 +162,7 @@ Namespace cspModCommon
         Public Function cSunameSeek(ByVal chart As Object) As String
             Try
                 Dim dt = SelectP("SELECT wj_suname FROM wj WHERE wj_chart = @p0", WSREC.DBDir, Trim(If(chart, "").ToString()))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("cSunameSeek: " & ex.Message)
                 Return ""
@@ -245,7 +245,7 @@ Namespace cspModCommon
         Public Function ServerSetupRead(ByVal saup As Object, ByVal no As String) As String
             Try
                 Dim dt = SelectP("SELECT su_value FROM setup WHERE su_kwamok = @p0 AND su_no = @p1", WSREC.DBDir, Trim(If(saup, "").ToString()), no)
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("ServerSetupRead: " & ex.Message)
                 Return ""

@@ -88,8 +88,8 @@ Namespace cspModCommon
         ''' <summary>The name of user <paramref name="userId"/> (table member); "" if unknown.</summary>
         Public Function userNameSeek(ByVal userId As Object) As String
             Try
-                Dim dt = SelectP("SELECT user_name FROM member WHERE user_id = @p0", WSREC.DBDir, Dtrim(userId))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Dim dt = SelectP("SELECT user_name FROM member WHERE user_id = @p0", WSREC.DBDir, TrimStr(userId))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("userNameSeek: " & ex.Message)
                 Return ""
@@ -243,8 +243,8 @@ Namespace cspModCommon
         ''' <summary>The ingredient (ys_sungbun) of drug <paramref name="code"/>.</summary>
         Public Shared Function hyakjaeSungbunSeek(code As Object, Optional unused As String = "") As String
             Try
-                Dim dt = SelectP("SELECT ys_sungbun FROM ys WHERE ys_code = @p0 LIMIT 1", WSREC.DBDir, Dtrim(code))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Dim dt = SelectP("SELECT ys_sungbun FROM ys WHERE ys_code = @p0 LIMIT 1", WSREC.DBDir, TrimStr(code))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("hyakjaeSungbunSeek: " & ex.Message)
                 Return ""
@@ -253,7 +253,7 @@ Namespace cspModCommon
 
         ''' <summary>True when <paramref name="code"/> is an HbA1c test (baselist group HBA1C).</summary>
         Public Shared Function isHBA1C(code As Object) As Boolean
-            Return clsBaseList.Exists("HBA1C", Dtrim(code))
+            Return clsBaseList.Exists("HBA1C", TrimStr(code))
         End Function
     End Class
 

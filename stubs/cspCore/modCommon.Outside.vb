@@ -85,12 +85,12 @@ Namespace cspModCommon
         ''' <summary>The name of doctor <paramref name="codeOrName"/> on <paramref name="ymd"/>; his licence number goes to <paramref name="meonheo"/>.</summary>
         Public Function doctorMeonheoSeek(ByVal codeOrName As Object, ByVal ymd As Object, ByRef meonheo As String) As String
             Dim name = doctorNameSeek(codeOrName, ymd, meonheo)
-            Return If(name = "", Dtrim(codeOrName), name)
+            Return If(name = "", TrimStr(codeOrName), name)
         End Function
 
         ''' <summary>The bed code of patient <paramref name="chart"/> on the day (the last of the dates given).</summary>
         Public Function bsCodeSeek(ByVal ParamArray args As Object()) As String
-            Dim a = args.Where(Function(x) Not TypeOf x Is MySqlConnection).Select(Function(x) Dtrim(x)).ToList()
+            Dim a = args.Where(Function(x) Not TypeOf x Is MySqlConnection).Select(Function(x) TrimStr(x)).ToList()
             If a.Count = 0 Then Return ""
             Dim chart = a(0)
             Dim ymd = a.Skip(1).LastOrDefault(Function(x) NumFormat(x).Length = 8)
@@ -100,8 +100,8 @@ Namespace cspModCommon
         ''' <summary>The post code of patient <paramref name="chart"/> (table wj).</summary>
         Public Function injukPostSeek(ByVal con As MySqlConnection, ByVal chart As Object, Optional ByVal juso As Object = "") As String
             Try
-                Dim dt = SelectP("SELECT wj_post FROM wj WHERE wj_chart = @p0", WSREC.DBDir, Dtrim(chart))
-                Return If(dt.Rows.Count = 0, "", Dtrim(dt.Rows(0)(0)))
+                Dim dt = SelectP("SELECT wj_post FROM wj WHERE wj_chart = @p0", WSREC.DBDir, TrimStr(chart))
+                Return If(dt.Rows.Count = 0, "", TrimStr(dt.Rows(0)(0)))
             Catch ex As Exception
                 ErrLog2("injukPostSeek: " & ex.Message)
                 Return ""
@@ -129,7 +129,7 @@ Namespace cspModCommon
 
         ''' <summary>The 사업장 of doctor <paramref name="jinchal"/> on <paramref name="ymd"/> (table doctor).</summary>
         Public Function DoctorSaupSeek3(ByVal jinchal As Object, ByVal ymd As Object) As String
-            Return DoctorData.GetSaup(Dtrim(jinchal), Dtrim(ymd))
+            Return DoctorData.GetSaup(TrimStr(jinchal), TrimStr(ymd))
         End Function
 
         ''' <summary>Switches the control's input to Hangul.</summary>

@@ -166,8 +166,15 @@ Namespace cspModCommon
             Return str
         End Function
 
-        ''' <summary>A value trimmed to a string ("" for Nothing/DBNull).</summary>
+        ''' <summary>A date yyyyMMdd as yyyy-MM-dd; any other value trimmed to a string ("" for Nothing/DBNull).</summary>
         Public Function Dtrim(ByVal value As Object) As String
+            Dim s = TrimStr(value)
+            If s.Length = 8 AndAlso NumFormat(s) = s Then Return s.Insert(6, "-").Insert(4, "-")
+            Return s
+        End Function
+
+        ''' <summary>A value trimmed to a string ("" for Nothing/DBNull).</summary>
+        Friend Function TrimStr(ByVal value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             Return value.ToString().Trim()
         End Function

@@ -37,7 +37,7 @@ Namespace cspModCommon
 
         Private Function Cell(dt As DataTable, col As String) As String
             If dt Is Nothing OrElse dt.Rows.Count = 0 OrElse Not dt.Columns.Contains(col) Then Return ""
-            Return Dtrim(dt.Rows(0)(col))
+            Return TrimStr(dt.Rows(0)(col))
         End Function
 
         Private Function Flag(value As String) As String
