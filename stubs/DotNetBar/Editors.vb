@@ -284,7 +284,9 @@ Namespace DevComponents.Editors.DateTimeAdv
 
         Private Sub SyncCustomButton()
             If _customButton Is Nothing AndAlso _custom.Visible Then
-                _customButton = New Button With {.Dock = DockStyle.Right, .Width = 22, .FlatStyle = FlatStyle.Flat, .TabStop = False}
+                ' Beside the picker's calendar button, not over it.
+                _customButton = New Button With {.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Right, .FlatStyle = FlatStyle.Flat, .TabStop = False}
+                _customButton.SetBounds(ClientSize.Width - CalendarButtonWidth - 22, 0, 22, ClientSize.Height)
                 _customButton.FlatAppearance.BorderSize = 0
                 AddHandler _customButton.Click, Sub() RaiseEvent ButtonCustomClick(Me, EventArgs.Empty)
                 Controls.Add(_customButton)
@@ -293,6 +295,29 @@ Namespace DevComponents.Editors.DateTimeAdv
                 _customButton.Visible = _custom.Visible
                 _customButton.Text = _custom.Caption
             End If
+        End Sub
+
+        ''' <summary>Width of the picker's calendar button at the right edge.</summary>
+        Private Shared ReadOnly Property CalendarButtonWidth As Integer
+            Get
+                Return SystemInformation.VerticalScrollBarWidth + 2
+            End Get
+        End Property
+
+        ' An empty input takes the present time as the user opens its calendar (its button or F4) or types a digit;
+        ' the typing goes on in the first part.
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            If _empty AndAlso e.Button = MouseButtons.Left AndAlso e.X >= ClientSize.Width - CalendarButtonWidth Then Value = Date.Now
+            MyBase.OnMouseDown(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+            If _empty AndAlso Not IsInputReadOnly AndAlso ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse
+                                                       (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9) OrElse e.KeyCode = Keys.F4) Then
+                Value = Date.Now
+                MyBase.OnKeyDown(New KeyEventArgs(Keys.Right))
+            End If
+            MyBase.OnKeyDown(e)
         End Sub
 
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)

@@ -259,7 +259,12 @@ Namespace cspModCommon
         Public Property spongecount As String
         Public Property stime As String
         Public Property suname As String
-        Public Property SusulList As List(Of String)
+        ''' <summary>The operation names: the lines of susulmyung.</summary>
+        Public ReadOnly Property SusulList As List(Of String)
+            Get
+                Return Split(Replace(If(susulmyung, ""), vbCr, ""), vbLf).Where(Function(x) x <> "").ToList()
+            End Get
+        End Property
         Public Property susulmyung As String
         Public Property susulposition As String
         Public Property susulpositionname As String
@@ -278,7 +283,7 @@ Namespace cspModCommon
     End Class
 
     ''' <summary>A row of table os.</summary>
-    Partial Public Class OperationSubModel
+    Partial Public Structure OperationSubModel
         Public Property anestheDate As String
         Public Property anestheEndDate As String
         Public Property anestheMethod As String
@@ -307,7 +312,7 @@ Namespace cspModCommon
         Public Property spongeCount As String
         Public Property startDate As String
         Public Property surgeon As String
-    End Class
+    End Structure
 
     ''' <summary>A row of table ps.</summary>
     Partial Public Class PtScheduleModel
