@@ -21,7 +21,10 @@ Namespace cspModCommon
             Return " AND 1 = 0 "
         End Function
 
-        ''' <summary>Opens the EMR viewer (cspEMRManagement.dll) for the patient when the user may read the records.</summary>
+        Private Shared _viewer As Form
+
+        ''' <summary>Shows the EMR viewer (cspEMRManagement.dll) for the patient when the user may read the records: one
+        ''' viewer, the one opened before giving way to the patient now loaded.</summary>
         Public Shared Sub EMRViewerLoad(usr As clsVarSetup.userRecord, chart As String, Optional arg3 As Object = Nothing, Optional arg4 As Boolean = True,
                                         Optional arg5 As Object = Nothing, Optional ymd As String = "", Optional arg7 As Object = Nothing, Optional weibgu As String = "")
             If Not CanReading(usr, chart, weibgu, ymd) Then
@@ -29,7 +32,10 @@ Namespace cspModCommon
                 Return
             End If
             Try
+                If _viewer IsNot Nothing AndAlso Not _viewer.IsDisposed Then _viewer.Close()
+                Dim before = Application.OpenForms.Cast(Of Form)().ToList()
                 DllReflection("cspEMRManagement.dll", "clsEMRManagement").EMRViewer(Nothing, usr, chart, If(ymd, ""))
+                _viewer = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f))
             Catch ex As Exception
                 ErrLog2("cls열람.EMRViewerLoad: " & ex.Message)
                 Msg("EMR 뷰어를 열 수 없습니다." & vbCrLf & ex.Message, MessageBoxButtons.OK, 3, "")
