@@ -366,7 +366,7 @@ Partial Public Class GallevelForm
                     '코드를 찾았으면
                     sprDataADD(Row, False)
                 End If
-                pBar.Value = Int(Row / 100 * (.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1) / 100)
+                pBar.Value = Int(Row * 100 / (.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1))
             Next
         End With
 
