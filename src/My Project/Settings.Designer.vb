@@ -222,6 +222,51 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_SeegeneServer() As String
+            Get
+                Return CType(Me("Gumsa_SeegeneServer"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_SinwonServer() As String
+            Get
+                Return CType(Me("Gumsa_SinwonServer"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_SmlOrderServer() As String
+            Get
+                Return CType(Me("Gumsa_SmlOrderServer"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_SmlResultServer() As String
+            Get
+                Return CType(Me("Gumsa_SmlResultServer"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_SqLabServer() As String
+            Get
+                Return CType(Me("Gumsa_SqLabServer"), String)
+            End Get
+        End Property
+
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("0")>
@@ -232,6 +277,24 @@ Namespace My
             Set(value As Integer)
                 Me("Gumsa_Weibgu") = value
             End Set
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_WunkyungServer() As String
+            Get
+                Return CType(Me("Gumsa_WunkyungServer"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
+        Public ReadOnly Property Gumsa_YujinServer() As String
+            Get
+                Return CType(Me("Gumsa_YujinServer"), String)
+            End Get
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
