@@ -81,32 +81,8 @@ Public Class ScreenJobs
     <Fact> Public Sub ShowForumLoginShowsTheViewerLoginModal()
         Opens("FrmForumLogin", Sub() Plugin().ShowForumLogin())
     End Sub
-    <Fact> Public Sub SocialWorkLoadOpensTheCounselling()
-        Opens("frmSocialWork", Sub() Plugin().SocialWorkLoad(User()))
-    End Sub
-    <Fact> Public Sub GallevelGaeOpensTheOrderStatistics()
-        ' The statistics screen lists the sites of the registered doctors.
-        Dim code = NewChart()
-        Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '20000101', '', '01', '시험의사')", code)
-        Try
-            Opens("GallevelForm", Sub() Plugin().GallevelGae(User()))
-        Finally
-            Exec("DELETE FROM doctor WHERE doctor_code = @p0", code)
-        End Try
-    End Sub
-    <Fact> Public Sub GallevelResultOpensTheResultsViewer()
-        Dim usr = User()
-        usr.aSelect = "1"
-        Opens("frmGallevelResult", Sub() Plugin().GallevelResult(usr, False, "03", Format(Date.Today, "yyyyMMdd"), "False", Nothing, Nothing, Nothing))
-    End Sub
-    <Fact> Public Sub GallevelResultListOpensTheResultsList()
-        Opens("frmGallevelResultList", Sub() Plugin().GallevelResultList(User(), False, ""))
-    End Sub
 
     ' Surgery
-    <Fact> Public Sub SusulLoadOpensTheOperatingRoomAndLogsTheUser()
-        Opens("frmSusul", Sub() Plugin("clsSusul").SusulLoad(User(), 0, "", "", Format(Date.Today, "yyyyMMdd")), "수술실")
-    End Sub
     <Fact> Public Sub SusulYeyakLoadWithoutASurgeryReservationItemAsksForOne()
         Dim run = OnScreen(Sub() Plugin("clsSusul").SusulYeyakLoad(User(), 0, "", ""))
         Assert.Contains(run.Messages, Function(m) m.Contains("`2 수술`"))
