@@ -276,6 +276,32 @@ Public Class ResultJobs
         End Try
     End Sub
 
+    ' Picking by condition walks the whole code list with a progress bar of 100 steps: a list of over a thousand codes
+    ' still loads the condition's codes.
+    <Fact>
+    Public Sub GallevelGaePicksTheConditionsCodesFromALongCodeList()
+        Start()
+        Dim prefix = "L" & Right(NewChart(), 5), doctor = "D" & Right(prefix, 3)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
+            Exec("INSERT INTO yj (ys_code, jk_kormyung, ys_hcode, ys_mcode) SELECT CONCAT(@p0, LPAD(seq, 4, '0')), '시험처치', '13', '01' FROM seq_1_to_1100", prefix)
+            Exec("INSERT INTO yj (ys_code, jk_kormyung, ys_hcode, ys_mcode) VALUES (@p0, '시험내복약', '03', '01')", prefix & "M")
+            Dim picked As String() = Nothing
+            OnScreen(Sub()
+                         Plugin().GallevelGae(User())
+                         Dim f = Screen("GallevelForm")
+                         Ctl(f, "cmbJogun").SelectedIndex = 1
+                         Dim codes = CType(Ctl(f, "CodeGrid"), FpSpread).Sheets(0)
+                         picked = Enumerable.Range(0, codes.RowCount).Select(Function(r) Trim(codes.Cells(r, 0).Text)).Where(Function(c) c <> "").ToArray()
+                     End Sub)
+            Assert.Contains(prefix & "M", picked)
+            Assert.DoesNotContain(prefix & "0001", picked)
+        Finally
+            Exec("DELETE FROM yj WHERE ys_code LIKE @p0", prefix & "%")
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", doctor)
+        End Try
+    End Sub
+
     ' The patient search lists the patients matching the words; the one picked comes back with the type of his last visit.
     <Fact>
     Public Sub ShowSearchPatientHandsBackThePatientPicked()
