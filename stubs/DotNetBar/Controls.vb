@@ -559,7 +559,7 @@ Namespace DevComponents.DotNetBar.Controls
 
         Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
             MyBase.OnCheckStateChanged(e)
-            RaiseEvent CheckValueChanged(Me, EventArgs.Empty)
+            ReportCheckValue()
         End Sub
 
         Protected Overrides Sub OnCheckedChanged(e As EventArgs)
@@ -570,6 +570,15 @@ Namespace DevComponents.DotNetBar.Controls
                 Next
             End If
             MyBase.OnCheckedChanged(e)
+            ReportCheckValue()
+        End Sub
+
+        ' CheckValueChanged once for each new state: Mono's Checked raises CheckedChanged only, .NET's raises both events.
+        Private _reported As CheckState
+        Private Sub ReportCheckValue()
+            If CheckState = _reported Then Return
+            _reported = CheckState
+            RaiseEvent CheckValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>Paints the box (a round one in the RadioButton style) and the text after it.</summary>

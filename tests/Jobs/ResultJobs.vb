@@ -151,13 +151,14 @@ Public Class ResultJobs
             usr.aSelect = "1"
             Dim jr As New cspCalculateStructure.clsCalculateStructure.jrRecord With {.Chart = chart, .Saup = "01", .Ymd = Ymd, .Sex = "M", .birthDay = "19700101", .Suname = "결과", .Weibgu = "1", .Yuhyung = "04", .Jinchal = "J1"}
             Dim wj As New cspCalculateStructure.clsCalculateStructure.wjtRecord With {.Chart = chart, .Suname = "결과"}
-            Dim byList As String() = Nothing, days As String() = Nothing, byDay As String() = Nothing, outDays As String() = Nothing, issued = 0
+            Dim byList As String() = Nothing, days As String() = Nothing, byDay As String() = Nothing, outDays As String() = Nothing, issued = 0, shown = 0
             OnScreen(Sub()
                          Plugin().GallevelResult(usr, False, "03", Ymd, "False", jr, wj, Nothing)
                          Dim f As Object = Screen("frmGallevelResult")
                          Dim sheets = CType(Ctl(f, "spr_GamsaResult"), FpSpread).Sheets
                          byList = Enumerable.Range(0, sheets(0).RowCount).SelectMany(Function(r) Texts(sheets(0), r)).ToArray()
                          Ctl(f, "opt_Day").Checked = True
+                         shown = CType(Ctl(f, "spr_GamsaResult"), FpSpread).ActiveSheetIndex
                          Ctl(f, "dt_Gsymd").Value = New Date(1999, 3, 1)
                          Ctl(f, "dt_Geymd").Value = New Date(1999, 3, 31)
                          f.mSearch()
@@ -172,6 +173,7 @@ Public Class ResultJobs
                      End Sub)
             Assert.Contains("7.2", byList)
             Assert.DoesNotContain("6.5", byList)
+            Assert.Equal(1, shown)
             Assert.Equal({"1999-03-15", "1999-03-05"}, days)
             Assert.Equal({"7.2", "6.5"}, byDay.Skip(4).ToArray())
             Assert.DoesNotContain("9.9", byDay)
