@@ -377,7 +377,7 @@ Partial Public Class frmSocialWork
             _currentOrder.SGd = gdm
             _currentOrder.OrderLoad(sprOrder.ActiveSheetIndex)
         End If
-        cls열람.EMRViewerLoad(_currentUser, _currentOrder.SGd.chart, Nothing, True, Nothing, _currentOrder.SGd.ymd, Nothing, _currentOrder.SGd.weibgu)
+        cls열람.EMRViewerLoad(_currentUser, chart, Nothing, True, Nothing, ymd, Nothing, _currentOrder.SGd.weibgu)
         PopUp_WjBunryu(chart, ymd)
     End Sub
     Private Sub OrderLoad_SelectedValueChanged()

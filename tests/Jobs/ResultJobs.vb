@@ -80,7 +80,8 @@ Public Class ResultJobs
 
     ' ---- social work ----------------------------------------------------------------------------------------------
 
-    ' Two inpatients loaded in turn share one EMR viewer; two counsellings recorded for the first are listed and printed.
+    ' Two inpatients loaded in turn share one EMR viewer, on the patient loaded last; two counsellings recorded for the
+    ' first are listed and printed.
     <Fact>
     Public Sub SocialWorkLoadOpensPatientsWithOneViewerRecordsAndPrintsTheCounselling()
         Start()
@@ -94,7 +95,7 @@ Public Class ResultJobs
                      "VALUES (@p0, @p1, '19990301', '19990301', '', '01', '04', '0', '0', '2')", it, c)
             Next
             Dim started = Date.Now.AddSeconds(-1)
-            Dim viewers = 0, listed As String() = Nothing
+            Dim viewers = 0, viewed = "", listed As String() = Nothing
             OnScreen(Sub()
                          Plugin().SocialWorkLoad(User())
                          Dim f = Screen("frmSocialWork")
@@ -102,7 +103,9 @@ Public Class ResultJobs
                          For Each c In {c1, c2, c1}
                              Raise(f, "SprIt_CellDoubleClick", it, Click(RowOf(it.Sheets(0), "차트번호", c)))
                          Next
-                         viewers = Application.OpenForms.Cast(Of Form)().Count(Function(v) v.Text = "기록지 열람")
+                         Dim shown = Application.OpenForms.Cast(Of Form)().Where(Function(v) v.Text = "기록지 열람").ToList()
+                         viewers = shown.Count
+                         viewed = AllControls(shown(0)).OfType(Of TextBox)().First(Function(t) Not t.Multiline).Text
                          For Each t In {"첫 상담", "둘째 상담"}
                              Ctl(f, "txtNeyong").Text = t
                              Ctl(f, "btnInsert").PerformClick()
@@ -112,6 +115,7 @@ Public Class ResultJobs
                          Ctl(f, "btnPrint_list").PerformClick()
                      End Sub)
             Assert.Equal(1, viewers)
+            Assert.Equal(c1, viewed)
             Assert.Equal({"첫 상담", "둘째 상담"}, Rows("SELECT cs_neayong FROM counsel WHERE cs_chart = @p0 ORDER BY cs_auto", c1).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
             Assert.Equal(2, listed.Length)
             Dim printed As IO.FileInfo = Nothing
@@ -324,7 +328,7 @@ Public Class ResultJobs
                             timer.Stop()
                             Dim grid = pick.Controls.OfType(Of DataGridView)().First()
                             grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = chart).Cells(0)
-                            AllButtons(pick).OfType(Of Button)().First(Function(b) b.Text = "선택").PerformClick()
+                            AllControls(pick).OfType(Of Button)().First(Function(b) b.Text = "선택").PerformClick()
                         End Sub
                     timer.Start()
                     Dim act As Action(Of (String, String, String)) = Sub(v) chosen = v
@@ -342,10 +346,10 @@ Public Class ResultJobs
         End Try
     End Sub
 
-    Private Shared Iterator Function AllButtons(c As Control) As IEnumerable(Of Control)
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child
-            For Each grand In AllButtons(child)
+            For Each grand In AllControls(child)
                 Yield grand
             Next
         Next
