@@ -15,12 +15,14 @@ Namespace cspDrawPrint
         Private _offY As Single
         Private _font As Drawing.Font = New Drawing.Font("돋움", 9, FontStyle.Regular, GraphicsUnit.Point)
         Private _pen As Drawing.Pen = New Drawing.Pen(Brushes.Black, 1)
+        Private _textInPoints As Boolean
 
         ''' <summary>Lays the page of e out as nCols columns by nRows rows; offX/offY shift
         ''' everything (in 1/100 inch).</summary>
         Public Sub Set_Position(e As PrintPageEventArgs, nCols As Single, nRows As Single,
                                 Optional offX As Single = 0, Optional offY As Single = 0)
             _g = e.Graphics
+            _textInPoints = PageText.OnPrinter(e)
             _area = New RectangleF(e.PageBounds.X, e.PageBounds.Y, e.PageBounds.Width, e.PageBounds.Height)
             If nCols > 0 Then _cols = nCols
             If nRows > 0 Then _rows = nRows
@@ -127,7 +129,7 @@ Namespace cspDrawPrint
                 Dim layout As New RectangleF(r.X + xGap, top + yGap, r.Width, Math.Max(r.Height, sz.Height))
                 Dim old = _g.Clip
                 If clip Then _g.SetClip(New RectangleF(r.X, r.Y - 1, r.Width, layout.Bottom - r.Y + 1), CombineMode.Intersect)
-                _g.DrawString(s, f, If(oBrush, Brushes.Black), layout, sf)
+                PageText.DrawString(_g, _textInPoints, s, f, If(oBrush, Brushes.Black), layout, sf)
                 If clip Then _g.Clip = old
             End Using
         End Sub
@@ -142,5 +144,27 @@ Namespace cspDrawPrint
                          Math.Max(1, r.Height - padTop - padBottom))
         End Sub
     End Class
+
+    ''' <summary>Text on a page of a PrintDocument. On Mono's printer page (libgdiplus on PostScript) DrawString places the
+    ''' layout box and sizes the font as if 1/100 inch were a point, while lines and clips are right: there the text is
+    ''' drawn at 0.72 of both, not clipped to the box (a caller clips).</summary>
+    Friend Module PageText
+        ''' <summary>True on the printer's own page (not a preview's) drawn by libgdiplus (Unix).</summary>
+        Friend Function OnPrinter(e As PrintPageEventArgs) As Boolean
+            Return Environment.OSVersion.Platform = PlatformID.Unix AndAlso e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
+        End Function
+
+        Friend Sub DrawString(g As Graphics, onPrinter As Boolean, s As String, f As Drawing.Font, b As Brush, layout As RectangleF,
+                              Optional sf As StringFormat = Nothing)
+            If Not onPrinter Then
+                g.DrawString(s, f, b, layout, sf)
+                Exit Sub
+            End If
+            Using pf As New Drawing.Font(f.FontFamily, f.Size * 0.72F, f.Style, f.Unit), pt As New StringFormat(If(sf, StringFormat.GenericDefault))
+                pt.FormatFlags = pt.FormatFlags Or StringFormatFlags.NoClip
+                g.DrawString(s, pf, b, New RectangleF(layout.X * 0.72F, layout.Y * 0.72F, layout.Width * 0.72F, layout.Height * 0.72F), pt)
+            End Using
+        End Sub
+    End Module
 
 End Namespace
