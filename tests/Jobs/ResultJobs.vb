@@ -74,8 +74,21 @@ Public Class ResultJobs
         Next
     End Sub
 
-    Private Shared Function PdfFolder() As IO.DirectoryInfo
-        Return New IO.DirectoryInfo(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF"))
+    ' The text (pdftotext) of the PDF printed since <paramref name="since"/> that holds <paramref name="key"/>; other
+    ' prints may land in the printer's folder meanwhile.
+    Private Shared Function PrintedText(since As Date, key As String) As String
+        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 60
+            For Each f In New IO.DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                    Dim text = p.StandardOutput.ReadToEnd()
+                    p.WaitForExit()
+                    If text.Contains(key) Then Return text
+                End Using
+            Next
+            Thread.Sleep(500)
+        Next
+        Return ""
     End Function
 
     ' ---- social work ----------------------------------------------------------------------------------------------
@@ -94,7 +107,7 @@ Public Class ResultJobs
                 Exec("INSERT INTO ich (ch_itauto, ch_chart, ch_ibymd, ch_startymd, ch_endymd, ch_saup, ch_yuhyung, ch_jabo, ch_dc, ch_gubun) " &
                      "VALUES (@p0, @p1, '19990301', '19990301', '', '01', '04', '0', '0', '2')", it, c)
             Next
-            Dim started = Date.Now.AddSeconds(-1)
+            Dim started = Date.UtcNow.AddSeconds(-1)
             Dim viewers = 0, viewed = "", listed As String() = Nothing
             OnScreen(Sub()
                          Plugin().SocialWorkLoad(User())
@@ -118,13 +131,9 @@ Public Class ResultJobs
             Assert.Equal(c1, viewed)
             Assert.Equal({"첫 상담", "둘째 상담"}, Rows("SELECT cs_neayong FROM counsel WHERE cs_chart = @p0 ORDER BY cs_auto", c1).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
             Assert.Equal(2, listed.Length)
-            Dim printed As IO.FileInfo = Nothing
-            For i = 1 To 60
-                printed = PdfFolder().GetFiles("*.pdf").FirstOrDefault(Function(p) p.LastWriteTime >= started AndAlso p.Length > 0)
-                If printed IsNot Nothing Then Exit For
-                Thread.Sleep(500)
-            Next
-            Assert.NotNull(printed)
+            Dim printed = PrintedText(started, c1)
+            Assert.Contains("첫 상담", printed)
+            Assert.Contains("둘째 상담", printed)
         Finally
             For Each c In {c1, c2}
                 Exec("DELETE FROM counsel WHERE cs_chart = @p0", c)
