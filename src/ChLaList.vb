@@ -120,10 +120,14 @@ Public Class RecordData
     Public Property GdJinchal As String
     Public Property ChMinYmd As String
     Public Property ChMaxYmd As String
+    <Column("ch_chk")>
     Public Property ChartCheck As String
+    <Column("gd_okchk")>
     Public Property PatientOkCheck As String
     Public Property NotPickupedCount As String
+    <Column("pickuped_count")>
     Public Property PickedUpedCount As String
+    <Column("gd_ymd")>
     Public Property PatientDate As String
     Public Property OrderDay As String
     Public Property Bscode As String

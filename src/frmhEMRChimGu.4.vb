@@ -271,25 +271,6 @@ Partial Public Class frmhEMRChimGu
             If PStatusData.ShowCheckMsg(CurrentUser, GdData.Saup, GdData.Chart, GdData.Weibgu, GdData.Ymd) <> "" Then Exit Sub
         End If
 
-        Dim setYscodeA As New Action(Of String, chimguRecord, String)(
-            Sub(setYscode As String, cR As chimguRecord, Memo As String)
-                CommandText = " UPDATE hch" & Mid(cR.Date, 1, 6)
-                CommandText &= " SET ch_TechK = '" & W.FIEnable(setYscode = "Y") & "' "
-                CommandText &= " , Ch_Memo = '" & Memo & "' "
-                CommandText &= " WHERE ch_auto = " & cR.Auto
-
-                My_EXECUTE(myCon, CommandText, WSREC.DBDir)
-            End Sub)
-        Dim setOrderDayA As New Action(Of String, chimguRecord, String)(
-            Sub(setJR04FirstDay As String, cR As chimguRecord, Memo As String)
-                CommandText = " UPDATE hch" & Mid(cR.Date, 1, 6)
-                CommandText &= " SET ch_jr04FirstDay = '" & setJR04FirstDay & "' "
-                CommandText &= " , Ch_Memo = '" & Memo & "' "
-                CommandText &= " WHERE ch_auto = " & cR.Auto
-
-                My_EXECUTE(myCon, CommandText, WSREC.DBDir)
-            End Sub)
-
         With sprHOrder.Sheets(0)
             Dim GdDic As New Dictionary(Of String, String)
 
@@ -340,10 +321,10 @@ Partial Public Class frmhEMRChimGu
                             IsPrev = True
                         End If
                         If DLists.Count > 0 Then
-                            Call setYscodeA.Invoke("Y", uCgR, Join(DLists.ToArray(), ","))
+                            Call New ChkUpdateWorker With {.Owner = Me}.UpdateJyCheck("Y", uCgR, Join(DLists.ToArray(), ","))
                         End If
                         If JLists.Count > 0 Then
-                            Call setOrderDayA.Invoke("1", uCgR, Join(JLists.ToArray(), ","))
+                            Call New ChkUpdateWorker With {.Owner = Me}.UpdateChCheck("1", uCgR, Join(JLists.ToArray(), ","))
                         End If
                     End If
 

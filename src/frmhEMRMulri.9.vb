@@ -170,7 +170,7 @@ Partial Public Class frmhEMRMulri
     End Sub
     Private Sub PatientList1_CellDoubleClicked_GetData(gdModel As GdModel, gdStruct As GdStruct) Handles PatientList1.CellDoubleClicked_GetData
 
-        If AuthChk(hmUsrR, "한방검사실", "s", True) Then
+        If AuthChk(hmUsrR, "한방물리치료실", "s", True) Then
 
             ' The screen is cleared before CurrentRecord is replaced, so nothing from the previous
             ' patient stays on screen.

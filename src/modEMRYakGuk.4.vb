@@ -522,7 +522,9 @@ Partial Module modEMRYakGuk
 
                                         ' Group rows carry a string Tag and data rows a record, so
                                         ' the order number is read from whichever is present.
-                                        If Not TypeOf .Cells(i, 1).Tag Is chYakgukRecord Then
+                                        If TypeOf .Cells(i, 1).Tag Is modEMRChimGu.chimguRecord Then
+                                            OrderNumber = CType(.Cells(i, 1).Tag, modEMRChimGu.chimguRecord).orderNumber
+                                        ElseIf Not TypeOf .Cells(i, 1).Tag Is chYakgukRecord Then
                                             Dim ScndSp() As String = Split(.Cells(i, 1).Tag, "_")
                                             If UBound(ScndSp) >= 1 Then
                                                 OrderNumber = ScndSp(1)

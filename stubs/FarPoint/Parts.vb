@@ -709,7 +709,7 @@ Namespace FarPoint.Win.Spread
             Me.sheet = sheet : Me.area = area
         End Sub
 
-        Default Public ReadOnly Property Item(index As Integer) As Row
+        Default Public ReadOnly Property Item(index As Long) As Row
             Get
                 Return New Row(sheet, area, index, index)
             End Get
@@ -718,6 +718,18 @@ Namespace FarPoint.Win.Spread
         Default Public ReadOnly Property Item(index As Integer, index2 As Integer) As Row
             Get
                 Return New Row(sheet, area, index, index2)
+            End Get
+        End Property
+
+        ''' <summary>The row whose Tag is the given text; Nothing when none.</summary>
+        Default Public ReadOnly Property Item(name As String) As Row
+            Get
+                Dim ax = sheet.RowsOf(area)
+                For i As Integer = 0 To ax.Count - 1
+                    Dim a = ax.Item(i, False)
+                    If a IsNot Nothing AndAlso a.Tag IsNot Nothing AndAlso String.Equals(Convert.ToString(a.Tag), name, StringComparison.Ordinal) Then Return New Row(sheet, area, i, i)
+                Next
+                Return Nothing
             End Get
         End Property
 
