@@ -368,7 +368,7 @@ Namespace FarPoint.Win.Spread
                 vbar.Maximum = Math.Max(frozenR, s.RowCount - 1)
                 vbar.LargeChange = Math.Max(1, RowsFitting(s, Math.Max(frozenR, s.TopRow), cr.Height))
                 vbar.SmallChange = 1
-                If s.TopRow > maxTop Then s.TopRow = maxTop
+                If s.TopRow > maxTop Then s.TopRow = maxTop : Invalidate()
                 If s.TopRow < frozenR Then s.TopRow = frozenR
                 vbar.Value = Math.Max(vbar.Minimum, Math.Min(s.TopRow, vbar.Maximum))
                 hbar.Minimum = frozenC
