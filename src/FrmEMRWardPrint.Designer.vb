@@ -1221,7 +1221,7 @@ Partial Class FrmEMRWardPrint
         Me.chkDrug2.Size = New System.Drawing.Size(102, 19)
         Me.chkDrug2.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2010
         Me.chkDrug2.TabIndex = 465
-        Me.chkDrug2.Text = "향정 처방전"
+        Me.chkDrug2.Text = "마약 처방전"
         Me.chkDrug2.TextColor = System.Drawing.Color.Blue
         'chkHyangjung2
         Me.chkHyangjung2.AutoSize = True
@@ -1232,7 +1232,7 @@ Partial Class FrmEMRWardPrint
         Me.chkHyangjung2.Size = New System.Drawing.Size(102, 19)
         Me.chkHyangjung2.Style = DevComponents.DotNetBar.eDotNetBarStyle.Office2010
         Me.chkHyangjung2.TabIndex = 466
-        Me.chkHyangjung2.Text = "마약 처방전"
+        Me.chkHyangjung2.Text = "향정 처방전"
         Me.chkHyangjung2.TextColor = System.Drawing.Color.Blue
         'FrmEMRWardPrint
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 12.0!)
