@@ -75,6 +75,14 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
             ShortcutRunner.Attach(ed, ShortcutKeys, Function() Format(Date.Now))
             Return ed
         End Function
+
+        ''' <summary>Digits typed into the fields (e.g. "0930" for HH:mm) fill them; the literals are the editor's own.</summary>
+        Public Overrides Function Parse(text As String) As Object
+            Dim d As Date
+            Dim digits = String.Concat(Fields.Where(Function(f) TypeOf f IsNot Fields.DateLiteralFieldInfo).Select(Function(f) f.Pattern))
+            If digits <> "" AndAlso Date.TryParseExact(text, digits, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.None, d) Then Return d
+            Return MyBase.Parse(text)
+        End Function
     End Class
 
 End Namespace
