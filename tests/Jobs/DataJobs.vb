@@ -1,4 +1,4 @@
-' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #9, 17, 28, 31, 47),
+' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #9, 17, 28, 47),
 ' called as the host calls them; the effect is read back from the database. Rows carry a fresh chart number and are
 ' deleted after; the monthly tables of January 1999 are made from the schema as the code makes them.
 Imports cspModCommon.modCommon
@@ -54,30 +54,6 @@ Public Class DataJobs
             Dim ps = Rows("SELECT ps_ymd, ps_dc FROM ptschedule WHERE ps_chart = @p0 ORDER BY ps_ymd", chart)
             Assert.Equal({"20260301:", "20260310:1"}, ps.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & ":" & r(1)))
         Finally
-            DeleteChart(chart)
-        End Try
-    End Sub
-
-    ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number.
-    <Fact>
-    Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser()
-        Start()
-        MonthTables()
-        Dim chart = NewChart(), saved = WSREC
-        Try
-            Exec("DELETE FROM phamilyun WHERE pi_ymd = @p0", Ymd)
-            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, Ymd)
-            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
-                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '3', '3', '3')", chart, Ymd)
-            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DispenserFolder()
-            OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", Ymd, "01", "1", "", "", tUser:=User().ID))
-            Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & Ymd & ".txt"))
-            Dim pi = Rows("SELECT pi_no, pi_weibgu, pi_jinchal, pi_gubun FROM phamilyun WHERE pi_chart = @p0", chart)
-            Assert.Equal(1, pi.Rows.Count)
-            Assert.Equal(CDec(Ymd & "00001"), CDec(pi.Rows(0)("pi_no")))
-            Assert.Equal("2,J1,01", pi.Rows(0)("pi_weibgu") & "," & pi.Rows(0)("pi_jinchal") & "," & pi.Rows(0)("pi_gubun"))
-        Finally
-            WSREC = saved
             DeleteChart(chart)
         End Try
     End Sub
@@ -147,21 +123,6 @@ Public Class DataJobs
             Exec("DELETE FROM ptlist WHERE pl_chart = @p0", chart)
             DeleteChart(chart)
         End Try
-    End Sub
-
-    ' Renders a herbal prescription into the caller's sheet, which keeps its name and Tag.
-    <Fact>
-    Public Sub CheopLoadPutsThePrescriptionSheetInTheCallersSpread()
-        Dim g = Plugin()
-        Dim rec = g.CheopDataReadFromDR(New DataTable().NewRow())
-        OnScreen(Sub()
-                     Dim spread As New FarPoint.Win.Spread.FpSpread()
-                     Dim old As New FarPoint.Win.Spread.SheetView() With {.SheetName = "처방", .Tag = "t"}
-                     spread.Sheets.Add(old)
-                     g.CheopLoad(spread, 0, rec)
-                     Assert.NotSame(old, spread.Sheets(0))
-                     Assert.Equal("처방|t", spread.Sheets(0).SheetName & "|" & spread.Sheets(0).Tag)
-                 End Sub)
     End Sub
 
     ' The rights the host's record receives for PtScheduleEnd and the ledger print.

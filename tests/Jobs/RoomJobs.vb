@@ -9,11 +9,6 @@ Public Class RoomJobs
     <InlineData("BangPan", "FrmEMRBangPan", "방사선판독실")>
     <InlineData("Lab", "FrmEMRLab", "검사실")>
     <InlineData("Mulri", "FrmEMRMulri", "물리치료실")>
-    <InlineData("hTangJe", "frmhEMRTangJe", "탕제실")>
-    <InlineData("hMulri", "frmhEMRMulri", "한방물리치료실")>
-    <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>
-    <InlineData("hChimGu", "frmhEMRChimGu", "한방침구실")>
-    <InlineData("YakGuk", "DrugListForm", "약국")>
     <InlineData("TooSeok", "FrmEMRNewTooSeok", "투석실")>
     <InlineData("Besik", "FrmEMRBesik", "영양실")>
     Public Sub RoomOpensItsScreenAndLogsTheUser(entry As String, form As String, room As String)

@@ -68,21 +68,6 @@ Public Class ScreenJobs
     End Sub
 
     ' Pharmacy, dialysis, capture, eyes, social work, results
-    <Fact> Public Sub HyangJungPrintOpensTheWardNarcoticPrintAndLogsIt()
-        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
-        Try
-            Dim title As String = ""
-            Dim run = OnScreen(Function()
-                                   Plugin().HyangJungPrint(myCon, WSREC, CType(WKSREC, KwaSuRec()), Format(Date.Today, "yyyyMMdd"), User())
-                                   title = Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = "FrmEMRWardPrint").Text
-                                   Return Nothing
-                               End Function)
-            Assert.Equal("병동[마약/향정 출력]", title)
-            Assert.Equal(User().ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '병동[마약/향정]출력'", before))
-        Finally
-            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
-        End Try
-    End Sub
     <Fact> Public Sub TooSeokBaseShowsTheDialysisSettingsModal()
         Opens("FrmTooSeokBase", Sub() Plugin().TooSeokBase(User(), "1"))
     End Sub

@@ -1,0 +1,407 @@
+' One test a job for the oriental-medicine rooms (hTangJe, hMulri, hGumsa, hChimGu), the herbal prescription sheet
+' (CheopLoad), the pharmacy (YakGuk, PhamInterfaceSend) and the narcotic print (HyangJungPrint), called as the host
+' calls them and driven as their users do; the result is read back from the database, the sheet or the printed PDF.
+' Rows carry fresh chart numbers and are deleted after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class OrientalJobs
+    Friend Shared ReadOnly Today As String = Format(Date.Today, "yyyyMMdd")
+    Friend Shared ReadOnly Month As String = Left(Today, 6)
+
+    ' The month tables of today as the EMR makes them: the order lines (ch*/hch*) and the visits (jr*/jy*/jc*).
+    Friend Shared Sub MonthTables()
+        Start()
+        For Each t In {"ch", "hch"}
+            TableCreate(myCon, "", WSREC.DBDir, t & Month)
+        Next
+        For Each d In {WSREC.JinryoDir & "01", WSREC.MisDir & "01"}
+            For Each t In {"jr", "jy", "jc"}
+                TableCreate(myCon, "", d, t & Month)
+            Next
+        Next
+    End Sub
+
+    ' A patient (wj) with a visit (jr) and, for each room, a queue row (hgd<room>/gd01) with one order line (hch*/ch*)
+    ' and its visit line (jy). Returns the keys by room: gd_auto, ch_auto, jy_auto.
+    Friend Shared Function Patient(chart As String, name As String, oriental As Boolean, weibgu As String, ParamArray rooms As String()) As Dictionary(Of String, (gd As Long, ch As Long, jy As Long, jr As Long))
+        MonthTables()
+        Dim visitDb = If(oriental, WSREC.MisDir, WSREC.JinryoDir) & "01"
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday, wj_juso, wj_tel) VALUES (@p0, @p1, 'M', '19700101', '서울', '010')", chart, name)
+        Dim jr = Exec($"INSERT INTO `{visitDb}`.jr{Month} (jr_chart, jr_saup, jr_weibgu, jr_ymd, jr_yuhyung, jr_jinchal) VALUES (@p0, '01', @p1, @p2, '03', '01')", chart, weibgu, Today)
+        Dim keys As New Dictionary(Of String, (gd As Long, ch As Long, jy As Long, jr As Long))
+        For Each room In rooms
+            Dim gdTable = If(oriental, "hgd" & room, "gd01"), chTable = If(oriental, "hch", "ch") & Month
+            Dim gd = Exec($"INSERT INTO {gdTable} (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_chk, gd_okchk, gd_dc, gd_jrauto) " &
+                          "VALUES ('01', @p0, @p1, '03', '01', @p2, @p3, '1', @p4, 'M', '56', '0900', '0', '0', '0', @p5)", weibgu, chart, Today, room, name, jr)
+            Dim jy = Exec($"INSERT INTO `{visitDb}`.jy{Month} (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_dd, jy_jrauto, jy_yscode, jy_myung, jy_hcode, jy_gschk, jy_dc, jy_ilto, jy_haesu, jy_chongto) " &
+                          "VALUES ('01', @p0, @p1, '03', '01', @p2, @p3, @p4, @p5, '시험처치', @p6, '', '0', '1', '1', '1')", weibgu, chart, Today, Right(Today, 2), jr, "TY" & room, room)
+            Dim ch = Exec($"INSERT INTO {chTable} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, ch_yscode, ch_myung, ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate) " &
+                          "VALUES ('01', @p0, @p1, '03', '01', @p2, @p3, '1', @p4, @p5, @p6, @p7, '시험처치', @p3, '1', '1', '1', '0', '0', '0', '1', @p2, @p8)", weibgu, chart, Today, room, gd, jr, jy, "TY" & room, Today & "0900")
+            keys(room) = (gd, ch, jy, jr)
+        Next
+        Return keys
+    End Function
+
+    Friend Shared Sub DeletePatient(chart As String)
+        Exec("DELETE FROM hcheopdatalist WHERE cdl_cdauto IN (SELECT cd_auto FROM hcheopdata WHERE cd_chart = @p0)", chart)
+        For Each t In {"wj:wj", "hgd01:gd", "hgd02:gd", "hgd03:gd", "hgd04:gd", "gd01:gd", "hch" & Month & ":ch", "ch" & Month & ":ch", "hcheopdata:cd", "hptlist:pl", "phamilyun:pi"}
+            Dim p = t.Split(":"c)
+            If TableExists(WSREC.DBDir, p(0)) Then Exec($"DELETE FROM `{p(0)}` WHERE {p(1)}_chart = @p0", chart)
+        Next
+        For Each d In {WSREC.JinryoDir & "01", WSREC.MisDir & "01"}
+            Exec($"DELETE FROM `{d}`.jr{Month} WHERE jr_chart = @p0", chart)
+            Exec($"DELETE FROM `{d}`.jy{Month} WHERE jy_chart = @p0", chart)
+        Next
+    End Sub
+
+    ' The PDF files the default printer (cups-pdf) writes after start, whose text holds every one of texts.
+    Friend Shared Function Printed(since As Date, ParamArray texts As String()) As String
+        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 40
+            If IO.Directory.Exists(dir) Then
+                For Each f In IO.Directory.GetFiles(dir, "*.pdf").Where(Function(x) IO.File.GetLastWriteTime(x) >= since)
+                    Dim text = PdfText(f)
+                    If texts.All(Function(t) text.Contains(t)) Then Return text
+                Next
+            End If
+            Threading.Thread.Sleep(250)
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function PdfText(file As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("pdftotext", $"""{file}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return text
+    End Function
+
+    Friend Shared Function Field(target As Object, name As String) As Object
+        Dim t = target.GetType()
+        While t IsNot Nothing
+            Dim f = t.GetField(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            Dim p = t.GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(target)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(target.GetType().Name, name)
+    End Function
+
+    Friend Shared Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
+        Return target.GetType().InvokeMember(name, BindingFlags.InvokeMethod Or BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, target, args)
+    End Function
+
+    Friend Shared Function OpenForm(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = name)
+    End Function
+
+    ' Double-clicks the chart's row in a room's patient list (PatientList).
+    Friend Shared Sub PickFromPatientList(form As Form, chart As String)
+        Dim list = Field(form, "PatientList1")
+        Dim sv As FarPoint.Win.Spread.SheetView = list.Sv
+        For r = 0 To sv.RowCount - 1
+            If sv.Cells(r, 0).Text = chart Then list.CallCellDoubleClick(r) : Return
+        Next
+        Throw New Xunit.Sdk.XunitException(chart & " is not listed")
+    End Sub
+
+    ' Picks the chart's row in a queue sheet (sprList, rows tagged with their visit) as a double-click does.
+    Friend Shared Sub PickFromQueue(form As Form, chart As String)
+        Dim spr As FarPoint.Win.Spread.FpSpread = Field(form, "sprList")
+        Dim sv = spr.ActiveSheet
+        For r = 0 To sv.RowCount - 1
+            Dim tag = sv.Cells(r, 0).Tag
+            If tag IsNot Nothing AndAlso TypeOf tag IsNot String AndAlso tag.Chart = chart Then
+                sv.SetActiveCell(r, 0)
+                Invoke(form, "ListDblClickEvent", False)
+                Return
+            End If
+        Next
+        Throw New Xunit.Sdk.XunitException(chart & " is not in the queue")
+    End Sub
+
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each child As Control In c.Controls
+            Yield child
+            For Each grand In AllControls(child)
+                Yield grand
+            Next
+        Next
+    End Function
+
+    Private Shared Sub Click(form As Form, button As String)
+        CType(Field(form, button), Control).GetType().GetMethod("PerformClick").Invoke(Field(form, button), Nothing)
+    End Sub
+
+    ' A herbal prescription with its herbs fills the prescription sheet (herbs between the rows tagged 시작 and 끝)
+    ' and prints it.
+    <Fact>
+    Public Sub CheopLoadFillsAndPrintsAPrescriptionWithHerbs()
+        Dim chart = NewChart()
+        Try
+            Dim k = Patient(chart, "한약환자", True, "2", "01")("01")
+            Dim cd = Exec("INSERT INTO hcheopdata (cd_index, cd_chart, cd_saup, cd_ymd, cd_jrauto, cd_jyauto, cd_myung, " & DataJobs.Numbers & ") " &
+                          "VALUES (1, @p0, '01', @p1, @p2, @p3, '쌍화탕', '2', '20', '120', '20', '30', '30000', '1', '0')", chart, Today, k.jr, k.jy)
+            Exec("INSERT INTO hcheopdatalist (cdl_cdauto, cdl_dup, cdl_yakje, cdl_code, cdl_volumn, cdl_danwi) VALUES (@p0, 1, '당귀', 'H1', '8', 'g'), (@p0, 2, '감초', 'H2', '4', 'g')", cd)
+            Dim g = Plugin()
+            Dim rec = g.CheopDataReadFromDR(Rows("SELECT * FROM hcheopdata WHERE cd_auto = @p0", cd).Rows(0))
+            Dim cells As String = ""
+            Dim start = Date.Now
+            Dim run = OnScreen(Sub()
+                                   Dim spread As New FarPoint.Win.Spread.FpSpread()
+                                   spread.Sheets.Add(New FarPoint.Win.Spread.SheetView())
+                                   g.CheopLoad(spread, 0, rec)
+                                   Dim sv = spread.Sheets(0)
+                                   For r = 0 To sv.RowCount - 1
+                                       For c = 0 To sv.ColumnCount - 1
+                                           cells &= sv.Cells(r, c).Text & "|"
+                                       Next
+                                   Next
+                                   g.CheopLoad(Nothing, 0, rec, True)
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Assert.Contains("당귀", cells)
+            Assert.Contains("감초", cells)
+            Assert.Contains("쌍화탕", cells)
+            Assert.NotNull(Printed(start, "탕약처방전"))
+        Finally
+            DeletePatient(chart)
+        End Try
+    End Sub
+    ' The day's psychotropic lines of the ward's inpatients show in the order pane on opening; 출력 with the box
+    ' labelled 향정 처방전 ticked prints their slip and marks the visit lines printed (jy_etc12).
+    <Fact>
+    Public Sub HyangJungPrintShowsTheDaysNarcoticLinesAndPrintsThem()
+        Start()
+        Dim chart = NewChart(), saved = WSREC, before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Exec("DELETE FROM ys WHERE ys_code = 'TYSH'")
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TYSH', '시험향정', '1', '03', '0301')")
+            Dim k = Patient(chart, "향정환자", False, "1", "01")("01")
+            Exec($"UPDATE `{WSREC.JinryoDir}01`.jy{Month} SET jy_bs = '1' WHERE jy_auto = @p0", k.jy)
+            Exec($"UPDATE ch{Month} SET ch_yscode = 'TYSH', ch_myung = '시험향정', ch_mcodegubun = 'J' WHERE ch_auto = @p0", k.ch)
+            WSREC.HyPrint_InForm = "1"
+            Dim shown As New List(Of String)
+            Dim top As Integer = -1
+            Dim start = Date.Now
+            OnScreen(Sub()
+                         Plugin().HyangJungPrint(myCon, WSREC, CType(WKSREC, KwaSuRec()), Today, User(), "", 0, chart)
+                         Dim f = OpenForm("FrmEMRWardPrint")
+                         Dim spr As FarPoint.Win.Spread.FpSpread = Field(f, "sprOrder")
+                         Application.DoEvents()
+                         Dim sv = spr.Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             shown.Add(sv.Cells(r, 5).Text)
+                         Next
+                         top = spr.GetViewportTopRow(0)
+                         Dim box As Object = AllControls(f).Single(Function(c) c.GetType().Name = "CheckBoxX" AndAlso c.Text = "향정 처방전" AndAlso c.Visible)
+                         box.Checked = True
+                         Click(f, "btnPrint")
+                     End Sub)
+            Assert.Contains("TYSH", shown)
+            Assert.Equal(0, top)
+            Assert.Equal("1", Scalar($"SELECT jy_etc12 FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+            Assert.NotNull(Printed(start, "향정처방전"))
+        Finally
+            WSREC = saved
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM ys WHERE ys_code = 'TYSH'")
+            DeletePatient(chart)
+        End Try
+    End Sub
+    ' The decoction room saves a picked patient's ticked line: hch ch_chk, hgd01 gd_chk/okchk and the visit line's jy_gschk.
+    <Fact>
+    Public Sub HTangJeSavesAPickedPatientsLines()
+        Dim chart = NewChart(), other = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "탕제환자", True, "2", "01")("01")
+            Dim o = Patient(other, "탕제환자2", True, "2", "01")("01")
+            Dim run = OnScreen(Sub()
+                                   Plugin().hTangJe(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("frmhEMRTangJe")
+                                   PickFromPatientList(f, chart)
+                                   Dim sv = CType(Field(f, "HistorySheet"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To sv.RowCount - 1
+                                       If Val(sv.Cells(r, 14).Value) = k.ch Then sv.Cells(r, 0).Value = True
+                                   Next
+                                   Click(f, "cmdSave")
+                               End Sub)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM hch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd01 WHERE gd_auto = @p0", k.gd))
+            Assert.Equal("Y", Scalar($"SELECT jy_gschk FROM `{WSREC.MisDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+            Assert.Equal("0|0", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd01 WHERE gd_auto = @p0", o.gd))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+            DeletePatient(other)
+        End Try
+    End Sub
+
+    ' The oriental PT room, for a user holding its rights, saves the picked patient's treatment with the start time
+    ' typed as digits: hptlist, hch ch_chk, hgd02.
+    <Fact>
+    Public Sub HMulriSavesTheTreatmentWithItsTypedStartTime()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "물리환자", True, "2", "02")("02")
+            Dim run = OnScreen(Sub()
+                                   Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("frmhEMRMulri")
+                                   PickFromPatientList(f, chart)
+                                   Dim sv = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   sv.Cells(0, 0).Value = True
+                                   sv.Cells(0, 7).Text = "0930"
+                                   Click(f, "cmdSave")
+                               End Sub)
+            Assert.DoesNotContain(run.Messages, Function(m) m.Contains("권한"))
+            Assert.Equal(Today & "0930|1", Scalar("SELECT CONCAT(pl_stime, '|', pl_chk) FROM hptlist WHERE pl_chauto = @p0", k.ch))
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM hch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.Equal("1", Scalar("SELECT gd_chk FROM hgd02 WHERE gd_auto = @p0", k.gd))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM hptlist WHERE pl_chauto IN (SELECT ch_auto FROM hch" & Month & " WHERE ch_chart = @p0)", chart)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The oriental exam room saves the picked patient's ticked line: hch ch_chk and hgd03 gd_chk/okchk.
+    <Fact>
+    Public Sub HGumsaSavesAPickedPatientsLines()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "검사환자", True, "2", "03")("03")
+            OnScreen(Sub()
+                         Plugin().hGumsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRGumsa")
+                         PickFromPatientList(f, chart)
+                         CType(Field(f, "HistorySheet"), FarPoint.Win.Spread.FpSpread).Sheets(0).Cells(0, 0).Value = True
+                         Click(f, "cmdSave")
+                     End Sub)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM hch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd03 WHERE gd_auto = @p0", k.gd))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The acupuncture room saves the picked patient's ticked lines through its check worker: hch ch_chk/ch_joje,
+    ' hgd04 gd_chk/okchk and jy_gschk.
+    <Fact>
+    Public Sub HChimGuSavesAPickedPatientsLines()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "침구환자", True, "2", "04")("04")
+            OnScreen(Sub()
+                         Plugin().hChimGu(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRChimGu")
+                         PickFromQueue(f, chart)
+                         Dim sv = CType(Field(f, "sprHOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If TypeOf sv.Cells(r, 1).Tag IsNot String AndAlso sv.Cells(r, 1).Tag IsNot Nothing Then sv.Cells(r, 1).Value = True
+                         Next
+                         Click(f, "btnSave")
+                     End Sub)
+            Assert.Equal("1|1", Scalar($"SELECT CONCAT(ch_chk, '|', ch_joje) FROM hch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd04 WHERE gd_auto = @p0", k.gd))
+            Assert.Equal("Y", Scalar($"SELECT jy_gschk FROM `{WSREC.MisDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The pharmacy lists the day's patients in its queue and, with the in-house slip set to print, dispenses the
+    ' picked patient's ticked drugs on 출력: ch_chk, gd01 gd_chk/okchk, jy_gschk.
+    <Fact>
+    Public Sub YakGukListsItsQueueAndDispensesOnPrint()
+        Start()
+        Dim chart = NewChart(), saved = WSREC, before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "약국환자", False, "2", "01")("01")
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TY01', '시험정', '0', '03', '0301')")
+            WSREC.YakukPrt = "Y" : WSREC.YakukPrint_InForm = "5"
+            Dim queued As Boolean
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("DrugListForm")
+                         PickFromQueue(f, chart)
+                         queued = True
+                         Dim sv = CType(Field(f, "sprOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If sv.Cells(r, 1).Tag IsNot Nothing Then sv.Cells(r, 1).Value = True
+                         Next
+                         Click(f, "btnPrint")
+                         For i = 1 To 20
+                             Application.DoEvents()
+                             Threading.Thread.Sleep(50)
+                         Next
+                     End Sub, DialogResult.Yes)
+            Assert.True(queued)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM gd01 WHERE gd_auto = @p0", k.gd))
+            Assert.Equal("Y", Scalar($"SELECT jy_gschk FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+        Finally
+            WSREC = saved
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            DeletePatient(chart)
+        End Try
+    End Sub
+    ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number.
+    <Fact>
+    Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser()
+        Start()
+        DataJobs.MonthTables()
+        Dim chart = NewChart(), saved = WSREC
+        Try
+            Exec("DELETE FROM phamilyun WHERE pi_ymd = @p0", DataJobs.Ymd)
+            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, DataJobs.Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
+                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '3', '3', '3')", chart, DataJobs.Ymd)
+            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DataJobs.DispenserFolder()
+            OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", DataJobs.Ymd, "01", "1", "", "", tUser:=User().ID))
+            Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & DataJobs.Ymd & ".txt"))
+            Dim pi = Rows("SELECT pi_no, pi_weibgu, pi_jinchal, pi_gubun FROM phamilyun WHERE pi_chart = @p0", chart)
+            Assert.Equal(1, pi.Rows.Count)
+            Assert.Equal(CDec(DataJobs.Ymd & "00001"), CDec(pi.Rows(0)("pi_no")))
+            Assert.Equal("2,J1,01", pi.Rows(0)("pi_weibgu") & "," & pi.Rows(0)("pi_jinchal") & "," & pi.Rows(0)("pi_gubun"))
+        Finally
+            WSREC = saved
+            DataJobs.DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' Ticking an acupuncture order's group row ticks the order's lines (rows tagged with their chimguRecord).
+    <Fact>
+    Public Sub TickingAChimGuGroupRowTicksItsLines()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "침구환자", True, "2", "04")("04")
+            Exec($"INSERT INTO hch{Month} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, ch_yscode, ch_myung, ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate) " &
+                 $"SELECT ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, 'TY05', '시험처치2', ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate FROM hch{Month} WHERE ch_auto = @p0", k.ch)
+            Dim ticks As New List(Of String)
+            OnScreen(Sub()
+                         Plugin().hChimGu(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRChimGu")
+                         PickFromQueue(f, chart)
+                         Dim spr As FarPoint.Win.Spread.FpSpread = Field(f, "sprHOrder")
+                         Dim sv = spr.Sheets(0)
+                         Dim group = Enumerable.Range(0, sv.RowCount).First(Function(r) TypeOf sv.Cells(r, 1).Tag Is String)
+                         sv.Cells(group, 1).Value = True
+                         Fn("modEMRYakGuk", "SprSub_ButtonClicked", spr, New FarPoint.Win.Spread.EditorNotifyEventArgs(spr.GetRootWorkbook, Nothing, group, 1))
+                         For r = group + 1 To sv.RowCount - 1
+                             If sv.Cells(r, 1).Tag IsNot Nothing Then ticks.Add(sv.Cells(r, 3).Text & "=" & sv.Cells(r, 1).Value)
+                         Next
+                     End Sub)
+            Assert.Equal({"TY04=True", "TY05=True"}, ticks.OrderBy(Function(t) t))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
+End Class
