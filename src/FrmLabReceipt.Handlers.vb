@@ -50,8 +50,8 @@ Partial Public Class FrmLabReceipt
         Dim nSheet = sprLabReceipt.ActiveSheetIndex
         If row < 0 OrElse row >= sprLabReceipt.Sheets(nSheet).RowCount Then Exit Sub
         BlClear()
-        If Not modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet) Then Exit Sub
-        LaCall(nSheet, sTabLabList.SelectedTabIndex = 1)
+        If Not If(nSheet = 1, modEMRLab.selectedBwKey(sprLabReceipt, row, gKey, nSheet), modEMRLab.selectedGdKey(sprLabReceipt, row, gKey, nSheet)) Then Exit Sub
+        LaCall(nSheet)
     End Sub
 
     ''' <summary>Selects the first row of the shown list whose column text is the value, and opens it.</summary>

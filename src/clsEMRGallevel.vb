@@ -260,6 +260,7 @@ Public Class clsEMRGallevel
     Public Function PtScheduleEnd(ByVal tCon As MySqlConnection, ByVal tWSREC As SuRec, ByVal tWKSREC() As KwaSuRec, ByVal Chart As String, ByVal Lymd As String, Optional ByVal tUsrR As clsVarSetup.userRecord = Nothing, Optional TewonTrue As Boolean = False, Optional nonMsgShow As Boolean = False) As Boolean
         ' Full rights are written into the record passed in before the order ending runs.
         usrAuthSetting(tUsrR)
+        mUsrR = tUsrR
         PtScheduleEnd = instrOrderEnding(Chart, Lymd, TewonTrue, nonMsgShow)
     End Function
 
@@ -528,6 +529,7 @@ KISACert:
             Exit Sub
         End If
 
+        LUsrR = tusrR
         ComNameSeek()
         ' The lab tables are created before the form opens, so its first reads find them.
         TableCreate(myCon, "", WSREC.DBDir, "kgs")
@@ -755,6 +757,7 @@ KISACert:
     Public Sub LabReceiptTimeChagedShow(ByVal tUsrR As clsVarSetup.userRecord, Optional ByVal opt As Integer = 0, Optional ByVal byLoad As Boolean = False, Optional ByVal isbusetting As Boolean = False)
         If FormActing("FrmLabReceiptTimeChaged", True) = True Then Exit Sub
 
+        LUsrR = tUsrR
         Dim form = New FrmLabReceiptTimeChaged()
         form.Left = 0
         form.Top = 0
@@ -941,8 +944,7 @@ KISACert:
         If gdCheck(gdAuto, tGdkey) = False Then Return False
         ' The order and lab tables are named by the yyyyMM of the key's Ymd.
         labOrderSeek(tGdkey, "ch" & Left(tGdkey.Ymd, 6), "la" & Left(tGdkey.Ymd, 6), True)
-        ' Returns False on both paths.
-        Return False
+        Return True
     End Function
     Public Sub LabResultList(ByVal tUsrR As clsVarSetup.userRecord)
         Dim Frm As New FrmLabResultList

@@ -5,10 +5,6 @@ Imports cspModCommon.modCommon
 
 Public Class RoomJobs
     <Theory>
-    <InlineData("Bangsa", "FrmEMRBang", "방사선실")>
-    <InlineData("BangPan", "FrmEMRBangPan", "방사선판독실")>
-    <InlineData("Lab", "FrmEMRLab", "검사실")>
-    <InlineData("Mulri", "FrmEMRMulri", "물리치료실")>
     <InlineData("TooSeok", "FrmEMRNewTooSeok", "투석실")>
     <InlineData("Besik", "FrmEMRBesik", "영양실")>
     Public Sub RoomOpensItsScreenAndLogsTheUser(entry As String, form As String, room As String)

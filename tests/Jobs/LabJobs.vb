@@ -1,0 +1,515 @@
+' The lab and radiology jobs (jobs.md §1a #1-9, 1b ShowLsHistory), started as the host starts them, on two patients'
+' rows made as the EMR writes them (wj, gd03/gd05/gd09, ch, la, kgs, blwait): each job's result is read back from
+' the database or the screen. The rows carry fresh chart numbers and the lab codes ZT*; all are deleted after.
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports cspModCommon.modCommon
+
+Public Class LabJobs
+    Private Const Ymd = DataJobs.Ymd
+
+    ' Two lab codes with one sub item each and their own sample tubes, so a visit has two barcodes.
+    Private Shared Sub LabCodes()
+        Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+        Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_danwi, gs_malelow, gs_malehigh, gs_bartype, gs_labs, gs_midcode, gs_equipno) VALUES " &
+             "('ZTGLU', 1, '혈당', 'ZTGLU', '혈당', 'mg/dL', '70', '110', 'ZTB1', '생화학', 'ZTM', 0), " &
+             "('ZTHB', 1, '혈색소', 'ZTHB', '혈색소', 'g/dL', '13', '17', 'ZTB2', '혈액', 'ZTM', 0)")
+    End Sub
+
+    ''' <summary>A patient and a lab visit of Ymd (weibgu 1 inpatient, 2 outpatient) with the orders ZTGLU and ZTHB,
+    ''' as the doctor's order writes them: wj, gd03 and the ch lines of gubun 03.</summary>
+    Private Shared Function LabVisit(chart As String, weibgu As String, Optional name As String = "검사환자") As Long
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'M', '19800101')", chart, name)
+        Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
+                      "VALUES ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'M', '19', '0900', CONCAT(@p2, '090000'), '0')", chart, weibgu, Ymd, name)
+        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+             "('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTGLU', '혈당', 1), ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTHB', '혈색소', 2)", chart, weibgu, Ymd, gd)
+        Return gd
+    End Function
+
+    ' A user of its own (part 9, all rights), so a job that keeps the previous user shows another ID.
+    Private Shared Function LabUser() As String
+        Dim id = NewChart()
+        Exec("INSERT INTO member (user_id, user_name, user_part) VALUES (@p0, '검사기사', '9')", id)
+        Return id
+    End Function
+
+    ' The visit's lab rows as labCodeMaking builds them, each sample then drawn at 09:30 of Ymd as the blood-draw
+    ' desk writes it (blwait under the visit key, la_etc4 1 and la_acdate).
+    Private Shared Sub Drawn(gd As Long, chart As String, weibgu As String)
+        OnScreen(Sub() Plugin().labCodeMaking(CDbl(gd)))
+        Dim key = $"01,{weibgu},{chart},01,01,{Ymd},03,1"
+        Exec("INSERT INTO blwait (bw_ymd, bw_barno, bw_gdauto, bw_chk, bw_end, bw_bartype, bw_suname, bw_key, bw_beginymd, bw_begintime, bw_username) " &
+             "SELECT DISTINCT @p1, la_barno, la_gdauto, '0', '0', la_bartype, '검사환자', @p2, @p1, '093000', 'ADMIN' FROM la199901 WHERE la_gdauto = @p0", gd, Ymd, key)
+        Exec("UPDATE la199901 SET la_etc4 = '1', la_acdate = CONCAT(@p1, '093000'), la_acuser = 'ADMIN' WHERE la_gdauto = @p0", gd, Ymd)
+        Exec("UPDATE gd03 SET gd_jupchk = '2', gd_jupymd = @p1, gd_juptime = '093000' WHERE gd_auto = @p0", gd, Ymd)
+    End Sub
+
+    ' The results of a drawn visit as the lab room saves them (la values done, ch_chk, gd03 chk/okchk).
+    Private Shared Sub Resulted(gd As Long, glu As String, hb As String)
+        Exec("UPDATE la199901 SET la_values = IF(la_subcode = 'ZTGLU', @p1, @p2), la_chk = '1', la_finishymd = @p3, la_opdate = CONCAT(@p3, '110000'), la_opuser = 'ADMIN' WHERE la_gdauto = @p0", gd, glu, hb, Ymd)
+        Exec("UPDATE ch199901 SET ch_chk = '1', ch_opuser = 'ADMIN' WHERE ch_gdauto = @p0", gd)
+        Exec("UPDATE gd03 SET gd_chk = '1', gd_okchk = '2', gd_opuser = 'ADMIN', gd_opdate = CONCAT(@p1, '110000') WHERE gd_auto = @p0", gd, Ymd)
+    End Sub
+
+    ' Every text of a sheet, one line a row.
+    Private Shared Function SheetText(sheet As FarPoint.Win.Spread.SheetView) As String
+        Return String.Join(vbLf, Enumerable.Range(0, sheet.RowCount).Select(Function(r) String.Join("|", Enumerable.Range(0, sheet.ColumnCount).Select(Function(c) Trim(sheet.GetText(r, c))))))
+    End Function
+
+    ''' <summary>A patient and a radiology visit of Ymd (gd05, gd_jupchk 0) with two X-ray orders (ch lines of gubun 05).</summary>
+    Private Shared Function XrayVisit(chart As String, weibgu As String, name As String) As Long
+        Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'F', '19700101')", chart, name)
+        Dim gd = Exec("INSERT INTO gd05 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_chk, gd_jupchk) " &
+                      "VALUES ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, 'F', '29', '1000', CONCAT(@p2, '100000'), '0', '0')", chart, weibgu, Ymd, name)
+        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jyauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+             "('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, @p3 * 10 + 1, 'M', 'ZTX01', '흉부 정면', 1), ('01', @p1, @p0, '01', '01', @p2, '05', '1', @p3, @p3 * 10 + 2, 'M', 'ZTX02', '흉부 측면', 2)", chart, weibgu, Ymd, gd)
+        Return gd
+    End Function
+
+    ' The exams of a radiology visit done and handed to reading as the radiology room saves them: gd05 and its lines
+    ' done, a gd09 row (gubun 09, waiting) for the reading desk.
+    Private Shared Function Taken(gd As Long, chart As String, weibgu As String, name As String) As Long
+        Exec("UPDATE gd05 SET gd_chk = '1', gd_okchk = '2', gd_jupchk = '1', gd_jupymd = @p1 WHERE gd_auto = @p0", gd, Ymd)
+        Exec("UPDATE ch199901 SET ch_chk = '1', ch_sutakchk = '1', ch_savechk = '1', ch_opuser = 'ADMIN' WHERE ch_gdauto = @p0", gd)
+        Return Exec("INSERT INTO gd09 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_time, gd_gubun, gd_sebugubun, gd_chk, gd_jupymd, gd_juptime, gd_jupchk, gd_suname, gd_sex, gd_nai, gd_okchk, gd_username) " &
+                    "VALUES ('01', @p1, @p0, '01', '01', @p2, '110000', '09', '09', '0', @p2, '110000', '1', @p3, 'F', '29', '0', 'ADMIN')", chart, weibgu, Ymd, name)
+    End Function
+
+    Private Shared Sub Clean(ParamArray charts As String())
+        For Each chart In charts
+            Exec("DELETE FROM blwait WHERE bw_key LIKE @p0", "%," & chart & ",%")
+            Exec("DELETE FROM ls199901 WHERE ls_key LIKE @p0", "%," & chart & ",%")
+            Exec("DELETE FROM barlist WHERE bar_gdauto IN (SELECT gd_auto FROM gd03 WHERE gd_chart = @p0)", chart)
+            For Each t In {"gd05", "gd09"}
+                Exec($"DELETE FROM {t} WHERE gd_chart = @p0", chart)
+            Next
+            Exec("DELETE FROM breport WHERE bre_chart = @p0", chart)
+            DataJobs.DeleteChart(chart)
+        Next
+        Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+    End Sub
+
+    Private Shared Sub DropUser(id As String)
+        Exec("DELETE FROM member WHERE user_id = @p0", id)
+        Exec("DELETE FROM loginlog WHERE ll_id = @p0", id)
+    End Sub
+
+    Private Shared Sub Tables()
+        DataJobs.MonthTables()
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy199901")
+        TableCreate(myCon, "", WSREC.DBDir, "ls199901")
+    End Sub
+
+    Private Shared Function OpenForm(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = name)
+    End Function
+
+    ' A control or field of the form (a WithEvents control is a property).
+    Private Shared Function Field(form As Object, name As String) As Object
+        Const flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim p = form.GetType().GetProperty(name, flags)
+        Return If(p IsNot Nothing, p.GetValue(form), form.GetType().GetField(name, flags).GetValue(form))
+    End Function
+
+    Private Shared Function Handler(form As Object, name As String, ParamArray args As Object()) As Object
+        Return form.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(form, args)
+    End Function
+
+    ' The row of the sheet whose column shows the chart.
+    Private Shared Function RowOf(sheet As FarPoint.Win.Spread.SheetView, column As Integer, chart As String) As Integer
+        For r = 0 To sheet.RowCount - 1
+            If Trim(sheet.GetText(r, column)) = chart Then Return r
+        Next
+        Return -1
+    End Function
+
+    ' The blood-draw desk: an outpatient and an inpatient (no ich row) wait; the first one's samples are drawn
+    ' (blwait, la_etc4, gd03 reception), then picked on the 채혈완료 tab and the draw cancelled.
+    <Fact>
+    Public Sub LabReceiptShowDrawsAndCancelsASample()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim gd = LabVisit(c1, "2", "채혈환자")
+            LabVisit(c2, "1", "입원환자")
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabReceiptShow(User())
+                                   Dim f = OpenForm("FrmLabReceipt")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "optAll").Checked = True
+                                   Handler(f, "ListRead")
+                                   Dim spr = CType(Field(f, "sprLabReceipt"), FarPoint.Win.Spread.FpSpread)
+                                   Dim sv = spr.Sheets(0)
+                                   Dim row = RowOf(sv, sv.Columns("차트번호").Index, c1)
+                                   Assert.True(row >= 0, "waiting list")
+                                   Assert.True(RowOf(sv, sv.Columns("차트번호").Index, c2) >= 0, "inpatient in the waiting list")
+                                   sv.SetActiveCell(row, 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Dim inList = CType(Field(f, "sprInList"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To inList.RowCount - 1
+                                       If TypeOf inList.Cells(r, 0).CellType Is FarPoint.Win.Spread.CellType.CheckBoxCellType Then inList.Cells(r, 0).Value = True
+                                   Next
+                                   Field(f, "cmdEqSend").PerformClick()
+                                   Assert.Equal("2", Scalar("SELECT gd_jupchk FROM gd03 WHERE gd_auto = @p0", gd))
+                                   Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM blwait WHERE bw_gdauto = @p0", gd)))
+                                   Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_etc4 <> '1'", gd)))
+
+                                   Field(f, "sTabLabList").SelectedTabIndex = 1
+                                   Dim done = spr.Sheets(1)
+                                   row = RowOf(done, 1, c1)
+                                   Assert.True(row >= 0, "done list")
+                                   done.SetActiveCell(row, 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Assert.Equal(2, Enumerable.Range(0, inList.RowCount).Count(Function(r) TypeOf inList.Cells(r, 0).CellType Is FarPoint.Win.Spread.CellType.CheckBoxCellType AndAlso CBool(inList.Cells(r, 0).Value)))
+                                   Field(f, "cmdBlCancel").PerformClick()
+                               End Sub)
+            Assert.DoesNotContain(run.Messages, Function(m) m.Contains("취소할 대기자"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM blwait WHERE bw_gdauto = @p0", gd)))
+            Assert.Equal("0", Scalar("SELECT gd_jupchk FROM gd03 WHERE gd_auto = @p0", gd))
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+    ' The draw-time correction: both patients' drawn samples are listed, all ticked and moved to 10:20:30 of the
+    ' next day; every sample's blwait and la rows take the new time under the user who made the change.
+    <Fact>
+    Public Sub LabReceiptTimeChagedShowChangesEveryTickedSample()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabReceiptTimeChagedShow(User(id))
+                                   Dim f = OpenForm("FrmLabReceiptTimeChaged")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "cmdStart").PerformClick()
+                                   Field(f, "chkReYmd").Checked = True
+                                   Field(f, "chkReTime").Checked = True
+                                   Field(f, "dptYmd").EditValue = day.AddDays(1)
+                                   Field(f, "dptTime").EditValue = day.AddHours(10).AddMinutes(20).AddSeconds(30)
+                                   Handler(f, "CheckAll", True)
+                                   Field(f, "btnSave").PerformClick()
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Dim times = Rows("SELECT bw_beginymd, bw_begintime, bw_username FROM blwait WHERE bw_gdauto IN (@p0, @p1)", g1, g2)
+            Assert.Equal(4, times.Rows.Count)
+            For Each r As DataRow In times.Rows
+                Assert.Equal("19990106/102030/" & id, $"{r(0)}/{r(1)}/{r(2)}")
+            Next
+            Dim la = Rows("SELECT la_acdate, la_acuser FROM la199901 WHERE la_gdauto IN (@p0, @p1)", g1, g2)
+            Assert.Equal(4, la.Rows.Count)
+            For Each r As DataRow In la.Rows
+                Assert.Equal("19990106102030/" & id, $"{r(0)}/{r(1)}")
+            Next
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+    ' Result entry for one drawn visit, opened by the host with the visit's key: the results typed in are saved as
+    ' done (완료) with the user in la/ch/gd03 opuser; the other patient's rows stay untouched.
+    <Fact>
+    Public Sub LabResultSavesTheResultsWithTheUser()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "2")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "2")
+            Dim title = ""
+            OnScreen(Sub()
+                         Plugin().LabResult(User(id), "ZTM", "시험검사", CInt(g1), c1, "01", "2", "01", "01", Ymd, "03", "1", "", "", "검사환자", "M", "19", "19800101", "")
+                         Dim f = OpenForm("frmLabInResult")
+                         title = f.Text
+                         Dim sv = CType(Field(f, "sprInResult"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If Trim(sv.GetText(r, sv.Columns("검사명칭").Index)) = "혈당" Then sv.Cells(r, 2).Value = "95"
+                             If Trim(sv.GetText(r, sv.Columns("검사명칭").Index)) = "혈색소" Then sv.Cells(r, 2).Value = "14.2"
+                         Next
+                         Field(f, "cmbTester").Text = "검사기사"
+                         Field(f, "btnAllSave").PerformClick()
+                     End Sub)
+            Assert.Contains(id & "-검사기사", title)
+            Dim la = Rows("SELECT la_subcode, la_values, la_chk, la_opuser FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({"ZTGLU/95/1/" & id, "ZTHB/14.2/1/" & id}, la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_chk = '1' AND ch_opuser = @p1", g1, id)))
+            Assert.Equal($"1/{id}", $"{Scalar("SELECT gd_chk FROM gd03 WHERE gd_auto = @p0", g1)}/{Scalar("SELECT gd_opuser FROM gd03 WHERE gd_auto = @p0", g1)}")
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND (la_values <> '' OR la_opuser <> '')", g2)))
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+    ' The lab room: the day's list shows both patients; the first one is opened, its two results typed in and ticked
+    ' done, and 저장 writes them (la values, ch_chk, gd03 chk/okchk) while the other patient stays waiting.
+    <Fact>
+    Public Sub LabSavesTheResultsOfAPatient()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim row = RowOf(sv, sv.Columns("차트번호").Index, c1)
+                         Assert.True(row >= 0, "lab list")
+                         Assert.True(RowOf(sv, sv.Columns("차트번호").Index, c2) >= 0, "inpatient in the lab list")
+                         Handler(f, "ListDoubleClick", row)
+                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim typed = 0
+                         For r = 0 To res.RowCount - 1
+                             Dim v = ResultOf(Trim(res.GetText(r, 12)))
+                             If v = "" Then Continue For
+                             res.Cells(r, 7).Value = v
+                             res.Cells(r, 0).Value = True
+                             res.Cells(r, 4).Value = True
+                             typed += 1
+                         Next
+                         Assert.Equal(2, typed)
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Dim la = Rows("SELECT la_subcode, la_values, la_chk, la_opuser FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({"ZTGLU/95/1/" & id, "ZTHB/14.2/1/" & id}, la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_chk = '1'", g1)))
+            Dim gd = Rows("SELECT gd_chk, gd_okchk, gd_opuser FROM gd03 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto", g1, g2)
+            Assert.Equal($"1/2/{id}", $"{gd.Rows(0)(0)}/{gd.Rows(0)(1)}/{gd.Rows(0)(2)}")
+            Assert.Equal("0", gd.Rows(1)(1) & "")
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '검사실'", id)))
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+
+    ' The result typed in for a sub code.
+    Private Shared Function ResultOf(subCode As String) As String
+        Return If(subCode = "ZTGLU", "95", If(subCode = "ZTHB", "14.2", ""))
+    End Function
+    ' The history of one patient (opened by the host with the chart): its results of the day are listed, the other
+    ' patient's are not.
+    <Fact>
+    Public Sub LabHistoryListsThePatientsResults()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2") : Resulted(g1, "95", "14.2")
+            Drawn(g2, c2, "1") : Resulted(g2, "250", "9.1")
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabHistory(User(), c1, Ymd, "01")
+                                   Dim f = OpenForm("FrmLabHistory")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "optList").Checked = True
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprHistory"), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Assert.Contains("|ZTGLU|혈당|혈당||95|", text)
+            Assert.Contains("|ZTHB|혈색소|혈색소||14.2|", text)
+            Assert.DoesNotContain("250", text)
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+
+    ' The day's result list: both patients' visits with their results.
+    <Fact>
+    Public Sub LabResultListListsTheDaysResults()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2") : Resulted(g1, "95", "14.2")
+            Drawn(g2, c2, "1") : Resulted(g2, "250", "9.1")
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabResultList(User())
+                                   Dim f = OpenForm("FrmLabResultList")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet)
+                               End Sub)
+            Assert.Empty(run.Messages)
+            For Each want In {c1, c2, "95", "14.2", "250", "9.1"}
+                Assert.Contains(want, text)
+            Next
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+    ' labCodeMaking builds the lab rows of a visit from its order lines (one a kgs sub item, each with a barcode of
+    ' its tube) and answers True; an unknown visit answers False and builds nothing.
+    <Fact>
+    Public Sub LabCodeMakingBuildsTheLabRowsOfAVisit()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2"), g2 = LabVisit(c2, "1")
+            Dim run = OnScreen(Function() Plugin().labCodeMaking(CDbl(g1)))
+            Assert.True(CBool(run.Result))
+            Dim la = Rows("SELECT la_key, la_subcode, la_bartype, la_barno FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
+            Assert.Equal({$"01,2,{c1},01,01,{Ymd},03,1,1/ZTGLU/ZTB1", $"01,2,{c1},01,01,{Ymd},03,1,2/ZTHB/ZTB2"},
+                         la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}").ToArray())
+            Assert.NotEqual(la.Rows(0)("la_barno"), la.Rows(1)("la_barno"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0", g2)))
+            run = OnScreen(Function() Plugin().labCodeMaking(CDbl(g2 + 1000000)))
+            Assert.False(CBool(run.Result))
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+
+    ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
+    ' patient's name; the other patient's history is not shown.
+    <Fact>
+    Public Sub ShowLsHistoryListsTheChangesOfALabRow()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2", "이력환자"), g2 = LabVisit(c2, "1")
+            Drawn(g1, c1, "2")
+            Drawn(g2, c2, "1")
+            Dim la1 = CLng(Scalar("SELECT la_auto FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", g1))
+            Dim la2 = CLng(Scalar("SELECT la_auto FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", g2))
+            For Each v In {(la1, "90", "R", "19990105110000"), (la1, "95", "A", "19990105120000"), (la2, "250", "A", "19990105110000")}
+                Exec("INSERT INTO ls199901 (ls_laauto, ls_key, ls_dup, ls_gubun, ls_time, ls_yscode, ls_subcode, ls_submyung, ls_chk, ls_values, ls_danwi, ls_username, ls_etc5) " &
+                     "SELECT la_auto, la_key, la_dup, @p2, @p3, la_yscode, la_subcode, la_submyung, '1', @p1, la_danwi, 'ADMIN', '70|110||||' FROM la199901 WHERE la_auto = @p0", v.Item1, v.Item2, v.Item3, v.Item4)
+            Next
+            Dim text = ""
+            Dim run = OnScreen(Function()
+                                   Dim ok = Plugin("FormManager").ShowLsHistory(Ymd, la1)
+                                   text = SheetText(CType(Field(OpenForm("FrmLsHistory"), "sprList"), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                                   Return ok
+                               End Function)
+            Assert.True(CBool(run.Result))
+            Assert.Equal({$"1999-01-05|19990105120000|{c1}|이력환자|ZTGLU|혈당|95|mg/dL||1||ADMIN",
+                          $"1999-01-05|19990105110000|{c1}|이력환자|ZTGLU|혈당|90|mg/dL||1||ADMIN"}, text.Split(CChar(vbLf)))
+        Finally
+            Clean(c1, c2)
+        End Try
+    End Sub
+    ' The radiology room of a hospital with the reading desk (Setup20 2): reception (접수) of the first patient's two
+    ' X-rays in FrmBangJupsu, then the patient opened from the room's list, the exams ticked done with 판독 and saved:
+    ' the orders received and done under the user, gd05 done, a reading row in gd09; the other patient still waits.
+    <Fact>
+    Public Sub BangsaReceivesAndSavesAnExam()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser(), setup20 = WSREC.Setup20
+        Try
+            Dim g1 = XrayVisit(c1, "2", "촬영환자"), g2 = XrayVisit(c2, "2", "대기환자")
+            WSREC.Setup20 = "2"
+            OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBang")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Handler(f, "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                                   Dim j = OpenForm("FrmBangJupsu")
+                                   Field(j, "tabList").SelectedTabIndex = 1
+                                   Field(j, "OrderDatePicker").Value = day
+                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                                   Dim row = RowOf(list.Sheets(0), 0, c1)
+                                   Assert.True(row >= 0, "reception list")
+                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
+                                   Dim xr = CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                                   Assert.Equal(2, xr.RowCount)
+                                   For r = 0 To xr.RowCount - 1
+                                       xr.Cells(r, 0).Value = True
+                                   Next
+                                   Field(j, "ReceiveButton").PerformClick()
+                                   Assert.Equal("1", Scalar("SELECT gd_jupchk FROM gd05 WHERE gd_auto = @p0", g1))
+
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   row = RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1)
+                                   Assert.True(row >= 0, "room list")
+                                   pl.CallCellDoubleClick(row)
+                                   Dim his = CType(Field(f, "sprHis"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To his.RowCount - 1
+                                       his.Cells(r, 0).Value = True
+                                   Next
+                                   Field(f, "chkPan").Checked = True
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Dim ch = Rows("SELECT ch_yscode, ch_sutakchk, ch_chk, ch_acuser, ch_opuser FROM ch199901 WHERE ch_gdauto = @p0 ORDER BY ch_dup1", g1)
+            Assert.Equal({$"ZTX01/1/1/{id}/{id}", $"ZTX02/1/1/{id}/{id}"}, ch.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}/{r(4)}").ToArray())
+            Assert.Equal($"1/{id}", $"{Scalar("SELECT gd_chk FROM gd05 WHERE gd_auto = @p0", g1)}/{Scalar("SELECT gd_opuser FROM gd05 WHERE gd_auto = @p0", g1)}")
+            Assert.Equal("09/0/촬영환자", $"{Scalar("SELECT gd_gubun FROM gd09 WHERE gd_chart = @p0", c1)}/{Scalar("SELECT gd_chk FROM gd09 WHERE gd_chart = @p0", c1)}/{Scalar("SELECT gd_suname FROM gd09 WHERE gd_chart = @p0", c1)}")
+            Assert.Equal("0/0", $"{Scalar("SELECT gd_jupchk FROM gd05 WHERE gd_auto = @p0", g2)}/{Scalar("SELECT COUNT(*) FROM gd09 WHERE gd_chart = @p0", c2)}")
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '방사선실'", id)))
+        Finally
+            WSREC.Setup20 = setup20
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+    ' The reading desk lists the reading queue gd09: the first patient is opened, a reading written for the chest
+    ' X-ray (입력) and saved: the report is in breport and the patient's own gd09 row is read (chk 1, okchk 2); the
+    ' other patient's row still waits.
+    <Fact>
+    Public Sub BangPanWritesTheReadingOnThePatientsOwnRow()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Try
+            Dim g2 = XrayVisit(c2, "2", "판독대기"), g1 = XrayVisit(c1, "2", "판독환자")
+            Dim r2 = Taken(g2, c2, "2", "판독대기"), r1 = Taken(g1, c1, "2", "판독환자")
+            OnScreen(Sub()
+                                   Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBangPan")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   Dim row = RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1)
+                                   Assert.True(row >= 0, "reading list")
+                                   pl.CallCellDoubleClick(row)
+                                   Dim his = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
+                                   row = RowOf(his.Sheets(0), 1, "ZTX01")
+                                   Assert.True(row >= 0, "exams")
+                                   Handler(f, "sprHis_CellDoubleClick", his, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 1, 0, 0, MouseButtons.Left, False, False))
+                                   Field(f, "txtChReport").Text = "【흉부 정면】" & vbCrLf & "이상 소견 없음"
+                                   Field(f, "cmdIN").PerformClick()
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Assert.Equal("흉부 정면/ZTX01/" & id, $"{Scalar("SELECT bre_myung FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_yscode FROM breport WHERE bre_chart = @p0", c1)}/{Scalar("SELECT bre_opuser FROM breport WHERE bre_chart = @p0", c1)}")
+            Assert.Contains("이상 소견 없음", CStr(Scalar("SELECT bre_result FROM breport WHERE bre_chart = @p0", c1)))
+            ' The film and reading dates are written yyyyMMdd, as the Korean short date gives them.
+            Assert.Matches("^\d{8}/\d{8}$", CStr(Scalar("SELECT CONCAT(bre_etc1, '/', bre_etc2) FROM breport WHERE bre_chart = @p0", c1)))
+            Dim gd = Rows("SELECT gd_auto, gd_chk, gd_okchk, gd_opuser FROM gd09 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto = @p0 DESC", r1, r2)
+            Assert.Equal({$"{r1}/1/2/{id}", $"{r2}/0/0/"}, gd.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
+        Finally
+            Clean(c1, c2)
+            DropUser(id)
+        End Try
+    End Sub
+End Class
