@@ -166,7 +166,7 @@ Public Class OrientalJobs
             Assert.Contains("당귀", cells)
             Assert.Contains("감초", cells)
             Assert.Contains("쌍화탕", cells)
-            Assert.NotNull(Printed(start, "탕약처방전"))
+            Assert.NotNull(Printed(start, "당귀", "감초", chart))
         Finally
             DeletePatient(chart)
         End Try
@@ -204,7 +204,7 @@ Public Class OrientalJobs
             Assert.Contains("TYSH", shown)
             Assert.Equal(0, top)
             Assert.Equal("1", Scalar($"SELECT jy_etc12 FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
-            Assert.NotNull(Printed(start, "향정처방전"))
+            Assert.NotNull(Printed(start, "향정처방전", chart))
         Finally
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
@@ -315,7 +315,7 @@ Public Class OrientalJobs
     End Sub
 
     ' The pharmacy lists the day's patients in its queue and, with the in-house slip set to print, dispenses the
-    ' picked patient's ticked drugs on 출력: ch_chk, gd01 gd_chk/okchk, jy_gschk.
+    ' picked patient's ticked drugs on 출력: the slip prints; ch_chk, gd01 gd_chk/okchk, jy_gschk.
     <Fact>
     Public Sub YakGukListsItsQueueAndDispensesOnPrint()
         Start()
@@ -326,6 +326,7 @@ Public Class OrientalJobs
             Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TY01', '시험정', '0', '03', '0301')")
             WSREC.YakukPrt = "Y" : WSREC.YakukPrint_InForm = "5"
             Dim queued As Boolean
+            Dim start = Date.Now
             OnScreen(Sub()
                          Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
                          Dim f = OpenForm("DrugListForm")
@@ -345,6 +346,7 @@ Public Class OrientalJobs
             Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Month} WHERE ch_auto = @p0", k.ch))
             Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM gd01 WHERE gd_auto = @p0", k.gd))
             Assert.Equal("Y", Scalar($"SELECT jy_gschk FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+            Assert.NotNull(Printed(start, "처방전", chart, "TY01"))
         Finally
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
