@@ -1,30 +1,9 @@
-' One test a job for the department rooms the host opens through clsEMRGallevel (jobs.md §1a): the room's screen opens
-' and the opening is written to the login log under the user the host passed.
+' The department rooms' rules that stand beside their job tests (jobs.md §1a): Lab's blood-bank tables and the pharmacy's
+' right.
 Imports System.Windows.Forms
 Imports cspModCommon.modCommon
 
 Public Class RoomJobs
-    <Theory>
-    <InlineData("hTangJe", "frmhEMRTangJe", "탕제실")>
-    <InlineData("hMulri", "frmhEMRMulri", "한방물리치료실")>
-    <InlineData("hGumsa", "frmhEMRGumsa", "한방검사실")>
-    <InlineData("hChimGu", "frmhEMRChimGu", "한방침구실")>
-    <InlineData("YakGuk", "DrugListForm", "약국")>
-    Public Sub RoomOpensItsScreenAndLogsTheUser(entry As String, form As String, room As String)
-        Dim g = Plugin(), usr = User()
-        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
-        Try
-            Dim run = OnScreen(Function() CallByName(g, entry, CallType.Method, myCon, WSREC, CType(WKSREC, KwaSuRec()), usr, BasePath, 0))
-            Assert.Contains(form, run.Opened)
-            Dim log = Rows("SELECT ll_id, ll_name FROM loginlog WHERE ll_auto > @p0 AND ll_form = @p1", before, room)
-            Assert.Equal(1, log.Rows.Count)
-            Assert.Equal(usr.ID, log.Rows(0)("ll_id"))
-            Assert.Equal(usr.Name, log.Rows(0)("ll_name"))
-        Finally
-            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
-        End Try
-    End Sub
-
     ' Lab prepares the blood-bank tables before its screen opens.
     <Fact>
     Public Sub LabCreatesTheBloodBankTables()
