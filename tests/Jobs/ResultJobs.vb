@@ -98,6 +98,7 @@ Public Class ResultJobs
     <Fact>
     Public Sub SocialWorkLoadOpensPatientsWithOneViewerRecordsAndPrintsTheCounselling()
         Start()
+        TableCreate(myCon, "", WSREC.DBDir, "ch" & Format(Date.Today, "yyyyMM"))
         Dim c1 = NewChart(), c2 = NewChart()
         Try
             For Each c In {c1, c2}

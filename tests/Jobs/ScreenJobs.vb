@@ -23,7 +23,6 @@ Public Class ScreenJobs
         Opens("frm지시오더일괄종료", Sub() Plugin().지시오더일괄종료(User()))
     End Sub
 
-
     ' Surgery
     <Fact> Public Sub SusulYeyakLoadWithoutASurgeryReservationItemAsksForOne()
         Dim run = OnScreen(Sub() Plugin("clsSusul").SusulYeyakLoad(User(), 0, "", ""))
