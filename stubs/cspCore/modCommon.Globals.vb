@@ -229,6 +229,30 @@ Namespace cspModCommon
             Next
             su = CType(boxed, SuRec)
             su.DBDir = dbName
+            ' This workstation's print settings, as the rooms' setting panels save them (suClient.ini, group 0002), stand
+            ' over the hospital's; each holds its parts: print "Y", form, ... (the injection room and the pharmacy: printer,
+            ' in/outpatient; the psychotropic and narcotic slips: copies, printer, in/outpatient).
+            su.JusasilPrt = ClientSetupOr("42", su.JusasilPrt)
+            su.YakukPrt = ClientSetupOr("41", su.YakukPrt)
+            su.Setup109 = ClientSetupOr("40", su.Setup109)
+            su.Setup165 = ClientSetupOr("39", su.Setup165)
+            su.Setup233 = ClientSetupOr("122", su.Setup233)
+            If su.JusasilPrt <> "" Then
+                Dim p = (su.JusasilPrt & ",,,").Split(","c)
+                su.JusaPrint_InTrue = p(0) : su.JusaPrint_InForm = p(1) : su.JusaPrint_Printer = p(2) : su.JusaPrint_Weibgu = p(3)
+            End If
+            If su.YakukPrt <> "" Then
+                Dim p = (su.YakukPrt & ",,,").Split(","c)
+                su.YakukPrint_InTrue = UCase(p(0)) = "Y" : su.YakukPrint_InForm = p(1) : su.YakukPrint_Printer = p(2) : su.YakukPrint_Weibgu = p(3)
+            End If
+            If su.Setup165 <> "" Then
+                Dim p = (su.Setup165 & ",,,,").Split(","c)
+                su.HyPrint_InTrue = UCase(p(0)) = "Y" : su.HyPrint_InForm = p(1) : su.HyPrint_Printer = p(3) : su.HyPrint_Weibgu = p(4)
+            End If
+            If su.Setup233 <> "" Then
+                Dim p = (su.Setup233 & ",,,,").Split(","c)
+                su.DrugPrint_InTrue = UCase(p(0)) = "Y" : su.DrugPrint_InForm = p(1) : su.DrugPrint_Printer = p(3) : su.DrugPrint_Weibgu = p(4)
+            End If
             WSREC = su
             Dim kt = My_SELECT(con, "SELECT * FROM kwasurec ORDER BY saup", dbName)
             Dim count = If(kt.Rows.Count = 0, 1, kt.Rows.Cast(Of DataRow)().Max(Function(r) CInt(Val(TrimStr(r("saup"))))) + 1)
@@ -251,6 +275,11 @@ Namespace cspModCommon
             WKSREC = arr
             If COMNAME = "" Then ComNameSeek()
         End Sub
+
+        Private Function ClientSetupOr(item As String, hospital As String) As String
+            Dim v = clientSetupRead("0002", item)
+            Return If(String.IsNullOrEmpty(v), If(hospital, ""), v)
+        End Function
 
         ''' <summary>A path under the program folder; "\" written by the callers is taken as the separator.</summary>
         Friend Function LocalPath(p As String) As String
