@@ -1,6 +1,7 @@
 ' The host's part, done once for all tests: the connection from db/database.conf, the hospital setup (WSREC, WKSREC)
 ' and the signed-in user read from member, as host/Host.vb does. Screens run on an STA thread; a message box or other
 ' modal window they raise is answered (and its text kept) so nothing waits for a person; every form is closed after.
+Imports System.Diagnostics
 Imports System.Globalization
 Imports System.Reflection
 Imports System.Runtime.ExceptionServices
@@ -175,12 +176,32 @@ Public Module Hosted
         Next
     End Sub
 
-    Private Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+    ''' <summary>A control's controls, and theirs, all the way down.</summary>
+    Public Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child
             For Each grand In AllControls(child)
                 Yield grand
             Next
         Next
+    End Function
+
+    ''' <summary>The text (pdftotext) of a PDF that the default printer (cups-pdf, ~/PDF) wrote since <paramref name="since"/>
+    ''' and that holds every one of <paramref name="keys"/>; "" when none came. Other prints may land there meanwhile.</summary>
+    Public Function PrintedText(since As Date, ParamArray keys As String()) As String
+        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i = 1 To 60
+            If IO.Directory.Exists(dir) Then
+                For Each f In New IO.DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since.ToUniversalTime())
+                    Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+                        Dim text = p.StandardOutput.ReadToEnd()
+                        p.WaitForExit()
+                        If keys.All(Function(k) text.Contains(k)) Then Return text
+                    End Using
+                Next
+            End If
+            Thread.Sleep(500)
+        Next
+        Return ""
     End Function
 End Module

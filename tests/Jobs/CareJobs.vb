@@ -269,15 +269,6 @@ Public Class CareJobs
         End Try
     End Sub
 
-    Private Shared Iterator Function Controls(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grand In Controls(child)
-                Yield grand
-            Next
-        Next
-    End Function
-
     ' TooSeokBase and TooSukKichoBase: the dialysis base settings typed in the modal dialog are saved for its kind.
     <Fact>
     Public Sub TooSeokBaseAndKichoBaseSaveTheDialysisSettings()
@@ -289,9 +280,9 @@ Public Class CareJobs
                            New With {.Form = "FrmToosukKichoBase", .Kind = "", .Entry = CType(Sub() Plugin().TooSukKichoBase(User()), Action)}}
                 OnScreen(Sub() OnModal(c.Form, c.Entry,
                                        Sub(f)
-                                           Controls(f).OfType(Of TextBox)().First().Text = "AK-200 " & c.Kind
-                                           Controls(f).OfType(Of Button)().First(Function(b) b.Text = "저장").PerformClick()
-                                           Controls(f).OfType(Of Button)().First(Function(b) b.Text = "닫기").PerformClick()
+                                           AllControls(f).OfType(Of TextBox)().First().Text = "AK-200 " & c.Kind
+                                           AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "저장").PerformClick()
+                                           AllControls(f).OfType(Of Button)().First(Function(b) b.Text = "닫기").PerformClick()
                                        End Sub))
                 Assert.Equal(Trim("AK-200 " & c.Kind), Scalar("SELECT ci_value FROM ctlinput WHERE ci_chart = '' AND ci_ymd = '' AND ci_tab = @p0 AND ci_item = '투석기'", "투석기초설정_" & c.Kind))
             Next

@@ -41,21 +41,6 @@ Public Class EyeJobs
         Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = name)
     End Function
 
-    ' The text of the first PDF the printer writes after <paramref name="since"/> that holds <paramref name="text"/>.
-    Private Shared Function PrintedPdf(since As Date, text As String) As String
-        Dim dir = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        For i = 1 To 60
-            For Each f In New IO.DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTime >= since)
-                Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                Dim s = p.StandardOutput.ReadToEnd()
-                p.WaitForExit()
-                If s.Contains(text) Then Return s
-            Next
-            Threading.Thread.Sleep(500)
-        Next
-        Return Nothing
-    End Function
-
     ' Optometry: a patient of the day's list is opened, the basic exam entered and saved: the visit is done under the user.
     <Fact>
     Public Sub OptometrySavesTheExamUnderTheUser()
@@ -144,8 +129,8 @@ Public Class EyeJobs
                          c.Print()
                          c.Dispose()
                      End Sub)
-            Dim text = PrintedPdf(since, "처방출력환자")
-            Assert.NotNull(text)
+            Dim text = PrintedText(since, "처방출력환자")
+            Assert.NotEmpty(text)
             For Each v In {"2026-12-01", "-3.25", "-2.75", "175", "85", "63", "근거리용"}
                 Assert.Contains(v, text)
             Next
@@ -290,15 +275,6 @@ Public Class EyeJobs
             SettingsText.ForumId = id : SettingsText.ForumPwd = pwd
         End Try
     End Sub
-
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grand In AllControls(child)
-                Yield grand
-            Next
-        Next
-    End Function
 
     Private Shared Iterator Function AllTextBoxes(c As Control) As IEnumerable(Of TextBox)
         For Each child As Control In c.Controls

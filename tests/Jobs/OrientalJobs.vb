@@ -56,28 +56,6 @@ Public Class OrientalJobs
         Next
     End Sub
 
-    ' The PDF files the default printer (cups-pdf) writes after start, whose text holds every one of texts.
-    Friend Shared Function Printed(since As Date, ParamArray texts As String()) As String
-        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For i = 1 To 40
-            If IO.Directory.Exists(dir) Then
-                For Each f In IO.Directory.GetFiles(dir, "*.pdf").Where(Function(x) IO.File.GetLastWriteTime(x) >= since)
-                    Dim text = PdfText(f)
-                    If texts.All(Function(t) text.Contains(t)) Then Return text
-                Next
-            End If
-            Threading.Thread.Sleep(250)
-        Next
-        Return Nothing
-    End Function
-
-    Private Shared Function PdfText(file As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("pdftotext", $"""{file}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return text
-    End Function
-
     Friend Shared Function Field(target As Object, name As String) As Object
         Dim t = target.GetType()
         While t IsNot Nothing
@@ -123,15 +101,6 @@ Public Class OrientalJobs
         Throw New Xunit.Sdk.XunitException(chart & " is not in the queue")
     End Sub
 
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grand In AllControls(child)
-                Yield grand
-            Next
-        Next
-    End Function
-
     Private Shared Sub Click(form As Form, button As String)
         CType(Field(form, button), Control).GetType().GetMethod("PerformClick").Invoke(Field(form, button), Nothing)
     End Sub
@@ -166,7 +135,7 @@ Public Class OrientalJobs
             Assert.Contains("당귀", cells)
             Assert.Contains("감초", cells)
             Assert.Contains("쌍화탕", cells)
-            Assert.NotNull(Printed(start, "당귀", "감초", chart))
+            Assert.NotEmpty(PrintedText(start, "당귀", "감초", chart))
         Finally
             DeletePatient(chart)
         End Try
@@ -204,7 +173,7 @@ Public Class OrientalJobs
             Assert.Contains("TYSH", shown)
             Assert.Equal(0, top)
             Assert.Equal("1", Scalar($"SELECT jy_etc12 FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
-            Assert.NotNull(Printed(start, "향정처방전", chart))
+            Assert.NotEmpty(PrintedText(start, "향정처방전", chart))
         Finally
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
@@ -346,7 +315,7 @@ Public Class OrientalJobs
             Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Month} WHERE ch_auto = @p0", k.ch))
             Assert.Equal("1|2", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM gd01 WHERE gd_auto = @p0", k.gd))
             Assert.Equal("Y", Scalar($"SELECT jy_gschk FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
-            Assert.NotNull(Printed(start, "처방전", chart, "TY01"))
+            Assert.NotEmpty(PrintedText(start, "처방전", chart, "TY01"))
         Finally
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)

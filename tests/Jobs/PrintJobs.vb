@@ -6,23 +6,6 @@ Imports System.Windows.Forms
 Imports cspModCommon.modCommon
 
 Public Class PrintJobs
-    ''' <summary>The text of the PDF page printed since <paramref name="since"/> that holds <paramref name="key"/>
-    ''' (other prints may land in the same folder meanwhile).</summary>
-    Private Shared Function PrintedText(since As Date, key As String) As String
-        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For i = 1 To 60
-            For Each f In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
-                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-                    Dim text = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If text.Contains(key) Then Return text
-                End Using
-            Next
-            Threading.Thread.Sleep(500)
-        Next
-        Return ""
-    End Function
-
     ' Lab's 출력 (LabPrint, layout 4 of GumsasilPrt) for the open patient and a result row on the screen: the page carries the patient's
     ' chart and name and the result with its unit and range.
     <Fact>

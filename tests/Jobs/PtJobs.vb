@@ -79,25 +79,6 @@ Public Class PtJobs
         Return sb.ToString()
     End Function
 
-    ''' <summary>The text of the PDF printed since <paramref name="since"/> that holds <paramref name="key"/> ("" when none
-    ''' came; other prints may land in the same folder meanwhile).</summary>
-    Private Shared Function Printed(since As Date, key As String) As String
-        Dim dir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For i = 1 To 60
-            If Directory.Exists(dir) Then
-                For Each f In New DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
-                    Using p = Process.Start(New ProcessStartInfo("pdftotext", $"-layout ""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-                        Dim text = p.StandardOutput.ReadToEnd()
-                        p.WaitForExit()
-                        If text.Contains(key) Then Return text
-                    End Using
-                Next
-            End If
-            Threading.Thread.Sleep(500)
-        Next
-        Return ""
-    End Function
-
     ' PtScheduleEnd ends a chart's open orders, their items and the schedules after the end date, with the user the host
     ' handed in recorded on each.
     <Fact>
@@ -181,7 +162,7 @@ Public Class PtJobs
                      End Sub)
             Assert.Contains(inWard, listed)
             Assert.DoesNotContain(other, listed)
-            Assert.Contains(Format(Date.Today, "yyyy년 MM월 dd일"), Printed(since, "발병일자리스트"))
+            Assert.Contains(Format(Date.Today, "yyyy년 MM월 dd일"), PrintedText(since, "발병일자리스트"))
         Finally
             Remove(inWard, other)
         End Try
@@ -206,7 +187,7 @@ Public Class PtJobs
                      End Sub)
             Assert.Contains(inWard, listed)
             Assert.DoesNotContain(other, listed)
-            Assert.Contains("97 병동", Printed(since, "일자별 물리치료 스케줄"))
+            Assert.Contains("97 병동", PrintedText(since, "일자별 물리치료 스케줄"))
         Finally
             Remove(inWard, other)
         End Try
@@ -231,7 +212,7 @@ Public Class PtJobs
                      End Sub)
             Assert.Contains("병동환자", listed)
             Assert.DoesNotContain("딴병동", listed)
-            Assert.Contains("97 병동", Printed(since, "환자별스케줄통계"))
+            Assert.Contains("97 병동", PrintedText(since, "환자별스케줄통계"))
         Finally
             Remove(inWard, other)
         End Try
@@ -259,7 +240,7 @@ Public Class PtJobs
             Assert.Contains("09:00~09:30", listed)
             Assert.Equal(Color.Red, sunday)
             Assert.Equal(Color.Blue, saturday)
-            Assert.Contains("달력환자", Printed(since, chart))
+            Assert.Contains("달력환자", PrintedText(since, chart))
         Finally
             Remove(chart)
         End Try
@@ -404,7 +385,7 @@ Public Class PtJobs
             Assert.Equal({"1", "ADMIN"}, {g(0).ToString(), g(1).ToString()})
             Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Today.Substring(0, 6)} WHERE ch_gdauto = @p0", gd).ToString())
             Assert.Equal("1", Scalar("SELECT pl_chk FROM ptlist WHERE pl_gdauto = @p0", gd).ToString())
-            Assert.Contains("PHYSICAL", Printed(since, chart))
+            Assert.Contains("PHYSICAL", PrintedText(since, chart))
             Assert.Equal("ADMIN", Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '물리치료실'", before))
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
@@ -421,7 +402,7 @@ Public Class PtJobs
             Visit(chart, "대장환자", True)
             Visit(other, "딴환자", True)
             OnScreen(Sub() Plugin().UmuMulriPrt(myCon, WSREC, CType(WKSREC, KwaSuRec()), chart, Today, Today))
-            Dim page = Printed(since, chart)
+            Dim page = PrintedText(since, chart)
             Assert.Contains("PHYSICAL", page)
             Assert.DoesNotContain(other, page)
         Finally

@@ -74,23 +74,6 @@ Public Class ResultJobs
         Next
     End Sub
 
-    ' The text (pdftotext) of the PDF printed since <paramref name="since"/> that holds <paramref name="key"/>; other
-    ' prints may land in the printer's folder meanwhile.
-    Private Shared Function PrintedText(since As Date, key As String) As String
-        Dim dir = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        For i = 1 To 60
-            For Each f In New IO.DirectoryInfo(dir).GetFiles("*.pdf").Where(Function(x) x.LastWriteTimeUtc >= since)
-                Using p = Process.Start(New ProcessStartInfo("pdftotext", $"""{f.FullName}"" -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
-                    Dim text = p.StandardOutput.ReadToEnd()
-                    p.WaitForExit()
-                    If text.Contains(key) Then Return text
-                End Using
-            Next
-            Thread.Sleep(500)
-        Next
-        Return ""
-    End Function
-
     ' ---- social work ----------------------------------------------------------------------------------------------
 
     ' Two inpatients loaded in turn share one EMR viewer, on the patient loaded last; two counsellings recorded for the
@@ -355,15 +338,6 @@ Public Class ResultJobs
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
         End Try
     End Sub
-
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each child As Control In c.Controls
-            Yield child
-            For Each grand In AllControls(child)
-                Yield grand
-            Next
-        Next
-    End Function
 
     ' ---- surgery --------------------------------------------------------------------------------------------------
 
