@@ -103,7 +103,7 @@ Public Class CareJobs
         Next
         Dim since = Date.Now.AddSeconds(-1)
         Try
-            Dim shown As New List(Of String), sheetName As String = ""
+            Dim shown As New List(Of String), sheetName As String = "", rowOfA As String = ""
             OnScreen(Sub()
                          Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
                          Dim frm = Open("FrmEMRBesik")
@@ -113,11 +113,13 @@ Public Class CareJobs
                          For r = 0 To s.RowCount - 1
                              shown.Add(Trim(s.GetText(r, 4)))
                          Next
+                         rowOfA = String.Join("|", Enumerable.Range(0, s.ColumnCount).Select(Function(c) s.GetText(RowOf(s, 4, a), c)))
                          s.Cells(RowOf(s, 4, a), 0).Value = True
                          Click(frm, "cmdSave")
                          Click(frm, "cmdPrint")
                      End Sub, DialogResult.Yes)
             Assert.Contains(a, shown) : Assert.Contains(b, shown)
+            Assert.Contains("영양시험", rowOfA)
             Assert.True(sheetName.EndsWith("(구)"), sheetName)
             Assert.Equal("1", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", a))
             Assert.Equal("0", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", b))
