@@ -3494,7 +3494,7 @@ CREATE TABLE IF NOT EXISTS `laYYYYMM` (
   `la_dc` VARCHAR(20) NULL DEFAULT '',
   `la_dup` INT NOT NULL DEFAULT 0,
   `la_equipcomputer` VARCHAR(255) NULL DEFAULT '',
-  `la_equiplink` VARCHAR(255) NULL DEFAULT '',
+  `la_equiplink` INT NOT NULL DEFAULT 0,
   `la_equipno` INT NOT NULL DEFAULT 0,
   `la_etc1` VARCHAR(255) NULL DEFAULT '',
   `la_etc10` VARCHAR(255) NULL DEFAULT '',
@@ -5367,7 +5367,7 @@ CREATE TABLE IF NOT EXISTS `ctlinput` (
 -- Rows a screen needs to open at all: one hospital (사업장 01), one admin user with all rights.
 -- ---------------------------------------------------------------------------------------------
 
-INSERT IGNORE INTO `surec` (`su_id`, `HosName`) VALUES (1, '미테노병원');
+INSERT IGNORE INTO `surec` (`su_id`, `HosName`, `GumsasilPrt`) VALUES (1, '미테노병원', 'Y 4');
 INSERT IGNORE INTO `kwasurec` (`saup`, `SangHo`) VALUES ('01', '미테노병원');
 INSERT IGNORE INTO `member` (`user_id`, `user_pass`, `user_name`, `user_bu`, `user_part`, `user_jinchal`, `user_jungji`)
   VALUES ('ADMIN', '', '관리자', '', '9', '', '');
