@@ -253,6 +253,12 @@ Namespace cspModCommon
                 Dim p = (su.Setup233 & ",,,,").Split(","c)
                 su.DrugPrint_InTrue = UCase(p(0)) = "Y" : su.DrugPrint_InForm = p(1) : su.DrugPrint_Printer = p(3) : su.DrugPrint_Weibgu = p(4)
             End If
+            ' Where none is set yet, the list comes with its parts empty: the panels rewrite the parts in place.
+            If su.JusasilPrt = "" Then su.JusasilPrt = ",,,"
+            If su.YakukPrt = "" Then su.YakukPrt = ",,,"
+            If su.Setup109 = "" Then su.Setup109 = ","
+            If su.Setup165 = "" Then su.Setup165 = ",,,,"
+            If su.Setup233 = "" Then su.Setup233 = ",,,,"
             WSREC = su
             Dim kt = My_SELECT(con, "SELECT * FROM kwasurec ORDER BY saup", dbName)
             Dim count = If(kt.Rows.Count = 0, 1, kt.Rows.Cast(Of DataRow)().Max(Function(r) CInt(Val(TrimStr(r("saup"))))) + 1)
