@@ -22,6 +22,8 @@ Partial Public Class FrmEMRWardPrint
         FormLoadchk = False
         ListGdData = New List(Of cspModComRecord.modComRecord.gdRecord)
         SettingLoad()
+        ' The printer list that GetPrinterName looks the set printers up in, as the other print rooms make it.
+        If Not (BaseListR.지원실.출력_포트변환사용안함) Then modEMRYakGuk.InitializeWin32Printer()
         Init()
         modEMRYakGuk.WardComboset(cmbBD)
         modEMRYakGuk.JinComboset(cmbJin, Format(dtiYmd.Value, "yyyyMMdd"), False)

@@ -231,7 +231,8 @@ Namespace cspModCommon
             su.DBDir = dbName
             ' This workstation's print settings, as the rooms' setting panels save them (suClient.ini, group 0002), stand
             ' over the hospital's; each holds its parts: print "Y", form, ... (the injection room and the pharmacy: printer,
-            ' in/outpatient; the psychotropic and narcotic slips: copies, printer, in/outpatient).
+            ' in/outpatient; the psychotropic and narcotic slips: copies, printer, in/outpatient). The form is the hospital's
+            ' where the panel saved none (it saves the form it loaded).
             su.JusasilPrt = ClientSetupOr("42", su.JusasilPrt)
             su.YakukPrt = ClientSetupOr("41", su.YakukPrt)
             su.Setup109 = ClientSetupOr("40", su.Setup109)
@@ -239,19 +240,19 @@ Namespace cspModCommon
             su.Setup233 = ClientSetupOr("122", su.Setup233)
             If su.JusasilPrt <> "" Then
                 Dim p = (su.JusasilPrt & ",,,").Split(","c)
-                su.JusaPrint_InTrue = p(0) : su.JusaPrint_InForm = p(1) : su.JusaPrint_Printer = p(2) : su.JusaPrint_Weibgu = p(3)
+                su.JusaPrint_InTrue = p(0) : su.JusaPrint_InForm = If(p(1) = "", su.JusaPrint_InForm, p(1)) : su.JusaPrint_Printer = p(2) : su.JusaPrint_Weibgu = p(3)
             End If
             If su.YakukPrt <> "" Then
                 Dim p = (su.YakukPrt & ",,,").Split(","c)
-                su.YakukPrint_InTrue = UCase(p(0)) = "Y" : su.YakukPrint_InForm = p(1) : su.YakukPrint_Printer = p(2) : su.YakukPrint_Weibgu = p(3)
+                su.YakukPrint_InTrue = UCase(p(0)) = "Y" : su.YakukPrint_InForm = If(p(1) = "", su.YakukPrint_InForm, p(1)) : su.YakukPrint_Printer = p(2) : su.YakukPrint_Weibgu = p(3)
             End If
             If su.Setup165 <> "" Then
                 Dim p = (su.Setup165 & ",,,,").Split(","c)
-                su.HyPrint_InTrue = UCase(p(0)) = "Y" : su.HyPrint_InForm = p(1) : su.HyPrint_Printer = p(3) : su.HyPrint_Weibgu = p(4)
+                su.HyPrint_InTrue = UCase(p(0)) = "Y" : su.HyPrint_InForm = If(p(1) = "", su.HyPrint_InForm, p(1)) : su.HyPrint_Printer = p(3) : su.HyPrint_Weibgu = p(4)
             End If
             If su.Setup233 <> "" Then
                 Dim p = (su.Setup233 & ",,,,").Split(","c)
-                su.DrugPrint_InTrue = UCase(p(0)) = "Y" : su.DrugPrint_InForm = p(1) : su.DrugPrint_Printer = p(3) : su.DrugPrint_Weibgu = p(4)
+                su.DrugPrint_InTrue = UCase(p(0)) = "Y" : su.DrugPrint_InForm = If(p(1) = "", su.DrugPrint_InForm, p(1)) : su.DrugPrint_Printer = p(3) : su.DrugPrint_Weibgu = p(4)
             End If
             ' Where none is set yet, the list comes with its parts empty: the panels rewrite the parts in place.
             If su.JusasilPrt = "" Then su.JusasilPrt = ",,,"
