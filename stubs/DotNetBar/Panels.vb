@@ -358,6 +358,9 @@ Namespace DevComponents.DotNetBar.Controls
                 Content.Visible = True
                 Dim host As New ToolStripControlHost(Content) With {.Margin = System.Windows.Forms.Padding.Empty, .Padding = System.Windows.Forms.Padding.Empty, .AutoSize = False, .Size = size}
                 _popup.Items.Add(host)
+                ' The pop-up (and the content it holds) goes with the form of its target, also where the form's
+                ' components are not disposed; Mono's finalizer would dispose the held content off the UI thread.
+                AddHandler _target.Disposed, Sub(s, e) _popup.Dispose()
             End If
             Dim p As Point
             Select Case PointerSide
