@@ -55,7 +55,7 @@ Public Class PrintSettingJobs
                          Part(Of FpSpread)(frm, "sprOrder").Sheets(0).Cells(0, 1).Value = True
                          Part(Of Button)(frm, "btnPrint").PerformClick()
                      End Sub, DialogResult.Yes)
-            Assert.NotNull(OrientalJobs.Printed(since, chart, "설정주사"))
+            Assert.NotEmpty(PrintedText(since, chart, "설정주사"))
         Finally
             If kept Is Nothing Then File.Delete(ini) Else File.WriteAllBytes(ini, kept)
             Exec("UPDATE surec SET JusaPrint_InForm = @p0", form)
