@@ -25,6 +25,8 @@ Public Class PrintSettingJobs
         Dim ini = Path.Combine(BasePath, "suClient.ini"), kept = If(File.Exists(ini), File.ReadAllBytes(ini), Nothing)
         Dim saved = WSREC, form = Scalar("SELECT JusaPrint_InForm FROM surec")
         TableCreate(myCon, "", WSREC.DBDir, "ch" & month)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy" & month)
+        TableCreate(myCon, "", WSREC.JinryoDir & "01", "jc" & month)
         Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday, wj_jumin) VALUES (@p0, @p1, 'M', '19610101', '6101011234567')", chart, name)
         Dim gd = Exec("INSERT INTO gd02 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_okchk, gd_time, gd_snchk) VALUES ('01', '2', @p0, '01', 'J1', @p1, '02', '1', @p2, '0', '0900', '1')", chart, today, name)
         Exec($"INSERT INTO ch{month} (ch_gdauto, ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_oilto, ch_ohaesu, ch_ochongto, ch_ordercount, ch_chk, ch_dc, ch_orderday) VALUES (@p0, '01', '2', @p1, '01', 'J1', @p2, '02', '1', 'INJSET', '설정주사', '1', '1', '1', '1', '1', '1', '0', '0', @p2)", gd, chart, today)
