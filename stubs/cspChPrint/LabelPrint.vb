@@ -87,10 +87,10 @@ Namespace cspChPrint
                             Dim g = e.Graphics
                             Dim y As Single = e.MarginBounds.Top
                             Dim x As Single = e.MarginBounds.Left
-                            Dim onPrinter = PageText.OnPrinter(e)
+                            Dim onPrinter = cspDrawPrint.PageText.OnPrinter(e)
                             Using f As New Font("돋움", 9, FontStyle.Regular)
                                 For Each l In lines
-                                    PageText.DrawString(g, onPrinter, l, f, Brushes.Black, New RectangleF(x, y, 0, 0))
+                                    cspDrawPrint.PageText.DrawString(g, onPrinter, l, f, Brushes.Black, New RectangleF(x, y, 0, 0))
                                     y += f.GetHeight(g) + 2
                                 Next
                             End Using
@@ -104,26 +104,6 @@ Namespace cspChPrint
             Catch ex As Exception
                 MessageBox.Show("바코드 출력 오류 : " & ex.Message, "바코드", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
-        End Sub
-    End Module
-
-    ''' <summary>Text on a page of a PrintDocument. On Mono's printer page (libgdiplus on PostScript) DrawString places the
-    ''' layout box and sizes the font as if 1/100 inch were a point, while lines and bars are right: there the text is
-    ''' drawn at 0.72 of both.</summary>
-    Friend Module PageText
-        ''' <summary>True on the printer's own page (not a preview's) drawn by libgdiplus (Unix).</summary>
-        Friend Function OnPrinter(e As PrintPageEventArgs) As Boolean
-            Return Environment.OSVersion.Platform = PlatformID.Unix AndAlso e.Graphics.DpiX = e.PageSettings.PrinterResolution.X
-        End Function
-
-        Friend Sub DrawString(g As Graphics, onPrinter As Boolean, s As String, f As Font, b As Brush, layout As RectangleF)
-            If Not onPrinter Then
-                g.DrawString(s, f, b, layout)
-                Exit Sub
-            End If
-            Using pf As New Font(f.FontFamily, f.Size * 0.72F, f.Style, f.Unit), sf As New StringFormat(StringFormatFlags.NoClip)
-                g.DrawString(s, pf, b, New RectangleF(layout.X * 0.72F, layout.Y * 0.72F, layout.Width * 0.72F, layout.Height * 0.72F), sf)
-            End Using
         End Sub
     End Module
 

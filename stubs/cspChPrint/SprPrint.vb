@@ -76,17 +76,17 @@ Namespace cspChPrint.SPrint.Controller
                     AddHandler doc.PrintPage,
                         Sub(sender As Object, e As PrintPageEventArgs)
                             Dim y As Single = e.MarginBounds.Top
-                            Dim onPrinter = PageText.OnPrinter(e)
+                            Dim onPrinter = cspDrawPrint.PageText.OnPrinter(e)
                             Using tf As New Font("돋움", 16, FontStyle.Bold), f As New Font("돋움", 10)
                                 If pos = 0 Then
-                                    PageText.DrawString(e.Graphics, onPrinter, _kind.ToString(), tf, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, 0, 0))
+                                    cspDrawPrint.PageText.DrawString(e.Graphics, onPrinter, _kind.ToString(), tf, Brushes.Black, New RectangleF(e.MarginBounds.Left, y, 0, 0))
                                     y += tf.GetHeight(e.Graphics) * 2
                                 End If
                                 Do While pos < lines.Count AndAlso y + f.GetHeight(e.Graphics) < e.MarginBounds.Bottom
                                     Dim r As New RectangleF(e.MarginBounds.Left, y, e.MarginBounds.Width, e.MarginBounds.Bottom - y)
                                     Dim sz = e.Graphics.MeasureString(lines(pos), f, CInt(r.Width))
                                     If sz.Height > r.Height AndAlso y > e.MarginBounds.Top Then Exit Do
-                                    PageText.DrawString(e.Graphics, onPrinter, lines(pos), f, Brushes.Black, r)
+                                    cspDrawPrint.PageText.DrawString(e.Graphics, onPrinter, lines(pos), f, Brushes.Black, r)
                                     y += Math.Max(sz.Height, f.GetHeight(e.Graphics))
                                     pos += 1
                                 Loop

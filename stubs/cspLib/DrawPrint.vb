@@ -4,6 +4,9 @@
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
 
+' cspChPrint draws its printer-page text through PageText too.
+<Assembly: Runtime.CompilerServices.InternalsVisibleTo("cspChPrint")>
+
 Namespace cspDrawPrint
 
     Public Class clsDrawPrint
