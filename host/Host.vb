@@ -3,7 +3,7 @@
 ' miteNo.dll, creates clsEMRGallevel (or another host-facing class) by name and calls the entry named on its command line,
 ' then runs the message loop until the screens it opened are closed.
 '   Host.exe Lab                       clsEMRGallevel.Lab(myCon, WSREC, WKSREC, user, path, 0)
-'   Host.exe LabHistory 00001234       further command-line words fill the entry's remaining String parameters in order
+'   Host.exe LabHistory 00001234       further command-line words fill the entry's remaining String and number parameters in order
 '   Host.exe FormManager.ShowLsHistory 20261214
 Imports System.Globalization
 Imports MySql.Data.MySqlClient
@@ -15,7 +15,7 @@ Imports cspVarSetup
 Public Module Host
     Public Function Main(args As String()) As Integer
         If args.Length = 0 Then
-            Console.Error.WriteLine("usage: Host.exe [Class.]Entry [string arguments...]")
+            Console.Error.WriteLine("usage: Host.exe [Class.]Entry [arguments...]")
             Return 2
         End If
         ' The EMR's machines run under the Korean culture; the code builds its dates from its short date.
@@ -38,7 +38,7 @@ Public Module Host
     End Function
 
     ' The value the host hands in for one parameter of an entry: the connection, the setup records and the user by type,
-    ' the program path, then the command-line words for String parameters, else the parameter's default.
+    ' the program path, then the command-line words for String and number parameters, else the parameter's default.
     Private Function ArgumentFor(p As ParameterInfo, user As clsVarSetup.userRecord, words As Queue(Of String)) As Object
         Dim t = If(p.ParameterType.IsByRef, p.ParameterType.GetElementType(), p.ParameterType)
         If t Is GetType(MySqlConnection) Then Return myCon
@@ -47,6 +47,7 @@ Public Module Host
         If t Is GetType(clsVarSetup.userRecord) Then Return user
         If t Is GetType(String) AndAlso p.Name.ToLower() = "tpath" Then Return BasePath
         If t Is GetType(String) AndAlso words.Count > 0 Then Return words.Dequeue()
+        If t.IsPrimitive AndAlso words.Count > 0 Then Return Convert.ChangeType(words.Dequeue(), t, CultureInfo.InvariantCulture)
         If p.HasDefaultValue Then Return p.DefaultValue
         If t Is GetType(String) Then Return ""
         Return If(t.IsValueType, Activator.CreateInstance(t), Nothing)
