@@ -8,7 +8,7 @@ Namespace cspModComSpread
 
     Public Module modComSpread
 
-        ''' <summary>Column index of col: an index as is, or the column found by its name (Columns("name")).
+        ''' <summary>Column index of col: an index as is, or the column found by its name (Columns("name"), tag, or header label without its spaces).
         ''' -1 when not found.</summary>
         Private Function ColIndex(sheet As SheetView, col As Object) As Integer
             If col Is Nothing Then Return -1
@@ -20,7 +20,7 @@ Namespace cspModComSpread
                 Catch
                 End Try
                 For i = 0 To sheet.ColumnCount - 1
-                    If CStr(sheet.Columns(i).Tag & "") = s OrElse CStr(sheet.Columns(i).Label & "") = s Then Return i
+                    If CStr(sheet.Columns(i).Tag & "") = s OrElse Replace(CStr(sheet.Columns(i).Label & ""), " ", "") = s Then Return i
                 Next
                 If IsNumeric(s) Then Return CInt(s)
                 Return -1

@@ -94,12 +94,13 @@ Public Class CareJobs
         End Try
     End Sub
 
-    ' Besik: the day's meal orders show on opening (on the sheets the user sees); a meal check is saved and printed.
+    ' Besik: the day's meal orders show on opening (on the sheets the user sees, a 9-character bed code as 301-0001-01); a meal
+    ' check is saved and printed.
     <Fact>
     Public Sub BesikShowsTheDaysMealsSavesACheckAndPrints()
         Dim a = NewChart(), b = NewChart()
         For Each c In {a, b}
-            Exec("INSERT INTO fd (fd_saup, fd_ymd, fd_chart, fd_yscode, fd_bscode, fd_suname, fd_sex, fd_age, fd_brcode, fd_bchk) VALUES ('01', @p0, @p1, 'FTEST', '901-1', '영양시험', 'M', '70', '1', '0')", Today, c)
+            Exec("INSERT INTO fd (fd_saup, fd_ymd, fd_chart, fd_yscode, fd_bscode, fd_suname, fd_sex, fd_age, fd_brcode, fd_bchk) VALUES ('01', @p0, @p1, 'FTEST', '301000101', '영양시험', 'M', '70', '1', '0')", Today, c)
         Next
         Dim since = Date.Now.AddSeconds(-1)
         Try
@@ -120,6 +121,7 @@ Public Class CareJobs
                      End Sub, DialogResult.Yes)
             Assert.Contains(a, shown) : Assert.Contains(b, shown)
             Assert.Contains("영양시험", rowOfA)
+            Assert.Equal("301-0001-01", rowOfA.Split("|"c)(1))
             Assert.True(sheetName.EndsWith("(구)"), sheetName)
             Assert.Equal("1", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", a))
             Assert.Equal("0", Scalar("SELECT fd_bchk FROM fd WHERE fd_chart = @p0", b))
