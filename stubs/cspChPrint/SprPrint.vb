@@ -43,7 +43,8 @@ Namespace cspChPrint.SPrint.Controller
             End Get
         End Property
 
-        ''' <summary>The printed lines: every public field and property of every added record.</summary>
+        ''' <summary>The printed lines: every public field and property of every added record (a list's items
+        ''' joined, a picture's bytes left out).</summary>
         Friend Function Lines() As List(Of String)
             Dim res As New List(Of String)
             For Each o In _values.Items
@@ -58,6 +59,8 @@ Namespace cspChPrint.SPrint.Controller
                     Else
                         Continue For
                     End If
+                    If TypeOf v Is Byte() Then Continue For
+                    If TypeOf v Is IEnumerable(Of Object) Then v = String.Join(", ", DirectCast(v, IEnumerable(Of Object)))
                     Dim s = If(v Is Nothing, "", v.ToString())
                     If s.Trim() <> "" Then res.Add(m.Name & " : " & s)
                 Next

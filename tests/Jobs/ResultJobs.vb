@@ -371,11 +371,13 @@ Public Class ResultJobs
     End Sub
 
     ' The operating room, opened under the user's name, opens the booked patient; the first operation name's record is
-    ' written with its times (FrmOpSub from the name's row button), then the operation is saved as under way with its start.
+    ' written with its times (FrmOpSub from the name's row button) and printed with the operation names, then the
+    ' operation is saved as under way with its start.
     <Fact>
     Public Sub SusulLoadSavesAnOperationsRecordAndItsTimes()
         Dim s = Book()
         Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Dim since = Date.Now.AddSeconds(-1)
         Try
             Dim day = Date.Today
             Dim names As String() = Nothing
@@ -392,18 +394,23 @@ Public Class ResultJobs
                                    Ctl(Ctl(sf, "OpInfo"), "dtiEndDate").Value = day.AddHours(15).AddMinutes(20)
                                    Ctl(sf, "txtProcedure").Text = "복강경"
                                    Ctl(sf, "btnSave").PerformClick()
+                                   Exec("UPDATE operationsub SET os_sign = @p1 WHERE os_opauto = @p0", s.Op, New Byte() {1, 2, 3})
+                                   Ctl(sf, "btnPrint").PerformClick()
                                    Ctl(f, "optGubun3").Checked = True
                                    Ctl(f, "dtiSDate").Value = day.AddHours(14).AddMinutes(10)
                                    Ctl(f, "btnSave").PerformClick()
                                End Sub)
             Assert.Equal(User().ID, Scalar("SELECT ll_id FROM loginlog WHERE ll_auto > @p0 AND ll_form = '수술실'", before))
             Assert.Equal({"충수절제술", "탈장수술"}, names)
-            Assert.Equal({"저장되었습니다. !!"}, run.Messages)
+            Assert.Equal({"저장되었습니다. !!", "출력하시겠습니까?"}, run.Messages)
             Dim os = Rows("SELECT os_opname, os_startdate, os_enddate, os_procedure FROM operationsub WHERE os_opauto = @p0", s.Op)
             Assert.Equal(1, os.Rows.Count)
             Assert.Equal({"충수절제술", Today & "1405", Today & "1520", "복강경"}, os.Rows(0).ItemArray.Select(Function(v) CStr(v)))
             Dim op = Rows("SELECT op_gubun, op_symd, op_stime FROM operation WHERE op_auto = @p0", s.Op).Rows(0)
             Assert.Equal({"3", Today, "1410"}, op.ItemArray.Select(Function(v) CStr(v)))
+            Dim page = PrintedText(since, "수술기록", s.Chart)
+            Assert.Contains("충수절제술, 탈장수술", page)
+            Assert.DoesNotContain("System.", page)
         Finally
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
             Cancel(s)
