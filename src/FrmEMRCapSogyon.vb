@@ -219,7 +219,7 @@ Public Class FrmEMRCapSogyon
                 Dim bmp As Bitmap
                 ' The image is copied and the loaded file disposed, so the picture box does not
                 ' keep the image file locked.
-                Using bmpTemp = New Bitmap(Sop.ImgFile(i))
+                Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(i))))
                     bmp = New Bitmap(bmpTemp)
                 End Using
                 PboxA(k).Image = bmp
@@ -612,10 +612,10 @@ Public Class FrmEMRCapSogyon
                 cPrint.myCelText_ForVB(.Ymd, 49, 50, 22, 40)  '접수일자
 
                 ' Only a blank path is skipped here. Unlike the screen display there is no
-                ' file-existence check, so a missing file throws from New Bitmap.
+                ' file-existence check, so a missing file throws when it is read.
                 If .ImgFile(0) <> "" Then
                     Dim bmp1 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(0))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(0))))
                         bmp1 = New Bitmap(bmpTemp)
                     End Using
                     ' The six images print as two rows of three.
@@ -623,35 +623,35 @@ Public Class FrmEMRCapSogyon
                 End If
                 If .ImgFile(1) <> "" Then
                     Dim bmp2 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(1))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(1))))
                         bmp2 = New Bitmap(bmpTemp)
                     End Using
                     cPrint.myDrawPic(bmp2, 26, 51, 46, 63)
                 End If
                 If .ImgFile(2) <> "" Then
                     Dim bmp3 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(2))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(2))))
                         bmp3 = New Bitmap(bmpTemp)
                     End Using
                     cPrint.myDrawPic(bmp3, 48, 51, 68, 63)
                 End If
                 If .ImgFile(3) <> "" Then
                     Dim bmp4 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(3))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(3))))
                         bmp4 = New Bitmap(bmpTemp)
                     End Using
                     cPrint.myDrawPic(bmp4, 4, 64, 24, 76)
                 End If
                 If .ImgFile(4) <> "" Then
                     Dim bmp5 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(4))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(4))))
                         bmp5 = New Bitmap(bmpTemp)
                     End Using
                     cPrint.myDrawPic(bmp5, 26, 64, 46, 76)
                 End If
                 If .ImgFile(5) <> "" Then
                     Dim bmp6 As Bitmap
-                    Using bmpTemp = New Bitmap(Sop.ImgFile(5))
+                    Using bmpTemp = New Bitmap(New IO.MemoryStream(IO.File.ReadAllBytes(Sop.ImgFile(5))))
                         bmp6 = New Bitmap(bmpTemp)
                     End Using
                     cPrint.myDrawPic(bmp6, 48, 64, 68, 76)

@@ -131,12 +131,14 @@ Public Class CareJobs
         End Try
     End Sub
     ' Capture: the device set-up (설정) is saved for this computer; 캡쳐 stores the device's frame for the patient under its
-    ' kind, the finding is saved on the capture's header row, the page prints, and 삭제 removes both.
+    ' kind, 소견서 opens on that frame and its 출력 saves and prints the findings, the finding is saved on the capture's
+    ' header row, the page prints, and 삭제 removes both.
     <Fact>
     Public Sub CaptureStoresTheSetUpAFrameAndAFindingPrintsAndDeletes()
         Start()
         Dim chart = NewChart()
         Patient(chart, "캡쳐시험", "6505051234567")
+        Exec("INSERT INTO bh (bh_chart, bh_chymd, bh_yuhyung) VALUES (@p0, @p1, '01')", chart, Today)
         Dim since = Date.Now.AddSeconds(-1)
         Dim capTable = "cap" & Left(Today, 4)
         ' The hospital's capture kinds (its setup; empty on a new install).
@@ -144,7 +146,7 @@ Public Class CareJobs
         WSREC.CapEtc = "위내시경,대장내시경"
         Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
         Try
-            Dim stored As Long, finding As Object = Nothing, setUp As DataTable = Nothing
+            Dim stored As Long, finding As Object = Nothing, setUp As DataTable = Nothing, frame As String = ""
             OnScreen(Sub()
                          Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
                          Dim frm = Open("FrmEMRCapture")
@@ -157,6 +159,12 @@ Public Class CareJobs
                          setUp = Rows("SELECT caset_etc, caset_type, caset_etc1 FROM caset WHERE caset_comname = @p0", COMNAME)
                          Click(frm, "BtnCapture")
                          stored = CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0 AND cap_ymd = @p1 AND cap_etc = '대장내시경' AND cap_image IS NOT NULL", chart, Today))
+                         OnModal("FrmEMRCapSogyon", Sub() Click(frm, "BtnSogyon"),
+                                 Sub(f)
+                                     frame = Part(Of Control)(f, "LblSogyon1").Text & If(Part(Of PictureBox)(f, "ImgSogyon1").Image Is Nothing, "", " shown")
+                                     Part(Of Control)(f, "TxtSogyon").Text = "용종 없음"
+                                     Click(f, "BtnPrint")
+                                 End Sub)
                          Part(Of Control)(frm, "TxtChamgo").Text = "위염 소견"
                          Click(frm, "BtnSave")
                          finding = Scalar("SELECT ca_chamgo FROM ca WHERE ca_chart = @p0 AND ca_ymd = @p1", chart, Today)
@@ -165,6 +173,9 @@ Public Class CareJobs
                      End Sub, DialogResult.Yes)
             Assert.Equal({"대장내시경", "JPG", "1"}, setUp.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
             Assert.Equal(1L, stored)
+            Assert.Equal("001 shown", frame)
+            Assert.Equal("용종 없음", Scalar("SELECT caso_sogyon FROM caso WHERE caso_chart = @p0 AND caso_no1 = 1", chart))
+            Assert.NotEqual("", PrintedText(since, "대장내시경 소견서", "캡쳐시험", "용종 없음"))
             Assert.Equal("위염 소견", finding)
             Assert.True(Printed(since, "대장내시경 Findings"), "no PDF printed")
             Assert.Equal(0L, CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0", chart)))
@@ -173,6 +184,8 @@ Public Class CareJobs
             WSREC.CapEtc = kinds
             Exec($"DELETE FROM {capTable} WHERE cap_chart = @p0", chart)
             Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
+            Exec("DELETE FROM caso WHERE caso_chart = @p0", chart)
+            Exec("DELETE FROM bh WHERE bh_chart = @p0", chart)
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
             Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
             For Each r As DataRow In kept.Rows
