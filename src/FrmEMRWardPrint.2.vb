@@ -389,8 +389,7 @@ Partial Public Class FrmEMRWardPrint
             If UBound(PrintOption(1).gdpR) = 0 Then
                 PrintOption(1).ChartPrint = 1
             End If
-            hyPrinting(PrintOption(1), "향정")
-            printFlag(1) = True
+            printFlag(1) = hyPrinting(PrintOption(1), "향정")
         End If
 
         If PrintOption(2).gdpR IsNot Nothing Then
@@ -398,8 +397,7 @@ Partial Public Class FrmEMRWardPrint
                 PrintOption(2).ChartPrint = 1
             End If
 
-            hyPrinting(PrintOption(2), "마약")
-            printFlag(2) = True
+            printFlag(2) = hyPrinting(PrintOption(2), "마약")
         End If
 
         ' Orders are marked only after a type was printed, so a failed or skipped type stays

@@ -140,8 +140,9 @@ Public Class OrientalJobs
             DeletePatient(chart)
         End Try
     End Sub
-    ' The day's psychotropic lines of the ward's inpatients show in the order pane on opening; 출력 with the box
-    ' labelled 향정 처방전 ticked prints their slip and marks the visit lines printed (jy_etc12).
+    ' The day's psychotropic lines of the ward's inpatients show in the order pane on opening; 출력 with the boxes
+    ' labelled 향정 처방전 and 마약 처방전 ticked prints the 향정 slip and marks its visit line printed (jy_etc12); with no
+    ' 마약 slip form set no 마약 slip prints, and the 마약 line stays unprinted.
     <Fact>
     Public Sub HyangJungPrintShowsTheDaysNarcoticLinesAndPrintsThem()
         Start()
@@ -152,7 +153,13 @@ Public Class OrientalJobs
             Dim k = Patient(chart, "향정환자", False, "1", "01")("01")
             Exec($"UPDATE `{WSREC.JinryoDir}01`.jy{Month} SET jy_bs = '1' WHERE jy_auto = @p0", k.jy)
             Exec($"UPDATE ch{Month} SET ch_yscode = 'TYSH', ch_myung = '시험향정', ch_mcodegubun = 'J' WHERE ch_auto = @p0", k.ch)
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TYSM', '시험마약', '2', '03', '0301')")
+            Dim maJy = Exec($"INSERT INTO `{WSREC.JinryoDir}01`.jy{Month} (jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_dd, jy_jrauto, jy_yscode, jy_bs) " &
+                            $"SELECT jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_dd, jy_jrauto, 'TYSM', jy_bs FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy)
+            Exec($"INSERT INTO ch{Month} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, ch_yscode, ch_myung, ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate, ch_mcodegubun) " &
+                 $"SELECT ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, @p1, 'TYSM', '시험마약', ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate, ch_mcodegubun FROM ch{Month} WHERE ch_auto = @p0", k.ch, maJy)
             WSREC.HyPrint_InForm = "1"
+            WSREC.DrugPrint_InForm = ""
             Dim shown As New List(Of String)
             Dim top As Integer = -1
             Dim start = Date.Now
@@ -166,18 +173,21 @@ Public Class OrientalJobs
                              shown.Add(sv.Cells(r, 5).Text)
                          Next
                          top = spr.GetViewportTopRow(0)
-                         Dim box As Object = AllControls(f).Single(Function(c) c.GetType().Name = "CheckBoxX" AndAlso c.Text = "향정 처방전" AndAlso c.Visible)
-                         box.Checked = True
+                         For Each label In {"향정 처방전", "마약 처방전"}
+                             Dim box As Object = AllControls(f).Single(Function(c) c.GetType().Name = "CheckBoxX" AndAlso c.Text = label AndAlso c.Visible)
+                             box.Checked = True
+                         Next
                          Click(f, "btnPrint")
                      End Sub)
             Assert.Contains("TYSH", shown)
             Assert.Equal(0, top)
             Assert.Equal("1", Scalar($"SELECT jy_etc12 FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", k.jy))
+            Assert.NotEqual("1", Scalar($"SELECT jy_etc12 FROM `{WSREC.JinryoDir}01`.jy{Month} WHERE jy_auto = @p0", maJy))
             Assert.NotEmpty(PrintedText(start, "향정처방전", chart))
         Finally
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
-            Exec("DELETE FROM ys WHERE ys_code = 'TYSH'")
+            Exec("DELETE FROM ys WHERE ys_code IN ('TYSH', 'TYSM')")
             DeletePatient(chart)
         End Try
     End Sub
