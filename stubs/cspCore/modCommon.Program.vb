@@ -190,14 +190,16 @@ Namespace cspModCommon
             Return SqlStr(value, 0)
         End Function
 
-        ''' <summary>Formats digits by a mask of 0s ("20240102" with "0000-00-00" gives "2024-01-02");
-        ''' any other mask is a date/number format.</summary>
+        ''' <summary>Formats digits by a mask of 0s: the digits fill its 0 and # places, its other characters are kept
+        ''' ("20240102" with "0000-00-00" gives "2024-01-02", with "0000년 00월 00일" "2024년 01월 02일");
+        ''' any other mask (no 0, or Latin letters in it) is a date/number format.</summary>
         Public Function sFormat(ByVal value As Object, ByVal mask As String) As String
             Dim s = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString().Trim())
             If s = "" Then Return ""
             If mask Is Nothing Then Return s
-            If mask.All(Function(c) c = "0"c OrElse c = "#"c OrElse Not Char.IsLetterOrDigit(c)) AndAlso mask.Contains("0"c) Then
+            If mask.All(Function(c) c = "0"c OrElse c = "#"c OrElse Not Char.IsLetterOrDigit(c) OrElse AscW(c) > 127) AndAlso mask.Contains("0"c) Then
                 Dim digits = New String(s.Where(Function(c) Char.IsDigit(c)).ToArray())
+                Dim places = mask.Count(Function(c) c = "0"c OrElse c = "#"c)
                 Dim sb As New StringBuilder()
                 Dim i = 0
                 For Each m In mask
@@ -206,7 +208,7 @@ Namespace cspModCommon
                         sb.Append(digits(i))
                         i += 1
                     Else
-                        If i >= digits.Length Then Exit For
+                        If i >= digits.Length AndAlso i < places Then Exit For
                         sb.Append(m)
                     End If
                 Next

@@ -182,7 +182,8 @@ Public Class ResultJobs
         End Try
     End Sub
 
-    ' 조회 lists the inpatients' lab visits of the chosen days; a visit after the range stays out.
+    ' 조회 lists the inpatients' lab visits of the chosen days; a visit after the range stays out. 출력 (its print dialog
+    ' answered 확인) prints them with the print date and the period in the page's header.
     <Fact>
     Public Sub GallevelResultListListsTheLabVisitsOfADateRange()
         MonthTables()
@@ -193,7 +194,7 @@ Public Class ResultJobs
             LabResult(c1, "19990305", "6.5")
             LabResult(c2, "19990320", "7.2")
             Dim later = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_dc) VALUES ('01', '1', @p0, '04', 'J1', '19990410', '03', '1', '0')", c1)
-            Dim charts As String() = Nothing
+            Dim charts As String() = Nothing, started = Date.UtcNow.AddSeconds(-1)
             Dim run = OnScreen(Sub()
                                    Plugin().GallevelResultList(User(), False, "")
                                    Dim f = Screen("frmGallevelResultList")
@@ -202,11 +203,19 @@ Public Class ResultJobs
                                    Ctl(f, "btn_mSearch").PerformClick()
                                    Dim sv = CType(Ctl(f, "spr_GamsaResult"), FpSpread).Sheets(0)
                                    charts = Enumerable.Range(0, sv.RowCount).Select(Function(r) Trim(sv.Cells(r, sv.Columns("차트번호").Index).Text)).Where(Function(c) c <> "").ToArray()
-                               End Sub)
-            Assert.Empty(run.Messages)
+                                   Dim dialog As New Windows.Forms.Timer() With {.Interval = 10}
+                                   AddHandler dialog.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(w) w.Modal AndAlso w.Text = "Print")?.AcceptButton.PerformClick()
+                                   dialog.Start()
+                                   Ctl(f, "btn_mPrint").PerformClick()
+                                   dialog.Stop()
+                               End Sub, DialogResult.Yes)
+            Assert.Equal({"출력하시겠습니까?"}, run.Messages)
             Assert.Contains(c1, charts)
             Assert.Contains(c2, charts)
             Assert.Equal(2, charts.Count(Function(c) c = c1 OrElse c = c2))
+            Dim page = PrintedText(started, c1, c2)
+            Assert.Contains($"출력일자 : {Format(Date.Today, "yyyy년 MM월 dd일")}", page)
+            Assert.Contains("기간 : 1999년 03월 01일 ~1999년 03월 31일", page)
         Finally
             DeleteLab(c1, c2)
         End Try
