@@ -132,6 +132,44 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Besik on the new meal layout (Setup202 'Y', besiklist): the day's orders show with their calories and notes; a
+    ' breakfast marked 처리완료 is saved as served by the user, and the list prints.
+    <Fact>
+    Public Sub BesikNewLayoutShowsCaloriesAndSavesAServedMeal()
+        Dim a = NewChart(), b = NewChart()
+        For Each c In {a, b}
+            Exec("INSERT INTO besiklist (bl_saup, bl_ymd, bl_chart, bl_suname, bl_sex, bl_nai, bl_b_gubun, bl_b_name, bl_b_calory, bl_b_memo) VALUES ('01', @p0, @p1, '영양시험', 'M', '70', '01', '일반식', '1800', '저염')", Today, c)
+            Exec("INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, @p1, '')", c, Today)
+        Next
+        Dim setup = (WSREC.Setup202, WSREC.Setup203)
+        WSREC.Setup202 = "Y" : WSREC.Setup203 = "20200101"
+        Dim since = Date.Now.AddSeconds(-1)
+        Try
+            Dim rowOfA As String = ""
+            OnScreen(Sub()
+                         Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim frm = Open("FrmEMRBesik")
+                         Dim s = Part(Of FpSpread)(frm, "sprFood").ActiveSheet
+                         Dim r = RowOf(s, s.Columns("차트번호").Index, a)
+                         rowOfA = s.GetText(r, s.Columns("칼로리").Index) & " " & s.GetText(r, s.Columns("참고사항").Index)
+                         s.SetActiveCell(r, 1)
+                         Click(frm, "처리완료")
+                         Click(frm, "cmdSave")
+                         Click(frm, "cmdPrint")
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("1800 저염", rowOfA)
+            Assert.Equal("1", Scalar("SELECT bl_b_chk FROM besiklist WHERE bl_chart = @p0", a))
+            Assert.Equal(User().ID, Scalar("SELECT bl_b_user FROM besiklist WHERE bl_chart = @p0", a))
+            Assert.NotEqual("1", Scalar("SELECT bl_b_chk FROM besiklist WHERE bl_chart = @p0", b))
+            Assert.True(Printed(since, "배식명단"), "no PDF printed")
+        Finally
+            WSREC.Setup202 = setup.Item1 : WSREC.Setup203 = setup.Item2
+            For Each c In {a, b}
+                Exec("DELETE FROM besiklist WHERE bl_chart = @p0", c)
+                Exec("DELETE FROM it WHERE it_chart = @p0", c)
+            Next
+        End Try
+    End Sub
     ' Capture: the device set-up (설정) is saved for this computer; 캡쳐 stores the device's frame for the patient under its
     ' kind, 소견서 opens on that frame and its 출력 saves and prints the findings, the finding is saved on the capture's
     ' header row, the page prints, and 삭제 removes both.
