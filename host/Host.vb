@@ -3,7 +3,9 @@
 ' miteNo.dll, creates clsEMRGallevel (or another host-facing class) by name and calls the entry named on its command line,
 ' then runs the message loop until the screens it opened are closed.
 '   Host.exe Lab                       clsEMRGallevel.Lab(myCon, WSREC, WKSREC, user, path, 0)
-'   Host.exe LabHistory 00001234       further command-line words fill the entry's remaining String and number parameters in order
+'   Host.exe LabHistory 00001234       further command-line words fill the entry's remaining String, number and True/False
+'                                      parameters in order
+'   Host.exe GallevelResultList False 1
 '   Host.exe FormManager.ShowLsHistory 20261214
 Imports System.Globalization
 Imports MySql.Data.MySqlClient
@@ -38,7 +40,7 @@ Public Module Host
     End Function
 
     ' The value the host hands in for one parameter of an entry: the connection, the setup records and the user by type,
-    ' the program path, then the command-line words for String and number parameters, else the parameter's default.
+    ' the program path, then the command-line words for String, number and True/False parameters, else the parameter's default.
     Private Function ArgumentFor(p As ParameterInfo, user As clsVarSetup.userRecord, words As Queue(Of String)) As Object
         Dim t = If(p.ParameterType.IsByRef, p.ParameterType.GetElementType(), p.ParameterType)
         If t Is GetType(MySqlConnection) Then Return myCon
