@@ -170,6 +170,40 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Besik's 미배식 list (Setup202 'Y'): the room asks on opening about earlier days' unserved meals and, answered Yes,
+    ' opens the list; a breakfast of three days ago ticked there is saved as served by the user, the other stays unserved.
+    <Fact>
+    Public Sub BesikUnservedListSavesATickedMealAsServed()
+        Dim a = NewChart(), b = NewChart(), day = Format(Date.Today.AddDays(-3), "yyyyMMdd")
+        For Each c In {a, b}
+            Exec("INSERT INTO besiklist (bl_saup, bl_ymd, bl_chart, bl_suname, bl_sex, bl_nai, bl_b_gubun, bl_b_name, bl_b_chk) VALUES ('01', @p0, @p1, '영양시험', 'M', '70', '01', '일반식', '0')", day, c)
+        Next
+        Dim setup = (WSREC.Setup202, WSREC.Setup203)
+        WSREC.Setup202 = "Y" : WSREC.Setup203 = "20200101"
+        Try
+            Dim listed = False
+            Dim run = OnScreen(Sub()
+                                   Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Application.DoEvents()
+                                   Dim frm = Open("frm미배식리스트")
+                                   Dim s = Part(Of FpSpread)(frm, "sprList").Sheets(0)
+                                   Dim col = s.Columns("차트번호").Index
+                                   listed = RowOf(s, col, a) >= 0 AndAlso RowOf(s, col, b) >= 0
+                                   s.Cells(RowOf(s, col, a), s.Columns("C").Index).Value = True
+                                   Click(frm, "btn저장")
+                               End Sub, DialogResult.Yes)
+            Assert.True(listed)
+            Assert.True(run.Messages.Contains("처리완료되었습니다."), String.Join("|", run.Messages))
+            Assert.Equal("1", Scalar("SELECT bl_b_chk FROM besiklist WHERE bl_chart = @p0", a))
+            Assert.Equal(User().ID, Scalar("SELECT bl_b_upuser FROM besiklist WHERE bl_chart = @p0", a))
+            Assert.NotEqual("1", Scalar("SELECT bl_b_chk FROM besiklist WHERE bl_chart = @p0", b))
+        Finally
+            WSREC.Setup202 = setup.Item1 : WSREC.Setup203 = setup.Item2
+            For Each c In {a, b}
+                Exec("DELETE FROM besiklist WHERE bl_chart = @p0", c)
+            Next
+        End Try
+    End Sub
     ' Capture: the device set-up (설정) is saved for this computer; 캡쳐 stores the device's frame for the patient under its
     ' kind, 소견서 opens on that frame and its 출력 saves and prints the findings, the finding is saved on the capture's
     ' header row, the page prints, and 삭제 removes both.
