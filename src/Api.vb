@@ -6,11 +6,23 @@ Imports cspModCommon.modCommon
 Imports Newtonsoft.Json
 
 ''' <summary>
-''' Each method wraps one lab API call. Failures are logged with the URL and the request serialized
-''' as indented JSON, then returned as False or Nothing. No exception escapes to the caller, so
+''' Each method wraps one lab API call. Failures are logged with the URL and, apart from the token
+''' request, the request serialized as indented JSON (passwords blanked), then returned as False or Nothing. No exception escapes to the caller, so
 ''' every result must be checked before use.
 ''' </summary>
 Public Class Api
+    ''' <summary>
+    ''' The request as indented JSON for the error log, with its password fields ("pwd", "password",
+    ''' "UserPW") blanked.
+    ''' </summary>
+    Private Shared Function WithoutPasswords(data As Object) As String
+        If data Is Nothing Then Return JsonConvert.SerializeObject(data, Formatting.Indented)
+        Dim j = Newtonsoft.Json.Linq.JObject.FromObject(data)
+        For Each p In j.Descendants().OfType(Of Newtonsoft.Json.Linq.JProperty)().ToList()
+            If {"pwd", "password", "userpw"}.Contains(p.Name.ToLower()) Then p.Value = ""
+        Next
+        Return j.ToString(Formatting.Indented)
+    End Function
     ''' <summary>
     ''' Sends an order cancellation as SOAP. Only the HTTP status is read and the response body is
     ''' ignored.
@@ -27,13 +39,13 @@ Public Class Api
                 Return False
             End If
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         Catch ex As MyException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         End Try
     End Function
@@ -47,13 +59,13 @@ Public Class Api
             result = Await ApiBase.HttpPostSoapAsync(Of BmlModel.SoapEnvelopeOrder, BmlModel.SoapEnvelopeResult)(url, data)
             Return result
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         Catch ex As MyException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         End Try
     End Function
@@ -64,13 +76,13 @@ Public Class Api
             ' Success means a positive registration count. Zero or a negative value returns False.
             Return result.Body.Response.RegistChartOrderResult > 0
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         Catch ex As MyException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return False
         End Try
     End Function
@@ -202,7 +214,7 @@ Public Class Api
                 If ex.Response.Result.Error > 0 Then
                     Msg($"{ex.Response.Result.Detail.FirstOrDefault.Message}", MessageBoxButtons.OK, 1, "")
 
-                    ErrLog2($"(Response) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)}", False)
+                    ErrLog2($"(Response) URL : {url} Class : {WithoutPasswords(data)}", False)
                     For iLoop As Integer = 0 To ex.Response.Result.Detail.Count - 1
                         ErrLog2($"Detail : 검사코드({ex.Response.Result.Detail(iLoop).CustomerItemCode} `{ex.Response.Result.Detail(iLoop).Message}` ", False)
                     Next iLoop
@@ -213,16 +225,16 @@ Public Class Api
                 ' with its code and count.
                 Msg($"{ex.Response.Header.Status.Message}", MessageBoxButtons.OK, 1, "")
 
-                ErrLog2($"(Request) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} Detail : 검사코드({ex.Response.Header.Status.Code} `{ex.Response.Header.Status.Message}` Conunt : {ex.Response.Header.Status.Count}", False)
+                ErrLog2($"(Request) URL : {url} Class : {WithoutPasswords(data)} Detail : 검사코드({ex.Response.Header.Status.Code} `{ex.Response.Header.Status.Message}` Conunt : {ex.Response.Header.Status.Count}", False)
             End If
 
             ' Both branches end here, so the caller gets Nothing for either kind of error.
             Return Nothing
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
 
             Return Nothing
         End Try
@@ -253,15 +265,15 @@ Public Class Api
             Else
                 Msg($"{ex.GCLabResponse.Header.Status.Message}", MessageBoxButtons.OK, 1, "")
 
-                ErrLog2($"(Request) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} Detail : 검사코드({ex.GCLabResponse.Header.Status.Code} `{ex.GCLabResponse.Header.Status.Message}` Conunt : {ex.GCLabResponse.Header.Status.Count}", False)
+                ErrLog2($"(Request) URL : {url} Class : {WithoutPasswords(data)} Detail : 검사코드({ex.GCLabResponse.Header.Status.Code} `{ex.GCLabResponse.Header.Status.Message}` Conunt : {ex.GCLabResponse.Header.Status.Count}", False)
             End If
 
             Return Nothing
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         End Try
     End Function
@@ -289,15 +301,15 @@ Public Class Api
             Else
                 Msg($"{ex.StatusChangeResponse.Header.Status.Message}", MessageBoxButtons.OK, 1, "")
 
-                ErrLog2($"(Request) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} Detail : 검사코드({ex.StatusChangeResponse.Header.Status.Code} `{ex.StatusChangeResponse.Header.Status.Message}` Conunt : {ex.StatusChangeResponse.Header.Status.Count}", False)
+                ErrLog2($"(Request) URL : {url} Class : {WithoutPasswords(data)} Detail : 검사코드({ex.StatusChangeResponse.Header.Status.Code} `{ex.StatusChangeResponse.Header.Status.Message}` Conunt : {ex.StatusChangeResponse.Header.Status.Count}", False)
             End If
 
             Return Nothing
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             Return Nothing
         End Try
     End Function
@@ -323,13 +335,13 @@ Public Class Api
                 Msg("아이디 비밀번호를 확인해주세요.", MessageBoxButtons.OK, 1, "")
             End If
 
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} {ex.Message}", False)
             Return Nothing
         Catch ex As MyException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} {ex.Message}", False)
             Return Nothing
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} {ex.Message}", False)
             Return Nothing
         End Try
     End Function
@@ -460,7 +472,7 @@ Public Class Api
 
             Return statusCode >= 200 AndAlso statusCode < 400
         Catch ex As Net.Http.HttpRequestException
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             err = ex
         Catch ex As MyException
             ' A MyException with an empty ErrorMsg is neither logged nor shown, and err stays
@@ -470,13 +482,13 @@ Public Class Api
                 ' its own log line, so "A|B" becomes two lines.
                 Dim arr() As String = ex.EnvelopeResponse.ErrorMsg.Split("|"c)
                 Dim str As String = String.Join(Environment.NewLine, arr)
-                ErrLog2($"전송값 : {JsonConvert.SerializeObject(data, Formatting.Indented)} {vbCrLf} 결과값 : {str}", False)
+                ErrLog2($"전송값 : {WithoutPasswords(data)} {vbCrLf} 결과값 : {str}", False)
                 err = ex
 
                 Msg("위탁검사 전송에 실패하였습니다..!!", MessageBoxButtons.OK, 1, "")
             End If
         Catch ex As Exception
-            ErrLog2($"(Exception) URL : {url} Class : {JsonConvert.SerializeObject(data, Formatting.Indented)} {ex.Message}", False)
+            ErrLog2($"(Exception) URL : {url} Class : {WithoutPasswords(data)} {ex.Message}", False)
             err = ex
         End Try
 
