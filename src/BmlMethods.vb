@@ -152,12 +152,12 @@ Partial Public Class BmlGateway
                 ol.Danwi = lModel.danwi
                 ol.Jungsang = If(String.IsNullOrEmpty(olData.CTestResultRef), lModel.jungsang, olData.CTestResultRef)
                 ol.abNormal = If(olData.CTestResultAbn = "H" OrElse olData.CTestResultAbn = "L", "1", "0")
-                ol.Endymd = Format(CDate(olData.CIsTestEndTime), "yyyyMMdd")
+                ol.Endymd = If(String.IsNullOrWhiteSpace(olData.CIsTestEndTime), "", Format(CDate(olData.CIsTestEndTime), "yyyyMMdd"))
                 ol.sendState = If(olData.CIsTestEnd, "Y", "N")
                 ol.key3 = olData.HTestCode
                 ol.key4 = olData.HInstitutionNo
                 ol.key5 = ol.Ymd
-                ol.labRegDate = Format(CDate(olData.CIsTestEndTime), "yyyyMMdd")
+                ol.labRegDate = If(String.IsNullOrWhiteSpace(olData.CIsTestEndTime), "", Format(CDate(olData.CIsTestEndTime), "yyyyMMdd"))
                 olList.Add(ol)
             Next
 
