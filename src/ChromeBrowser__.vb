@@ -77,11 +77,12 @@ Public Class ChromeBrowser씨젠
 	End Function
 
 	Public Overrides Async Function Navigate_Download(ymd As String) As Task
-		' Any failure is swallowed here and the caller gets no signal.
+		' Any failure is passed on to the caller.
 		Try
 			Await Login()
 			Await NavigateToDownaload(ymd)
 		Catch ex As Exception
+			Throw
 		End Try
 	End Function
 

@@ -141,7 +141,13 @@ Partial Public Class FrmOutLab
                     Me.sTabOutLab.SelectedTabIndex = 1
                     ChromiumWebBrowserGallevel.SetChromiumWebBrowser(cWeb, TabControlPanel2)
                     Dim web As New ChromeBrowser씨젠(cWeb, LoginId, Password)
-                    Await web.Navigate_Download(Symd)
+                    Try
+                        Await web.Navigate_Download(Symd)
+                    Catch ex As Exception
+                        Call buttonEnabled(True)
+                        Call cspModCommon.modCommon.Msg("씨젠 결과 조회 화면을 열지 못했습니다.!!" & vbCrLf & ex.Message, MessageBoxButtons.OK, cspModCommon.MsgIcon.Information, "")
+                        Return
+                    End Try
             End Select
         End If
 
