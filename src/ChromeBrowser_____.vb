@@ -9,13 +9,17 @@ Public Class ChromeBrowser랩지노믹스
         MyBase.New(cWeb, id, pwd)
     End Sub
 
+    Private Shared Function JsEscape(s As String) As String
+        Return If(s, "").Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "\r").Replace(vbLf, "\n")
+    End Function
+
     Private Async Function Login() As Task
 
         Await CWeb.LoadUrlAsync($"https://www.labgenomics.com/dx/lookup/")
         Await IsLoadingEnded()
 
-        Await Frame?.EvaluateScriptAsync($"document.querySelector('[name=id]').value = '{Id}';" & vbCrLf &
-                          $"document.querySelector('[name=passwd]').value = '{Pwd}';" & vbCrLf &
+        Await Frame?.EvaluateScriptAsync($"document.querySelector('[name=id]').value = '{JsEscape(Id)}';" & vbCrLf &
+                          $"document.querySelector('[name=passwd]').value = '{JsEscape(Pwd)}';" & vbCrLf &
                           "document.querySelector('.login_button').click();")
 
         Await IsLoadingEnded()
@@ -61,7 +65,7 @@ Public Class ChromeBrowser랩지노믹스
     End Function
 
     ''' <summary>
-    ''' Any failure is swallowed, so callers cannot tell whether sign-in or navigation worked.
+    ''' Any failure is passed on to the caller.
     ''' </summary>
     Public Overrides Async Function Navigate_Download(ymd As String) As Task
 
@@ -69,6 +73,7 @@ Public Class ChromeBrowser랩지노믹스
             Await Login()
             Await NavigateToDownaload(ymd)
         Catch
+            Throw
         End Try
     End Function
 

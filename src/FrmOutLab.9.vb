@@ -207,7 +207,13 @@ Partial Public Class FrmOutLab
                         Me.sTabOutLab.SelectedTabIndex = 1
                         ChromiumWebBrowserGallevel.SetChromiumWebBrowser(cWeb, TabControlPanel2)
                         Dim web = New ChromeBrowser랩지노믹스(cWeb, LoginId, Password)
-                        Await web.Navigate_Download(Symd)
+                        Try
+                            Await web.Navigate_Download(Symd)
+                        Catch ex As Exception
+                            Call buttonEnabled(True)
+                            Call cspModCommon.modCommon.Msg("랩지노믹스 결과 조회 화면을 열지 못했습니다.!!" & vbCrLf & ex.Message, MessageBoxButtons.OK, cspModCommon.MsgIcon.Information, "")
+                            Return
+                        End Try
                     Case "2"
                         Me.sTabOutLab.SelectedTabIndex = 1
                         Call LabGenomicsDownloadFromDatabase(Symd, InstitutionId, ProgramCode, ClientCode, LoginId, Password, SiteCode)
