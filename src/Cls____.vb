@@ -58,6 +58,7 @@ Public Class Cls안과검사
     End If
     Dim frm = New Frm안과검사과거력(chart, delgDataLoad)
     frm.ShowDialog()
+    frm.Dispose()
   End Sub
 
   Public Function AdminCheck() As Boolean
@@ -181,7 +182,9 @@ Public Class Cls안경처방전출력
     dPrt.Font("돋움", 9, FontStyle.Bold)
     dPrt.myText("참고사항", 15, 90, 25, 96, "L")
     dPrt.Font("돋움", 9, FontStyle.Regular)
-    Dim chamgoString As List(Of String) = cspModCommon.CsString.SplitWidth(gl.chamgo, New Font("돋움", 9), 550)
+    Dim chamgoFont As New Font("돋움", 9)
+    Dim chamgoString As List(Of String) = cspModCommon.CsString.SplitWidth(gl.chamgo, chamgoFont, 550)
+    chamgoFont.Dispose()
     For i = 0 To chamgoString.Count - 1
       Dim indent = (i * 3)
       dPrt.myText(chamgoString(i), 17, 95 + indent, 108, 98 + indent, "L")
