@@ -48,7 +48,7 @@ Public Class CodeColorData
     Public Shared Function GetList() As List(Of CodeColorModel)
         Dim CodeColorModels = New List(Of CodeColorModel)
         ' Rows come back ordered by bl_etc1, the same field CodeColorModel reads into dup.
-        Dim bls = BaseListData.GetList("bl_code, bl_myung", $"AND bl_gubun = '{gubun}' ORDER BY bl_etc1 ")
+        Dim bls = BaseListData.GetList("bl_code, bl_myung, bl_etc1", $"AND bl_gubun = '{gubun}' ORDER BY bl_etc1 ")
         If bls.Count = 0 Then Return CodeColorModels
         For Each bl In bls
             Dim cc As New CodeColorModel(bl)
