@@ -429,17 +429,15 @@ Public Class CustomPickupActing
             clsPA.UpdateJy(tableJy, DBName, md.actingHaesu, md.tActing, md.actUser, md.actDate, md.jyAuto, md.Ymd)
             If UCase(WSREC.Setup204) = "Y" Then
                 Dim tableJi = "ji" & Microsoft.VisualBasic.Left(md.Ymd, 6)
-                If Not TableExists(DBName, tableJi) Then
-                    ' Continue For also skips JrActingSave for this row when the ji table is
-                    ' missing.
-                    Continue For
-                End If
+                ' ji is updated only when the month's ji table exists.
+                If TableExists(DBName, tableJi) Then
                 Dim jiA As Integer = clsPA.JiAutoSeek(DBName, tableJi, jy7.JrAuto, md.Saup, md.Ymd, md.ysCode, md.jyAuto, "")
 
                 ' ji is updated only when a matching row exists.
                 If jiA > 0 Then
                     clsPA.UpdateJy(tableJi, DBName, md.actingHaesu, md.tActing, md.actUser, md.actDate,
                            jiA, md.Ymd)
+                End If
                 End If
             End If
 
