@@ -50,8 +50,9 @@ Public Class DrawRotateUtil
     End Sub
 
     Public Sub DrawString(text As String, xPer As Single, yPer As Single, rotate As Boolean, fontSize As Integer)
-        Dim font As New Drawing.Font("굴림", fontSize)
-        g.DrawString(text, font, Drawing.Brushes.Black, New Drawing.PointF(GetX(xPer), GetY(yPer)))
+        Using font As New Drawing.Font(Me.font.FontFamily, fontSize, Me.font.Style)
+            g.DrawString(text, font, Drawing.Brushes.Black, New Drawing.PointF(GetX(xPer), GetY(yPer)))
+        End Using
     End Sub
 
     ''' <summary>
