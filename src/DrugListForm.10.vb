@@ -25,7 +25,7 @@ Partial Public Class DrugListForm
         End If
 
         Dim ChartRecords As List(Of chYakgukRecord) = GetListChR(sprOrder.Sheets(0), NextClick, False)
-        Dim tmp As String = "chprt" & My.Computer.Name
+        Dim tmp As String = "chprt" & My.Computer.Name.Replace("-", "_")
         ' Each computer uses its own temp table, so two stations do not overwrite each other's
         ' rows. If the insert fails, nothing is printed or saved.
         If Not TempInsert(ChartRecords, tmp, True) Then Exit Sub
@@ -306,7 +306,7 @@ Partial Public Class DrugListForm
 
         ' An in-house print or a next-step click saves with the slip flags off. Otherwise only
         ' printed psychotropic or narcotic slips are saved, with their flags.
-        If InPrinted Or NextClick Then
+        If InPrinted Or (NextClick And (HyangPrinted Or DrugPrinted)) Then
             Ch1Save(NextClick, False, False, 0)
         ElseIf HyangPrinted Or DrugPrinted Then
             Ch1Save(NextClick, HyangPrinted, DrugPrinted, PrintOptions(0).DcOutPrint)
