@@ -96,7 +96,8 @@ Partial Public Class DrugListForm
 
       sql = chQuerySql(gd, chOrderByDtFr, chOrderByDtTo, sWhere, noListData)
 
-      If i > 0 AndAlso sql <> "" Then sb.AppendLine(" UNION ALL ")
+      Dim firstDisplay As Boolean = (sb.Length = 0)
+      If sb.Length > 0 AndAlso sql <> "" Then sb.AppendLine(" UNION ALL ")
       If sql <> "" Then sb.AppendLine(sql)
 
       If Batch AndAlso Not noListData Then
@@ -106,11 +107,13 @@ Partial Public Class DrugListForm
       Dim pState As New Complete(modEMRGallevel.yUsrR, chOrderByDtFr.ToString("yyyyMMdd"), chOrderByDtTo.ToString("yyyyMMdd"))
 
       ' Each record's query runs on its own, grouped by month and ch_auto. Only the first pass
-      ' hands chDisplay True, and later passes add to sprOrder.
-      sql = " SELECT * FROM ( " & sql & " ) tbl GROUP BY LEFT(ch_ymd, 6), ch_auto "
-      dt = My_SELECT(modCommon.myCon, sql, modCommon.WSREC.DBDir)
-      modEMRYakGuk.chDisplay(Me.sprOrder, 0, dt, Me.Batch, IIf(i = 0, True, False),, , "01",
-                  True, pState, OrderdayGroup)
+      ' that has SQL hands chDisplay True, and later passes add to sprOrder.
+      If sql <> "" Then
+        sql = " SELECT * FROM ( " & sql & " ) tbl GROUP BY LEFT(ch_ymd, 6), ch_auto "
+        dt = My_SELECT(modCommon.myCon, sql, modCommon.WSREC.DBDir)
+        modEMRYakGuk.chDisplay(Me.sprOrder, 0, dt, Me.Batch, firstDisplay,, , "01",
+                    True, pState, OrderdayGroup)
+      End If
 
     Next i
 
