@@ -113,10 +113,12 @@ Partial Public Class DrugListForm
             ' Dates are yyyyMMdd strings, so string order matches date order. TeIdx is 1 on the
             ' discharge day and 2 after it.
             If Ymd = IbYmd Then ibIdx = 1
-            Select Case Ymd
-                Case TeYmd : TeIdx = 1
-                Case Is > TeYmd : TeIdx = 2
-            End Select
+            If TeYmd <> "" Then
+                Select Case Ymd
+                    Case TeYmd : TeIdx = 1
+                    Case Is > TeYmd : TeIdx = 2
+                End Select
+            End If
 
         Else
             ' Returns False when no admission exists; both indexes stay 0.
