@@ -128,8 +128,13 @@ Partial Public Class DrugListForm
 
         My_EXECUTE(myCon, InSql, WSREC.DBDir)
 
-        ' The returned key is the pham_auto that the sub-table and chart rows are linked to.
-        Return PhamAutoSearch()
+        ' The returned key is the pham_auto that the sub-table and chart rows are linked to. It is
+        ' the key this connection has just inserted.
+        Dim dtb As DataTable = My_SELECT(myCon, " SELECT LAST_INSERT_ID() ", WSREC.DBDir)
+        If dtb.Rows.Count = 0 Then
+            Return 0
+        End If
+        Return dtb.Rows(0)(0)
 
     End Function
 
@@ -327,7 +332,7 @@ Partial Public Class DrugListForm
                 " AND pc_printgubun = '" & SqlText(PhR.Chk) & "') THEN "
 
 
-        ' The UPDATE does not filter on pc_printgubun. It moves pc_eymd to this line's date and
+        ' The UPDATE uses the same nine columns. It moves pc_eymd to this line's date and
         ' adds Somo to the running total.
         JyYmd = JyYmd & " UPDATE phamchart " & _
                 " SET pc_eymd = '" & SqlText(PhR.Ymd) & "', " & _
@@ -337,7 +342,8 @@ Partial Public Class DrugListForm
                 " AND pc_yuhyung = '" & SqlText(PhR.Yuhyung) & "' " & _
                 " AND pc_jinchal = '" & SqlText(PhR.Jinchal) & "' " & _
                 " AND pc_yscode = '" & SqlText(PhR.ysCode) & "' " & _
-                " AND pc_dc = '" & SqlText(PhR.Dc) & "'; "
+                " AND pc_dc = '" & SqlText(PhR.Dc) & "' " & _
+                " AND pc_printgubun = '" & SqlText(PhR.Chk) & "'; "
 
         JyYmd = JyYmd & " ELSE "
         ' A new chart row starts with pc_symd and pc_eymd both set to this line's date.
