@@ -55,7 +55,7 @@ Partial Public Class DrugListForm
 
 		' The temp table name includes the machine name, so each workstation fills its own table.
 		' If TempInsert fails, nothing is sent.
-		Dim chPrtTbl As String = "chprtpham" & My.Computer.Name
+		Dim chPrtTbl As String = "chprtpham" & My.Computer.Name.Replace("-", "_")
 		If TempInsert(ListChR, chPrtTbl, False) = False Then Exit Sub
 
 		Select Case modCommon.WSREC.Setup188
