@@ -128,6 +128,7 @@ Partial Public Class DrugListForm
             End Select
             fg.DataSearch(y, prList)
             fg.ShowDialog()
+            fg.Dispose()
             ' Both lists are reloaded after the dialog closes so that the results of the cancel
             ' are shown.
             ListLoad("", False)
@@ -297,7 +298,7 @@ Partial Public Class DrugListForm
             If bool Then
                 Call .ShowDialog()
                 ' A blank chart means nothing was chosen, so nothing is loaded.
-                If Trim(.Gd.Chart) = "" Then Exit Sub
+                If Trim(.Gd.Chart) = "" Then frmGd.Dispose() : Exit Sub
 
 
                 SetChartLoad(.Gd.Saup,
@@ -419,15 +420,17 @@ AND gd_dc <> '1' ")
             Dim bool = .ListLoad("gd01", "01", Ymd, False)
             If bool Then
                 Call .ShowDialog()
-                If Trim(.Gd.Chart) = "" Then Exit Sub
+                If Trim(.Gd.Chart) = "" Then frmGd.Dispose() : Exit Sub
 
                 .Gd.Gubun = "01"
                 SetChartLoad(.Gd.Saup, .Gd.Chart, .Gd.Suname, .Gd.Ymd, .Gd.Weibgu, .Gd.Yuhyung, .Gd.Jinchal, .Gd.Sex, .Gd.Nai, .Gd.SebuGubun)
             Else
                 Msg("자료가 없습니다.!!!", MessageBoxButtons.OK, 1, "")
+                frmGd.Dispose()
                 Exit Sub
             End If
         End With
+        frmGd.Dispose()
 
     End Sub
     Private Sub dti_ButtonCustomClick(sender As Object, e As EventArgs) Handles DateInput.ButtonCustomClick, dtiEymd.ButtonCustomClick
