@@ -134,6 +134,7 @@ Partial Public Class DrugListForm
         Dim drawR As New DrawRotateUtil(e, CustomRotate)
         With drawR
             For Each itme In CustomNpList
+                If itme.fontSize <= 0 Then Continue For
                 .SetFont(New Font("굴림", itme.fontSize))
                 ' The 약사서명 item carries the pharmacist id after the marker, as built in
                 ' GetAttrTextFromRecord. It is drawn as a signature image, not as text.
@@ -318,7 +319,7 @@ Partial Public Class DrugListForm
                         ' The tag is shortened before truncation, so "[P]" counts toward the
                         ' length limit.
                         ysmyung = Replace(ysmyung, "[Pulv]", "[P]")
-                        Dim num As String = estr(1)
+                        Dim num As String = If(estr.Length > 1, estr(1), "")
                         Dim maxlen As Integer = 12
                         ' A non-numeric length keeps the default of 12 characters.
                         If IsNumeric(num) Then
@@ -405,8 +406,8 @@ Partial Public Class DrugListForm
                         If prtR.Bscode?.Trim() <> "" Then
                             Dim Gddong = Val(Strings.Left(prtR.Bscode, 3))
                             Dim Gdho = Val(Mid(prtR.Bscode, 4, 4))
-                            ' The 병실 token must carry an option after a colon, as in {병실:2}.
-                            subValu = Replace(estr(1), "}", "")
+                            ' The 병실 token's option follows a colon, as in {병실:2}.
+                            subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                             Select Case subValu
                                 Case "1"
                                     tempValue = $"{Gddong}/{Gdho:0000}"
@@ -426,7 +427,7 @@ Partial Public Class DrugListForm
                             gtxt As String = ""
                         returnVal = bog(jinchalMyungSeek(gd, gl, gtxt), returnVal)
                     ElseIf parts(i).Contains("출력년") Then
-                        subValu = Replace(estr(1), "}", "")
+                        subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                         Dim tempYear As String = Date.Now.Year.ToString
                         tempValue = ""
                         ' For a four-digit year, option 1 keeps digits 3 and 4, and option 2
@@ -452,7 +453,7 @@ Partial Public Class DrugListForm
                         ' sYmd is read as yyyyMMdd. The year options match 출력년, but any other
                         ' option prints the whole sYmd.
                         If prtR.sYmd?.Trim() <> "" Then
-                            subValu = Replace(estr(1), "}", "")
+                            subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                             tempValue = ""
                             Select Case subValu
                                 Case "0"
