@@ -261,7 +261,7 @@ Partial Public Class FrmEMRYakGukHistory
             sv.AddSpanCell(Row, 1, 1, 2)
 
             sv.Cells(Row, 3).Value = $"◎ 원재고량: {value} "
-            sv.AddSpanCell(Row, 3, 1, sv.ColumnCount - 1)
+            sv.AddSpanCell(Row, 3, 1, sv.ColumnCount - 3)
 
             ' Row - 1 to Row covers the name row and the unit row.
             sv.Cells(Row - 1, 0, Row, sv.ColumnCount - 1).HorizontalAlignment = CellHorizontalAlignment.Left
