@@ -147,6 +147,7 @@ Partial Public Class frmhEMRTangJe
                 ' ShowDialog blocks until the dialog closes, then the patient picked there
                 ' replaces GdState for the rest of this screen.
                 GdState = .GumsaData
+                .Dispose()
                 PatientList1.Weibgu = GdState.Weibgu
                 PatientList1.ActiveSheetIndex = 0
                 Init(True)
