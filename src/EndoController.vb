@@ -121,8 +121,12 @@ Public Class EndoController
         If Not _authRepository.IsPermission(AuthType.Delete, True) Then
             Exit Sub
         End If
-        ' The Yes/No dialog is the only guard; nothing checks here that a row is selected.
+        ' A row must be selected before the Yes/No dialog is shown.
         Dim endo = _view.GetSelectedEndo(False, -1)
+        If endo Is Nothing Then
+            _view.ShowMessage("환자를 선택하시고 삭제하여 주십시요.", MessageBoxButtons.OK)
+            Exit Sub
+        End If
         Dim r As DialogResult = _view.ShowMessage($"{endo.Suname} 님의 자료를 삭제하시겠습니까?", MessageBoxButtons.YesNo)
         If r = DialogResult.No Then Return
 
@@ -208,6 +212,10 @@ Public Class EndoController
 
     Friend Sub ShowVideoCapture(isComplete As Boolean)
         Dim endo = _view.GetSelectedEndo(isComplete, -1)
+        If endo Is Nothing Then
+            _view.ShowMessage("환자를 선택하여 주십시요.", MessageBoxButtons.OK)
+            Exit Sub
+        End If
         Dim saup As String = DoctorRepository.SaupData(endo.Ykymd, endo.Jinchal)
 
         FormManager.ShowVideoCapture(New VideoCaptureDto() With {
@@ -266,6 +274,10 @@ Public Class EndoController
             Exit Sub
         End If
         Dim model As EndoModel = _view.GetSelectedEndo(False, -1)
+        If model Is Nothing Then
+            _view.ShowMessage("환자를 선택하여 주십시요.", MessageBoxButtons.OK)
+            Exit Sub
+        End If
         Dim saup As String = DoctorRepository.SaupData(model.Ykymd, model.Jinchal)
         ' An empty SaupData for the reservation date and doctor means no reception exists yet.
         If String.IsNullOrWhiteSpace(saup) Then
