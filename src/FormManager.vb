@@ -11,7 +11,7 @@ Public Class FormManager
     Public Shared Function ShowPtProgress(gd As GdStruct) As Boolean
         ' The dialog opens only when ptProgress returns True; otherwise nothing is shown and the
         ' caller gets False.
-        Dim frm As New FrmPtProgress
+        Using frm As New FrmPtProgress
         frm.CurrentPatient = gd
         If frm.ptProgress() Then
             frm.ShowDialog()
@@ -19,6 +19,7 @@ Public Class FormManager
         Else
             Return False
         End If
+        End Using
     End Function
 
     ''' <summary>
