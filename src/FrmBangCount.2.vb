@@ -236,11 +236,9 @@ Partial Public Class FrmBangCount
 
                 If dt.Rows.Count = 0 Then
                     dt = Nothing
-                    DataAdd = False
-                    Exit Function
                 End If
 
-                If dt.Rows.Count > 0 Then
+                If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then
 
                     DrNum = dt.Rows.Count
                     TmpCount = 0
