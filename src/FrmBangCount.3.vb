@@ -92,7 +92,7 @@ Partial Public Class FrmBangCount
                         '일단 마지막 Row에 달하면, 합계를 구하는 것과 신규 Row생성
                         If i = CountRow - 1 Then
 
-                            If Isok3 = False Then
+                            If Isok3 = False And (row = -1 Or IsMy過진료실 = True) Then
                                 row = row + 1
                                 .RowCount += 1
                             End If
@@ -209,7 +209,7 @@ Partial Public Class FrmBangCount
                             ' total goes in column 33 and a fresh row is appended for the next
                             ' line. Rows of one code must therefore be adjacent in the query's
                             ' order.
-                            If StrJinCode <> Trim(nextRow.Item("xc_code") & "") Then
+                            If StrJinCode <> Trim(nextRow.Item("xc_code") & "") OrElse (isJinchalGroup = True AndAlso strOld <> Trim(nextRow.Item("xc_jinchal") & "")) Then
                                 .Cells(row, 33).Value = Format(Val(TotLineJin), "#,###,###")
                                 TotLineJin = 0
                                 row = row + 1
