@@ -102,7 +102,7 @@ Partial Public Class FrmBangCount
                     ' The last row has no next row to compare with, so it writes all closing rows
                     ' itself.
                     If k = ii - 1 Then
-                        If bGyeYN = False Then
+                        If bGyeYN = False AndAlso (j = -1 Or oneJinchalLast = True) Then
                             j += 1
                             .RowCount += 1
                         End If
@@ -214,7 +214,7 @@ Partial Public Class FrmBangCount
                         ' bGyeYN is True when a fresh empty row is already open, so a following
                         ' subtotal reuses it instead of adding another.
                         bGyeYN = False
-                        If vCode <> Trim(rowData2.Item("xc_code") & "") Then
+                        If vCode <> Trim(rowData2.Item("xc_code") & "") OrElse (jinchalYesNo = True AndAlso vLastJinchal <> Trim(rowData2.Item("xc_jinchal") & "")) Then
 
                             .Cells(j, 14).Value = Format(Val(nTotalSum), "#,###,###")
                             ' nTotalSum is the per-code total across months and restarts with each
