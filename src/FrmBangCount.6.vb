@@ -103,9 +103,9 @@ Partial Public Class FrmBangCount
         ' leading "00" item therefore stands for all categories.
         Dim it As ComboBox.ObjectCollection = cmbGubun.Items
         it.Clear()
+        it.Add("00 전       체")
         If genDt.Rows.Count > 0 Then
             With genDt
-                it.Add("00 전       체")
                 For Each r As DataRow In .Rows
                     it.Add(r(0) & "" & " " & r(1) & "")
                 Next
