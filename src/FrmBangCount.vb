@@ -45,7 +45,7 @@ Partial Public Class FrmBangCount
         IsChecked = True
     End Sub
 
-    Private Sub BuwiJangbi(ByVal mcCode As String, ByVal Buwi As String, ByVal Jangbi As String, ByVal Maesu As String)
+    Private Sub BuwiJangbi(ByVal mcCode As String, ByRef Buwi As String, ByRef Jangbi As String, ByRef Maesu As String)
         Dim mpData As DataTable = Nothing
         Dim mStrSQL As String = ""
 
