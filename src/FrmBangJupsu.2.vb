@@ -223,7 +223,7 @@ AND jy_dc = '1' ", jyTbl, jyAuto)
                     Dim gdJpuChk As String = Trim(onObj.Item("gd_jupchk") & "")
                     Dim gdJpuYmd As String = Trim(onObj.Item("gd_jupymd") & "")
                     Dim gdJupTime As String = Trim(onObj.Item("gd_juptime") & "")
-                    If gdJpuChk <> "1" Then jupChk = "1"
+                    If gdJpuChk <> "1" Then jupChk = "1" Else jupChk = gdJpuChk
                     ' The surviving record keeps its own receipt date and time when it has them.
                     ' The values entered here only fill blanks.
                     If gdJpuYmd <> "" Then Jupymd = gdJpuYmd
@@ -245,6 +245,7 @@ AND jy_dc = '1' ", jyTbl, jyAuto)
                 Else
                     GdAutoUpdateOnChTable(gKey, gKey.Auto, SebuGubun)
                     GdJupChk1Update(gKey, Jupymd, JupTime, SebuGubun)
+                    retGdAuto = gKey.Auto
                 End If
                 ' retGdAuto is passed to an Integer parameter and is converted.
                 Update_GdChk(gKey.Ymd, retGdAuto)
