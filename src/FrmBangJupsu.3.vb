@@ -135,7 +135,7 @@ Partial Public Class FrmBangJupsu
                 Exit Sub
             End If
 
-            Dim intRow As Long = 0
+            Dim intRow As Long = -1
 
             .RowCount = RS.Rows.Count
 
