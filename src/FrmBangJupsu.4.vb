@@ -94,7 +94,7 @@ Partial Public Class FrmBangJupsu
                 mySqlU = mySqlU & " trigger_dttm = '" & Format(Now, "yyyyMMddHHmmss") & "', "
                 mySqlU = mySqlU & " scheduled_dttm = '" & CStr(Pacstime) & "' "
 
-                mySqlU = mySqlU & " WHERE accession_no = " & AccessNumber & " "
+                mySqlU = mySqlU & " WHERE accession_no = " & "'" & AccessNumber & "' "
                 Call My_EXECUTE(myCon, mySqlU, WSREC.DBDir)
             Catch ex As Exception
                 ErrLog2(mySqlU, True)
@@ -123,7 +123,7 @@ Partial Public Class FrmBangJupsu
             Try
                 mySqlU = " UPDATE pacs SET "
                 mySqlU = mySqlU & " iscancel = '0' "
-                mySqlU = mySqlU & " WHERE accno = " & AccessNumber & " "
+                mySqlU = mySqlU & " WHERE accno = " & "'" & AccessNumber & "' "
                 Call My_EXECUTE(myCon, mySqlU, WSREC.DBDir)
             Catch ex As Exception
                 ErrLog2(mySqlU, True)
