@@ -450,7 +450,7 @@ Partial Public Class FrmBangJupsu
         dt = Nothing
     End Sub
 
-    Private Function EMTechMaxKey(Jupymd As String) As Integer
+    Private Function EMTechMaxKey(Jupymd As String) As Long
         Dim dt As DataTable
         Dim SQL As String
 
@@ -460,12 +460,12 @@ Partial Public Class FrmBangJupsu
         dt = My_SELECT(myCon, SQL, WSREC.DBDir)
 
         If dt.Rows.Count = 0 Then
-            Return CInt(Mid(Jupymd, 3, 6) & "0001")
+            Return CLng(Mid(Jupymd, 3, 6) & "0001")
         ElseIf dt.Rows(0)("MaxKey") = 0 Then
-            Return CInt(Mid(Jupymd, 3, 6) & "0001")
+            Return CLng(Mid(Jupymd, 3, 6) & "0001")
         End If
 
-        Return CInt(Val(dt.Rows(0)("maxkey") & "") + 1)
+        Return CLng(Val(dt.Rows(0)("maxkey") & "") + 1)
     End Function
 
     Private Sub PacsUpdateEMTech(AccessNumber As String, Chart As String, Jupymd As String, JupTime As String)
