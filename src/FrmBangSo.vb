@@ -19,6 +19,9 @@ Public Class FrmBangSo
     ''' </summary>
     Private txtGubunIndex As Integer = 0
 
+    ' The month the opening form asked for (the first Pandok); the serial search stays in it.
+    Private PanYm As String = ""
+
     ''' <summary>
     ''' Fills the grid from breport. Returns True only when at least one row was loaded; a query
     ''' error or an empty result returns False.
@@ -29,6 +32,8 @@ Public Class FrmBangSo
         Dim SQL As String = ""
         Dim i As Integer
         Dim oldGubun As String = ""
+
+        If Gubun = "" Then PanYm = Ym
 
         Try
 
@@ -59,6 +64,7 @@ Public Class FrmBangSo
             ElseIf Gubun = "수진자명" Then
                 SQL = SQL & " WHERE bre_suname LIKE '%" & SafeCode & "%' "
                 SQL = SQL & " AND bre_dc <> '1' "
+                SQL = SQL & " ORDER BY bre_num ASC "
 
             End If
             SQL = SQL & " LIMIT 1000  "
@@ -85,6 +91,7 @@ Public Class FrmBangSo
         With sprSo.ActiveSheet
             ' The grid is first sized to the raw result count, then cut back to the rows actually
             ' filled.
+            .RowCount = 0
             .RowCount = Dt.Rows.Count
             For Each r As DataRow In Dt.Rows
 
@@ -98,7 +105,7 @@ Public Class FrmBangSo
                     .Cells(i, 3).Value = r.Item("bre_saup") & ""
                     .Cells(i, 4).Value = r.Item("bre_yuhyung") & ""
                     .Cells(i, 5).Value = r.Item("bre_weibgu") & ""
-                    If Not String.IsNullOrEmpty(r.Item("bre_jinchal")) Then
+                    If Not String.IsNullOrEmpty(r.Item("bre_jinchal") & "") Then
                         .Cells(i, 6).Value = r.Item("bre_jinchal") & ""
                     End If
                     .Cells(i, 7).Value = Strings.Right(r.Item("bre_gubun") & "", 2)
@@ -200,7 +207,7 @@ Public Class FrmBangSo
 
     Private Sub txtCode_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCode.KeyDown
 
-        Dim Ym As String = Format(New FrmEMRBangPan().dtpYmd.Value, "yyyyMM")
+        Dim Ym As String = PanYm
         Dim Code As String = txtCode.Text
 
         ' With an empty box no key, not even Enter, runs a search.
