@@ -417,7 +417,7 @@ Partial Public Class FrmBesikCount
     End Sub
 
     Private Sub ListExcel()
-        If Msg("리스트를 엑셀파일로 저장하시겠습니까?", MessageBoxButtons.OK, 1, "") = DialogResult.Cancel Then Exit Sub
+        If Msg("리스트를 엑셀파일로 저장하시겠습니까?", MessageBoxButtons.OKCancel, 1, "") = DialogResult.Cancel Then Exit Sub
         SaveExcel("배식데이타저장", FdSpread, True)
     End Sub
 
