@@ -298,8 +298,8 @@ Partial Public Class FrmBesikCount
                 Trim(Microsoft.VisualBasic.Left(EndBranchCombo.Text, 5)) <> "전  체" And _
                 Trim(Microsoft.VisualBasic.Left(StartBranchCombo.Text, 5)) <> "" And _
                 Trim(Microsoft.VisualBasic.Left(EndBranchCombo.Text, 5)) <> "" Then
-                StartBr = Trim(Microsoft.VisualBasic.Left(StartBranchCombo.Text, 5))
-                EndBr = Trim(Microsoft.VisualBasic.Left(EndBranchCombo.Text, 5))
+                StartBr = Trim(Microsoft.VisualBasic.Left(StartBranchCombo.Text, 1))
+                EndBr = Trim(Microsoft.VisualBasic.Left(EndBranchCombo.Text, 1))
                 SQL = SQL & " AND fd_brcode >= '" & StartBr & "'" & " AND fd_brcode <= '" & EndBr & "' "
             End If
 
@@ -308,17 +308,16 @@ Partial Public Class FrmBesikCount
                 SQL = SQL & " AND fd_sex = '" & xSex & "' "
             End If
 
-            If Trim(OkStatusCombo.Text) <> "전  체" Or Trim(OkStatusCombo.Text) <> "" Or
-                Trim(OkStatusCombo.Text) = "배  식" Then
-                SQL = SQL & " AND (((fd_brcode  = '1' OR fd_brcode = '4' OR fd_brcode = '5' OR fd_brcode = '7') AND fd_bchk = '1' ) "
-                SQL = SQL & " OR ((fd_brcode  = '2' OR fd_brcode = '4' OR fd_brcode = '6' OR fd_brcode = '7') AND fd_lchk = '1' ) "
-                SQL = SQL & " OR ((fd_brcode  = '3' OR fd_brcode = '5' OR fd_brcode = '6' OR fd_brcode = '7') AND fd_dchk = '1' ))"
+            If Trim(OkStatusCombo.Text) = "배  식" Then
+                SQL = SQL & " AND (( fd_brcode IN ( '1', '01', '4', '04', '6', '06', '7', '07' ) AND fd_bchk = '1' ) "
+                SQL = SQL & " OR ( fd_brcode IN ( '2', '02', '4', '04', '5', '05', '7', '07' ) AND fd_lchk = '1' ) "
+                SQL = SQL & " OR ( fd_brcode IN ( '3', '03', '5', '05', '6', '06', '7', '07' ) AND fd_dchk = '1' ))"
             ElseIf Trim(OkStatusCombo.Text) = "미배식" Then
 
 
-                SQL = SQL & " AND (((fd_brcode  = '1' OR fd_brcode = '4'  OR fd_brcode = '5' OR fd_brcode = '7') AND fd_bchk = '0'  ) "
-                SQL = SQL & " OR ((fd_brcode  = '2' OR fd_brcode = '4'  OR fd_brcode = '6' OR fd_brcode = '7') AND fd_lchk = '0' ) "
-                SQL = SQL & " OR ((fd_brcode  = '3' OR fd_brcode = '5'  OR fd_brcode = '6' OR fd_brcode = '7') AND fd_dchk = '0' ))"
+                SQL = SQL & " AND (( fd_brcode IN ( '1', '01', '4', '04', '6', '06', '7', '07' ) AND fd_bchk = '0' ) "
+                SQL = SQL & " OR ( fd_brcode IN ( '2', '02', '4', '04', '5', '05', '7', '07' ) AND fd_lchk = '0' ) "
+                SQL = SQL & " OR ( fd_brcode IN ( '3', '03', '5', '05', '6', '06', '7', '07' ) AND fd_dchk = '0' ))"
             End If
             ' Gives one result row per plan code.
             SQL = SQL & " GROUP BY fd_yscode "
