@@ -74,12 +74,11 @@ Partial Public Class FrmBesikCount
 
                 If optBS.Checked Then
                     ' The range bounds take characters 1 to 3 and 5 to 8 of the combo text,
-                    ' skipping the fourth. The lower bound ends in "00" and the upper bound in
-                    ' "99".
-                    BsCode1 = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Microsoft.VisualBasic.Left(StartDongCombo1.Text, 3) & Mid(StartDongCombo1.Text, 5, 4) & "00")
+                    ' skipping the fourth. The upper bound ends in "99".
+                    BsCode1 = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Microsoft.VisualBasic.Left(StartDongCombo1.Text, 3) & Mid(StartDongCombo1.Text, 5, 4))
                     BsCode2 = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Microsoft.VisualBasic.Left(EndDongCombo1.Text, 3) & Mid(EndDongCombo1.Text, 5, 4) & "99")
                     sSql = sSql & " AND LEFT(fd_bscode, 7) >= '" & BsCode1 & "' AND LEFT(fd_bscode, 7) <= '" & BsCode2 & "' "
-                Else
+                ElseIf BsCode1 <> "" And BsCode2 <> "" Then
                     sSql = sSql & " AND LEFT(fd_bscode, 7) >= '" & BsCode1 & "' AND LEFT(fd_bscode, 7) <= '" & BsCode2 & "' "
                 End If
             End If
@@ -187,7 +186,13 @@ Partial Public Class FrmBesikCount
 
                 Ymd = Ymd + 1
                 .RowCount = Ymd + 1
-                .Cells(Ymd, 0).Value = Format(Val(fdCount(i).Ymd), "0000-00-00")
+                If optYmd.Checked Then
+                    .Cells(Ymd, 0).Value = Format(Val(fdCount(i).Ymd), "0000-00-00")
+                ElseIf optYm.Checked Then
+                    .Cells(Ymd, 0).Value = Format(Val(fdCount(i).Ymd), "0000-00")
+                Else
+                    .Cells(Ymd, 0).Value = fdCount(i).Ymd
+                End If
                 .Cells(Ymd, 1).Value = ""
                 If fdCount(i).Bscode <> "" Then
                     ' The first 7 characters of the room code are shown as 3 digits for the
@@ -270,7 +275,7 @@ Partial Public Class FrmBesikCount
         Dim prtTitle As String
         Dim Font4 As String = "/l/fz""14"" /n"
         ' The active tab's caption decides which sheet is printed, the list or the summary.
-        If CType(sTab, Control).Text = "리  스  트" Then
+        If sTab.SelectedTab.Text = "리스트" Then
             ' When the print dialog is requested, the empty-sheet check and the confirmation are
             ' skipped.
             If prtDialog = False Then
@@ -358,12 +363,12 @@ Partial Public Class FrmBesikCount
             sYs = "전  체"
             eYs = " 전  체"
 
-            If Trim(cmbSYs.Text) <> "전  체" Then
-                sYs = Trim(Mid(cmbSYs.Text, 9))
+            If Trim(StartYsCombo.Text) <> "전  체" Then
+                sYs = Trim(Mid(StartYsCombo.Text, 9))
             End If
 
-            If Trim(cmbEYs.Text) <> "전  체" Then
-                eYs = Trim(Mid(cmbEYs.Text, 9))
+            If Trim(EndYsCombo.Text) <> "전  체" Then
+                eYs = Trim(Mid(EndYsCombo.Text, 9))
             End If
             PrtYmd = Format(YmdPicker.Value, "yyyy-MM-dd")
             DirData = Now
