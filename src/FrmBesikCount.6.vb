@@ -199,9 +199,9 @@ Partial Public Class FrmBesikCount
     End Sub
 
     Private Sub cmdExcel_Click(sender As Object, e As EventArgs) Handles cmdExcel.Click
-        ' Only this exact text, inner spaces included, exports the list; any other tab text falls
+        ' Only the selected list tab's text exports the list; any other tab text falls
         ' through to the summary export.
-        If sTab.Text = "리  스  트" Then
+        If sTab.SelectedTab.Text = "리스트" Then
             ListExcel()
         Else
             SumExcel()
