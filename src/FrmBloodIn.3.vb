@@ -73,6 +73,9 @@ Partial Public Class FrmBloodIn
             TestYmd = Trim(.Item("bi_testymd") & "")
             OutYmd = Trim(.Item("bi_outymd") & "")
             Tester = Trim(.Item("bi_tester") & "")
+            ' The disposed flag and cause sit at positions 12 and 13, matching BloodInSave's VALUES order.
+            Used = Trim(.Item(12) & "")
+            DisusedCause = Trim(.Item(13) & "")
             ' The bi_etc1, bi_etc2 and bi_etc3 columns hold the issuer, disposal date and
             ' disposer. BloodInSave writes them as the last three values, so the two methods must
             ' stay in step.
