@@ -307,9 +307,9 @@ Partial Public Class FrmBloodIn
             ' The day is padded to two digits before it is checked, so "7" is stored as "07" even
             ' if it is out of range.
             txtDuDd.Text = modEMRLab.vbFormat(SStr3, "00")
-            ' If the month is outside 1-12, the day is not checked at all. That error is left to
-            ' the month field.
-            If CInt(SStr2) < 1 Or CInt(SStr2) > 12 Then
+            ' If the month is empty or outside 1-12, the day is not checked at all. That error is
+            ' left to the month field.
+            If Not IsNumeric(SStr2) OrElse (CInt(SStr2) < 1 Or CInt(SStr2) > 12) Then
             Else
                 ' NalsuGaesan2's result is used as the upper bound for the day, based on the year
                 ' and month fields.
@@ -381,7 +381,7 @@ Partial Public Class FrmBloodIn
         Dim SStr3 As String = Trim(txtInDd.Text)
         If Trim(SStr3) <> "" Then
             txtInDd.Text = modEMRLab.vbFormat(SStr3, "00")
-            If CInt(SStr2) < 1 Or CInt(SStr2) > 12 Then
+            If Not IsNumeric(SStr2) OrElse (CInt(SStr2) < 1 Or CInt(SStr2) > 12) Then
             Else
                 Max_Day = NalsuGaesan2(SStr1, SStr2)
                 If CInt(SStr3) < 1 Or CInt(SStr3) > CInt(Max_Day) Then
@@ -407,9 +407,9 @@ Partial Public Class FrmBloodIn
     Private Sub txtInHh_Leave(sender As Object, e As EventArgs) Handles txtInHh.Leave
         Dim SStr1 As String = Trim(txtInHh.Text)
         If Trim(SStr1) <> "" Then
-            ' Hours are accepted from 1 to 24, so 00 is refused. Unlike the date fields, the value
+            ' Hours are accepted from 0 to 23. Unlike the date fields, the value
             ' is padded only after it passes the check.
-            If CInt(SStr1) < 1 Or CInt(SStr1) > 24 Then
+            If CInt(SStr1) < 0 Or CInt(SStr1) > 23 Then
                 txtInHh.Focus()
                 Exit Sub
             Else
@@ -503,7 +503,7 @@ Partial Public Class FrmBloodIn
         Dim SStr3 As String = Trim(txtOutDd.Text)
         If Trim(SStr3) <> "" Then
             txtOutDd.Text = modEMRLab.vbFormat(SStr3, "00")
-            If CInt(SStr2) < 1 Or CInt(SStr2) > 12 Then
+            If Not IsNumeric(SStr2) OrElse (CInt(SStr2) < 1 Or CInt(SStr2) > 12) Then
             Else
                 Max_Day = NalsuGaesan2(SStr1, SStr2)
                 If CInt(SStr3) < 1 Or CInt(SStr3) > CInt(Max_Day) Then
