@@ -125,6 +125,7 @@ Partial Public Class FrmBloodOut
             cmbABORhTyping.Text = Trim(Dt.Rows(0).Item("bo_abotype") & "")
 
             For Each Dw As DataRow In Dt.Rows
+                Bi_Type = ""
                 Bo_auto = CDbl(Dw.Item("bo_auto"))
                 Bo_jrauto = CDbl(Dw.Item("bo_jrauto"))
                 Bo_jyauto = CDbl(Dw.Item("bo_jyauto"))
@@ -173,8 +174,7 @@ Partial Public Class FrmBloodOut
                     DtBarno = My_SELECT(myCon, SQL, WSREC.DBDir)
                     If DtBarno.Rows.Count = 0 Then
                         DtBarno = Nothing
-                        Continue For
-                    End If
+                    Else
                     Bi_Type = Trim(DtBarno.Rows(0).Item("bi_type") & "")
                     sBi_unit = Trim(DtBarno.Rows(0).Item("bi_unit") & "")
                     sBi_danwi = Trim(DtBarno.Rows(0).Item("bi_danwi") & "")
@@ -187,6 +187,7 @@ Partial Public Class FrmBloodOut
                     .Cells(r, 11).Value = vbFormat(sBi_inymd, "0000-00-00 00:00:00")
                     .Cells(r, 12).Value = vbFormat(sBi_validymd, "0000-00-00")
                     .Cells(r, 13).Value = vbFormat(sBi_testymd, "0000-00-00 00:00:00")
+                    End If
                 Else
                     ' Rows with no bag linked yet get a barcode choice for their code instead of
                     ' bag details.
