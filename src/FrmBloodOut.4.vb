@@ -139,6 +139,7 @@ Partial Public Class FrmBloodOut
                 sprBloodOut.ActiveSheet.Cells(e.Row, 4).Value = ""
             End If
         End If
+        mForm.Dispose()
 
     End Sub
 
