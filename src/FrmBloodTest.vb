@@ -183,10 +183,9 @@ Public Class FrmBloodTest
         ' The expiry is taken back from the label by removing the dashes, so it depends on the
         ' yyyy-MM-dd format set at load.
         sValidYmd = Replace(lblValidYmd.Text, "-", "")
-        ' This is a string comparison of a 14-digit release stamp against an 8-digit expiry. When
-        ' the first 8 digits match, the longer string is greater, so a release on the expiry day
-        ' itself is refused.
-        If Trim(sOutYmd) > sValidYmd Then
+        ' Only the 8-digit date part of the release stamp is compared with the 8-digit expiry, so
+        ' a release on the expiry day itself is accepted.
+        If Strings.Left(Trim(sOutYmd), 8) > sValidYmd Then
             cspModCommon.modCommon.Msg("유효기간이 지난 혈액입니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
@@ -285,6 +284,7 @@ Public Class FrmBloodTest
 
         ' The day limit is skipped when the month is invalid; the month's own Leave handler
         ' reports that.
+        If Trim(g_mm) = "" Then Exit Sub
         If CInt(g_mm) < 1 Or CInt(g_mm) > 12 Then Exit Sub
 
         ' The upper bound for the day comes from NalsuGaesan2 for the entered year and month.
@@ -352,6 +352,7 @@ Public Class FrmBloodTest
 
         txtTsDd.Text = vbFormat(tmpDD, "00")
 
+        If Trim(g_mm) = "" Then Exit Sub
         If CInt(g_mm) < 1 Or CInt(g_mm) > 12 Then Exit Sub
 
         tmpDD2 = cspModCommon.modCommon.NalsuGaesan2(CInt(g_yy), CInt(g_mm))
