@@ -52,7 +52,7 @@ Public Class FrmBloodWorkList
         Dim toTalSum As Integer
 
         With Me.sprWorkList.ActiveSheet
-            ' Old rows are removed and the sheet is sized to 999 rows before any cell is written.
+            ' Old rows are removed before any cell is written. The sheet is sized again once the bag count is known.
             If .RowCount > 0 Then .RemoveRows(0, .RowCount)
             .RowCount = 999
 
@@ -82,6 +82,9 @@ Public Class FrmBloodWorkList
             Me.sprWorkList.ActiveSheet.RowCount = 0
             Exit Sub
         End If
+
+        ' Each bag needs at most one row plus two subtotal rows, and the end adds two subtotals and the total.
+        Me.sprWorkList.ActiveSheet.RowCount = DT.Rows.Count * 3 + 3
 
 
         With Me.sprWorkList.ActiveSheet
@@ -232,7 +235,7 @@ Public Class FrmBloodWorkList
     Private Sub ListPrint(ByVal sprObj As FarPoint.Win.Spread.FpSpread, _
                           Optional ByVal prtDiaglog As Boolean = False)
 
-        If sprObj.ActiveSheet.RowCount = -1 Then Exit Sub
+        If sprObj.ActiveSheet.RowCount <= 0 Then Exit Sub
 
         Dim headerStr1 As String
         Dim headerStr2 As String
@@ -381,6 +384,12 @@ Public Class FrmBloodWorkList
 
     Private Sub cmdPrinter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdPrinter.Click
         ' Prints with the print dialog shown, so printer and options can be chosen first.
+        If Trim(LUsrR.aPrint) <> "1" Then
+            Msg(LUsrR.Name & "님은 `인쇄`권한이 없습니다.!!" & vbCrLf & vbCrLf & _
+                "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
+
         ListPrint(sprWorkList, True)
     End Sub
 
