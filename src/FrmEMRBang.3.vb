@@ -411,7 +411,7 @@ Partial Public Class FrmEMRBang
 
             If ChartData.Weibgu = "2" Then
                 If BaseListR.지원실.방사선실_촬영완료전송X = False Then
-                    Dim sValF = If(Yonggd = "1", "촬영완료", "부분완료")
+                    Dim sValF = If(Chk = "1", "촬영완료", "부분완료")
 
                     Query = " UPDATE jd SET "
                     Query = Query & " jd_check = '0', "
@@ -436,10 +436,12 @@ Partial Public Class FrmEMRBang
                         AddHandler pDoc.PrintPage, AddressOf pDoc_PrintPage
                         pDoc.Print()
                         RemoveHandler pDoc.PrintPage, AddressOf pDoc_PrintPage
+                        pDoc.Dispose()
                         pDoc = Nothing
                     End If
                 End If
             End If
+            If pDoc IsNot Nothing Then pDoc.Dispose()
 
             NextCHk = ""
 
