@@ -60,7 +60,7 @@ Partial Public Class FrmEMRBang
             ListLoad(StrDate)
         End If
 
-        Jaere = CType(Mid(Value, 7), Integer)
+        Jaere = CType(Mid(StrDate, 7), Integer)
         With sprCal.ActiveSheet
             For i = 0 To 6
                 For j = 0 To 5
