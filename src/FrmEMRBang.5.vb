@@ -21,9 +21,9 @@ Partial Public Class FrmEMRBang
         Dim strSelIljaFrom As String
         Dim strSelIljaTo As String
 
-        Call TableChk(Ymd)
-
         If Ymd = "" Then JupYmd(dtpTDBDate, Ymd)
+
+        Call TableChk(Ymd)
         If Chart = "" Then Chart = txtChartNum.Text
 
         lblJumin.Text = ""
@@ -135,7 +135,7 @@ Partial Public Class FrmEMRBang
                 .Cells(iRowCnt, 16).Value = dTemp("ch_jyauto")
                 .Cells(iRowCnt, 17).Value = Trim(dTemp("ch_oyongbup") & "")
                 .Cells(iRowCnt, 18).Value = dTemp("ch_oilto")
-                .Cells(iRowCnt, 19).Value = dTemp("ch_haesu")
+                .Cells(iRowCnt, 19).Value = dTemp("ch_ohaesu")
                 .Cells(iRowCnt, 20).Value = strYbIllsu
 
                 If Trim(ChartData.Weibgu) = "1" And UCase(WSREC.Setup206) = "Y" And Trim(WSREC.Setup177) = "P" Then
