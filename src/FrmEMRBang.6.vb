@@ -21,11 +21,11 @@ Partial Public Class FrmEMRBang
     Private Sub DCQuery(Chart As String, Ymd As String)
         Dim Query As String = ""
         Dim dt As DataTable = Nothing
-        Call TableChk(Ymd)
-
         If Ymd = "" Then
             Call JupYmd(dtpTDBDate, Ymd)
         End If
+
+        Call TableChk(Ymd)
 
         If Chart = "" Then
             Chart = txtChartNum.Text
@@ -193,7 +193,7 @@ Partial Public Class FrmEMRBang
         End If
 
         ChartData.Jinchal = Format(Val(Strings.Left(cmbJinchal.Text, 2)), "00")
-        If Trim(ChartData.Jinchal) = "" Then
+        If Trim(Strings.Left(cmbJinchal.Text, 2)) = "" Then
             Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
             cmbJinchal.Focus()
             Exit Sub
@@ -222,7 +222,7 @@ Partial Public Class FrmEMRBang
             Query = Query & " AND gd_yuhyung = '" & tmpYuhyung & "' "
             Query = Query & " AND gd_jinchal = '" & ChartData.Jinchal & "' "
             Query = Query & " AND gd_gubun = '05'"
-            Query = Query & " AND gd_ymd = '" & ChartData.Ymd & "' "
+            Query = Query & " AND gd_ymd = '" & Query2 & "' "
             My_EXECUTE(myCon, Query, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(Query, True)
@@ -478,7 +478,7 @@ Partial Public Class FrmEMRBang
             tmpQuery = " UPDATE gd" & ChartData.Gubun & " SET "
             tmpQuery = tmpQuery & " gd_jinryochk = '0' "
             tmpQuery = tmpQuery & " WHERE gd_gubun = '" & ChartData.Gubun & "' "
-            tmpQuery = tmpQuery & " AND gd_ymd = '" & ChartData.Ymd & "' "
+            tmpQuery = tmpQuery & " AND gd_ymd = '" & Format(dtpTDBDate.Value, "yyyyMMdd") & "' "
             tmpQuery = tmpQuery & " AND gd_jinryochk = '1' "
             tmpQuery = tmpQuery & " AND gd_dc <> '1' "
             My_EXECUTE(myCon, tmpQuery, WSREC.DBDir)
