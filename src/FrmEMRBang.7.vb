@@ -166,7 +166,7 @@ Partial Public Class FrmEMRBang
 
     End Function
 
-    Private Sub KwamokQuery(ByVal KwamokMyung As String, ByVal Ymd As String)
+    Private Sub KwamokQuery(ByRef KwamokMyung As String, ByVal Ymd As String)
         Dim DtJinchal As DataTable = Nothing
         Dim Sql As String = ""
         Dim DtKa As DataTable = Nothing
