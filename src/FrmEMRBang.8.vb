@@ -136,10 +136,11 @@ Partial Public Class FrmEMRBang
             Query = " ALTER TABLE resordertab "
             Query &= " ADD ResOrderKey VARCHAR(17) NOT NULL FIRST, "
             Query &= " ADD ReadingPriority INTEGER DEFAULT 0 "
+            Err.Clear()
             My_EXECUTE(myCon, Query, WSREC.DBDir)
 
-            ' Err.Number is zero only if nothing has raised since the Err.Clear above, including
-            ' the ADD just before. So the key backfill and primary-key swap run only on the pass
+            ' Err is cleared just before the ADD, so Err.Number is zero only if the ADD itself did
+            ' not raise. So the key backfill and primary-key swap run only on the pass
             ' that first adds ResOrderKey.
             If Err.Number = 0 Then
                 ' Existing rows get '' in the new NOT NULL ResOrderKey. They must be filled from
