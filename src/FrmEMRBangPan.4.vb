@@ -213,7 +213,7 @@ Partial Public Class FrmEMRBangPan
 
         Dim Ddtemp As String = ""
         Dim Gubun As String = "", NaeWon As String = ""
-        Dim Chart As String = txtChartNum.Text
+        Dim Chart As String = Replace(txtChartNum.Text, "'", "''")
 
         If Chart = "" Then Return False
 
@@ -267,13 +267,13 @@ Partial Public Class FrmEMRBangPan
         Dim Query As String = ""
         Dim Query1 As String = ""
         Dim Ymd As String = ""
-        Dim Chart As String = txtChartNum.Text
+        Dim Chart As String = Replace(txtChartNum.Text, "'", "''")
         Dim Yuhyung As String = Strings.Left(InsuranceCombo.Text, 2)
 
         If CInt(Msg("삭제하시겠습니까?", MessageBoxButtons.OKCancel, 1, "")) = 2 Then Exit Sub
 
         CurrentPatient.Jinchal = Format(Val(Strings.Left(cmbJinchal.Text, 2)), "00")
-        If Trim(CurrentPatient.Jinchal) = "" Then Call Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "") : cmbJinchal.Focus() : Exit Sub
+        If Trim(Strings.Left(cmbJinchal.Text, 2)) = "" Then Call Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "") : cmbJinchal.Focus() : Exit Sub
         JupYmd(dtpTDBDate, Ymd)
 
         Try
@@ -304,7 +304,7 @@ Partial Public Class FrmEMRBangPan
             Query1 = Query1 & " AND gd_yuhyung = '" & Yuhyung & "' "
             Query1 = Query1 & " AND gd_jinchal = '" & CurrentPatient.Jinchal & "' "
             Query1 = Query1 & " AND gd_gubun = '09' "
-            Query1 = Query1 & " AND gd_ymd = '" & CurrentPatient.Ymd & "' "
+            Query1 = Query1 & " AND gd_ymd = '" & Ymd & "' "
 
             My_EXECUTE(myCon, Query1, WSREC.DBDir)
 
