@@ -132,6 +132,7 @@ Partial Public Class FrmEMRBangPan
                 SQL = SQL & " '" & Format(Date.Now, "yyyyMMdd") & "' , '" & EscapeSqlValue(COMNAME) & "' , "
                 SQL = SQL & " '" & EscapeSqlValue(ComputerJinchal) & "' , '" & Format(Date.Now, "HH:mm:ss") & "' , "
                 SQL = SQL & " '" & EscapeSqlValue(Msg) & "' , '0' ) "
+                My_EXECUTE(myCon, SQL, WSREC.DBDir)
             Catch NO As Exception
                 ErrLog2(SQL, True)
             End Try
@@ -249,6 +250,8 @@ Partial Public Class FrmEMRBangPan
                     Dim PG As New PictureBox
                     PG.Image = Image.FromFile(TkiRtfO)
                     Obj.SignUpdate(myCon, SQL, "gd_opsign", PG.Image)
+                    PG.Image.Dispose()
+                    PG.Dispose()
                     Obj = Nothing
                 End If
                 DR = Nothing
