@@ -12,7 +12,7 @@ Imports DevExpress.XtraBars
 Partial Public Class FrmEMRBangPan
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Public Function CheckInsurancePeriod(ByVal TeYmd As String) As Boolean
+    Public Function CheckInsurancePeriod(ByRef TeYmd As String) As Boolean
         Dim Rs As DataTable = Nothing
         Dim SQL As String = ""
         Dim ChkYmd As String
