@@ -71,7 +71,7 @@ Partial Public Class FrmEMRBangPan
             ' Val of the first two characters is padded to two digits, so "3 " gives "03" and text
             ' with no leading digits gives "00".
             .Jinchal = Format(Val(Strings.Left(cmbJinchal.Text, 2)), "00")
-            If Len(.Jinchal) = 0 Then
+            If Len(Trim(cmbJinchal.Text)) = 0 OrElse Not Char.IsDigit(Trim(cmbJinchal.Text), 0) Then
                 Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
                 cmbJinchal.Focus()
                 Exit Sub
@@ -208,6 +208,7 @@ Partial Public Class FrmEMRBangPan
         If Trim(bpUsrR.aSelect) <> "1" Then
             Msg(bpUsrR.Name & "님은 `조회`권한이 없습니다.!!" & vbCrLf & vbCrLf &
                 "권한관리자에게 문의하세요.!!!", MessageBoxButtons.OK, 1, "")
+            L.Dispose()
             Exit Sub
         End If
 
@@ -244,10 +245,12 @@ Partial Public Class FrmEMRBangPan
             Else
                 Msg("자료가 없습니다.!!!", MessageBoxButtons.OK, 1, "")
                 txtChartNum.Focus()
+                L.Dispose()
                 Exit Sub
             End If
         End With
 
+        L.Dispose()
         L = Nothing
     End Sub
 
