@@ -295,7 +295,7 @@ Partial Public Class FrmEMRBangPan
                                 ' With the panel closed, the text goes to txtSo, but only when
                                 ' both settings allow it.
                                 If WSREC.Jaboyn And WSREC.Setup19 = "1" And ActionButton.Enabled = True Then
-                                    txtSo.Text = txtChReport.Text & vbCrLf & vbCrLf & .GetText(e.Row, 1)
+                                    txtSo.Text = txtSo.Text & vbCrLf & vbCrLf & .GetText(e.Row, 1)
                                 End If
                             End If
                         End If
