@@ -200,12 +200,13 @@ Partial Public Class FrmEMRBesik
                         mIFlag = True
                     End If
                 End If
-                btn미배식조회.TextColor = Color.FromArgb(mInt * 20, mInt * 3, mInt * 1)
+                Dim clr As Color = Color.FromArgb(mInt * 20, mInt * 3, mInt * 1)
+                If Me.IsHandleCreated Then Me.BeginInvoke(New MethodInvoker(Sub() btn미배식조회.TextColor = clr))
 
             Else
                 mInt = 5
                 mIFlag = True
-                btn미배식조회.TextColor = Color.Black
+                If Me.IsHandleCreated Then Me.BeginInvoke(New MethodInvoker(Sub() btn미배식조회.TextColor = Color.Black))
                 Threading.Thread.Sleep(1000)
             End If
         End While
