@@ -91,7 +91,7 @@ Partial Public Class FrmEMRBesik
             Exit Sub
         End Try
 
-        ' With no rows, the sheet is left as it is and no totals are written.
+        ' With no rows, the sheet is emptied and no totals are written.
         If dt.Rows.Count > 0 Then
 
             ' nStart is the row being written, and RowCount is kept at nStart + 1, so the first
@@ -198,6 +198,8 @@ Partial Public Class FrmEMRBesik
                 End If
                 .Cells(nStart, 0, nStart, .ColumnCount - 1).ForeColor = Color.FromArgb(255, 0, 0)
             End With
+        Else
+            sprFoodAll.Sheets(nSheet).RowCount = 0
         End If
         dt = Nothing
 
