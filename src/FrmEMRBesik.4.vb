@@ -220,7 +220,7 @@ Partial Public Class FrmEMRBesik
                                     ' means updating these indexes.
                                     CellX(sprFood.Sheets(nSheetIndex), nRow, "병실").Value = sData.BsCode
                                 End If
-                                .Cells(nRow, 2).Value = Trim(arow("fd_yscode")) & ""
+                                .Cells(nRow, 2).Value = Trim(arow("fd_yscode") & "")
                                 strYsCode = .Cells(nRow, 2).Value
 
                                 .Cells(nRow, 3).Value = sData.Name
