@@ -260,7 +260,7 @@ WHERE bl_auto = {blAuto} "
     End Sub
 
     Private Sub FormsUnload(ByRef exceptionForm As String)
-        For Each openForm As Form In Application.OpenForms ' 열려 있는 모든 폼을 순환함.
+        For Each openForm As Form In Application.OpenForms.Cast(Of Form)().ToList() ' 열려 있는 모든 폼을 순환함.
             ' The name comparison ignores case, and every other open form is closed.
             If Not UCase(openForm.Name) = UCase(exceptionForm) Then '설정한 폼을 제외한는 모든창 닫음
                 openForm.Close()
