@@ -88,13 +88,16 @@ AND {fGubunCol} LIKE '{MySqlHelper.EscapeString(_besikController.SikiGubun & "")
 
             dt = My_SELECT(myCon, Sql, WSREC.DBDir)
         Catch ex As Exception
-            ErrLog2(Sql, True)
+            ErrLog2(Sql & vbCrLf & ex.ToString(), True)
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End Try
 
-        ' With no rows, the sheet is not refilled and the totals and food summary are not redrawn.
+        ' With no rows, the sheet is not refilled; the totals and food summary are redrawn empty.
         If dt.Rows.Count = 0 Then
             dt = Nothing
+            Display_NewBesikTotal()
+            Display_NewFoodAll()
             Exit Sub
         End If
 
