@@ -240,7 +240,7 @@ PrevDiet:
     End Sub
 
     Private Sub txtChart_TextChanged(sender As Object, e As EventArgs) Handles txtChart.TextChanged
-        If IsNumeric(txtChart.Text) = False Then
+        If txtChart.Text <> "" AndAlso IsNumeric(txtChart.Text) = False Then
             ' Removes the character just typed whenever the text stops being numeric.
             SendKeys.Send("{BS}")
         End If
@@ -360,10 +360,11 @@ PrevDiet:
         Dim PrevCheck As Boolean = chkPreview.Checked
         ppv.Document = pd
 
+        Try
         LabelSetting = New LabelPrintSetting
         ' The label type is the leading digit of the combo text. Values outside 0 to 4 fall back
         ' to 0.
-        LabelSetting.LabelIndex = CInt(Strings.Left(cmbLabel.Text, 1))
+        LabelSetting.LabelIndex = CInt(Val(Strings.Left(cmbLabel.Text, 1)))
         If Val(LabelSetting.LabelIndex) < 0 Or Val(LabelSetting.LabelIndex) > 4 Then LabelSetting.LabelIndex = "0"
 
         Select Case tabFood.SelectedTabIndex
@@ -440,6 +441,10 @@ PrevDiet:
         Else
             Msg("출력할 자료가 없습니다.", MessageBoxButtons.OK, 1, "")
         End If
+        Finally
+            ppv.Dispose()
+            pd.Dispose()
+        End Try
     End Sub
 
     Private Function BoNameCheck() As Boolean
@@ -637,6 +642,7 @@ PrevDiet:
         Dim vLeft As Integer
         Dim vTop As Integer
         Dim nowCol As Integer = 1
+        Dim nowIdx As Integer = 0
         Dim pData As String
 
         Dim pl As New cspDrawPrint.clsDrawPrint
@@ -669,7 +675,7 @@ PrevDiet:
 
                     ' Columns sit at 1, 21 and 41 (19 wide plus a gap of 1) and rows step by 16
                     ' (15 high plus a gap of 1), giving 3 x 8 = 24 labels per page.
-                    Select Case ((iRow - LabelSetting.svRow) Mod 3)     '칼럼 1, 2, 3열
+                    Select Case (nowIdx Mod 3)     '칼럼 1, 2, 3열
                         Case 0
                             vLeft = 1
                         Case 1
@@ -704,6 +710,7 @@ PrevDiet:
                     If vLeft = 41 Then
                         nowCol += 1
                     End If
+                    nowIdx += 1
 
                     ' The last sheet row ends the job even if the page is not full. Otherwise a
                     ' new page starts once all eight rows are used.
