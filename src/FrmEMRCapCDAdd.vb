@@ -239,14 +239,12 @@ Public Class FrmEMRCapCDAdd
 
                 For row As Integer = 0 To .RowCount - 1
                     For col As Integer = 0 To 4
-                        ' The cell at row 0, column 0 skips this block when it holds an image, so
-                        ' it is copied without a selection check and is not counted in nCNT.
-                        If Not (row = 0 And col = 0) OrElse .Cells(row, col).Value Is Nothing Then
-                            nCNT = nCNT + 1
+                        ' Every cell is counted in nCNT and only selected cells are copied; with
+                        ' nothing selected, the first image is copied as the guard above expects.
+                        nCNT = nCNT + 1
 
-                            If .IsSelected(row, col) = False Then
-                                Continue For
-                            End If
+                        If .IsSelected(row, col) = False And Not (.SelectionCount < 1 And row = 0 And col = 0) Then
+                            Continue For
                         End If
 
                         ImagePath = .Cells(row, col).Tag
@@ -288,20 +286,22 @@ Public Class FrmEMRCapCDAdd
 
                     nCNT = nCNT + 1
 
-                    .GetSelection(i)
+                    Dim sel As FarPoint.Win.Spread.Model.CellRange = .GetSelection(i)
 
-                    If Trim(Trim(.Cells(.ActiveRowIndex, 0).Text)) <> "" Then
-                        ImagePath = Trim(.Cells(.ActiveRowIndex, 4).Text)
+                    For r As Integer = sel.Row To sel.Row + sel.RowCount - 1
+                        If Trim(Trim(.Cells(r, 0).Text)) <> "" Then
+                            ImagePath = Trim(.Cells(r, 4).Text)
 
-                        Dim FileInf As New System.IO.FileInfo(ImagePath)
+                            Dim FileInf As New System.IO.FileInfo(ImagePath)
 
-                        Dim FileName As String = FileInf.Name
+                            Dim FileName As String = FileInf.Name
 
-                        newPath = burnPath & FileName
+                            newPath = burnPath & FileName
 
-                        If System.IO.File.Exists(newPath) = True Then Kill(newPath)
-                        System.IO.File.Copy(ImagePath, newPath)
-                    End If
+                            If System.IO.File.Exists(newPath) = True Then Kill(newPath)
+                            System.IO.File.Copy(ImagePath, newPath)
+                        End If
+                    Next
 
                     BarCount.Value = nCNT / nTotal * 100
                 Next
