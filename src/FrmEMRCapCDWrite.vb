@@ -30,6 +30,7 @@ Public Class FrmEMRCapCDWrite
                     ' advances only for listed files.
                     If IO.Path.GetFileName(FileName) <> "desktop.ini" Then
                         .Cells(lngCnt, 0).Text = IO.Path.GetFileName(FileName)
+                        .Cells(lngCnt, 0).Tag = FileName
                         .Cells(lngCnt, 1).Text = fi.Length
                         .Cells(lngCnt, 2).Text = IO.Path.GetExtension(FileName)
                         .Cells(lngCnt, 3).Text = IO.File.GetLastWriteTime(FileName)
@@ -47,9 +48,10 @@ Public Class FrmEMRCapCDWrite
             tmpFile = Trim(.Cells(.ActiveRowIndex, 0).Text)
 
             If Trim(tmpFile) <> "" Then
-                ' Only a file directly in the staging folder is looked up, and the row is removed
+                ' The full path kept by FileList is looked up, and the row is removed
                 ' whether or not it was found.
-                Dim FI As IO.FileInfo = New System.IO.FileInfo(StagingArea + "\" + tmpFile)
+                Dim tmpPath As Object = .Cells(.ActiveRowIndex, 0).Tag
+                Dim FI As IO.FileInfo = New System.IO.FileInfo(If(tmpPath IsNot Nothing, CStr(tmpPath), StagingArea + "\" + tmpFile))
 
                 If FI.Exists Then
                     FI.Delete()
@@ -124,9 +126,8 @@ Public Class FrmEMRCapCDWrite
         '한번굽고 폴더파일 제거
         Dim sourceDirectory As New System.IO.DirectoryInfo(StagingArea)
 
-        ' "*" without AllDirectories removes top-level files only, while FileList also lists files
-        ' in subfolders.
-        Dim files() As System.IO.FileInfo = sourceDirectory.GetFiles("*")
+        ' AllDirectories removes files in subfolders too, matching what FileList lists.
+        Dim files() As System.IO.FileInfo = sourceDirectory.GetFiles("*", IO.SearchOption.AllDirectories)
 
         For i As Integer = 0 To files.Length - 1
             files(i).Delete()  '확인 없이 파일을 삭제한다. 
