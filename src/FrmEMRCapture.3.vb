@@ -201,8 +201,8 @@ Partial Public Class FrmEMRCapture
     Private Sub ComPortOpen()
         If SerialPort1.IsOpen = False Then
             With SerialPort1
-                ' The capture is started from the serial worker thread and touches form controls,
-                ' so cross-thread checks are turned off.
+                ' Cross-thread checks are turned off. Foot pedal captures are passed to the UI
+                ' thread before they touch form controls.
                 CheckForIllegalCrossThreadCalls = False
                 ' If no COM port is selected, the port stays closed and only the button can
                 ' capture.
@@ -266,22 +266,26 @@ Partial Public Class FrmEMRCapture
         ' another capture while one is in progress.
         If Foot_Clicked = False Then
             Foot_Clicked = True
-            With SerialPort1
-                If .IsOpen Then
-                    If .BytesToRead > 0 Then
-                        Call SetCaptureValues(CapCapture)
-                        ' The port is closed for the pause and then reopened, so bytes the pedal
-                        ' sends in that time do not start more captures.
-                        .Close()
-                        Call Pause(Temp2)
-                        Call ComPortOpen()
+            Try
+                With SerialPort1
+                    If .IsOpen Then
+                        If .BytesToRead > 0 Then
+                            Me.BeginInvoke(New MethodInvoker(Sub() SetCaptureValues(CapCapture)))
+                            ' The port is closed for the pause and then reopened, so bytes the pedal
+                            ' sends in that time do not start more captures.
+                            .Close()
+                            Call Pause(Temp2)
+                            Me.Invoke(New MethodInvoker(AddressOf ComPortOpen))
 
+                        End If
                     End If
-                    ' The flag is cleared only while the port is open. If the port is closed, the
-                    ' flag stays set.
-                    Foot_Clicked = False
-                End If
-            End With
+                End With
+            Catch ex As Exception
+                Call ErrLog2(ex.Message, True)
+            Finally
+                ' The flag is always cleared, even if reopening the port fails.
+                Foot_Clicked = False
+            End Try
         End If
     End Sub
 
@@ -407,7 +411,7 @@ Partial Public Class FrmEMRCapture
             .Cells(rows, Cols).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
             .Cells(rows, Cols).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
             .Cells(rows, Cols).Value = oBMP
-            .SetActiveCell(1, rows)
+            .SetActiveCell(rows, Cols)
             .Cells(rows + 1, Cols).CellType = myTextCell1
             ' The capture number goes in the row below the image. Deleting from the context menu
             ' reads it back from there.
@@ -442,7 +446,7 @@ Partial Public Class FrmEMRCapture
         Dim binary As Boolean = False
         ' This same value is saved as ca_indate and then matched below to find the row just
         ' inserted.
-        Now = Format(DateTime.Now, "yyyyMMddhhmmss")
+        Now = Format(DateTime.Now, "yyyyMMddHHmmss")
         Comment = GetStr(Microsoft.VisualBasic.Trim(TxtChamgo.Text), Microsoft.VisualBasic.Len(TxtChamgo.Text))
 
         '(2017-08-29) jpeg 해상도 유지를 위해 수정
@@ -495,16 +499,15 @@ Partial Public Class FrmEMRCapture
             CaAuto = Dt.Rows(0).Item("ca_auto")
         End If
 
-        ' jpath is not escaped like the other values. Doubling "\b" stops MySQL from reading it as
-        ' a backspace escape inside the string literal.
-        Dim jpath As String = String.Format("{0}{1}\{2}{3}{4}.{5}", CapR.CapDir.Replace("\b", "\\b"), CapR.CapEtc, CapR.Chart, jYmd, CapNO, EXTNAME)
+        ' jpath is escaped like the other values when it is put into the statement below.
+        Dim jpath As String = String.Format("{0}{1}\{2}{3}{4}.{5}", CapR.CapDir, CapR.CapEtc, CapR.Chart, jYmd, Format(CapNO, "000"), EXTNAME)
 
         ' cap_yyyy 테이블 insert
         Sql = String.Format(" REPLACE INTO cap{0} ( cap_caauto, cap_chart, cap_yuhyung, cap_ymd, cap_gubun, cap_etc, cap_no, cap_path, cap_index, cap_image, 
           cap_dc, cap_indate, cap_update, cap_dcdate, cap_inuser, cap_upuser, cap_dcuser ) VALUES ( 
           '{1} ', '{2}', '{3}', '{4}', 'A', '{5}', '{6}', '{7}', '{8}', {9}, 
           '0', DATE_FORMAT(now(),'%Y%m%d%H%i%s'), '', '', '{10}', '', '' ) ",
-   YYYY, CaAuto, SqlText(CapR.Chart), SqlText(Microsoft.VisualBasic.Left(CapR.Yuhyung, 2)), SqlText(jYmd), SqlText(CapR.CapEtc), CapNO, jpath, ImageGubun, Blob_To_Str(imgByte), SqlText(CapR.ID))
+   YYYY, CaAuto, SqlText(CapR.Chart), SqlText(Microsoft.VisualBasic.Left(CapR.Yuhyung, 2)), SqlText(jYmd), SqlText(CapR.CapEtc), CapNO, SqlText(jpath), ImageGubun, Blob_To_Str(imgByte), SqlText(CapR.ID))
 
         My_EXECUTE(myCon, Sql, WSREC.DBDir)
 
