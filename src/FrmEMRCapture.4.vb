@@ -113,15 +113,15 @@ Partial Public Class FrmEMRCapture
 
         If nIdx = 2 Then
             CaptureCheck(CapR.Chart, CapR.Yuhyung, Ymd, CapDir, jEtc, SprCap2, nIdx, True)          '모니터링된 캡쳐 체크 'History 화면 체크 
-            ' The main grid shows only the current record's date, so it is refreshed only when the
-            ' deleted date matches it.
-            If Trim(Ymd) = Trim(CapR.Ymd) Then
+            ' The main grid shows only the current record's date and category, so it is refreshed
+            ' only when the deleted date and category match it.
+            If Trim(Ymd) = Trim(CapR.Ymd) And Trim(jEtc) = Trim(CapR.CapEtc) Then
                 CaptureCheck(CapR.Chart, CapR.Yuhyung, Ymd, CapDir, jEtc, SprCap1, 1, False)        '모니터링된 캡쳐 체크 'History 화면 체크 
             End If
         Else
             CaptureCheck(CapR.Chart, CapR.Yuhyung, Ymd, CapDir, jEtc, SprCap1, nIdx, False)        '모니터링된 캡쳐 체크 'History 화면 체크 
-            ' The history grid is reloaded only if it already shows something.
-            If SprCap2.Sheets(0).NonEmptyRowCount <> 0 Then
+            ' The history grid is reloaded only if it already shows this date and category.
+            If SprCap2.Sheets(0).NonEmptyRowCount <> 0 AndAlso Trim(Microsoft.VisualBasic.Left(HistoryDateLabel.Text, 4) & Microsoft.VisualBasic.Mid(HistoryDateLabel.Text, 6, 2) & Microsoft.VisualBasic.Mid(HistoryDateLabel.Text, 9, 2)) = Trim(Ymd) AndAlso Trim(HistoryEtcLabel.Text) = Trim(jEtc) Then
                 CaptureCheck(CapR.Chart, CapR.Yuhyung, Ymd, CapDir, jEtc, SprCap2, 2, False)          '모니터링된 캡쳐 체크 'History 화면 체크 
             End If
         End If
@@ -303,7 +303,7 @@ Partial Public Class FrmEMRCapture
                                     If r = 0 Then
                                         CapFileName = .Cells(r + 1, c).Text
                                     Else
-                                        CapFileName = .Cells(r - 1, c).Text
+                                        CapFileName = .Cells(r + 1, c).Text
                                     End If
                                     CapPath = CapR.CapDir & CapP.CapEtc & "\" & CapP.Chart & CapP.Ymd & CapFileName & "." & EXTNAME
                                     FromF = CapPath
@@ -331,9 +331,9 @@ Partial Public Class FrmEMRCapture
                                     bimg = TryCast(.Cells(r, c + 1).Tag, Bitmap)
                                     If bimg IsNot Nothing Then
                                         If r = 0 Then
-                                            CapFileName = .Cells(r, 1).Text
+                                            CapFileName = .Cells(r + 1, c + 1).Text
                                         Else
-                                            CapFileName = .Cells(r - 1, 1).Text
+                                            CapFileName = .Cells(r + 1, c + 1).Text
                                         End If
                                         CapPath = CapR.CapDir & CapP.CapEtc & "\" & CapP.Chart & CapP.Ymd & CapFileName & "." & EXTNAME
                                         FromF = CapPath
@@ -366,11 +366,11 @@ Partial Public Class FrmEMRCapture
                     If bimg IsNot Nothing Then
                         snames.Add(bimg)
 
-                        CapFileName = .Cells(Sr, sC).Text
+                        CapFileName = .Cells(Sr + 1, sC).Text
                         CapPath = CapR.CapDir & CapP.CapEtc & "\" & CapP.Chart & CapP.Ymd & CapFileName & "." & EXTNAME
                         FromF = CapPath
                         If Dir(FromF) <> "" Then
-                            CapP.ImgFile(imgIdx) = CapPath
+                            files.Add(FromF)
                         End If
                         imgIdx += 1
                     End If
@@ -430,7 +430,7 @@ Partial Public Class FrmEMRCapture
         pr.Set_Position(e, 70, 80, 0, 0)
 
         pr.Font("돋움", 20, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Point, 1, False)
-        pr.myCelText_ForVB(CapR.CapEtc & " Findings", 3, 5, 2, 69, "C", 0, 0, Nothing, -1, False, 0.45)
+        pr.myCelText_ForVB(CapP.CapEtc & " Findings", 3, 5, 2, 69, "C", 0, 0, Nothing, -1, False, 0.45)
 
         pr.Font("돋움", 11, FontStyle.Bold, GraphicsUnit.Point, 1, False)
         '-------------------------------------------------------------------
@@ -497,6 +497,7 @@ Partial Public Class FrmEMRCapture
                 End Using
 
                 pr.myDrawPic(img, 36, PrtLine, 68, PrtLine + 20, 0, 0, 0, 0)
+                img.Dispose()
                 PrtLine = PrtLine + 21
             Else
                 Using source = New Bitmap(snames.ElementAt(ImageIdx))
@@ -504,6 +505,7 @@ Partial Public Class FrmEMRCapture
                 End Using
 
                 pr.myDrawPic(img, 2, PrtLine, 34, PrtLine + 20, 0, 0, 0, 0)
+                img.Dispose()
             End If
 
             ImageIdx += 1
@@ -628,7 +630,7 @@ Partial Public Class FrmEMRCapture
             ' print.
             .Cells(i, j).Tag = sImg
 
-            .SetActiveCell(1, i)
+            .SetActiveCell(i, j)
 
             .Cells(i + 1, j).CellType = tx
             .Cells(i + 1, j).Text = Format(MxCaNo, "000")
