@@ -43,7 +43,7 @@ Partial Public Class FrmEMRCapture
                     .Cells(Row + 1, Col).CellType = noCell
                     .Cells(Row + 1, Col).Text = Format(No, "000")
 
-                    If notFocus = False Then .SetActiveCell(0, Row)
+                    If notFocus = False Then .SetActiveCell(Row, Col)
                 Next
             End If
             dt.Dispose()
@@ -389,13 +389,13 @@ Partial Public Class FrmEMRCapture
             ' 인식되는 포트가 0보다 크다면 콤보박스에 추가
             If ports.Length > 0 Then
                 .Items.AddRange(ports)
-                ' 데이터 테이블에서 읽어놓은 데이타가 존재한다면, Comports 의 selectedItem 에 caset_comport 값을 대입
-                If dt.Rows.Count <> 0 Then
-                    .SelectedItem = dt.Rows(0).Item("caset_comport")
-                    CSet.DeviceName = dt.Rows(0).Item("caset_device")
-                    CSet.Sources = dt.Rows(0).Item("caset_sources")
+            End If
+            ' 데이터 테이블에서 읽어놓은 데이타가 존재한다면, Comports 의 selectedItem 에 caset_comport 값을 대입
+            If dt.Rows.Count <> 0 Then
+                If ports.Length > 0 Then .SelectedItem = dt.Rows(0).Item("caset_comport")
+                CSet.DeviceName = dt.Rows(0).Item("caset_device")
+                CSet.Sources = dt.Rows(0).Item("caset_sources")
 
-                End If
             End If
         End With
 
