@@ -19,6 +19,7 @@ Partial Public Class FrmEMRJusa
                     End With
                 Next
 
+                sTabOrder.Visible = True
                 cmbBD.Visible = True
                 stabiOrder.Visible = True
                 sprPState.Visible = True
@@ -47,6 +48,7 @@ Partial Public Class FrmEMRJusa
 
                 sTabOrder.Visible = False
                 btnIb.Checked = False
+                btnAll.Checked = False
                 cmbBD.Visible = False
                 stabiOrder.Visible = False
                 sprPState.Visible = False
@@ -174,6 +176,8 @@ Partial Public Class FrmEMRJusa
             dt = modCommon.My_SELECT(myCon, chQuery, modCommon.WSREC.DBDir)
         Catch ex As Exception
             modCommon.Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            sDate = DateYmd
+            eDate = DateYmd
             Return
         End Try
 
