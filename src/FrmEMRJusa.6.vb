@@ -5,13 +5,20 @@ Imports cspModComRecord.modComRecord
 Partial Public Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm
 
+    Private mInAllPrintReachedSave As Boolean = False
+
     Private Sub NextSave()
         ButtonEnabled(False)
         '출력
         If UCase(Mid(WSREC.JusasilPrt, 1, 1)) = "Y" Or UCase(Mid(WSREC.Setup165, 1, 1)) = "Y" Or UCase(Mid(WSREC.Setup233, 1, 1)) = "Y" Then
             ' InAllPrint calls Ch1Save itself once printing ends. It returns without saving when
             ' the order sheet is empty or TempInsert fails.
+            mInAllPrintReachedSave = False
             InAllPrint(True)
+            If Not mInAllPrintReachedSave Then
+                ButtonEnabled(True)
+                Exit Sub
+            End If
         Else
             ' When no print setting is "Y", completion is saved without printing.
             Ch1Save(True)
@@ -183,7 +190,7 @@ Partial Public Class FrmEMRJusa
         Dim mCheck As List(Of chYakgukRecord) = miteNo.modEMRYakGuk.GetListChR(sprOrder.Sheets(0), NextClick)
         ' The computer name is part of the key, so each workstation writes its own temporary print
         ' data.
-        Dim mPath As String = "chprtjusa" & My.Computer.Name
+        Dim mPath As String = "chprtjusa" & My.Computer.Name.Replace("-", "_")
         Dim Wonnae_Printer As String = cmbWonnae.Text
         Dim Hangjung_Printer As String = cmbHangJeong.Text
         Dim Mayag_Printer As String = cmbMayag.Text
@@ -333,11 +340,13 @@ Partial Public Class FrmEMRJusa
                     ' UBound = 0 means exactly one patient was collected, so the chart is printed
                     ' whatever chkChartPrint says.
                     If UBound(po(0).gdpR) = 0 Then po(0).ChartPrint = 1
-                    ' Printing errors are swallowed, so Ch1Save below still records completion
-                    ' even if a sheet failed to print.
+                    ' A printing error is shown and InAllPrint returns before Ch1Save, so
+                    ' completion is not recorded for a sheet that failed to print.
                     Try
                         Call miteNo.modEMRYakGuk.JusaInPrinting(po(0), Val(cmbMaesu.Text))
-                    Catch
+                    Catch ex As Exception
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                 End If
             End If
@@ -348,7 +357,9 @@ Partial Public Class FrmEMRJusa
                     If UBound(po(1).gdpR) = 0 Then po(1).ChartPrint = 1
                     Try
                         Call miteNo.modEMRYakGuk.HyPrinting(po(1), "향정")
-                    Catch
+                    Catch ex As Exception
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                     ' A psychotropic sheet with data requests the pill-envelope output from
                     ' Ch1Save. A narcotic sheet with data requests the barcode output.
@@ -361,12 +372,15 @@ Partial Public Class FrmEMRJusa
                     If UBound(po(2).gdpR) = 0 Then po(2).ChartPrint = 1
                     Try
                         Call miteNo.modEMRYakGuk.HyPrinting(po(2), "마약")
-                    Catch
+                    Catch ex As Exception
+                        Msg(ex.Message)
+                        Exit Sub
                     End Try
                     isBarcodePrint = True
                 End If
             End If
 
+            mInAllPrintReachedSave = True
             If isYakBbongTooPrint Or isBarcodePrint Then
                 Ch1Save(NextClick, isYakBbongTooPrint, isBarcodePrint, po(0).DcOutPrint)
             Else
