@@ -131,9 +131,9 @@ Partial Public Class FrmEMRLab
         Dim Starr As String = ""
         Dim Typed As String = ""
 
-        ' A return of 0 is treated as "no eGFR row", so this stops when no row is flagged.
+        ' A return of 0 means "no eGFR row" unless row 0 itself carries the flag, so this stops when no row is flagged.
         Dim eGFRRow = CInt(calculateRowSeek(Starr, Typed))
-        If eGFRRow = 0 Then Exit Sub
+        If eGFRRow = 0 AndAlso (sprResult.ActiveSheet.RowCount = 0 OrElse Not CBool(modComSpread.CellX(sprResult.ActiveSheet, 0, "사구체여과율계산").Value)) Then Exit Sub
 
         ' On the save path an eGFR result that is already numeric is kept, not recalculated.
         If onSave Then
