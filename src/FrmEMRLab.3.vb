@@ -46,12 +46,14 @@ Partial Public Class FrmEMRLab
         HisTable = "ch" & Strings.Left(HKey.Ymd, 6)
 
         If TableExist(myCon, "support", WSREC.DBDir, HisTable, False) = False Then
+            Me.sprHistoryResult.ActiveSheet.RowCount = 0
             Exit Sub
         End If
 
         LaTbl = "la" & Strings.Left(HKey.Ymd, 6)
 
         If TableExist(myCon, "support", WSREC.DBDir, LaTbl, False) = False Then
+            Me.sprHistoryResult.ActiveSheet.RowCount = 0
             Exit Sub
         End If
 
@@ -78,6 +80,7 @@ Partial Public Class FrmEMRLab
             DtUse = My_SELECT(myCon, strSQL, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(strSQL, True)
+            Me.sprHistoryResult.ActiveSheet.RowCount = 0
             Exit Sub
         End Try
 
@@ -344,7 +347,7 @@ Partial Public Class FrmEMRLab
         Me.sprHistory.ActiveSheet.RowCount = 99999
 
         Try
-            strSQL = " SELECT DISTINCT gd_auto, gd_ymd, gd_saup, gd_weibgu, gd_jinchal, gd_yuhyung, gd_gubun, gd_sebugubun FROM gd03 "
+            strSQL = " SELECT DISTINCT gd_auto, gd_ymd, gd_saup, gd_weibgu, gd_jinchal, gd_yuhyung, gd_gubun, gd_sebugubun, gd_time FROM gd03 "
             ' gKey here is the parameter, which hides the form field of the same name.
             strSQL = strSQL + " WHERE gd_chart = '" & MySqlHelper.EscapeString(If(gKey.Chart, String.Empty)) & "' "
             strSQL = strSQL + " AND gd_gubun = '" & MySqlHelper.EscapeString(If(gKey.Gubun, String.Empty)) & "' "
@@ -359,6 +362,7 @@ Partial Public Class FrmEMRLab
             DtUse = My_SELECT(myCon, strSQL, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(strSQL, True)
+            Me.sprHistory.ActiveSheet.RowCount = 0
             Return False
         End Try
 
