@@ -223,6 +223,8 @@ Partial Public Class FrmEMRLab
 
                 If Not IsDBNull(row1("la_equiplink")) Then
                     equiplink = row1("la_equiplink")
+                Else
+                    equiplink = 0
                 End If
 
                 ' The field names do not match the column names here or at the next line and the
