@@ -91,7 +91,7 @@ Partial Public Class FrmEMRLab
                         sSql &= " ch_opuser = '" + LUsrR.ID + "', "
                     End If
 
-                    If Trim(laRec.Gumymd) = String.Empty Then
+                    If Trim(laRec.Gumymd) <> String.Empty Then
                         sSql &= " ch_gumymd = '" & SqlText(laRec.Gumymd) & "', "
                     End If
                 Else
@@ -180,7 +180,7 @@ Partial Public Class FrmEMRLab
                         sSql &= " la_opuser = '" + LUsrR.ID + "', "
                     End If
 
-                    If Trim(laRec.Tester) = String.Empty Then
+                    If Trim(laRec.Tester) <> String.Empty Then
                         sSql &= " la_etc3 = '" & Replace(Replace(laRec.Tester, "\", "\\"), "'", "''") & "', "
                     End If
 
