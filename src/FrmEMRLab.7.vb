@@ -86,7 +86,7 @@ Partial Public Class FrmEMRLab
                             If .Cells(inR, 0).CellType Is Nothing = False Then
                                 If .Cells(inR, 0).CellType.ToString = "CheckBoxCellType" Then
                                     .Cells(inR, 0).Value = False
-                                    jubchk = "1"
+                                    jubchk = "0"
                                     Exit For
                                 End If
                             End If
