@@ -33,7 +33,7 @@ Partial Public Class FrmEMRLab
 
         ' With no matching row, the method returns before GKeyClear, so the visit loaded before
         ' stays in place.
-        If RS.Rows.Count = 0 Then RS = Nothing : Exit Sub
+        If RS Is Nothing OrElse RS.Rows.Count = 0 Then RS = Nothing : Exit Sub
 
         GKeyClear(gKey)
 
@@ -455,6 +455,7 @@ Partial Public Class FrmEMRLab
 
 #Region "cmdPrint_Click"
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
+        Dim saved As Boolean
 
         If Trim(gKey.Chart) = String.Empty Then
             Msg("출력할 환자를 선택하세요.!!", MessageBoxButtons.OK, 1, "")
@@ -462,7 +463,7 @@ Partial Public Class FrmEMRLab
         Else
             ' The save runs before the print-right check, so a user without the print right still
             ' saves before the refusal message.
-            LabSave()
+            saved = LabSave()
         End If
 
         If Trim(LUsrR.aPrint) <> "1" Then
@@ -472,7 +473,8 @@ Partial Public Class FrmEMRLab
         End If
 
         LabPrint()
-        LabClear(True)
+        ' The screen is cleared only when LabSave returns True, so unsaved entries stay on screen.
+        If saved Then LabClear(True)
     End Sub
 #End Region
 
