@@ -120,6 +120,11 @@ Partial Class FrmEMRLab
 
     Private Sub sprLab_KeyDown(sender As Object, e As KeyEventArgs) Handles sprLab.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If Trim(LUsrR.aSelect) <> "1" Then
+                Call Msg(LUsrR.Name & "님은 `조회`권한이 없습니다.!!" & vbNewLine & vbNewLine &
+                         "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+                Exit Sub
+            End If
             ListDoubleClick(LabSpread.ActiveSheet.ActiveRowIndex)
         End If
     End Sub
@@ -351,7 +356,7 @@ Partial Class FrmEMRLab
     End Sub
 
     Private Sub tmrLab_Tick(sender As Object, e As EventArgs) Handles tmrLab.Tick
-        tmrLab.Interval = 0
+        tmrLab.Stop()
 
         ListRead(LabSpread.ActiveSheetIndex)
         ' cntX counts rows up to the last one with data. For example, if cmbBeep starts with "3"
@@ -376,6 +381,7 @@ Partial Class FrmEMRLab
 
         ' The 10-second refresh interval is set again after each read.
         tmrLab.Interval = 10000
+        tmrLab.Start()
 
     End Sub
 
