@@ -192,10 +192,10 @@ Partial Public Class FrmEMRMulri
     End Sub
 
     Private Sub 경과기록리스트_Click(sender As Object, e As EventArgs) Handles 경과기록리스트.Click
-        Dim frm경과기록 As New FrmPtProgressList
         If FormActing("FrmPtProgressList") = True Then
-            frm경과기록.WindowState = FormWindowState.Normal
+            Application.OpenForms("FrmPtProgressList").WindowState = FormWindowState.Normal
         Else
+            Dim frm경과기록 As New FrmPtProgressList
             frm경과기록.Left = 0
             frm경과기록.Top = 0
             frm경과기록.Show()
@@ -457,7 +457,7 @@ Partial Public Class FrmEMRMulri
             ' Only the treatment-history sheet (index 1) fetches more rows while scrolling.
             ' ChHisQuery(False) is used here, while a tab switch uses True.
             If .ActiveSheetIndex = 1 Then
-                Dim LastRow = .Sheets(1).RowCount
+                Dim LastRow = .Sheets(1).RowCount - 1
                 Dim dataCount As Integer = 0
                 Dim topRow = e.NewTop
                 Dim viewportBottomRow = .GetViewportBottomRow(0)
