@@ -54,10 +54,13 @@ Partial Public Class FrmEMRMulri
 
         If sprHis.ActiveSheetIndex <> 0 Then
             Msg("처방내역란에서 저장을 해주세요.", MessageBoxButtons.OK, 1, "")
+            RememberRows.FixRows(False)
             Return False
         ElseIf Timechk() = False Then
+            RememberRows.FixRows(False)
             Return False
         ElseIf txtChartNum.Text = "" Then
+            RememberRows.FixRows(False)
             Return False
         End If
 
@@ -69,15 +72,18 @@ Partial Public Class FrmEMRMulri
         CurrentRecord.Gubun = "04"
         If WSREC.Setup167 <> "Y" Or (WSREC.Setup167 = "Y" And Gub% = 1) Then
             If EMRCertProc(mUsrR, "저장") = False Then
+                RememberRows.FixRows(False)
                 Return False
             End If
             If EMRSignProc(Vital, "물리치료실", CurrentRecord.Ymd, "저장") = False Then
+                RememberRows.FixRows(False)
                 Return False
             End If
         End If
 
         ChartHIS = PStatusData.ShowCheckMsg(mUsrR, CurrentRecord.Saup, CurrentRecord.Chart, CurrentRecord.Weibgu, CurrentRecord.Ymd)
         If ChartHIS <> "" Then
+            RememberRows.FixRows(False)
             Return False
         End If
 
@@ -192,7 +198,7 @@ Partial Public Class FrmEMRMulri
                 If Kunsu = "" Then Kunsu = "0"
 
                 If Not (Trim(.GetText(k, 7)) = "") Then
-                    StartTime = Format(Date.Now, "yyyyMMdd") & Replace(Trim(.GetText(k, 7)), ":", "")
+                    StartTime = CurrentRecord.Ymd & Replace(Trim(.GetText(k, 7)), ":", "")
                 End If
                 If WSREC.Setup167 = "Y" And Gub% = 0 Then
                     If Trim(StartTime) = "" Then
@@ -201,7 +207,7 @@ Partial Public Class FrmEMRMulri
                 End If
 
                 If Not (Trim(.GetText(k, 8)) = "") Then
-                    EndTime = Format(Date.Now, "yyyyMMdd") & Replace(Trim(.GetText(k, 8)), ":", "")
+                    EndTime = CurrentRecord.Ymd & Replace(Trim(.GetText(k, 8)), ":", "")
                 End If
                 If WSREC.Setup167 = "Y" And Gub% = 1 Then
                     If Trim(EndTime) = "" Then
