@@ -216,7 +216,7 @@ Partial Public Class FrmEMRMulri
 
                     If rsHis.Rows.Count = 0 Then
                         rsHis = Nothing
-                        Exit Sub
+                        Continue For
                     End If
 
                     ' PreYmd starts at "1", which never equals a row's date, so the first row
@@ -253,7 +253,7 @@ Partial Public Class FrmEMRMulri
                                 ' Rows beyond the first ptlist entry are added below the ch row,
                                 ' and plPosi points at the row being written.
                                 If plPosi > 0 Then
-                                    .RowCount += plPosi
+                                    .RowCount += 1
                                 End If
 
                                 .Cells(SvRow + plPosi, 7).Value = Trim(plRow.Item("pl_dup"))
@@ -296,8 +296,10 @@ Partial Public Class FrmEMRMulri
                             ' Code "M" rows never show times, even when ptlist supplied them
                             ' above.
                             Case "M"
-                                .Cells(SvRow, 8).Value = ""
-                                .Cells(SvRow, 9).Value = ""
+                                For k As Integer = 0 To plPosi
+                                    .Cells(SvRow + k, 8).Value = ""
+                                    .Cells(SvRow + k, 9).Value = ""
+                                Next
                                 ColorFont1(SvRow, "M")
                             Case "J"
                                 ColorFont1(SvRow, "J")
