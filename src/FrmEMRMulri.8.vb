@@ -179,8 +179,7 @@ Partial Public Class FrmEMRMulri
                            End Function
 
         dt = My_SELECT(myCon, Sql, WSREC.DBDir)
-        ' With no rows the sheet names are left as they were, so counts from an earlier search
-        ' stay visible.
+        ' With no rows the sheet names are reset to their names without a count.
         If dt.Rows.Count > 0 Then
             For i = 0 To 2
                 Dim rows() As DataRow = Nothing
@@ -212,6 +211,10 @@ Partial Public Class FrmEMRMulri
                     ' The sheet name becomes the tab and list name plus the count, e.g. "외래대기(3)".
                     sprMulri.Sheets(i).SheetName = tabSheetName(i) & "(" & rows.Length & ")"
                 End If
+            Next
+        Else
+            For i = 0 To 2
+                sprMulri.Sheets(i).SheetName = tabSheetName(i)
             Next
         End If
 
@@ -255,7 +258,7 @@ Partial Public Class FrmEMRMulri
 
     End Sub
 
-    Private Sub PageCount(Page As Integer)
+    Private Sub PageCount(ByRef Page As Integer)
 
 #Disable Warning BC42016 ' 암시적 변환입니다. 
         Dim i, Temp, Rest As Integer
@@ -284,7 +287,7 @@ Partial Public Class FrmEMRMulri
         End If
     End Sub
 
-    Private Sub PageCount2(Page As Integer)
+    Private Sub PageCount2(ByRef Page As Integer)
 #Disable Warning BC42016 ' 암시적 변환입니다. 
         Dim i, Temp, Rest As Integer
 #Enable Warning BC42016 ' 암시적 변환입니다. 
@@ -327,10 +330,9 @@ Partial Public Class FrmEMRMulri
         Dim i, j As Long
         Dim strSql As String = ""
 
-        TableChk(Ymd)
-
-        ' TableChk above receives Ymd before a blank Ymd is filled from the date picker here.
         If Trim(Ymd) = "" Then JupYmd(dtpTDBDate, Ymd)
+
+        TableChk(Ymd)
         If Trim(Chart) = "" Then Chart = txtChartNum.Text
 
         lblJumin.Text = "(" & Format(Val(CurrentRecord.birthDay), "0000-00-00") & ")"
@@ -366,7 +368,7 @@ Partial Public Class FrmEMRMulri
         For Each dr01 As DataRow In rs01.Rows
             Dim chAuto As Double = dr01("ch_auto")
             Dim chIlto As Long = Val(Trim(dr01("ch_ilto") & ""))
-            Dim chOilto As Long = dr01("ch_oilto") & ""
+            Dim chOilto As Long = Val(Trim(dr01("ch_oilto") & ""))
 
             Dim ysCode As String = Trim(dr01("ch_yscode") & "")
 
