@@ -382,8 +382,11 @@ Public Class FrmEMRTooSeokCode
 
         lbr.Index = "O"
         ' This parses the "name (id)" text built in MemberComboSet, for example "Name (A01)" gives
-        ' Code "A01" and Myung "Name". With empty text both InStr calls return 0, the length
-        ' becomes -1 and Mid throws.
+        ' Code "A01" and Myung "Name". Text without a ")" after the "(" is refused with a message.
+        If InStr(St, ")") <= InStr(St, "(") Then
+            Msg("담당자를 선택해 주세요.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
         lbr.Code = Mid(St, InStr(St, "(") + 1, InStr(St, ")") - InStr(St, "(") - 1)
         lbr.Myung = Trim(Split(St, "(")(0))
         ' The colour is stored as "R,G,B" and alpha is dropped. The label's default black gives
@@ -408,8 +411,8 @@ Public Class FrmEMRTooSeokCode
         Dim St As String = Trim(cmbUserO.Text & "")
 
         lbr.Index = "O"
-        ' This parses the same way as the save, so empty combo text throws here, before the
-        ' empty-code check below.
+        ' This parses the same way as the save. Text without a ")" after the "(" deletes nothing.
+        If InStr(St, ")") <= InStr(St, "(") Then Exit Sub
         lbr.Code = Mid(St, InStr(St, "(") + 1, InStr(St, ")") - InStr(St, "(") - 1)
         lbr.Myung = Trim(Split(St, "(")(0))
         If Trim(lbr.Code) = "" Then Exit Sub
