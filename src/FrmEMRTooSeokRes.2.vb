@@ -108,7 +108,7 @@ Partial Public Class FrmEMRTooSeokRes
         '달력을 그리시오
         Dim SQL As String = ""
         Dim dt As DataTable = Nothing
-        Dim lsHoliDay As New List(Of Integer)
+        Dim lsHoliDay As New List(Of String)
 
         Dim Sd As Date = sDt()
 
@@ -126,8 +126,8 @@ Partial Public Class FrmEMRTooSeokRes
             End If
 
 
-            ' Only the day of the month is kept, and it is matched against Sd.Day.
-            SQL = " SELECT MID(gh_ymd, 7, 2) AS dd FROM gh "
+            ' The full date is kept, and it is matched against Sd as yyyyMMdd.
+            SQL = " SELECT gh_ymd AS dd FROM gh "
             SQL = SQL & " WHERE gh_ymd >= '" & Format(sDt(), "yyyyMMdd") & "' "
             SQL = SQL & " AND gh_ymd <= '" & Format(eDt(), "yyyyMMdd") & "' "
             SQL = SQL & " AND gh_saup = '00' "
@@ -136,7 +136,7 @@ Partial Public Class FrmEMRTooSeokRes
 
             If dt.Rows.Count > 0 Then
                 For Each row As DataRow In dt.Rows
-                    lsHoliDay.Add(Val(row(0)))
+                    lsHoliDay.Add(Trim(row(0) & ""))
                 Next
 
             End If
@@ -161,7 +161,7 @@ Partial Public Class FrmEMRTooSeokRes
                 .Cells(jk, K).Font = New Drawing.Font("돋움", 9, FontStyle.Bold)
                 .Cells(jk, K).HorizontalAlignment = CellHorizontalAlignment.Center
 
-                If lsHoliDay.Contains(Sd.Day) OrElse K = 1 Then
+                If lsHoliDay.Contains(Format(Sd, "yyyyMMdd")) OrElse K = 1 Then
                     .Cells(jk, K).ForeColor = Red
                 ElseIf K = 13 Then
                     .Cells(jk, K).ForeColor = Blue
@@ -304,7 +304,7 @@ Partial Public Class FrmEMRTooSeokRes
     Private Sub DateVerificate(ByRef eListYmd As List(Of String))
         If eListYmd.Count = 0 Then Exit Sub
 
-        ' Only the hours of the term are added before formatting, and the value from the last
+        ' The hours and minutes of the term are added before formatting, and the value from the last
         ' listed date is used for every row below.
         Dim strEd As String = "00:00:00"
         Dim SQL As String = " SELECT ds_stime, ds_etime FROM dsschedule  WHERE ds_center = '" & SqlText(Get_Center()) & "' " &
@@ -318,8 +318,8 @@ Partial Public Class FrmEMRTooSeokRes
             dTemp = CDate(item & " " & Format(dtiHm.Value, "HH:mm:00"))
             Dim dtEd As Date
             dtEd = dTemp.AddHours(DtTerm.Hour)
-            strEd = Format(dtEd, "HH:mm:00")
             dtEd = dtEd.AddMinutes(DtTerm.Minute)
+            strEd = Format(dtEd, "HH:mm:00")
 
             If sbTmp.Length > 0 Then
                 sbTmp.AppendLine(" OR ")
