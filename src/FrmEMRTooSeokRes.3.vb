@@ -105,6 +105,7 @@ Partial Public Class FrmEMRTooSeokRes
     Private Function GetNai(nYmd As String, BirthDay As String) As Integer
         ' Age is the difference in years, less one if the birthday's MMDD falls after the
         ' reference MMDD. Example: 20240301 with birthday 19900415 gives 34 - 1 = 33.
+        If Val(BirthDay) = 0 Then Return 0
         GetNai = CInt(Mid(nYmd, 1, 4)) - CInt(Mid(BirthDay, 1, 4))
         If CInt(Mid(BirthDay, 5, 4)) > CInt(Mid(nYmd, 5, 4)) Then
             GetNai = GetNai - 1
