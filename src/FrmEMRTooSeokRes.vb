@@ -243,6 +243,7 @@ Partial Public Class FrmEMRTooSeokRes
                 DT = My_SELECT(myCon, SQL, WSREC.DBDir)
                 If DT.Rows.Count = 0 Then
                     Msg("해당 사용자의 센터가 등록되지 않았습니다.", MessageBoxButtons.OK, MessageBoxIcon.Information, "")
+                    cmbEquipment.DataSource = Nothing
                     DT = Nothing
                     Exit Sub
                 Else
