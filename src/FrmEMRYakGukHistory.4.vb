@@ -7,6 +7,8 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FrmEMRYakGukHistory
     Inherits DevComponents.DotNetBar.OfficeForm
 
+    Private _selPrintJoje As Boolean = False
+
 
     Private Sub sprJoje_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprJoje.CellClick
         ' Each sheet is told apart by its name. The "조제기록" branch works on Sheets(0), so that
@@ -110,6 +112,7 @@ Partial Public Class FrmEMRYakGukHistory
         Dim dt As DataTable
 
         With sprJoje.Sheets(0)
+            If Not TypeOf .Cells(.ActiveRowIndex, 0).Tag Is PhamRecord Then Exit Sub
             If Msg("해당건의 조제 기록을 삭제 하시겠습니까?", MessageBoxButtons.YesNo) = DialogResult.No Then Exit Sub
 
             SprTag = .Cells(.ActiveRowIndex, 0).Tag
@@ -212,6 +215,7 @@ Partial Public Class FrmEMRYakGukHistory
             Dim f As New FrmEMRYakgukCancel
             f.DataSearch(Gubun, phList)
             f.ShowDialog()
+            f.Dispose()
 
             ' The list is reloaded after the dialog closes, whatever was done in it.
             Call JojeList()
@@ -324,7 +328,12 @@ Partial Public Class FrmEMRYakGukHistory
                         .Columns(21, 24).Visible = False
 
                         DataDisplay(sprJoje.Sheets(0), phList)
-                        PrintSprJoje(sprJoje, 0)
+                        _selPrintJoje = True
+                        Try
+                            PrintSprJoje(sprJoje, 0)
+                        Finally
+                            _selPrintJoje = False
+                        End Try
                         BarDispose()
                         .Columns(21, 24).Visible = True
                         Call JojeList()
@@ -388,7 +397,7 @@ Partial Public Class FrmEMRYakGukHistory
             Try
                 strHeader = "/c/fn""돋움""/fz""18""/fb1/fs1/f1약국 조제 기록"
                 strFooter = Space(2) & "/l/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 기간: " & symd & " ~ " & eymd &
-                                       "/c/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 조회기준: " & Query & "          출력기준: " & IIf(Sheetindex = 0, "전체", "선택") &
+                                       "/c/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 조회기준: " & Query & "          출력기준: " & IIf(Sheetindex = 0 AndAlso Not _selPrintJoje, "전체", "선택") &
                                        "/r/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 출력일자: " & Format(Date.Now, "yyyy-MM-dd") &
                                        "          페이지: /p///pc"
                 ' delimiter8(30) adds a spacing line at size 30 between the title and the info
