@@ -110,7 +110,7 @@ Partial Public Class FrmEMRYakGukHistory
                         ' BaseYmd and DCDate are compared as yyyyMMdd strings, so plain string
                         ' order matches date order. Only rows after BaseYmd change the running
                         ' stock; earlier rows are taken to be in the starting figures already.
-                        If (Me.jegoCalc.BaseYmd <> "" AndAlso Me.jegoCalc.BaseYmd < Ymd) Or (Me.jegoCalc.BaseYmd < Strings.Left(phrDetail.DCDate, 8)) Then    '조제기록 마지막일자와 다르다면...
+                        If Me.jegoCalc.BaseYmd <> "" AndAlso ((Me.jegoCalc.BaseYmd < Ymd) Or (Me.jegoCalc.BaseYmd < Strings.Left(phrDetail.DCDate, 8))) Then    '조제기록 마지막일자와 다르다면...
                             If StockByCode.ContainsKey(phrDetail.ysCode) Then
                                 ' Disposal rows leave an existing running stock unchanged. A
                                 ' code not yet in the dictionary still gets its amount as the
