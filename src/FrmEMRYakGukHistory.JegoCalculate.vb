@@ -270,8 +270,8 @@ WHERE dil_ymd >= '{SqlText(symd)}' AND dil_ymd <= '{SqlText(eymd)}' "
                 Function(PlYscode, group) New With {PlYscode, group}
             ).Select(Function(t) New SomoResult With {
                 .PlYscode = t.PlYscode,
-                .PlGubun = t.Group.First().PlGubun,
-                .Somo = t.Group.Sum(Function(x) x.Somo)
+                .PlGubun = t.Group.OrderBy(Function(x) If(x.PlGubun = "3" OrElse x.PlGubun = "5", 1, 0)).First().PlGubun,
+                .Somo = t.Group.Where(Function(x) x.PlGubun <> "3" AndAlso x.PlGubun <> "5").Sum(Function(x) x.Somo)
             })
         End Function
 
@@ -332,6 +332,9 @@ WHERE dil_ymd >= '{SqlText(symd)}' AND dil_ymd <= '{SqlText(eymd)}' "
                         For Each listYsCode As List(Of String) In listYsCodeListArray
                             t += 1
                             ph.Progress(CInt(t / m * 50 + 50), 100, $"관리대장 재고량 계산중입니다. ({Math.Round(t / m * 50 + 50)}%)")
+
+                            ' The ysCodeList filter does not depend on the batch, so it is queried once.
+                            If ysCodeList.Count > 0 AndAlso listYsCode IsNot listYsCodeListArray(0) Then Continue For
 
                             ' Cancellation is checked before each batch query. The exception is
                             ' handled in the Catch below.
