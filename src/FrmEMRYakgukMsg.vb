@@ -17,6 +17,6 @@ Public Class FrmEMRYakgukMsg
 
     Private Sub FrmEMRYakgukMsg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim point = Cursor.Position
-        Me.Location = New Point(point.X - Me.Height / 2, point.Y - Me.Width / 2)
+        Me.Location = New Point(point.X - Me.Width / 2, point.Y - Me.Height / 2)
     End Sub
 End Class
