@@ -262,6 +262,8 @@ Partial Public Class FrmEquipment
 
         If Trim(e_etc6) = "1" Then
             chkLog.Checked = True
+        Else
+            chkLog.Checked = False
         End If
 
         txtStartCode.Text = e_etc9
