@@ -57,7 +57,7 @@ Partial Public Class FrmEquipment
         Dim vSql As String = ""
 
 
-        If (Trim(Me.txtEquipNO.Text) = "" Or IsNumeric(Trim(Me.txtEquipNO.Text)) = False) Then Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "") : Exit Sub
+        If (Trim(Me.txtEquipNO.Text) = "" Or Integer.TryParse(Trim(Me.txtEquipNO.Text), vNo) = False) Then Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "") : Exit Sub
         vNo = CInt(txtEquipNO.Text)
 
         ' With no type box checked the device is serial (0). If several are checked, 1 wins over 2
@@ -120,7 +120,7 @@ Partial Public Class FrmEquipment
             If Trim(txtTextSize.Text) = "" Or IsNumeric(txtTextSize.Text) = False Then Msg("텍스트크기 입력이 잘 못 되었습니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
             If CInt(txtTextSize.Text) = 0 Then Msg("텍스트크기 입력이 잘 못 되었습니다.!!", MessageBoxButtons.OK, 1, "") : Exit Sub
         End If
-        vTextSize = CInt(txtTextSize.Text)
+        If IsNumeric(txtTextSize.Text) = True Then vTextSize = CInt(txtTextSize.Text)
         ' Only trailing spaces are trimmed, so leading spaces in the end code are kept. The CR/LF
         ' text below is not trimmed at all.
         vEndCode = SqlStr(RTrim(txtEndCode.Text), 0)
@@ -330,7 +330,7 @@ Partial Public Class FrmEquipment
 
     Private Sub cmbSpeed_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSpeed.TextChanged
 
-        If IsNumeric(cmbSpeed.Text) = False Then
+        If IsNumeric(cmbSpeed.Text) = False And Not (optEquipType1.Checked Or optEquipType2.Checked Or optEquipType3.Checked) Then
             SendKeys.Send("{BS}")
         End If
 
@@ -447,7 +447,7 @@ Partial Public Class FrmEquipment
         If e.KeyCode = Windows.Forms.Keys.Return Then
             ' Enter loads the device whose number is typed, and a blank or non-numeric entry does
             ' nothing.
-            If Trim(txtEquipNO.Text) <> "" And IsNumeric(txtEquipNO.Text) = True Then
+            If Trim(txtEquipNO.Text) <> "" And Integer.TryParse(Trim(txtEquipNO.Text), vNo) = True Then
                 vNo = CInt(txtEquipNO.Text)
                 EquipDisp(vNo)
             End If
