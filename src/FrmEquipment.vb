@@ -160,14 +160,13 @@ Partial Public Class FrmEquipment
         ' after the user answers Yes.
         If Msg("삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
 
-        If Trim(txtEquipNO.Text) = "" Or Not IsNumeric(Trim(txtEquipNO.Text)) Then
+        If Trim(txtEquipNO.Text) = "" Or Not Integer.TryParse(Trim(txtEquipNO.Text), nEqNo) Then
             Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
 
-        ' IsNumeric also accepts decimals, so CInt rounds them to the nearest even number: "2.5"
-        ' deletes device 2 and "3.5" deletes device 4. A number outside the Integer range throws
-        ' here, before the Try.
+        ' Only whole numbers within the Integer range pass the check above, so this conversion
+        ' is exact and cannot throw.
         nEqNo = CInt(txtEquipNO.Text)
 
         Try
