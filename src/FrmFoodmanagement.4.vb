@@ -29,7 +29,7 @@ Partial Public Class FrmFoodmanagement
         Bar.Value = 0
 
         With sprList.Sheets(0)
-            If .RowCount < 0 Then
+            If .RowCount <= 0 Then
                 Msg("자료가 없습니다.!!", MessageBoxButtons.OK, 1, "")
                 Return False
             End If
@@ -275,7 +275,7 @@ Partial Public Class FrmFoodmanagement
                 Exit Sub
             End If
 
-            If .RowCount < 0 Then Exit Sub
+            If .RowCount <= 0 Then Exit Sub
 
             nDate = Format(Date.Now, "yyyyMMdd")
             sDate = Format(StartDatePicker.Value, "yyyy년 MM월 dd일")
@@ -311,15 +311,12 @@ Partial Public Class FrmFoodmanagement
 
                 .UseSmartPrint = True
                 .PrintType = PrintType.All
+                .ShowPrintDialog = prtDialog
 
                 ' A copy count of 0 in the settings still prints one copy.
                 For i = 1 To If(SettingsInt.영양실_치료식출력매수 = 0, 1, SettingsInt.영양실_치료식출력매수)
                     sprList.PrintSheet(sprList.ActiveSheetIndex)
                 Next
-
-                If prtDialog = True Then
-                    .ShowPrintDialog = True
-                End If
             End With
         End With
     End Sub
