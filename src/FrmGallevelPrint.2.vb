@@ -534,14 +534,14 @@ Partial Public Class FrmGallevelPrint
             ' Chart numbers are zero-padded to 8 digits, e.g. "123" becomes "00000123", so the
             ' text comparison below follows numeric order.
             tStart = Format(Val(Trim(Me.txtStart.Text)), "00000000")
-            If Trim(tStart) = "" Then
+            If Trim(Me.txtStart.Text) = "" Then
                 Call Msg("시작차트를 입력하세요.!!", MessageBoxButtons.OK, 1, "")
                 txtStart.Focus()
                 Exit Sub
             End If
 
             tEnd = Format(Val(Trim(Me.txtEnd.Text)), "00000000")
-            If Trim(tEnd) = "" Then
+            If Trim(Me.txtEnd.Text) = "" Then
                 Call Msg("종료차트를 입력하세요.!!", MessageBoxButtons.OK, 1, "")
                 txtStart.Focus()
                 Exit Sub
