@@ -14,6 +14,9 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FrmGallevelPrint
     Inherits DevComponents.DotNetBar.OfficeForm
 
+    Private colDWidth As Single = -1
+    Private colChongWidth As Single = -1
+
 
     Private Sub cmdPrint_Click(sender As Object, e As EventArgs) Handles cmdPrint.Click
 
@@ -36,9 +39,9 @@ Partial Public Class FrmGallevelPrint
     End Sub
 
     ''' <summary>
-    ''' Every optional column is hidden first, so each exam type shows only its own columns. Headers
-    ''' are set again in every branch because "03" renames the shared 명칭/일투/D/총투 columns for lab
-    ''' codes, names, results and ranges.
+    ''' Every optional column is hidden first, so each exam type shows only its own columns. The D/총투
+    ''' headers and widths are restored first and the other headers are set in every branch, because
+    ''' "03" renames the shared 명칭/일투/D/총투 columns for lab codes, names, results and ranges.
     ''' </summary>
     Private Sub spreadSetting(ByVal Gubun As String)
         With sprShow.ActiveSheet
@@ -52,6 +55,13 @@ Partial Public Class FrmGallevelPrint
             .Columns("소요시간").Visible = False
             .Columns("판독시간").Visible = False
             .Columns("판독소요시간").Visible = False
+
+            If colDWidth < 0 Then colDWidth = .Columns("D").Width
+            If colChongWidth < 0 Then colChongWidth = .Columns("총투").Width
+            .Columns("D").Width = colDWidth
+            .Columns("총투").Width = colChongWidth
+            .ColumnHeader.Cells(0, .Columns("D").Index).Value = "D"
+            .ColumnHeader.Cells(0, .Columns("총투").Index).Value = "총투"
 
             Select Case Trim(Gubun)
                 Case "01"
