@@ -303,7 +303,7 @@ Partial Public Class FrmGumsaCode
                     Exit Function
                 End If
             Case 2
-                If stpNew = 1 Or stpNew = 5 Then
+                If stpNew = 1 Or stpNew = 4 Or stpNew = 5 Then
                     Msg(" `)` 다음에는 `)`, `+`, `-`, `*`, `/`만 추가 될수 있습니다.!!", MessageBoxButtons.OK, 1, "")
                     FormulaValidate = False
                     Exit Function
