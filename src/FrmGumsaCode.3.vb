@@ -172,8 +172,7 @@ Partial Public Class FrmGumsaCode
         Dim C5 As String              '조회여부
         Dim SinterFace As String        'Interface명
         Dim vDigit As Integer           '소숫점자릿수
-        ' Sunit is only set by the comma form, so a row without commas keeps the unit of the last
-        ' row that had one.
+        ' Sunit is only set by the comma form; a row without commas gets an empty unit.
         Dim Sunit As String = ""           '단위
 
         For Row = 0 To nLastRow
@@ -187,24 +186,24 @@ Partial Public Class FrmGumsaCode
             If EvLink > 0 Then
                 SubMyung = Trim(sP.GetText(Row, 1))       '영문명
                 SubMyung1 = ""
+                Sunit = ""
                 SubCode = ""
                 Dup = 0
 
                 If Trim(SubMyung) <> "" Then
                     ' The comma form is "English name, second name, subcode, dup, unit", e.g.
                     ' "WBC, White cells, WB01, 1, 10^3/uL" gives SubCode "WB01", Dup 1 and unit
-                    ' "10^3/uL". Once a comma is present, all five parts must exist, because
-                    ' indexes up to 4 are read outside any Try.
+                    ' "10^3/uL". Once a comma is present, missing trailing parts are left empty.
                     Dim aryX() As String = Split(SubMyung, ",")
                     If UBound(aryX) > 0 Then
                         SubMyung = Trim(aryX(0))
                         SubMyung1 = Trim(aryX(1))
-                        SubCode = Trim(aryX(2))
-                        If IsNumeric(Trim(aryX(3))) Then
+                        SubCode = If(UBound(aryX) >= 2, Trim(aryX(2)), "")
+                        If UBound(aryX) >= 3 AndAlso IsNumeric(Trim(aryX(3))) Then
                             Dup = Trim(aryX(3))
                         End If
 
-                        Sunit = Trim(aryX(4))
+                        Sunit = If(UBound(aryX) >= 4, Trim(aryX(4)), "")
                     Else
                         SubMyung = Trim(SubMyung)
                     End If
