@@ -351,7 +351,7 @@ Partial Public Class FrmGumsaCode
             Call SeekMidLoad(Index)
 
             Dim newMiddleCode As String = Trim(sprMidCode.ActiveSheet.Cells(0, 0).Value)
-            If Trim(newMiddleCode) = "" Then Exit Sub
+            If Trim(sprMidCode.ActiveSheet.Cells(1, 0).Value) = "" Then Exit Sub
 
             Call LabCodeLoad(Index, newMiddleCode)
 
