@@ -156,12 +156,9 @@ Partial Public Class FrmGumsaCode
             modCommon.ErrLog2(SQL, True)
             Exit Sub
         End Try
-        ' An empty 'C' list exits the whole Sub here, so column 5 keeps its old cell type and
-        ' cmbIntfCode below is never filled.
-        If DTi.Rows.Count = 0 Then
-            DTi = Nothing
-            Exit Sub
-        End If
+        ' An empty 'C' list leaves column 5 with its old cell type, and cmbIntfCode below is
+        ' still filled.
+        If DTi.Rows.Count > 0 Then
         Dim cboGubun(0) As String
         i = 0
         With sprSubCode.ActiveSheet
@@ -180,6 +177,7 @@ Partial Public Class FrmGumsaCode
                 .Cells(i, 5).CellType = CellType2
             Next
         End With
+        End If
         DTi = Nothing
 
         cmbIntfCode.Items.Clear()
@@ -256,9 +254,9 @@ Partial Public Class FrmGumsaCode
                 YsCode = Trim(DRi("ys_code") & "")
                 YsName = Trim(DRi("jk_kormyung") & "")
                 YakGu = Trim(DRi("ys_yakgu") & "")
-                ' A non-numeric or null jk_bodanga becomes 0. CSng narrows the value to single
+                ' A non-numeric or null jk_bodanga becomes 0. CDbl keeps the value at double
                 ' precision before any conversion.
-                Su = If(IsNumeric(DRi("jk_bodanga") & ""), CSng(DRi("jk_bodanga")), 0)
+                Su = If(IsNumeric(DRi("jk_bodanga") & ""), CDbl(DRi("jk_bodanga")), 0)
                 ' Only ys_yakgu "1" or "2" rows pass through JumsuDangGaesan with today's unit
                 ' value from Jengdang. The call is late-bound on Object, so a missing member fails
                 ' only at run time.
