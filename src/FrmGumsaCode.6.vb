@@ -115,7 +115,7 @@ Partial Public Class FrmGumsaCode
                 eMyung = Trim(TmpRow.Item("gs_submyung") & "")
 
                 ' An empty link value is shown as 0 instead of being converted.
-                If String.IsNullOrEmpty(TmpRow.Item("gs_link")) Then
+                If String.IsNullOrEmpty(TmpRow.Item("gs_link") & "") Then
                     linkWith = 0
                 Else
                     linkWith = TmpRow.Item("gs_link")
@@ -410,7 +410,7 @@ Partial Public Class FrmGumsaCode
 
                 .Cells(LstRow, 0).Value = linkOK
                 ' Rows without an ev_code show only the sub-name. Rows with one show the sub-name
-                ' padded to 80 characters, then subcode, code, dup and sample type separated by
+                ' padded to 60 characters, then subcode, code, dup and sample type separated by
                 ' commas.
                 If Trim(tmpCode) = "" Then
 
@@ -418,7 +418,7 @@ Partial Public Class FrmGumsaCode
 
                 Else
 
-                    .Cells(LstRow, 1).Value = LSet(eCode, 80) & "," & tmpDup & "," & tmpCode & "," & eDup & "," & sampleType
+                    .Cells(LstRow, 1).Value = LSet(eCode, 60) & "," & tmpDup & "," & tmpCode & "," & eDup & "," & sampleType
                 End If
                 .Cells(LstRow, 2).Value = zValue
                 .Cells(LstRow, 3).Value = yValue
