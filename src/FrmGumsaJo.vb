@@ -222,6 +222,9 @@ Public Class FrmGumsaJo
                     ' This reset keeps a patient with no wj row from showing the previous row's
                     ' number.
                     tempjumin = ""
+                    vTel = ""
+                    vPost = ""
+                    vJuso = ""
                     dtwj = New DataTable
                     Try
                         Sqlwj = " SELECT wj_tel, wj_post, wj_bunji, wj_juso, " & Decryptsql("wj_jumin", "wj_jumin") & ", wj_enctype FROM wj "
@@ -274,7 +277,7 @@ Public Class FrmGumsaJo
                     ' cuts the sheet down from the 30000 rows set by ChClear, and the function
                     ' returns False here.
                     If chartno = 500 Then
-                        .RowCount = chartno - 1
+                        .RowCount = chartno
                         dt = Nothing
                         Return False
                     End If
