@@ -67,6 +67,13 @@ Public Class FrmJupsutimeChange
         ' "9:05" becomes 905 and is stored as "0905".
         kTime = Format(Microsoft.VisualBasic.Val(Replace(txtTime.Text, ":", "")), "0000")
 
+        If Not (kTime Like "####") OrElse Replace(Microsoft.VisualBasic.Trim(txtTime.Text), ":", "") Like "*[!0-9]*" _
+          OrElse CInt(Microsoft.VisualBasic.Left(kTime, 2)) > 23 OrElse CInt(Microsoft.VisualBasic.Right(kTime, 2)) > 59 Then
+            Call modCommon.Msg("시간 형식이 올바르지 않습니다. 확인해주세요.", MessageBoxButtons.OK, 1, "")
+            txtTime.Select()
+            Exit Sub
+        End If
+
         strSql = "
 UPDATE gd04 SET gd_time = '{0}' WHERE gd_auto = {1} "
 
