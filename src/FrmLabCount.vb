@@ -127,6 +127,7 @@ Public Class FrmLabCount
                             .Cells(intCol, 0, intCol, .ColumnCount - 1).ForeColor = Color.White
                             StrBFJin = Trim(strJinchal)
                             strChojil = ""
+                            strBFMidMyung = "^"
                         End If
 
                         '점이 변경되면 점을 다시 인쇄한다.
@@ -219,7 +220,7 @@ Public Class FrmLabCount
     ''' </summary>
     Private Sub JinryoCount(ByVal Ym As String, ByVal Codes() As String, _
                             ByVal Weibgu As String, ByVal Fymd As String, ByVal Lymd As String, _
-                            ByVal SJinchal As String, ByVal DataExist As Boolean)
+                            ByVal SJinchal As String, ByRef DataExist As Boolean)
 
 
         Dim AdoJinryo As DataTable = Nothing
@@ -444,6 +445,7 @@ Public Class FrmLabCount
             ' Lab data is one table per month, "la" plus yyyyMM, e.g. la201710. A month whose
             ' table is absent is skipped without error.
             LabDB = "la" & Trim(jPeriod)
+            Dim jMonthFymd As String = jFymd
             If TableExist(myCon, "support", WSREC.DBDir, LabDB, False) Then
                 ' The bar restarts for each monthly table.
                 Bar.Value = 0
@@ -586,7 +588,7 @@ Public Class FrmLabCount
                 ' For InOut other than 1, counts from the jinryo tables for the codes in arrCodes
                 ' are added into the same temp table.
                 If Trim(InOut) <> "1" Then
-                    If UBound(arrCodes) > 0 Then Call JinryoCount(jPeriod, arrCodes, Weibgu, jFymd, jLymd, SJinchal, DataExist)
+                    If UBound(arrCodes) > 0 Then Call JinryoCount(jPeriod, arrCodes, Weibgu, jMonthFymd, jLymd, SJinchal, DataExist)
                 End If
             End If
 
@@ -736,7 +738,7 @@ Public Class FrmLabCount
             Exit Sub
         End If
 
-        If sprLabCount.ActiveSheet.RowCount = -1 Then Exit Sub
+        If sprLabCount.ActiveSheet.RowCount = 0 Then Exit Sub
 
         If optWeibgu1.Checked = True Then
             strWeib = "입원"
@@ -798,6 +800,7 @@ Public Class FrmLabCount
 
             .PrintType = FarPoint.Win.Spread.PrintType.All
             .Centering = FarPoint.Win.Spread.Centering.Horizontal
+            .ShowPrintDialog = prtDialog
             sprLabCount.PrintSheet(0)
         End With
     End Sub
