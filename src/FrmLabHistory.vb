@@ -814,6 +814,7 @@ Public Class FrmLabHistory
         Dim Query As String = ""
 
         cmbLabKind.Properties.Items.Clear()
+        _cmbLabKindList = New List(Of String)()
         If cmbLabs.SelectedValue <> "00" Then
             Query = "SELECT  CONCAT(gs_code, ',',gs_subcode) as gs_code, gs_submyung FROM kgs " & vbCrLf &
                     "      WHERE gs_labs = @Labs " & vbCrLf &
@@ -829,7 +830,7 @@ Public Class FrmLabHistory
         End If
     End Sub
 
-    Private Sub cmbLabKind_EditValueChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles cmbLabKind.EditValueChanging
+    Private Sub cmbLabKind_EditValueChanged(sender As Object, e As EventArgs) Handles cmbLabKind.EditValueChanged
         _cmbLabKindList = cmbLabKind.GetValues()
     End Sub
 
