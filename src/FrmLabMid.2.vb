@@ -157,11 +157,13 @@ VALUES (
             Table0 = My_SELECT(myCon, SqlText, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(SqlText, True)
+            sprLabCode1.ActiveSheet.RowCount = 0
             Exit Sub
         End Try
 
         If Table0.Rows.Count = 0 Then
             Table0 = Nothing
+            sprLabCode1.ActiveSheet.RowCount = 0
             Exit Sub
         End If
 
