@@ -333,6 +333,7 @@ Partial Public Class FrmLabMid
 
         If DtTmp.Rows.Count = 0 Then
             DtTmp = Nothing
+            sprUnit.ActiveSheet.RowCount = 0
             Exit Sub
         End If
 
@@ -345,6 +346,8 @@ Partial Public Class FrmLabMid
                 sprUnit.ActiveSheet.Cells(i, 0).Value = sCode
             End If
         Next
+
+        sprUnit.ActiveSheet.RowCount = i + 1
 
         DtTmp = Nothing
     End Sub
