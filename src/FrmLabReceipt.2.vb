@@ -40,7 +40,7 @@ Partial Public Class FrmLabReceipt
         initialize()
     End Sub
 
-    Public Sub New(Optional ByLoad As Boolean = False)
+    Public Sub New(ByLoad As Boolean)
         InitializeComponent()
         ' ByLoad must be set before initialize(), because initialize calls FirstSetting_ByLoad,
         ' which reads onlyBarCodePrint.
