@@ -199,6 +199,7 @@ Partial Public Class FrmLabReceipt
 
         aPrt = New Printing.PrintDocument
         aPrt.PrintController = New Printing.StandardPrintController()
+        If Trim(bPrt) <> "" Then aPrt.PrinterSettings.PrinterName = Trim(bPrt)
 
         ' Only these layout codes attach a page handler.
         Select Case UCase(bPort)
