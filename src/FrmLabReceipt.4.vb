@@ -94,7 +94,7 @@ Partial Public Class FrmLabReceipt
             If Wchk Then
                 SqlIn = " UPDATE " & laTbl & " SET "
                 ' Finishing copies la_etc6 into la_values and sets la_chk '1'. BlWaitCancel clears
-                ' the finish and op fields but leaves la_values, la_chk and la_acdate as set here.
+                ' the finish, op and collection fields along with la_values and la_chk.
                 SqlIn &= " la_values = la_etc6, "
                 SqlIn &= " la_finishymd = '" & Format(Date.Now, "yyyyMMdd") & "', "
                 If bloodUpdate Then
@@ -231,6 +231,10 @@ Partial Public Class FrmLabReceipt
 
                     Statment = " UPDATE " & LaTable & " SET "
                     Statment = Statment & " la_finishymd = '', "
+                    Statment = Statment & " la_values = '', "
+                    Statment = Statment & " la_chk = '0', "
+                    Statment = Statment & " la_acdate = '', "
+                    Statment = Statment & " la_acuser = '', "
                     Statment = Statment & " la_opdate = '', "
                     Statment = Statment & " la_opuser = '', "
                     Statment = Statment & " la_etc3 = '', "
@@ -252,7 +256,8 @@ Partial Public Class FrmLabReceipt
             My_EXECUTE(myCon, Statment, WSREC.DBDir)
 
         Catch ex As Exception
-            ErrLog2(Statment, True)
+            ErrLog2(Statment & " " & ex.Message, True)
+            Throw
         End Try
     End Sub
 
