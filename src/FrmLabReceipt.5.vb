@@ -272,10 +272,10 @@ ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
                 If RS1.Rows.Count = 0 Then
                     Try
                         sSql = " REPLACE INTO eqwait VALUES ( "
-                        sSql = sSql & " '" & LKey.Ymd & "', " & LockerNo & ", '" + BarNO + "', " & LKey.gdAuto & ", '" & SampleType & "', "
-                        sSql = sSql & " '" & MidCode & "', '" & LaKey & "', ' ', '" & Elymd & "', '" & Eltime & "', "
-                        sSql = sSql & " ' ', ' ', ' ', ' ', '0', '0', '" & LKey.Suname & "', "
-                        sSql = sSql & " '" & LKey.Sex & "', '" & LKey.Nai & "', ' ', ' ', ' ', ' ', ' ', ' ' ) "
+                        sSql = sSql & " '" & LKey.Ymd & "', " & LockerNo & ", '" + Replace(BarNO, "'", "''") + "', " & LKey.gdAuto & ", '" & Replace(SampleType, "'", "''") & "', "
+                        sSql = sSql & " '" & Replace(MidCode, "'", "''") & "', '" & Replace(LaKey, "'", "''") & "', ' ', '" & Elymd & "', '" & Eltime & "', "
+                        sSql = sSql & " ' ', ' ', ' ', ' ', '0', '0', '" & Replace(LKey.Suname & "", "'", "''") & "', "
+                        sSql = sSql & " '" & Replace(LKey.Sex & "", "'", "''") & "', '" & Replace(LKey.Nai & "", "'", "''") & "', ' ', ' ', ' ', ' ', ' ', ' ' ) "
                         My_EXECUTE(myCon, sSql, WSREC.DBDir)
                     Catch ex As Exception
                         ErrLog2(sSql, True)
@@ -446,6 +446,7 @@ ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
 
             Dim barX = New CsProgressBarXController(ProgressIndicator)
             barX.Visible(True)
+            Dim allDone As Boolean = True
 
             For Each key In keys
                 gKey = key
@@ -457,13 +458,17 @@ ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
 
                 SetAllChecked_SprInList()
 
-                EqSend(True)
+                If Not EqSend(True) Then allDone = False
             Next
 
             BlClear()
             ListRead()
 
-            Msg("일괄 채혈처리되었습니다.", MessageBoxButtons.OK, 1, "")
+            If allDone Then
+                Msg("일괄 채혈처리되었습니다.", MessageBoxButtons.OK, 1, "")
+            Else
+                Msg("일부 환자는 채혈처리되지 않았습니다.", MessageBoxButtons.OK, 1, "")
+            End If
             barX.Visible(False)
 
         End With
