@@ -20,8 +20,8 @@ Partial Public Class FrmLabReceipt
         Dim sText As DevExpress.XtraEditors.TextEdit = sender
         Dim length As Integer = sText.Text.Length
 
-        ' Keys are refused while the current text is not numeric, including when the box is empty.
-        If IsNumeric(sText.Text) = False Then
+        ' Keys are refused while the current text is not numeric; an empty box still accepts keys.
+        If sText.Text <> "" AndAlso IsNumeric(sText.Text) = False Then
             e.Handled = True
             Exit Sub
         End If
@@ -34,7 +34,7 @@ Partial Public Class FrmLabReceipt
         ' With both digits selected, the typed digit replaces them padded to two, so "7" becomes
         ' "07".
         If sText.SelectionLength = 2 Then
-            sText.Text = e.KeyChar.ToString.PadLeft(2, "0")
+            sText.Text = If(e.KeyChar = Chr(Keys.Back), "", e.KeyChar.ToString.PadLeft(2, "0"))
             sText.SelectionStart = sText.Text.Length
             e.Handled = True
             Exit Sub
