@@ -46,7 +46,7 @@ Partial Public Class FrmLabReceiptTimeChaged
             ' Wards are grouped by the first character of bs_dong. ByungDongSeek and GdPrint rely
             ' on that single character.
             tmpSQL = " SELECT DISTINCT LEFT(bs_dong, 1) AS dong FROM bs "
-            tmpSQL = tmpSQL & " ORDER BY bs_dong ASC "
+            tmpSQL = tmpSQL & " ORDER BY dong ASC "
             TBCC3 = My_SELECT(myCon, tmpSQL, WSREC.DBDir)
 
 
@@ -178,15 +178,16 @@ Partial Public Class FrmLabReceiptTimeChaged
         sInfo.UseSmartPrint = True
         sInfo.Centering = FarPoint.Win.Spread.Centering.Horizontal
 
+        If prtDialog Then
+            sInfo.ShowPrintDialog = True
+        End If
+
         If sprPrt.ActiveSheetIndex = 0 Then
-            sprPrt.PrintSheet(2)
+            sprPrt.PrintSheet(0)
         Else
             sprPrt.PrintSheet(sprPrt.ActiveSheetIndex)
         End If
 
-        If prtDialog Then
-            sInfo.ShowPrintDialog = True
-        End If
         sInfo = Nothing
 
     End Sub
