@@ -58,7 +58,7 @@ Partial Public Class FrmLabResultList
             ' A ward is the first character of bs_dong, and DISTINCT lists each ward once. For
             ' example, rooms 301 and 305 both give "3", which shows as a single "3 병동" item.
             strSql = " SELECT DISTINCT LEFT(bs_dong, 1) AS dong FROM bs "
-            strSql += " ORDER BY bs_dong ASC "
+            strSql += " ORDER BY dong ASC "
             ds = My_SELECT(myCon, strSql, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(strSql, True)
