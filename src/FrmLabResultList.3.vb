@@ -75,14 +75,14 @@ Partial Public Class FrmLabResultList
         objPrintInfo.UseSmartPrint = True
         objPrintInfo.Centering = Centering.Horizontal
 
+        If prtDialog = True Then
+            objPrintInfo.ShowPrintDialog = True
+        End If
+
         If sprPrt.ActiveSheetIndex = 0 Then
             sprPrt.PrintSheet(2)
         Else
             sprPrt.PrintSheet(sprPrt.ActiveSheetIndex)
-        End If
-
-        If prtDialog = True Then
-            objPrintInfo.ShowPrintDialog = True
         End If
 
         objPrintInfo = Nothing
@@ -157,7 +157,7 @@ Partial Public Class FrmLabResultList
         dr = Nothing
 
         Me.cmbJinchal.SelectedIndex = 0
-        If Me.cmbJinchal.Items.Count < 2 Then Me.cmbJinchal.Enabled = False
+        Me.cmbJinchal.Enabled = (Me.cmbJinchal.Items.Count >= 2)
     End Sub
 
     '------------------------------------------------------------------------------
