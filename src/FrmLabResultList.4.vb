@@ -164,6 +164,7 @@ Partial Public Class FrmLabResultList
                 ' writes them again.
                 ResultSheet.RemoveRows(Line, 1)
                 Line -= 1
+                strYm = ""
                 spreBscode = ""
                 sPreCh = ""
                 spreYults = ""
@@ -243,7 +244,7 @@ Partial Public Class FrmLabResultList
                                 laOutTime = vbFormat(la.OpDate, "0000-00-00 00:00:00")
 
                                 ' This runs after the times are formatted, so the fallback receipt
-                                ' time only feeds the "1분 미만" test, not the 접수시간 cell.
+                                ' time does not reach the 접수시간 cell.
                                 If String.IsNullOrWhiteSpace(la.AcDate) Then la.AcDate = AcceptDate
 
                                 '< 소요시간 계산 >
@@ -292,7 +293,7 @@ Partial Public Class FrmLabResultList
                             ' cell shows "1분 미만" in pink instead of 0:00.
                             If nHour > 0 Or nMin > 0 Then
                                 ResultSheet.Cells(Line, ResultSheet.Columns("소요시간").Index).Value = vbFormat(CStr(nHour), "#,##0") & ":" & vbFormat(CStr(nMin), "00")
-                            ElseIf la.AcDate <> "" And la.OpDate <> "" And nHour = 0 And nMin = 0 Then
+                            ElseIf IsDate(laInOutTime) And IsDate(laOutTime) And nHour = 0 And nMin = 0 Then
                                 ResultSheet.Cells(Line, ResultSheet.Columns("소요시간").Index).Value = "1분 미만"
                                 ResultSheet.Cells(Line, ResultSheet.Columns("소요시간").Index).BackColor = Color.LightPink
                             End If
