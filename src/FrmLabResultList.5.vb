@@ -246,8 +246,8 @@ Partial Public Class FrmLabResultList
 
                                             ' This runs after AcDate was formatted, so the
                                             ' fallback date never reaches the 접수시간 column. It only
-                                            ' makes node4.AcDate non-empty for the "1분 미만" test
-                                            ' below.
+                                            ' makes node4.AcDate non-empty; the "1분 미만" test
+                                            ' below reads the formatted dates.
                                             If String.IsNullOrWhiteSpace(node4.AcDate) Then
                                                 node4.AcDate = LaYmd1
 
@@ -309,12 +309,12 @@ Partial Public Class FrmLabResultList
 
                                                     ' Hours use a thousands separator, so 1500 hours and
                                                     ' 0 minutes shows "1,500:00". A zero span is shown
-                                                    ' as "1분 미만" only when both raw timestamps are
-                                                    ' non-empty.
+                                                    ' as "1분 미만" only when both formatted timestamps are
+                                                    ' valid dates.
                                                     If hours > 0 Or minutes > 0 Then
                                                         sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).Value = vbFormat(hours, "#,##0") & ":" & vbFormat(minutes, "00")
 
-                                                    ElseIf node4.AcDate <> "" And node4.OpDate <> "" And hours = 0 And minutes = 0 Then
+                                                    ElseIf IsDate(AcDate) And IsDate(OpDate) And hours = 0 And minutes = 0 Then
                                                         sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).Value = "1분 미만"
                                                         sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).BackColor = System.Drawing.Color.LightPink
 
@@ -326,7 +326,7 @@ Partial Public Class FrmLabResultList
 
                                                 If Trim(node4?.Abnormal) = "1" Then
                                                     sheets.Cells(SheetRow, sheets.Columns("결과치").Index).ForeColor = GetLabResultColor(AbnormalType)
-                                                    sheets.Cells(SheetRow, sheets.Columns("결과치").Index).Value = GetLabResult(AbnormalType, node4?.Values)
+                                                    sheets.Cells(SheetRow, sheets.Columns("결과치").Index).Value = GetLabResult(AbnormalType, line)
                                                 End If
 
                                                 ' Every wrapped line except the last gets a light
@@ -370,7 +370,7 @@ Partial Public Class FrmLabResultList
                                             If hours > 0 Or minutes > 0 Then
                                                 sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).Value = vbFormat(hours, "#,##0") & ":" & vbFormat(minutes, "00")
 
-                                            ElseIf node4.AcDate <> "" And node4.OpDate <> "" And hours = 0 And minutes = 0 Then
+                                            ElseIf IsDate(AcDate) And IsDate(OpDate) And hours = 0 And minutes = 0 Then
                                                 sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).Value = "1분 미만"
                                                 sheets.Cells(SheetRow, sheets.Columns("소요시간").Index).BackColor = System.Drawing.Color.LightPink
 
