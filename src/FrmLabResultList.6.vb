@@ -164,7 +164,7 @@ Partial Public Class FrmLabResultList
         Form1.Title = sheetName & "저장"
         Form1.Filter = "(*.csv)|*.csv|(*.xls)|*.xls|All files (*.*)|*.*"
         Form1.FilterIndex = 1
-        Form1.ShowDialog()
+        If Form1.ShowDialog() <> DialogResult.OK Then Exit Sub
         FileName = Form1.FileName
         sprObj.SaveExcel(FileName)
 
@@ -380,7 +380,7 @@ Err_Renamed:
 
             ' Zero TATs are left out of the minimum but still count toward the total, the count
             ' and the maximum.
-            If llR.TAT > 0 AndAlso tR.tatMin > llR.TAT Then tR.tatMin = llR.TAT   'Min 측정(0 은 제외)
+            If llR.TAT > 0 AndAlso (tR.tatMin = 0 OrElse tR.tatMin > llR.TAT) Then tR.tatMin = llR.TAT   'Min 측정(0 은 제외)
             If tR.tatMax < llR.TAT Then tR.tatMax = llR.TAT 'Max 측정
             tatSatisfyCheck(tR, llR)
             ' Writes the updated record back into the list. If tatRecord is a structure, the
@@ -409,8 +409,13 @@ Err_Renamed:
             If Trim(tR.Labs) <> "" Then
                 Dim labsInfo As List(Of LabBaseModel) = LabBaseData.GetList("*", $" AND lb_index = 'E' AND lb_code = '{MySqlHelper.EscapeString(tR.Labs)}' ")
                 If tR.isLabs = True Then
-                    tR.tatBase = labsInfo.FirstOrDefault().etc1
-                    tR.labsName = Trim(labsInfo.FirstOrDefault().myung)
+                    Dim labInfo As LabBaseModel = labsInfo.FirstOrDefault()
+                    If labInfo IsNot Nothing Then
+                        tR.tatBase = labInfo.etc1
+                        tR.labsName = Trim(labInfo.myung)
+                    Else
+                        tR.labsName = ""
+                    End If
                 Else
                     tR.labsName = ""
                 End If
@@ -459,11 +464,11 @@ Err_Renamed:
         If oTAT.ToString = "NaN" Then
             Return ""
         End If
-        Dim tatHour As Integer = oTAT \ 60
+        Dim tatHour As Integer = CInt(Math.Floor(oTAT / 60))
         Dim tatMinute As Integer = 0
         Dim rtn As String = ""
         If Not (oTAT Mod 60 < 1) Then
-            tatMinute = oTAT Mod 60
+            tatMinute = CInt(Math.Floor(oTAT Mod 60))
         Else
             tatMinute = 0
         End If
