@@ -11,7 +11,9 @@ Public Class FrmLabSample
         If e.KeyCode = Keys.Enter Then
             BarCodeInput(barCode)
             barCode = ""
-        Else
+        ElseIf e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.NumPad9 Then
+            barCode = barCode & Chr(CInt(e.KeyCode - Keys.NumPad0) + CInt(Keys.D0))
+        ElseIf (e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.D9) OrElse (e.KeyCode >= Keys.A AndAlso e.KeyCode <= Keys.Z) Then
             barCode = barCode & Chr(e.KeyCode)
         End If
     End Sub
@@ -381,6 +383,8 @@ Public Class FrmLabSample
 
                 Call wjRead(B_Key.Chart, B_Key.Ymd, B_Key.Suname, Jengu, B_Key.Sex, B_Key.Nai, B_Key.Jinchal, B_Key.birthDay)
 
+                B_Key.gdAuto = Val(DtT.Rows(0)("bar_gdauto") & "")
+
                 If Trim(B_Key.Weibgu) = "1" Then
                     Try
                         SqlStr = " SELECT it_bscode FROM it "
@@ -693,6 +697,11 @@ Public Class FrmLabSample
     Private Sub 접수취소_Click(sender As Object, e As EventArgs) Handles 접수취소.Click
         Dim B_Key As New GdKey
 
+        If Trim(LUsrR.aDelete) <> "1" Then
+            Msg(LUsrR.Name & "님은 `삭제`권한이 없습니다.!!" & vbCrLf & vbCrLf & "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
+
         If selectedBwKey(sprInList, sprInList.ActiveSheet.ActiveRowIndex, B_Key, 0) Then
             EqWaitCancel(B_Key)
             ListRead()
@@ -703,6 +712,11 @@ Public Class FrmLabSample
     Private Sub 접수취소1_Click(sender As Object, e As EventArgs) Handles 접수취소1.Click
         Dim B_Key As New GdKey
         Dim BarNO As String
+
+        If Trim(LUsrR.aDelete) <> "1" Then
+            Msg(LUsrR.Name & "님은 `삭제`권한이 없습니다.!!" & vbCrLf & vbCrLf & "권한관리자에게 문의하세요.!!", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
 
         If selectedBwKey(sprInList, sprInList.ActiveSheet.ActiveRowIndex, B_Key, 0) Then
             With sprBarList.ActiveSheet
