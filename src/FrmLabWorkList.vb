@@ -397,9 +397,13 @@ Public Class FrmLabWorkList
     End Sub
 
     ''' <summary>
-    ''' Toggling room grouping reruns the query at once with the current filters.
+    ''' Toggling room grouping reruns the query at once with the current filters when the user has viewing permission.
     ''' </summary>
     Private Sub chkJinchal_CheckedChanged(sender As Object, e As EventArgs) Handles chkJinchal.CheckedChanged
+
+        If Trim(LUsrR.aSelect) <> "1" Then
+            Exit Sub
+        End If
 
         ListStart()
 
