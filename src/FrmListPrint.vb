@@ -139,7 +139,7 @@ Public Class FrmListPrint
 
         Dim TotDay As String
         DayChk = True
-        If MonthChk(Mm) = False Then Exit Function
+        If MonthChk(Mm) = False Then DayChk = False : Exit Function
         TotDay = nalsuGaesan(Yy, Mm)
         If Len(DD) <> 2 Then
             DayChk = False
@@ -582,6 +582,7 @@ Public Class FrmListPrint
         btnSetting.Enabled = False
 
         Try
+        Try
 
             'Gd 에 해당하는 Item 찾아서 차례로 세팅한다.
             SQL = "  SELECT gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_suname, " & _
@@ -859,10 +860,12 @@ DidNext:
         myTable = Nothing
         IBCHQuery()
 
+        Finally
         cmdSearch.Enabled = True
         cmdPrint.Enabled = True
         cmdAll.Enabled = True
         btnSetting.Enabled = True
+        End Try
 
     End Sub
     Private Sub IBCHQuery()
@@ -1012,7 +1015,7 @@ DidNext:
         Dim FileNo As Integer
         Dim Line As Long
         Dim Page As Long
-        Dim memo As String = ""
+        Dim memo As String = (New System.Drawing.Printing.PrinterSettings()).PrinterName
 
         If IsNumeric(Microsoft.VisualBasic.Left(WSREC.Setup109, 1)) Then
             Ptx = CInt(Microsoft.VisualBasic.Left(WSREC.Setup109, 1))
@@ -1036,6 +1039,7 @@ DidNext:
         DPrint.SetPrinterAsDefault(preMyPrint)
         FileNo = FreeFile()
         For i = 1 To UBound(PrtR)
+            If Line > 0 Then Page = PageCount(PrtR(i).YakList, Line)
             If Page > 0 Then
                 For j = 1 To Ptx
                     Select Case Trim(pbChk)
