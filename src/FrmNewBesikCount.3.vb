@@ -147,7 +147,7 @@ Partial Public Class FrmNewBesikCount
                 cmdSt += " WHERE ( " & hStr & " ) "
             End If
 
-            cmdSt += " GROUP BY fsinx, fs_boho, fs_gubun, fs_bld, fs_chk "
+            cmdSt += " GROUP BY fsinx, fs_boho, fs_name, fs_gubun, fs_bld, fs_chk "
             ' The loop finds group and name changes by comparing each row with the previous one
             ' only, so this ORDER BY must keep each group, and each name within it, together.
             cmdSt += " ORDER BY fsinx, fs_boho, fs_name, fs_bld, fs_chk DESC "
@@ -315,7 +315,11 @@ Partial Public Class FrmNewBesikCount
                 ' Served meals go to even columns 2, 4, 6 and 8 and unserved ones to the odd
                 ' column to their right. For example, an unserved lunch (fs_bld 2) lands in column
                 ' 5. The "###,###,###" format turns a zero into an empty cell.
-                .Cells(j, totalPerson).Value = Format(Val(pCnt), "###,###,###")
+                If IsNumeric(.Cells(j, totalPerson).Value) Then
+                    .Cells(j, totalPerson).Value = Format(Val(.Cells(j, totalPerson).Value + pCnt), "###,###,###")
+                Else
+                    .Cells(j, totalPerson).Value = Format(Val(pCnt), "###,###,###")
+                End If
                 ' The total cell holds text formatted by earlier rows of this line. A blank cell
                 ' is not numeric, so the sum restarts from pCnt.
                 If IsNumeric(.Cells(j, countColumn).Value) Then
