@@ -35,7 +35,7 @@ Partial Public Class FrmNewBesikCount
         sql &= " GROUP BY fs_ymd, fs_chart, fs_yuhyung, fs_ycheck "
         ' Rows arrive sorted by date, which the date-change check below needs so that each
         ' date is subtotalled only once.
-        sql &= " ORDER BY fs_ymd, fs_chart, fs_yuhyung, fs_chk"
+        sql &= " ORDER BY fs_ymd, fs_chart, fs_yuhyung, fs_ycheck"
 
         Try
             myDt = modCommon.My_SELECT(modCommon.myCon, sql, "test")
