@@ -227,6 +227,7 @@ Partial Public Class FrmNewBesikCount
             End If
 
             ' The sheet's own print settings are replaced by the header and layout built above.
+            hp.ShowPrintDialog = prtDialog
             sp.ActiveSheet.PrintInfo = hp
             sp.PrintSheet(sp.ActiveSheetIndex)
 
