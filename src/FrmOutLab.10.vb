@@ -47,7 +47,7 @@ Partial Public Class FrmOutLab
         End Select
 
         ' The same date is passed as start and end, so only that one day is fetched.
-        Dim rtn1 = Await o.GetResults(lSysDate, lSysDate, "0")
+        Dim rtn1 = Await o.GetResults(lSysDate, lSysDate, endIng)
         ' A Nothing result is treated as no data, so the function returns False.
         If rtn1 IsNot Nothing Then
             allData.AddRange(rtn1)
