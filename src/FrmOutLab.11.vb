@@ -218,8 +218,11 @@ Partial Public Class FrmOutLab
     Private Async Sub cmdDownLoad_Click(sender As Object, e As EventArgs) Handles cmdDownLoad.Click
         ' Buttons stay disabled while saving so the save cannot start twice.
         buttonEnabled(False)
-        Await outSave()
-        buttonEnabled(True)
+        Try
+            Await outSave()
+        Finally
+            buttonEnabled(True)
+        End Try
     End Sub
 
     Private Async Sub cmdSearch_Click(sender As Object, e As EventArgs) Handles cmdSearch.Click
