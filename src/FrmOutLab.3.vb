@@ -506,6 +506,7 @@ Partial Public Class FrmOutLab
         ' returns.
         sSql = sSql & " AND TestEndTime = '" & Replace(Ymd & "", "'", "''") & "' "
 
+        Try
         Temp_Table = MSSQL_SELECT(sCon, sSql, tmpDb)
 
         If Temp_Table.Rows.Count > 0 Then
@@ -548,7 +549,9 @@ Partial Public Class FrmOutLab
         End If
         Temp_Table = Nothing
 
+        Finally
         If sCon.State = ConnectionState.Open Then sCon.Close()
+        End Try
         sCon = Nothing
 
     End Sub
