@@ -272,6 +272,7 @@ Partial Public Class FrmOutLab
                         cspModCommon.modCommon.ErrLog2(u_strSql, True)
                         ' A failed write-back stops the loop, so the grid shows only the rows
                         ' loaded so far.
+                        sprOutLab.ResumeLayout()
                         Exit Sub
                     End Try
 
