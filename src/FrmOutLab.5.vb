@@ -408,6 +408,9 @@ SELECT * FROM gd03 WHERE gd_auto = {gdAuto} "
             dT = ODBC_SELECT(ocsCon, mySql, "OCSCLICK")
         Catch ex As Exception
             ErrLog2(mySql)
+            If ocsCon.State = ConnectionState.Open Then
+                ocsCon.Close()
+            End If
             Exit Sub
         End Try
 
@@ -457,6 +460,9 @@ SELECT * FROM gd03 WHERE gd_auto = {gdAuto} "
                         ODBC_EXECUTE(ocsCon, upSql, "OCSCLICK")
                     Catch ex As Exception
                         ErrLog2(upSql)
+                        If ocsCon.State = ConnectionState.Open Then
+                            ocsCon.Close()
+                        End If
                         Exit Sub
                     End Try
                 End If
