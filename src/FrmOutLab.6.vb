@@ -224,6 +224,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
             ' On a query failure, the SQL text is logged and the method ends without reading any
             ' row.
             Call ErrLog2(Sql, True)
+            If oraCon.State = ConnectionState.Open Then oraCon.Close()
             Return
         End Try
 
@@ -257,9 +258,14 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
                 '검사코드누락
                 If Trim(WR.Ymd) <> "" And Trim(WR.Chart) <> "" And Trim(WR.ysCode) <> "검사코드누락" Then
                     ' The chart save runs before the row is set to '4'. If the save throws, the
-                    ' exception is not caught here, so the row keeps its old state and can be
-                    ' selected again.
-                    Call TestOutLabSave(WR, uMethod, "", "", "", "", "", "", "")
+                    ' connection is closed and the exception is passed on, so the row keeps its
+                    ' old state and can be selected again.
+                    Try
+                        Call TestOutLabSave(WR, uMethod, "", "", "", "", "", "", "")
+                    Catch
+                        If oraCon.State = ConnectionState.Open Then oraCon.Close()
+                        Throw
+                    End Try
                     Try
                         ' Setting update_check to '4' takes the row out of the Ending "0"
                         ' selection. On the next run it is only picked up by Ending "1" or by the
@@ -290,6 +296,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
                         Call ErrLog2(updateSql, True)
                         ' A failed update logs the SQL and ends the whole download, so the rows
                         ' after this one are neither saved nor marked.
+                        If oraCon.State = ConnectionState.Open Then oraCon.Close()
                         Return
                     End Try
                 End If
@@ -353,6 +360,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
 
         Catch ex As Exception
             Call ErrLog2(Sql, True)
+            If oraCon.State = ConnectionState.Open Then oraCon.Close()
             Return
         End Try
 
@@ -409,6 +417,7 @@ PRIMARY KEY ( ol_ymd, ol_chauto, ol_chart, ol_yscode, ol_subcode, ol_dup )) "
                         Call ErrLog2(updateSql, True)
                         ' A failed update stops the loop here, so the rows after this one are left
                         ' unsaved and unmarked.
+                        If oraCon.State = ConnectionState.Open Then oraCon.Close()
                         Return
                     End Try
 
