@@ -278,6 +278,7 @@ ErrLine:
             End Using
         Catch ex As Exception
             ErrLog2(sSQL, True)
+            sqlConn.Close()
             Exit Sub
         End Try
 
@@ -334,6 +335,7 @@ ErrLine:
                         End Using
                     Catch ex As Exception
                         ErrLog2(updateSQL, True)
+                        sqlConn.Close()
                         ' A failed update stops the loop. Rows before it stay saved and marked,
                         ' and the remaining rows are not processed.
                         Exit Sub
@@ -367,6 +369,7 @@ ErrLine:
         sSQL = sSQL & " WHERE cucd = @cucd "
         sSQL = sSQL & " AND wdat = @wdat "
         dt = New DataTable
+        Try
         Using cmd As New SqlCommand(sSQL, sqlConn)
             cmd.Parameters.AddWithValue("@cucd", If(uSite, ""))
             cmd.Parameters.AddWithValue("@wdat", If(Ymd, ""))
@@ -374,6 +377,10 @@ ErrLine:
                 adapter.Fill(dt)
             End Using
         End Using
+        Catch
+            sqlConn.Close()
+            Throw
+        End Try
 
         If dt.Rows.Count > 0 Then
             For Each row As DataRow In dt.Rows
