@@ -289,14 +289,18 @@ Partial Public Class FrmOutLabUpLoad
                     If Trim(oldYmd) <> Trim(gKey.Ymd) Then
                         .Cells(X, .Columns("처방일자").Index).Value = Trim(gKey.Ymd)
                         oldYmd = Trim(gKey.Ymd)
+                    Else
+                        .Cells(X, .Columns("처방일자").Index).Value = ""
                     End If
                     ' Sent orders show a checked 완 and lose the S checkbox; unsent ones lose 완 and
                     ' start with S checked.
                     If Trim(saveChk) = "1" Then
+                        .Cells(X, .Columns("완").Index).CellType = Nothing
                         .Cells(X, .Columns("완").Index).Value = True
                         .Cells(X, .Columns("S").Index).CellType = New FarPoint.Win.Spread.CellType.EmptyCellType
                     Else
                         .Cells(X, .Columns("완").Index).CellType = New FarPoint.Win.Spread.CellType.EmptyCellType
+                        .Cells(X, .Columns("S").Index).CellType = Nothing
                         .Cells(X, .Columns("S").Index).Value = True
                     End If
 
