@@ -150,7 +150,7 @@ Partial Public Class FrmOutLabUpLoad
                             bclRec.WardNumber = BizRec(nOrder).bllR.WardNumber
                             bclRec.OrderNumber = BizRec(nOrder).bllR.OrderNumber
                             bclRec.ocsCode = sCode
-                            bclRec.socsCode = sCode
+                            bclRec.socsCode = If(sSCode = "", sCode, sSCode)
                             bclRec.ocsName = sOcsName
                             bclRec.bzCode = BzCode
                             bclRec.sbzCode = sBzCode
@@ -255,7 +255,7 @@ Partial Public Class FrmOutLabUpLoad
 
         sYoyangKiho = ServerSetupRead(sSaupNo, "001")
 
-        If FormActing("FrmOutLabMapping") = True Then frm.Dispose()
+        If FormActing("FrmOutLabMapping") = True Then frm.Dispose() : Exit Sub
         frm.Saup = sSaupNo
         frm.sutakKiho = sSutakKiho
         frm.sutakMyung = sSutakMyung
@@ -281,8 +281,8 @@ Partial Public Class FrmOutLabUpLoad
             nCol = .ActiveColumnIndex
             brange = .GetSelection(Nothing)
 
-            ' Applies the check state to each row of the selection, counting from the active row.
-            For nRow = mRow To mRow + brange.RowCount - 1
+            ' Applies the check state to each row of the selection, counting from its top row.
+            For nRow = brange.Row To brange.Row + brange.RowCount - 1
                 If .Columns(2).CellType.ToString() = "CheckBoxCellType" Then
                     Call oneSendCheck(nRow, nChecked)
                 End If
