@@ -77,14 +77,15 @@ Partial Public Class FrmOutLabUpLoad
                 .Cells(row, .Columns("검사번호").Index).Value = If(ch.durnumber <> "", ch.durnumber, Strings.Left(gkey.Ymd, 6) & vbFormat(gkey.gdAuto, "0000000"))
             End If
 
+            .Cells(row, .Columns("사업").Index).Value = gkey.Saup
+            .Cells(row, .Columns("요양기호").Index).Value = WKSREC.Item(gkey.Saup).Yoyangno
+            .Cells(row, .Columns("병원이름").Index).Value = WKSREC.Item(gkey.Saup).SangHo
             If YKihoUtils.Is병리과(yoyangkiho) Then
                 Dim kiho As String = ""
                 Dim hosName As String = ""
-                If Trim(svSaup) <> Trim(gkey.Saup) Then
-                    kiho = setupRead(gkey.Saup, "001")
-                    hosName = setupRead(gkey.Saup, "005")
-                    svSaup = Trim(gkey.Saup)
-                End If
+                kiho = setupRead(gkey.Saup, "001")
+                hosName = setupRead(gkey.Saup, "005")
+                svSaup = Trim(gkey.Saup)
                 .Cells(row, .Columns("사업").Index).Value = gkey.Saup
                 .Cells(row, .Columns("요양기호").Index).Value = kiho
                 .Cells(row, .Columns("병원이름").Index).Value = hosName
@@ -108,9 +109,6 @@ Partial Public Class FrmOutLabUpLoad
                 SutakKihoSeek(bbsKiho, kwamok, uptaiIm, addr, tel, kiho, ptName, gdGiho, addItem)
                 .Cells(row, .Columns("요양기호").Index).Value = kiho
             End If
-            .Cells(row, .Columns("사업").Index).Value = gkey.Saup
-            .Cells(row, .Columns("요양기호").Index).Value = WKSREC.Item(gkey.Saup).Yoyangno
-            .Cells(row, .Columns("병원이름").Index).Value = WKSREC.Item(gkey.Saup).SangHo
             .Cells(row, .Columns("진료실").Index).Value = gkey.Jinchal
             .Cells(row, .Columns("의사명").Index).Value = doctorNameSeek(gkey.Jinchal, gkey.Ymd)
             .Cells(row, .Columns("gdAuto").Index).Value = ch.gdauto
@@ -157,12 +155,11 @@ Partial Public Class FrmOutLabUpLoad
                         Try
                             If SeeGeneExist(msCon, sendLabInfo, uSite) = True Then
                                 If SeeGeneDelete(msCon, sendLabInfo, uSite) = True Then
-                                    SeeGeneInsert(msCon, sendLabInfo, uSite)
+                                    If SeeGeneInsert(msCon, sendLabInfo, uSite) = True Then result = True
                                 End If
                             Else
-                                SeeGeneInsert(msCon, sendLabInfo, uSite)
+                                If SeeGeneInsert(msCon, sendLabInfo, uSite) = True Then result = True
                             End If
-                            result = True
                         Catch ex As Exception
                             ErrLog2(sql + vbCrLf + ex.Message, False)
                         End Try
