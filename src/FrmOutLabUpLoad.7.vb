@@ -85,6 +85,9 @@ Partial Public Class FrmOutLabUpLoad
                             Catch ex As Exception
                                 ErrLog2(sSql, False)
                                 wunkyungUpLoad = False
+                                msCon.Close()
+                                msCon = Nothing
+                                Return False
                             End Try
                         End If
 
@@ -100,6 +103,8 @@ Partial Public Class FrmOutLabUpLoad
                             My_EXECUTE(myCon, sSql, WSREC.DBDir)
                         Catch ex As Exception
                             ErrLog2(sSql, True)
+                            If msCon.State = ConnectionState.Open Then msCon.Close()
+                            msCon = Nothing
                             Return False
                         End Try
                     End If
@@ -220,6 +225,9 @@ Partial Public Class FrmOutLabUpLoad
                             Catch ex As Exception
                                 ErrLog2(sSQL, False)
                                 yujinUpLoad = False
+                                msCon.Close()
+                                msCon = Nothing
+                                Return False
                             End Try
                         End If
 
@@ -235,6 +243,8 @@ Partial Public Class FrmOutLabUpLoad
                             My_EXECUTE(myCon, sSQL, WSREC.DBDir)
                         Catch ex As Exception
                             ErrLog2(sSQL, True)
+                            If msCon.State = ConnectionState.Open Then msCon.Close()
+                            msCon = Nothing
                             Return False
                         End Try
                     End If
@@ -320,9 +330,20 @@ Partial Public Class FrmOutLabUpLoad
                         bSelected = True
                         sLab = SpreadToType(CInt(i), True, True, True)
 
-                        smlExistCheck = SMLExist(msCon, uSite, sLab)
+                        Try
+                            smlExistCheck = SMLExist(msCon, uSite, sLab)
+                        Catch ex As Exception
+                            ErrLog2("삼광의료재단 조회중 오류==" + ex.Message, True)
+                            msCon.Close()
+                            msCon = Nothing
+                            Return False
+                        End Try
                         If smlExistCheck.ToUpper = "" Then
-                            SMLInsert(msCon, sLab, uSite)
+                            If SMLInsert(msCon, sLab, uSite) = False Then
+                                msCon.Close()
+                                msCon = Nothing
+                                Return False
+                            End If
                         ElseIf smlExistCheck.ToUpper = "S" Then
                             Try
                                 sSQL = " DELETE FROM SML_ORDER "
@@ -344,7 +365,11 @@ Partial Public Class FrmOutLabUpLoad
                                 msCon = Nothing
                                 Return False
                             End Try
-                            SMLInsert(msCon, sLab, uSite)
+                            If SMLInsert(msCon, sLab, uSite) = False Then
+                                msCon.Close()
+                                msCon = Nothing
+                                Return False
+                            End If
                         ElseIf smlExistCheck.ToUpper = "R" Then
                             MsgBox("이미 검체접수가 완료되었습니다." & vbLf & "삼광의료재단 담당자에게 연락하시기 바랍니다.")
                             msCon.Close()
