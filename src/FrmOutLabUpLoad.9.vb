@@ -225,6 +225,7 @@ Partial Public Class FrmOutLabUpLoad
                 sTabOutLab.SelectedTabIndex = 1
                 If _cont.OutLabSendSCL(FileDir, SearchDir, sWardID, sPath) = False Then
 
+                    buttonEnabled(True)
                     Exit Sub
 
                 End If
@@ -235,6 +236,7 @@ Partial Public Class FrmOutLabUpLoad
 
                 SendingEnd()
 
+                buttonEnabled(True)
                 Exit Sub
 
             End If
@@ -260,6 +262,7 @@ Partial Public Class FrmOutLabUpLoad
 
                         Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
 
+                        buttonEnabled(True)
                         Exit Sub
 
                     End If
@@ -300,6 +303,7 @@ Partial Public Class FrmOutLabUpLoad
                     Dim list = Me.GetSendLabList(True, False)
                     If list.Count = 0 Then
                         Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
+                        buttonEnabled(True)
                         Exit Sub
                     End If
 
@@ -346,6 +350,7 @@ Partial Public Class FrmOutLabUpLoad
                     Dim list = Me.GetSendLabList(True, False)
                     If list.Count = 0 Then
                         Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
+                        buttonEnabled(True)
                         Exit Sub
                     End If
 
@@ -365,6 +370,7 @@ Partial Public Class FrmOutLabUpLoad
                     Dim list = Me.GetSendLabList(True, True)
                     If list.Count = 0 Then
                         Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
+                        buttonEnabled(True)
                         Exit Sub
                     End If
 
@@ -425,6 +431,7 @@ Partial Public Class FrmOutLabUpLoad
                         Dim list = Me.GetSendLabList(True, False)
                         If list.Count = 0 Then
                             Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
+                            buttonEnabled(True)
                             Exit Sub
                         End If
 
@@ -522,6 +529,7 @@ Partial Public Class FrmOutLabUpLoad
 
                         If list.Count = 0 Then
                             Msg("전송할 항목이 없습니다.", MessageBoxButtons.OK, 1, "")
+                            buttonEnabled(True)
                             Exit Sub
                         End If
 
