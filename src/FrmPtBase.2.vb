@@ -194,7 +194,7 @@ Partial Public Class FrmPtBase
             Exit Sub
         End Try
 
-        Call baseClear(2)
+        Call baseClear(1)
 
         '기본코드 리스트 가져오기
         Call ListLoad()
@@ -236,6 +236,7 @@ Partial Public Class FrmPtBase
         mBase = Trim(Strings.Left(cmbBase1.Text, 10))
         ' With no category chosen, the method returns before any query.
         If Trim(mBase) = "" Then
+            sprBase.Sheets(1).RowCount = 0
             Exit Sub
         End If
 
@@ -254,6 +255,7 @@ Partial Public Class FrmPtBase
         End Try
 
         If Dt.Rows.Count = 0 Then
+            sprBase.Sheets(1).RowCount = 0
             Dt = Nothing
             Exit Sub
         End If
