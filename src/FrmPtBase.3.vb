@@ -330,6 +330,7 @@ Partial Public Class FrmPtBase
             End Try
             If tDs.Rows.Count = 0 Then
                 tDs = Nothing
+                sprBase.Sheets(2).RowCount = 0
                 Exit Sub
             End If
 
@@ -360,6 +361,8 @@ Partial Public Class FrmPtBase
             tDs = Nothing
             SS1.RowCount = i + 1
             SS1 = Nothing
+        Else
+            sprBase.Sheets(2).RowCount = 0
         End If
     End Sub
     ''' <summary>
