@@ -348,7 +348,7 @@ Public Class FrmPtCode
         With sprYsPtCode.ActiveSheet
             If .RowCount > 0 Then .RemoveRows(0, .RowCount)
             ' Rows are preallocated here and trimmed to the filled count at the end; the early
-            ' exits below return before that trim runs.
+            ' exits below clear them before returning.
             .RowCount = 99999
         End With
 
@@ -379,11 +379,13 @@ Public Class FrmPtCode
             dt = My_SELECT(myCon, mySQL, WSREC.DBDir)
         Catch ex As Exception
             Call ErrLog2(mySQL)
+            sprYsPtCode.ActiveSheet.RowCount = 0
             Exit Sub
         End Try
 
         If dt.Rows.Count = 0 Then
             dt = Nothing
+            sprYsPtCode.ActiveSheet.RowCount = 0
             Exit Sub
         End If
 
@@ -403,7 +405,7 @@ Public Class FrmPtCode
                 vYakgu = Trim(ROW.Item("ys_yakgu") & "")
 
                 If IsNumeric(ROW.Item("jk_bodanga") & "") Then
-                    vDanga = CSng(ROW.Item("jk_bodanga"))
+                    vDanga = CDbl(ROW.Item("jk_bodanga"))
                 Else
                     vDanga = 0
                 End If
@@ -595,7 +597,7 @@ Public Class FrmPtCode
 
     Private Sub txtTerm_TextChanged(sender As Object, e As EventArgs) Handles txtTerm.TextChanged
         '   문자열이면 BS
-        If Not IsNumeric(txtTerm.Text) Then
+        If txtTerm.Text <> "" AndAlso Not IsNumeric(txtTerm.Text) Then
             ' This removes one character before the caret, so it relies on the non-numeric
             ' character having just been typed there.
             SendKeys.Send("{BS}")
@@ -695,7 +697,7 @@ Public Class FrmPtCode
                     If .RowCount = 0 Then Exit Sub
 
                     Dim vCode As String = Trim(.GetText(0, 0))
-                    If Trim(vCode) <> "" Then Call ptCodeLoad(vIndex, vCode)
+                    Call ptCodeLoad(vIndex, vCode)
                 End With
 
         End Select
