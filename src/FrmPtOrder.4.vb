@@ -170,7 +170,7 @@ Partial Public Class FrmPtOrder
 				' Dashes are removed so the shown date compares with the yyyyMMdd form.
 				tmpYmd = Replace(.GetText(Row, 3), "-", "")
 				tmpCode = Trim(.GetText(Row, 5))
-				If UCase(sCode) = UCase(tmpCode) And Trim(Ymd) = Trim(tmpYmd) Then
+				If .Rows(Row).Visible And UCase(sCode) = UCase(tmpCode) And Trim(Ymd) = Trim(tmpYmd) Then
 					Return True
 				End If
 			Next
@@ -185,7 +185,7 @@ Partial Public Class FrmPtOrder
 		Dim i As Integer, temp As Integer
 		With sprSeek.Sheets(Index)
 			For i = sRow + 1 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
-				temp = 0
+				temp = -1
 				If IsNumeric(.GetText(i, 3)) Then temp = CLng(.GetText(i, 3))
 				If temp = sRow Then
 					.Rows(i).Visible = nVisible
