@@ -91,6 +91,7 @@ Partial Public Class FrmPtOrderList
             If FormActing("FrmPtScheduleBatch", True) = False Then
                 Dim frmsc As New FrmPtScheduleBatch
                 frmsc.ShowDialog()
+                frmsc.Dispose()
             End If
         End If
 
@@ -420,7 +421,7 @@ Partial Public Class FrmPtOrderList
         ' The room is looked up for the selected date only for inpatients. Outpatients get an
         ' empty lookup code.
         strBsCode = If(tioR.Weibgu = "1", CodeUtility.GetBsCode(tioR.Chart, sDate, ""), "")
-        If tioR.bsCode <> "" Then txtByungsil.Text = Format(Val(Microsoft.VisualBasic.Left(strBsCode, 7)), "000동 0000호")
+        If strBsCode <> "" Then txtByungsil.Text = Format(Val(Microsoft.VisualBasic.Left(strBsCode, 7)), "000동 0000호")
 
         Chart = tioR.Chart
         dResidenYmd = sDate
