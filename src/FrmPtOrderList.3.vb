@@ -13,7 +13,7 @@ Partial Public Class FrmPtOrderList
         Dim JyTemp As String
         Dim chamgo As String = ""
 
-        ' Any error jumps to L0 and leaves txtDayjung as it was, with no message.
+        ' Any error jumps to L0, which clears txtDayjung and logs the error.
         On Error GoTo L0
 
         Dim Ymd As String = Format(dtpYmd.Value, "yyyyMMdd")
@@ -80,8 +80,11 @@ Partial Public Class FrmPtOrderList
             txtDayjung.Text = chamgo
         End If
         rs = Nothing
+        Exit Sub
 
 L0:
+        txtDayjung.Text = ""
+        ErrLog2(Err.Description, True)
     End Sub
 
     Private Sub SpecailJungsangLoad(ByVal tioR As InstrOrderRecord)
