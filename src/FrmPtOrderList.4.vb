@@ -195,10 +195,11 @@ AND ps_dc <> '1' "
             If IsBlocked_Spread(sprOrderList, 디폴트Cols.Chk) Then
                 For vRow = 0 To .RowCount - 1
                     If .IsSelected(vRow, .ActiveColumnIndex) Then
+                        vScno = 0
                         If IsNumeric(.GetText(vRow, 디폴트Cols.ptschedule_Scno)) Then
                             vScno = Convert.ToDouble(CDec(.GetText(vRow, 디폴트Cols.ptschedule_Scno)))
                         End If
-                        Call ptScheduleDelete(vScno, vMsg, False)
+                        If vScno <> 0 Then Call ptScheduleDelete(vScno, vMsg, False)
                     End If
                 Next
             Else
@@ -263,10 +264,11 @@ AND ps_dc <> '1' "
                 ' on column 0.
                 For vRow1 As Integer = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
                     If .IsSelected(vRow1, 0) Then
+                        vScno = 0
                         If IsNumeric(.GetText(vRow1, 스케줄Cols.Scno)) Then
                             vScno = Convert.ToDouble(CDec(.GetText(vRow1, 스케줄Cols.Scno)))
                         End If
-                        Call ptScheduleDelete(vScno, vMsg, False)
+                        If vScno <> 0 Then Call ptScheduleDelete(vScno, vMsg, False)
                     End If
                 Next
             Else
@@ -308,6 +310,7 @@ AND ps_dc <> '1' "
         ' The form is refreshed through the btnCancel handler only when the dialog reports that
         ' something was cancelled.
         If frm.CancelChk Then btnCancel.PerformClick()
+        frm.Dispose()
     End Sub
 
 
