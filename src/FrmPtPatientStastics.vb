@@ -171,6 +171,7 @@ Public Class FrmPtPatientStastics
         Dim bOk As Boolean
 
         With sprSchedule.ActiveSheet
+            .Columns(4).Visible = False
             For i = 1 To 30
                 .ColumnHeader.Cells(0, i + 4).Value = CStr(i) & "월"
                 .Columns(i + 4).Width = 60
