@@ -35,7 +35,7 @@ Partial Public Class FrmPtProgress
                         If Trim(aa2) = "" Then
                             ' If the box then holds anything other than the note's plain text, the
                             ' plain text is used instead.
-                            txtProgress.Text = strChartY
+                            txtProgress.Rtf = strChartY
                             If Trim(txtProgress.Text) <> Trim(strChartX) Then
                                 txtProgress.Text = strChartX
                             End If
