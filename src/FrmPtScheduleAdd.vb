@@ -565,6 +565,7 @@ Public Class FrmPtScheduleAdd
             If tYmd <> "" And sTime <> "" And eTime <> "" Then
                 ' 입력된 날짜가 종료일보다 크면 종료
                 If tYmd > iolR.Lymd Then
+                    .Cells(Row, Col).Value = False
                     Exit Sub
                 End If
 
@@ -600,6 +601,7 @@ Public Class FrmPtScheduleAdd
                     If scheduleDuplicateSeek(tYmd, sTime, eTime, tempTimes, "4", CenterInfo.Center, iolR.Base, iolR.baseEtc, CenterInfo.OPERATOR_, iolR.exBaseEtc, False, 0) = True Then
                         Msg(iolR.etcName + "은(는) 동일시간에 다른치료를 중복으로 등록할 수 없는 항목입니다.!!" + tempTimes, MessageBoxButtons.OK, 1, "")
                         .Cells(Row, Col).Value = False
+                        Exit Sub
                     End If
                 End If
 
@@ -693,6 +695,9 @@ Public Class FrmPtScheduleAdd
     ''' </summary>
     Private Sub CheckSeek(idx As Integer, bool As Boolean)
         With spr.Sheets(0)
+            ' A disabled slot row has its first cell locked by TimeSetting and takes no ticks.
+            If bool AndAlso .Cells(.ActiveRowIndex, 0).Locked Then Exit Sub
+
             For i As Integer = 0 To .ColumnCount - 1 Step 5
                 Dim gh As Color = .ColumnHeader.Cells(0, i).ForeColor
 
