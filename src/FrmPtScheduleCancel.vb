@@ -124,6 +124,7 @@ Public Class FrmPtScheduleCancel
         ' end.
         Dim Err_Rtn As String = ""
         Dim PtSchedule As PtScheduleRecord
+        Dim CancelDone As Boolean = False
 
         Call ControlsEnabled(False)
 
@@ -139,6 +140,7 @@ Public Class FrmPtScheduleCancel
                             ' This is never reset, so it stays True once any cancel has succeeded
                             ' while the form is open.
                             CancelChk = True
+                            CancelDone = True
                         End If
 
                         ' Progress is based on the row position among all rows, not just the
@@ -150,8 +152,12 @@ Public Class FrmPtScheduleCancel
             Next i
         End With
 
-        If CancelChk = False Then
+        If CancelDone = False Then
             Call ControlsEnabled(True)
+
+            If Trim(Err_Rtn) <> "" Then
+                Call Msg(Err_Rtn, MessageBoxButtons.OK, 1, "")
+            End If
 
             Call Msg("취소된 데이터가 없습니다.", MessageBoxButtons.OK, 1, "")
         Else
@@ -208,9 +214,9 @@ Public Class FrmPtScheduleCancel
             SQL = SQL & " WHERE ps_auto = " & psR.Auto & " "
 
             Call My_EXECUTE(myCon, SQL, WSREC.DBDir)
-        End If
 
-        ptScheduleDelete = True
+            ptScheduleDelete = True
+        End If
 
     End Function
 
