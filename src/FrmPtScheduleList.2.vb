@@ -219,7 +219,7 @@ Partial Public Class FrmPtScheduleList
 
             strSQL = strSQL & " AND ps_dc <> '1' "
 
-            strSQL = strSQL & " ORDER BY ps_ymd ASC, ps_stime ASC, ps_etime ASC, ps_chart ASC, ps_ioauto ASC "
+            strSQL = strSQL & " ORDER BY pschk ASC "
 
             dt = My_SELECT(myCon, strSQL, WSREC.DBDir)
 
