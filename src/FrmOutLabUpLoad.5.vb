@@ -571,6 +571,7 @@ EndPoint:
                                             sSendDate & "", Trim(sLab.Ymd) & sLab.chAuto)
                             Catch ex As Exception
                                 ErrLog2(SQL, True)
+                                If Scon.State = ConnectionState.Open Then Scon.Close()
                                 sinwonUpLoad = False : Exit Function
                             End Try
                         End If
@@ -591,6 +592,7 @@ EndPoint:
                             My_EXECUTE(myCon, SQL, WSREC.DBDir)
                         Catch ex As Exception
                             ErrLog2(SQL, True)
+                            If Scon.State = ConnectionState.Open Then Scon.Close()
                             sinwonUpLoad = False : Exit Function
                         End Try
                     End If
