@@ -41,7 +41,7 @@ Partial Public Class frmhEMRChimGu
 
             ' The temp table name carries the computer name, so each workstation stages its print
             ' rows separately.
-            Dim ChgdPath = "chprtchimgu" & My.Computer.Name
+            Dim ChgdPath = "chprtchimgu" & My.Computer.Name.Replace("-", "_")
 
             If modEMRChimGu.cgTempInsert(chiGuList, ChgdPath, True) Then
                 Dim PrintOption(0) As modEMRChimGu.chPrintOptionRecord
