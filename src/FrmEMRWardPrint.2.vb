@@ -294,7 +294,7 @@ Partial Public Class FrmEMRWardPrint
         msgStr = ""
         ' The temp table name carries the computer name, so each workstation fills its own table;
         ' a failed insert stops before anything prints.
-        tableName = "chprt" & My.Computer.Name
+        tableName = "chprt" & My.Computer.Name.Replace("-", "_")
         If Not TempInsert(yakgukList, tableName, True) Then Exit Sub
 
         '원내 조제 사인
