@@ -2,7 +2,7 @@ Imports cspModCommon
 
 Public Class clsBangSave
     Private gKey As GdStruct
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
     Friend Sub New(ByVal gKey As GdStruct)
         Me.gKey = gKey
     End Sub
