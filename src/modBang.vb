@@ -58,7 +58,7 @@ Module modBang
         Dim EXTENSION10 As String
     End Structure
 
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
     Friend Sub PacsCancelPACSPLUS(AccessNumber As String, Chart As String)
         '------------------------------------------ PACSPLUS
         Dim rs As DataTable = Nothing
