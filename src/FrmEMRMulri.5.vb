@@ -39,12 +39,10 @@ Partial Public Class FrmEMRMulri
 
         pl_ysCodeBf = ""
 
-        ' TableChk receives Ymd as passed, which may still be blank, because the date-picker
-        ' fallback comes after this call.
-        Call TableChk(Ymd)
 		If Trim(Ymd) = "" Then
 			Call JupYmd(Me.dtpTDBDate, Ymd)
 		End If
+        Call TableChk(Ymd)
 
 		If Trim(Chart) = "" Then Chart = Me.txtChartNum.Text
 
