@@ -95,11 +95,11 @@ Partial Public Class FrmEMRMulri
 
         sprhis.Sheets(2).RowCount = 0
 
-        Call TableChk(Ymd)
-
         If Ymd = "" Then
             Call JupYmd(dtpTDBDate, Ymd)
         End If
+
+        Call TableChk(Ymd)
         If Chart = "" Then Chart = txtChartNum.Text
 
         lblJumin.Text = "(" & Format(Val(CurrentRecord.birthDay), "0000-00-00") & ")"
