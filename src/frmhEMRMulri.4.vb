@@ -17,8 +17,8 @@ Partial Public Class frmhEMRMulri
         Dim SQL As String
         Dim i As Integer
 
-        TableChk(Ymd)
         If Trim(Ymd) = "" Then modEMRGallevel.JupYmd(dtpTDBDate, Ymd)
+        TableChk(Ymd)
         If Trim(Chart) = "" Then Chart = txtChartNum.Text
 
         If Trim(CurrentRecord.birthDay) <> "" Then
@@ -216,8 +216,8 @@ Partial Public Class frmhEMRMulri
         Dim Dump1 As Double
         Dim ojintem As String = ""
 
-        TableChk(Ymd)
         If Trim(Ymd) = "" Then modEMRGallevel.JupYmd(dtpTDBDate, Ymd)
+        TableChk(Ymd)
         If Trim(Chart) = "" Then Chart = txtChartNum.Text
 
         If Trim(CurrentRecord.birthDay) <> "" Then
