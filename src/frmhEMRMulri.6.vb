@@ -393,9 +393,9 @@ NoInsert:
         Dim ChQuery As String
         Dim ChRs As DataTable = Nothing
 
-        TableChk(Ymd)
-
         If Ymd = "" Then Call JupYmd(dtpTDBDate, Ymd)
+
+        TableChk(Ymd)
         If Chart = "" Then Chart = CType(txtChartNum, TextBox).Text
 
         If Trim(CurrentRecord.birthDay) <> "" Then
