@@ -15,11 +15,9 @@ Partial Public Class frmhEMRGumsa
         Dim Sql As String
         Dim Rs As DataTable = Nothing
 
-        ' This runs before Ymd is defaulted below, so it receives Ymd exactly as the caller passed
-        ' it.
-        hTableChk(Ymd)
-
         If Trim(Ymd) = "" Then Call JupYmd(dtpTDBDate, Ymd)
+
+        hTableChk(Ymd)
 
         If Trim(txtChartNum.Text) = "" Then Exit Sub  ' 챠트번호가 없는 경우
 
