@@ -163,7 +163,7 @@ Partial Public Class frmhEMRTangJe
         End If
 
         GdState.Jinchal = Format(Val(Strings.Left(cmbJinchal.Text, 2)), "00")
-        If Trim(GdState.Jinchal) = "" Then
+        If Trim(Strings.Left(cmbJinchal.Text, 2)) = "" Then
             Msg("진료실을 확인하세요.!!!", MessageBoxButtons.OK, 1, "")
             cmbJinchal.Focus()
             Return False
