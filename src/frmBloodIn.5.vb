@@ -82,7 +82,7 @@ Partial Public Class FrmBloodIn
             txtTsDd.Text = modEMRLab.vbFormat(strDay, "00")
             ' A day is checked only once a month of 1-12 is present. Otherwise it is formatted and
             ' accepted as it is.
-            If CInt(strTsMm) < 1 Or CInt(strTsMm) > 12 Then Exit Sub
+            If Not IsNumeric(strTsMm) OrElse (CInt(strTsMm) < 1 Or CInt(strTsMm) > 12) Then Exit Sub
             ' The upper bound for the day comes from modCommon.NalsuGaesan2 for the entered year
             ' and month, so the year and month boxes must be numeric first.
             strLastDay = modCommon.NalsuGaesan2(CInt(strTsYy), CInt(strTsMm))
@@ -213,7 +213,7 @@ Partial Public Class FrmBloodIn
             txtValDd.Text = modEMRLab.vbFormat(strDay, "00")
             ' The same rule as the transfusion day: without a valid month there is no upper bound
             ' to check against.
-            If CInt(strValMm) < 1 Or CInt(strValMm) > 12 Then Exit Sub
+            If Not IsNumeric(strValMm) OrElse (CInt(strValMm) < 1 Or CInt(strValMm) > 12) Then Exit Sub
             strLastDay = modCommon.NalsuGaesan2(CInt(strValYy), CInt(strValMm))
             If CInt(strDay) < 1 Or CInt(strDay) > CInt(strLastDay) Then txtValDd.Focus()
         End If
