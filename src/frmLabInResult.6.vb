@@ -62,9 +62,9 @@ Partial Public Class frmLabInResult
         Dim sValues As String = ""
         Dim sType As String = ""
 
-        ' Row 0 is treated as "no filtration rate row", so nothing is calculated or saved then.
+        ' A return of 0 means "no filtration rate row" unless row 0 itself carries the flag.
         iRow = CInt(calculateRowSeek(sValues, sType))
-        If iRow <> 0 Then
+        If iRow <> 0 OrElse CBool(sprInResult.ActiveSheet.CellX(0, "사구체여과율계산").Value) Then
             ' When saving, a result that is already numeric is kept. The rate is recalculated only
             ' when it is not being saved or the stored result is not a number.
             If Not onSave OrElse Not IsNumeric(sValues) Then
