@@ -389,9 +389,9 @@ Partial Public Class FrmGumsaCode
                 If Trim(gsCode) = "" Then
                     .Cells(i, 1).Value = gsSubMyung
                 Else
-                    ' The name is padded to 80 characters before the comma-joined keys, e.g.
-                    ' "WBC", "01", "CBC", 1, "S" gives "WBC" plus 77 spaces then ",01,CBC,1,S".
-                    .Cells(i, 1).Value = LSet(gsSubMyung, 80) & "," & gsSubcode & "," & gsCode & "," & CStr(gsDup) & "," & gsSampleType
+                    ' The name is padded to 60 characters before the comma-joined keys, e.g.
+                    ' "WBC", "01", "CBC", 1, "S" gives "WBC" plus 57 spaces then ",01,CBC,1,S".
+                    .Cells(i, 1).Value = LSet(gsSubMyung, 60) & "," & gsSubcode & "," & gsCode & "," & CStr(gsDup) & "," & gsSampleType
                 End If
 
                 .Cells(i, 2).Value = gsMainGrp
