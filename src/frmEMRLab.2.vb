@@ -389,7 +389,7 @@ Partial Public Class FrmEMRLab
             SQL = SQL & " AND MID(la_key, 21, 8) = '" & LKey.Ymd & "' "
             SQL = SQL & " AND la_etc4 <> '1' "
             SQL = SQL & " AND la_dc <> '1' "
-            SQL = SQL & " ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
+            SQL = SQL & " ORDER BY la_barno ASC "
             DT = My_SELECT(myCon, SQL, WSREC.DBDir)
             If DT.Rows.Count > 0 Then
                 For Each r As DataRow In DT.Rows
