@@ -204,7 +204,7 @@ tagNEXT:
         SQL = SQL & " AND MID(la_key, 21, 8) = '" & LKey.Ymd & "' "
         SQL = SQL & " AND la_etc4 <> '1' "
         SQL = SQL & " AND la_dc <> '1' "
-        SQL = SQL & " ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
+        SQL = SQL & " ORDER BY la_barno ASC "
         '2019-06-11
         dt = My_SELECT(myCon, SQL, WSREC.DBDir)
         If dt.Rows.Count > 0 Then
