@@ -97,6 +97,7 @@ Partial Public Class frmGallevelResult
         ' Cleared first so kinds from the previously chosen lab never remain. For "00" the list
         ' stays empty and no query runs.
         cmbLabKind.Properties.Items.Clear()
+        _cmbLabKindList = New List(Of String)()
         If com_Labs.SelectedValue <> "00" Then
             ' Each item value is gs_code and gs_subcode joined by a comma, ordered by code and
             ' then gs_dup.
