@@ -474,11 +474,6 @@ Partial Public Class frmGallevelResult
     End Function
 
     Public Sub cmbLabKind_EditValueChanged(sender As Object, e As EventArgs) Handles cmbLabKind.EditValueChanged
-
-    End Sub
-
-    Private Sub cmbLabKind_EditValueChanging(sender As Object, e As ChangingEventArgs) Handles cmbLabKind.EditValueChanging
-        ' This stores the checked values from before the change.
         _cmbLabKindList = cmbLabKind.GetValues()
     End Sub
 
