@@ -521,8 +521,8 @@ Public Class FrmPtScheduleStastics
 
                 .Header = fontStr + footerStr
                 .PrintType = FarPoint.Win.Spread.PrintType.All
-                sprSchedule.PrintSheet(0)
                 If prtDialog = True Then .ShowPrintDialog = True
+                sprSchedule.PrintSheet(0)
             End With
         End With
 
