@@ -324,10 +324,10 @@ Partial Public Class FrmPtPatientSchedule
             Dim strFooter As String = "/l" & yFONT & "/f2출력일자 : " & Fid + "/c해당월 : " & Yymm + "        차트번호 : " + Chrt + "         수진자명 : " + sname + "         성/나이 : " + SEX + "         병실 : " + Format(bsCD, "000/0000/00") + "/rPage: /p///pc/n "
             objPrint.Header = strHeader + strFooter
             objPrint.PrintType = PrintType.All
-            sprSchedule.PrintSheet(0)
             If prtDialog Then
                 objPrint.ShowPrintDialog = True
             End If
+            sprSchedule.PrintSheet(0)
             objPrint = Nothing
         End If
     End Sub
