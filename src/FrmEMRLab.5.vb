@@ -102,6 +102,7 @@ Partial Public Class FrmEMRLab
             ' StandardPrintController prints without the status dialog that PrintDocument shows by
             ' default.
             PrintDoc.PrintController = New StandardPrintController
+            If Trim(tmpDento) <> "" Then PrintDoc.PrinterSettings.PrinterName = Trim(tmpDento)
             ' An unrecognised layout code leaves without printing anything.
             Select Case UCase(tmpCase)
                 Case "4"
