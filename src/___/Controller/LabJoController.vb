@@ -188,8 +188,8 @@ SELECT 1 FROM {gdTbl}" & GetGdWhereQuery(search)
     Public Sub SpreadTopChange_ScrollDown(e As TopChangeEventArgs)
         Dim bottomRow = view.sprList.GetViewportBottomRow(0)
 
-        ' The next page is appended once the viewport bottom reaches the row count.
-        If Sv.RowCount = bottomRow Then
+        ' The next page is appended once the viewport bottom reaches the last row.
+        If Sv.RowCount - 1 = bottomRow Then
             ListLoad(Nothing, True)
         End If
     End Sub
