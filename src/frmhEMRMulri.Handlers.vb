@@ -24,7 +24,6 @@ Partial Public Class frmhEMRMulri
 
         Dim allDone = True
         Dim chDone As New Dictionary(Of Long, Boolean)
-        Dim today = Format(Date.Now, "yyyyMMdd")
         With HistorySpread.Sheets(0)
             For row = 0 To .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
                 If Not IsNumeric(.GetText(row, 16)) OrElse CDbl(.GetText(row, 16)) = 0 Then Continue For
@@ -37,7 +36,7 @@ Partial Public Class frmhEMRMulri
                 Dim plAuto = CDbl(.GetText(row, 16))
                 DpExecute(myCon, " UPDATE hptlist SET pl_chk = @chk, pl_stime = @stime, pl_etime = @etime, pl_opuser = @user, " &
                           " pl_opdate = DATE_FORMAT(now(),'%Y%m%d%H%i%s') WHERE pl_auto = @auto ",
-                          New With {.chk = If(done, "1", "0"), .stime = If(sTime = "", "", today & sTime), .etime = If(eTime = "", "", today & eTime),
+                          New With {.chk = If(done, "1", "0"), .stime = If(sTime = "", "", ymd & sTime), .etime = If(eTime = "", "", ymd & eTime),
                                     .user = hmUsrR.ID, .auto = plAuto}, WSREC.DBDir)
                 If IsNumeric(.GetText(row, 12)) Then
                     Dim chAuto = CLng(.GetText(row, 12))
