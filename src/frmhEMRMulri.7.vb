@@ -88,7 +88,7 @@ Partial Public Class frmhEMRMulri
                     SQL = SQL & " ORDER BY  ch_dup1  asc , " & _
                                 " ch_dup  asc "
                     Dim ChXMy As DataTable = My_SELECT(myCon, SQL, WSREC.DBDir)
-                    If ChXMy.Rows.Count = 0 Then Exit Sub
+                    If ChXMy.Rows.Count = 0 Then Continue For
 
                     ' Starts with a value no visit date can equal, so the first detail row always
                     ' shows its date columns. Later rows of the same visit leave them blank, which
