@@ -94,6 +94,22 @@ Public Class CareJobs
         End Try
     End Sub
 
+    ' ShowEndo: 대기자 삭제 on a day with no one waiting asks the user to choose a patient first.
+    <Fact>
+    Public Sub ShowEndoDeleteWithNoOneWaitingAsksForAPatient()
+        Dim count = -1
+        Dim run = OnScreen(Sub()
+                               Plugin().ShowEndo(User())
+                               Dim frm = Open("frmEndo")
+                               frm.GetType().GetProperty("JupsuDate").SetValue(frm, New Date(1999, 2, 10))
+                               Click(frm, "btnRefreash")
+                               count = Part(Of SheetView)(frm, "Sv").RowCount
+                               Click(frm, "예약삭제Spr")
+                           End Sub, DialogResult.No)
+        Assert.Equal(0, count)
+        Assert.Contains("환자를 선택하시고 삭제하여 주십시요.", run.Messages)
+    End Sub
+
     ' Besik: the day's meal orders show on opening (on the sheets the user sees, a 9-character bed code as 301-0001-01); a meal
     ' check is saved and printed.
     <Fact>

@@ -139,6 +139,56 @@ Public Class OutLabJobs
         End Try
     End Sub
 
+    ' 체크취소 on a block the user dragged upward (the active row at its bottom) unticks the rows of the block, so 전송 sends
+    ' only the order below it.
+    <Fact>
+    Public Sub OutLabUpLoadUnticksTheBlockDraggedUpward()
+        MonthTables()
+        Dim lab = NewLab()
+        Dim a = NewChart()
+        Try
+            Dim g = Visit(a, "최위탁")
+            Dim ch = {Order(lab, a, g, "OL1"), Order(lab, a, g, "OL2"), Order(lab, a, g, "OL3")}
+            OnScreen(Sub()
+                         Plugin().OutLabUpLoad(WSREC, myCon, User())
+                         Dim f = Screen("FrmOutLabUpLoad")
+                         Choose(f, lab, "dtpYmd", "dtpSymd", "dtpEymd")
+                         Ctl(Of Button)(f, "cmdSearch").PerformClick()
+                         Dim sheet = Ctl(Of FarPoint.Win.Spread.FpSpread)(f, "sprOutLab").ActiveSheet
+                         sheet.SetActiveCell(1, 3)
+                         sheet.AddSelection(0, 3, 2, 1)
+                         Dim item = f.GetType().GetProperty("mnuCheckCancel", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(f)
+                         item.GetType().GetMethod("DoClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(item, Nothing)
+                         Ctl(Of Button)(f, "cmdUpload").PerformClick()
+                     End Sub)
+            Assert.Equal({ch(2).ToString()}, Rows("SELECT ol_no FROM outlablist WHERE ol_chart = @p0", a).Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()))
+        Finally
+            Delete(lab, a)
+        End Try
+    End Sub
+
+    ' 전송 with no order ticked for a lab sent through its own list (NTL, send type 1) says there is nothing to send and leaves
+    ' the screen's buttons usable.
+    <Fact>
+    Public Sub OutLabUpLoadWithNothingToSendKeepsItsButtons()
+        Dim lab = "L" & Right(NewChart(), 6)
+        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41338995', '1', 'id', 'pw')", lab)
+        Try
+            Dim enabled = False
+            Dim run = OnScreen(Sub()
+                                   Plugin().OutLabUpLoad(WSREC, myCon, User())
+                                   Dim f = Screen("FrmOutLabUpLoad")
+                                   Choose(f, lab, "dtpYmd")
+                                   Ctl(Of Button)(f, "cmdUpload").PerformClick()
+                                   enabled = Ctl(Of Button)(f, "cmdUpload").Enabled
+                               End Sub)
+            Assert.Contains("전송할 항목이 없습니다.", run.Messages)
+            Assert.True(enabled)
+        Finally
+            Exec("DELETE FROM dp WHERE dp_code = @p0", lab)
+        End Try
+    End Sub
+
     ' The lab has put its results into the rows it got (update_check '3' with result_date); 조회 lists them and 저장 saves
     ' each into the order's la row and marks the row taken ('4'). A row the lab has not finished ('1') is neither listed
     ' nor saved.
