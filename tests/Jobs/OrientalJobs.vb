@@ -333,6 +333,82 @@ Public Class OrientalJobs
             DeletePatient(chart)
         End Try
     End Sub
+    ' With the custom medicine envelope on, an envelope layout line without a font size is left out: the slip still
+    ' prints and the drugs are dispensed.
+    <Fact>
+    Public Sub YakGukPrintsTheEnvelopeWhenALayoutLineHasNoSize()
+        Start()
+        Dim chart = NewChart(), saved = WSREC, before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "봉투환자", False, "2", "01")("01")
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TY01', '시험정', '0', '03', '0301')")
+            Exec("INSERT INTO baselist (bl_gubun, bl_etc1, bl_etc2, bl_etc5) VALUES ('CustomYakBongTuPrint', @p0, '0', '5')", "{수진자명},10,20,12" & Environment.NewLine & "{차트번호},10,40")
+            WSREC.YakukPrt = "Y" : WSREC.YakukPrint_InForm = "5"
+            Dim start = Date.Now
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("DrugListForm")
+                         Field(f, "chkYakBongTuUse").Checked = True : Field(f, "chkYBTInPrint").Checked = True : Field(f, "txtYakBongTuPrint").Text = "PDF"
+                         PickFromQueue(f, chart)
+                         Dim sv = CType(Field(f, "sprOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If sv.Cells(r, 1).Tag IsNot Nothing Then sv.Cells(r, 1).Value = True
+                         Next
+                         Click(f, "btnPrint")
+                         For i = 1 To 20
+                             Application.DoEvents()
+                             Threading.Thread.Sleep(50)
+                         Next
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.NotEmpty(PrintedText(start, "처방전", chart, "TY01"))
+        Finally
+            WSREC = saved
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM baselist WHERE bl_gubun = 'CustomYakBongTuPrint'")
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            DeletePatient(chart)
+        End Try
+    End Sub
+    ' The pharmacy history's stock sheet (재고현황) counts a psychotropic drug's dispensing as used; its
+    ' cancelled-and-discarded lines in the period add nothing back.
+    <Fact>
+    Public Sub YakGukHistoryStockCountsUsageApartFromDiscards()
+        Start()
+        Dim chart = NewChart(), phamsub = "phamsub" & Left(Today, 4), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        TableCreate(myCon, "pham", WSREC.DBDir, phamsub)
+        Dim ph = Exec("INSERT INTO pham (pham_jojeymd, pham_symd, pham_eymd, pham_num) VALUES (@p0, @p0, @p0, 1)", Today)
+        Try
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_bucode, ys_yakgu) VALUES ('TJ01', '재고정', '1', '01', '3')")
+            Exec("INSERT INTO initjego (ij_ymd, ij_yscode, ij_su) VALUES (@p0, 'TJ01', '100')", Today)
+            For Each l In {"0|0|", "3|1|" & Today & "0900"}
+                Dim v = l.Split("|"c)
+                Exec($"INSERT INTO {phamsub} (pl_phamauto, pl_saup, pl_weibgu, pl_chart, pl_ymd, pl_yscode, pl_ilto, pl_chongto, pl_chk, pl_gubun, pl_dc, pl_dcdate, pl_outage) " &
+                     "VALUES (@p0, '01', '2', @p1, @p2, 'TJ01', @p3, 3, '0', @p4, @p5, @p6, '0')", ph, chart, Today, If(v(0) = "0", 2, 1), v(0), v(1), v(2))
+            Next
+            Dim used As Object = Nothing, now As Object = Nothing
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Click(OpenForm("DrugListForm"), "btnJoje")
+                         Dim h = OpenForm("FrmEMRYakGukHistory")
+                         Field(h, "dtiSymd").Value = Date.Today : Field(h, "EndDatePicker").Value = Date.Today
+                         Field(h, "chk관리대장").Checked = True : Field(h, "chk재고현황").Checked = True
+                         Field(h, "txtYsCode").Text = "TJ01"
+                         Click(h, "btnSearch")
+                         Dim sv As FarPoint.Win.Spread.SheetView = Field(h, "sprJoje").Sheets("재고현황")
+                         used = sv.Cells(0, 6).Value : now = sv.Cells(0, 10).Value
+                     End Sub)
+            Assert.Equal(6D, CDec(used))
+            Assert.Equal(94D, CDec(now))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec($"DELETE FROM {phamsub} WHERE pl_phamauto = @p0", ph)
+            Exec("DELETE FROM pham WHERE pham_auto = @p0", ph)
+            Exec("DELETE FROM initjego WHERE ij_yscode = 'TJ01'")
+            Exec("DELETE FROM ys WHERE ys_code = 'TJ01'")
+        End Try
+    End Sub
     ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number.
     <Fact>
     Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser()
