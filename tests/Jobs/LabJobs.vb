@@ -473,6 +473,63 @@ Public Class LabJobs
             DropUser(id)
         End Try
     End Sub
+    ' An outpatient's received X-rays saved with only the last one ticked: the reception desk's row says the
+    ' exams are partly done (부분완료).
+    <Fact>
+    Public Sub BangsaTellsTheDeskAPartlyTakenVisit()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            Dim g1 = XrayVisit(c1, "2", "촬영환자")
+            Exec("UPDATE gd05 SET gd_jupchk = '1', gd_jupymd = @p1 WHERE gd_auto = @p0", g1, Ymd)
+            Exec("UPDATE ch199901 SET ch_sutakchk = '1' WHERE ch_gdauto = @p0", g1)
+            Exec("INSERT INTO jd (jd_saup, jd_chart, jd_ymd, jd_yuhyung, jd_jinchal) VALUES ('01', @p0, @p1, '01', '01')", c1, Ymd)
+            OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBang")
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   pl.CallCellDoubleClick(RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1))
+                                   Dim his = CType(Field(f, "sprHis"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   his.Cells(his.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data), 0).Value = True
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Assert.Equal("부분완료", Scalar("SELECT jd_sayu FROM jd WHERE jd_chart = @p0", c1))
+        Finally
+            Exec("DELETE FROM jd WHERE jd_chart = @p0", c1)
+            Clean(c1)
+        End Try
+    End Sub
+    ' The X-ray count (방사선 통계, on a hospital without X-ray categories) over December and January, where only
+    ' January has exams: the patient list holds the January patient.
+    <Fact>
+    Public Sub BangCountCountsEveryMonthOfTheRange()
+        Start()
+        Tables()
+        TableCreate(myCon, "support", WSREC.DBDir, "ch199812")
+        Dim c1 = NewChart(), text = ""
+        Try
+            XrayVisit(c1, "2", "통계환자")
+            Exec("INSERT INTO mc (mc_code, mc_bu, mc_etc2, mc_etc3) VALUES ('ZTX01', '01', '0101', '0101'), ('ZTX02', '01', '0101', '0101')")
+            OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Handler(OpenForm("FrmEMRBang"), "btnBangCount_Click", Nothing, EventArgs.Empty)
+                                   Dim f = OpenForm("FrmBangCount")
+                                   Field(f, "dtpSymd").Value = New Date(1998, 12, 1)
+                                   Field(f, "dtpEymd").Value = New Date(1999, 1, 31)
+                                   Field(f, "chkAll").Checked = True
+                                   Field(f, "optMyung").Checked = True
+                                   Field(f, "cmdOk").PerformClick()
+                                   text = SheetText(CType(Field(f, "ListSpread"), FarPoint.Win.Spread.FpSpread).Sheets(0))
+                               End Sub)
+            Assert.Contains(c1, text)
+        Finally
+            Exec("DELETE FROM mc WHERE mc_code IN ('ZTX01', 'ZTX02')")
+            Exec("DROP TABLE IF EXISTS ch199812")
+            Clean(c1)
+        End Try
+    End Sub
     ' The reading desk lists the reading queue gd09: the first patient is opened, a reading written for the chest
     ' X-ray (입력) and saved: the report is in breport and the patient's own gd09 row is read (chk 1, okchk 2); the
     ' other patient's row still waits.
@@ -510,6 +567,36 @@ Public Class LabJobs
         Finally
             Clean(c1, c2)
             DropUser(id)
+        End Try
+    End Sub
+    ' A reading saved for a patient whose room (진료실 01) has a computer registered: the completion message is
+    ' written for that computer.
+    <Fact>
+    Public Sub BangPanTellsTheRoomsComputerTheReadingIsDone()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), pc = "ZTPC" & c1
+        Try
+            Taken(XrayVisit(c1, "2", "판독환자"), c1, "2", "판독환자")
+            Exec("INSERT INTO computer (computer_bigo, computer_name) VALUES ('0601', @p0)", pc)
+            OnScreen(Sub()
+                                   Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBangPan")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Dim pl = Field(f, "PatientList1")
+                                   pl.ListLoad(Ymd)
+                                   pl.CallCellDoubleClick(RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1))
+                                   Dim his = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
+                                   Handler(f, "sprHis_CellDoubleClick", his, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(his.Sheets(0), 1, "ZTX01"), 1, 0, 0, MouseButtons.Left, False, False))
+                                   Field(f, "txtChReport").Text = "이상 소견 없음"
+                                   Field(f, "cmdIN").PerformClick()
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Assert.Contains(c1, CStr(Scalar("SELECT me_neyong FROM me WHERE me_susin = @p0", pc)))
+        Finally
+            Exec("DELETE FROM me WHERE me_susin = @p0", pc)
+            Exec("DELETE FROM computer WHERE computer_name = @p0", pc)
+            Clean(c1)
         End Try
     End Sub
 End Class
