@@ -148,6 +148,27 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Besik's 배식집계 (old layout): on its 리스트 tab the day's meals are listed and 출력 prints that list.
+    <Fact>
+    Public Sub BesikCountPrintsTheListOnItsListTab()
+        Dim a = NewChart()
+        Exec("INSERT INTO fd (fd_saup, fd_ymd, fd_chart, fd_yscode, fd_bscode, fd_suname, fd_sex, fd_age, fd_brcode, fd_bchk) VALUES ('01', @p0, @p1, 'FTEST', '301000101', '영양시험', 'M', '70', '1', '0')", Today, a)
+        Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_myung) VALUES (@p0, '01', '시험의사')", a)
+        Dim since = Date.Now.AddSeconds(-1)
+        Try
+            Dim run = OnScreen(Sub()
+                                   Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Click(Open("FrmEMRBesik"), "btnNewCount")
+                                   Dim frm = Open("FrmBesikCount")
+                                   Click(frm, "cmdOk")
+                                   Click(frm, "cmdPrint")
+                               End Sub)
+            Assert.True(Printed(since, "배식리스트"), String.Join("|", run.Messages))
+        Finally
+            Exec("DELETE FROM fd WHERE fd_chart = @p0", a)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", a)
+        End Try
+    End Sub
     ' Besik on the new meal layout (Setup202 'Y', besiklist): the day's orders show with their calories and notes; a
     ' breakfast marked 처리완료 is saved as served by the user, and the list prints.
     <Fact>

@@ -363,6 +363,87 @@ Public Class LabJobs
             Clean(c1, c2)
         End Try
     End Sub
+    ' The blood bank (혈액관리, then 혈액입고): a disposed bag called up by its number and saved again stays disposed
+    ' with its cause.
+    <Fact>
+    Public Sub LabBloodInKeepsADisposedBagDisposedWhenSavedAgain()
+        Dim bag = NewChart()
+        Exec("INSERT INTO bloodin (bi_barno, bi_used, bi_conformed, bi_type, bi_inymd, bi_validymd, bi_disused, bi_disusedcause) VALUES (@p0, '0', '0', 'ZT', CONCAT(@p1, '090000'), @p1, '1', '파손')", bag, Ymd)
+        Try
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim lab = OpenForm("FrmEMRLab")
+                         Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
+                         Dim blood = OpenForm("FrmBloodOut")
+                         Handler(blood, "stiBloodIn_Click", blood, EventArgs.Empty)
+                         Dim f = OpenForm("FrmBloodIn")
+                         Handler(f, "BloodIDLoad", bag)
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("1/파손", Scalar("SELECT CONCAT(bi_disused, '/', bi_disusedcause) FROM bloodin WHERE bi_barno = @p0", bag))
+        Finally
+            Exec("DELETE FROM bloodin WHERE bi_barno = @p0", bag)
+        End Try
+    End Sub
+    ' 혈액관리 lists every blood request of the patient's day, the one whose bag number has no stock-in row too.
+    <Fact>
+    Public Sub LabBloodOutListsEveryRequestOfTheDay()
+        Dim chart = NewChart(), day = Format(Date.Today, "yyyyMMdd"), listed = -1
+        For Each k In {"1", "2"}
+            Exec("INSERT INTO bloodout (bo_key, bo_yscode, bo_myung, bo_chk, bo_dc, bo_barno, bo_suname) VALUES (@p0, 'ZTRBC', '농축적혈구', '0', '0', @p1, '혈액환자')",
+                 $"01,2,{chart},01,01,{day},{k}", If(k = "1", "ZT" & chart, ""))
+        Next
+        Try
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim lab = OpenForm("FrmEMRLab")
+                         Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
+                         Dim f = OpenForm("FrmBloodOut")
+                         Dim wait = CType(Field(f, "sprBloodWait"), FarPoint.Win.Spread.FpSpread)
+                         Dim row = RowOf(wait.ActiveSheet, 0, chart)
+                         Handler(f, "sprBloodWait_CellDoubleClick", wait, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
+                         listed = CType(Field(f, "sprBloodOut"), FarPoint.Win.Spread.FpSpread).ActiveSheet.RowCount
+                     End Sub)
+            Assert.Equal(2, listed)
+        Finally
+            Exec("DELETE FROM bloodout WHERE bo_key LIKE @p0", $"%,{chart},%")
+        End Try
+    End Sub
+    ' 혈액관리's test dialog, opened on a request row for a bag as the bag's choice opens it, lets the bag out on its
+    ' expiry day.
+    <Fact>
+    Public Sub LabBloodTestLetsABagOutOnItsExpiryDay()
+        Dim chart = NewChart(), day = Format(Date.Today, "yyyyMMdd"), passed = False
+        Exec("INSERT INTO bloodout (bo_key, bo_yscode, bo_myung, bo_chk, bo_dc, bo_suname) VALUES (@p0, 'ZTRBC', '농축적혈구', '0', '0', '혈액환자')", $"01,2,{chart},01,01,{day},1")
+        Exec("INSERT INTO bloodin (bi_barno, bi_used, bi_type, bi_inymd, bi_validymd, bi_testymd, bi_disused) VALUES (@p0, '0', 'ZTRBC', CONCAT(@p1, '090000'), @p1, CONCAT(@p1, '093000'), '0')", "ZT" & chart, day)
+        Try
+            Dim run = OnScreen(Sub()
+                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim lab = OpenForm("FrmEMRLab")
+                                   Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
+                                   Dim f = OpenForm("FrmBloodOut")
+                                   Dim wait = CType(Field(f, "sprBloodWait"), FarPoint.Win.Spread.FpSpread)
+                                   Handler(f, "sprBloodWait_CellDoubleClick", wait, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(wait.ActiveSheet, 0, chart), 0, 0, 0, MouseButtons.Left, False, False))
+                                   Dim t As New miteNo.FrmBloodTest With {.mForm = f}
+                                   Field(t, "lblBloodID").Text = "ZT" & chart
+                                   Field(t, "lblRow").Text = "0"
+                                   Dim stamp = Format(Date.Now, "yyyyMMddHHmmss"), boxes = {"Yy", "Mm", "Dd", "Hh", "Min", "Ss"}
+                                   For i = 0 To 5
+                                       Field(t, "txtOut" & boxes(i)).Text = If(i = 0, Left(stamp, 4), Mid(stamp, 2 * i + 3, 2))
+                                   Next
+                                   t.Show()
+                                   Field(t, "cmbTester").Text = "검사자"
+                                   Field(t, "cmbOuter").Text = "출고자"
+                                   Field(t, "txtAccepter").Text = "수령인"
+                                   Field(t, "cmdOk").PerformClick()
+                                   passed = CBool(Field(f, "TestOk"))
+                               End Sub)
+            Assert.True(passed, String.Join("|", run.Messages))
+        Finally
+            Exec("DELETE FROM bloodout WHERE bo_key LIKE @p0", $"%,{chart},%")
+            Exec("DELETE FROM bloodin WHERE bi_barno = @p0", "ZT" & chart)
+        End Try
+    End Sub
     ' labCodeMaking builds the lab rows of a visit from its order lines (one a kgs sub item, each with a barcode of
     ' its tube) and answers True; an unknown visit answers False and builds nothing.
     <Fact>
