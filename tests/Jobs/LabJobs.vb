@@ -298,6 +298,108 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' 저장 of ticked results keeps who tested them (the tester combo, la_etc3) and the exam date of the orders (ch_gumymd).
+    <Fact>
+    Public Sub LabSaveKeepsTheTesterAndTheExamDate()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), id = LabUser()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2")
+            Drawn(g1, c1, "2")
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
+                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         For r = 0 To res.RowCount - 1
+                             If ResultOf(Trim(res.GetText(r, 12))) = "" Then Continue For
+                             res.Cells(r, 7).Value = ResultOf(Trim(res.GetText(r, 12)))
+                             res.Cells(r, 0).Value = True
+                             res.Cells(r, 4).Value = True
+                         Next
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_chk = '1' AND la_etc3 = '검사기사'", g1)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_gumymd = @p1", g1, Format(Date.Now, "yyyyMMdd"))))
+        Finally
+            Clean(c1)
+            DropUser(id)
+        End Try
+    End Sub
+
+    ' An eGFR order listed first (row 0 of the results, flagged in gs_etc3) gets its value from the creatinine typed
+    ' in below it when 저장 is pressed.
+    <Fact>
+    Public Sub LabSaveCalculatesTheEGFROfTheFirstRow()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), id = LabUser()
+        Try
+            Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+            Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_danwi, gs_bartype, gs_labs, gs_midcode, gs_equipno, gs_etc3) VALUES " &
+                 "('ZTEGF', 1, '사구체여과율', 'ZTEGF', 'eGFR', 'mL/min', 'ZTB1', '생화학', 'ZTM', 0, '012'), " &
+                 "('ZTCRE', 1, '크레아티닌', 'ZTCRE', '크레아티닌', 'mg/dL', 'ZTB1', '생화학', 'ZTM', 0, '1')")
+            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, '검사환자', 'M', '19800101')", c1)
+            Dim g1 = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
+                          "VALUES ('01', '2', @p0, '01', '01', @p1, '03', '1', '검사환자', 'M', '19', '0900', CONCAT(@p1, '090000'), '0')", c1, Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+                 "('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', 'ZTEGF', '사구체여과율', 1), ('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', 'ZTCRE', '크레아티닌', 2)", c1, Ymd, g1)
+            Drawn(g1, c1, "2")
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
+                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim r = RowOf(res, 12, "ZTCRE")
+                         res.Cells(r, 7).Value = "1.0"
+                         res.Cells(r, 0).Value = True
+                         res.Cells(r, 4).Value = True
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Dim egfr = CStr(Scalar("SELECT la_values FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTEGF'", g1))
+            Assert.True(Val(egfr) > 0, "eGFR " & egfr)
+        Finally
+            Clean(c1)
+            DropUser(id)
+        End Try
+    End Sub
+
+    ' Enter on the lab list opens the patient as a double-click does, so a user without the view right (조회) is told
+    ' so and the results stay closed.
+    <Fact>
+    Public Sub LabListEnterNeedsTheViewRight()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), id = NewChart()
+        Exec("INSERT INTO member (user_id, user_name, user_part) VALUES (@p0, '시험사용자', '1')", id)
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2")
+            Drawn(g1, c1, "2")
+            Dim opened = 0
+            Dim run = OnScreen(Sub()
+                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRLab")
+                                   Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                                   Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                                   sv.SetActiveCell(RowOf(sv, sv.Columns("차트번호").Index, c1), 0)
+                                   Handler(f, "sprLab_KeyDown", Field(f, "sprLab"), New KeyEventArgs(Keys.Enter))
+                                   opened = RowOf(CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet, 12, "ZTGLU") + 1
+                               End Sub)
+            Assert.Contains(run.Messages, Function(m) m.Contains("`조회`권한"))
+            Assert.Equal(0, opened)
+        Finally
+            Clean(c1)
+            DropUser(id)
+        End Try
+    End Sub
+
     ' The result typed in for a sub code.
     Private Shared Function ResultOf(subCode As String) As String
         Return If(subCode = "ZTGLU", "95", If(subCode = "ZTHB", "14.2", ""))
@@ -444,6 +546,40 @@ Public Class LabJobs
             Exec("DELETE FROM bloodin WHERE bi_barno = @p0", "ZT" & chart)
         End Try
     End Sub
+    ' The lab counts (검사별 집계) of a day whose only counted items are treatments (jy rows of a code with an enabled
+    ' 'G' status): they are listed, not "no data".
+    <Fact>
+    Public Sub LabCountListsADayWithOnlyTreatments()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+            Exec("DELETE FROM labbase WHERE lb_index = 'G' AND lb_code = 'ZTG'")
+            Exec("INSERT INTO labbase (lb_index, lb_code, lb_myung, lb_enable) VALUES ('G', 'ZTG', '처치', '1')")
+            Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_midcode, gs_statcode) VALUES ('ZTTR', 1, '처치검사', 'ZTTR', '처치검사', 'ZTM', 'ZTG')")
+            Exec("INSERT INTO jinryo01.jy199901 (jy_chart, jy_ymd, jy_dd, jy_yscode, jy_ilto, jy_chongto, jy_weibgu, jy_jinchal, jy_dc) VALUES (@p0, @p1, '05', 'ZTTR', '1', '2', '2', '01', '0')", c1, Ymd)
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f As New miteNo.FrmLabCount()
+                                   f.Show()
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "cmbJinchal").SelectedIndex = 0
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprLabCount"), FarPoint.Win.Spread.FpSpread).ActiveSheet)
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Assert.Matches("\|ZTG\|+2\|", text)
+        Finally
+            Exec("DELETE FROM jinryo01.jy199901 WHERE jy_chart = @p0", c1)
+            Exec("DELETE FROM labbase WHERE lb_index = 'G' AND lb_code = 'ZTG'")
+            Clean(c1)
+        End Try
+    End Sub
+
     ' labCodeMaking builds the lab rows of a visit from its order lines (one a kgs sub item, each with a barcode of
     ' its tube) and answers True; an unknown visit answers False and builds nothing.
     <Fact>
@@ -465,6 +601,36 @@ Public Class LabJobs
             Assert.False(CBool(run.Result))
         Finally
             Clean(c1, c2)
+        End Try
+    End Sub
+
+    ' The lab code set-up's equipment tab (검사코드등록, 장비): a sub-name with one comma (English and second name only)
+    ' is saved like a plain one.
+    <Fact>
+    Public Sub GumsaCodeSavesAnEquipmentRowWithAShortCommaName()
+        Start()
+        Const eq = 97
+        Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+        Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
+        Exec("INSERT INTO equipment (eq_no, eq_name) VALUES (@p0, '시험장비')", eq)
+        Try
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f As New miteNo.FrmGumsaCode()
+                         f.Show()
+                         Field(f, "sTabCode").SelectedTabIndex = 1
+                         Dim cmb = Field(f, "cmbEquip")
+                         cmb.SelectedIndex = cmb.Items.IndexOf("97 시험장비")
+                         Dim sv = CType(Field(f, "sprEqSub"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         sv.Cells(0, 0).Value = 1 : sv.Cells(0, 1).Value = "WBC, White cells"
+                         sv.Cells(1, 0).Value = 2 : sv.Cells(1, 1).Value = "RBC"
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Dim ev = Rows("SELECT ev_link, ev_submyung, ev_subcode FROM eqvalue WHERE ev_equipno = @p0 ORDER BY ev_link", eq)
+            Assert.Equal({"1/WBC/White cells", "2/RBC/"}, ev.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}").ToArray())
+        Finally
+            Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+            Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
         End Try
     End Sub
 
