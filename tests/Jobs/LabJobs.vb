@@ -173,6 +173,84 @@ Public Class LabJobs
             Clean(c1, c2)
         End Try
     End Sub
+    ' With auto-end on (Setup75, the tube's labbase F row enabled) a draw marks the samples finished; cancelling that
+    ' draw leaves them undone and uncollected again (la_chk 0, no value, no collection date).
+    <Fact>
+    Public Sub LabReceiptShowCancelsAnAutoEndedDrawAsUndone()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup75 = WSREC.Setup75
+        Try
+            LabCodes()
+            Exec("INSERT INTO labbase (lb_index, lb_code, lb_myung, lb_enable) VALUES ('F', 'ZTB1', '자동완료', '1'), ('F', 'ZTB2', '자동완료', '1')")
+            WSREC.Setup75 = "Y"
+            Dim gd = LabVisit(c1, "2", "채혈환자")
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabReceiptShow(User())
+                                   Dim f = OpenForm("FrmLabReceipt")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "optAll").Checked = True
+                                   Handler(f, "ListRead")
+                                   Dim spr = CType(Field(f, "sprLabReceipt"), FarPoint.Win.Spread.FpSpread)
+                                   Dim sv = spr.Sheets(0)
+                                   sv.SetActiveCell(RowOf(sv, sv.Columns("차트번호").Index, c1), 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Dim inList = CType(Field(f, "sprInList"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                                   For r = 0 To inList.RowCount - 1
+                                       If TypeOf inList.Cells(r, 0).CellType Is FarPoint.Win.Spread.CellType.CheckBoxCellType Then inList.Cells(r, 0).Value = True
+                                   Next
+                                   Field(f, "cmdEqSend").PerformClick()
+                                   Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_chk <> '1'", gd)))
+
+                                   Field(f, "sTabLabList").SelectedTabIndex = 1
+                                   Dim done = spr.Sheets(1)
+                                   done.SetActiveCell(RowOf(done, 1, c1), 0)
+                                   Handler(f, "sprLabReceipt_CellClick", spr, Nothing)
+                                   Field(f, "cmdBlCancel").PerformClick()
+                               End Sub)
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM blwait WHERE bw_gdauto = @p0", gd)))
+            Dim la = Rows("SELECT la_chk, la_values, la_acdate, la_etc4 FROM la199901 WHERE la_gdauto = @p0", gd)
+            Assert.Equal(2, la.Rows.Count)
+            For Each r As DataRow In la.Rows
+                Assert.Equal("0///0", $"{r(0)}/{Trim(r(1) & "")}/{Trim(r(2) & "")}/{r(3)}")
+            Next
+        Finally
+            WSREC.Setup75 = setup75
+            Exec("DELETE FROM labbase WHERE lb_index = 'F' AND lb_code LIKE 'ZT%'")
+            Clean(c1)
+        End Try
+    End Sub
+    ' The sample desk (검사실 접수, FrmLabSample, Setup102 on): a drawn sample's barcode scanned (digit keys, then Enter)
+    ' is sent to its equipment: its blwait row is marked sent (bw_end 1) and an eqwait row is queued for the visit.
+    <Fact>
+    Public Sub LabSampleScanSendsTheDrawnSampleToItsEquipment()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup102 = WSREC.Setup102
+        Dim gd As Long = 0
+        Try
+            LabCodes()
+            gd = LabVisit(c1, "2")
+            Drawn(gd, c1, "2")
+            Exec("UPDATE la199901 SET la_equipno = 1 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", gd)
+            Dim barNo = CStr(Scalar("SELECT la_barno FROM la199901 WHERE la_gdauto = @p0 AND la_subcode = 'ZTGLU'", gd))
+            WSREC.Setup102 = "Y"
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Field(OpenForm("FrmEMRLab"), "cmdJupsu").PerformClick()
+                         Dim f = OpenForm("FrmLabSample")
+                         For Each c In barNo & vbCr
+                             Handler(f, "FrmLabSample_KeyDown", f, New KeyEventArgs(If(c = vbCr, Keys.Enter, CType(AscW(c), Keys))))
+                         Next
+                     End Sub)
+            Assert.Equal("1", Scalar("SELECT bw_end FROM blwait WHERE bw_gdauto = @p0 AND bw_barno = @p1", gd, barNo))
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM eqwait WHERE ew_gdauto = @p0 AND ew_barno = @p1 AND ew_equipno = 1", gd, barNo)))
+        Finally
+            WSREC.Setup102 = setup102
+            Exec("DELETE FROM eqwait WHERE ew_gdauto = @p0", gd)
+            Clean(c1)
+        End Try
+    End Sub
     ' The draw-time correction: both patients' drawn samples are listed, all ticked and moved to 10:20:30 of the
     ' next day; every sample's blwait and la rows take the new time under the user who made the change.
     <Fact>
@@ -580,6 +658,34 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' The TAT summary by lab type (검사종류별): a lab type with no labbase E row (no TAT standard) still gets its row,
+    ' with the draw-to-report time of its results (09:30 to 11:00).
+    <Fact>
+    Public Sub LabResultListSumsTheTurnaroundByLabType()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            LabCodes()
+            Dim g1 = LabVisit(c1, "2")
+            Drawn(g1, c1, "2") : Resulted(g1, "95", "14.2")
+            Dim text = ""
+            Dim run = OnScreen(Sub()
+                                   Plugin().LabResultList(User())
+                                   Dim f = OpenForm("FrmLabResultList")
+                                   Dim day = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "dtpSymd").Value = day
+                                   Field(f, "dtpEymd").Value = day
+                                   Field(f, "optOption3").Checked = True
+                                   Field(f, "cmdStart").PerformClick()
+                                   text = SheetText(CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet)
+                               End Sub)
+            Assert.Empty(run.Messages)
+            Assert.Contains(text.Split(CChar(vbLf)), Function(l) l.StartsWith("생화학|") AndAlso l.Contains("1h 30m"))
+        Finally
+            Clean(c1)
+        End Try
+    End Sub
     ' labCodeMaking builds the lab rows of a visit from its order lines (one a kgs sub item, each with a barcode of
     ' its tube) and answers True; an unknown visit answers False and builds nothing.
     <Fact>
