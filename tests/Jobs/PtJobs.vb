@@ -393,6 +393,68 @@ Public Class PtJobs
         End Try
     End Sub
 
+    ' Mulri on another day than today: the therapist opens that day's patient, enters the treatment's start and end times
+    ' and saves; the PT line keeps them on the visit's day.
+    <Fact>
+    Public Sub MulriKeepsTheTreatmentTimesOnTheVisitsDay()
+        Start()
+        Dim chart = NewChart()
+        Dim day = Date.Today.AddDays(If(Date.Today.Day > 1, -1, 1)), ymd = Format(day, "yyyyMMdd")
+        Try
+            Dim gd = Visit(chart, "지난환자")
+            Exec("UPDATE gd04 SET gd_ymd = @p1 WHERE gd_auto = @p0", gd, ymd)
+            Exec($"UPDATE ch{Today.Substring(0, 6)} SET ch_ymd = @p1 WHERE ch_gdauto = @p0", gd, ymd)
+            Exec("UPDATE ptlist SET pl_ymd = @p1 WHERE pl_gdauto = @p0", gd, ymd)
+            OnScreen(Sub()
+                         Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim frm = OpenForm("FrmEMRMulri")
+                         Dim picker As Object = frm.Controls.Find("dtpTDBDate", True)(0) : picker.Value = day
+                         Act(frm, "ListLoad", 0, "")
+                         Dim list = Grid(frm, "sprMulri")
+                         list.SetActiveCell(Enumerable.Range(0, list.RowCount).First(Function(r) list.GetText(r, list.Columns("차트번호").Index) = chart), 0)
+                         Act(frm, "MulriDoubleClick")
+                         Dim lines = Grid(frm, "sprHis")
+                         Dim r0 = Enumerable.Range(0, lines.RowCount).First(Function(r) lines.GetText(r, 1) = "MM101")
+                         lines.Cells(r0, 0).Value = True
+                         lines.Cells(r0, 7).Value = "09:00"
+                         lines.Cells(r0, 8).Value = "09:30"
+                         Click(frm, "cmdSave")
+                     End Sub)
+            Dim pl = Rows("SELECT pl_stime, pl_etime FROM ptlist WHERE pl_gdauto = @p0", gd).Rows(0)
+            Assert.Equal({ymd & "0900", ymd & "0930"}, {pl(0).ToString(), pl(1).ToString()})
+        Finally
+            RemoveVisit(chart)
+        End Try
+    End Sub
+
+    ' Mulri's treatment history: a visit day with no treatment lines between two with lines, the older still listed.
+    <Fact>
+    Public Sub MulriHistoryListsTheVisitsPastADayWithoutLines()
+        Start()
+        Dim chart = NewChart(), older = Format(Date.Today.AddDays(-40), "yyyyMMdd"), empty = Format(Date.Today.AddDays(-20), "yyyyMMdd")
+        Dim shown = ""
+        Try
+            Visit(chart, "이력환자")
+            For Each ymd In {older, empty}
+                TableCreate(myCon, "", WSREC.DBDir, "ch" & ymd.Substring(0, 6))
+                Dim gd = Exec("INSERT INTO gd04 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_jupchk, gd_chk, gd_dc, " &
+                              "gd_okchk, gd_suname) VALUES ('01', '2', @p0, '01', '01', @p1, '04', '1', '1', '1', '0', '0', '이력환자')", chart, ymd)
+                If ymd = older Then Exec($"INSERT INTO ch{ymd.Substring(0, 6)} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, " &
+                                         "ch_gdauto, ch_yscode, ch_myung, ch_mcodegubun, ch_dup, ch_dup1, ch_ilto, ch_haesu, ch_chongto, ch_dc, ch_etc3, ch_chk) VALUES " &
+                                         "('01', '2', @p0, '01', '01', @p1, '04', '1', @p2, 'MM102', '간섭파치료', 'G', 1, 1, 1, 1, 1, '0', '1', '1')", chart, ymd, gd)
+            Next
+            OnScreen(Sub()
+                         Dim frm = Room(chart)
+                         CType(frm.Controls.Find("sprHis", True)(0), FarPoint.Win.Spread.FpSpread).ActiveSheetIndex = 1
+                         shown = Texts(Grid(frm, "sprHis"))
+                     End Sub)
+            Assert.Contains(Format(Val(older), "0000-00-00") & " ", shown)
+        Finally
+            Exec($"DELETE FROM ch{older.Substring(0, 6)} WHERE ch_chart = @p0", chart)
+            RemoveVisit(chart)
+        End Try
+    End Sub
+
     ' UmuMulriPrt prints the ledger of one chart for a date range, without the other patients of those days.
     <Fact>
     Public Sub UmuMulriPrtPrintsOneChartsLedger()
