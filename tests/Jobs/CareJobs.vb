@@ -305,6 +305,37 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Capture: the path stored with a frame names the frame's file, with its folders and three-digit number.
+    <Fact>
+    Public Sub CaptureStoresThePathOfTheFramesFile()
+        Start()
+        Dim chart = NewChart()
+        Patient(chart, "경로시험", "6505051234567")
+        Dim capTable = "cap" & Left(Today, 4)
+        Dim kinds = WSREC.CapEtc
+        WSREC.CapEtc = "위내시경"
+        Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
+        Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
+        Exec("INSERT INTO caset (caset_comname, caset_etc, caset_type, caset_sources, caset_speed, caset_etc1) VALUES (@p0, '위내시경', 'JPG', '0', '1', '1')", COMNAME)
+        Try
+            OnScreen(Sub()
+                         Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
+                         Click(Open("FrmEMRCapture"), "BtnCapture")
+                     End Sub)
+            Assert.Equal(Application.StartupPath & "\CAPTURE\" & Left(Today, 4) & "\위내시경\" & chart & Today & "001.JPG",
+                         Scalar($"SELECT cap_path FROM {capTable} WHERE cap_chart = @p0", chart))
+        Finally
+            WSREC.CapEtc = kinds
+            Exec($"DELETE FROM {capTable} WHERE cap_chart = @p0", chart)
+            Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
+            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+            Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
+            For Each r As DataRow In kept.Rows
+                Exec("INSERT INTO caset (" & String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)) & ") VALUES (" &
+                     String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) "@p" & k.Ordinal)) & ")", r.ItemArray)
+            Next
+        End Try
+    End Sub
 
     ' ShowVideoCapture (called by the endoscopy desk) opens the capture screen on the patient of its dto, and with no dto
     ' on no patient.
@@ -368,6 +399,22 @@ Public Class CareJobs
                 Exec("DELETE FROM wj WHERE wj_chart = @p0", c)
             Next
         End Try
+    End Sub
+    ' TooSeok's codes (코드관리): 저장 of a staff member with none picked asks for one.
+    <Fact>
+    Public Sub TooSeokCodesAskForAStaffMemberBeforeSaving()
+        Dim run = OnScreen(Sub()
+                               CallByName(Plugin(), "TooSeok", CallType.Method, myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                               Dim frm = Open("FrmEMRNewTooSeok"), codes As Form = Nothing
+                               OnModal("FrmEMRTooSeokCode", Sub() frm.GetType().GetMethod("btnLabbase_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frm, {frm, EventArgs.Empty}),
+                                       Sub(f)
+                                           codes = f
+                                           Part(Of Control)(f, "cmbUserO").Text = ""
+                                           Click(f, "btnSaveO")
+                                       End Sub)
+                               codes.Dispose()
+                           End Sub)
+        Assert.Contains("담당자를 선택해 주세요.", run.Messages)
     End Sub
     ''' <summary>Runs <paramref name="entry"/>, which shows the modal window <paramref name="name"/>, and works that window
     ''' with <paramref name="act"/> once it is shown.</summary>
@@ -462,5 +509,21 @@ Public Class CareJobs
             Exec($"DELETE FROM ch{month} WHERE ch_chart = @p0", chart)
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
         End Try
+    End Sub
+    ' Jusa: 원외 unticks 전체, and 전체 after 원외 shows the order tabs again.
+    <Fact>
+    Public Sub JusaAllModeAfterOutpatientModeShowsTheOrders()
+        Dim allTicked = True, shown = False
+        OnScreen(Sub()
+                     CallByName(Plugin(), "Jusa", CallType.Method, User(), BasePath, 0)
+                     Dim frm = Open("FrmEMRJusa")
+                     Click(frm, "btnAll")
+                     Click(frm, "btnWe")
+                     allTicked = Part(Of Object)(frm, "btnAll").Checked
+                     Click(frm, "btnAll")
+                     shown = Part(Of Control)(frm, "sTabOrder").Visible
+                 End Sub)
+        Assert.False(allTicked)
+        Assert.True(shown)
     End Sub
 End Class

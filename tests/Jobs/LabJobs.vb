@@ -482,6 +482,30 @@ Public Class LabJobs
     Private Shared Function ResultOf(subCode As String) As String
         Return If(subCode = "ZTGLU", "95", If(subCode = "ZTHB", "14.2", ""))
     End Function
+    ' The lab's equipment screen (장비설정): 삭제 with a device number that is not a whole number deletes no device.
+    <Fact>
+    Public Sub EquipmentDeletesNoDeviceForANumberThatIsNotWhole()
+        Exec("DELETE FROM equipment WHERE eq_no = 9002")
+        Exec("INSERT INTO equipment (eq_no, eq_name) VALUES (9002, '시험장비')")
+        Try
+            Dim run = OnScreen(Sub()
+                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim lab = OpenForm("FrmEMRLab"), eq As Form = Nothing
+                                   lab.BeginInvoke(Sub()
+                                                       eq = OpenForm("FrmEquipment")
+                                                       CType(Field(eq, "txtEquipNO"), Control).Text = "9002.4"
+                                                       Field(eq, "cmdDelete").PerformClick()
+                                                       eq.Close()
+                                                   End Sub)
+                                   Handler(lab, "btnEquipMent_Click", lab, EventArgs.Empty)
+                                   eq.Dispose()
+                               End Sub, DialogResult.Yes)
+            Assert.Contains("장비번호 입력이 잘 못 되었습니다.", run.Messages)
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM equipment WHERE eq_no = 9002")))
+        Finally
+            Exec("DELETE FROM equipment WHERE eq_no = 9002")
+        End Try
+    End Sub
     ' The history of one patient (opened by the host with the chart): its results of the day are listed, the other
     ' patient's are not.
     <Fact>
