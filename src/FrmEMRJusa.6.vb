@@ -5,17 +5,13 @@ Imports cspModComRecord.modComRecord
 Partial Public Class FrmEMRJusa
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Private mInAllPrintReachedSave As Boolean = False
-
     Private Sub NextSave()
         ButtonEnabled(False)
         '출력
         If UCase(Mid(WSREC.JusasilPrt, 1, 1)) = "Y" Or UCase(Mid(WSREC.Setup165, 1, 1)) = "Y" Or UCase(Mid(WSREC.Setup233, 1, 1)) = "Y" Then
             ' InAllPrint calls Ch1Save itself once printing ends. It returns without saving when
             ' the order sheet is empty or TempInsert fails.
-            mInAllPrintReachedSave = False
-            InAllPrint(True)
-            If Not mInAllPrintReachedSave Then
+            If Not InAllPrint(True) Then
                 ButtonEnabled(True)
                 Exit Sub
             End If
@@ -169,11 +165,11 @@ Partial Public Class FrmEMRJusa
         }
     End Function
 
-    Public Sub InAllPrint(Optional NextClick As Boolean = False,
-                          Optional OnlyDrugInfo As Boolean = False,
-                          Optional OnlyBarcodePrint As Boolean = False,
-                          Optional OnlyYakBongTuPrint As Boolean = False,
-                          Optional OneDayPrint As Boolean = False)
+    Public Function InAllPrint(Optional NextClick As Boolean = False,
+                               Optional OnlyDrugInfo As Boolean = False,
+                               Optional OnlyBarcodePrint As Boolean = False,
+                               Optional OnlyYakBongTuPrint As Boolean = False,
+                               Optional OneDayPrint As Boolean = False) As Boolean
 
         With sprOrder.Sheets(0)
             .OperationMode = FarPoint.Win.Spread.OperationMode.Normal
@@ -181,7 +177,7 @@ Partial Public Class FrmEMRJusa
             ' With no order rows there is nothing to print and nothing is saved.
             If sprOrder.Sheets(0).GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) = -1 Then
                 Msg("출력할 원내투약이 없습니다.!!")
-                Exit Sub
+                Return False
             End If
 
         End With
@@ -346,7 +342,7 @@ Partial Public Class FrmEMRJusa
                         Call miteNo.modEMRYakGuk.JusaInPrinting(po(0), Val(cmbMaesu.Text))
                     Catch ex As Exception
                         Msg(ex.Message)
-                        Exit Sub
+                        Return False
                     End Try
                 End If
             End If
@@ -359,7 +355,7 @@ Partial Public Class FrmEMRJusa
                         Call miteNo.modEMRYakGuk.HyPrinting(po(1), "향정")
                     Catch ex As Exception
                         Msg(ex.Message)
-                        Exit Sub
+                        Return False
                     End Try
                     ' A psychotropic sheet with data requests the pill-envelope output from
                     ' Ch1Save. A narcotic sheet with data requests the barcode output.
@@ -374,23 +370,23 @@ Partial Public Class FrmEMRJusa
                         Call miteNo.modEMRYakGuk.HyPrinting(po(2), "마약")
                     Catch ex As Exception
                         Msg(ex.Message)
-                        Exit Sub
+                        Return False
                     End Try
                     isBarcodePrint = True
                 End If
             End If
 
-            mInAllPrintReachedSave = True
             If isYakBbongTooPrint Or isBarcodePrint Then
                 Ch1Save(NextClick, isYakBbongTooPrint, isBarcodePrint, po(0).DcOutPrint)
             Else
                 '적용및 완료
                 Ch1Save(NextClick)
             End If
+            Return True
 
         End If
-
-    End Sub
+        Return False
+    End Function
 
     ''' <summary>
     ''' The outpatient button forces class "2" and the inpatient button forces "1". With neither

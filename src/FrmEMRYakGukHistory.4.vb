@@ -7,8 +7,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class FrmEMRYakGukHistory
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Private _selPrintJoje As Boolean = False
-
 
     Private Sub sprJoje_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprJoje.CellClick
         ' Each sheet is told apart by its name. The "조제기록" branch works on Sheets(0), so that
@@ -328,12 +326,7 @@ Partial Public Class FrmEMRYakGukHistory
                         .Columns(21, 24).Visible = False
 
                         DataDisplay(sprJoje.Sheets(0), phList)
-                        _selPrintJoje = True
-                        Try
-                            PrintSprJoje(sprJoje, 0)
-                        Finally
-                            _selPrintJoje = False
-                        End Try
+                        PrintSprJoje(sprJoje, 0, True)
                         BarDispose()
                         .Columns(21, 24).Visible = True
                         Call JojeList()
@@ -369,7 +362,7 @@ Partial Public Class FrmEMRYakGukHistory
         End Select
     End Sub
 
-    Public Sub PrintSprJoje(ByVal FpSpread As FarPoint.Win.Spread.FpSpread, ByVal Sheetindex As Integer)
+    Public Sub PrintSprJoje(ByVal FpSpread As FarPoint.Win.Spread.FpSpread, ByVal Sheetindex As Integer, Optional ByVal Selected As Boolean = False)
         Dim strHeader As String
         Dim strFooter As String
         Dim symd As String = Format(dtiSymd.Value, "yyyy년 MM월 dd일")
@@ -397,7 +390,7 @@ Partial Public Class FrmEMRYakGukHistory
             Try
                 strHeader = "/c/fn""돋움""/fz""18""/fb1/fs1/f1약국 조제 기록"
                 strFooter = Space(2) & "/l/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 기간: " & symd & " ~ " & eymd &
-                                       "/c/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 조회기준: " & Query & "          출력기준: " & IIf(Sheetindex = 0 AndAlso Not _selPrintJoje, "전체", "선택") &
+                                       "/c/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 조회기준: " & Query & "          출력기준: " & IIf(Sheetindex = 0 AndAlso Not Selected, "전체", "선택") &
                                        "/r/fn""돋움""/fz""10""/fb1/fu0/fs2/f2 출력일자: " & Format(Date.Now, "yyyy-MM-dd") &
                                        "          페이지: /p///pc"
                 ' delimiter8(30) adds a spacing line at size 30 between the title and the info
