@@ -45,7 +45,7 @@ Partial Public Class FrmBangJupsu
     ''' <summary>
     ''' Returns milliseconds elapsed since Windows started, read from winmm.dll.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Integer
+    Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 #End Region
 
 End Class

@@ -213,7 +213,7 @@ Partial Public Class FrmEMRBangPan
 
         Dim Ddtemp As String = ""
         Dim Gubun As String = "", NaeWon As String = ""
-        Dim Chart As String = Replace(txtChartNum.Text, "'", "''")
+        Dim Chart As String = SqlText(txtChartNum.Text)
 
         If Chart = "" Then Return False
 
@@ -267,7 +267,7 @@ Partial Public Class FrmEMRBangPan
         Dim Query As String = ""
         Dim Query1 As String = ""
         Dim Ymd As String = ""
-        Dim Chart As String = Replace(txtChartNum.Text, "'", "''")
+        Dim Chart As String = SqlText(txtChartNum.Text)
         Dim Yuhyung As String = Strings.Left(InsuranceCombo.Text, 2)
 
         If CInt(Msg("삭제하시겠습니까?", MessageBoxButtons.OKCancel, 1, "")) = 2 Then Exit Sub

@@ -89,7 +89,7 @@ AND {fGubunCol} LIKE '{MySqlHelper.EscapeString(_besikController.SikiGubun & "")
             dt = My_SELECT(myCon, Sql, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(Sql & vbCrLf & ex.ToString(), True)
-            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Msg(ex.Message, MessageBoxButtons.OK, 1, "")
             Exit Sub
         End Try
 

@@ -272,10 +272,10 @@ ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
                 If RS1.Rows.Count = 0 Then
                     Try
                         sSql = " REPLACE INTO eqwait VALUES ( "
-                        sSql = sSql & " '" & LKey.Ymd & "', " & LockerNo & ", '" + Replace(BarNO, "'", "''") + "', " & LKey.gdAuto & ", '" & Replace(SampleType, "'", "''") & "', "
-                        sSql = sSql & " '" & Replace(MidCode, "'", "''") & "', '" & Replace(LaKey, "'", "''") & "', ' ', '" & Elymd & "', '" & Eltime & "', "
-                        sSql = sSql & " ' ', ' ', ' ', ' ', '0', '0', '" & Replace(LKey.Suname & "", "'", "''") & "', "
-                        sSql = sSql & " '" & Replace(LKey.Sex & "", "'", "''") & "', '" & Replace(LKey.Nai & "", "'", "''") & "', ' ', ' ', ' ', ' ', ' ', ' ' ) "
+                        sSql = sSql & " '" & LKey.Ymd & "', " & LockerNo & ", '" + SqlText(BarNO) + "', " & LKey.gdAuto & ", '" & SqlText(SampleType) & "', "
+                        sSql = sSql & " '" & SqlText(MidCode) & "', '" & SqlText(LaKey) & "', ' ', '" & Elymd & "', '" & Eltime & "', "
+                        sSql = sSql & " ' ', ' ', ' ', ' ', '0', '0', '" & SqlText(LKey.Suname) & "', "
+                        sSql = sSql & " '" & SqlText(LKey.Sex) & "', '" & SqlText(LKey.Nai) & "', ' ', ' ', ' ', ' ', ' ', ' ' ) "
                         My_EXECUTE(myCon, sSql, WSREC.DBDir)
                     Catch ex As Exception
                         ErrLog2(sSql, True)
