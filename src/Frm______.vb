@@ -108,7 +108,7 @@ Public Class Frm안과검사설정
                 ' With no active row, the new row goes at the top.
                 Sv.AddRows(If(r < 0, 0, r), 1)
             Case Keys.Delete
-                If Sv.RowCount = 0 Then Exit Sub
+                If Sv.RowCount = 0 OrElse r < 0 Then Exit Sub
                 Sv.RemoveRows(r, 1)
         End Select
     End Sub
