@@ -12,6 +12,7 @@ Partial Public Class FrmPtOrder
     ''' ioR keeps the values the caller set, so Auto stays as it was before the call.
     ''' </summary>
     Private Sub InstrOrderRead(ByRef ioR As InstrOrderRecord)
+        Dim ioSaved As InstrOrderRecord = ioR
         Dim dt As DataTable = Nothing
         Dim strSql As String = ""
         Try
@@ -76,8 +77,8 @@ Partial Public Class FrmPtOrder
 
         Catch ex As Exception
             ErrLog2(ex.Message, True)
-            ' Because ioR is ByRef, an error also resets the caller's record.
-            ioR = Nothing
+            ' Because ioR is ByRef, an error puts the caller's record back as it was before the call.
+            ioR = ioSaved
             Exit Sub
         End Try
         dt = Nothing
