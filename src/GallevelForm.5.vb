@@ -26,12 +26,12 @@ Partial Public Class GallevelForm
                         ' order as comparing dates. A row with a non-empty `doctor_jungji`
                         ' qualifies while today falls between `doctor_ymd` and `doctor_jungji`.
                         Sql = Sql & " WHERE (( doctor_jungji = '' AND doctor_ymd <= '" & SysDate & "' ) "
+                        Sql = Sql & " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & SysDate & "' AND doctor_jungji >= '" & SysDate & "' ))"
                         If UseYangBang Then
                             Sql = Sql & " AND doctor_kwamok < '80' "
                         Else
                             Sql = Sql & " AND doctor_kwamok >= '80' "
                         End If
-                        Sql = Sql & " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & SysDate & "' AND doctor_jungji >= '" & SysDate & "' ))"
 
                         Sql = Sql & " GROUP BY doctor_saup "
                         Sql = Sql & " ORDER BY doctor_saup "
@@ -347,6 +347,7 @@ Partial Public Class GallevelForm
                         If UCase(WSREC.Setup153) = "Y" And UCase(Strings.Left(WSREC.Setup133, 1)) = "Y" Then chkJoje.Visible = True
                     Else
                         chkOrderDay.Visible = False
+                        pnlPrn.Visible = False
 
                     End If
                 Case Else
