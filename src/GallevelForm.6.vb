@@ -192,6 +192,7 @@ Partial Public Class GallevelForm
                         c1.Chk = Trim(DtChRow("ch_chk") & "")
                         c1.Chongto = Trim(DtChRow("ch_chongto") & "")
                         c1.DC = Trim(DtChRow("ch_dc") & "")
+                        c1.Chart = GD.Chart
 
                         Dim ChartKey As ValueProvider(Of String) = Function() c1.Chart
 
