@@ -44,10 +44,10 @@ Partial Public Class GallevelForm
             If joR.Jincheck = True Then
                 ' Grouping is on the first three characters of rech_bscode. The display truncates
                 ' BsCode to match, so each shown code is one group.
-                strSQL = strSQL & " GROUP BY rech_ymd, rech_jinchal, LEFT(rech_bscode, 3), rech_prn, rech_hcode, rech_etc1, rech_dc "
+                strSQL = strSQL & " GROUP BY rech_ymd, rech_jinchal, LEFT(rech_bscode, 3), rech_prn, rech_hcode, rech_etc1, rech_yscode, rech_myung, rech_dc "
                 strSQL = strSQL & " ORDER BY rech_ymd  ASC, rech_jinchal, rech_bscode ASC, rech_prn ASC, rech_hcode ASC, rech_etc1 ASC "
             Else
-                strSQL = strSQL & " GROUP BY rech_ymd, LEFT(rech_bscode, 3), rech_prn, rech_hcode, rech_etc1, rech_dc "
+                strSQL = strSQL & " GROUP BY rech_ymd, LEFT(rech_bscode, 3), rech_prn, rech_hcode, rech_etc1, rech_yscode, rech_myung, rech_dc "
                 strSQL = strSQL & " ORDER BY rech_ymd ASC, rech_bscode ASC, rech_prn ASC, rech_hcode ASC, rech_etc1 ASC "
             End If
 
@@ -206,7 +206,7 @@ Partial Public Class GallevelForm
         Dim RecCnt As Integer
         Dim Ncnt As Integer = 0
 
-        Dim toQty As Long
+        Dim toQty As Double
         Dim vpQty As Long
         Dim qQty As Long
         Dim sumoTot As Double
