@@ -56,7 +56,7 @@ Partial Public Class GallevelForm
             ' comparison rules a NULL rech_dc matches neither branch.
             strSelect += " AND rech_dc " & If(chkDC.Checked, " = '1' ", " <> '1' ")
 
-            strSelect += " GROUP BY rech_chart, rech_etc1, rech_dc, rech_prn "
+            strSelect += " GROUP BY rech_chart, rech_etc1, rech_dc, rech_prn" & If(joR.Jincheck, ", rech_jinchal", "") & " "
 
             'jincheckbox
             If joR.Jincheck Then
