@@ -21,6 +21,8 @@ Partial Public Class GallevelForm
         ' entry lands in column 33, the same column as each drug row's total.
         Dim GapHapFg(31) As Double
         Dim GhapFg(31) As Double
+        ' Day quantities of the current drug row, so each day cell adds up every month on that day.
+        Dim DayFg(30) As Double
         Dim i As Integer, j As Integer
         ' The "^" start value makes the first fetched row open a drug row. After a room header,
         ' OldEtc1 is reset to "" so the next drug starts its own row under that room.
@@ -100,6 +102,7 @@ Partial Public Class GallevelForm
                         ' added. Header and subtotal rows stay 0 and are skipped when row totals
                         ' are written.
                         ReDim Preserve HapFg(SS)
+                        ReDim DayFg(30)
                         OldEtc1 = Trim(rechR.Etc1)
                     End If
                     ' Only the day of month picks the column: a Ymd whose day part is "15" gives
@@ -109,7 +112,8 @@ Partial Public Class GallevelForm
                     HapFg(SS) += rechR.Somo
                     GapHapFg(jj) += rechR.Somo : GhapFg(jj) += rechR.Somo
                     GapHapFg(31) += rechR.Somo : GhapFg(31) += rechR.Somo
-                    .Cells(SS, jj + 2).Value = Format(rechR.Somo, "#,##0.0###")
+                    DayFg(jj) += rechR.Somo
+                    .Cells(SS, jj + 2).Value = Format(DayFg(jj), "#,##0.0###")
 NextRow:
                     kk = kk + 1
                     Bar.Value = Int((kk / rr) * 100)
