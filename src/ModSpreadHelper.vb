@@ -139,7 +139,7 @@ Public Module ModSpreadHelper
                 For i As Integer = 0 To selections.Length - 1
                     Dim range As FarPoint.Win.Spread.Model.CellRange = selections(i)
                     ' Rows past the sheet's RowCount are skipped.
-                    For rowIndex As Integer = range.Row To range.Row + range.RowCount - 1
+                    For rowIndex As Integer = If(range.Row = -1, 0, range.Row) To If(range.Row = -1, sheetView.RowCount, range.Row + range.RowCount) - 1
                         If rowIndex < sheetView.RowCount Then
                             ' A whole-row range copies only the active cell's text and returns at
                             ' once, dropping anything built from earlier ranges.
