@@ -20,6 +20,7 @@ Public Class NTL_Upload
         ' other.
         Dim excelFile = $"{ymd}({yoyangKiho})_{Now:HHmmss}.xls"
         Dim savePath = IO.Path.Combine(dir, excelFile)
+        IO.Directory.CreateDirectory(dir)
 
         ' Setting the count to zero first drops the cells of a previous, longer export.
         Sv.Rows.Count = 0
