@@ -16,8 +16,7 @@ Public Class NTL_WebController
 
     Friend Function Show_Upload() As Boolean
         Load() 'ntl.labcenter.kr 접속
-        ' Login does not wait for the page after clicking, and the next navigation starts right
-        ' away.
+        ' Login waits for the page after clicking before the next navigation starts.
         Login()
 
         NavigateUpLoadUri()
@@ -50,6 +49,7 @@ Public Class NTL_WebController
         txtId.SetAttribute("value", id)
         txtPwd.SetAttribute("value", pwd)
         btnLogin.InvokeMember("click")
+        Loading()
     End Sub
 
     Private Sub NavigateUpLoadUri()
