@@ -212,8 +212,8 @@ Public Class SusulmyungControl
 
         Dim baseSusulList = GetBaseOpNameList()
         ' Names already listed are dropped from the choices so none can be picked twice.
-        ' List.Remove uses exact, case-sensitive matching.
-        GetOpNameList().ForEach(Sub(e) baseSusulList.Remove(e))
+        ' Matching ignores case, as SusulmyungExists does.
+        GetOpNameList().ForEach(Sub(e) baseSusulList.RemoveAll(Function(b) b?.ToLower = e?.ToLower))
 
         ' When every standard name is used, the cell keeps its current type and lock, and no
         ' dropdown appears.
