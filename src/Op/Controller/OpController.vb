@@ -73,7 +73,7 @@ Public Class OpController
 
     Public Function Delete(opAuto As Long, userId As String, emrSignAuto As String, Optional loadedInOp As Boolean = False) As Boolean
 
-        Dim opModel As OperationModel = OperationData.GetModel("op_auto, op_chart, op_suname, op_y_symd, op_y_stime", $"AND op_auto = {opAuto}")
+        Dim opModel As OperationModel = OperationData.GetModel("op_auto, op_chart, op_suname, op_y_symd, op_y_stime, op_gubun", $"AND op_auto = {opAuto}")
 
         If loadedInOp = False AndAlso opModel.gubun >= "3" Then Return False
 
