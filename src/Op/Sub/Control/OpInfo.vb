@@ -77,7 +77,8 @@ Public Class OpInfo
             End If
             txtSignName.Tag = tR.signUser
             txtSignName.Text = tR.signName
-            txtSignDate.Text = getDate(CStr(tR.signDate), Date.MinValue).ToString("yyyy-MM-dd HH:mm")
+            Dim signDte As Date = getDate(CStr(tR.signDate), Date.MinValue)
+            txtSignDate.Text = If(signDte = Date.MinValue, "", signDte.ToString("yyyy-MM-dd HH:mm"))
         End If
     End Sub
 
