@@ -5,7 +5,7 @@ Public Class OpSub
     Private usrR As clsVarSetup.userRecord
 
     Sub New(usrR As clsVarSetup.userRecord, opAuto As Long)
-        ' With opAuto 0, op and usrR stay unset, and FormLoad reads op.auto first.
+        ' With opAuto 0, op and usrR stay unset, and FormLoad checks op first.
         If opAuto = 0 Then Exit Sub
 
         Me.usrR = usrR
@@ -14,7 +14,7 @@ Public Class OpSub
     End Sub
 
     Sub FormLoad(susulMyung As String)
-        If op.auto = 0 Then
+        If op Is Nothing OrElse op.auto = 0 Then
             ModCommon.Msg("수술정보가 없습니다.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
