@@ -181,7 +181,7 @@ ORDER BY ps_operator ASC, ps_stime ASC, ps_etime ASC, ps_iolauto ASC, ps_dup ASC
 
             Dim cellColor As Color
             ' An operator with no color entry leaves cellColor as Color.Empty.
-            operatorColors.TryGetValue(ptSchedule.operator, cellColor)
+            operatorColors.TryGetValue(ptSchedule.operator?.ToUpper(), cellColor)
 
             Sv.Cells(layoutRow, layoutCol, layoutRow, layoutCol + 1).BackColor = cellColor
         Next
