@@ -50,7 +50,7 @@ Partial Public Class RestApi
             If gcl.Requestlist.Count > 0 Then
                 Dim response As ResponseDto = Await New Api().SubmitLabRequestAsync(UrlSetResult, gcl)
                 If Not response Is Nothing Then
-                    retFunc = response.Result.Success = slList.Count AndAlso response.Result.Detail.Count = 0
+                    retFunc = response.Result.Success = gcl.Requestlist.Count AndAlso response.Result.Detail.Count = 0
                 End If
             End If
 
@@ -86,7 +86,7 @@ Partial Public Class RestApi
                 Dim splitCheck() As String = Split(olData.CustomerNumber, "^")
                 ol.chAuto = Val(modCommon.get(splitCheck, 0))
                 ol.laAuto = Val(modCommon.get(splitCheck, 1))
-                Dim ymd As String = Left(beginDate.ToString("yyyyMMdd"), 6)
+                Dim ymd As String = Left(olData.RequestDate, 6)
                 Dim chModel = ChData.GetModel($"ch{ymd}", "ch_ymd", $"AND ch_auto = {ol.chAuto}")
                 Dim laModel = LaData.GetModel($"la{ymd}", "la_dup, la_yscode, la_subcode, la_submyung, la_danwi, la_jungsang", $"AND la_auto = {ol.laAuto} AND la_chauto = {ol.chAuto} AND la_dc <> '1'")
                 ol.labRegNo = laModel.dup
