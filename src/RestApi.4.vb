@@ -128,6 +128,9 @@ Partial Public Class RestApi
             Dim response As ResultResponseModel = Await api.GetOrderAsync(UrlGetResult, dto, headers)
             Dim patientInfos = response?.PatientInfos
             Dim olList = New List(Of outLabRecord)
+            If patientInfos Is Nothing Then
+                Return olList
+            End If
             For Each pt In patientInfos
                 Dim ptlol As New outLabRecord
                 For Each rst In pt.Results
