@@ -105,7 +105,7 @@ Partial Public Class RestApi
 
                 Dim tokenList = JObject.Parse(response)
                 Dim pis = tokenList.SelectToken("PatientInfo")
-                If pis.Count > 0 Then
+                If pis IsNot Nothing AndAlso pis.Count > 0 Then
                     For Each jobj As JObject In pis
                         Dim ol = New modOutLab.outLabRecord
                         ol.labRegDate = jobj.SelectToken("LabRegDate").ToString()
