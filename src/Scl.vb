@@ -70,7 +70,7 @@ Module Scl
 
             End Using
         Catch ex As Exception
-            Return "처리 실패: " & ex.Message
+            Throw
         End Try
     End Function
 
@@ -100,7 +100,7 @@ Module Scl
             End Using
 
         Catch ex As Exception
-            Return "암호화 실패: " & ex.Message
+            Throw
         End Try
     End Function
 
