@@ -8,7 +8,7 @@ Public Class StringUtils
         jumin = Left(jumin, 7)
 
         If (Int64.TryParse(jumin, Nothing)) Then
-            Return String.Format("{0:######-#******}", CLng(jumin))
+            Return String.Format("{0:000000-0******}", CLng(jumin))
         Else
             Return ""
         End If
