@@ -18,7 +18,7 @@ Public Class UploadMstRepository
 
     ''' <summary>
     ''' If a call fails, it calls itself again after 100 ms, up to 6 more times, for 7 attempts in
-    ''' total. Each failure's message is logged after the nested attempt returns.
+    ''' total. Each failure's message is logged before the next attempt; the last failure is rethrown.
     ''' </summary>
     Private Sub UpdateDownYn(tryCnt As Integer, reqNo As String, custItemCode As String)
         Dim sql = $"
@@ -33,13 +33,15 @@ AND cust_item_code = '{EscapeText(custItemCode)}' "
                 db.Execute(sql)
             End Using
         Catch ex As Exception
+            LogUtils.Save(ex.Message)
+
             If tryCnt < 6 Then
                 Thread.Sleep(100)
                 tryCnt += 1
                 UpdateDownYn(tryCnt, reqNo, custItemCode)
+            Else
+                Throw
             End If
-
-            LogUtils.Save(ex.Message)
         End Try
     End Sub
 
@@ -78,13 +80,15 @@ WHERE NOT EXISTS(
                 db.Execute(sql)
             End Using
         Catch ex As Exception
+            LogUtils.Save(ex.Message)
+
             If tryCnt < 10 Then
                 Thread.Sleep(100)
                 tryCnt += 1
                 Insert(tryCnt, sLab, custCode, itemSeq)
+            Else
+                Throw
             End If
-
-            LogUtils.Save(ex.Message)
         End Try
     End Sub
 
