@@ -11,7 +11,7 @@ Imports miteNo.Optometry.Common
 Public Class User설정
     Public Property mUsrR As cspVarSetup.clsVarSetup.userRecord
     Private ReadOnly mySet As My.MySettings = New My.MySettings
-    Private _isLoaded As Boolean = True
+    Private _isLoaded As Boolean = False
 
     Public Event 안과검사설정Changed()
     Public Event DisplaySetting(k As String)
