@@ -66,6 +66,7 @@ Public Class User코드색상등록
 
         Dim codeList = CodeColorData.GetList
         If codeList.Count = 0 Then Return
+        If codeList.Count > Sv.RowCount Then Sv.RowCount = codeList.Count
 
         For ii = 0 To codeList.Count - 1
             Dim code = codeList(ii)
