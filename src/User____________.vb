@@ -36,6 +36,14 @@ Public Class User환자리스트_입원외래설정
         End Set
     End Property
 
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        MyBase.OnLoad(e)
+        ' Apply the declared default when no value was set before the control loads.
+        If Me.CheckedIndex = -1 Then
+            Me.CheckedIndex = 2
+        End If
+    End Sub
+
     Public Property IsAllRadioButtonVisible As Boolean
         Get
             Return Me.rbAll.Visible
