@@ -31,7 +31,7 @@ Public Class YkRepository
         Dim SQL As String
         SQL = " SELECT 1 FROM yk
         WHERE yk_chart = @Chart
-        AND yk_yuhyung = @ymd
+        AND yk_ykymd = @ymd
         AND yk_gubun = '3'
        "
         Return DpQueryFirst(Of Boolean)(myCon, SQL, New With {.chart = chart, .ymd = ymd}, "cs2002")
