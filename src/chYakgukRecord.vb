@@ -174,7 +174,7 @@ Public Structure chYakgukRecord
         pojang = Trim(dr("ch_etc16") & "")
 
         AddOrder = Trim(dr("ch_addorder") & "")
-        Joje = Trim(dr("ch_joje") & "") '처방의 조제 여부 (1) 조제, (0)일반
+        Joje = Val(Trim(dr("ch_joje") & "")) '처방의 조제 여부 (1) 조제, (0)일반
         OutAge = dr("ch_outage")
 
         GdSuname = Trim(dr("gd_suname") & "")
@@ -204,8 +204,8 @@ Public Structure chYakgukRecord
         ' must allow for the "[Pulv]" prefix.
         Myung = (If(Pulv = "1", "[Pulv]", "")) & Myung
 
-        oIlto = dr("ch_oilto")
-        OriginalDoseCount = dr("ch_ohaesu")
+        oIlto = Val(dr("ch_oilto") & "")
+        OriginalDoseCount = Val(dr("ch_ohaesu") & "")
         oChongto = dr("ch_ochongto")
 
 
