@@ -948,11 +948,11 @@ KISACert:
         Return True
     End Function
     Public Sub LabResultList(ByVal tUsrR As clsVarSetup.userRecord)
-        Dim Frm As New FrmLabResultList
         If FormActing("FrmLabResultList") = True Then
-            Frm.WindowState = FormWindowState.Normal
+            Application.OpenForms("FrmLabResultList").WindowState = FormWindowState.Normal
             Exit Sub
         End If
+        Dim Frm As New FrmLabResultList
         With Frm
             LUsrR = tUsrR
 
