@@ -241,8 +241,22 @@ Partial Public Class FrmEMRBesik
 
 
         If newEAT = True Then
-            ' When several rows match, only the first row returned is marked served.
-            AutoD = myDt.Rows(0).Item("bl_auto")
+            ' When several rows match, only the first row that has the current meal, with a diet
+            ' code and not cancelled, is marked served.
+            Dim mealKey As String = New String() {"b", "l", "d", "k"}(myN)
+            Dim mealRow As DataRow = Nothing
+            For Each r As DataRow In myDt.Rows
+                If (Trim(r.Item("bl_" & mealKey & "_gubun") & "") <> "" Or Trim(r.Item("bl_" & mealKey & "_bgubun") & "") <> "") And Trim(r.Item("bl_" & mealKey & "_cancel") & "") <> "1" Then
+                    mealRow = r
+                    Exit For
+                End If
+            Next
+            If mealRow Is Nothing Then
+                myDt = Nothing
+                DevComponents.DotNetBar.ToastNotification.Show(Me, vbCrLf & Suname & "(" & Chart & ") 님의 " & Format(Val(Ymd), "0000년 00월 00일") & " `" & FoodBM & "` 식이가 없습니다.!!" & vbCrLf, Nothing, 3000, eToastGlowColor.Blue, eToastPosition.MiddleCenter)
+                Exit Sub
+            End If
+            AutoD = mealRow.Item("bl_auto")
 
             Try
                 mySql2 = " UPDATE besiklist SET "
