@@ -238,7 +238,8 @@ Partial Public Class FrmEMRYakGukHistory
             If PR(0).gdpR IsNot Nothing Then
                 Try
                     inPrinting(PR(0), CType(Val(YakgukForm.cmbMaesu.Text), Integer))
-                Catch
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
@@ -247,7 +248,8 @@ Partial Public Class FrmEMRYakGukHistory
             If PR(1).gdpR IsNot Nothing Then
                 Try
                     hyPrinting(PR(1), "향정")
-                Catch
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
@@ -255,7 +257,8 @@ Partial Public Class FrmEMRYakGukHistory
             If PR(2).gdpR IsNot Nothing Then
                 Try
                     hyPrinting(PR(2), "마약")
-                Catch
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 End Try
             End If
         End If
