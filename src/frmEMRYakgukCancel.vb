@@ -175,8 +175,8 @@ Public Class FrmEMRYakgukCancel
         Try
             With sprList.Sheets(0)
                 ' First pass: this collects the reporting lists before anything is updated. Rows
-                ' with Ilto or Haesu at or below 0 are left out. Any exception here is swallowed
-                ' and the updates still run.
+                ' with Ilto or Haesu at or below 0 are left out. Any exception here stops the
+                ' cancel before any row is updated.
                 For xr As Integer = 0 To .RowCount - 1
                     If .Cells(xr, 4).Value = True Then
                         Dim Record As New modEMRYakGuk.PhamRecord
@@ -196,7 +196,8 @@ Public Class FrmEMRYakgukCancel
 
             End With
         Catch xx As Exception
-
+            Msg(xx.Message, MessageBoxButtons.OK, 1, "")
+            Return False
         End Try
 
         With sprList.Sheets(0)
@@ -256,7 +257,7 @@ Public Class FrmEMRYakgukCancel
                 modEMRYakGuk.DrugJojelist_DCUpdate(newList, jegoList, dcSendNm)
             End If
         Catch ex As Exception
-
+            Msg(ex.Message, MessageBoxButtons.OK, 1, "")
         End Try
 
         ' The stock interface runs only for returns (2 and 4), and only when the third char of
@@ -266,7 +267,8 @@ Public Class FrmEMRYakgukCancel
             modEMRYakGuk.JegoInterface(Format(dtpJojeCancel.Value, "yyyyMMdd"), CancelIdx, ymdList.Min, ymdList.Max)
         End If
 
-        ' Only the No answer to the reporting warning gives False.
+        ' False comes from the No answer to the reporting warning or an error while building the
+        ' reporting lists, before any row is updated.
         Return True
     End Function
 
@@ -277,7 +279,7 @@ Public Class FrmEMRYakgukCancel
     Public Function CjNumSearch(Ymd As String) As String
         Dim intNum As Integer = 1, Tbl As String, Sql As String, Dt As DataTable
         Tbl = "cj" & Mid(Ymd, 1, 4)
-        Sql = " SELECT IFNULL(MAX(cj_num), 1) AS num FROM " & Tbl
+        Sql = " SELECT IFNULL(MAX(cj_num), 0) AS num FROM " & Tbl
         Sql &= " WHERE cj_ymd = '" & SqlText(Ymd) & "' "
         Sql &= " AND cj_gmgubun = '2' "
         Dt = My_SELECT(myCon, Sql, modCommon.WSREC.DBDir)
@@ -332,9 +334,9 @@ Public Class FrmEMRYakgukCancel
             Case 1
                 ktCode = "C3"
             Case 2, 4
-                ktCode = "C1"
-            Case 3, 5
                 ktCode = "C2"
+            Case 3, 5
+                ktCode = "C1"
         End Select
         With oClass
 
