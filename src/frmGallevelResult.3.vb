@@ -89,7 +89,7 @@ Partial Public Class frmGallevelResult
 
                 pcRec.Chart = txt_Chart.Text
                 pcRec.Suname = txt_SuName.Text
-                pcRec.Sex = txt_age.Text
+                pcRec.Sex = cspModCommon.modCommon.sexSeek(Replace(txt_Jumin.Text, "-", ""))
                 ' These values are sent empty, so the viewer must work from the key numbers set
                 ' above.
                 pcRec.AccessNumber = ""
