@@ -359,8 +359,8 @@ Partial Public Class frmGallevelResult
                     strSql &= vbLf & "  AND bre_dc <> '1' "
                     strSql &= vbLf & "ORDER BY bre_num ASC, bre_weibgu ASC, bre_yuhyung ASC, bre_jinchal ASC, bre_dup ASC "
                     Dt1 = My_SELECT(myCon, strSql, WSREC.DBDir)
-                    Ro = Ro - 1
                     If Dt1.Rows.Count > 0 Then
+                        Ro = Ro - 1
                         .RowCount += Dt1.Rows.Count
                         For Each dr2 As DataRow In Dt1.Rows
                             Ro = Ro + 1
