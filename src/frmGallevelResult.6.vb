@@ -239,7 +239,7 @@ Partial Public Class frmGallevelResult
                                 Spr.Cells(row, Spr.Columns("참고").Index).Value = "판독완료(연번호 :" & csubCode & ")"
                             End If
                             If WSREC.Jaboyn And UCase(strWeibgu) = "Y" And Trim(cChk) = "1" And UCase(cMcodeGubun) = "M" _
-                                And ModalitySeek(cYscode, Ymd) <> "" Then
+                                And ModalitySeek(cYscode, chYmd) <> "" Then
                                 Static _buttonCellCache As New ButtonCellType With {
                                     .Text = "PACS",
                                     .ButtonColor = Color.Red,
