@@ -244,7 +244,7 @@ Partial Public Class frmGallevelResult
             End If
             Return
         ElseIf e.Button = MouseButtons.Right Then
-            If actSheetIdx = 0 Then
+            If actSheetIdx = 0 AndAlso (modComSpread.IsBlockedSpread(spr_GamsaResult, actSheetIdx) OrElse Not (BaseListR.고혈압당뇨병.사용 AndAlso clsCalcModule.isHBA1C(Trim(asv.Cells(e.Row, asv.Columns("검사코드").Index).Tag)))) Then
                 If modComSpread.IsBlockedSpread(spr_GamsaResult, spr_GamsaResult.ActiveSheetIndex) Then
                     Dim clipboardTexts = New List(Of String)
 
@@ -344,7 +344,10 @@ Partial Public Class frmGallevelResult
             If spr_GamsaResult.Focused OrElse spr_BangsaResult.Focused OrElse spr_PanDokResult.Focused OrElse spr_BloodResult.Focused Then
                 ' Tabs in copied text become four spaces, but only when the option is on and one
                 ' of the result grids has focus.
-                Clipboard.SetText(e.DataObject.GetData(DataFormats.Text).ToString.Replace(ControlChars.Tab, Space(4)))
+                Dim copiedText = e.DataObject.GetData(DataFormats.Text).ToString
+                If copiedText.Contains(ControlChars.Tab) Then
+                    Clipboard.SetText(copiedText.Replace(ControlChars.Tab, Space(4)))
+                End If
             End If
         End If
     End Sub
@@ -444,7 +447,7 @@ Partial Public Class frmGallevelResult
             If asv.IsSelected(i, asv.ActiveColumnIndex) = False Then Continue For
             Dim rangeList = asv.GetSelections()
             For Each rg In rangeList
-                If i > rg.Row Then Continue For
+                If i <> rg.Row Then Continue For
                 For idx = rg.Row To rg.Row + rg.RowCount - 1
                     Dim labTest = Trim(asv.Cells(idx, asv.Columns("검사명").Index).Value & "")
                     Dim labResult = Trim(asv.Cells(idx, asv.Columns("결과치").Index).Value & "")
@@ -500,6 +503,8 @@ Partial Public Class frmGallevelResult
             st1.Setup(args)
 
             cmbLabKind.SuperTip = st1
+        Else
+            cmbLabKind.SuperTip = Nothing
         End If
     End Sub
 
