@@ -134,7 +134,7 @@ Partial Public Class frmGallevelResultList
                             If ch.Chk <> "1" Then isChk = "0"
                             If la.Chk = "1" And NumericCheck(la.Values) Then
                                 Dim normalValue As LaRec
-                                normalValue = normalRangeCheck(la.ysCode, la.subCode, la.normalRange)
+                                normalValue = normalRangeCheck(ch.ysCode, la.subCode, la.normalRange)
                                 la.abNormal = abNormalCheck(CStr(Val(gd.Nai)), gd.Sex, la.Values, normalValue.maleHigh, normalValue.maleLow, normalValue.femaleHigh, normalValue.femaleLow, normalValue.childHigh, normalValue.childLow, labRoundNo)
                             End If
                             R2 = R2 + 1
