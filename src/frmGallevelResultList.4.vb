@@ -46,7 +46,7 @@ Partial Public Class frmGallevelResultList
 
         If Trim(stationSql) <> "" Then sSql = sSql + vbLf + "  AND LEFT(gd_bscode, 3) IN ( " + stationSql + " ) "
 
-        If Chart <> "" Then sSql = sSql & String.Format(" AND gd_chart = '{0}'", Chart)
+        If Chart <> "" Then sSql = sSql & String.Format(" AND gd_chart = '{0}'", SqlText(Chart))
 
         sSql = sSql & vbLf & "  AND gd_dc <> '1' "
         sSql = sSql & vbLf & "ORDER BY gd_ymd ASC, gd_bscode ASC, gd_chart ASC, gd_yuhyung ASC, gd_weibgu ASC, gd_jinchal ASC "
@@ -126,7 +126,7 @@ Partial Public Class frmGallevelResultList
                                 spr_BangsaResult.Sheets(0).Cells(oRow, 7, oRow, 15).ForeColor = Color.Black
                         End Select
 
-                        If sOldYmd <> String.Empty AndAlso sOldYmd <> sGdEtc1 Then
+                        If sOldYmd <> String.Empty AndAlso sOldYmd <> CStr(DtSetX.Rows(ii).Item("gd_auto")) Then
                             spr_BangsaResult.Sheets(0).AddSpanCell(iOldRow, 0, oRow - iOldRow, 1)
                             spr_BangsaResult.Sheets(0).AddSpanCell(iOldRow, 1, oRow - iOldRow, 1)
                             spr_BangsaResult.Sheets(0).AddSpanCell(iOldRow, 2, oRow - iOldRow, 1)
@@ -137,11 +137,16 @@ Partial Public Class frmGallevelResultList
                             iOldRow = oRow
                         End If
 
-                        sOldYmd = sGdEtc1
+                        sOldYmd = CStr(DtSetX.Rows(ii).Item("gd_auto"))
                     Next
                 End If
                 DtSet1 = Nothing
             Next
+            If sOldYmd <> String.Empty AndAlso oRow > iOldRow Then
+                For iCol As Integer = 0 To 6
+                    spr_BangsaResult.Sheets(0).AddSpanCell(iOldRow, iCol, oRow - iOldRow + 1, 1)
+                Next
+            End If
             spr_BangsaResult.Sheets(0).RowCount = spr_BangsaResult.Sheets(0).GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
         End If
         DtSetX = Nothing
@@ -183,11 +188,12 @@ Partial Public Class frmGallevelResultList
 
         If Trim(stationSql) <> "" Then sSql = sSql + vbLf + "  AND LEFT(gd_bscode, 3) IN ( " + stationSql + " ) "
 
-        If Chart <> "" Then sSql = sSql & String.Format(" AND gd_chart = '{0}'", Chart)
+        If Chart <> "" Then sSql = sSql & String.Format(" AND gd_chart = '{0}'", SqlText(Chart))
 
         sSql = sSql & vbLf & "  AND gd_dc <> '1' "                                '삭제 스위치 on
         sSql = sSql & vbLf & "ORDER BY gd_ymd ASC, gd_bscode ASC, gd_chart ASC, gd_yuhyung ASC, gd_weibgu ASC, gd_jinchal ASC "
         DtSetX = My_SELECT(myCon, sSql, WSREC.DBDir)
+        spr_PanDokResult.Sheets(0).RowCount = 0
         If DtSetX.Rows.Count > 0 Then
             spr_PanDokResult.Sheets(0).RowCount = 0
             For ii As Integer = 0 To DtSetX.Rows.Count - 1
@@ -238,6 +244,11 @@ Partial Public Class frmGallevelResultList
                 End If
                 DtSet1 = Nothing
             Next
+            If sOldChart <> String.Empty AndAlso oRow > iOldRow Then
+                For iCol As Integer = 0 To 6
+                    spr_PanDokResult.Sheets(0).AddSpanCell(iOldRow, iCol, oRow - iOldRow + 1, 1)
+                Next
+            End If
         End If
         DtSetX = Nothing
     End Sub
@@ -285,12 +296,13 @@ Partial Public Class frmGallevelResultList
         ' 과 선택
         If Trim(stationSql) <> "" Then sSql = sSql + vbLf + "  AND LEFT(bo_byungsil, 3) IN ( " + stationSql + " ) "
 
-        If Chart <> "" Then sSql = sSql & String.Format(" AND MID(bo_key, 6, 8) = '{0}'", Chart)
+        If Chart <> "" Then sSql = sSql & String.Format(" AND MID(bo_key, 6, 8) = '{0}'", SqlText(Chart))
 
         sSql = sSql & vbLf & "  AND bo_dc <> '1' "
         sSql = sSql & vbLf & "ORDER BY MID(bo_key, 21, 8 ) ASC, bo_byungsil ASC, MID(bo_key, 6, 8) ASC, "
         sSql = sSql & vbLf & "         MID(bo_key, 15, 2) ASC, MID(bo_key, 4, 1) ASC, MID(bo_key, 18, 2) ASC, "
         sSql = sSql & vbLf & "         MID(bo_key, 30) ASC, bo_dup ASC  "
+        spr_BloodResult.Sheets(0).RowCount = 0
 
         DtSetX = My_SELECT(myCon, sSql, WSREC.DBDir)
         If DtSetX.Rows.Count > 0 Then
