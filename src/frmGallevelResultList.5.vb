@@ -164,6 +164,7 @@ Partial Public Class frmGallevelResultList
             Exit Sub
         End If
 
+        prtinfo.Printer = PrintDialog1.PrinterSettings.PrinterName
         sprPrt.Sheets(0).PrintInfo = prtinfo
         sprPrt.PrintSheet(0)
 
@@ -227,15 +228,17 @@ Partial Public Class frmGallevelResultList
         SaveFileDialog1.FileName = ".xls"
 
 
+        SaveFileDialog1.Title = sheetName & "저장"
         If Not SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Exit Sub
         End If
-        SaveFileDialog1.Title = sheetName & "저장"
         r_file = SaveFileDialog1.FileName
-        ' Protection is switched off before saving and is not switched back on afterward.
+        ' Protection is switched off before saving and restored to its previous state afterward.
+        Dim wasProtected = sprObj.Sheets(0).Protect
         sprObj.Sheets(0).Protect = False
         ' NoFormulas writes values only. SaveAsViewed writes cells as they are shown on screen.
         sprObj.SaveExcel(r_file, FarPoint.Excel.ExcelSaveFlags.NoFormulas Or FarPoint.Excel.ExcelSaveFlags.SaveCustomColumnHeaders Or FarPoint.Excel.ExcelSaveFlags.SaveAsViewed Or FarPoint.Excel.ExcelSaveFlags.SaveBoundColumnHeaders)
+        sprObj.Sheets(0).Protect = wasProtected
 
     End Sub
 
