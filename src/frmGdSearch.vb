@@ -10,6 +10,7 @@ Public Class frmGdSearch
     Private Gubun As String
     Private Ymd As String
     Private Complite As Boolean
+    Private Loading As Boolean
 
     Sub New()
 
@@ -69,6 +70,8 @@ Public Class frmGdSearch
         Dim dt As DataTable
         Dim SSrow As Integer
 
+        If Loading Then Return False
+
         sprChSearch.ActiveSheet.RowCount = 0
 
 
@@ -118,8 +121,10 @@ Public Class frmGdSearch
         With sprChSearch.ActiveSheet
             .RowCount = dt.Rows.Count
 
+            Loading = True
             For Each dtR As DataRow In dt.Rows
                 System.Windows.Forms.Application.DoEvents()
+                If Me.IsDisposed Then Return False
 
                 Dim rowGd As New GdStruct
                 With rowGd
@@ -162,6 +167,7 @@ Public Class frmGdSearch
                 .Cells(SSrow, .Columns("나이").Index).Value = rowGd.Nai
                 SSrow += 1
             Next
+            Loading = False
         End With
         dt = Nothing
 
