@@ -22,7 +22,7 @@ Partial Public Class frmLabInResult
         Dim Sql As String = ""
         Dim Wait As DataTable
         Dim tempRow As Integer
-        Dim tempActiveRow As Integer
+        Dim tempActiveRow As Integer = -1
         Dim tempActiveChart As String = ""
 
         With sheetview
@@ -148,7 +148,7 @@ Partial Public Class frmLabInResult
 
                 End If
             Next
-            If tempActiveRow > 0 Then .SetActiveCell(tempActiveRow, 2)
+            If tempActiveRow > -1 Then .SetActiveCell(tempActiveRow, 2)
             ' Cuts off the empty rows left by skipped records.
             .RowCount = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
 
@@ -243,9 +243,9 @@ Partial Public Class frmLabInResult
                     .Cells(tempRow, Col("수진자명")).Value = Sg.Suname
                     .Cells(tempRow, Col("성")).Value = Sg.Sex
                     .Cells(tempRow, Col("나이")).Value = Sg.Nai
-                    ' This shows the equipNO argument, so it is 0 on every row when all analysers
-                    ' are listed.
-                    .Cells(tempRow, Col("장비")).Value = equipNO
+                    ' This shows the row's own ew_equipno, so each row keeps its analyser number
+                    ' when all analysers are listed.
+                    .Cells(tempRow, Col("장비")).Value = W("ew_equipno")
                     .Cells(tempRow, Col("검체")).Value = sSampletype
                     .Cells(tempRow, Col("컴퓨터")).Value = sComputer
                     .Cells(tempRow, Col("포트")).Value = sPort
