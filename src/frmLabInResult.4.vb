@@ -181,7 +181,7 @@ Partial Public Class frmLabInResult
                             Optional ByVal Tester As String = "",
                             Optional ByVal jiTbl As String = "",
                             Optional ByVal lastRow As Integer = 0,
-                            Optional ByVal allSave As Boolean = False)
+                            Optional ByRef allSave As Boolean = False)
         Dim chk As String
         Dim values As String
         Dim SQL As String
