@@ -137,15 +137,15 @@ Partial Public Class frmLabInResult
         Dim oDraw As New cspDrawPrint.clsDrawPrint
 
         nLine = UBound(pRec.PLine)
-        ' Page count is the last index divided by 33, rounded up. For example, a last index of 40
-        ' gives 40 \ 33 = 1, plus 1 for the remainder, so 2 pages.
-        nPage = nLine \ 33
+        ' Page count is the entry count (nLine + 1) divided by 34, rounded up. For example, a last
+        ' index of 40 gives 41 \ 34 = 1, plus 1 for the remainder, so 2 pages.
+        nPage = (nLine + 1) \ 34
         ' nRow is raised before each line, so the first data line sits at row 6. Thirty-four lines
         ' end at row 40, where the closing line is drawn.
         nRow = 5
         FontSize = 0.45
 
-        If nLine Mod 33 > 0 Then
+        If (nLine + 1) Mod 34 > 0 Then
             nPage = nPage + 1
         End If
 
@@ -390,8 +390,6 @@ Partial Public Class frmLabInResult
                 ' Only an Enter in the 결과 column rechecks the value.
                 If .ActiveColumnIndex = .Columns("결과").Index Then
 
-                    ' On the last row, Enter does nothing: no abnormal recheck and no calculation.
-                    If .ActiveRowIndex + 1 < .RowCount Then
                         Dim Values As String
                         Dim abNormal As String
                         Dim oSign As String
@@ -415,8 +413,10 @@ Partial Public Class frmLabInResult
 
                         ' Moves down one row in the same column so results can be keyed in one
                         ' after another.
-                        .SetActiveCell(.ActiveRowIndex + 1, .ActiveColumnIndex)
-                    End If
+                        ' On the last row the cursor stays where it is.
+                        If .ActiveRowIndex + 1 < .RowCount Then
+                            .SetActiveCell(.ActiveRowIndex + 1, .ActiveColumnIndex)
+                        End If
                 End If
 
             End With
