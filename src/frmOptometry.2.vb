@@ -176,7 +176,7 @@ Partial Public Class frmOptometry
             ' An existing record for this chart and date replaces the whole struct, including
             ' gd_auto.
             OptometryData = LOpto(0)
-            DataLoad()
+            DataLoad(isSmNetLoading)
         Else
             ' With no optometry record, patient fields come from reception info so notes, orders
             ' and history can still load. auto stays unset.
