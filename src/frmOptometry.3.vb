@@ -104,7 +104,7 @@ AND ch_gubun = '23'
 AND ch_sebugubun = '{EscapeSql(gd.sebugubun)}' 
 AND ch_ymd {If(kind = OrderKind.History, "<", "=")} '{EscapeSql(gd.ymd)}'
 AND ch_dc {If(kind = OrderKind.DC, "=", "<>")} '1'
-ORDER BY ch_dup1, ch_dup "
+ORDER BY ch_ymd, ch_dup1, ch_dup "
 
             Dim chList As List(Of ChModel) = cspModCommon.ChData.GetList(chTable, "*", whereString)
             With sprOrder.ActiveSheet
