@@ -588,6 +588,8 @@ InputLoop:
 
                                         If DtTmp.Rows.Count > 0 Then
                                             OpUserName = Trim(DtTmp.Rows(0)("user_name") & "")
+                                        Else
+                                            OpUserName = ""
                                         End If
                                         DtTmp = Nothing
 
