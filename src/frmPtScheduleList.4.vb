@@ -163,6 +163,7 @@ Partial Public Class FrmPtScheduleList
             Reason = Trim(f.Reason)
             ReasonShow = True
         End If
+        f.Dispose()
     End Function
     Private Sub orderCancel(Ymd As String)
 
@@ -339,7 +340,7 @@ Partial Public Class FrmPtScheduleList
             ' Remembers the active row's chart so the same patient can be reselected after the
             ' reload.
             If .GetLastNonEmptyRow(NonEmptyItemFlag.Data) > -1 Then
-                prevChart = Trim(.Cells(.ActiveRowIndex, 0).Value)
+                prevChart = Trim(.Cells(.ActiveRowIndex, .Columns("차트번호").Index).Value)
             End If
         End With
 
