@@ -247,6 +247,7 @@ Partial Public Class frmSocialWork
         bR.Saup = Trim(getValue("it_saup") & "")
         bR.Chart = Trim(getValue("it_chart") & "")
         bR.Suname = Trim(getValue("it_suname") & "")
+        bR.Chamgo = Trim(getValue("it_chamgo") & "")
         bR.Birthday = Trim(getValue("it_birthday") & "")
         ' Val reads only the leading digits of the first three characters, so any text after the
         ' number is ignored.
@@ -302,7 +303,7 @@ Partial Public Class frmSocialWork
                 Case 1 : Sql = Sql & vbLf & " ,'입원' ib " & _
                         vbLf & " FROM it " & _
                         vbLf & " WHERE it_ibymd >= '" & iDate & "' " & _
-                        vbLf & " AND it_teymd <='" & tDate & "' " & _
+                        vbLf & " AND it_ibymd <='" & tDate & "' " & _
                         vbLf & " AND it_gubun <> '2' AND it_tedaegi <> '1' "
                 Case 2 : Sql = Sql & vbLf & " ,'퇴원' ib " & _
                          vbLf & " FROM it " & _
