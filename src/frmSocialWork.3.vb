@@ -224,6 +224,7 @@ Partial Public Class frmSocialWork
 
         Dim dt = My_SELECT(myCon, sSql, WSREC.DBDir)
 
+        sv.RowCount = 0
         If dt.Rows.Count = 0 Then Exit Sub
         With sv
             .RowCount = dt.Rows.Count
