@@ -69,13 +69,13 @@ Partial Public Class frmSocialWork
             Dim auto As Double = Val(Me.sprList.Sheets(0).Cells(e.Row, .Columns("Auto").Index).Value)
             Me.btnInsert.Tag = auto
 
-            If IsDate(CounselDate) Then
-                Me.dtpWymd.Value = CDate(CounselDate)
-            End If
-
             Me.btnInsert.Text = "수정"
 
             CounselLoad(Neyong)
+
+            If IsDate(CounselDate) Then
+                Me.dtpWymd.Value = CDate(CounselDate)
+            End If
         End With
     End Sub
 
@@ -455,11 +455,12 @@ AND ch_dc {If(kind = OrderKind.DC, "=", "<>")} '1' "
                 where &= vbCrLf & "AND ch_etc3 <> '2' "
             End If
 
-            where &= vbCrLf & "ORDER BY ch_dup1, ch_dup "
+            where &= vbCrLf & "ORDER BY ch_ymd, ch_dup1, ch_dup "
 
             Dim chList As List(Of ChModel) = ChData.GetList(chTable, "*", where)
             ' RowCount is set before the empty check, so an empty result clears the sheet instead
-            ' of leaving old rows.
+            ' of leaving old rows; clearing to 0 first drops values and borders from a previous load.
+            sv.RowCount = 0
             sv.RowCount = chList.Count
 
             If chList.Count = 0 Then Exit Sub
