@@ -505,6 +505,7 @@ ProgressStrMove:
                             txtProgress.SelectedRtf = sRtf
                         End If
 
+                        sCCStr.Dispose()
                         sCCStr = Nothing
 
                     End With
