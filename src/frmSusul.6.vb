@@ -77,7 +77,7 @@ Partial Public Class frmSusul
                 Dim mMax As Integer = UBound(sTemp1)
                 Dim sLastStr As String = sTemp1(mMax)
 
-                Dim sCCCode As String = ccSeek(ProgressCCGubun, sLastStr)
+                Dim sCCCode As String = ccSeek(ProgressCCGubun, sLastStr, True)
                 If sLastStr.Length > 0 AndAlso sCCCode <> "" Then
                     ' The token is cut from the end of sLeft, which relies on the token being the
                     ' literal tail of the text before the caret.
@@ -88,8 +88,9 @@ Partial Public Class frmSusul
                     txtProgress.Text = sTemp & sCCCode & sRight
 
                     ' Puts the caret right after the inserted phrase so typing continues from
-                    ' there.
-                    txtProgress.SelectionStart = (sTemp & sCCCode).Length
+                    ' there. It is counted back from the end, as the box may keep a CRLF of the
+                    ' phrase as one character.
+                    txtProgress.SelectionStart = txtProgress.Text.Length - sRight.Length
 
                 End If
             End If
@@ -346,6 +347,9 @@ Partial Public Class frmSusul
     End Sub
 
     Private Sub Add_ShortCuts()
+        For i As Integer = Me.pnlShortCuts.Controls.Count - 1 To 0 Step -1
+            Me.pnlShortCuts.Controls(i).Dispose()
+        Next
         Me.pnlShortCuts.Controls.Clear()
 
         Dim sSql As String
