@@ -63,6 +63,7 @@ Public Class frm오더만전송취소
             Loop Until Format(viewDt, "yyyyMM") > Format(et, "yyyyMM")
 
 
+            If viewSql.ToString = "" Then Exit Sub
             Dim strQuery = $" SELECT * FROM ({viewSql.ToString}) tbl ORDER BY ch_ymd DESC, ch_chart "
 
             Dim myDt = My_SELECT(myCon, strQuery, WSREC.DBDir)
@@ -145,8 +146,8 @@ Public Class frm오더만전송취소
 
                         ' This runs after the entry is voided, so ch_dc <> '1' leaves it out. The
                         ' result reflects only the visit's remaining live entries.
-                        sql = $" SELECT CASE WHEN ch_chk = '1' THEN '1' ELSE '0' END chkexists,
-                                   CASE WHEN ch_chk = '0' THEN '1' ELSE '0' END chknotexists FROM gd04 "
+                        sql = $" SELECT MAX(CASE WHEN ch_chk = '1' THEN '1' ELSE '0' END) chkexists,
+                                   MAX(CASE WHEN ch_chk = '0' THEN '1' ELSE '0' END) chknotexists FROM gd04 "
                         sql &= $" INNER JOIN {sJinTable}"
                         sql &= $" ON gd_auto = ch_gdauto AND ch_gubun = '04' "
                         sql &= $" WHERE gd_auto = {myRData.gdAuto}"
