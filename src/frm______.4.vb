@@ -67,7 +67,7 @@ Public Class frm미배식리스트
                ORDER BY bsh_ymd DESC LIMIT 1) Jinchal"
 
             For Each n In 확인시간
-                SQL &= String.Format(", bl_{0}_gubun, bl_{1}_bgubun, bl_{2}_name, bl_{3}_bname, bl_{4}_chk, bl_{5}_memo ", n, n, n, n, n, n)
+                SQL &= String.Format(", bl_{0}_gubun, bl_{1}_bgubun, bl_{2}_name, bl_{3}_bname, bl_{4}_chk, bl_{5}_memo, bl_{6}_cancel ", n, n, n, n, n, n, n)
             Next
         End If
 
@@ -144,7 +144,7 @@ Public Class frm미배식리스트
 
                         ' The row matched on at least one slot, so each slot is tested again here.
                         ' This keeps only the slots that match the chosen state.
-                        If (If(SelectComplete, Bfr.Chk = "1", Bfr.Chk <> "1")) AndAlso ((Bfr.Gubun <> "") Or (Bfr.bGubun <> "")) Then
+                        If (If(SelectComplete, Bfr.Chk = "1", Bfr.Chk <> "1")) AndAlso Trim(r.Item(String.Format("bl_{0}_cancel", n)) & "") <> "1" AndAlso ((Bfr.Gubun <> "") Or (Bfr.bGubun <> "")) Then
                             j += 1
 
                             ' Rows grow in blocks of 100 before the last row is reached. The trim
