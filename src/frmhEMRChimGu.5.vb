@@ -103,11 +103,13 @@ Partial Public Class frmhEMRChimGu
                             PrintOption(0).ChartPrint = 1
                         End If
 
-                        ' Any printing exception is swallowed. ChartPrintWrite is still set, so
-                        ' Ch1Save runs even when nothing reached the printer.
+                        ' A printing exception is reported and the batch stops, so Ch1Save runs
+                        ' only after the print call completes.
                         Try
                             Call modEMRChimGu.ChimguInPrinting(PrintOption(0), CInt(Val(cmbMaesu.Text)))
-                        Catch
+                        Catch ex As Exception
+                            modCommon.Msg("원내처방전 출력 중 오류가 발생했습니다.!!" & vbNewLine & vbNewLine & ex.Message, MessageBoxButtons.OK, 1, "")
+                            Exit Sub
                         End Try
 
                         ChartPrintWrite = True
