@@ -234,7 +234,7 @@ Partial Public Class frmhEMRChimGu
     End Sub
 
     Private Sub sprList_TextTipFetch(sender As Object, e As TextTipFetchEventArgs) Handles sprList.TextTipFetch
-        With sprList.Sheets(0)
+        With sprList.ActiveSheet
             If .RowCount = 0 Then Exit Sub
             If TypeOf (.Cells(e.Row, 0).Tag) Is gdRecord Then
                 e.TipText = "차트번호: " & CType(.Cells(e.Row, 0).Tag, gdRecord).Chart
