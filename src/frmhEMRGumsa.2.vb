@@ -157,7 +157,7 @@ Partial Public Class frmhEMRGumsa
         ' half-applied migration is not rolled back.
         On Error Resume Next
         strSql = " ALTER TABLE euipment "
-        strSql = strSql & " CHANGE eq_crlf eq_crlf VACHAR(10) DEFAULT ' ', "
+        strSql = strSql & " CHANGE eq_crlf eq_crlf VARCHAR(10) DEFAULT ' ', "
         strSql = strSql & " CHANGE eq_column eq_column VARCHAR(10) DEFAULT ' ', "
         strSql = strSql & " CHANGE eq_spchar eq_spchar VARCHAR(10) DEFAULT ' ' "
         Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
@@ -197,15 +197,20 @@ Partial Public Class frmhEMRGumsa
                 ' These three steps copy gs_myung into gs_myung1, drop the old column and rename
                 ' the copy back, so gs_myung ends as CHAR(80) with its data kept. Dropping before
                 ' copying would lose the values.
-                strSql = " UPDATE kgs SET "
-                strSql = strSql & " gs_myung1 = gs_myung "
-                Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
-                strSql = " ALTER TABLE kgs "
-                strSql = strSql & " DROP gs_myung "
-                Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
-                strSql = " ALTER TABLE kgs "
-                strSql = strSql & " CHANGE gs_myung1 gs_myung CHAR(80) DEFAULT ' ' "
-                Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
+                Dim hasCopy As Boolean = False
+                adoData = My_SELECT(myCon, " SHOW fields FROM kgs ", WSREC.DBDir)
+                hasCopy = (adoData.Select(" Field = 'gs_myung1' ").Length > 0)
+                If hasCopy Then
+                    strSql = " UPDATE kgs SET "
+                    strSql = strSql & " gs_myung1 = gs_myung "
+                    Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
+                    strSql = " ALTER TABLE kgs "
+                    strSql = strSql & " DROP gs_myung "
+                    Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
+                    strSql = " ALTER TABLE kgs "
+                    strSql = strSql & " CHANGE gs_myung1 gs_myung CHAR(80) DEFAULT ' ' "
+                    Call My_EXECUTE(myCon, strSql, WSREC.DBDir)
+                End If
                 ' The key is rebuilt to include gs_dup. Existing rows hold 0 there, the value
                 ' MySQL gives a new INTEGER NOT NULL column.
                 strSql = " ALTER TABLE kgs "
