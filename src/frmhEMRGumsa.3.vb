@@ -158,9 +158,10 @@ Partial Public Class frmhEMRGumsa
             End If
         End If
         ' Missing or non-numeric limits stay 0. When both are 0 the result is never assigned, so
-        ' the function returns False and nothing is flagged.
+        ' the function returns False and nothing is flagged. A missing high
+        ' limit leaves the top of the range open.
         If (pLH = 0 And pLL = 0) = False Then
-            If VAlues > pLH Or VAlues < pLL Then    '비정상
+            If (pLH <> 0 And VAlues > pLH) Or VAlues < pLL Then    '비정상
                 abNormalCheck = True
             Else
                 abNormalCheck = False
@@ -347,7 +348,7 @@ Partial Public Class frmhEMRGumsa
                     MydgHis = My_SELECT(myCon, PastQuery, WSREC.DBDir)
                     If MydgHis.Rows.Count = 0 Then
                         MydgHis = Nothing
-                        Exit Sub
+                        Continue For
                     End If
 
                     For Each DR3 As DataRow In MydgHis.Rows
