@@ -225,6 +225,7 @@ Partial Public Class frmhEMRGumsa
         Catch ex As Exception
             ' An error logs and stops any copies not yet printed.
             ErrLog2(ex.ToString, True)
+            If FNo > 0 Then FileClose(FNo)
         End Try
     End Sub
 
