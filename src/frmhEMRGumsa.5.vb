@@ -127,11 +127,10 @@ Partial Public Class frmhEMRGumsa
                     ColorFont(0, Row, chR.mCodeGubun, 1)
 
                     ' And binds tighter than Or, so this is three separate tests. A zero oIlto or
-                    ' oHaesu, or a blank oYongbup, means there is nothing to compare against. CDbl
-                    ' throws on a blank or non-numeric oIlto or oHaesu, which ends the loop in the
-                    ' Catch below.
-                    If CDbl(Trim(chR.oIlto)) <> 0 And Trim(chR.Ilto) <> Trim(chR.oIlto) Or _
-                            CDbl(Trim(chR.oHaesu)) <> 0 And Trim(chR.Haesu) <> Trim(chR.oHaesu) Or _
+                    ' oHaesu, or a blank oYongbup, means there is nothing to compare against. Val
+                    ' reads a blank oIlto or oHaesu as zero.
+                    If Val(Trim(chR.oIlto)) <> 0 And Trim(chR.Ilto) <> Trim(chR.oIlto) Or _
+                            Val(Trim(chR.oHaesu)) <> 0 And Trim(chR.Haesu) <> Trim(chR.oHaesu) Or _
                             Trim(chR.oYongbup) <> "" And (Trim(chR.Yongbup) <> Trim(chR.oYongbup)) Then
                         .Cells(Row, 0, Row, .ColumnCount - 1).ForeColor = Color.Purple
                         .Cells(Row, 0, Row, .ColumnCount - 1).Font = New Font("돋움", 10, FontStyle.Bold)
@@ -141,6 +140,8 @@ Partial Public Class frmhEMRGumsa
                     ' subCodeSeek sets ch_chk to "2", so the group is expanded only once.
                     If Trim(chR.Chk) = "0" And UCase(chR.mCodeGubun) = "J" Then            ' JEARYO SUBCODE
                         subCodeSeek(chR, Row, 0)
+                        Dim subRs As DataTable = My_SELECT(myCon, " SELECT gs_code FROM kgs WHERE gs_code = '" & SqlEsc(chR.ysCode) & "' ", WSREC.DBDir)
+                        If subRs.Rows.Count > 1 Then Row += subRs.Rows.Count - 1
                     Else
                         Dim kgsR As kgsRecord = New kgsRecord
                         Call kgsJungsangSeek(chR.ysCode, chR.subCode, kgsR)
