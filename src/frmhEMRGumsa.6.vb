@@ -28,7 +28,7 @@ Partial Public Class frmhEMRGumsa
     End Sub
 
     Private Sub sprHis_CellClick(sender As Object, e As CellClickEventArgs) Handles HistorySheet.CellClick
-        Dim frm As frmRltSeek = New miteNo.frmRltSeek
+        Dim frm As frmRltSeek = Nothing
         Dim YsCode As String
         Dim SubCode As String
         Dim LaName As String
@@ -46,6 +46,7 @@ Partial Public Class frmhEMRGumsa
                         LaName = Trim(.GetValue(e.Row, 5))
                         If YsCode <> "" And SubCode <> "" Then
                             ReturnResult = ""
+                            frm = New miteNo.frmRltSeek
                             With frm
                                 .lblLaName.Text = Trim(LaName)
                                 .lblYsCode.Text = Trim(YsCode)
@@ -58,6 +59,7 @@ Partial Public Class frmhEMRGumsa
                                     abNormal = .abNormal
                                 End If
                             End With
+                            frm.Dispose()
 
                             If Trim(ReturnResult) <> "" Then
                                 OldResult = Trim(.GetValue(e.Row, 7))
@@ -294,10 +296,9 @@ Partial Public Class frmhEMRGumsa
                         If Trim(HoHi) <> "" Or Trim(LoHi) <> "" Then
                             Dim HHi As Single = Val(HoHi)
                             Dim LHi As Single = Val(LoHi)
-                            ' With only one bound filled, the blank one reads as 0. A low of 5 and
-                            ' a blank high gives a range of 5 to 0, so every result turns red. A
-                            ' blank low and a high of 10 flags only results below 0.
-                            If Val(Result) >= Val(LHi) And Val(Result) <= Val(HHi) Then
+                            ' With only one bound filled, the blank side is left open, so a low
+                            ' of 5 and a blank high flags only results below 5.
+                            If (Trim(LoHi) = "" Or Val(Result) >= Val(LHi)) And (Trim(HoHi) = "" Or Val(Result) <= Val(HHi)) Then
                                 Checked = True
                             Else
                                 Checked = False
@@ -344,13 +345,13 @@ Partial Public Class frmhEMRGumsa
     End Sub
 
     Private Sub NextSave()
-        ' The flag is set even when no chart is open and nothing is saved.
         NextCHk = "1"
 
         If Trim(txtChartNum.Text) <> "" Then
             Call Ch1Save(False, False, False, True)
             Call InwonCount(txtWeDayhap, txtWeMonhap, txtIbDayhap, txtIbMonhap, "hgd03", dtpTDBDate.Value, "")
         End If
+        NextCHk = ""
     End Sub
 
     Public Sub SaveChartCheck(gdAuto As Double, Ymd As String, gdChk As String, okChk As String, Optional Sign As String = "")
@@ -417,9 +418,9 @@ Partial Public Class frmhEMRGumsa
             End If
 
         Catch ex As Exception
-            ' Errors are logged and not rethrown, so the caller's Transaction does not see a
-            ' failed update.
+            ' Errors are logged and rethrown, so the caller's Transaction sees a failed update.
             ErrLog2(ex.ToString, True)
+            Throw
         End Try
     End Sub
 
