@@ -67,6 +67,7 @@ Partial Public Class frmhEMRGumsa
                 ' after this line follows the record chosen in the dialog rather than the one
                 ' passed in.
                 GdInfo = .GumsaData
+                .Dispose()
                 PatientList1.Weibgu = GdInfo.Weibgu
                 PatientList1.ActiveSheetIndex = 0
 
