@@ -89,7 +89,7 @@ Partial Public Class frmhEMRMulri
                     SQL = SQL & " pl_opdate, pl_opuser, pl_opsign, pl_opcert, pl_etc1, pl_etc2, pl_etc3, pl_etc4, pl_etc5 ) "
                     SQL = SQL & " VALUES ( "
                     SQL = SQL & " NULL, '" & rRecord.Ymd & "', " & rRecord.Auto & ", 0, " & i & ", '0', '0', "
-                    SQL = SQL & " '" & rRecord.ysCode & "', '" & rRecord.Myung & "', '" & stDate & "', '" & edDate & "', '0', '', '', '', "
+                    SQL = SQL & " '" & rRecord.ysCode & "', '" & SqlLiteralText(rRecord.Myung) & "', '" & stDate & "', '" & edDate & "', '0', '', '', '', "
                     SQL = SQL & " '', '', '', '', '', '', '', '' ) "
 
                     My_EXECUTE(myCon, SQL, WSREC.DBDir)
@@ -106,7 +106,7 @@ Partial Public Class frmhEMRMulri
                         SQL = SQL & " pl_opdate, pl_opuser, pl_opsign, pl_opcert, pl_etc1, pl_etc2, pl_etc3, pl_etc4, pl_etc5 ) "
                         SQL = SQL & " VALUES ( "
                         SQL = SQL & " NULL, '" & rRecord.Ymd & "', " & rRecord.Auto & ", 0, " & i & ", '0', '0', "
-                        SQL = SQL & " '" & rRecord.ysCode & "', '" & rRecord.Myung & "', '" & stDate & "', '" & edDate & "', '0', '', '', '', "
+                        SQL = SQL & " '" & rRecord.ysCode & "', '" & SqlLiteralText(rRecord.Myung) & "', '" & stDate & "', '" & edDate & "', '0', '', '', '', "
                         SQL = SQL & " '', '', '', '', '', '', '', '' ) "
 
                         My_EXECUTE(myCon, SQL, WSREC.DBDir)
@@ -262,7 +262,7 @@ Partial Public Class frmhEMRMulri
                             .Cells(i, 0).Value = False
                         End If
 
-                        If tysCode <> ojintem Or ojintem = "" Or Trim(Dr("ch_ilto")) = "1" Then
+                        If tysCode <> ojintem Or ojintem = "" Or Trim(Dr("ch_ilto") & "") = "1" Then
                             .Cells(i, 1).Value = Trim(Dr("pl_yscode") & "")
                             .Cells(i, 2).Value = Trim(Dr("ch_yongbup") & "")
                             .Cells(i, 3).Value = Trim(Dr("pl_myung") & "")
