@@ -127,7 +127,7 @@ Partial Public Class frmhEMRMulri
 
 
             ProgQuery += " prog_update = DATE_FORMAT(now(),'%Y%m%d%H%i%s'), "
-            ProgQuery += " prog_upuser = '" & ProgUserName & "', "
+            ProgQuery += " prog_upuser = '" & hmUsrR.ID & "', "
             '*2019-02-28
             '의사 사인 
             ProgQuery += " prog_upsign = '" & EMRSignAuto & "', "
@@ -208,6 +208,7 @@ Partial Public Class frmhEMRMulri
         ProgQuery += " AND prog_jinchal = '" & CurrentRecord.Jinchal & "' "
         ProgQuery += " AND prog_ymd = '" & Ymd_Renamed & "' "
         ProgQuery += " AND prog_dup = 1 "
+        ProgQuery += " AND prog_etc3 = '" & CurrentRecord.SebuGubun & "' "
         My_EXECUTE(myCon, ProgQuery, WSREC.DBDir)
 
 
@@ -304,6 +305,12 @@ NoInsert:
         With Me.sprProgressHistory.Sheets(0)
             '기록삭제
             If e.KeyCode = Keys.Delete Then
+                If WSREC.PassYn = True Then
+                    If UserBuseo <> "04" Then
+                        Msg("사용자가 물리치료실인 경우만 삭제할 수 있습니다.!!", MessageBoxButtons.OK, 1, "")
+                        Exit Sub
+                    End If
+                End If
                 If .ActiveRowIndex Mod 2 = 1 Then
                     Rows = .ActiveRowIndex - 1
                 ElseIf .ActiveRowIndex > 0 Then
@@ -320,6 +327,24 @@ NoInsert:
                 If ProgAuto <> 0 Then
                     If Msg("기록을 삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") <> DialogResult.No Then
                         JupYmd(dtpTDBDate, Ymd_Renamed)
+
+                        Dim EMRSignText As String = ""
+                        If UCase(WSREC.Setup240) = "Y" And UCase(Mid(WSREC.Setup232, 1, 1)) = "Y" Then
+                            Dim CertClass As Object
+
+                            CertClass = DllReflection("cspLogin.dll", "clsLogin")
+
+                            If CertClass.EMRSignRequest(hmUsrR, Ymd_Renamed, "한방물리치료경과기록", EMRSignText, EMRSignAuto) = False Then
+
+                                Msg("사인을 하셔야 저장할 수 있습니다.!!", MessageBoxButtons.OK, 1, "")
+                                Exit Sub
+                            End If
+
+                        End If
+
+                        If EMRCertProc(hmUsrR, "저장") = False Then
+                            Exit Sub
+                        End If
 
                         ProgQuery = " UPDATE progressnote SET "
                         '해당기록내용을 삭제
