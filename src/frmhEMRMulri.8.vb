@@ -265,6 +265,7 @@ Partial Public Class frmhEMRMulri
             FileOpen(FN, PrinterName, OpenMode.Output)
         End If
 
+        Try
         ' Only the first character of Setup109 counts. The whole page block is repeated that many
         ' times, "0" prints nothing, and a non-digit prints it once.
         If IsNumeric(Strings.Left(WSREC.Setup109, 1)) Then
@@ -312,7 +313,9 @@ Partial Public Class frmhEMRMulri
             End With
         Next K
 
-        FileClose(FN)
+        Finally
+            FileClose(FN)
+        End Try
     End Sub
 
     Public Sub DPrint2()
@@ -377,6 +380,7 @@ Partial Public Class frmhEMRMulri
             tao.SetPrinterAsDefault(PrinterName)
             FileOpen(1, PrinterName, OpenMode.Output)
         End If
+        Try
         If IsNumeric(Strings.Left(WSREC.Setup109, 1)) Then
             Lines = Strings.Left(WSREC.Setup109, 1)   '용지당 라인수 설정...
         Else
@@ -452,7 +456,9 @@ Partial Public Class frmhEMRMulri
             End With
         Next K
 
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
 
     End Sub
 
