@@ -315,7 +315,7 @@ Partial Public Class frmhEMRTangJe
                 chTable = My_SELECT(myCon, SQL, WSREC.DBDir)
                 If chTable.Rows.Count = 0 Then
                     chTable = Nothing
-                    Exit Sub
+                    Continue For
                 End If
 
                 '2015-04-24 처방일자와 접수(조제)일자를 처방일자 기준으로 통합
