@@ -240,10 +240,11 @@ Partial Public Class frmhEMRTangjeAllPrint
 
             End With
 
-        Catch
+        Catch ex As Exception
             ' On any failure the progress display is reset. Rows already written stay in the grid.
             Bar.Value = 0
             lblInfo.Text = ""
+            modCommon.Msg("목록을 모두 불러오지 못했습니다." & vbCrLf & ex.Message, MessageBoxButtons.OK, 1, "")
         End Try
 
         dt = Nothing
