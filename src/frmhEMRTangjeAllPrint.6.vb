@@ -281,9 +281,11 @@ Partial Public Class frmhEMRTangjeAllPrint
                 '칩출력
                 frmhEMRTangJe.CheopPrintByStructure(cheopDataStructureList)
 
-                For i = 0 To UBound(prtR.apR)
-                    inAllEnding(prtR.apR(i).Chart, rePrint)
-                Next
+                If Not NonPrint Then
+                    For i = 0 To UBound(prtR.apR)
+                        inAllEnding(prtR.apR(i).Chart, rePrint)
+                    Next
+                End If
             End If
 
         End With
@@ -343,6 +345,7 @@ Partial Public Class frmhEMRTangjeAllPrint
                             If inPrintBC(prtR.apR(j), prtR) = False Then
                                 Msg(prtR.apR(j).Suname & "(" & prtR.apR(j).Chart & ")님의 원내처방전출력중 에러가 발생하였습니다." & vbCrLf &
                                     "에러메세지 [" & prtR.errorMessage & "]", MessageBoxButtons.OK, 1, "")
+                                Return False
                             End If
                         End If
                     Next
