@@ -67,7 +67,7 @@ Partial Public Class frmhEMRTangjeAllPrint
                 layout._drawer.myCelText(.Sex & "/" & .Nai & "(" & Format(Val(birthY), "0000-00-00") & ")", 59, layout._topY, 79, layout._topY + 6, , , , , , , 0.45)
 
                 layout._drawer.myCelText("출력시간 :", 79, layout._topY, 89, layout._topY + 6, "R", , , , , , 0.45)
-                layout._drawer.myCelText(Format(Date.Now, "hh:mm"), 89, layout._topY, 96, layout._topY + 6, , , , , , , 0.45)
+                layout._drawer.myCelText(Format(Date.Now, "HH:mm"), 89, layout._topY, 96, layout._topY + 6, , , , , , , 0.45)
 
                 layout._drawer.myCelText("처방기간 :", 4, layout._topY + 6, 14, layout._topY + 12, "R", , , , , , 0.45)
                 layout._drawer.myCelText(Format(Val(.Symd), "0000/00/00") & " ~ " & Format(Val(.Eymd), "0000/00/00"), 14, layout._topY + 6, 50, layout._topY + 12, , , , , , , 0.45)
@@ -129,7 +129,7 @@ Partial Public Class frmhEMRTangjeAllPrint
                             ' by date. A line starting after the prescription start shows its own
                             ' start date.
                             If Trim(PrintOptions.apR(PrintOptions.Inx).Symd) < Trim(.Symd) Then
-                                layout._drawer.myCelText("(" & Format(.Symd, "0000/00/00") & ")" & .ysMyung, 20, layout._topY + 24, 60, layout._topY + 24 + layout._offsetY, "L", , , , , , 0.45)
+                                layout._drawer.myCelText("(" & Format(Val(.Symd), "0000/00/00") & ")" & .ysMyung, 20, layout._topY + 24, 60, layout._topY + 24 + layout._offsetY, "L", , , , , , 0.45)
                             Else
                                 layout._drawer.myCelText(.ysMyung, 20, layout._topY + 24, 60, layout._topY + 24 + layout._offsetY, "L", , , , , , 0.45)
                             End If
@@ -271,7 +271,7 @@ Partial Public Class frmhEMRTangjeAllPrint
     End Sub
 
     Private Sub cmbMaesu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMaesu.SelectedIndexChanged
-        If Val(Strings.Left(cmbMaesu.Text, 1)) > 1 Then
+        If Val((Split(cmbMaesu.Text, " "))(0)) > 1 Then
             chkChartPrint.Visible = True : chkChartPrint.Checked = False
         Else
             chkChartPrint.Visible = False : chkChartPrint.Checked = False
