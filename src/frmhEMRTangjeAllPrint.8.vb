@@ -164,6 +164,7 @@ Partial Public Class frmhEMRTangjeAllPrint
 
         Dim BunHo As String
         Dim NextLine As Long
+        Dim bConnected As Boolean = False
 
         ' Val drops non-digits, then the number is grouped 3/4/2, e.g. 123456789 prints as
         ' 123/4567/89.
@@ -178,6 +179,7 @@ Partial Public Class frmhEMRTangjeAllPrint
             ' opened.
             Return False
         End If
+        bConnected = True
 
         '//// 시작
         StartLabel()
@@ -343,6 +345,13 @@ Partial Public Class frmhEMRTangjeAllPrint
 
 ErrorPrint:
         PrtR.errorMessage = Err.Description
+        Resume ErrorClose
+ErrorClose:
+        On Error Resume Next
+        If bConnected Then
+            EndLabel()
+            DisconnectPrinter()
+        End If
 
         On Error GoTo 0
         Return True
