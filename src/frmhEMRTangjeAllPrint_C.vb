@@ -170,13 +170,13 @@ Partial Public Class frmhEMRTangjeAllPrint
                                 ' The original value is kept only when it is nonzero and differs
                                 ' from the current one. Otherwise it falls back to the current
                                 ' value, so the change test further down sees no difference.
-                                If Trim(ao("ch_oIlto") & "") <> 0 And Trim(ao("ch_oIlto") & "") <> Trim(ao("ch_ilto") & "") Then
+                                If Val(Trim(ao("ch_oIlto") & "")) <> 0 And Trim(ao("ch_oIlto") & "") <> Trim(ao("ch_ilto") & "") Then
                                     .oIlto = Trim(ao("ch_oIlto") & "")
                                 Else
                                     .oIlto = Trim(ao("ch_ilto") & "")
                                 End If
 
-                                If Trim(ao("ch_ohaesu") & "") <> 0 And Trim(ao("ch_ohaesu") & "") <> Trim(ao("ch_haesu") & "") Then
+                                If Val(Trim(ao("ch_ohaesu") & "")) <> 0 And Trim(ao("ch_ohaesu") & "") <> Trim(ao("ch_haesu") & "") Then
                                     .oHaesu = Trim(ao("ch_ohaesu") & "")
                                 Else
                                     .oHaesu = Trim(ao("ch_haesu") & "")
