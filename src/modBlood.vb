@@ -39,6 +39,7 @@ Module modBlood
             .Sex = ""
             .Nai = ""
             .Jumin = ""
+            .ABORhTyping = ""
             .birthDay = ""
         End With
     End Sub
