@@ -219,6 +219,8 @@ Partial Module modEMRChimGu
                 .Myung = Trim(dRw(r)("ch_myung") & ""),
                 .Yongbup = Trim(dRw(r)("ch_yongbup") & ""),
                 .mCodeGubun = Trim(dRw(r)("ch_mcodegubun") & ""),
+                .OutAge = CInt(Val(dRw(r)("ch_outage") & "")),
+                .AddOrder = Trim(dRw(r)("ch_addorder") & ""),
                 .Ilto = dRw(r)("ch_ilto"),
                 .Haesu = dRw(r)("ch_haesu"),
                 .Chongto = dRw(r)("ch_chongto"),
