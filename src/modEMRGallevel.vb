@@ -1596,7 +1596,7 @@ NoRTF:
         Return aFile
     End Function
 
-    Public Function wjBirthSeek(ByVal Chart As String, Optional ByVal Jinchal As String = "", Optional ByVal Sex As String = "") As String
+    Public Function wjBirthSeek(ByVal Chart As String, Optional ByVal Jinchal As String = "", Optional ByRef Sex As String = "") As String
         Dim Sql As String = ""
         Dim Dt As DataTable
 
@@ -2386,7 +2386,7 @@ AND jc_chgubun = '3' "
         ' Labels go to sheets in enumeration order. Consecutive entries for the same spread,
         ' compared by Name, take sheets 0, 1, 2 and so on; the index restarts when the spread
         ' changes.
-        Dim modifiedSheetNames = dict.ToDictionary(Function(x) x.Key, Function(x) x.Value)
+        Dim modifiedSheetNames As New List(Of KeyValuePair(Of String, FpSpread))
 
         Dim length = dict.Count - 1
         Dim sheetIndex = 0
@@ -2401,6 +2401,7 @@ AND jc_chgubun = '3' "
                 previousSpreadName = spread.Name
             End If
             Dim labelName = spreadPair.Key
+            modifiedSheetNames.Add(New KeyValuePair(Of String, FpSpread)(spread.Sheets(sheetIndex).SheetName, spread))
             spread.Sheets(sheetIndex).SheetName = labelName
             sheetIndex = sheetIndex + 1
         Next
