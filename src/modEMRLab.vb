@@ -1243,7 +1243,7 @@ NextYmd:
                     .Cells(Row, 4).Value = Trim(Suname)
                     .Cells(Row, 5).Value = Trim(Sex)
                     .Cells(Row, 6).Value = Val(Nai)
-                    .Cells(Row, 7).Value = equipNO
+                    .Cells(Row, 7).Value = dR.Item("ew_equipno")
                     .Cells(Row, 8).Value = Sampletype
                     .Cells(Row, 9).Value = Computer
                     .Cells(Row, 10).Value = eqPort
@@ -2212,7 +2212,7 @@ NextYmd:
             clsDraw.Font("돋움", 8, FontStyle.Regular, GraphicsUnit.Point)
 
             Dim lPos As Long = 5
-            For lineNo As Long = (Page - 1) * 33 + 1 To (Page - 1) * 33 + 1 + 33
+            For lineNo As Long = (Page - 1) * 33 + 1 To (Page - 1) * 33 + 1 + 32
                 If lineNo > LineCount Then
                     Exit For
                 Else
@@ -2296,7 +2296,7 @@ NextYmd:
             clsDraw.Font("돋움", 8, FontStyle.Regular, GraphicsUnit.Point)
 
             Dim lPos As Long = 5
-            For lineNo As Long = (Page - 1) * 33 + 1 To (Page - 1) * 33 + 1 + 33
+            For lineNo As Long = (Page - 1) * 33 + 1 To (Page - 1) * 33 + 1 + 32
                 If lineNo > LineCount Then
                     Exit For
                 Else
@@ -2497,7 +2497,7 @@ NextYmd:
             clsDraw.Font("돋움", 8, FontStyle.Regular, GraphicsUnit.Point)
 
             Dim lPos As Long = 5
-            For lineNo As Long = (Page - 1) * 50 + 1 To (Page - 1) * 50 + 1 + 50
+            For lineNo As Long = (Page - 1) * 50 + 1 To (Page - 1) * 50 + 1 + 49
                 If lineNo > LineCount Then
                     Exit For
                 Else
@@ -2632,8 +2632,8 @@ NextYmd:
             ' A non-numeric result is compared as 0, so it counts as low whenever Low is above 0.
             If IsNumeric(Values) Then tValues = CSng(Values)
             ' A bound that is not numeric counts as 0. When both bounds are 0 the check is off and
-            ' the result is "0".
-            If Not (High = 0 And Low = 0) And (tValues > High Or tValues < Low) Then
+            ' the result is "0". A missing high bound leaves the top of the range open.
+            If Not (High = 0 And Low = 0) And ((High <> 0 And tValues > High) Or tValues < Low) Then
                 ' oSign is only written when the value is out of range, so a caller reusing a
                 ' variable has to clear it first.
                 If tValues > High Then oSign = "▲"
