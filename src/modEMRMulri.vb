@@ -528,7 +528,7 @@ Module modEMRMulri
         For Each iRow As DataRow In dt.Rows
             opName = Trim(iRow("user_name") & "")
             opId = Trim(iRow("user_id") & "")
-            If Trim(ptCenter) = "" OrElse UCase(baseValueSeek("3", opId, "lb_etc2")) = UCase(ptCenter) Then
+            If Trim(ptCenter) = "" OrElse Trim(ptCenter) = "00" OrElse UCase(baseValueSeek("3", opId, "lb_etc2")) = UCase(ptCenter) Then
                 cmbObj.Items.Add(opName & " / " & opId)
             End If
         Next
@@ -653,9 +653,9 @@ Module modEMRMulri
                         insertSQL = insertSQL & " ps_upsign, ps_adsign, ps_dcsign, ps_incert, ps_upcert, ps_adcert, ps_dccert, ps_etc1, ps_etc2, ps_etc3, ps_etc4, ps_etc5 ) "
                         insertSQL = insertSQL & " VALUES ( "
                         insertSQL = insertSQL & " NULL, " & psR.ioAuto & ", " & psR.iolAuto & ", '" & psR.Saup & "', '" & psR.Weibgu & "', '" & psR.Chart & "', '" & psR.Yuhyung & "', '" & psR.Jinchal & "', '" & psR.Ymd & "', "
-                        insertSQL = insertSQL & " '" & psR.Center & "', '" & psR.CenterName & "', '" & psR.bCode & "', '" & psR.baseEtc & "', " & psR.Dup & ", '" & psR.etcName & "', '" & psR.Base & "', '" & psR.baseName & "', "
-                        insertSQL = insertSQL & " '" & psR.ptOPERATOR & "', '" & psR.operName & "', '" & psR.sTime & "', '" & psR.eTime & "', '" & psR.Added & "', '" & psR.Chk & "', '" & psR.Suname & "', '" & psR.Sex & "', "
-                        insertSQL = insertSQL & " '" & psR.Age & "', '" & psR.bsCode & "', " & psR.jyAuto & ", '" & psR.ysCode & "', '" & psR.ysMyung & "', " & psR.Ilto & ", '" & psR.Chamgo & "', '0', "
+                        insertSQL = insertSQL & " '" & psR.Center & "', '" & SqlStr(psR.CenterName) & "', '" & psR.bCode & "', '" & psR.baseEtc & "', " & psR.Dup & ", '" & SqlStr(psR.etcName) & "', '" & psR.Base & "', '" & SqlStr(psR.baseName) & "', "
+                        insertSQL = insertSQL & " '" & psR.ptOPERATOR & "', '" & SqlStr(psR.operName) & "', '" & psR.sTime & "', '" & psR.eTime & "', '" & psR.Added & "', '" & psR.Chk & "', '" & SqlStr(psR.Suname) & "', '" & psR.Sex & "', "
+                        insertSQL = insertSQL & " '" & psR.Age & "', '" & psR.bsCode & "', " & psR.jyAuto & ", '" & psR.ysCode & "', '" & SqlStr(psR.ysMyung) & "', " & psR.Ilto & ", '" & SqlStr(psR.Chamgo) & "', '0', "
                         insertSQL = insertSQL & " DATE_FORMAT(now(),'%Y%m%d%H%i%s'), '', '', '', '" & mUsrR.ID & "', '', '', '', NULL, NULL, NULL, '" & psR.inCert & "', '', '', '', '', '', '', '', '', '' ) "
                         My_EXECUTE(myCon, insertSQL, WSREC.DBDir)
                     Catch ex As Exception
@@ -724,9 +724,11 @@ Module modEMRMulri
 
         If Not frm.ptScheduleLoad(psAuto, inMessage) Then
             ptScheduleExchange = False
+            frm.Dispose()
         Else
             frm.ShowDialog()
             ptScheduleExchange = frm.exChanged
+            frm.Dispose()
             frm = Nothing
         End If
     End Function
@@ -876,8 +878,8 @@ Module modEMRMulri
             SQL = SQL & nln & " '" & chR.JupYmd & "', " & chR.Dup1 & ", " & chR.Dup & ", '" & chR.ysCode & "', '" & chR.Chk & "', '" & chR.Myung & "', "
             SQL = SQL & nln & " '" & chR.Ilto & "', '" & chR.Chongto & "', '" & chR.Haesu & "', '" & chR.Gumymd & "', '" & chR.subCode & "', '" & chR.subMyung & "', "
             SQL = SQL & nln & " '" & chR.sutakChk & "', '" & chR.Jungsang & "', '" & chR.Values & "', '" & chR.mCodeGubun & "', '" & chR.SaveChk & "', '" & chR.Yongbup & "', "
-            SQL = SQL & nln & " '" & tmpDate & "', '" & chR.Username & "', '0', '" & chR.orderDay & "', " & chR.orderChongto & ", 0, "
-            SQL = SQL & nln & "0, 0, '', '0', '', '', "
+            SQL = SQL & nln & " '" & tmpDate & "', '" & chR.Username & "', '0', '" & chR.orderDay & "', " & chR.orderChongto & ", '" & chR.oIlto & "', "
+            SQL = SQL & nln & "'" & chR.oHaesu & "', '" & chR.oChongto & "', '" & chR.oYongbup & "', '0', '', '', "
             SQL = SQL & nln & " DATE_FORMAT(now(),'%Y%m%d%H%i%s'), '', '', '', '', NULL, "
             SQL = SQL & nln & " NULL, '', '', '', '', '" & chR.Etc3 & "', "
             SQL = SQL & nln & " '', '', '', '', '', '', "
@@ -1708,7 +1710,7 @@ Module modEMRMulri
             dt = My_SELECT(myCon, SQL, WSREC.DBDir)
         Catch
             ErrLog2(SQL)
-            ptbsCodeSeek = False
+            ptbsCodeSeek = ""
             Exit Function
         End Try
 
@@ -1940,6 +1942,7 @@ Module modEMRMulri
         SQL = " SELECT bsh_bscode FROM bsh "
         SQL = SQL & " WHERE bsh_chart = '" & Chart & "' "
         SQL = SQL & " AND bsh_ibymd <= '" & Ymd & "' "
+        SQL = SQL & " AND bsh_ymd <= '" & Ymd & "' "
         SQL = SQL & " ORDER BY bsh_ymd DESC "
         dt = My_SELECT(myCon, SQL, WSREC.DBDir)
         If dt.Rows.Count = 0 Then
@@ -2236,7 +2239,7 @@ Module modEMRMulri
             If jyAuto = 0 Then
                 sQuery = " SELECT jy_gu FROM " & jyTbl & " "
                 sQuery = sQuery & " WHERE jy_saup = '" & Saup & "' "
-                sQuery = sQuery & " AND jy_chart = " & Chart & " "
+                sQuery = sQuery & " AND jy_chart = '" & Chart & "' "
                 sQuery = sQuery & " AND jy_yuhyung = '" & Yuhyung & "' "
                 sQuery = sQuery & " AND jy_jinchal = '" & Jinchal & "' "
                 sQuery = sQuery & " AND jy_ymd = '" & Ymd & "' "
@@ -2272,6 +2275,7 @@ Module modEMRMulri
                 dt = Nothing
             End If
         Catch ex As Exception
+            ErrLog2(sQuery)
             jyGuSeek = ""
         End Try
 
