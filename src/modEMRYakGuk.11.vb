@@ -195,10 +195,11 @@ Partial Module modEMRYakGuk
         ' Quotes are stripped from the printer name so that wrapping it in quotes here does not
         ' break the argument.
         sProcessInfo.Arguments = _
-            String.Format("cmd /k print /d:""{0}"" ""{1}""", Replace(prtR.inPrintName, """", ""), Appn)
+            String.Format("/c print /d:""{0}"" ""{1}""", Replace(prtR.inPrintName, """", ""), Appn)
 
         sProcess.StartInfo = sProcessInfo
         sProcess.Start()
+        sProcess.Dispose()
     End Sub
 
     Friend Sub YaksaComboSet(ByVal cmb As DevComponents.DotNetBar.Controls.ComboBoxEx,
