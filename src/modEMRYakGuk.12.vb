@@ -147,7 +147,7 @@ Partial Module modEMRYakGuk
                     vals += " " & .OutAge & ", " & .Joje & ", '" & SqlText(.GdSuname) & "', '" & SqlText(.GdBsCode) & "', '" & SqlText(.PatientSex) & "', '" & SqlText(.PatientAge) & "', "
                     vals += " '" + SqlText(.PatientTeCheck) + "', '" + SqlText(.wjJuso) + "', '" + SqlText(.wjPost) + "', '" + SqlText(.HCode + .MCode) + "', '" + SqlText(.AmountFlag) + "', "
                     vals += " '" & SqlText(.psyMedi) & "', '" & SqlText(.JyExtra12) & "', '" & SqlText(.Geasan) & "', '" & SqlText(.Somo) & "', '" & SqlText(.mdTime) & "', '" & SqlText(.mduser) & "', '" & SqlText(.GdTime) & "', "
-                    vals += " '" & SqlText(.GdBirthDay) & "', '" & SqlText(.orderNumber) & "', " & (lstChart.Count - 1)
+                    vals += " '" & SqlText(.GdBirthDay) & "', '" & SqlText(.orderNumber) & "', " & lstChart.IndexOf(.Chart)
 
                     lstRecord.Add(vals)
                 End If
@@ -260,11 +260,11 @@ WHERE auto IN ({auto})"
                 FROM {melString}, sm
                 WHERE pl_yscode = sm_code ")
 
-            If Job = "2" Or Job = "4" Then
+            If Job <> "0" Then
                 tmpBld.AppendLine($"
                 AND pl_gubun = '{Job}'
                 AND pl_jegodcnum ='99999'")
-            ElseIf Job = "0" Then
+            Else
                 tmpBld.AppendLine($"
                 AND pl_gubun = '{Job}'
                 AND pl_jegonum ='99999'")
@@ -390,8 +390,8 @@ WHERE auto IN ({auto})"
         If PicSize = Nothing Then
             PicSize = New Size(16, 16)
         End If
-        Dim ExpandTrue = New Drawing.Bitmap(TruePicture, PicSize)
-        Dim ExpandFalse = New Drawing.Bitmap(FalsePicture, PicSize)
+        Dim ExpandTrue = If(TruePicture Is Nothing, Nothing, New Drawing.Bitmap(TruePicture, PicSize))
+        Dim ExpandFalse = If(FalsePicture Is Nothing, Nothing, New Drawing.Bitmap(FalsePicture, PicSize))
 
         With Sv
             NodeExpand.Picture(FarPoint.Win.CheckBoxPictureIndex.Checked) = ExpandTrue
