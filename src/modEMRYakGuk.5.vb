@@ -354,6 +354,7 @@ Partial Module modEMRYakGuk
                                             writer.Record.OutData = True
                                             Call writer.OnDisposalPrint(gdpR, False)
                                             Call measure(gdpR, OldIlto, oldHaesu)
+                                            writer.Record.OutData = False
 
                                         ' In mode 1 the outage 2 sums replace the printed amounts.
                                         ' A zero total keeps the row's own Chongto.
