@@ -335,9 +335,8 @@ DefaultPrinter:
         MyTbl = My_SELECT(myCon, MyQry, WSREC.DBDir)
         If (MyTbl.Rows.Count > 0) AndAlso
            (MyTbl.Rows(0).IsNull("su_image") = False) Then
-            Using ms As New System.IO.MemoryStream(CType(MyTbl.Rows(0).Item("su_image"), Byte()))
-                img = Image.FromStream(ms)
-            End Using
+            Dim ms As New System.IO.MemoryStream(CType(MyTbl.Rows(0).Item("su_image"), Byte()))
+            img = Image.FromStream(ms)
         End If
         MyTbl = Nothing
         Return img
@@ -356,9 +355,8 @@ DefaultPrinter:
         If (MyTable.Rows.Count > 0) AndAlso
            (MyTable.Rows(0).IsNull("es_sign") = False) Then
 
-            Using ms As New System.IO.MemoryStream(CType(MyTable.Rows(0).Item("es_sign"), Byte()))
-                RetImg = Image.FromStream(ms)
-            End Using
+            Dim ms As New System.IO.MemoryStream(CType(MyTable.Rows(0).Item("es_sign"), Byte()))
+            RetImg = Image.FromStream(ms)
         End If
         MyTable.Dispose()
         Return RetImg
@@ -392,9 +390,8 @@ DefaultPrinter:
                 If (myTable.Rows.Count > 0) AndAlso
                    (myTable.Rows(0).IsNull("user_sign") = False) Then
 
-                    Using ms As New System.IO.MemoryStream(CType(myTable.Rows(0).Item("user_sign"), Byte()))
-                        RetImg = Image.FromStream(ms)
-                    End Using
+                    Dim ms As New System.IO.MemoryStream(CType(myTable.Rows(0).Item("user_sign"), Byte()))
+                    RetImg = Image.FromStream(ms)
                 End If
                 myTable = Nothing
             End If
@@ -427,9 +424,8 @@ DefaultPrinter:
                 If (myTable.Rows.Count > 0) AndAlso
                    (myTable.Rows(0).IsNull("user_sign") = False) Then
 
-                    Using ms As New System.IO.MemoryStream(CType(myTable.Rows(0).Item("user_sign"), Byte()))
-                        RetImg = Image.FromStream(ms)
-                    End Using
+                    Dim ms As New System.IO.MemoryStream(CType(myTable.Rows(0).Item("user_sign"), Byte()))
+                    RetImg = Image.FromStream(ms)
                 End If
                 myTable = Nothing
             End If
