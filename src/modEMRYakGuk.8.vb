@@ -149,6 +149,7 @@ Partial Module modEMRYakGuk
         Dim sQry As String = ""
         Dim rs As DataTable = Nothing
         Dim Hl As List(Of Integer) = New List(Of Integer)
+        If DateYmd = Nothing Then DateYmd = Today
 
         With Sv
             ' Cleared first so callers never read a stale date map while the month is rebuilt.
