@@ -299,11 +299,13 @@ Partial Module modEMRYakGuk
             ' The check mark's position depends on Weibgu.
             rp.prnData("√", IIf(.Weibgu = "1", 392, 440), 6)
 
-            ' The larger bold font applies only to the patient name. The next line restores the
-            ' body font.
+            ' The larger bold font applies only to the patient name. The lines after it restore
+            ' the body font.
+            Dim bodyFont As Drawing.Font = rp.rFont
             rp.rFont = New Drawing.Font("굴림", 14, FontStyle.Bold)
             rp.prnData(.Suname, 88, 8)
-            rp.rFont = New Drawing.Font("굴림", 10)
+            rp.rFont.Dispose()
+            rp.rFont = bodyFont
 
             rp.prnData(.Sex & "/" & .Nai, 280, 8)
             rp.prnData(.Jinchal & " " & .JinMyung, 500, 8)
@@ -355,6 +357,7 @@ Partial Module modEMRYakGuk
         ' sYmd is split by position as yyyyMMdd into year, month and day fields.
         rp.prnData(Mid(PrintOptions.gdpR(PrintOptions.Inx).sYmd, 5, 2), 267, 30)
         rp.prnData(Mid(PrintOptions.gdpR(PrintOptions.Inx).sYmd, 7, 2), 331, 30)
+        rp.rFont.Dispose()
 
     End Sub
 
