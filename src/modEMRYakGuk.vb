@@ -183,15 +183,15 @@ AND ch_etc1 <> '2'"
             ' "1", and characters 3 to 4 of ys_hmcode not "20".
             chR(Idx).Myung = IIf(Pulv = "1" And Remark <> "1" And hmcode <> "20", "[Pulv]", "") & Trim(dRow("ch_myung") & "")
             ' A non-numeric daily dose becomes 0 and a non-numeric count becomes 1.
-            chR(Idx).ilto = IIf(IsNumeric(Trim(dRow("ch_ilto") & "")), CDbl(Trim(dRow("ch_ilto") & "")), 0)
-            chR(Idx).Haesu = IIf(IsNumeric(Trim(dRow("ch_haesu") & "")), CInt(Trim(dRow("ch_haesu") & "")), 1)
+            chR(Idx).ilto = If(IsNumeric(Trim(dRow("ch_ilto") & "")), CDbl(Trim(dRow("ch_ilto") & "")), 0)
+            chR(Idx).Haesu = If(IsNumeric(Trim(dRow("ch_haesu") & "")), CInt(Trim(dRow("ch_haesu") & "")), 1)
 
             '0이 나오는것을 방지하기위해 Or문제거
             If chR(Idx).Haesu = 0 Then chR(Idx).Haesu = 1
 
             ' Dose per administration; for example an ilto of 3 with a Haesu of 3 gives 1.
             chR(Idx).hToyak = chR(Idx).ilto / chR(Idx).Haesu
-            chR(Idx).Chongto = IIf(IsNumeric(Trim(dRow("ch_chongto") & "")), CInt(Trim(dRow("ch_chongto") & "")), 0)
+            chR(Idx).Chongto = If(IsNumeric(Trim(dRow("ch_chongto") & "")), CInt(Trim(dRow("ch_chongto") & "")), 0)
             chR(Idx).Yongbup = Trim(dRow("ch_yongbup") & "")
             chR(Idx).Chamgo = Trim(dRow("ch_chamgo") & "")
             ' Only "1" and "2" are kept; any other ys_etc2 value becomes "0".
