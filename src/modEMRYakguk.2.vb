@@ -378,7 +378,7 @@ Partial Module modEMRYakGuk
         sSql = " Select * FROM member "
         sSql = sSql & " WHERE user_id = '" & SqlText(User) & "' "
         sSql = sSql & " AND user_bu = '06' "
-        sSql = sSql & " AND (user_jungji <> ''  or user_jungji <= '" & SqlText(Ymd) & "')  "
+        sSql = sSql & " AND (user_jungji = ''  or user_jungji >= '" & SqlText(Ymd) & "')  "
         dTable = My_SELECT(myCon, sSql, WSREC.DBDir)
         If dTable.Rows.Count > 0 Then
             Jin = Trim$(dTable.Rows(0).Item("user_jinchal") & "")
