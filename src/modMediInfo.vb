@@ -95,16 +95,16 @@ Module modMediInfo
                 Return IIf(gubun = "1", "?Type=PATIENTGUIDEDETAIL", "?Type=PATIENTGUIDEDIRECT") _
                       & "&key=" & WKSREC(gdpR.Saup).Yoyangno _
                       & "&ckey=YOUR_CLIENT_KEY" _
-                      & "&strname=" & gdpR.Suname _
+                      & "&strname=" & HttpUtility.UrlEncode(gdpR.Suname) _
                       & "&sex=" & gdpR.Sex _
                       & "&age=" & gdpR.Nai _
                       & "&number=" _
                       & "&diseaseidx=" _
-                      & "&hname=" & WKSREC(gdpR.Saup).SangHo _
-                      & "&doctor=" & doctorNameSeek(gdpR.Jinchal, ymd) _
+                      & "&hname=" & HttpUtility.UrlEncode(WKSREC(gdpR.Saup).SangHo) _
+                      & "&doctor=" & HttpUtility.UrlEncode(doctorNameSeek(gdpR.Jinchal, ymd)) _
                       & "&ward=" & Mid(gdpR.Bscode, 1, 3) _
                       & "&wardnum=" & Mid(gdpR.Bscode, 4, 4) _
-                      & "&department=" & ktNameSeek("16", gdpR.Kwamok) _
+                      & "&department=" & HttpUtility.UrlEncode(ktNameSeek("16", gdpR.Kwamok)) _
                       & "&recipedate=" & ymd _
                       & "&filldate=" _
                       & "&enterdate=" & gdpR.sYmd _
