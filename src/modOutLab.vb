@@ -482,21 +482,21 @@ Module modOutLab
         Select Case Trim(sYoyangkiho)
             Case "41303059"
                 With sprExcel.ActiveSheet
-                    .Save(sFile, True)
+                    .OpenExcel(sFile, 0)
                     .ColumnCount = .GetLastNonEmptyColumn(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                     .RowCount = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                     If .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) > 0 Then
-                        BaseFileReadFromSpread(sprExcel, sutakKiho, uMethod)
+                        BaseFileReadFromSpread(sprExcel, sutakKiho, uMethod, sYoyangkiho)
                     End If
                 End With
 
             Case "36335347"
                 With sprExcel.ActiveSheet
-                    .Save(sFile, True)
+                    .OpenExcel(sFile, 0)
                     .ColumnCount = .GetLastNonEmptyColumn(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                     .RowCount = .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
                     If .GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) > 0 Then
-                        BaseFileReadFromSpread(sprExcel, sutakKiho, uMethod)
+                        BaseFileReadFromSpread(sprExcel, sutakKiho, uMethod, sYoyangkiho)
                     End If
                 End With
 
@@ -548,6 +548,7 @@ Module modOutLab
         Exit Sub
 
 Err_:
+        MsgBox(Err.Number & " : " & Err.Description)
         webObj = Nothing
         On Error GoTo 0
     End Sub
@@ -570,7 +571,8 @@ Err_:
                     .GetElementById("ctl00_ContentPlaceHolder1_btnSearch_Read").InvokeMember("Click")
                 End With
             Catch ex As Exception
-
+                ErrLog2(ex.Message, True)
+                EOneUpload = False
             End Try
         End With
         webObj = Nothing
@@ -1062,7 +1064,7 @@ Err_:
         End If
     End Sub
 
-    Function msConLoad(ByVal tCon As OdbcConnection, ByVal serverName As String, ByVal dataBase As String, ByVal ID As String, ByVal Password As String) As Boolean
+    Function msConLoad(ByRef tCon As OdbcConnection, ByVal serverName As String, ByVal dataBase As String, ByVal ID As String, ByVal Password As String) As Boolean
         Dim tStr As String
 
         On Error GoTo E1
@@ -1070,12 +1072,12 @@ Err_:
         tCon = New OdbcConnection
 
         ' Connection String 설정
-        tStr = "Provider=SQLOLEDB;"
+        tStr = "Driver={SQL Server};"
 
-        tStr &= " Data Source=" & serverName & ";"
-        tStr &= " Initial Catalog=" & dataBase & ";"
-        tStr &= " User Id=" & ID & ";"
-        tStr &= " Password=" & Password & ";"
+        tStr &= "Server=" & serverName & ";"
+        tStr &= "Database=" & dataBase & ";"
+        tStr &= "Uid=" & ID & ";"
+        tStr &= "Pwd=" & Password & ";"
 
         tCon.ConnectionString = tStr
 
@@ -1329,6 +1331,9 @@ E1:
                         waitPage.Invoke()
                         Continue Do
                     End If
+                    ErrLog2(ex.Message, True)
+                    SMLABUpload = False
+                    Exit Function
                 End Try
                 Exit Do
             Loop
@@ -1460,7 +1465,11 @@ E1:
         Exit Sub
 
 Err_:
-
+        ErrLog2(Err.Description, True)
+        If Not svCon Is Nothing Then
+            svCon.Close()
+            svCon.Dispose()
+        End If
     End Sub
 
     Function labSiteExist(ByVal svCon As MySqlConnection, ByVal yoyangKiho As String, ByVal siteKiho As String) As Boolean
