@@ -239,7 +239,7 @@ Module modOutLabBizment
             dbR = My_SELECT(myCon, sql, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(sql, True)
-            Return 1
+            Throw
         End Try
 
         If (dbR.Rows.Count = 0) Then
