@@ -22,8 +22,9 @@ Public Class userOrder
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
 
-        Dim frm As New frmOrder(JGubun)
-        frm.ShowDialog()
+        Using frm As New frmOrder(JGubun)
+            frm.ShowDialog()
+        End Using
         ' Reload whatever the dialog result, so saved items show.
         ListLoad(JGubun)
     End Sub
