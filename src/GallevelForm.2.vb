@@ -70,8 +70,8 @@ Partial Public Class GallevelForm
         sprList.Sheets(2).RowCount = 0
         sprList.Sheets(3).RowCount = 0
         sprList.Sheets(4).RowCount = 0
-        progressBar.Value = 0
-        progressBar.Visible = False
+        Bar.Value = 0
+        Bar.Visible = False
         Bar1.Value = 0
         Bar1.Visible = False
     End Sub
