@@ -63,7 +63,7 @@ Partial Public Class frmGallevelResult
         End With
         rec.Chart = txt_Chart.Text
         rec.Suname = txt_SuName.Text
-        rec.Sex = txt_age.Text
+        rec.Sex = cspModCommon.modCommon.sexSeek(Replace(txt_Jumin.Text, "-", ""))
         rec.userID = mUsrR.ID
         Return rec
     End Function
