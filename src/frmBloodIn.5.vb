@@ -80,9 +80,9 @@ Partial Public Class FrmBloodIn
         strDay = Trim(txtTsDd.Text)
         If Trim(strDay) <> "" Then
             txtTsDd.Text = modEMRLab.vbFormat(strDay, "00")
-            ' A day is checked only once a month of 1-12 is present. Otherwise it is formatted and
-            ' accepted as it is.
-            If Not IsNumeric(strTsMm) OrElse (CInt(strTsMm) < 1 Or CInt(strTsMm) > 12) Then Exit Sub
+            ' A day is checked only once a year and a month of 1-12 are present. Otherwise it is
+            ' formatted and accepted as it is.
+            If Not IsNumeric(strTsYy) OrElse Not IsNumeric(strTsMm) OrElse (CInt(strTsMm) < 1 Or CInt(strTsMm) > 12) Then Exit Sub
             ' The upper bound for the day comes from modCommon.NalsuGaesan2 for the entered year
             ' and month, so the year and month boxes must be numeric first.
             strLastDay = modCommon.NalsuGaesan2(CInt(strTsYy), CInt(strTsMm))
@@ -211,9 +211,9 @@ Partial Public Class FrmBloodIn
         strDay = Trim(txtValDd.Text)
         If Trim(strDay) <> "" Then
             txtValDd.Text = modEMRLab.vbFormat(strDay, "00")
-            ' The same rule as the transfusion day: without a valid month there is no upper bound
-            ' to check against.
-            If Not IsNumeric(strValMm) OrElse (CInt(strValMm) < 1 Or CInt(strValMm) > 12) Then Exit Sub
+            ' The same rule as the transfusion day: without a year and a valid month there is no
+            ' upper bound to check against.
+            If Not IsNumeric(strValYy) OrElse Not IsNumeric(strValMm) OrElse (CInt(strValMm) < 1 Or CInt(strValMm) > 12) Then Exit Sub
             strLastDay = modCommon.NalsuGaesan2(CInt(strValYy), CInt(strValMm))
             If CInt(strDay) < 1 Or CInt(strDay) > CInt(strLastDay) Then txtValDd.Focus()
         End If
