@@ -22,10 +22,12 @@ AND labseq = '{2}' ", Replace(reqNo, "'", "''"), Replace(custItemCode, "'", "''"
             End Using
         Catch ex As Exception
             ' Any failure retries at once by recursion; from tryCnt 0 that is up to 7 attempts,
-            ' after which the exception is dropped.
+            ' after which the exception is rethrown.
             If tryCnt < 6 Then
                 tryCnt += 1
                 ReqResult.UpdateDownYn(uid, pwd, reqNo, custItemCode, labSeq, tryCnt)
+            Else
+                Throw
             End If
         End Try
 
