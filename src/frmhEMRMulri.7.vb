@@ -139,19 +139,19 @@ Partial Public Class frmhEMRMulri
                             MaxRno = Rno
                             For Each rPhyRec As DataRow In ChPhyMy.Rows
 
-                                .Cells(Rno, 7).Value = Trim(rPhyRec("pl_dup") & "")
+                                .Cells(MaxRno, 7).Value = Trim(rPhyRec("pl_dup") & "")
 
                                 If IsDBNull(rPhyRec("pl_stime")) = False And Trim(rPhyRec("pl_stime") & "") <> "" Then
                                     ' Characters 9 to 12 of the stored stamp are taken as HHmm.
                                     ' Val drops the leading zero and the "00:00" format puts it
                                     ' back, so "0930" becomes 930 and then "09:30".
                                     ChartStartTime = Microsoft.VisualBasic.Mid(Trim(rPhyRec("pl_stime") & ""), 9, 4)
-                                    If Trim(ChartStartTime) <> "" Then .Cells(Rno, 8).Value = Format(Val(ChartStartTime), "00:00")
+                                    If Trim(ChartStartTime) <> "" Then .Cells(MaxRno, 8).Value = Format(Val(ChartStartTime), "00:00")
                                 End If
 
                                 If IsDBNull(rPhyRec("pl_etime")) = False And Trim(rPhyRec("pl_etime") & "") <> "" Then
                                     ChartOutTime = Microsoft.VisualBasic.Mid(Trim(rPhyRec("pl_etime") & ""), 9, 4)
-                                    If Trim(ChartOutTime) <> "" Then .Cells(Rno, 9).Value = Format(Val(ChartOutTime), "00:00")
+                                    If Trim(ChartOutTime) <> "" Then .Cells(MaxRno, 9).Value = Format(Val(ChartOutTime), "00:00")
                                 End If
 
                                 MaxRno = MaxRno + 1
@@ -333,10 +333,10 @@ Partial Public Class frmhEMRMulri
                     ' check. Only digit counts are tested, so "9999" passes.
                     StartTime = LSet(Replace(.Cells(i, 7).Text, ":", ""), 4)
                     EndTime = LSet(Replace(.Cells(i, 8).Text, ":", ""), 4)
-                    ' The check stops at the first row where both times are blank, so rows below
-                    ' that row are never validated.
+                    ' Rows where both times are blank are skipped, and checking continues with the
+                    ' rows below.
                     If Trim(StartTime & EndTime) = "" Then
-                        Exit For
+                        Continue For
                     Else
                         If Trim(StartTime) <> "" Then
                             StartHH = Microsoft.VisualBasic.Left(StartTime, 2)
@@ -400,6 +400,7 @@ Partial Public Class frmhEMRMulri
             ' list.
             ListLoad(Nothing)
         End If
+        NextCHk = ""
         PatientList1.CallCellDoubleClick(0)
     End Sub
 
