@@ -46,6 +46,7 @@ Partial Public Class frmhEMRMulri
                 ' The dialog may switch to another record, so CurrentRecord is read back after it
                 ' closes, before the queries below use it.
                 CurrentRecord = .GumsaData
+                .Dispose()
 
                 Sql = " SELECT gd_chk FROM hgd02 "
                 Sql = Sql & " WHERE gd_chart = '" & MySqlHelper.EscapeString(CurrentRecord.Chart) & "' "
