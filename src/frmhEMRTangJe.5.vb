@@ -144,6 +144,7 @@ Partial Public Class frmhEMRTangJe
                             txtIbDayhap,
                             txtIbMonhap, "hgd01", dtpTDBDate.Value, "")
             Else
+                NextCHk = ""
                 Exit Sub
             End If
         End If
@@ -180,7 +181,7 @@ Partial Public Class frmhEMRTangJe
         sql = " UPDATE hgd" & GdState.Gubun & " SET "
         sql &= " gd_jinryochk='" & JinryoChkValue & "' "
         If Trim(Chamgo) <> "" Then
-            sql &= " , gd_chamgo = '" & EscapeSqlText(Chamgo) & "' "
+            sql &= " , gd_chamgo = CASE WHEN gd_chart = '" & EscapeSqlText(ChartNo) & "' THEN '" & EscapeSqlText(Chamgo) & "' ELSE gd_chamgo END "
         End If
         sql &= " WHERE gd_gubun = '" & GdState.Gubun & "' "
         sql &= " AND gd_ymd = '" & Ymd & "'  "
