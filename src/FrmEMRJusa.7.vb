@@ -497,9 +497,8 @@ Partial Public Class FrmEMRJusa
     End Sub
 
     Private Sub sprList_TextTipFetch(sender As Object, e As FarPoint.Win.Spread.TextTipFetchEventArgs) Handles sprList.TextTipFetch
-        ' Always reads sheet 0, whichever sheet is active. A tip appears only when the row tag is
-        ' a gdRecord.
-        With sprList.Sheets(0)
+        ' Reads the active sheet. A tip appears only when the row tag is a gdRecord.
+        With sprList.ActiveSheet
             If .RowCount = 0 Then Exit Sub
             If TypeOf .Cells(e.Row, 0).Tag Is gdRecord Then
                 e.TipText = "차트번호: " + CType(.Cells(e.Row, 0).Tag, gdRecord).Chart
