@@ -521,7 +521,7 @@ Public Class FrmPtScheduleStastics
 
                 .Header = fontStr + footerStr
                 .PrintType = FarPoint.Win.Spread.PrintType.All
-                If prtDialog = True Then .ShowPrintDialog = True
+                .ShowPrintDialog = prtDialog
                 sprSchedule.PrintSheet(0)
             End With
         End With
@@ -961,12 +961,13 @@ Public Class FrmPtScheduleStastics
     End Sub
 
     ''' <summary>
-    ''' nRow is the last YListYmd slot to plot: 0 means all slots, otherwise GetTxt - 1 clamped to
-    ''' the array. Entries are grouped by kind in by-category mode and by therapist name otherwise.
+    ''' nRow is the last YListYmd slot to plot: 0 means all slots, otherwise the GetTxt-th filled
+    ''' slot clamped to the array. Entries are grouped by kind in by-category mode and by therapist name otherwise.
     ''' </summary>
     Private Sub YoilValue(ByVal GetCmbTXT As String, ByVal GetTxt As Integer, ByVal GetKindTxt As String)
         Dim Listarr As Array = Nothing
-        Dim nRow As Integer = If(GetTxt = 0, YListYmd.Length - 1, GetTxt - 1)
+        Dim nFirst As Integer = Array.FindIndex(YListYmd, Function(s) s IsNot Nothing)
+        Dim nRow As Integer = If(GetTxt = 0, YListYmd.Length - 1, nFirst + GetTxt - 1)
         If nRow > YListYmd.Length - 1 Then nRow = YListYmd.Length - 1
         If optType1.Checked = True Then
             Listarr = (From p As PtSchedule In YList
@@ -997,7 +998,7 @@ Public Class FrmPtScheduleStastics
         End If
     End Sub
     ''' <summary>
-    ''' Emits one point per slot 0 to CategoryCnt for a checked source, walking Group in step with
+    ''' Emits one point per filled slot up to CategoryCnt for a checked source, walking Group in step with
     ''' YListYmd. This relies on each group's entries being in ascending date order, as the query's
     ''' ORDER BY gives. Labels {"1일","2일","3일"} with one entry "2일" = 4 give 0, 4, 0.
     ''' </summary>
@@ -1005,9 +1006,11 @@ Public Class FrmPtScheduleStastics
         Dim aresult As Integer = 0
         Dim CYoil As String = ""
         Dim CValue As String = ""
+        If cmkItem Is Nothing Then Exit Sub
         For iCount As Integer = 0 To cmkItem.Length - 1
             If YoilSource = cmkItem(iCount) Then
                 For j As Integer = 0 To CategoryCnt
+                    If YListYmd(j) Is Nothing Then Continue For
                     ' Clamping keeps the index valid once every entry is used. Later slots compare
                     ' against the last entry and get 0.
                     If aresult = Group.length Then
