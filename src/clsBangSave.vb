@@ -114,7 +114,6 @@ Public Class clsBangSave
 
         orderModel.AttendingDoctorId = Trim$(gKey.Jinchal)
         orderModel.RefferringDoctorId = Trim$(gKey.Jinchal)
-        orderModel.RefferringDoctorName = orderModel.AttendingDoctorName
         orderModel.AmbulatoryStatus = "N"
         orderModel.VipIndicator = "N"
 
@@ -127,6 +126,7 @@ Public Class clsBangSave
         If orderModel.Procedure = "" OrElse orderModel.Modality = "" Then Exit Sub
 
         orderModel.AttendingDoctorName = modCommon.doctorNameSeek(gKey.Jinchal, gKey.Ymd, DrMeonheo)
+        orderModel.RefferringDoctorName = orderModel.AttendingDoctorName
 
         orderModel.RelevantClinicalInfo = JcAdd(gKey.Saup, gKey.Weibgu, gKey.Chart, gKey.Yuhyung, gKey.Jinchal, gKey.Ymd)
         orderModel.EffectiveDate = ch.InDate
@@ -441,7 +441,7 @@ Public Class clsBangSave
 
     End Sub
 
-    Private Function PacsExistMAROTECH(ByVal Chart As String, ByVal OldNumber As String, ByVal Ymd As String, ByVal LinkNo As String) As String
+    Private Function PacsExistMAROTECH(ByVal Chart As String, ByVal OldNumber As String, ByVal Ymd As String, ByRef LinkNo As String) As String
         Dim SelectQuery As String = "", OrderQueue As DataTable = Nothing
         Dim UpdateQuery As String = ""
         Dim AccessNumber As String
@@ -1990,7 +1990,7 @@ Public Class clsBangSave
 
     End Function
 
-    Private Function ichStartymdSeek(ByVal Chart As String, ByVal Ibymd As String, ByVal Yuhyung As String, ByVal Ymd As String, Optional ByVal EndYmd As String = "") As String
+    Private Function ichStartymdSeek(ByVal Chart As String, ByVal Ibymd As String, ByVal Yuhyung As String, ByVal Ymd As String, Optional ByRef EndYmd As String = "") As String
 
         Dim SelectQuery As String
         Dim IchTable As DataTable
@@ -2293,7 +2293,7 @@ Public Class clsBangSave
         DrTable.Dispose()
     End Sub
 
-    Private Function PacsModality(ByVal McCode As String, ByVal Ymd As String, Optional ByVal Buwi As String = "") As String
+    Private Function PacsModality(ByVal McCode As String, ByVal Ymd As String, Optional ByRef Buwi As String = "") As String
         Dim SelectQuery As String = "", Mc As DataTable = Nothing
         Dim Modality As String, BuwiCode As String
 
