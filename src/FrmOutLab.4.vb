@@ -347,7 +347,7 @@ Partial Public Class FrmOutLab
             .UseSmartPrint = True
             .PrintType = FarPoint.Win.Spread.PrintType.All
 
-            If prtSet Then .ShowPrintDialog = True
+            .ShowPrintDialog = prtSet
 
             sprOutLab.PrintSheet(0)
         End With
