@@ -310,6 +310,97 @@ Public Class ResultJobs
         End Try
     End Sub
 
+    ' The lab room's statistics (지원실 03, which a master user (부서 99) may pick) list the test lines of its visits with their quantity.
+    <Fact>
+    Public Sub GallevelGaeCountsTheLabRoomsTestLines()
+        MonthTables()
+        Dim chart = NewChart(), doctor = "D" & Right(chart, 3)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
+            LabResult(chart, Ymd, "6.5")
+            Exec("UPDATE ch199903 SET ch_ilto = '1', ch_chongto = '2', ch_myung = @p0 WHERE ch_chart = @p0", chart)
+            Dim counted As String() = Nothing, usr = User()
+            usr.Bu = "99"
+            OnScreen(Sub()
+                         Plugin().GallevelGae(usr)
+                         Dim f = Screen("GallevelForm")
+                         Ctl(f, "cmbGubun").SelectedIndex = 2
+                         Ctl(f, "StartDatePicker").Value = New Date(1999, 3, 15)
+                         Ctl(f, "EndDatePicker").Value = New Date(1999, 3, 15)
+                         Ctl(f, "cmdSearch").PerformClick()
+                         Dim sv = CType(Ctl(f, "sprList"), FpSpread).ActiveSheet
+                         counted = Enumerable.Range(0, sv.RowCount).Select(Function(r) Texts(sv, r)).FirstOrDefault(Function(t) t.Contains(chart))
+                     End Sub)
+            Assert.NotNull(counted)
+            Assert.Equal("2.0", counted.Last())
+        Finally
+            DeleteLab(chart)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", doctor)
+        End Try
+    End Sub
+
+    ' By date (날짜별), a drug given on the 15th of two months shows both quantities in the day's column, as its total does.
+    <Fact>
+    Public Sub GallevelGaeByDateAddsUpTheSameDayOfTwoMonths()
+        MonthTables()
+        TableCreate(myCon, "", WSREC.DBDir, "ch199902")
+        Dim chart = NewChart(), doctor = "D" & Right(chart, 3), med = "M" & Right(chart, 6)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
+            For Each d In {"19990215", Ymd}
+                Dim gd = Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_suname, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_dc) VALUES ('01', '2', @p0, '시험', '04', @p1, @p2, '01', '1', '0')", chart, doctor, d)
+                Exec($"INSERT INTO ch{Left(d, 6)} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto, ch_dup1, ch_dup, ch_chk, ch_dc, ch_outage) " &
+                     "VALUES ('01', '2', @p0, '04', @p1, @p2, '01', '1', @p3, @p4, '시험내복약', '1', '3', '3', 1, 1, '0', '0', 0)", chart, doctor, d, gd, med)
+            Next
+            Dim drug As String() = Nothing
+            OnScreen(Sub()
+                         Plugin().GallevelGae(User())
+                         Dim f = Screen("GallevelForm")
+                         Ctl(f, "StartDatePicker").Value = New Date(1999, 2, 1)
+                         Ctl(f, "EndDatePicker").Value = New Date(1999, 3, 31)
+                         Ctl(f, "optGan1").Checked = True
+                         Ctl(f, "cmdSearch").PerformClick()
+                         Dim sv = CType(Ctl(f, "sprList"), FpSpread).Sheets(2)
+                         drug = Enumerable.Range(0, sv.RowCount).Select(Function(r) Texts(sv, r)).First(Function(t) t(1) = "시험내복약")
+                     End Sub)
+            Assert.Equal("6.0", drug(16))
+            Assert.Equal("6.0", drug(33))
+        Finally
+            Exec("DELETE FROM ch199902 WHERE ch_chart = @p0", chart)
+            DeleteLab(chart)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", doctor)
+        End Try
+    End Sub
+
+    ' 취소 ends the pharmacy's count: the lists are emptied, the progress bar hidden, and 조회 can be pressed again.
+    <Fact>
+    Public Sub GallevelGaeCancelEndsTheCountAndFreesTheScreen()
+        Start()
+        Dim chart = NewChart(), doctor = "D" & Right(chart, 3)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
+            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_suname, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_dc) VALUES ('01', '2', @p0, '시험', '04', @p1, @p2, '01', '1', '0')", chart, doctor, Ymd)
+            Dim free As Boolean, barShown As Boolean = True, rows = -1
+            OnScreen(Sub()
+                         Plugin().GallevelGae(User())
+                         Dim f = Screen("GallevelForm")
+                         Ctl(f, "StartDatePicker").Value = New Date(1999, 3, 15)
+                         Ctl(f, "EndDatePicker").Value = New Date(1999, 3, 15)
+                         Ctl(f, "cmdCancel").PerformClick()
+                         Ctl(f, "cmdSearch").PerformClick()
+                         free = Ctl(f, "cmdSearch").Enabled
+                         barShown = Ctl(f, "Bar").Visible
+                         rows = CType(Ctl(f, "sprList"), FpSpread).ActiveSheet.RowCount
+                     End Sub)
+            Assert.True(free)
+            Assert.False(barShown)
+            Assert.Equal(0, rows)
+        Finally
+            DeleteLab(chart)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", doctor)
+        End Try
+    End Sub
+
     ' The patient search lists the patients matching the words; the one picked comes back with the type of his last visit.
     <Fact>
     Public Sub ShowSearchPatientHandsBackThePatientPicked()
