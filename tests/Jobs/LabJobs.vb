@@ -329,6 +329,36 @@ Public Class LabJobs
             DropUser(id)
         End Try
     End Sub
+    ' 저장 (not 모두저장) of a barcode's two results with only the later one typed in: the earlier result is missing, so
+    ' the sample stays on its equipment's list (eqwait ew_end not 3).
+    <Fact>
+    Public Sub LabResultSaveKeepsAPartlyResultedSampleOnItsEquipment()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), id = LabUser(), g1 As Long = 0
+        Try
+            LabCodes()
+            Exec("UPDATE kgs SET gs_bartype = 'ZTB1' WHERE gs_code = 'ZTHB'")
+            g1 = LabVisit(c1, "2")
+            Drawn(g1, c1, "2")
+            Exec("INSERT INTO eqwait (ew_ymd, ew_equipno, ew_barno, ew_gdauto, ew_key, ew_beginymd, ew_end) SELECT @p1, 1, MIN(la_barno), @p0, 'ZT', @p1, '1' FROM la199901 WHERE la_gdauto = @p0", g1, Ymd)
+            OnScreen(Sub()
+                         Plugin().LabResult(User(id), "ZTM", "시험검사", CInt(g1), c1, "01", "2", "01", "01", Ymd, "03", "1", "", "", "검사환자", "M", "19", "19800101", "")
+                         Dim f = OpenForm("frmLabInResult")
+                         Dim sv = CType(Field(f, "sprInResult"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         Dim col = sv.Columns("검사명칭").Index
+                         sv.Cells(Math.Max(RowOf(sv, col, "혈당"), RowOf(sv, col, "혈색소")), 2).Value = "14.2"
+                         Field(f, "cmbTester").Text = "검사기사"
+                         Field(f, "btnSave").PerformClick()
+                     End Sub)
+            Assert.Equal(1L, CLng(Scalar("SELECT COUNT(DISTINCT la_barno) FROM la199901 WHERE la_gdauto = @p0", g1)))
+            Assert.Equal("1", Scalar("SELECT ew_end FROM eqwait WHERE ew_gdauto = @p0", g1))
+        Finally
+            Exec("DELETE FROM eqwait WHERE ew_gdauto = @p0", g1)
+            Clean(c1)
+            DropUser(id)
+        End Try
+    End Sub
     ' The lab room: the day's list shows both patients; the first one is opened, its two results typed in and ticked
     ' done, and 저장 writes them (la values, ch_chk, gd03 chk/okchk) while the other patient stays waiting.
     <Fact>
@@ -409,6 +439,39 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' 출력 of a patient with 34 results in the hospital's layout 4 (two pages): every result line is printed once, none
+    ' again at the top of the second page.
+    <Fact>
+    Public Sub LabPrintPrintsEachResultLineOnce()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), since = Date.Now
+        Dim codes = Enumerable.Range(1, 34).Select(Function(i) "ZTP" & i.ToString("00")).ToArray()
+        Try
+            Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
+            Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_bartype, gs_labs, gs_midcode, gs_equipno) VALUES " &
+                 String.Join(", ", codes.Select(Function(c) $"('{c}', 1, '항목', '{c}', '항목', 'ZTB1', '생화학', 'ZTM', 0)")))
+            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, '검사환자', 'M', '19800101')", c1)
+            Dim g1 = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
+                          "VALUES ('01', '2', @p0, '01', '01', @p1, '03', '1', '검사환자', 'M', '19', '0900', CONCAT(@p1, '090000'), '0')", c1, Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
+                 String.Join(", ", codes.Select(Function(c, i) $"('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', '{c}', '항목', {i + 1})")), c1, Ymd, g1)
+            Drawn(g1, c1, "2")
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
+                         Field(f, "cmdPrint").PerformClick()
+                     End Sub)
+            Dim printed = System.Text.RegularExpressions.Regex.Matches(PrintedText(since, c1, "ZTP34"), "ZTP\d\d").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Value).ToList()
+            Assert.Equal(codes, printed.Distinct().OrderBy(Function(c) c).ToArray())
+            Assert.Equal(34, printed.Count)
+        Finally
+            Clean(c1)
+        End Try
+    End Sub
     ' An eGFR order listed first (row 0 of the results, flagged in gs_etc3) gets its value from the creatinine typed
     ' in below it when 저장 is pressed.
     <Fact>
@@ -588,6 +651,26 @@ Public Class LabJobs
         Finally
             Exec("DELETE FROM bloodin WHERE bi_barno = @p0", bag)
         End Try
+    End Sub
+    ' 혈액입고: a validity month and day typed in with the year box still empty (nothing fills it) and the day box left:
+    ' the day is kept as typed, nothing throws.
+    <Fact>
+    Public Sub LabBloodInTakesAValidityDayBeforeItsYear()
+        Dim day = ""
+        OnScreen(Sub()
+                     Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                     Dim lab = OpenForm("FrmEMRLab")
+                     Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
+                     Dim blood = OpenForm("FrmBloodOut")
+                     Handler(blood, "stiBloodIn_Click", blood, EventArgs.Empty)
+                     Dim f = OpenForm("FrmBloodIn")
+                     Field(f, "txtValYy").Text = ""
+                     Field(f, "txtValMm").Text = "12"
+                     Field(f, "txtValDd").Text = "31"
+                     Handler(f, "txtValdd_Leave", f, EventArgs.Empty)
+                     day = Field(f, "txtValDd").Text
+                 End Sub)
+        Assert.Equal("31", day)
     End Sub
     ' 혈액관리 lists every blood request of the patient's day, the one whose bag number has no stock-in row too.
     <Fact>

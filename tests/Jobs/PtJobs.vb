@@ -393,6 +393,23 @@ Public Class PtJobs
         End Try
     End Sub
 
+    ' 오더만전송취소 (from the PT room) searched over months that have no order table yet: the list stays empty.
+    <Fact>
+    Public Sub MulriOrderOnlyCancelSearchesMonthsWithoutOrders()
+        Start()
+        Dim listed = -1
+        OnScreen(Sub()
+                     Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                     Act(OpenForm("FrmEMRMulri"), "btn스케줄_오더만전송취소_Click", Nothing, EventArgs.Empty)
+                     Dim frm = OpenForm("frm오더만전송취소")
+                     Dim since As Object = frm.Controls.Find("dtiSymd", True)(0), till As Object = frm.Controls.Find("dtiEymd", True)(0)
+                     since.Value = New Date(2090, 1, 1)
+                     till.Value = New Date(2090, 2, 28)
+                     listed = Grid(Click(frm, "btn조회"), "spr").RowCount
+                 End Sub)
+        Assert.Equal(0, listed)
+    End Sub
+
     ' Mulri on another day than today: the therapist opens that day's patient, enters the treatment's start and end times
     ' and saves; the PT line keeps them on the visit's day.
     <Fact>
