@@ -847,6 +847,34 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' The lab code set-up's code colour tab (코드색상등록) with more coloured codes than its 100 blank rows: all are listed,
+    ' so saving the tab keeps every one of them.
+    <Fact>
+    Public Sub GumsaCodeKeepsEveryColouredCodePastAHundred()
+        Start()
+        Const gubun = "코드색상등록_검사실"
+        Dim before = Rows("SELECT bl_code, bl_myung, bl_etc1 FROM baselist WHERE bl_gubun = @p0", gubun)
+        Exec("DELETE FROM baselist WHERE bl_gubun = @p0", gubun)
+        Try
+            For i = 1 To 101
+                Exec("INSERT INTO baselist (bl_gubun, bl_code, bl_myung, bl_etc1) VALUES (@p0, @p1, '255,0,0', @p2)", gubun, $"ZC{i:000}", i)
+            Next
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f As New miteNo.FrmGumsaCode()
+                         f.Show()
+                         Field(f, "sTabCode").SelectedTabIndex = 5
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Assert.Equal(101L, CLng(Scalar("SELECT COUNT(*) FROM baselist WHERE bl_gubun = @p0", gubun)))
+        Finally
+            Exec("DELETE FROM baselist WHERE bl_gubun = @p0", gubun)
+            For Each r As DataRow In before.Rows
+                Exec("INSERT INTO baselist (bl_gubun, bl_code, bl_myung, bl_etc1) VALUES (@p0, @p1, @p2, @p3)", gubun, r(0), r(1), r(2))
+            Next
+        End Try
+    End Sub
+
     ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
     ' patient's name; the other patient's history is not shown.
     <Fact>

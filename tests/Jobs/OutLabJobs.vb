@@ -229,6 +229,16 @@ Public Class OutLabJobs
         End Try
     End Sub
 
+    ' An order (or a result's download mark) the lab's server (SQLab, out of reach here) does not take is not lost in
+    ' silence: after the last try the call fails, so the upload does not report the order sent.
+    <Fact>
+    Public Sub AnOrderTheLabsServerDoesNotTakeFailsItsUpload()
+        Start()
+        Dim order As New miteNo.SendLab With {.Ymd = Ymd, .BarNO = "1", .Chart = NewChart(), .Suname = "김위탁", .Jumin = "7001012", .ysCode = "OL1"}
+        Assert.ThrowsAny(Of Exception)(Sub() miteNo.UploadMstRepository.Create("id", "pw").Insert(order, "C1", 1))
+        Assert.ThrowsAny(Of Exception)(Sub() miteNo.ReqResult.UpdateDownYn("id", "pw", "R1", "OL1", "01", 0))
+    End Sub
+
     ' 기본의뢰기관설정.Save keeps the lab as the default: both outside-lab screens then open on it.
     <Fact>
     Public Sub 기본의뢰기관설정SaveOpensTheOutsideLabScreensOnTheSavedLab()
