@@ -267,6 +267,126 @@ Public Class OrientalJobs
         End Try
     End Sub
 
+    ' The oriental exam room opens a day whose group test (two items in kgs) comes before another line: each item
+    ' keeps its own row and the next line goes below them.
+    <Fact>
+    Public Sub HGumsaShowsEachItemOfAGroupTestAboveTheNextLine()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Dim shown As New List(Of String)
+        Try
+            Dim k = Patient(chart, "묶음환자", True, "2", "03")("03")
+            Exec("DELETE FROM kgs WHERE gs_code = 'TGJ1'")
+            Exec("INSERT INTO kgs (gs_code, gs_dup, gs_subcode, gs_submyung) VALUES ('TGJ1', 1, 'TS1', '항목1'), ('TGJ1', 2, 'TS2', '항목2')")
+            Exec($"UPDATE hch{Month} SET ch_yscode = 'TGJ1', ch_mcodegubun = 'J', ch_dup1 = 1 WHERE ch_auto = @p0", k.ch)
+            Exec($"INSERT INTO hch{Month} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_yscode, ch_myung, ch_mcodegubun, ch_dup1, ch_dup, ch_chk, ch_dc) " &
+                 "VALUES ('01', '2', @p0, '03', '01', @p1, '03', '1', @p2, 'TGX2', '다음검사', 'M', 2, 1, '0', '0')", chart, Today, k.gd)
+            OnScreen(Sub()
+                         Plugin().hGumsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRGumsa")
+                         PickFromPatientList(f, chart)
+                         Dim sv = CType(Field(f, "HistorySheet"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To 2
+                             shown.Add(sv.Cells(r, 1).Text & "/" & sv.Cells(r, 4).Text)
+                         Next
+                     End Sub)
+            Assert.Equal({"TGJ1/TS1", "/TS2", "TGX2/"}, shown)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM kgs WHERE gs_code = 'TGJ1'")
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The oriental exam room's history (its second sheet): a past test day without lines between two with lines, the
+    ' older still listed.
+    <Fact>
+    Public Sub HGumsaHistoryListsTheDaysPastADayWithoutLines()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Dim older = Format(Date.Today.AddDays(-40), "yyyyMMdd"), empty = Format(Date.Today.AddDays(-20), "yyyyMMdd"), shown = ""
+        Try
+            Patient(chart, "이력환자", True, "2", "03")
+            For Each ymd In {older, empty}
+                TableCreate(myCon, "", WSREC.DBDir, "hch" & ymd.Substring(0, 6))
+                Exec("INSERT INTO hgd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_chk, gd_okchk, gd_dc) " &
+                     "VALUES ('01', '2', @p0, '03', '01', @p1, '03', '1', '이력환자', '1', '2', '0')", chart, ymd)
+            Next
+            Exec($"INSERT INTO hch{older.Substring(0, 6)} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_yscode, ch_myung, ch_mcodegubun, ch_dup1, ch_dup, ch_chk, ch_dc) " &
+                 "VALUES ('01', '2', @p0, '03', '01', @p1, '03', '1', 'TY03', '지난검사', 'M', 1, 1, '1', '0')", chart, older)
+            OnScreen(Sub()
+                         Plugin().hGumsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRGumsa")
+                         PickFromPatientList(f, chart)
+                         Dim spr = CType(Field(f, "HistorySheet"), FarPoint.Win.Spread.FpSpread)
+                         spr.ActiveSheetIndex = 1
+                         For r = 0 To spr.Sheets(1).RowCount - 1
+                             shown &= spr.Sheets(1).Cells(r, 0).Text & " "
+                         Next
+                     End Sub)
+            Assert.Contains(Format(Val(older), "0000-00-00") & " ", shown)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec($"DELETE FROM hch{older.Substring(0, 6)} WHERE ch_chart = @p0", chart)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The oriental PT room's progress note: another therapist's note of the day, edited and saved, records the editor
+    ' as its updater; deleting it leaves the day's note of another sub-category.
+    <Fact>
+    Public Sub HMulriProgressNoteRecordsItsEditorAndDeletesOnlyItsOwnKind()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Patient(chart, "경과환자", True, "2", "02")
+            Dim note = "INSERT INTO progressnote (prog_gubun, prog_saup, prog_weibgu, prog_chart, prog_yuhyung, prog_jinchal, prog_ymd, prog_dup, prog_progress, prog_username, prog_etc3, prog_dc) " &
+                       "VALUES ('G', '01', '2', @p0, '03', '01', @p1, 1, @p2, 'OTHER', @p3, '0')"
+            Dim mine = Exec(note, chart, Today, "처음 경과", "1"), other = Exec(note, chart, Today, "다른 경과", "2")
+            OnScreen(Sub()
+                         Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRMulri")
+                         PickFromPatientList(f, chart)
+                         CType(Field(f, "txtProgress"), Control).Text = "고친 경과"
+                         Invoke(f, "cmdPSave_Click", f, EventArgs.Empty)
+                         CType(Field(f, "txtProgress"), Control).Text = "고친 경과"
+                         Invoke(f, "cmdPDelete_Click", f, EventArgs.Empty)
+                     End Sub, DialogResult.Yes)
+            Assert.Equal(User().ID & "|1", Scalar("SELECT CONCAT(prog_upuser, '|', prog_dc) FROM progressnote WHERE prog_auto = @p0", mine))
+            Assert.Equal("0", Scalar("SELECT prog_dc FROM progressnote WHERE prog_auto = @p0", other))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM progressnote WHERE prog_chart = @p0", chart)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' The oriental PT room's history (its second sheet): a line treated in two sessions shows each session's time.
+    <Fact>
+    Public Sub HMulriHistoryShowsEachSessionsTime()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog")), shown = ""
+        Try
+            Dim k = Patient(chart, "회차환자", True, "2", "02")("02")
+            Exec($"UPDATE hch{Month} SET ch_ilto = '2' WHERE ch_auto = @p0", k.ch)
+            Exec("INSERT INTO hptlist (pl_ymd, pl_chauto, pl_dup, pl_dc, pl_chk, pl_yscode, pl_stime) VALUES (@p0, @p1, 1, '0', '1', 'TY02', @p2), (@p0, @p1, 2, '0', '1', 'TY02', @p3)",
+                 Today, k.ch, Today & "0900", Today & "1000")
+            OnScreen(Sub()
+                         Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRMulri")
+                         PickFromPatientList(f, chart)
+                         Exec("UPDATE hgd02 SET gd_chk = '1' WHERE gd_auto = @p0", k.gd)
+                         Dim spr = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
+                         spr.ActiveSheetIndex = 1
+                         For r = 0 To spr.Sheets(1).RowCount - 1
+                             shown &= spr.Sheets(1).Cells(r, 8).Text & " "
+                         Next
+                     End Sub)
+            Assert.Contains("09:00 ", shown)
+            Assert.Contains("10:00 ", shown)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM hptlist WHERE pl_chauto IN (SELECT ch_auto FROM hch" & Month & " WHERE ch_chart = @p0)", chart)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
     ' The acupuncture room saves the picked patient's ticked lines through its check worker: hch ch_chk/ch_joje,
     ' hgd04 gd_chk/okchk and jy_gschk.
     <Fact>
