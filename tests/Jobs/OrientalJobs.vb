@@ -219,6 +219,64 @@ Public Class OrientalJobs
         End Try
     End Sub
 
+    ' A line whose original dose and count (ch_oilto, ch_ohaesu) are NULL lists in the decoction room and in its batch
+    ' print list (탕제실 일괄출력, 조회).
+    <Fact>
+    Public Sub HTangJeListsALineWithoutOriginalDoseAndCount()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "탕제환자", True, "2", "01")("01")
+            Exec($"UPDATE hch{Month} SET ch_oilto = NULL, ch_ohaesu = NULL WHERE ch_auto = @p0", k.ch)
+            Dim codes As String = "", listed As String = ""
+            OnScreen(Sub()
+                         Plugin().hTangJe(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRTangJe")
+                         PickFromPatientList(f, chart)
+                         Dim sv = CType(Field(f, "HistorySheet"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             codes &= sv.Cells(r, 2).Text & "|"
+                         Next
+                         Click(f, "cmdAllPrint")
+                         Dim a = OpenForm("frmhEMRTangjeAllPrint")
+                         Click(a, "cmdStart")
+                         Dim lv = CType(Field(a, "sprList"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To lv.RowCount - 1
+                             listed &= lv.Cells(r, 2).Text & ":" & lv.Cells(r, 9).Text & "|"
+                         Next
+                     End Sub)
+            Assert.Contains("TY01|", codes)
+            Assert.Contains(chart & ":TY01|", listed)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
+    ' Saving a patient with a memo in the decoction room leaves the memo of another patient in progress
+    ' (gd_jinryochk '1') as it was.
+    <Fact>
+    Public Sub HTangJeSavesTheMemoOnlyForThePickedPatient()
+        Dim chart = NewChart(), other = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "탕제환자", True, "2", "01")("01")
+            Dim o = Patient(other, "탕제환자2", True, "2", "01")("01")
+            OnScreen(Sub()
+                         Plugin().hTangJe(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRTangJe")
+                         PickFromPatientList(f, chart)
+                         Exec("UPDATE hgd01 SET gd_jinryochk = '1', gd_chamgo = '다른메모' WHERE gd_auto = @p0", o.gd)
+                         Field(f, "txtMemo").Text = "탕제메모"
+                         Click(f, "cmdSave")
+                     End Sub)
+            Assert.Equal("탕제메모", Scalar("SELECT gd_chamgo FROM hgd01 WHERE gd_auto = @p0", k.gd))
+            Assert.Equal("다른메모", Scalar("SELECT gd_chamgo FROM hgd01 WHERE gd_auto = @p0", o.gd))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+            DeletePatient(other)
+        End Try
+    End Sub
+
     ' The oriental PT room, for a user holding its rights, saves the picked patient's treatment with the start time
     ' typed as digits: hptlist, hch ch_chk, hgd02.
     <Fact>
