@@ -610,6 +610,57 @@ Public Class OrientalJobs
             DataJobs.DeleteChart(chart)
         End Try
     End Sub
+    ' An order line with a blank daily dose is sent as dose 0, not dropped with the whole visit.
+    <Fact>
+    Public Sub PhamInterfaceSendTakesAnOrderWithABlankDose()
+        Start()
+        DataJobs.MonthTables()
+        Dim chart = NewChart(), saved = WSREC
+        Try
+            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, DataJobs.Ymd)
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
+                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '', '3', '3')", chart, DataJobs.Ymd)
+            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DataJobs.DispenserFolder()
+            OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", DataJobs.Ymd, "01", "1", "", "", tUser:=User().ID))
+            Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & DataJobs.Ymd & ".txt"))
+        Finally
+            WSREC = saved
+            DataJobs.DeleteChart(chart)
+        End Try
+    End Sub
+
+    ' A discard (job 5) sends to stock only its own unsent lines: a line already sent as dispensed is not sent again.
+    <Fact>
+    Public Sub JegoInterfaceForADiscardLeavesSentLinesAlone()
+        Start()
+        Dim y = Left(Today, 4), phamsub = "phamsub" & Left(Today, 4)
+        TableCreate(myCon, "pham", WSREC.DBDir, phamsub) : TableCreate(myCon, "jego", WSREC.DBDir, "cj" & y)
+        Try
+            Exec("INSERT INTO sm (sm_code) VALUES ('TJ05')")
+            Exec($"INSERT INTO {phamsub} (pl_saup, pl_ymd, pl_yscode, pl_hcode, pl_somo, pl_danga, pl_gubun, pl_jegonum, pl_gmcode) VALUES ('01', @p0, 'TJ05', '03', 3, 100, '0', '001', 'TGM5')", Today)
+            OnScreen(Sub() Fn("modEMRYakGuk", "JegoInterface", Today, "5", Today, Today))
+            Assert.Equal(0L, CLng(Scalar($"SELECT COUNT(*) FROM cj{y} WHERE cj_smcode = 'TJ05'")))
+        Finally
+            Exec("DELETE FROM sm WHERE sm_code = 'TJ05'")
+            Exec($"DELETE FROM {phamsub} WHERE pl_yscode = 'TJ05'")
+            Exec($"DELETE FROM cj{y} WHERE cj_smcode = 'TJ05'")
+            If TableExists(WSREC.DBDir, "cp" & y) Then Exec($"DELETE FROM cp{y} WHERE cp_gmcode = 'TGM5'")
+        End Try
+    End Sub
+
+    ' A doctor whose stop date lies before the day is not taken as the day's doctor.
+    <Fact>
+    Public Sub DoctorUserQuerySkipsAStoppedDoctor()
+        Start()
+        Try
+            Exec("INSERT INTO member (user_id, user_name, user_bu, user_jinchal, user_jungji) VALUES ('TDOC05', '퇴직의', '06', 'J5', '20200101')")
+            Dim args As Object() = {"TDOC05", Today, "X"}
+            Fn("modEMRYakGuk", "DoctorUserQuery", args)
+            Assert.Equal("", args(2))
+        Finally
+            Exec("DELETE FROM member WHERE user_id = 'TDOC05'")
+        End Try
+    End Sub
 
     ' Ticking an acupuncture order's group row ticks the order's lines (rows tagged with their chimguRecord).
     <Fact>
