@@ -961,6 +961,77 @@ Public Class LabJobs
             DropUser(id)
         End Try
     End Sub
+    ' Reception (접수) of an X-ray at a hospital whose archive is HealthHub (Setup19 M): the order handed to the archive
+    ' names the visit's doctor as attending and as referring doctor.
+    <Fact>
+    Public Sub BangsaReceptionSendsTheReferringDoctorToHealthHub()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup19 = WSREC.Setup19, jaboyn = WSREC.Jaboyn
+        Try
+            Dim g1 = XrayVisit(c1, "2", "전송환자")
+            Exec("INSERT INTO ak (ak_accessnumber, ak_chart, ak_jyauto, ak_linknumber, ak_saup, ak_ymd) VALUES (@p1, @p0, @p2, 1, '01', @p3)", c1, Ymd & "00001", g1 * 10 + 1, Ymd)
+            Exec("INSERT INTO mc (mc_code, mc_etc1) VALUES ('ZTX01', 'CR')")
+            Exec("INSERT INTO doctor (doctor_code, doctor_name, doctor_ymd, doctor_jungji) VALUES ('01', '전송의사', '19900101', '')")
+            WSREC.Setup19 = "M" : WSREC.Jaboyn = True
+            OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                                   Dim j = OpenForm("FrmBangJupsu")
+                                   Field(j, "tabList").SelectedTabIndex = 1
+                                   Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.Sheets(0), 0, c1), 0, 0, 0, MouseButtons.Left, False, False))
+                                   CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(0, 0).Value = True
+                                   Field(j, "ReceiveButton").PerformClick()
+                               End Sub)
+            Dim o = Rows("SELECT AttendingDoctorName, RefferringDoctorName FROM order_table WHERE Pid = @p0", c1)
+            Assert.Equal("전송의사/전송의사", $"{o.Rows(0)(0)}/{o.Rows(0)(1)}")
+        Finally
+            WSREC.Setup19 = setup19 : WSREC.Jaboyn = jaboyn
+            Exec("DELETE FROM order_table WHERE Pid = @p0", c1)
+            Exec("DELETE FROM ak WHERE ak_chart = @p0", c1)
+            Exec("DELETE FROM mc WHERE mc_code = 'ZTX01'")
+            Exec("DELETE FROM doctor WHERE doctor_name = '전송의사'")
+            Clean(c1)
+        End Try
+    End Sub
+
+    ' Reception of an X-ray already in the queue of a MAROTECH archive (Setup19 2): the order gets a new access and link
+    ' number, and the queue row carries the same link number as the access key (ak).
+    <Fact>
+    Public Sub BangsaReceptionQueuesARekeyedOrderWithItsNewLinkNumber()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup19 = WSREC.Setup19, jaboyn = WSREC.Jaboyn
+        Try
+            Dim g1 = XrayVisit(c1, "2", "전송환자")
+            Exec("INSERT INTO ak (ak_accessnumber, ak_chart, ak_jyauto, ak_linknumber, ak_saup, ak_ymd) VALUES (@p1, @p0, @p2, 1, '01', @p3)", c1, Ymd & "00001", g1 * 10 + 1, Ymd)
+            Exec("INSERT INTO orderqueue (patID, HisOrderId, AccessionNO) VALUES (@p0, @p1, '1')", c1, Ymd & "00001")
+            Exec("INSERT INTO mc (mc_code, mc_etc1) VALUES ('ZTX01', 'CR')")
+            WSREC.Setup19 = "2" : WSREC.Jaboyn = True
+            OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                                   Dim j = OpenForm("FrmBangJupsu")
+                                   Field(j, "tabList").SelectedTabIndex = 1
+                                   Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.Sheets(0), 0, c1), 0, 0, 0, MouseButtons.Left, False, False))
+                                   CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(0, 0).Value = True
+                                   Field(j, "ReceiveButton").PerformClick()
+                               End Sub)
+            Dim ak = Rows("SELECT ak_accessnumber, ak_linknumber FROM ak WHERE ak_chart = @p0", c1).Rows(0)
+            Assert.NotEqual(Ymd & "00001", ak(0).ToString())
+            Assert.Equal(CLng(ak(1)), CLng(Scalar("SELECT AccessionNO FROM orderqueue WHERE HisOrderId = @p0", ak(0).ToString())))
+        Finally
+            WSREC.Setup19 = setup19 : WSREC.Jaboyn = jaboyn
+            Exec("DELETE FROM orderqueue WHERE patID = @p0", c1)
+            Exec("DELETE FROM ak WHERE ak_chart = @p0", c1)
+            Exec("DELETE FROM mc WHERE mc_code = 'ZTX01'")
+            Clean(c1)
+        End Try
+    End Sub
     ' An outpatient's received X-rays saved with only the last one ticked: the reception desk's row says the
     ' exams are partly done (부분완료).
     <Fact>

@@ -560,4 +560,37 @@ Public Class PtJobs
             RemoveVisit(chart)
         End Try
     End Sub
+
+    ' The schedule statistics by category, day by day, for the 15th only: a count typed before any kind is ticked draws
+    ' nothing (no error), and ticking the kind draws the 15th alone, no blank days before it.
+    <Fact>
+    Public Sub PtScheduleStasticsGraphsOnlyTheDaysOfTheRange()
+        Dim chart = NewChart(), days As String() = Nothing
+        Try
+            Order(chart, "통계환자", "2", "")
+            Exec("UPDATE ptschedule SET ps_ymd = '19990115', ps_chk = '1' WHERE ps_chart = @p0", chart)
+            OnScreen(Sub()
+                         Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Act(OpenForm("FrmEMRMulri"), "btnPtSchedueStastics_Click", Nothing, EventArgs.Empty)
+                         Dim frm = OpenForm("FrmPtScheduleStastics")
+                         CType(frm.Controls.Find("dtpSymd", True)(0), Object).Value = New Date(1999, 1, 15)
+                         CType(frm.Controls.Find("dtpEymd", True)(0), Object).Value = New Date(1999, 1, 15)
+                         Tick(frm, "optType1")
+                         Dim g As Object = frm.Controls.Find("TongGraph1", True)(0)
+                         g.SharedChkChecked = True
+                         g.SharedCmbGubun = "일자별"
+                         Act(frm, "TongGraph1_cmbGubunSelect", "일자별", EventArgs.Empty)
+                         g.SharedCmbTxt = "온열치료"
+                         Act(frm, "TongGraph1_cmbGraphMyungSelect", "온열치료", EventArgs.Empty)
+                         g.SharedTxt = "3"
+                         Act(frm, "TongGraph1_KeyDownValue", "3")
+                         Act(frm, "TongGraph1_cmkGraphValueCheckList", New String() {"핫팩"}, EventArgs.Empty)
+                         Dim graph As Object = frm.GetType().GetField("Graph", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(frm)
+                         days = CType(graph.Points, IEnumerable(Of Object)).Select(Function(p) CStr(p.Category)).ToArray()
+                     End Sub)
+            Assert.Equal({"15일"}, days)
+        Finally
+            Remove(chart)
+        End Try
+    End Sub
 End Class
