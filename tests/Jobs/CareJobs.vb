@@ -241,6 +241,28 @@ Public Class CareJobs
             Next
         End Try
     End Sub
+    ' Besik's 미배식 list: a cancelled lunch, its diet still set, of a patient whose breakfast is unserved is not listed.
+    <Fact>
+    Public Sub BesikUnservedListLeavesOutACancelledMeal()
+        Dim a = NewChart(), day = Format(Date.Today.AddDays(-3), "yyyyMMdd")
+        Exec("INSERT INTO besiklist (bl_saup, bl_ymd, bl_chart, bl_suname, bl_sex, bl_nai, bl_b_gubun, bl_b_name, bl_b_chk, bl_l_gubun, bl_l_name, bl_l_chk, bl_l_cancel) " &
+             "VALUES ('01', @p0, @p1, '영양시험', 'M', '70', '01', '일반식', '0', '01', '일반식', '0', '1')", day, a)
+        Dim setup = (WSREC.Setup202, WSREC.Setup203)
+        WSREC.Setup202 = "Y" : WSREC.Setup203 = "20200101"
+        Try
+            Dim listed As String() = Nothing
+            OnScreen(Sub()
+                         Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Application.DoEvents()
+                         Dim s = Part(Of FpSpread)(Open("frm미배식리스트"), "sprList").Sheets(0)
+                         listed = Enumerable.Range(0, s.RowCount).Where(Function(r) Trim(s.GetText(r, s.Columns("차트번호").Index)) = a).Select(Function(r) Trim(s.GetText(r, s.Columns("구분").Index))).ToArray()
+                     End Sub, DialogResult.Yes)
+            Assert.Equal({"아침"}, listed)
+        Finally
+            WSREC.Setup202 = setup.Item1 : WSREC.Setup203 = setup.Item2
+            Exec("DELETE FROM besiklist WHERE bl_chart = @p0", a)
+        End Try
+    End Sub
     ' Capture: the device set-up (설정) is saved for this computer; 캡쳐 stores the device's frame for the patient under its
     ' kind, 소견서 opens on that frame and its 출력 saves and prints the findings, the finding is saved on the capture's
     ' header row, the page prints, and 삭제 removes both.

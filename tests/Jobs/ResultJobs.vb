@@ -517,6 +517,48 @@ Public Class ResultJobs
         End Try
     End Sub
 
+    ' 경과기록: F9 after a word that is no hotkey code leaves the note as typed; after a code it puts the code's two-line
+    ' phrase in its place, the caret right after the phrase.
+    <Fact>
+    Public Sub SusulProgressF9ExpandsOnlyAHotkeyCode()
+        Start()
+        Dim before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Exec("INSERT INTO cc (cc_gubun, cc_code, cc_myung) VALUES ('15', 'ZQ9', @p0)", "첫줄" & vbCrLf & "둘째줄")
+        Try
+            Dim plain = "", phrase = "", caret = -1
+            OnScreen(Sub()
+                         Plugin("clsSusul").SusulLoad(User(), 0, "", "", Today)
+                         Dim f = Screen("frmSusul")
+                         Dim t = CType(Ctl(f, "txtProgress"), RichTextBox)
+                         t.Text = "BP 12" : t.SelectionStart = 5
+                         Raise(f, "txtProgress_KeyDown", t, New KeyEventArgs(Keys.F9))
+                         plain = t.Text
+                         t.Text = "ZQ9 끝" : t.SelectionStart = 3
+                         Raise(f, "txtProgress_KeyDown", t, New KeyEventArgs(Keys.F9))
+                         phrase = t.Text : caret = t.SelectionStart
+                     End Sub)
+            Assert.Equal("BP 12", plain)
+            Assert.Equal("첫줄" & vbLf & "둘째줄 끝", phrase.Replace(vbCr, ""))
+            Assert.Equal(" 끝", phrase.Substring(caret))
+        Finally
+            Exec("DELETE FROM cc WHERE cc_gubun = '15' AND cc_code = 'ZQ9'")
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+        End Try
+    End Sub
+
+    ' A cancel from outside the operating room (the booking desk) leaves an operation under way as it is.
+    <Fact>
+    Public Sub OpDeleteFromOutsideTheRoomKeepsAnOperationUnderWay()
+        Dim s = Book()
+        Try
+            Exec("UPDATE operation SET op_gubun = '3' WHERE op_auto = @p0", s.Op)
+            Assert.False(miteNo.Op.Controller.OpController.Instance.Delete(s.Op, User().ID, ""))
+            Assert.Equal("0", Scalar("SELECT op_dc FROM operation WHERE op_auto = @p0", s.Op))
+        Finally
+            Cancel(s)
+        End Try
+    End Sub
+
     ' With a reservation item of type 2 (surgery) the booking screen opens on today's bookings.
     <Fact>
     Public Sub SusulYeyakLoadListsTodaysBookings()

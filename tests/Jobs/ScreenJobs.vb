@@ -29,4 +29,9 @@ Public Class ScreenJobs
         Assert.Contains(run.Messages, Function(m) m.Contains("`2 수술`"))
         Assert.DoesNotContain("frmSusulYeyak", run.Opened)
     End Sub
+    ' The operation record of no operation says so.
+    <Fact> Public Sub OpSubWithoutAnOperationSaysSo()
+        Dim run = OnScreen(Sub() Call New miteNo.OpSub(User(), 0).FormLoad(""))
+        Assert.Contains("수술정보가 없습니다.!!", run.Messages)
+    End Sub
 End Class
