@@ -562,14 +562,18 @@ Partial Public Class FrmOutLabUpLoad
 
                     Case "2"
 
-                        If sqLabUpload(SearchDir, sSuTakID, sKihoAud, sWebID, sWebPass) = True Then
+                        Try
+                            If sqLabUpload(SearchDir, sSuTakID, sKihoAud, sWebID, sWebPass) = True Then
 
-                            SendingEnd()
+                                SendingEnd()
 
-                            Msg("`SD의학연구소`로 위탁검사가 전송되었습니다.!!", MessageBoxButtons.OK, 1, "")
-                            Call ListLoad()
+                                Msg("`SD의학연구소`로 위탁검사가 전송되었습니다.!!", MessageBoxButtons.OK, 1, "")
+                                Call ListLoad()
 
-                        End If
+                            End If
+                        Catch ex As Exception
+                            Msg("`SD의학연구소`로 위탁검사를 전송하지 못했습니다.!!" & vbCrLf & ex.Message, MessageBoxButtons.OK, 1, "")
+                        End Try
 
                 End Select
 
