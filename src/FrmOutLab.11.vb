@@ -82,7 +82,12 @@ Partial Public Class FrmOutLab
 
             ' This runs for every row, including rows later skipped for a missing table or an
             ' empty chart.
-            Call SutakCompleteUpdate(UserId, UserPwd, olRec, olList)
+            Try
+                Call SutakCompleteUpdate(UserId, UserPwd, olRec, olList)
+            Catch ex As Exception
+                Msg("위탁검사 결과의 다운로드 완료를 기록하지 못했습니다.!!" & vbCrLf & ex.Message, MessageBoxButtons.OK, 1, "")
+                Return
+            End Try
 
 
             ' Month tables are named ch/la plus the first six characters of Ymd. If either table
