@@ -374,6 +374,7 @@ Partial Public Class FrmEMRBang
                 ' The dialog returns the order it selected, and all reloads below use this new
                 ' ChartData.
                 ChartData = .GumsaData
+                .Dispose()
                 f = Nothing
                 Clear()
                 GumsaWJCHQuery()
@@ -422,6 +423,7 @@ Partial Public Class FrmEMRBang
                 .txtChart.Text = ""
                 .ShowDialog()
                 ChartData = .GumsaData
+                .Dispose()
                 f = Nothing
                 PatientList1.Weibgu = ChartData.Weibgu
                 PatientList1.ActiveSheetIndex = 0
