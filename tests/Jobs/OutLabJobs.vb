@@ -239,6 +239,60 @@ Public Class OutLabJobs
         Assert.ThrowsAny(Of Exception)(Sub() miteNo.ReqResult.UpdateDownYn("id", "pw", "R1", "OL1", "01", 0))
     End Sub
 
+    ' 전송 to a lab that takes its orders into its own server (SQLab: SD, send type 2), out of reach here, tells the user
+    ' the orders were not sent, leaves them unsent and the screen's buttons usable.
+    <Fact>
+    Public Sub OutLabUpLoadToALabServerOutOfReachSaysSoAndKeepsItsButtons()
+        MonthTables()
+        Dim lab = "L" & Right(NewChart(), 6)
+        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41344502', '2', 'id', 'pw')", lab)
+        Dim a = NewChart()
+        Try
+            Dim ch = Order(lab, a, Visit(a, "윤위탁"), "OL1")
+            Dim enabled = False
+            Dim run = OnScreen(Sub()
+                                   Plugin().OutLabUpLoad(WSREC, myCon, User())
+                                   Dim f = Screen("FrmOutLabUpLoad")
+                                   Choose(f, lab, "dtpYmd", "dtpSymd", "dtpEymd")
+                                   Ctl(Of Button)(f, "cmdSearch").PerformClick()
+                                   Ctl(Of Button)(f, "cmdUpload").PerformClick()
+                                   enabled = Ctl(Of Button)(f, "cmdUpload").Enabled
+                               End Sub)
+            Assert.Contains(run.Messages, Function(m) m.StartsWith("`SD의학연구소`로 위탁검사를 전송하지 못했습니다.!!"))
+            Assert.True(enabled)
+            Assert.Equal("0", Scalar("SELECT ch_savechk FROM ch199902 WHERE ch_auto = @p0", ch))
+        Finally
+            Delete(lab, a)
+        End Try
+    End Sub
+
+    ' 저장 of a result listed from that lab's server (download type 2; listed here by hand, as the server is out of reach),
+    ' which does not take the result's download mark, tells the user so instead of failing unhandled, and does not save it.
+    <Fact>
+    Public Sub OutLabDownLoadOfAResultTheLabServerDoesNotMarkSaysSo()
+        MonthTables()
+        Dim lab = "L" & Right(NewChart(), 6)
+        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41344502', '2', 'id', 'pw')", lab)
+        Dim a = NewChart()
+        Try
+            Dim ch = Order(lab, a, Visit(a, "한위탁"), "OL1")
+            Dim run = OnScreen(Sub()
+                                   Plugin().OutLabDownLoad(WSREC, myCon, User())
+                                   Dim f = Screen("FrmOutLab")
+                                   Choose(f, lab, "dtpsYmd", "dtpeYmd")
+                                   Ctl(Of Button)(f, "cmdSearch").PerformClick()
+                                   Exec("INSERT INTO test.outlab (ol_ymd, ol_chauto, ol_laauto, ol_chart, ol_yscode, ol_subcode, ol_dup, ol_values, ol_jungsang, ol_sutakkiho, ol_keyname, ol_key1) " &
+                                        "VALUES (@p0, @p1, 0, @p2, 'OL1', 'OL1', 1, '98', '', @p3, 'sqlab', 'R1')", Ymd, ch, a, lab)
+                                   f.GetType().GetMethod("outLabDisplay", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, Nothing)
+                                   Ctl(Of Button)(f, "cmdDownLoad").PerformClick()
+                               End Sub)
+            Assert.Contains(run.Messages, Function(m) m.StartsWith("위탁검사 결과의 다운로드 완료를 기록하지 못했습니다.!!"))
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM la199902 WHERE la_chauto = @p0 AND la_values <> ''", ch)))
+        Finally
+            Delete(lab, a)
+        End Try
+    End Sub
+
     ' 기본의뢰기관설정.Save keeps the lab as the default: both outside-lab screens then open on it.
     <Fact>
     Public Sub 기본의뢰기관설정SaveOpensTheOutsideLabScreensOnTheSavedLab()
