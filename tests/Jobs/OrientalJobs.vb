@@ -304,6 +304,34 @@ Public Class OrientalJobs
         End Try
     End Sub
 
+    ' The oriental PT room refuses 다음 pressed on its history sheet; a plain save of the next patient then leaves the
+    ' unticked line pending: hptlist pl_chk, hch ch_chk.
+    <Fact>
+    Public Sub HMulriSaveAfterARefusedNextLeavesUntickedLinesPending()
+        Dim chart = NewChart(), other = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Patient(chart, "물리환자", True, "2", "02")
+            Dim o = Patient(other, "다음환자", True, "2", "02")("02")
+            Dim run = OnScreen(Sub()
+                                   Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("frmhEMRMulri")
+                                   PickFromPatientList(f, chart)
+                                   CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread).ActiveSheetIndex = 1
+                                   Click(f, "cmdNext")
+                                   PickFromPatientList(f, other)
+                                   Click(f, "cmdSave")
+                               End Sub)
+            Assert.Contains(run.Messages, Function(m) m.Contains("처방내역란에서"))
+            Assert.Equal("0", Scalar("SELECT pl_chk FROM hptlist WHERE pl_chauto = @p0", o.ch))
+            Assert.Equal("0", Scalar($"SELECT ch_chk FROM hch{Month} WHERE ch_auto = @p0", o.ch))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM hptlist WHERE pl_chauto IN (SELECT ch_auto FROM hch" & Month & " WHERE ch_chart IN (@p0, @p1))", chart, other)
+            DeletePatient(chart)
+            DeletePatient(other)
+        End Try
+    End Sub
+
     ' The oriental exam room saves the picked patient's ticked line: hch ch_chk and hgd03 gd_chk/okchk.
     <Fact>
     Public Sub HGumsaSavesAPickedPatientsLines()
@@ -508,6 +536,30 @@ Public Class OrientalJobs
             WSREC = saved
             Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
             Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            DeletePatient(chart)
+        End Try
+    End Sub
+    ' The pharmacy lists a line whose original dose and count (ch_oilto, ch_ohaesu) are blank.
+    <Fact>
+    Public Sub YakGukListsALineWithoutOriginalDoseAndCount()
+        Start()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "약국환자", False, "2", "01")("01")
+            Exec($"UPDATE ch{Month} SET ch_oilto = '', ch_ohaesu = '' WHERE ch_auto = @p0", k.ch)
+            Dim codes As String = ""
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("DrugListForm")
+                         PickFromQueue(f, chart)
+                         Dim sv = CType(Field(f, "sprOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If sv.Cells(r, 1).Tag IsNot Nothing AndAlso TypeOf sv.Cells(r, 1).Tag IsNot String Then codes &= sv.Cells(r, 1).Tag.ysCode & "|"
+                         Next
+                     End Sub)
+            Assert.Contains("TY01|", codes)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
             DeletePatient(chart)
         End Try
     End Sub
