@@ -439,6 +439,37 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' Items with only a low bound (the high one blank): the lab room shows 95 above a low of 70 as normal, not in red,
+    ' and 12 below a low of 13 still as low (blue).
+    <Fact>
+    Public Sub LabShowsAResultAboveALowBoundWithoutAHighOneAsNormal()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            LabCodes()
+            Exec("UPDATE kgs SET gs_malehigh = '' WHERE gs_code LIKE 'ZT%'")
+            Dim g1 = LabVisit(c1, "2")
+            Drawn(g1, c1, "2")
+            Exec("UPDATE la199901 SET la_values = IF(la_subcode = 'ZTGLU', '95', '12') WHERE la_gdauto = @p0", g1)
+            Dim shown = ""
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRLab")
+                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
+                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         shown = String.Join(" ", {"ZTGLU", "ZTHB"}.Select(Function(c) $"{c}/{res.GetText(RowOf(res, 12, c), 31)}/{res.Cells(RowOf(res, 12, c), 7).ForeColor.Name}"))
+                     End Sub)
+            Assert.StartsWith("ZTGLU/0/", shown)
+            Assert.DoesNotContain("Red", shown.Split(" "c)(0))
+            Assert.EndsWith("ZTHB/1/Blue", shown)
+        Finally
+            Clean(c1)
+        End Try
+    End Sub
+
     ' 출력 of a patient with 34 results in the hospital's layout 4 (two pages): every result line is printed once, none
     ' again at the top of the second page.
     <Fact>
