@@ -139,9 +139,8 @@ Partial Public Class frmhEMRGumsa
                     ' ch_chk "0" on a J row marks a group that has not been expanded yet.
                     ' subCodeSeek sets ch_chk to "2", so the group is expanded only once.
                     If Trim(chR.Chk) = "0" And UCase(chR.mCodeGubun) = "J" Then            ' JEARYO SUBCODE
-                        subCodeSeek(chR, Row, 0)
-                        Dim subRs As DataTable = My_SELECT(myCon, " SELECT gs_code FROM kgs WHERE gs_code = '" & SqlEsc(chR.ysCode) & "' ", WSREC.DBDir)
-                        If subRs.Rows.Count > 1 Then Row += subRs.Rows.Count - 1
+                        Dim subCount As Integer = subCodeSeek(chR, Row, 0)
+                        If subCount > 1 Then Row += subCount - 1
                     Else
                         Dim kgsR As kgsRecord = New kgsRecord
                         Call kgsJungsangSeek(chR.ysCode, chR.subCode, kgsR)
@@ -173,9 +172,9 @@ Partial Public Class frmhEMRGumsa
     ''' downwards. The first sub-item rewrites the existing chart row in place and each later one is
     ''' added as a new row. Example: three kgs rows give one UPDATE plus two inserts, with ch_dup
     ''' values 1, 2 and 3 that all share chR.Dup1. No transaction wraps these writes, so a failure
-    ''' part way keeps the rows already written.
+    ''' part way keeps the rows already written. Returns the number of sub-items written.
     ''' </summary>
-    Private Sub subCodeSeek(ByVal chR As chRecord, ByVal Row As Integer, Optional ByVal nSheet As Integer = 0)
+    Private Function subCodeSeek(ByVal chR As chRecord, ByVal Row As Integer, Optional ByVal nSheet As Integer = 0) As Integer
         Dim Sql As String
         Dim Rs As DataTable = Nothing
         Dim Cnt As Long
@@ -189,7 +188,7 @@ Partial Public Class frmhEMRGumsa
             Rs = My_SELECT(myCon, Sql, WSREC.DBDir)
 
             ' If the code has no kgs rows, nothing is written to the sheet or the database.
-            If Rs.Rows.Count <= 0 Then Exit Sub
+            If Rs.Rows.Count <= 0 Then Return 0
             With HistorySheet.Sheets(nSheet)
                 For Each R As DataRow In Rs.Rows
                     ' kgsR is reused for every row. Each field shown here is reassigned every
@@ -296,7 +295,8 @@ Partial Public Class frmhEMRGumsa
             Rs = Nothing
             Call ErrLog2(ex.ToString, True)
         End Try
-    End Sub
+        Return Cnt
+    End Function
 
     ''' <summary>
     ''' Returns ch_auto of the first live row (ch_dc not "1") that matches every key, or 0 when none
