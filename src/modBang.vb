@@ -59,9 +59,6 @@ Module modBang
     End Structure
 
     Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
-    Private Function SqlText(s As String) As String
-        Return Replace(s, "'", "''")
-    End Function
     Friend Sub PacsCancelPACSPLUS(AccessNumber As String, Chart As String)
         '------------------------------------------ PACSPLUS
         Dim rs As DataTable = Nothing
@@ -140,13 +137,13 @@ Module modBang
                     Try
                         sSql1 = " REPLACE INTO resordertab VALUES ( "
                         sSql1 = sSql1 & " '" & ResOrderTab.ResOrderKey & "', '" & ResOrderTab.OrderClass & "', '" & ResOrderTab.PatientID & "', '" & ResOrderTab.AcessNumber & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.KPatientName) & "', '" & SqlText(ResOrderTab.EPatientName) & "', '" & ResOrderTab.DateOfBirth & "', '" & ResOrderTab.PatientSex & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.KPatientName) & "', '" & SqlStr(ResOrderTab.EPatientName) & "', '" & ResOrderTab.DateOfBirth & "', '" & ResOrderTab.PatientSex & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.PatientClass & "', '" & ResOrderTab.Modality & "', '" & ResOrderTab.modalityCode & "', '" & ResOrderTab.examCode & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.examDescription) & "', '" & ResOrderTab.stationAE & "', '" & ResOrderTab.reqPhysicianID & "', '" & SqlText(ResOrderTab.reqPhysicianName) & "', "
-                        sSql1 = sSql1 & " '" & ResOrderTab.PhysicianID & "', '" & SqlText(ResOrderTab.PhysicianName) & "', '" & ResOrderTab.OrderDept & "', '" & ResOrderTab.OrderWard & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.examDescription) & "', '" & ResOrderTab.stationAE & "', '" & ResOrderTab.reqPhysicianID & "', '" & SqlStr(ResOrderTab.reqPhysicianName) & "', "
+                        sSql1 = sSql1 & " '" & ResOrderTab.PhysicianID & "', '" & SqlStr(ResOrderTab.PhysicianName) & "', '" & ResOrderTab.OrderDept & "', '" & ResOrderTab.OrderWard & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.insertDate & "', '" & ResOrderTab.orderDate & "', '" & ResOrderTab.studyDate & "', '" & ResOrderTab.admitDate & "', "
-                        sSql1 = sSql1 & " '" & ResOrderTab.disChargeDate & "', '" & SqlText(ResOrderTab.SicknessName) & "', '" & ResOrderTab.SicknessCode & "', '" & SqlText(ResOrderTab.ClinicalComment) & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.ExamReason) & "', '" & SqlText(ResOrderTab.PROCDESC) & "', '" & ResOrderTab.ReadCompTime & "', '" & ResOrderTab.ResStaus & "', "
+                        sSql1 = sSql1 & " '" & ResOrderTab.disChargeDate & "', '" & SqlStr(ResOrderTab.SicknessName) & "', '" & ResOrderTab.SicknessCode & "', '" & SqlStr(ResOrderTab.ClinicalComment) & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.ExamReason) & "', '" & SqlStr(ResOrderTab.PROCDESC) & "', '" & ResOrderTab.ReadCompTime & "', '" & ResOrderTab.ResStaus & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.ResStatusPolling & "', " & ResOrderTab.ReadingPriority & " ) "
                         Call My_EXECUTE(myCon, sSql1, WSREC.DBDir)
                     Catch ex As Exception
@@ -157,13 +154,13 @@ Module modBang
                     Try
                         sSql1 = " REPLACE INTO resordertab VALUES ( "
                         sSql1 = sSql1 & " '" & ResOrderTab.ResOrderKey & "', '" & ResOrderTab.OrderClass & "', '" & ResOrderTab.PatientID & "', '" & ResOrderTab.AcessNumber & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.KPatientName) & "', '" & SqlText(ResOrderTab.EPatientName) & "', '" & ResOrderTab.DateOfBirth & "', '" & ResOrderTab.PatientSex & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.KPatientName) & "', '" & SqlStr(ResOrderTab.EPatientName) & "', '" & ResOrderTab.DateOfBirth & "', '" & ResOrderTab.PatientSex & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.PatientClass & "', '" & ResOrderTab.Modality & "', '" & ResOrderTab.modalityCode & "', '" & ResOrderTab.examCode & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.examDescription) & "', '" & ResOrderTab.stationAE & "', '" & ResOrderTab.reqPhysicianID & "', '" & SqlText(ResOrderTab.reqPhysicianName) & "', "
-                        sSql1 = sSql1 & " '" & ResOrderTab.PhysicianID & "', '" & SqlText(ResOrderTab.PhysicianName) & "', '" & ResOrderTab.OrderDept & "', '" & ResOrderTab.OrderWard & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.examDescription) & "', '" & ResOrderTab.stationAE & "', '" & ResOrderTab.reqPhysicianID & "', '" & SqlStr(ResOrderTab.reqPhysicianName) & "', "
+                        sSql1 = sSql1 & " '" & ResOrderTab.PhysicianID & "', '" & SqlStr(ResOrderTab.PhysicianName) & "', '" & ResOrderTab.OrderDept & "', '" & ResOrderTab.OrderWard & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.insertDate & "', '" & ResOrderTab.orderDate & "', '" & ResOrderTab.studyDate & "', '" & ResOrderTab.admitDate & "', "
-                        sSql1 = sSql1 & " '" & ResOrderTab.disChargeDate & "', '" & SqlText(ResOrderTab.SicknessName) & "', '" & ResOrderTab.SicknessCode & "', '" & SqlText(ResOrderTab.ClinicalComment) & "', "
-                        sSql1 = sSql1 & " '" & SqlText(ResOrderTab.ExamReason) & "', '" & SqlText(ResOrderTab.PROCDESC) & "', '" & ResOrderTab.ReadCompTime & "', '" & ResOrderTab.ResStaus & "', "
+                        sSql1 = sSql1 & " '" & ResOrderTab.disChargeDate & "', '" & SqlStr(ResOrderTab.SicknessName) & "', '" & ResOrderTab.SicknessCode & "', '" & SqlStr(ResOrderTab.ClinicalComment) & "', "
+                        sSql1 = sSql1 & " '" & SqlStr(ResOrderTab.ExamReason) & "', '" & SqlStr(ResOrderTab.PROCDESC) & "', '" & ResOrderTab.ReadCompTime & "', '" & ResOrderTab.ResStaus & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.ResStatusPolling & "', " & ResOrderTab.ReadingPriority & ", '" & ResOrderTab.HisAddedInfo1 & "', '" & ResOrderTab.HisAddedInfo2 & "', "
                         sSql1 = sSql1 & " '" & ResOrderTab.HisAddedInfo3 & "' ) "
                         Call My_EXECUTE(myCon, sSql1, WSREC.DBDir)
@@ -242,11 +239,11 @@ Module modBang
             sSql1 = sSql1 & " ReqPhysicianID, ReqPhysicianName, PhysicianID, PhysicianName, Department, Ward, InsertDate, OrderDate, StudyDate, AdmitDate, DisChargeDate, DiseaseName, "
             sSql1 = sSql1 & " DiseaseCode, DoctorComment, ReasonInspect, ProcedureDesc, ReadingDate, HisStatusFlag, HisPollingFlag, ReadingFlag ) "
             sSql1 = sSql1 & " VALUES ( "
-            sSql1 = sSql1 & " '" & hisTabRecord.hisKey & "', '" & hisTabRecord.hisClass & "', '" & hisTabRecord.patID & "', '" & SqlText(hisTabRecord.patKName) & "', '" & SqlText(hisTabRecord.patEName) & "', '" & hisTabRecord.AcessNO & "', '" & hisTabRecord.birthDate & "', "
-            sSql1 = sSql1 & " '" & hisTabRecord.patSex & "', '" & hisTabRecord.patKind & "', '" & hisTabRecord.Modality & "', '" & hisTabRecord.modalityCode & "', '" & hisTabRecord.examCode & "', '" & SqlText(hisTabRecord.examDescription) & "', '" & hisTabRecord.stationAE & "', "
-            sSql1 = sSql1 & " '" & hisTabRecord.reqPhysicianID & "', '" & SqlText(hisTabRecord.reqPhysicianName) & "', '" & hisTabRecord.PhysicianID & "', '" & SqlText(hisTabRecord.PhysicianName) & "', '" & hisTabRecord.Department & "', '" & hisTabRecord.Ward & "', "
-            sSql1 = sSql1 & " '" & hisTabRecord.insertDate & "', '" & hisTabRecord.orderDate & "', '" & hisTabRecord.studyDate & "', '" & hisTabRecord.admitDate & "', '" & hisTabRecord.disChargeDate & "', '" & SqlText(hisTabRecord.diseaseName) & "', "
-            sSql1 = sSql1 & " '" & hisTabRecord.diseaseCode & "', '" & SqlText(hisTabRecord.doctorComment) & "', '" & SqlText(hisTabRecord.reasonInspect) & "', '" & SqlText(hisTabRecord.procedureDesc) & "', '" & hisTabRecord.readingDate & "', '" & hisTabRecord.hisStatusFlag & "', "
+            sSql1 = sSql1 & " '" & hisTabRecord.hisKey & "', '" & hisTabRecord.hisClass & "', '" & hisTabRecord.patID & "', '" & SqlStr(hisTabRecord.patKName) & "', '" & SqlStr(hisTabRecord.patEName) & "', '" & hisTabRecord.AcessNO & "', '" & hisTabRecord.birthDate & "', "
+            sSql1 = sSql1 & " '" & hisTabRecord.patSex & "', '" & hisTabRecord.patKind & "', '" & hisTabRecord.Modality & "', '" & hisTabRecord.modalityCode & "', '" & hisTabRecord.examCode & "', '" & SqlStr(hisTabRecord.examDescription) & "', '" & hisTabRecord.stationAE & "', "
+            sSql1 = sSql1 & " '" & hisTabRecord.reqPhysicianID & "', '" & SqlStr(hisTabRecord.reqPhysicianName) & "', '" & hisTabRecord.PhysicianID & "', '" & SqlStr(hisTabRecord.PhysicianName) & "', '" & hisTabRecord.Department & "', '" & hisTabRecord.Ward & "', "
+            sSql1 = sSql1 & " '" & hisTabRecord.insertDate & "', '" & hisTabRecord.orderDate & "', '" & hisTabRecord.studyDate & "', '" & hisTabRecord.admitDate & "', '" & hisTabRecord.disChargeDate & "', '" & SqlStr(hisTabRecord.diseaseName) & "', "
+            sSql1 = sSql1 & " '" & hisTabRecord.diseaseCode & "', '" & SqlStr(hisTabRecord.doctorComment) & "', '" & SqlStr(hisTabRecord.reasonInspect) & "', '" & SqlStr(hisTabRecord.procedureDesc) & "', '" & hisTabRecord.readingDate & "', '" & hisTabRecord.hisStatusFlag & "', "
             sSql1 = sSql1 & " '" & hisTabRecord.hisPollingFlag & "', " & hisTabRecord.readingFlag & " ) "
             Call My_EXECUTE(myCon, sSql1, WSREC.DBDir)
         Catch ex As Exception
