@@ -91,7 +91,7 @@ Public Class OutLabJobs
                                    Ctl(Of Button)(f, "cmdUpload").PerformClick()
                                End Sub)
             Assert.Contains("위탁검사가 전송되었습니다.!!", run.Messages)
-            Dim list = Rows("SELECT ol_no, ol_chart, ol_name, ol_testcd, ol_date, ol_acptno, update_check FROM outlablist WHERE ol_chart IN (@p0, @p1) ORDER BY ol_no", a, b)
+            Dim list = Rows("SELECT ol_no, ol_chart, ol_name, ol_testcd, ol_date, ol_acptno, update_check FROM outlablist WHERE ol_chart IN (@p0, @p1) ORDER BY CAST(ol_no AS UNSIGNED)", a, b)
             Assert.Equal(ch.Select(Function(x) x.ToString()), list.Rows.Cast(Of DataRow)().Select(Function(r) r("ol_no").ToString()))
             Assert.Equal({a, a, b}, list.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ol_chart"))))
             Assert.Equal({"김위탁", "김위탁", "이위탁"}, list.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ol_name"))))
