@@ -300,11 +300,7 @@ Partial Public Class FrmEMRCapture
                                     snames.Add(bimg)
 
                                     '영문고유번호로 표시하기 때문에 밑에 차트번호;진찰일 가지고 있는것을 이용한다.
-                                    If r = 0 Then
-                                        CapFileName = .Cells(r + 1, c).Text
-                                    Else
-                                        CapFileName = .Cells(r + 1, c).Text
-                                    End If
+                                    CapFileName = .Cells(r + 1, c).Text
                                     CapPath = CapR.CapDir & CapP.CapEtc & "\" & CapP.Chart & CapP.Ymd & CapFileName & "." & EXTNAME
                                     FromF = CapPath
                                     ' Dir returns "" for a missing file, so only existing files
@@ -330,11 +326,7 @@ Partial Public Class FrmEMRCapture
                                     Dim bimg As Bitmap
                                     bimg = TryCast(.Cells(r, c + 1).Tag, Bitmap)
                                     If bimg IsNot Nothing Then
-                                        If r = 0 Then
-                                            CapFileName = .Cells(r + 1, c + 1).Text
-                                        Else
-                                            CapFileName = .Cells(r + 1, c + 1).Text
-                                        End If
+                                        CapFileName = .Cells(r + 1, c + 1).Text
                                         CapPath = CapR.CapDir & CapP.CapEtc & "\" & CapP.Chart & CapP.Ymd & CapFileName & "." & EXTNAME
                                         FromF = CapPath
                                         If Dir(FromF) <> "" Then
