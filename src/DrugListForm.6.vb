@@ -130,11 +130,7 @@ Partial Public Class DrugListForm
 
         ' The returned key is the pham_auto that the sub-table and chart rows are linked to. It is
         ' the key this connection has just inserted.
-        Dim dtb As DataTable = My_SELECT(myCon, " SELECT LAST_INSERT_ID() ", WSREC.DBDir)
-        If dtb.Rows.Count = 0 Then
-            Return 0
-        End If
-        Return dtb.Rows(0)(0)
+        Return clsMysql.getInsertID()
 
     End Function
 
