@@ -102,8 +102,8 @@ Partial Public Class FrmEMRLab
     End Sub
 
     Private Function calculateRowSeek(Optional ByRef Values As String = "", Optional ByRef eGFRType As String = "0") As Long
-        ' Stays 0 when no row carries the eGFR flag.
-        Dim RetValue As Integer = 0
+        ' Stays -1 when no row carries the eGFR flag.
+        Dim RetValue As Integer = -1
         Dim sheet = sprResult.ActiveSheet
         Dim LastRow = sheet.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data)
         For Row As Integer = 0 To LastRow
@@ -131,9 +131,9 @@ Partial Public Class FrmEMRLab
         Dim Starr As String = ""
         Dim Typed As String = ""
 
-        ' A return of 0 means "no eGFR row" unless row 0 itself carries the flag, so this stops when no row is flagged.
+        ' A return of -1 means "no eGFR row", so this stops when no row is flagged.
         Dim eGFRRow = CInt(calculateRowSeek(Starr, Typed))
-        If eGFRRow = 0 AndAlso (sprResult.ActiveSheet.RowCount = 0 OrElse Not CBool(modComSpread.CellX(sprResult.ActiveSheet, 0, "사구체여과율계산").Value)) Then Exit Sub
+        If eGFRRow = -1 Then Exit Sub
 
         ' On the save path an eGFR result that is already numeric is kept, not recalculated.
         If onSave Then

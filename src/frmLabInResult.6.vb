@@ -27,12 +27,12 @@ Partial Public Class frmLabInResult
     End Sub
 
     ''' <summary>
-    ''' Returns the index of the first row flagged for filtration rate calculation, or 0 when no row
+    ''' Returns the index of the first row flagged for filtration rate calculation, or -1 when no row
     ''' is flagged. Values receives that row's current result, and eGFRType receives the first
     ''' character of its type column.
     ''' </summary>
     Private Function calculateRowSeek(Optional ByRef Values As String = "", Optional ByRef eGFRType As String = "0") As Long
-        Dim iRow As Integer = 0
+        Dim iRow As Integer = -1
         Dim i As Integer
 
         With sprInResult.ActiveSheet
@@ -62,9 +62,9 @@ Partial Public Class frmLabInResult
         Dim sValues As String = ""
         Dim sType As String = ""
 
-        ' A return of 0 means "no filtration rate row" unless row 0 itself carries the flag.
+        ' A return of -1 means "no filtration rate row", so nothing is calculated or saved then.
         iRow = CInt(calculateRowSeek(sValues, sType))
-        If iRow <> 0 OrElse CBool(sprInResult.ActiveSheet.CellX(0, "사구체여과율계산").Value) Then
+        If iRow <> -1 Then
             ' When saving, a result that is already numeric is kept. The rate is recalculated only
             ' when it is not being saved or the stored result is not a number.
             If Not onSave OrElse Not IsNumeric(sValues) Then
