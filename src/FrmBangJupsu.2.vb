@@ -220,10 +220,9 @@ AND jy_dc = '1' ", jyTbl, jyAuto)
                 If gd05Exists(gKey, gKey.Yuhyung, gKey.Jinchal, SebuGubun, gKey.Auto, onObj, "1") Then
                     '자신 gd_auto 정보 읽는다.
                     retGdAuto = onObj.Item("gd_auto")
-                    Dim gdJpuChk As String = Trim(onObj.Item("gd_jupchk") & "")
                     Dim gdJpuYmd As String = Trim(onObj.Item("gd_jupymd") & "")
                     Dim gdJupTime As String = Trim(onObj.Item("gd_juptime") & "")
-                    If gdJpuChk <> "1" Then jupChk = "1" Else jupChk = gdJpuChk
+                    jupChk = "1"
                     ' The surviving record keeps its own receipt date and time when it has them.
                     ' The values entered here only fill blanks.
                     If gdJpuYmd <> "" Then Jupymd = gdJpuYmd
