@@ -78,12 +78,8 @@ Public Class ChromeBrowser씨젠
 
 	Public Overrides Async Function Navigate_Download(ymd As String) As Task
 		' Any failure is passed on to the caller.
-		Try
-			Await Login()
-			Await NavigateToDownaload(ymd)
-		Catch ex As Exception
-			Throw
-		End Try
+		Await Login()
+		Await NavigateToDownaload(ymd)
 	End Function
 
 	Public Overrides Async Function Navigate_Upload(excelFilePath As String) As Task(Of Boolean)

@@ -69,12 +69,8 @@ Public Class ChromeBrowser랩지노믹스
     ''' </summary>
     Public Overrides Async Function Navigate_Download(ymd As String) As Task
 
-        Try
-            Await Login()
-            Await NavigateToDownaload(ymd)
-        Catch
-            Throw
-        End Try
+        Await Login()
+        Await NavigateToDownaload(ymd)
     End Function
 
     ''' <summary>
