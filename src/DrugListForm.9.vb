@@ -382,7 +382,8 @@ Partial Public Class DrugListForm
                 If Trim(parts(i)) <> "" Then
                     Dim estr As String() = Split(parts(i), ":", 2)
                     Dim nameSpl = estr(0)
-                    Dim subValu As String = ""
+                    ' A token's option follows a colon, as in {병실:2}.
+                    Dim subValu As String = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                     Dim tempValue As String = ""
                     ' The branches use substring tests, so their order matters: a token is
                     ' matched by the first name it contains, and later names never see it.
@@ -406,8 +407,6 @@ Partial Public Class DrugListForm
                         If prtR.Bscode?.Trim() <> "" Then
                             Dim Gddong = Val(Strings.Left(prtR.Bscode, 3))
                             Dim Gdho = Val(Mid(prtR.Bscode, 4, 4))
-                            ' The 병실 token's option follows a colon, as in {병실:2}.
-                            subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                             Select Case subValu
                                 Case "1"
                                     tempValue = $"{Gddong}/{Gdho:0000}"
@@ -427,7 +426,6 @@ Partial Public Class DrugListForm
                             gtxt As String = ""
                         returnVal = bog(jinchalMyungSeek(gd, gl, gtxt), returnVal)
                     ElseIf parts(i).Contains("출력년") Then
-                        subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                         Dim tempYear As String = Date.Now.Year.ToString
                         tempValue = ""
                         ' For a four-digit year, option 1 keeps digits 3 and 4, and option 2
@@ -453,7 +451,6 @@ Partial Public Class DrugListForm
                         ' sYmd is read as yyyyMMdd. The year options match 출력년, but any other
                         ' option prints the whole sYmd.
                         If prtR.sYmd?.Trim() <> "" Then
-                            subValu = If(estr.Length > 1, Replace(estr(1), "}", ""), "")
                             tempValue = ""
                             Select Case subValu
                                 Case "0"
