@@ -21,12 +21,11 @@ Partial Public Class DrugListForm
                                                        Optional OneDayPrint As Boolean = False) As Task(Of Boolean)
       If gdpR Is Nothing Then Return False
 
-      ' A new list is made for each record, so each PatientInfoSeek call gets only the orders of
-      ' that record.
-      Dim draList As New List(Of DrugOrder)
       Dim IsRoute As Boolean = Not OnlyDrugInfo '투약경로 포함여부
       For y = 0 To UBound(gdpR)
-         draList = New List(Of DrugOrder)
+         ' A new list is made for each record, so each PatientInfoSeek call gets only the orders of
+         ' that record.
+         Dim draList As New List(Of DrugOrder)
          Dim SchData As String = ""
          Dim AllCode = ""
          If gdpR(y).chp03R Is Nothing Then Continue For
