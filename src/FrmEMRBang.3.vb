@@ -436,12 +436,10 @@ Partial Public Class FrmEMRBang
                         AddHandler pDoc.PrintPage, AddressOf pDoc_PrintPage
                         pDoc.Print()
                         RemoveHandler pDoc.PrintPage, AddressOf pDoc_PrintPage
-                        pDoc.Dispose()
-                        pDoc = Nothing
                     End If
                 End If
             End If
-            If pDoc IsNot Nothing Then pDoc.Dispose()
+            pDoc.Dispose()
 
             NextCHk = ""
 
