@@ -78,8 +78,6 @@ Partial Public Class FrmBesikCount
                     BsCode1 = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Microsoft.VisualBasic.Left(StartDongCombo1.Text, 3) & Mid(StartDongCombo1.Text, 5, 4))
                     BsCode2 = MySql.Data.MySqlClient.MySqlHelper.EscapeString(Microsoft.VisualBasic.Left(EndDongCombo1.Text, 3) & Mid(EndDongCombo1.Text, 5, 4) & "99")
                     sSql = sSql & " AND LEFT(fd_bscode, 7) >= '" & BsCode1 & "' AND LEFT(fd_bscode, 7) <= '" & BsCode2 & "' "
-                ElseIf BsCode1 <> "" And BsCode2 <> "" Then
-                    sSql = sSql & " AND LEFT(fd_bscode, 7) >= '" & BsCode1 & "' AND LEFT(fd_bscode, 7) <= '" & BsCode2 & "' "
                 End If
             End If
 
