@@ -57,8 +57,7 @@ Partial Public Class FrmEquipment
         Dim vSql As String = ""
 
 
-        If (Trim(Me.txtEquipNO.Text) = "" Or Integer.TryParse(Trim(Me.txtEquipNO.Text), vNo) = False) Then Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "") : Exit Sub
-        vNo = CInt(txtEquipNO.Text)
+        If Not Integer.TryParse(Trim(Me.txtEquipNO.Text), vNo) Then Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "") : Exit Sub
 
         ' With no type box checked the device is serial (0). If several are checked, 1 wins over 2
         ' and 2 over 3.
@@ -447,8 +446,7 @@ Partial Public Class FrmEquipment
         If e.KeyCode = Windows.Forms.Keys.Return Then
             ' Enter loads the device whose number is typed, and a blank or non-numeric entry does
             ' nothing.
-            If Trim(txtEquipNO.Text) <> "" And Integer.TryParse(Trim(txtEquipNO.Text), vNo) = True Then
-                vNo = CInt(txtEquipNO.Text)
+            If Integer.TryParse(Trim(txtEquipNO.Text), vNo) Then
                 EquipDisp(vNo)
             End If
         End If

@@ -160,14 +160,11 @@ Partial Public Class FrmEquipment
         ' after the user answers Yes.
         If Msg("삭제하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
 
-        If Trim(txtEquipNO.Text) = "" Or Not Integer.TryParse(Trim(txtEquipNO.Text), nEqNo) Then
+        ' Only whole numbers within the Integer range pass, and TryParse leaves the number in nEqNo.
+        If Not Integer.TryParse(Trim(txtEquipNO.Text), nEqNo) Then
             Msg("장비번호 입력이 잘 못 되었습니다.", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
-
-        ' Only whole numbers within the Integer range pass the check above, so this conversion
-        ' is exact and cannot throw.
-        nEqNo = CInt(txtEquipNO.Text)
 
         Try
             SQL = " DELETE FROM equipment "
