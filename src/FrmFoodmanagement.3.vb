@@ -224,7 +224,7 @@ Partial Public Class FrmFoodmanagement
         ' When both pickers fall on the same calendar day, this is 0 and the loop below loads that
         ' one day. Otherwise it is the day difference, so pickers three days apart give 3 and load
         ' four days (i = 0 to 3).
-        dayCount = If(strDatSYmd = strDatEYmd, 0, DateDiff(DateInterval.Day, StartDatePicker.Value.Date, EndDatePicker.Value.Date))
+        dayCount = DateDiff(DateInterval.Day, StartDatePicker.Value.Date, EndDatePicker.Value.Date)
 
         If dayCount < 0 Then
             Msg("시작일자가 종료일자보다 큽니다.!!", MessageBoxButtons.OK, 1, "")
