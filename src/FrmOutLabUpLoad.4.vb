@@ -81,14 +81,8 @@ Partial Public Class FrmOutLabUpLoad
             .Cells(row, .Columns("요양기호").Index).Value = WKSREC.Item(gkey.Saup).Yoyangno
             .Cells(row, .Columns("병원이름").Index).Value = WKSREC.Item(gkey.Saup).SangHo
             If YKihoUtils.Is병리과(yoyangkiho) Then
-                Dim kiho As String = ""
-                Dim hosName As String = ""
-                kiho = setupRead(gkey.Saup, "001")
-                hosName = setupRead(gkey.Saup, "005")
-                svSaup = Trim(gkey.Saup)
-                .Cells(row, .Columns("사업").Index).Value = gkey.Saup
-                .Cells(row, .Columns("요양기호").Index).Value = kiho
-                .Cells(row, .Columns("병원이름").Index).Value = hosName
+                .Cells(row, .Columns("요양기호").Index).Value = setupRead(gkey.Saup, "001")
+                .Cells(row, .Columns("병원이름").Index).Value = setupRead(gkey.Saup, "005")
             ElseIf YKihoUtils.Is신원의학연구소(yoyangkiho) Then
                 Dim kiho As String = ""
                 Dim bbsKiho As String
