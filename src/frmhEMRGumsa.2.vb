@@ -197,9 +197,7 @@ Partial Public Class frmhEMRGumsa
                 ' These three steps copy gs_myung into gs_myung1, drop the old column and rename
                 ' the copy back, so gs_myung ends as CHAR(80) with its data kept. Dropping before
                 ' copying would lose the values.
-                Dim hasCopy As Boolean = False
-                adoData = My_SELECT(myCon, " SHOW fields FROM kgs ", WSREC.DBDir)
-                hasCopy = (adoData.Select(" Field = 'gs_myung1' ").Length > 0)
+                Dim hasCopy As Boolean = clsMysql.ColumnExists(WSREC.DBDir, "kgs", "gs_myung1")
                 If hasCopy Then
                     strSql = " UPDATE kgs SET "
                     strSql = strSql & " gs_myung1 = gs_myung "
