@@ -724,13 +724,11 @@ Module modEMRMulri
 
         If Not frm.ptScheduleLoad(psAuto, inMessage) Then
             ptScheduleExchange = False
-            frm.Dispose()
         Else
             frm.ShowDialog()
             ptScheduleExchange = frm.exChanged
-            frm.Dispose()
-            frm = Nothing
         End If
+        frm.Dispose()
     End Function
 
     Friend Sub GetItInfo(ByRef psR As PtScheduleRecord, Optional ByRef Gongsang As String = "")
