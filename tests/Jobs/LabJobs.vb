@@ -16,14 +16,17 @@ Public Class LabJobs
              "('ZTHB', 1, '혈색소', 'ZTHB', '혈색소', 'g/dL', '13', '17', 'ZTB2', '혈액', 'ZTM', 0)")
     End Sub
 
-    ''' <summary>A patient and a lab visit of Ymd (weibgu 1 inpatient, 2 outpatient) with the orders ZTGLU and ZTHB,
-    ''' as the doctor's order writes them: wj, gd03 and the ch lines of gubun 03.</summary>
-    Private Shared Function LabVisit(chart As String, weibgu As String, Optional name As String = "검사환자") As Long
+    ''' <summary>A patient and a lab visit of Ymd (weibgu 1 inpatient, 2 outpatient) with the orders ZTGLU and ZTHB (or
+    ''' the given ones), as the doctor's order writes them: wj, gd03 and the ch lines of gubun 03, ch_dup1 1..n.</summary>
+    Private Shared Function LabVisit(chart As String, weibgu As String, Optional name As String = "검사환자", Optional orders As (Code As String, Name As String)() = Nothing) As Long
         Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, @p1, 'M', '19800101')", chart, name)
         Dim gd = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
                       "VALUES ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'M', '19', '0900', CONCAT(@p2, '090000'), '0')", chart, weibgu, Ymd, name)
-        Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
-             "('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTGLU', '혈당', 1), ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', 'ZTHB', '혈색소', 2)", chart, weibgu, Ymd, gd)
+        Dim lines = If(orders, {("ZTGLU", "혈당"), ("ZTHB", "혈색소")})
+        For i = 0 To lines.Length - 1
+            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) " &
+                 "VALUES ('01', @p1, @p0, '01', '01', @p2, '03', '1', @p3, 'J', @p4, @p5, @p6)", chart, weibgu, Ymd, gd, lines(i).Code, lines(i).Name, i + 1)
+        Next
         Return gd
     End Function
 
@@ -480,13 +483,10 @@ Public Class LabJobs
         Dim codes = Enumerable.Range(1, 34).Select(Function(i) "ZTP" & i.ToString("00")).ToArray()
         Try
             Exec("DELETE FROM kgs WHERE gs_code LIKE 'ZT%'")
-            Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_bartype, gs_labs, gs_midcode, gs_equipno) VALUES " &
-                 String.Join(", ", codes.Select(Function(c) $"('{c}', 1, '항목', '{c}', '항목', 'ZTB1', '생화학', 'ZTM', 0)")))
-            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, '검사환자', 'M', '19800101')", c1)
-            Dim g1 = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
-                          "VALUES ('01', '2', @p0, '01', '01', @p1, '03', '1', '검사환자', 'M', '19', '0900', CONCAT(@p1, '090000'), '0')", c1, Ymd)
-            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
-                 String.Join(", ", codes.Select(Function(c, i) $"('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', '{c}', '항목', {i + 1})")), c1, Ymd, g1)
+            For Each c In codes
+                Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_bartype, gs_labs, gs_midcode, gs_equipno) VALUES (@p0, 1, '항목', @p0, '항목', 'ZTB1', '생화학', 'ZTM', 0)", c)
+            Next
+            Dim g1 = LabVisit(c1, "2", orders:=codes.Select(Function(c) (c, "항목")).ToArray())
             Drawn(g1, c1, "2")
             OnScreen(Sub()
                          Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
@@ -515,11 +515,7 @@ Public Class LabJobs
             Exec("INSERT INTO kgs (gs_code, gs_dup, gs_myung, gs_subcode, gs_submyung, gs_danwi, gs_bartype, gs_labs, gs_midcode, gs_equipno, gs_etc3) VALUES " &
                  "('ZTEGF', 1, '사구체여과율', 'ZTEGF', 'eGFR', 'mL/min', 'ZTB1', '생화학', 'ZTM', 0, '012'), " &
                  "('ZTCRE', 1, '크레아티닌', 'ZTCRE', '크레아티닌', 'mg/dL', 'ZTB1', '생화학', 'ZTM', 0, '1')")
-            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_sex, wj_birthday) VALUES (@p0, '검사환자', 'M', '19800101')", c1)
-            Dim g1 = Exec("INSERT INTO gd03 (gd_saup, gd_weibgu, gd_chart, gd_yuhyung, gd_jinchal, gd_ymd, gd_gubun, gd_sebugubun, gd_suname, gd_sex, gd_nai, gd_time, gd_indate, gd_jupchk) " &
-                          "VALUES ('01', '2', @p0, '01', '01', @p1, '03', '1', '검사환자', 'M', '19', '0900', CONCAT(@p1, '090000'), '0')", c1, Ymd)
-            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_mcodegubun, ch_yscode, ch_myung, ch_dup1) VALUES " &
-                 "('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', 'ZTEGF', '사구체여과율', 1), ('01', '2', @p0, '01', '01', @p1, '03', '1', @p2, 'J', 'ZTCRE', '크레아티닌', 2)", c1, Ymd, g1)
+            Dim g1 = LabVisit(c1, "2", orders:={("ZTEGF", "사구체여과율"), ("ZTCRE", "크레아티닌")})
             Drawn(g1, c1, "2")
             OnScreen(Sub()
                          Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
