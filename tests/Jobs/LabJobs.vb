@@ -363,7 +363,8 @@ Public Class LabJobs
         End Try
     End Sub
     ' The lab room: the day's list shows both patients; the first one is opened, its two results typed in and ticked
-    ' done, and 저장 writes them (la values, ch_chk, gd03 chk/okchk) while the other patient stays waiting.
+    ' done, and 저장 writes them (la values, ch_chk, gd03 chk/okchk) with who tested them (the tester combo, la_etc3)
+    ' and the exam date of the orders (ch_gumymd), while the other patient stays waiting.
     <Fact>
     Public Sub LabSavesTheResultsOfAPatient()
         Start()
@@ -399,45 +400,14 @@ Public Class LabJobs
             Dim la = Rows("SELECT la_subcode, la_values, la_chk, la_opuser FROM la199901 WHERE la_gdauto = @p0 ORDER BY la_subcode", g1)
             Assert.Equal({"ZTGLU/95/1/" & id, "ZTHB/14.2/1/" & id}, la.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
             Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_chk = '1'", g1)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_chk = '1' AND la_etc3 = '검사기사'", g1)))
+            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_gumymd = @p1", g1, Format(Date.Now, "yyyyMMdd"))))
             Dim gd = Rows("SELECT gd_chk, gd_okchk, gd_opuser FROM gd03 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto", g1, g2)
             Assert.Equal($"1/2/{id}", $"{gd.Rows(0)(0)}/{gd.Rows(0)(1)}/{gd.Rows(0)(2)}")
             Assert.Equal("0", gd.Rows(1)(1) & "")
             Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM loginlog WHERE ll_id = @p0 AND ll_form = '검사실'", id)))
         Finally
             Clean(c1, c2)
-            DropUser(id)
-        End Try
-    End Sub
-
-    ' 저장 of ticked results keeps who tested them (the tester combo, la_etc3) and the exam date of the orders (ch_gumymd).
-    <Fact>
-    Public Sub LabSaveKeepsTheTesterAndTheExamDate()
-        Start()
-        Tables()
-        Dim c1 = NewChart(), id = LabUser()
-        Try
-            LabCodes()
-            Dim g1 = LabVisit(c1, "2")
-            Drawn(g1, c1, "2")
-            OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
-                         Dim f = OpenForm("FrmEMRLab")
-                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
-                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
-                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
-                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
-                         For r = 0 To res.RowCount - 1
-                             If ResultOf(Trim(res.GetText(r, 12))) = "" Then Continue For
-                             res.Cells(r, 7).Value = ResultOf(Trim(res.GetText(r, 12)))
-                             res.Cells(r, 0).Value = True
-                             res.Cells(r, 4).Value = True
-                         Next
-                         Field(f, "cmdSave").PerformClick()
-                     End Sub)
-            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM la199901 WHERE la_gdauto = @p0 AND la_chk = '1' AND la_etc3 = '검사기사'", g1)))
-            Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM ch199901 WHERE ch_gdauto = @p0 AND ch_gumymd = @p1", g1, Format(Date.Now, "yyyyMMdd"))))
-        Finally
-            Clean(c1)
             DropUser(id)
         End Try
     End Sub
