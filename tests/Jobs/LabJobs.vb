@@ -1088,15 +1088,17 @@ Public Class LabJobs
     End Sub
     ' The reading desk lists the reading queue gd09: the first patient is opened, a reading written for the chest
     ' X-ray (입력) and saved: the report is in breport and the patient's own gd09 row is read (chk 1, okchk 2); the
-    ' other patient's row still waits.
+    ' other patient's row still waits. The room (진료실 01) has a computer registered: the completion message is written
+    ' for that computer.
     <Fact>
     Public Sub BangPanWritesTheReadingOnThePatientsOwnRow()
         Start()
         Tables()
-        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser()
+        Dim c1 = NewChart(), c2 = NewChart(), id = LabUser(), pc = "ZTPC" & c1
         Try
             Dim g2 = XrayVisit(c2, "2", "판독대기"), g1 = XrayVisit(c1, "2", "판독환자")
             Dim r2 = Taken(g2, c2, "2", "판독대기"), r1 = Taken(g1, c1, "2", "판독환자")
+            Exec("INSERT INTO computer (computer_bigo, computer_name) VALUES ('0601', @p0)", pc)
             OnScreen(Sub()
                                    Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
                                    Dim f = OpenForm("FrmEMRBangPan")
@@ -1120,39 +1122,12 @@ Public Class LabJobs
             Assert.Matches("^\d{8}/\d{8}$", CStr(Scalar("SELECT CONCAT(bre_etc1, '/', bre_etc2) FROM breport WHERE bre_chart = @p0", c1)))
             Dim gd = Rows("SELECT gd_auto, gd_chk, gd_okchk, gd_opuser FROM gd09 WHERE gd_auto IN (@p0, @p1) ORDER BY gd_auto = @p0 DESC", r1, r2)
             Assert.Equal({$"{r1}/1/2/{id}", $"{r2}/0/0/"}, gd.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}/{r(2)}/{r(3)}").ToArray())
-        Finally
-            Clean(c1, c2)
-            DropUser(id)
-        End Try
-    End Sub
-    ' A reading saved for a patient whose room (진료실 01) has a computer registered: the completion message is
-    ' written for that computer.
-    <Fact>
-    Public Sub BangPanTellsTheRoomsComputerTheReadingIsDone()
-        Start()
-        Tables()
-        Dim c1 = NewChart(), pc = "ZTPC" & c1
-        Try
-            Taken(XrayVisit(c1, "2", "판독환자"), c1, "2", "판독환자")
-            Exec("INSERT INTO computer (computer_bigo, computer_name) VALUES ('0601', @p0)", pc)
-            OnScreen(Sub()
-                                   Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                                   Dim f = OpenForm("FrmEMRBangPan")
-                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
-                                   Dim pl = Field(f, "PatientList1")
-                                   pl.ListLoad(Ymd)
-                                   pl.CallCellDoubleClick(RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1))
-                                   Dim his = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
-                                   Handler(f, "sprHis_CellDoubleClick", his, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(his.Sheets(0), 1, "ZTX01"), 1, 0, 0, MouseButtons.Left, False, False))
-                                   Field(f, "txtChReport").Text = "이상 소견 없음"
-                                   Field(f, "cmdIN").PerformClick()
-                                   Field(f, "cmdSave").PerformClick()
-                               End Sub)
             Assert.Contains(c1, CStr(Scalar("SELECT me_neyong FROM me WHERE me_susin = @p0", pc)))
         Finally
             Exec("DELETE FROM me WHERE me_susin = @p0", pc)
             Exec("DELETE FROM computer WHERE computer_name = @p0", pc)
-            Clean(c1)
+            Clean(c1, c2)
+            DropUser(id)
         End Try
     End Sub
 End Class
