@@ -958,6 +958,21 @@ Public Class LabJobs
             DropUser(id)
         End Try
     End Sub
+    ' Reception (접수) in FrmBangJupsu, opened from the radiology room: the patient picked from Ymd's order list and its
+    ' first X-ray received.
+    Private Shared Sub ReceiveTheFirstXray(chart As String)
+        OnScreen(Sub()
+                     Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                     Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                     Dim j = OpenForm("FrmBangJupsu")
+                     Field(j, "tabList").SelectedTabIndex = 1
+                     Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                     Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                     Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.Sheets(0), 0, chart), 0, 0, 0, MouseButtons.Left, False, False))
+                     CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(0, 0).Value = True
+                     Field(j, "ReceiveButton").PerformClick()
+                 End Sub)
+    End Sub
     ' Reception (접수) of an X-ray at a hospital whose archive is HealthHub (Setup19 M): the order handed to the archive
     ' names the visit's doctor as attending and as referring doctor.
     <Fact>
@@ -971,17 +986,7 @@ Public Class LabJobs
             Exec("INSERT INTO mc (mc_code, mc_etc1) VALUES ('ZTX01', 'CR')")
             Exec("INSERT INTO doctor (doctor_code, doctor_name, doctor_ymd, doctor_jungji) VALUES ('01', '전송의사', '19900101', '')")
             WSREC.Setup19 = "M" : WSREC.Jaboyn = True
-            OnScreen(Sub()
-                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                                   Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
-                                   Dim j = OpenForm("FrmBangJupsu")
-                                   Field(j, "tabList").SelectedTabIndex = 1
-                                   Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
-                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
-                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.Sheets(0), 0, c1), 0, 0, 0, MouseButtons.Left, False, False))
-                                   CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(0, 0).Value = True
-                                   Field(j, "ReceiveButton").PerformClick()
-                               End Sub)
+            ReceiveTheFirstXray(c1)
             Dim o = Rows("SELECT AttendingDoctorName, RefferringDoctorName FROM order_table WHERE Pid = @p0", c1)
             Assert.Equal("전송의사/전송의사", $"{o.Rows(0)(0)}/{o.Rows(0)(1)}")
         Finally
@@ -1007,17 +1012,7 @@ Public Class LabJobs
             Exec("INSERT INTO orderqueue (patID, HisOrderId, AccessionNO) VALUES (@p0, @p1, '1')", c1, Ymd & "00001")
             Exec("INSERT INTO mc (mc_code, mc_etc1) VALUES ('ZTX01', 'CR')")
             WSREC.Setup19 = "2" : WSREC.Jaboyn = True
-            OnScreen(Sub()
-                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                                   Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
-                                   Dim j = OpenForm("FrmBangJupsu")
-                                   Field(j, "tabList").SelectedTabIndex = 1
-                                   Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
-                                   Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
-                                   Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.Sheets(0), 0, c1), 0, 0, 0, MouseButtons.Left, False, False))
-                                   CType(Field(j, "sprXrayList"), FarPoint.Win.Spread.FpSpread).ActiveSheet.Cells(0, 0).Value = True
-                                   Field(j, "ReceiveButton").PerformClick()
-                               End Sub)
+            ReceiveTheFirstXray(c1)
             Dim ak = Rows("SELECT ak_accessnumber, ak_linknumber FROM ak WHERE ak_chart = @p0", c1).Rows(0)
             Assert.NotEqual(Ymd & "00001", ak(0).ToString())
             Assert.Equal(CLng(ak(1)), CLng(Scalar("SELECT AccessionNO FROM orderqueue WHERE HisOrderId = @p0", ak(0).ToString())))
