@@ -127,6 +127,16 @@ Public Class LabJobs
         Return -1
     End Function
 
+    ' The lab room (FrmEMRLab) opened by user id (default: the login user) on Ymd's list, with the chart's patient opened.
+    Private Shared Function LabRoom(chart As String, Optional id As String = Nothing) As Form
+        Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
+        Dim f = OpenForm("FrmEMRLab")
+        Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
+        Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+        Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, chart))
+        Return f
+    End Function
+
     ' The blood-draw desk: an outpatient and an inpatient (no ich row) wait; the first one's samples are drawn
     ' (blwait, la_etc4, gd03 reception), then picked on the 채혈완료 tab and the draw cancelled.
     <Fact>
@@ -427,12 +437,7 @@ Public Class LabJobs
             Exec("UPDATE la199901 SET la_values = IF(la_subcode = 'ZTGLU', '95', '12') WHERE la_gdauto = @p0", g1)
             Dim shown = ""
             OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                         Dim f = OpenForm("FrmEMRLab")
-                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
-                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
-                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
-                         Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         Dim res = CType(Field(LabRoom(c1), "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
                          shown = String.Join(" ", {"ZTGLU", "ZTHB"}.Select(Function(c) $"{c}/{res.GetText(RowOf(res, 12, c), 31)}/{res.Cells(RowOf(res, 12, c), 7).ForeColor.Name}"))
                      End Sub)
             Assert.StartsWith("ZTGLU/0/", shown)
@@ -459,12 +464,7 @@ Public Class LabJobs
             Dim g1 = LabVisit(c1, "2", orders:=codes.Select(Function(c) (c, "항목")).ToArray())
             Drawn(g1, c1, "2")
             OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                         Dim f = OpenForm("FrmEMRLab")
-                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
-                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
-                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
-                         Field(f, "cmdPrint").PerformClick()
+                         Field(LabRoom(c1), "cmdPrint").PerformClick()
                      End Sub)
             Dim printed = System.Text.RegularExpressions.Regex.Matches(PrintedText(since, c1, "ZTP34"), "ZTP\d\d").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Value).ToList()
             Assert.Equal(codes, printed.Distinct().OrderBy(Function(c) c).ToArray())
@@ -488,11 +488,7 @@ Public Class LabJobs
             Dim g1 = LabVisit(c1, "2", orders:={("ZTEGF", "사구체여과율"), ("ZTCRE", "크레아티닌")})
             Drawn(g1, c1, "2")
             OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(id), BasePath, 0)
-                         Dim f = OpenForm("FrmEMRLab")
-                         Handler(f, "DateChanged", Date.ParseExact(Ymd, "yyyyMMdd", Nothing))
-                         Dim sv = CType(Field(f, "LabSpread"), FarPoint.Win.Spread.FpSpread).ActiveSheet
-                         Handler(f, "ListDoubleClick", RowOf(sv, sv.Columns("차트번호").Index, c1))
+                         Dim f = LabRoom(c1, id)
                          Dim res = CType(Field(f, "sprResult"), FarPoint.Win.Spread.FpSpread).ActiveSheet
                          Dim r = RowOf(res, 12, "ZTCRE")
                          res.Cells(r, 7).Value = "1.0"
