@@ -623,6 +623,13 @@ Public Class LabJobs
             Clean(c1, c2)
         End Try
     End Sub
+    ' The blood bank (혈액관리, FrmBloodOut) as the lab room's button opens it.
+    Private Shared Function BloodBank() As Form
+        Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+        Dim lab = OpenForm("FrmEMRLab")
+        Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
+        Return OpenForm("FrmBloodOut")
+    End Function
     ' The blood bank (혈액관리, then 혈액입고): a disposed bag called up by its number and saved again stays disposed
     ' with its cause.
     <Fact>
@@ -631,10 +638,7 @@ Public Class LabJobs
         Exec("INSERT INTO bloodin (bi_barno, bi_used, bi_conformed, bi_type, bi_inymd, bi_validymd, bi_disused, bi_disusedcause) VALUES (@p0, '0', '0', 'ZT', CONCAT(@p1, '090000'), @p1, '1', '파손')", bag, Ymd)
         Try
             OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                         Dim lab = OpenForm("FrmEMRLab")
-                         Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
-                         Dim blood = OpenForm("FrmBloodOut")
+                         Dim blood = BloodBank()
                          Handler(blood, "stiBloodIn_Click", blood, EventArgs.Empty)
                          Dim f = OpenForm("FrmBloodIn")
                          Handler(f, "BloodIDLoad", bag)
@@ -651,10 +655,7 @@ Public Class LabJobs
     Public Sub LabBloodInTakesAValidityDayBeforeItsYear()
         Dim day = ""
         OnScreen(Sub()
-                     Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                     Dim lab = OpenForm("FrmEMRLab")
-                     Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
-                     Dim blood = OpenForm("FrmBloodOut")
+                     Dim blood = BloodBank()
                      Handler(blood, "stiBloodIn_Click", blood, EventArgs.Empty)
                      Dim f = OpenForm("FrmBloodIn")
                      Field(f, "txtValYy").Text = ""
@@ -675,10 +676,7 @@ Public Class LabJobs
         Next
         Try
             OnScreen(Sub()
-                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                         Dim lab = OpenForm("FrmEMRLab")
-                         Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
-                         Dim f = OpenForm("FrmBloodOut")
+                         Dim f = BloodBank()
                          Dim wait = CType(Field(f, "sprBloodWait"), FarPoint.Win.Spread.FpSpread)
                          Dim row = RowOf(wait.ActiveSheet, 0, chart)
                          Handler(f, "sprBloodWait_CellDoubleClick", wait, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
@@ -698,10 +696,7 @@ Public Class LabJobs
         Exec("INSERT INTO bloodin (bi_barno, bi_used, bi_type, bi_inymd, bi_validymd, bi_testymd, bi_disused) VALUES (@p0, '0', 'ZTRBC', CONCAT(@p1, '090000'), @p1, CONCAT(@p1, '093000'), '0')", "ZT" & chart, day)
         Try
             Dim run = OnScreen(Sub()
-                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                                   Dim lab = OpenForm("FrmEMRLab")
-                                   Handler(lab, "btnBlood_Click", lab, EventArgs.Empty)
-                                   Dim f = OpenForm("FrmBloodOut")
+                                   Dim f = BloodBank()
                                    Dim wait = CType(Field(f, "sprBloodWait"), FarPoint.Win.Spread.FpSpread)
                                    Handler(f, "sprBloodWait_CellDoubleClick", wait, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(wait.ActiveSheet, 0, chart), 0, 0, 0, MouseButtons.Left, False, False))
                                    Dim t As New miteNo.FrmBloodTest With {.mForm = f}
