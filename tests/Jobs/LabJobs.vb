@@ -198,7 +198,7 @@ Public Class LabJobs
             Exec("INSERT INTO labbase (lb_index, lb_code, lb_myung, lb_enable) VALUES ('F', 'ZTB1', '자동완료', '1'), ('F', 'ZTB2', '자동완료', '1')")
             WSREC.Setup75 = "Y"
             Dim gd = LabVisit(c1, "2", "채혈환자")
-            Dim run = OnScreen(Sub()
+            OnScreen(Sub()
                                    Plugin().LabReceiptShow(User())
                                    Dim f = OpenForm("FrmLabReceipt")
                                    Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
