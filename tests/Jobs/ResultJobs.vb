@@ -375,7 +375,7 @@ Public Class ResultJobs
     ' 취소 ends the pharmacy's count: the lists are emptied, the progress bar hidden, and 조회 can be pressed again.
     <Fact>
     Public Sub GallevelGaeCancelEndsTheCountAndFreesTheScreen()
-        Start()
+        MonthTables()
         Dim chart = NewChart(), doctor = "D" & Right(chart, 3)
         Try
             Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
