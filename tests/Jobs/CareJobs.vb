@@ -279,7 +279,7 @@ Public Class CareJobs
         WSREC.CapEtc = "위내시경,대장내시경"
         Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
         Try
-            Dim stored As Long, finding As Object = Nothing, setUp As DataTable = Nothing, frame As String = ""
+            Dim stored As Long, finding As Object = Nothing, setUp As DataTable = Nothing, frame As String = "", path As Object = Nothing
             OnScreen(Sub()
                          Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
                          Dim frm = Open("FrmEMRCapture")
@@ -292,6 +292,7 @@ Public Class CareJobs
                          setUp = Rows("SELECT caset_etc, caset_type, caset_etc1 FROM caset WHERE caset_comname = @p0", COMNAME)
                          Click(frm, "BtnCapture")
                          stored = CLng(Scalar($"SELECT COUNT(*) FROM {capTable} WHERE cap_chart = @p0 AND cap_ymd = @p1 AND cap_etc = '대장내시경' AND cap_image IS NOT NULL", chart, Today))
+                         path = Scalar($"SELECT cap_path FROM {capTable} WHERE cap_chart = @p0", chart)
                          OnModal("FrmEMRCapSogyon", Sub() Click(frm, "BtnSogyon"),
                                  Sub(f)
                                      frame = Part(Of Control)(f, "LblSogyon1").Text & If(Part(Of PictureBox)(f, "ImgSogyon1").Image Is Nothing, "", " shown")
@@ -306,6 +307,7 @@ Public Class CareJobs
                      End Sub, DialogResult.Yes)
             Assert.Equal({"대장내시경", "JPG", "1"}, setUp.Rows(0).ItemArray.Select(Function(v) CStr(v)).ToArray())
             Assert.Equal(1L, stored)
+            Assert.Equal(Application.StartupPath & "\CAPTURE\" & Left(Today, 4) & "\대장내시경\" & chart & Today & "001.JPG", path)
             Assert.Equal("001 shown", frame)
             Assert.Equal("용종 없음", Scalar("SELECT caso_sogyon FROM caso WHERE caso_chart = @p0 AND caso_no1 = 1", chart))
             Assert.NotEqual("", PrintedText(since, "대장내시경 소견서", "캡쳐시험", "용종 없음"))
@@ -319,37 +321,6 @@ Public Class CareJobs
             Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
             Exec("DELETE FROM caso WHERE caso_chart = @p0", chart)
             Exec("DELETE FROM bh WHERE bh_chart = @p0", chart)
-            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
-            Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
-            For Each r As DataRow In kept.Rows
-                Exec("INSERT INTO caset (" & String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)) & ") VALUES (" &
-                     String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) "@p" & k.Ordinal)) & ")", r.ItemArray)
-            Next
-        End Try
-    End Sub
-    ' Capture: the path stored with a frame names the frame's file, with its folders and three-digit number.
-    <Fact>
-    Public Sub CaptureStoresThePathOfTheFramesFile()
-        Start()
-        Dim chart = NewChart()
-        Patient(chart, "경로시험", "6505051234567")
-        Dim capTable = "cap" & Left(Today, 4)
-        Dim kinds = WSREC.CapEtc
-        WSREC.CapEtc = "위내시경"
-        Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
-        Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
-        Exec("INSERT INTO caset (caset_comname, caset_etc, caset_type, caset_sources, caset_speed, caset_etc1) VALUES (@p0, '위내시경', 'JPG', '0', '1', '1')", COMNAME)
-        Try
-            OnScreen(Sub()
-                         Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
-                         Click(Open("FrmEMRCapture"), "BtnCapture")
-                     End Sub)
-            Assert.Equal(Application.StartupPath & "\CAPTURE\" & Left(Today, 4) & "\위내시경\" & chart & Today & "001.JPG",
-                         Scalar($"SELECT cap_path FROM {capTable} WHERE cap_chart = @p0", chart))
-        Finally
-            WSREC.CapEtc = kinds
-            Exec($"DELETE FROM {capTable} WHERE cap_chart = @p0", chart)
-            Exec("DELETE FROM ca WHERE ca_chart = @p0", chart)
             Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
             Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
             For Each r As DataRow In kept.Rows
