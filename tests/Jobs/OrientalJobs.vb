@@ -639,9 +639,12 @@ Public Class OrientalJobs
             Exec("DELETE FROM ys WHERE ys_code = 'TJ01'")
         End Try
     End Sub
-    ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number.
-    <Fact>
-    Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser()
+    ' Sends one visit's pharmacy order to the dispensing machine: the visit gets the day's first dispensing number. An
+    ' order line with a blank daily dose is sent as dose 0, not dropped with the whole visit.
+    <Theory>
+    <InlineData("3")>
+    <InlineData("")>
+    Public Sub PhamInterfaceSendNumbersTheVisitForTheDispenser(dose As String)
         Start()
         DataJobs.MonthTables()
         Dim chart = NewChart(), saved = WSREC
@@ -649,7 +652,7 @@ Public Class OrientalJobs
             Exec("DELETE FROM phamilyun WHERE pi_ymd = @p0", DataJobs.Ymd)
             Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, DataJobs.Ymd)
             Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
-                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '3', '3', '3')", chart, DataJobs.Ymd)
+                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', @p2, '3', '3')", chart, DataJobs.Ymd, dose)
             WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DataJobs.DispenserFolder()
             OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", DataJobs.Ymd, "01", "1", "", "", tUser:=User().ID))
             Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & DataJobs.Ymd & ".txt"))
@@ -657,24 +660,6 @@ Public Class OrientalJobs
             Assert.Equal(1, pi.Rows.Count)
             Assert.Equal(CDec(DataJobs.Ymd & "00001"), CDec(pi.Rows(0)("pi_no")))
             Assert.Equal("2,J1,01", pi.Rows(0)("pi_weibgu") & "," & pi.Rows(0)("pi_jinchal") & "," & pi.Rows(0)("pi_gubun"))
-        Finally
-            WSREC = saved
-            DataJobs.DeleteChart(chart)
-        End Try
-    End Sub
-    ' An order line with a blank daily dose is sent as dose 0, not dropped with the whole visit.
-    <Fact>
-    Public Sub PhamInterfaceSendTakesAnOrderWithABlankDose()
-        Start()
-        DataJobs.MonthTables()
-        Dim chart = NewChart(), saved = WSREC
-        Try
-            Exec("INSERT INTO gd01 (gd_saup, gd_weibgu, gd_chart, gd_ymd, gd_gubun, gd_sebugubun, gd_time, gd_suname) VALUES ('01', '2', @p0, @p1, '01', '1', '0930', '시험')", chart, DataJobs.Ymd)
-            Exec("INSERT INTO ch199901 (ch_saup, ch_weibgu, ch_chart, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_hcode, ch_yscode, ch_myung, ch_ilto, ch_haesu, ch_chongto) " &
-                 "VALUES ('01', '2', @p0, 'J1', @p1, '01', '1', '03', 'TESTYS', '시험약', '', '3', '3')", chart, DataJobs.Ymd)
-            WSREC.Setup143 = "Y" : WSREC.Setup144 = "1" : WSREC.Setup145 = DataJobs.DispenserFolder()
-            OnScreen(Sub() Plugin().PhamInterfaceSend(myCon, WSREC, CType(WKSREC, KwaSuRec()), "01", "2", chart, "1", "J1", DataJobs.Ymd, "01", "1", "", "", tUser:=User().ID))
-            Assert.Single(IO.Directory.GetFiles(WSREC.Setup145, "n*" & chart & DataJobs.Ymd & ".txt"))
         Finally
             WSREC = saved
             DataJobs.DeleteChart(chart)
