@@ -16,10 +16,11 @@ Public Class OutLabJobs
         TableCreate(myCon, "", WSREC.JinryoDir & "01", "jy199902")
     End Sub
 
-    ' A lab reached through outlablist, listed in the screens' lab combo.
-    Private Shared Function NewLab() As String
+    ' A lab reached through outlablist, listed in the screens' lab combo; its care number (요양기호, which names the lab the
+    ' screens send to), send type (dp_autoseek) and login as given.
+    Private Shared Function NewLab(Optional kiho As String = "34322582", Optional autoseek As String = "1", Optional id As String = "", Optional password As String = "") As String
         Dim code = "L" & Right(NewChart(), 6)
-        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek) VALUES ('01', @p0, '시험위탁', '34322582', '1')", code)
+        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', @p1, @p2, @p3, @p4)", code, kiho, autoseek, id, password)
         Return code
     End Function
 
@@ -171,8 +172,7 @@ Public Class OutLabJobs
     ' the screen's buttons usable.
     <Fact>
     Public Sub OutLabUpLoadWithNothingToSendKeepsItsButtons()
-        Dim lab = "L" & Right(NewChart(), 6)
-        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41338995', '1', 'id', 'pw')", lab)
+        Dim lab = NewLab("41338995", "1", "id", "pw")
         Try
             Dim enabled = False
             Dim run = OnScreen(Sub()
@@ -185,7 +185,7 @@ Public Class OutLabJobs
             Assert.Contains("전송할 항목이 없습니다.", run.Messages)
             Assert.True(enabled)
         Finally
-            Exec("DELETE FROM dp WHERE dp_code = @p0", lab)
+            Delete(lab)
         End Try
     End Sub
 
@@ -244,8 +244,7 @@ Public Class OutLabJobs
     <Fact>
     Public Sub OutLabUpLoadToALabServerOutOfReachSaysSoAndKeepsItsButtons()
         MonthTables()
-        Dim lab = "L" & Right(NewChart(), 6)
-        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41344502', '2', 'id', 'pw')", lab)
+        Dim lab = NewLab("41344502", "2", "id", "pw")
         Dim a = NewChart()
         Try
             Dim ch = Order(lab, a, Visit(a, "윤위탁"), "OL1")
@@ -271,8 +270,7 @@ Public Class OutLabJobs
     <Fact>
     Public Sub OutLabDownLoadOfAResultTheLabServerDoesNotMarkSaysSo()
         MonthTables()
-        Dim lab = "L" & Right(NewChart(), 6)
-        Exec("INSERT INTO dp (dp_gubun, dp_code, dp_myung, dp_yoyangkiho, dp_autoseek, dp_id, dp_password) VALUES ('01', @p0, '시험위탁', '41344502', '2', 'id', 'pw')", lab)
+        Dim lab = NewLab("41344502", "2", "id", "pw")
         Dim a = NewChart()
         Try
             Dim ch = Order(lab, a, Visit(a, "한위탁"), "OL1")
