@@ -612,11 +612,8 @@ Public Class OrientalJobs
         Try
             Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_bucode, ys_yakgu) VALUES ('TJ01', '재고정', '1', '01', '3')")
             Exec("INSERT INTO initjego (ij_ymd, ij_yscode, ij_su) VALUES (@p0, 'TJ01', '100')", Today)
-            For Each l In {"0|0|", "3|1|" & Today & "0900"}
-                Dim v = l.Split("|"c)
-                Exec($"INSERT INTO {phamsub} (pl_phamauto, pl_saup, pl_weibgu, pl_chart, pl_ymd, pl_yscode, pl_ilto, pl_chongto, pl_chk, pl_gubun, pl_dc, pl_dcdate, pl_outage) " &
-                     "VALUES (@p0, '01', '2', @p1, @p2, 'TJ01', @p3, 3, '0', @p4, @p5, @p6, '0')", ph, chart, Today, If(v(0) = "0", 2, 1), v(0), v(1), v(2))
-            Next
+            Exec($"INSERT INTO {phamsub} (pl_phamauto, pl_saup, pl_weibgu, pl_chart, pl_ymd, pl_yscode, pl_ilto, pl_chongto, pl_chk, pl_gubun, pl_dc, pl_dcdate, pl_outage) " &
+                 "VALUES (@p0, '01', '2', @p1, @p2, 'TJ01', 2, 3, '0', '0', '0', '', '0'), (@p0, '01', '2', @p1, @p2, 'TJ01', 1, 3, '0', '3', '1', @p3, '0')", ph, chart, Today, Today & "0900")
             Dim used As Object = Nothing, now As Object = Nothing
             OnScreen(Sub()
                          Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
