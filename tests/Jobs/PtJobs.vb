@@ -348,11 +348,15 @@ Public Class PtJobs
     End Sub
 
     ''' <summary>Mulri (the PT room) with the patient of <paramref name="chart"/> opened from the day's list of waiting
-    ''' (sheet 0) or treated (sheet 2) patients.</summary>
-    Private Shared Function Room(chart As String, Optional sheet As Integer = 0) As Form
+    ''' (sheet 0) or treated (sheet 2) patients; today's list, or that of <paramref name="day"/>.</summary>
+    Private Shared Function Room(chart As String, Optional sheet As Integer = 0, Optional day As Date? = Nothing) As Form
         Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
         Dim frm = OpenForm("FrmEMRMulri")
         CType(frm.Controls.Find("sprMulri", True)(0), FarPoint.Win.Spread.FpSpread).ActiveSheetIndex = sheet
+        If day.HasValue Then
+            Dim picker As Object = frm.Controls.Find("dtpTDBDate", True)(0) : picker.Value = day.Value
+            Act(frm, "ListLoad", sheet, "")
+        End If
         Dim list = Grid(frm, "sprMulri")
         list.SetActiveCell(Enumerable.Range(0, list.RowCount).First(Function(r) list.GetText(r, list.Columns("차트번호").Index) = chart), 0)
         Act(frm, "MulriDoubleClick")
@@ -423,13 +427,7 @@ Public Class PtJobs
             Exec($"UPDATE ch{Today.Substring(0, 6)} SET ch_ymd = @p1 WHERE ch_gdauto = @p0", gd, ymd)
             Exec("UPDATE ptlist SET pl_ymd = @p1 WHERE pl_gdauto = @p0", gd, ymd)
             OnScreen(Sub()
-                         Plugin().Mulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
-                         Dim frm = OpenForm("FrmEMRMulri")
-                         Dim picker As Object = frm.Controls.Find("dtpTDBDate", True)(0) : picker.Value = day
-                         Act(frm, "ListLoad", 0, "")
-                         Dim list = Grid(frm, "sprMulri")
-                         list.SetActiveCell(Enumerable.Range(0, list.RowCount).First(Function(r) list.GetText(r, list.Columns("차트번호").Index) = chart), 0)
-                         Act(frm, "MulriDoubleClick")
+                         Dim frm = Room(chart, day:=day)
                          Dim lines = Grid(frm, "sprHis")
                          Dim r0 = Enumerable.Range(0, lines.RowCount).First(Function(r) lines.GetText(r, 1) = "MM101")
                          lines.Cells(r0, 0).Value = True
