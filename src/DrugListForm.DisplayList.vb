@@ -330,7 +330,7 @@ Partial Public Class DrugListForm
         ' Cleared before the query, so a failed query leaves the box empty.
         txtDayJung.Text = "" ' 진료목록
         If Trim(WSREC.Setup60) = "J" Then
-            '#2767 [EMR] 타진료비에서는 당일 최초 진료실 및 진료실 동 정보를 보지않아야 합니다. 이슈
+            ' 타진료비에서는 당일 최초 진료실 및 진료실 동 정보를 보지않아야 합니다.
             jcSql = " SELECT jy_jinchal AS jinchal, jy_dup AS dup, jy_myung AS chamgo FROM jy" & Strings.Left(gdR.Ymd, 6)
             jcSql &= " WHERE jy_saup = '" & SqlText(gdR.Saup) & "' "
             jcSql &= " AND jy_weibgu = '" & SqlText(gdR.Weibgu) & "' "
@@ -347,7 +347,6 @@ Partial Public Class DrugListForm
             jcSql &= " AND jy_mcode = '' "
             jcSql &= " AND jy_gu = '' "
         Else
-            '#2446 스마트심평원개발
             jcSql = " SELECT jc_jinchal AS jinchal, jc_dup AS dup, jc_chamgo AS chamgo FROM jc" & Strings.Left(gdR.Ymd, 6)
             jcSql &= " WHERE jc_saup = '" & SqlText(gdR.Saup) & "' "
             jcSql &= " AND jc_weibgu = '" & SqlText(gdR.Weibgu) & "' "
@@ -357,7 +356,7 @@ Partial Public Class DrugListForm
                 jcSql &= " And jc_jinchal IN ('" & Join(Jinchals.Select(AddressOf SqlText).ToArray(), "','") & "') "
             End If
             jcSql &= " AND jc_ymd = '" & SqlText(gdR.Ymd) & "' "
-            jcSql &= " AND jc_chgubun = '3' " '[수정 2022-06-30] jc_jrcode= '' 조건 진료비에서 진료하고 수정하면 timp 사라짐 #2399
+            jcSql &= " AND jc_chgubun = '3' " ' jc_jrcode= '' 조건 진료비에서 진료하고 수정하면 timp 사라짐
         End If
         jcSql &= " ORDER BY dup ASC "
         Try
