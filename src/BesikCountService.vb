@@ -16,8 +16,6 @@ Public Class BesikCountService
     ''' <returns></returns>
     Function GetViewList(saup As String, symd As String, eymd As String, chart As String, wards As String(), sort As 영양실.Controller.ViewSort) As List(Of cspModCommon.BesikListModel)
 
-        Dim arr As String() = wards
-
         Dim retVal = BesikCountRepository.GetBlListUsedByBesikCount(saup, symd, eymd, chart)
 
         Dim bshf As New cspModCommon.BshData.Find
@@ -38,10 +36,10 @@ Public Class BesikCountService
                             Return YuhyungSeek(x.chart, x.ymd) <> ""
                         End Function).ToList
 
-        If arr IsNot Nothing AndAlso (arr.Count > 0) Then
+        If wards IsNot Nothing AndAlso (wards.Count > 0) Then
             ' Wards are matched against the first three characters of the diet code; a Nothing or
             ' empty array keeps every ward.
-            retVal = retVal.FindAll(Function(x) arr.Contains(Left(x.bscode, 3)))
+            retVal = retVal.FindAll(Function(x) wards.Contains(Left(x.bscode, 3)))
         End If
 
         Select Case sort
