@@ -1,7 +1,6 @@
 Imports cspModCommon
 Imports cspModCommon.ModCommon
 Friend Class DataCheck
-    ' Constructor
     Private ReadOnly parentForm As DrugListForm
 
     Public Sub New(parentForm As DrugListForm)
