@@ -355,7 +355,7 @@ Public Class clsEMRGallevel
         End If
 
         Dim Frm As New FrmOutLabUpLoad
-        Dim contll As New OutLabUploadController(Frm)
+        Dim controller As New OutLabUploadController(Frm)
         TableExist(myCon, "", WSREC.DBDir, "dp", True)
         TableExist(myCon, "", WSREC.DBDir, "bizmappinglist", True)
         TableExist(myCon, "", WSREC.DBDir, "bizmappingcode", True)
@@ -930,7 +930,7 @@ KISACert:
 
     Public Sub ShowEndo(mUsrR As userRecord)
         Dim frm As New frmEndo()
-        Dim contll As New EndoController(frm, mUsrR)
+        Dim controller As New EndoController(frm, mUsrR)
         frm.Show()
     End Sub
 
