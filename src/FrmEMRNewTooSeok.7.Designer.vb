@@ -1,4 +1,0 @@
-Partial Class FrmEMRNewTooSeok
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class
