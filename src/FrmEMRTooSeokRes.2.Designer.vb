@@ -1,6 +1,0 @@
-Imports DevComponents.DotNetBar
-
-Partial Class FrmEMRTooSeokRes
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class
