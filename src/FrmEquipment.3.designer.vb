@@ -1,4 +1,0 @@
-Partial Class FrmEquipment
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class
