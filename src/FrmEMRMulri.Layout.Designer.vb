@@ -1,8 +1,7 @@
 Partial Class FrmEMRMulri
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    ' The designer part of FrmEMRMulri (물리치료실), written again from the code that uses its
-    ' controls, on the layout of the sibling room screens: the side menu tabs (sTabMenu) with their
+    ' The designer part of FrmEMRMulri (물리치료실): the side menu tabs (sTabMenu) with their
     ' slide-out menu (SlidePanel1); the command bar; on the left the date, the calendar (sprCal) and
     ' the patient list (TabMulri 외래/입원/전체 over sprMulri: 대기/진행/완료); on the right the
     ' patient, the memo boxes, the treatment tabs (tabPT: 치료 = sprHis 처방내역/과거내역/DC처방,

@@ -1,8 +1,7 @@
 
 ''' <summary>
 ''' The dialysis room's flow: load the gd20 work queue, open a patient, save (pick up / acting) the
-''' room's orders, next / cancel / print, and the buttons that open the other screens. Written from the
-''' older dialysis screen (FrmEMRTooSeok) and the injection room (FrmEMRJusa), whose layout this form shares.
+''' room's orders, next / cancel / print, and the buttons that open the other screens.
 ''' </summary>
 Partial Public Class FrmEMRNewTooSeok
     Inherits DevComponents.DotNetBar.OfficeForm

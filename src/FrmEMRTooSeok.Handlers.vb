@@ -2,7 +2,6 @@
 ''' <summary>
 ''' The older dialysis screen's flow: the gd20 queue (through SheetFiller), opening a patient,
 ''' save / next / cancel, the order-send panel and the buttons that open other screens.
-''' Written from the screen's own pieces and its successor FrmEMRNewTooSeok.
 ''' </summary>
 Partial Public Class FrmEMRTooSeok
     Inherits DevComponents.DotNetBar.OfficeForm

@@ -96,8 +96,8 @@ Partial Class FrmEMRTooSeokRes
 
     Private dsInfoR As FrmEMRTooSeok.DSScheduleRecord
 
-    ' The designer part of FrmEMRTooSeokRes (투석 예약), written again from the code that uses its
-    ' controls: patient and booking inputs with the patient's bookings on the left, the date bar
+    ' The designer part of FrmEMRTooSeokRes (투석 예약): patient and booking inputs with the
+    ' patient's bookings on the left, the date bar
     ' and the six-week calendar (sprCal: eight rows a week, a time and a day column a weekday) on
     ' the right, the booking menu of sprDs and the weekday menu of the calendar.
     <System.Diagnostics.DebuggerStepThrough()> _
