@@ -106,15 +106,15 @@ Partial Public Class FrmEMRNewTooSeok
     ''' <summary>Builds (once, hidden) the pick-up/acting panel and loads the patient's dialysis orders into it.</summary>
     Private Sub ToosukPickupActingListLoad()
         If ListGdData Is Nothing OrElse ListGdData.Count = 0 Then Exit Sub
-        If __toosukPickupActing Is Nothing Then
-            __toosukPickupActing = New CustomPickupActing() With {.Visible = False, .Dock = DockStyle.Fill}
-            pnlbody.Controls.Add(__toosukPickupActing)
+        If _toosukPickupActing Is Nothing Then
+            _toosukPickupActing = New CustomPickupActing() With {.Visible = False, .Dock = DockStyle.Fill}
+            pnlbody.Controls.Add(_toosukPickupActing)
         End If
         Dim gdR = ListGdData(0)
         Dim ibYmd As String = "", sYmd As String = "", eYmd As String = "", bsCode As String = ""
         ItRead(gdR.Chart, gdR.Ymd, ibYmd, sYmd, eYmd, bsCode)
-        __toosukPickupActing.Date = dtiYmd.Value
-        __toosukPickupActing.ListLoad("di", gdR, ibYmd, eYmd, tsUsrR.ID, tsUsrR.Name)
+        _toosukPickupActing.Date = dtiYmd.Value
+        _toosukPickupActing.ListLoad("di", gdR, ibYmd, eYmd, tsUsrR.ID, tsUsrR.Name)
     End Sub
 
     ''' <summary>The DC tab only shows orders: nothing on it can be saved.</summary>
@@ -350,7 +350,7 @@ Partial Public Class FrmEMRNewTooSeok
                                     End Sub)
         If ok AndAlso 투석실오더사용여부 AndAlso GetGdChks(chR).Item3 >= "1" Then
             ToosukPickupActingListLoad()
-            __toosukPickupActing?.Save()
+            _toosukPickupActing?.Save()
         End If
         Return ok
     End Function

@@ -69,7 +69,7 @@ Partial Public Class FrmEMRNewTooSeok
     ''' </summary>
     Private LoadChk As Boolean
 
-    Private __toosukPickupActing As CustomPickupActing
+    Private _toosukPickupActing As CustomPickupActing
     ''' <summary>
     ''' Both checkbox cell types are Nothing until created, so each must be built before it is
     ''' assigned to any cells.
