@@ -68,15 +68,15 @@ Partial Public Class FrmEMRNewTooSeok
 
     Private ReadOnly Property ChkPickUpCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
         Get
-            If _chkCell Is Nothing Then _chkCell = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
-            Return _chkCell
+            If _chkPickUpCell Is Nothing Then _chkPickUpCell = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
+            Return _chkPickUpCell
         End Get
     End Property
 
     Private ReadOnly Property ChkActingCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
         Get
-            If _chkCell2 Is Nothing Then _chkCell2 = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
-            Return _chkCell2
+            If _chkActingCell Is Nothing Then _chkActingCell = New FarPoint.Win.Spread.CellType.CheckBoxCellType() With {.ThreeState = False}
+            Return _chkActingCell
         End Get
     End Property
 

@@ -74,8 +74,8 @@ Partial Public Class FrmEMRNewTooSeok
     ''' Both checkbox cell types are Nothing until created, so each must be built before it is
     ''' assigned to any cells.
     ''' </summary>
-    Private _chkCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
-    Private _chkCell2 As FarPoint.Win.Spread.CellType.CheckBoxCellType
+    Private _chkPickUpCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
+    Private _chkActingCell As FarPoint.Win.Spread.CellType.CheckBoxCellType
     ''' <summary>
     ''' Nothing until assigned. An empty list and Nothing need separate handling.
     ''' </summary>
