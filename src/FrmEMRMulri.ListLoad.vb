@@ -443,13 +443,13 @@ Partial Public Class FrmEMRMulri
             sqlWhere = sqlWhere & " AND gd_sebugubun = '" & Jakup & "' "
         End If
 
-        If TabIndexes = CInt("0") Then
+        If TabIndexes = 0 Then
             sqlWhere = sqlWhere & " AND gd_weibgu = '2' "
-        ElseIf TabIndexes = CInt("1") Then
+        ElseIf TabIndexes = 1 Then
             sqlWhere = sqlWhere & " AND gd_weibgu = '1' "
         End If
 
-        If Trim(TabIndexes) = CStr("1") AndAlso (UCase(WSREC.Setup206) = "Y" And Trim(WSREC.Setup177) = "P") Then
+        If TabIndexes = 1 AndAlso (UCase(WSREC.Setup206) = "Y" And Trim(WSREC.Setup177) = "P") Then
             sqlWhere = sqlWhere & " AND NOT ( gd_weibgu = '1' AND gd_etc1 = '0' ) "
 
         End If
