@@ -103,7 +103,7 @@ Partial Public Class FrmEMRYakGukHistory
                 Dim ysKormyung = _tuple.Item2
                 Dim ysHy = _tuple.Item3
                 ' Only "1" and "2" are queried, so anything other than "1" is "2".
-                Dim sHy = If(CType(ysHy, String) = "1", "[향정]", "[마약]")
+                Dim sHy = If(ysHy = "1", "[향정]", "[마약]")
                 csCombo.ItemsAdd(cmb약수가Hy, ysCode & " " & sHy & ysKormyung, {ysCode})
             Next
         End If
