@@ -383,7 +383,7 @@ Partial Public Class FrmFoodmanagement
             ' Clearing a previously set check overrides code 2, so the stamps are wiped rather
             ' than updated.
             If Trim(flR.oyCheck) = "1" And Trim(flR.yCheck) = "0" Then
-                flR.yChanged = CInt("3")
+                flR.yChanged = 3
             End If
         Else
             flR.yChanged = 1
