@@ -238,7 +238,7 @@ Partial Public Class FrmEquipment
         Obj.Items.Add(256000)
         ' Items are added as integers. The default text 9600 is what Save parses when nothing else
         ' is chosen.
-        Obj.Text = CStr(9600)
+        Obj.Text = "9600"
 
     End Sub
 
