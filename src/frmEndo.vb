@@ -359,8 +359,7 @@ Public Class frmEndo
             Return Nothing
         End If
 
-        Dim endo As EndoModel = sheet.Cells(row, 0).Tag
-        Return endo
+        Return sheet.Cells(row, 0).Tag
     End Function
 
     Public Function GetSelectedEndo(isComplete As Boolean, Optional row As Integer = -1) As EndoModel Implements IEndo.GetSelectedEndo
