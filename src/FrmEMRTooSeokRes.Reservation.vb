@@ -374,8 +374,7 @@ Partial Public Class FrmEMRTooSeokRes
     Private Shared Function SqlText(value As Object) As String
         ' Appending "" turns Nothing into an empty string before escaping for a single-quoted SQL
         ' literal.
-        Dim text As String = value & ""
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(text)
+        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(value & "")
     End Function
 
     Private Sub cmbEquipment_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEquipment.SelectedIndexChanged
