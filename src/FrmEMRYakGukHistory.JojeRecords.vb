@@ -265,9 +265,7 @@ AND pl_weibgu IN ('1', '2') "
 
             For Each dr As DataRow In DRc.Rows
                 Application.DoEvents()
-                Dim currentPREC As PhamRecord = PhRReadFormDR(dr)
-
-                list.Add(currentPREC)
+                list.Add(PhRReadFormDR(dr))
             Next
 
             DataDisplay(Me.sprJoje.Sheets(0), list)
