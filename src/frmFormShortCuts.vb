@@ -266,9 +266,8 @@ Public Class frmFormShortCuts
         With fp.Sheets(0)
             If .RowCount = 0 Then Exit Sub
 
-            Dim sColumn As Integer = e.Column
             If e.ColumnHeader = True And e.Button = Windows.Forms.MouseButtons.Right Then
-                Call modCommon.SprSearchShow(fp, 0, e.Column, .ColumnHeader.Cells(0, sColumn).Text)
+                Call modCommon.SprSearchShow(fp, 0, e.Column, .ColumnHeader.Cells(0, e.Column).Text)
             End If
         End With
 
