@@ -265,7 +265,7 @@ AND pl_weibgu IN ('1', '2') "
 
             For Each dr As DataRow In DRc.Rows
                 Application.DoEvents()
-                list.Add(PhRReadFormDR(dr))
+                list.Add(PhRReadFromDR(dr))
             Next
 
             DataDisplay(Me.sprJoje.Sheets(0), list)
@@ -304,7 +304,7 @@ AND pl_weibgu IN ('1', '2') "
     ''' the aggregated aliases from the grouped query (symd, eymd, ilto, haesu, chong). DataRow
     ''' lookup ignores case, so "Symd" finds symd.
     ''' </summary>
-    Private Function PhRReadFormDR(dRc As DataRow, Optional index As Integer = 0) As PhamRecord
+    Private Function PhRReadFromDR(dRc As DataRow, Optional index As Integer = 0) As PhamRecord
         Dim GetField = Function(columnName As String) dRc(columnName)
         Dim PhRd As PhamRecord
 
