@@ -174,7 +174,7 @@ Partial Public Class FrmEMRYakGukHistory
         End With
     End Function
 
-    Private Sub 취소_Click_(sender As Object, e As EventArgs) Handles 취소.Click, 취소반품.Click, 취소폐기.Click,
+    Private Sub 취소_Click(sender As Object, e As EventArgs) Handles 취소.Click, 취소반품.Click, 취소폐기.Click,
                                                             반품.Click, 폐기.Click
         With sprJoje.Sheets(0)
             ' Codes are chosen by sender.Name: 1 for 취소, 2 for 취소반품, 3 for 취소폐기, 4 for 반품, 5 for
