@@ -239,9 +239,9 @@ Partial Public Class FrmEMRMulri
 
     Public Sub callFormUnload()
         If LoadingHwnd <> 0 Then
-            ' Message 16 is WM_CLOSE, so the loading window is asked to close. A handle of 0 means
+            ' The loading window is asked to close. A handle of 0 means
             ' there is no such window.
-            ModCapture.SendMessage(LoadingHwnd, 16, 0, 0)
+            ModCapture.SendMessage(LoadingHwnd, WM_CLOSE, 0, 0)
         End If
     End Sub
 End Class
