@@ -109,7 +109,7 @@ Partial Public Class FrmEMRMulri
                     ' reads "0" cannot change its check: the value is put back to the one kept in
                     ' the cell's Tag.
                     If Trim(CurrentRecord.Weibgu) = "1" And UCase(WSREC.Setup206) = "Y" And Trim(WSREC.Setup177) = "P" Then
-                        Dim SujaFlag As String = Trim(Trim(.GetText(e.Row, 17)))
+                        Dim SujaFlag As String = Trim(.GetText(e.Row, 17))
                         If SujaFlag = "0" Then
                             If .Cells(e.Row, 0).Value <> Val(.Cells(e.Row, 0).Tag) Then
                                 .Cells(e.Row, 0).Value = .Cells(e.Row, 0).Tag

@@ -171,7 +171,7 @@ Partial Public Class FrmFoodmanagement
 
         ' A cancelled meal leaves its slot empty, so its check and diet cells stay blank in the
         ' grid.
-        If Trim(Trim(dR.Item("bl_b_cancel") & "")) <> "1" Then
+        If Trim(dR.Item("bl_b_cancel") & "") <> "1" Then
             fR.fcR(1).Chk = Trim(dR.Item("bl_b_chk") & "")
             fR.fcR(1).Gubun = Trim(dR.Item("bl_b_gubun") & "")
             fR.fcR(1).bName = Trim(dR.Item("bl_b_name") & "")
@@ -179,7 +179,7 @@ Partial Public Class FrmFoodmanagement
             fR.fcR(1).bbName = Trim(dR.Item("bl_b_bname") & "")
         End If
 
-        If Trim(Trim(dR.Item("bl_l_cancel") & "")) <> "1" Then
+        If Trim(dR.Item("bl_l_cancel") & "") <> "1" Then
             fR.fcR(2).Chk = Trim(dR.Item("bl_l_chk") & "")
             fR.fcR(2).Gubun = Trim(dR.Item("bl_l_gubun") & "")
             fR.fcR(2).bName = Trim(dR.Item("bl_l_name") & "")
@@ -187,7 +187,7 @@ Partial Public Class FrmFoodmanagement
             fR.fcR(2).bbName = Trim(dR.Item("bl_l_bname") & "")
         End If
 
-        If Trim(Trim(dR.Item("bl_d_cancel") & "")) <> "1" Then
+        If Trim(dR.Item("bl_d_cancel") & "") <> "1" Then
             fR.fcR(3).Chk = Trim(dR.Item("bl_d_chk") & "")
             fR.fcR(3).Gubun = Trim(dR.Item("bl_d_gubun") & "")
             fR.fcR(3).bName = Trim(dR.Item("bl_d_name") & "")
@@ -195,7 +195,7 @@ Partial Public Class FrmFoodmanagement
             fR.fcR(3).bbName = Trim(dR.Item("bl_d_bname") & "")
         End If
 
-        If Trim(Trim(dR.Item("bl_K_cancel") & "")) <> "1" Then
+        If Trim(dR.Item("bl_K_cancel") & "") <> "1" Then
             fR.fcR(4).Chk = Trim(dR.Item("bl_k_chk") & "")
             fR.fcR(4).Gubun = Trim(dR.Item("bl_k_gubun") & "")
             fR.fcR(4).bName = Trim(dR.Item("bl_k_name") & "")

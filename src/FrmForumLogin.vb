@@ -41,7 +41,7 @@ Public Class FrmForumLogin
     Private Sub txtUserID_KeyDown(sender As Object, e As KeyEventArgs) Handles txtUserID.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                If Trim(Trim(txtUserID.Text)) = "" Then
+                If Trim(txtUserID.Text) = "" Then
                     txtUserID.Focus()
                 Else
                     txtPassword.HideSelection = False
