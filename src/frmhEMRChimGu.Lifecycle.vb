@@ -33,9 +33,9 @@ Partial Public Class frmhEMRChimGu
 
     Public Sub callFormUnload()
         If LoadingHwnd Then
-            ' 16 is WM_CLOSE. It is sent only when a loading window handle was stored, meaning a
-            ' non-zero value.
-            SendMessage(LoadingHwnd, 16, 0, 0)
+            ' WM_CLOSE is sent only when a loading window handle was stored, meaning a non-zero
+            ' value.
+            SendMessage(LoadingHwnd, WM_CLOSE, 0, 0)
         End If
     End Sub
 

@@ -20,7 +20,7 @@ Partial Public Class frmhEMRMulri
     Public Sub callFormUnload()
         If LoadingHwnd <> 0 Then
             ' The message is only sent when a loading window handle is stored.
-            ModCapture.SendMessage(LoadingHwnd, 16, 0, 0)
+            ModCapture.SendMessage(LoadingHwnd, WM_CLOSE, 0, 0)
         End If
     End Sub
     Private Sub frmhEMRMulri_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

@@ -34,8 +34,8 @@ Partial Public Class frmhEMRTangJe
     Public Sub callFormUnload()
         ' Any nonzero handle counts as True here.
         If LoadingHwnd Then
-            ' &H10 is WM_CLOSE, which asks the loading window to close.
-            SendMessage(LoadingHwnd, &H10, 0, 0)
+            ' WM_CLOSE asks the loading window to close.
+            SendMessage(LoadingHwnd, WM_CLOSE, 0, 0)
         End If
     End Sub
     Private Sub frmTangJe_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
