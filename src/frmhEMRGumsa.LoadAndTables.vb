@@ -42,7 +42,7 @@ Partial Public Class frmhEMRGumsa
         ' Set before InitializeComponent so that dtpTDBDate_ValueChanged ignores every date change
         ' raised while the form is built and loaded, including the date set in Form1_Load.
         ' Form1_Load sets it back to True as its last step.
-        FormLoadChk = False '-> #759, VB6 frmhEMRGumsa_Load 에 정의되어 있던 값을 Form_Load에 설정해줘서 발생한 문제. 이유는 추후 검색용
+        FormLoadChk = False
 
         ' 이 호출은 디자이너에 필요합니다.
         InitializeComponent()
@@ -84,7 +84,7 @@ Partial Public Class frmhEMRGumsa
         btnViewer.Visible = WSREC.Setup153 = "Y"
 
 
-        FormLoadChk = True ' -> #870 emr 신규버전 #10 VB6의 폼 로드 부분이 여기서 실행되게 함
+        FormLoadChk = True
     End Sub
 
     Private Sub MemoDisplay()
@@ -116,7 +116,7 @@ Partial Public Class frmhEMRGumsa
         Call Dayjung()  ' 문진
         Call Jujung()
 
-        Call MemoDisplay()  ' 메모 -> #769 메모 not null 관련, 이문제는 SaeupGubun 설정문제
+        Call MemoDisplay()  ' 메모
 
     End Sub
 
@@ -129,7 +129,7 @@ Partial Public Class frmhEMRGumsa
         Call sprClear(sprSk)
         ' Cleared before ListLoad so the previous date's patients and history do not stay on
         ' screen.
-        PatientList1.Clear() '#767 환자 목록 클리어
+        PatientList1.Clear() ' 환자 목록 클리어
         Call sprClear(HistorySheet)
         Call ListLoad(Value)
     End Sub
