@@ -77,7 +77,7 @@ Partial Public Class frmhEMRTangJe
         sFrm.Show()
     End Sub
     '일괄출력 버튼
-    Private Sub ButtonX1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAllPrint.Click
+    Private Sub cmdAllPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAllPrint.Click
         inAllPrint(0, False)
         Init(False)
     End Sub
