@@ -237,7 +237,7 @@ Partial Public Class FrmGumsaCode
         Call EquipSubLoadFromCode(equipNO)
     End Sub
 
-    Private Sub sprList_t_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprList.CellDoubleClick
+    Private Sub sprList_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprList.CellDoubleClick
         Dim nFormula As String
         Dim oFormula As String
 
