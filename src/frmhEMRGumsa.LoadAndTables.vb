@@ -40,8 +40,8 @@ Partial Public Class frmhEMRGumsa
     Sub New()
 
         ' Set before InitializeComponent so that dtpTDBDate_ValueChanged ignores every date change
-        ' raised while the form is built and loaded, including the date set in Form1_Load.
-        ' Form1_Load sets it back to True as its last step.
+        ' raised while the form is built and loaded, including the date set in frmhEMRGumsa_Load.
+        ' frmhEMRGumsa_Load sets it back to True as its last step.
         FormLoadChk = False
 
         ' 이 호출은 디자이너에 필요합니다.
@@ -69,7 +69,7 @@ Partial Public Class frmhEMRGumsa
         Call TableCreate(myCon, "", WSREC.DBDir, "labbase")
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmhEMRGumsa_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         If myCon.State = ConnectionState.Closed Then Call DbConLoad(True)
 
         sprSk.Tag = "-f"
@@ -94,7 +94,7 @@ Partial Public Class frmhEMRGumsa
     End Sub
 
     Private Sub dtpTDBDate_ValueChanged(sender As Object, e As EventArgs) Handles dtpTDBDate.ValueChanged
-        ' Until Form1_Load finishes, date changes run none of the queries below.
+        ' Until frmhEMRGumsa_Load finishes, date changes run none of the queries below.
         If FormLoadChk = False Then Exit Sub
 
         Dim strChart As String
