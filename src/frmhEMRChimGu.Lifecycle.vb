@@ -134,7 +134,7 @@ Partial Public Class frmhEMRChimGu
         SpreadSetCursor(Me)
         Init()
         ' UCase makes these checks case-insensitive, unlike the exact "Y" test for btnViewer.
-        btnForm.Visible = CStr(UCase(WSREC.Setup153)) = "Y" Or CStr(UCase(WSREC.Setup244)) = "Y"
+        btnForm.Visible = UCase(WSREC.Setup153) = "Y" Or UCase(WSREC.Setup244) = "Y"
 
         ' Needs dtiYmd to have been set to today just above.
         JinComboset(cmbJin, Strings.Format(dtiYmd.Value, "yyyyMMdd"), True)

@@ -555,7 +555,7 @@ Partial Public Class frmhEMRChimGu
     Private Sub btnMsg_Click(sender As Object, e As EventArgs) Handles btnMsg.Click
         ' cspBojo.dll is loaded by reflection and called late-bound, so a missing member only
         ' fails at run time.
-        With DirectCast(modCommon.DllReflection("cspBojo.dll", "clsBojo"), Object)
+        With modCommon.DllReflection("cspBojo.dll", "clsBojo")
             .clickmessageShow(True, CurrentUser.ID)
         End With
 
@@ -563,7 +563,7 @@ Partial Public Class frmhEMRChimGu
 #End Region
 #Region "환자별 오더변경현황"
     Private Sub btnOrder_Click(sender As Object, e As EventArgs) Handles btnOrder.Click
-        With DirectCast(modCommon.DllReflection("cspBojo.dll", "clsBojo"), Object)
+        With modCommon.DllReflection("cspBojo.dll", "clsBojo")
             .OrderChangeInquiry(CurrentUser)
         End With
     End Sub
