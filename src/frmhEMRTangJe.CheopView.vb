@@ -252,7 +252,7 @@ Partial Public Class frmhEMRTangJe
         Return total
     End Function
 
-    Private Sub sprCheop2_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) _
+    Private Sub sprCheopSibeom_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) _
     Handles sprCheopSibeom.ButtonClicked
         Try
             If Msg("첩약처방전을 출력하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Return
@@ -278,7 +278,7 @@ Partial Public Class frmhEMRTangJe
         End Try
     End Sub
     '첩약처방 지시사항 툴팁 보여주기
-    Private Sub sprCheop2_TextTipFetch(sender As Object, e As TextTipFetchEventArgs) Handles sprCheopSibeom.TextTipFetch
+    Private Sub sprCheopSibeom_TextTipFetch(sender As Object, e As TextTipFetchEventArgs) Handles sprCheopSibeom.TextTipFetch
         Dim _cell As Cell = sprCheopSibeom.Sheets(0).GetCellFromTag(Nothing, "지시사항")
         If e.Row <> _cell.Row.Index Then Exit Sub
         Dim currentText = _cell.Value?.ToString()?.Trim()
