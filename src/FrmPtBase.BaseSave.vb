@@ -27,8 +27,8 @@ Partial Public Class FrmPtBase
         Dim tCenter As String = "0"
         Dim tNotDup1 As String
         Dim tNotDup2 As String
-        Dim tNotDup1341 As String
-        Dim tNotDup132 As String
+        Dim tNotDup3 As String
+        Dim tNotDup4 As String
         Dim tExBase As String
 
         tExBase = ""
@@ -68,19 +68,19 @@ Partial Public Class FrmPtBase
                 If chkNotDuplicate.Checked = True Then tNotDup1 = "1"
                 tNotDup2 = "0"
                 If chkNotDuplicate1.Checked = True Then tNotDup2 = "1"
-                tNotDup1341 = "0"
-                If chkNotDuplicate2.Checked = True Then tNotDup1341 = "1"
-                tNotDup132 = "0"
-                If chkNotDuplicate3.Checked = True Then tNotDup132 = "1"
+                tNotDup3 = "0"
+                If chkNotDuplicate2.Checked = True Then tNotDup3 = "1"
+                tNotDup4 = "0"
+                If chkNotDuplicate3.Checked = True Then tNotDup4 = "1"
                 ' Four 0/1 flags are packed in a fixed order into lb_etc1, e.g. first and third
                 ' checked gives "1010". Changing the order changes what stored rows mean.
-                tColor = tNotDup1 & tNotDup2 & tNotDup1341 & tNotDup132
+                tColor = tNotDup1 & tNotDup2 & tNotDup3 & tNotDup4
 
                 tCenter = "0"
                 If chkBatch.Checked = True Then tCenter = "1"
                 ' The extended base is stored only when the fourth flag is set. Otherwise lb_etc3
                 ' is saved empty.
-                If Trim(tNotDup132) = "1" Then tExBase = Trim(Microsoft.VisualBasic.Left(cmbExBase.Text, 10))
+                If Trim(tNotDup4) = "1" Then tExBase = Trim(Microsoft.VisualBasic.Left(cmbExBase.Text, 10))
             Case 2 '\휴무일정
                 tCode = Trim(Microsoft.VisualBasic.Left(cmbBase2.Text, 10))
                 If Trim(tCode) = "" Then
