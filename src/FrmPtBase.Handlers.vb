@@ -7,11 +7,11 @@ Partial Public Class FrmPtBase
     ''' </summary>
     Private Sub sprBase_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprBase.CellDoubleClick
         Dim sh As FarPoint.Win.Spread.SheetView
-        Dim FnGCode As String, FnBig1 As String, FnBig2 As String, nBuildNo As String
-        Dim FnBCol1 As String, FnBCol2 As String, nxRay As String, nNoOT As String
+        Dim FnGCode As String, FnBig1 As String, FnBig2 As String, baseCode As String
+        Dim FnBCol1 As String, FnBCol2 As String, endTime As String, startTime As String
         Dim FnActingDr As String
         Dim FnCaBig1 As String, FnCaBig2 As String
-        Dim FnCaBig As String, FnFDate As String
+        Dim FnCaBig As String, colorOle As String
         Dim FnPano As String
         ' Row -1 is the column header.
         If e.Row = -1 Then Exit Sub
@@ -64,16 +64,16 @@ Partial Public Class FrmPtBase
                 FnGCode = Trim(sh.GetText(e.Row, 4))
                 If Trim(FnGCode) = "" Then Exit Sub
 
-                nNoOT = Trim(sh.GetText(e.Row, 0))
-                nxRay = Trim(sh.GetText(e.Row, 1))
+                startTime = Trim(sh.GetText(e.Row, 0))
+                endTime = Trim(sh.GetText(e.Row, 1))
                 FnBig1 = Trim(sh.GetText(e.Row, 2))
                 If sh.Cells(e.Row, 3).Value = True Then FnBCol1 = "1" Else FnBCol1 = "0"
 
                 ' The picker gets today's date plus the cell's hour and minute, so a cell of 9:05
                 ' becomes today at 09:05. A cell that is not a date leaves the previous picker
                 ' value in place.
-                If IsDate(nNoOT) Then dtiStime.Value = Format(System.DateTime.Now, "yyyy-MM-dd") & " " & Format(CDate(nNoOT), "HH:mm")
-                If IsDate(nxRay) Then dtiEtime.Value = Format(System.DateTime.Now, "yyyy-MM-dd") & " " & Format(CDate(nxRay), "HH:mm")
+                If IsDate(startTime) Then dtiStime.Value = Format(System.DateTime.Now, "yyyy-MM-dd") & " " & Format(CDate(startTime), "HH:mm")
+                If IsDate(endTime) Then dtiEtime.Value = Format(System.DateTime.Now, "yyyy-MM-dd") & " " & Format(CDate(endTime), "HH:mm")
 
                 txtBigo.Text = FnBig1
                 If Trim(FnBCol1) = "1" Then chkClassEnable2.Checked = True Else chkClassEnable2.Checked = False
@@ -89,8 +89,8 @@ Partial Public Class FrmPtBase
                 ' The centre code is the first 2 characters and the base code the first 10,
                 ' matching the widths padded into the combo texts below.
                 FnActingDr = Strings.Left(sh.GetText(e.Row, 2), 2)
-                nBuildNo = Strings.Left(sh.GetText(e.Row, 3), 10)
-                FnFDate = Trim(sh.GetText(e.Row, 5))
+                baseCode = Strings.Left(sh.GetText(e.Row, 3), 10)
+                colorOle = Trim(sh.GetText(e.Row, 5))
 
                 ' The operator combo text puts the name first, padded to 20 characters, and the
                 ' code after it. This is the reverse of the other combos, which put the code
@@ -98,9 +98,9 @@ Partial Public Class FrmPtBase
                 cmbOperator.Text = LSet(FnBig2, 20) & " " & FnGCode
                 ' The cell must hold a numeric OLE colour in BGR order, so 255 gives red. Text
                 ' that does not convert to a number raises an exception.
-                clpColor.SelectedColor = ColorTranslator.FromOle(FnFDate)
+                clpColor.SelectedColor = ColorTranslator.FromOle(colorOle)
                 cmbCenter.Text = Strings.Left(FnActingDr, 2) & " " & baseNameSeek("4", Trim(FnActingDr))
-                cmbBase3.Text = Strings.Left(nBuildNo, 10) & " " & baseNameSeek("0", Trim(nBuildNo))
+                cmbBase3.Text = Strings.Left(baseCode, 10) & " " & baseNameSeek("0", Trim(baseCode))
                 '진료시간
             Case 4
                 FnGCode = Trim(sh.GetText(e.Row, 0))
