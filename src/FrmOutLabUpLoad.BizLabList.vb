@@ -147,7 +147,7 @@ Partial Public Class FrmOutLabUpLoad
         Dim jrAuto As Double
         Dim JyAuto As Double
         Dim oldYmd As String
-        Dim bleisneung As String
+        Dim sampleType As String
         Dim ysName As String
         Dim bangubun As String
         Dim oneDup As Long
@@ -280,7 +280,7 @@ Partial Public Class FrmOutLabUpLoad
                     bangubun = Trim(L("la_subcode") & "")
 
                     ysName = Trim(L("la_submyung") & "")
-                    bleisneung = Trim(L("la_sampletype") & "")
+                    sampleType = Trim(L("la_sampletype") & "")
 
                     If X >= .RowCount Then .RowCount = X + 1
 
@@ -321,7 +321,7 @@ Partial Public Class FrmOutLabUpLoad
 
                     .Cells(X, .Columns("서브코드").Index).Value = Trim(bangubun)
                     .Cells(X, .Columns("서브명칭").Index).Value = Trim(ysName)
-                    .Cells(X, .Columns("검체명칭").Index).Value = Trim(bleisneung)
+                    .Cells(X, .Columns("검체명칭").Index).Value = Trim(sampleType)
 
                     .Cells(X, .Columns("접수일자").Index).Value = modEMRLab.vbFormat(Trim(gKey.JupYmd), "0000-00-00")
                     .Cells(X, .Columns("진료일자").Index).Value = gKey.Ymd
