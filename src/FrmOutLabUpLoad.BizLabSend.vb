@@ -495,8 +495,8 @@ Partial Public Class FrmOutLabUpLoad
                     If YKihoUtils.IsSCL(sYoyangkiho) = False OrElse Me.chkIsBlood.Checked = False OrElse isBlood Then
                         ' The collection date is passed only for blood items, and others get an
                         ' empty value.
-                        Dim xbranch As String = If(isBlood, LaRec?.get(0).acdate, "")
-                        Call SetSpread(gMyRow, barNO, yscode, xkey, chRec, gKey, sYoyangkiho, JyTbl, laTbl, sutakKiho, 0, chRec.subcode, chRec.submyung, LaRec?.get(0).sampletype, xbranch)
+                        Dim bloodYmd As String = If(isBlood, LaRec?.get(0).acdate, "")
+                        Call SetSpread(gMyRow, barNO, yscode, xkey, chRec, gKey, sYoyangkiho, JyTbl, laTbl, sutakKiho, 0, chRec.subcode, chRec.submyung, LaRec?.get(0).sampletype, bloodYmd)
                     End If
 
                 End If
