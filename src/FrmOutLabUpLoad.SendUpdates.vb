@@ -30,8 +30,8 @@ Partial Public Class FrmOutLabUpLoad
         End If
 
         '의료기관코드로 검색
-        Dim ISburigiho As String = ""
-        Call SutakKihoSeek(SutakKiho, ISburigiho, SutakCode, Sabun, "", "", "", SName, "0")
+        Dim yoyangKiho As String = ""
+        Call SutakKihoSeek(SutakKiho, yoyangKiho, SutakCode, Sabun, "", "", "", SName, "0")
 
         With sprOutLab.ActiveSheet
             LV_Chart = Trim(.GetText(Row, .Columns("차트번호").Index))
@@ -43,7 +43,7 @@ Partial Public Class FrmOutLabUpLoad
 
             If Not (Trim(LV_Chart) = "" Or LV_Auto = 0) Then
                 '검사별로 송신
-                If Not olCancel(CInt(LV_Auto), ISburigiho) Then Exit Sub
+                If Not olCancel(CInt(LV_Auto), yoyangKiho) Then Exit Sub
                 TableChar = "ch" & Microsoft.VisualBasic.Left(LV_Ymd, 6)
                 SQL = " UPDATE " & TableChar & " SET "
                 SQL = SQL & vbLf & " ch_savechk = '0' "
