@@ -83,7 +83,7 @@ Partial Public Class FrmOutLabUpLoad
         '데이터를 읽기전 스프레드 클리어
         sprOutLab.ActiveSheet.RowCount = 0
 
-        Dim retveal As Boolean = True
+        Dim retVal As Boolean = True
         DurDate = Microsoft.VisualBasic.Left(Symd, 6)
         Do While Trim(DurDate) <= Microsoft.VisualBasic.Left(Eymd, 6)
             Tyear = Microsoft.VisualBasic.Left(DurDate, 4)
@@ -121,12 +121,12 @@ Partial Public Class FrmOutLabUpLoad
                     '업무별 분류 리스트업...2019년 12월 30일....
                     If bizLabListLoad(sutakKiho, Ymd, uTable, uTable2, TableChar, TableJyChar, Ending, sYoyangkiho, TableLaChar, uIndex, sSaup) = True Then
                         '1건이라도 있다면....True
-                        retveal = True
+                        retVal = True
                     End If
                 Else
                     If LabListLoad(sutakKiho, uTable, uTable2, TableChar, TableJyChar, Ending, sYoyangkiho, TableLaChar, uIndex, uMethod) = True Then
                         '1건이라도 있다면....True
-                        retveal = True
+                        retVal = True
                     End If
                 End If
             End If
@@ -140,13 +140,13 @@ tagNEXT:
             DurDate = vbFormat(CStr(Tyear), "0000") & vbFormat(CStr(TMonth), "00")
         Loop
 
-        If retveal = False Then
+        If retVal = False Then
             Call Msg("위탁검사가 없습니다.!!", MessageBoxButtons.OK, 1, "")
         Else
             Call Msg("조회가 완료되었습니다.!!", MessageBoxButtons.OK, 1, "")
         End If
 
-        OutLabLoad = retveal
+        OutLabLoad = retVal
     End Function
 #End Region
 
