@@ -24,7 +24,7 @@ Partial Public Class FrmPtOrderList
         Dim vSql As String = ""
         Dim vRow As Integer
         Dim vVal As String
-        Dim tblCs2002 As List(Of PtSchedule)
+        Dim schedules As List(Of PtSchedule)
 
         With sprSchedule.ActiveSheet
             If .RowCount > 0 Then .RemoveRows(0, .RowCount)
@@ -53,13 +53,13 @@ AND ps_ymd >= @ymd
 AND ps_dc <> '1' "
 
         ' Rows are sorted in memory below, so the query needs no ORDER BY.
-        tblCs2002 = DpQuery(Of PtSchedule)(myCon, vSql, New With {.chart = _currentInstrOrder.Chart, .ymd = vVal},
+        schedules = DpQuery(Of PtSchedule)(myCon, vSql, New With {.chart = _currentInstrOrder.Chart, .ymd = vVal},
                                            "cs2002").ToList()
 
-        If tblCs2002.Any() Then
+        If schedules.Any() Then
             vRow = -1
             With sprSchedule.ActiveSheet
-                For Each dtR As PtSchedule In tblCs2002.OrderBy(Function(p) p.Ymd).
+                For Each dtR As PtSchedule In schedules.OrderBy(Function(p) p.Ymd).
                                                        ThenBy(Function(p) p.Base).
                                                        ThenBy(Function(p) p.Baseetc).
                                                        ThenBy(Function(p) p.Stime).
