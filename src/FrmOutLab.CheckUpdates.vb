@@ -253,18 +253,18 @@ AND ol_testcd = '{SqlQuote(olR.key4)}' "
         '키값 추출 : 월별로 묶는다.
         For Each olR As outLabRecord In olList
             Dim Tym As String = Strings.Left(olR.Ymd, 6)
-            Dim Wakey As List(Of Long) = Nothing
-            If newDict.TryGetValue(Tym, Wakey) Then
-                Wakey.Add(olR.chAuto)
-                newDict(Tym) = Wakey
+            Dim monthChAutos As List(Of Long) = Nothing
+            If newDict.TryGetValue(Tym, monthChAutos) Then
+                monthChAutos.Add(olR.chAuto)
+                newDict(Tym) = monthChAutos
             Else
-                Wakey = New List(Of Long)
-                Wakey.Add(olR.chAuto)
-                newDict.Add(Tym, Wakey)
+                monthChAutos = New List(Of Long)
+                monthChAutos.Add(olR.chAuto)
+                newDict.Add(Tym, monthChAutos)
             End If
         Next
 
-        Dim DumResult As New List(Of Long)
+        Dim gdAutos As New List(Of Long)
         For Each Tym As String In newDict.Keys
             Dim jyTbl As String = $"ch{Tym}"
             Dim cAutoArray As List(Of Long) = newDict(Tym)
@@ -273,11 +273,11 @@ AND ol_testcd = '{SqlQuote(olR.key4)}' "
             ' The values are Long, so they need no quoting.
             Dim gdCount As List(Of ChModel) = ChData.GetList(jyTbl, "ch_gdauto", $"And ch_auto IN ({Join(cAutoArray2, ",")})")
             ' Distinct applies within one month only. A gd_auto seen in two months is added to
-            ' DumResult twice.
+            ' gdAutos twice.
             Dim gdAutoArray = gdCount.Select(Function(x) x.gdauto).Distinct.ToArray
-            DumResult.AddRange(gdAutoArray)
+            gdAutos.AddRange(gdAutoArray)
         Next
-        For Each crAuto In DumResult
+        For Each crAuto In gdAutos
             Dim gd03 = GdData.GetModel("gd03", "gd_saup, gd_chart, gd_weibgu, gd_yuhyung, gd_jinchal, gd_ymd", $"And gd_auto = {crAuto}")
             If gd03.chart <> "" Then
                 clsGallevel.GdChkUpdate("03", gd03.saup, gd03.chart, gd03.weibgu, gd03.yuhyung, gd03.jinchal, gd03.ymd, False, False)
