@@ -3,7 +3,7 @@ Partial Public Class FrmPtProgress
 
     Private Sub sprProgressHistory_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprProgressHistory.CellDoubleClick
         Dim strChartX As String, strChartY As String
-        Dim aa1 As String, aa2 As String
+        Dim aa2 As String
         Dim nTab As Integer
         Dim SS As FarPoint.Win.Spread.SheetView
 
@@ -29,8 +29,6 @@ Partial Public Class FrmPtProgress
                 strChartY = Trim(SS.GetText(e.Row, 3)) 'Rtf
                 If Trim(strChartX) <> "" Then
                     aa2 = txtProgress.Text
-
-                    aa1 = txtProgress.Text
                     If Trim(strChartY) <> "" Then
                         If Trim(aa2) = "" Then
                             ' If the box then holds anything other than the note's plain text, the
