@@ -3,7 +3,7 @@ Partial Public Class FrmPtProgress
 
     Private Sub sprProgressHistory_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprProgressHistory.CellDoubleClick
         Dim strChartX As String, strChartY As String
-        Dim aa2 As String
+        Dim previousText As String
         Dim nTab As Integer
         Dim SS As FarPoint.Win.Spread.SheetView
 
@@ -28,9 +28,9 @@ Partial Public Class FrmPtProgress
                 strChartX = Trim(SS.GetText(e.Row, 1)) '텍스트
                 strChartY = Trim(SS.GetText(e.Row, 3)) 'Rtf
                 If Trim(strChartX) <> "" Then
-                    aa2 = txtProgress.Text
+                    previousText = txtProgress.Text
                     If Trim(strChartY) <> "" Then
-                        If Trim(aa2) = "" Then
+                        If Trim(previousText) = "" Then
                             ' If the box then holds anything other than the note's plain text, the
                             ' plain text is used instead.
                             txtProgress.Rtf = strChartY
@@ -43,8 +43,8 @@ Partial Public Class FrmPtProgress
                             ' the note's plain text, it is replaced by exactly that, and the
                             ' formatting is lost.
                             txtProgress.SelectedRtf = strChartY
-                            If Trim(txtProgress.Text) <> Trim(aa2 & vbCrLf & strChartX) Then
-                                txtProgress.Text = aa2 & vbCrLf & strChartX
+                            If Trim(txtProgress.Text) <> Trim(previousText & vbCrLf & strChartX) Then
+                                txtProgress.Text = previousText & vbCrLf & strChartX
                             End If
                         End If
                     Else
