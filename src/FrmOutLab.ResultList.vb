@@ -251,19 +251,19 @@ Partial Public Class FrmOutLab
                 Select Case Trim(DownloadMode)
                     Case "1"
                         ChromiumWebBrowserGallevel.SetChromiumWebBrowser(cWeb, TabControlPanel2)
-                        Dim Samsung = New SML_WebController(cWeb, LoginId, Password)
+                        Dim smlWeb = New SML_WebController(cWeb, LoginId, Password)
 
-                        Await Samsung.Navigate_Download(Symd)
+                        Await smlWeb.Navigate_Download(Symd)
                     Case "2"
                         SMLDBDownload(Symd, ClientCode, LoginId, Symd, InstitutionId, "")
                         Call outLabDisplay()
                     Case "4" 'API
 
-                        Dim Samsung As Boolean
+                        Dim samgwangSaveFlag As Boolean
 
-                        Samsung = Await SamgwangApiSave(LoginId, Password, InstitutionId, SiteCode, EndingType)
+                        samgwangSaveFlag = Await SamgwangApiSave(LoginId, Password, InstitutionId, SiteCode, EndingType)
 
-                        If Samsung = True Then
+                        If samgwangSaveFlag = True Then
                             Call outLabDisplay()
                         End If
 
