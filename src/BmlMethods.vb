@@ -39,8 +39,7 @@ Partial Public Class BmlGateway
             envlp.Header = New BmlModel.SoapHeader With {.AuthenticationHeader = Header}
             envlp.Body = New BmlModel.SoapBody With {.RegistChartOrder = New BmlModel.RegistChartOrder With {.ItemList = itemList}}
 
-            Dim _response = Await api.SendRegistChartOrderAsync(BaseUrl, envlp)
-            Return _response
+            Return Await api.SendRegistChartOrderAsync(BaseUrl, envlp)
 
         End Function
 

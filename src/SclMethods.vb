@@ -39,8 +39,7 @@ Partial Public Class SclGateway
             {"x-api-key", EncryptedApiKey}
         }
 
-        Dim _response = Await api.SclSendOrdersAsync(Of SclModel)(SendUrl, slModel, headers)
-        Return _response
+        Return Await api.SclSendOrdersAsync(Of SclModel)(SendUrl, slModel, headers)
 
     End Function
     Friend Async Function CancelSendOrders(slList As List(Of SendLab)) As Task(Of Boolean)
@@ -67,8 +66,7 @@ Partial Public Class SclGateway
             {"x-api-key", EncryptedApiKey}
         }
 
-        Dim _response = Await api.SclSendOrdersAsync(Of SclCancelModel)(CancelUrl, scModel, headers)
-        Return _response
+        Return Await api.SclSendOrdersAsync(Of SclCancelModel)(CancelUrl, scModel, headers)
 
     End Function
 
