@@ -13,12 +13,11 @@ Partial Public Class BmlGateway
     End Property
 
     Friend Sub New()
-        Dim _header = New BmlModel.AuthenticationHeader With {
+        _authenticationHeader = New BmlModel.AuthenticationHeader With {
             .ChartName = $"{My.Settings.BML_CHART_NAME}",
             .UserID = $"{My.Settings.BML_ID}",
             .UserPW = $"{My.Settings.BML_PWD}"
         }
-        Me._authenticationHeader = _header
     End Sub
 End Class
 End Class

@@ -122,8 +122,7 @@ Partial Public Class RestApi
                 _search.ItemCode = ol.key4
                 _search.Result = "Y"
                 Dim dto = New StatusChangeDto With {.Account = _account, .Search = _search}
-                Dim myTask = api.FetchChangeResultsAsync(UrlConfirmRst, dto)
-                tasks.Add(myTask)
+                tasks.Add(api.FetchChangeResultsAsync(UrlConfirmRst, dto))
             Next
 
             Await Task.WhenAll(tasks)
