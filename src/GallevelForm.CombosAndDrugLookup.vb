@@ -149,11 +149,11 @@ Partial Public Class GallevelForm
                     hCode = Trim(CStr(Dt.Rows(0)("hCode") & ""))
                     Dim Etc2Value As String = Trim(CStr(Dt.Rows(0)("ys_etc2") & ""))
                     ' Any value other than 0, 1 or 2 is treated as "0".
-                    If Etc2Value = CStr(0) Then
+                    If Etc2Value = "0" Then
                         Ys_etc2 = "0"
-                    ElseIf Etc2Value = CStr(1) Then
+                    ElseIf Etc2Value = "1" Then
                         Ys_etc2 = "1"
-                    ElseIf Etc2Value = CStr(2) Then
+                    ElseIf Etc2Value = "2" Then
                         Ys_etc2 = "2"
                     End If
                 End If

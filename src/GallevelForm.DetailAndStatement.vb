@@ -158,7 +158,7 @@ Partial Public Class GallevelForm
                     i = i + 1
                     ' This is the integer percentage of fetched rows processed. For example, 3 of
                     ' 4 rows gives 75.
-                    Bar.Value = Int(CDbl(i) / CDbl(RecCnt) * 100)
+                    Bar.Value = Int(i / RecCnt * 100)
                 Next row
 
                 myTbl.Dispose()
@@ -452,7 +452,7 @@ Partial Public Class GallevelForm
                         If myRec.Chart <> "" Then Old_Chart = myRec.Chart
                     End If
                     i = i + 1
-                    Bar.Value = Int(CDbl(i) / CDbl(RecCnt) * 100)
+                    Bar.Value = Int(i / RecCnt * 100)
                 Next row
 
 

@@ -423,7 +423,7 @@ Partial Module modEMRYakGuk
         End If
 
         ' 체크된 항목의 수와 전체 항목 수 비교
-        Dim checkedItemsCount As Integer = CType(combo.Properties.Items.GetCheckedValues(), List(Of Object)).Count
+        Dim checkedItemsCount As Integer = combo.Properties.Items.GetCheckedValues().Count
         Dim totalItemsCount As Integer = combo.Properties.Items.Count
 
         ' 모든 항목이 체크되었을 경우 "전체 선택" 표시
