@@ -91,7 +91,7 @@ Partial Public Class GallevelForm
         SearchTimer.Stop()
     End Sub
 
-    Private Sub frmGallevelGae_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub GallevelForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         '완전 종료시 타이머 Dispose
         SearchTimer?.Dispose() ' 타이머는 Dispose
         MyBase.Dispose()
@@ -108,7 +108,7 @@ Partial Public Class GallevelForm
         EndDatePicker.Value = DateTime.Now
     End Sub
 
-    Private Sub frmGallevelGae_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub GallevelForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sprList.Dock = DockStyle.Fill '2005.04.09
 
         ' If no business site can be loaded, the form is disposed before the temp table is created

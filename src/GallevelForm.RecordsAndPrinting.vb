@@ -224,7 +224,7 @@ Partial Public Class GallevelForm
     End Sub
 
     Private Sub SprColWidth(ByVal SprObj As FpSpread, ByVal nSheet As Integer, ByVal ParamArray PerArr() As Double)
-        Dim Kuntek, i, Vsize As Integer
+        Dim UsableWidth, i, Vsize As Integer
         Dim o As SheetView = SprObj.Sheets(nSheet)
 
         Vsize = If(SprObj.VerticalScrollBarWidth = -1, 17, SprObj.VerticalScrollBarWidth)
@@ -235,13 +235,13 @@ Partial Public Class GallevelForm
         ' Usable width is the control width minus the row header and the vertical scroll bar,
         ' which counts as 17 when it reports -1. Example: width 1000 and row header 40 give 943,
         ' so 25 gives a column of 235.75.
-        Kuntek = SprObj.Width - RowColWidth - Vsize
+        UsableWidth = SprObj.Width - RowColWidth - Vsize
 
         ' PerArr(i) is the percent for column i; a 0 entry hides the column and sets its width to
         ' 0.
         For i = 0 To UBound(PerArr)
             If PerArr(i) = 0.0 Then o.Columns(i).Visible = False Else o.Columns(i).Visible = True
-            o.Columns(i).Width = Kuntek * (PerArr(i) / 100)
+            o.Columns(i).Width = UsableWidth * (PerArr(i) / 100)
         Next
 
     End Sub

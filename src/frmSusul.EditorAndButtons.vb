@@ -238,7 +238,7 @@ Partial Public Class frmSusul
 
         With sprProg.ActiveSheet
             Dim cnt As Integer = 0
-            Dim MaxLoof As Integer = myDT.Rows.Count
+            Dim MaxLoop As Integer = myDT.Rows.Count
 
             ' The row count starts at the number of phrases and grows by one per group header. For
             ' example, 5 phrases in 2 groups give 7 rows.
@@ -296,7 +296,7 @@ Partial Public Class frmSusul
 
                 cnt += 1
                 ' Integer percent of rows done, e.g. 3 of 8 gives 37.
-                Bar.Value = Int(cnt / MaxLoof * 100)
+                Bar.Value = Int(cnt / MaxLoop * 100)
                 Bar.Text = Bar.Value & "%"
             Next
         End With
