@@ -54,8 +54,8 @@ Public Class ChromeBrowser랩지노믹스
             ' The click lands wherever the real cursor is, so the browser must be visible and
             ' uncovered at this screen position.
             Cursor.Position = New Point(screenX + CWebScreenPoint.X, screenY + CWebScreenPoint.Y)
-            mouse_event(2, 0, 0, 0, 0)
-            mouse_event(4, 0, 0, 0, 0)
+            mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
+            mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
         End With
 
 
