@@ -93,7 +93,7 @@ Public Class frm지시오더일괄종료
 
         If rs.Rows.Count > 0 Then
             Dim emptyCT As New FarPoint.Win.Spread.CellType.EmptyCellType
-            Dim ioAuto As Integer = -1
+            Dim row As Integer = -1
             ' Holds the io_auto of the previous row.
             Dim compareAuto As Integer = 0
             With sprList.Sheets(0)
@@ -120,30 +120,30 @@ Public Class frm지시오더일괄종료
                     End With
 
                     ' Used as the sheet row index. It starts at -1 so the first row is 0.
-                    ioAuto += 1
-                    .Cells(ioAuto, 0).Tag = Obj
+                    row += 1
+                    .Cells(row, 0).Tag = Obj
 
                     ' Later rows of the same order get an empty cell instead of a checkbox and
                     ' leave the order columns blank. This way one tick covers the whole order.
                     If compareAuto = Obj.Auto Then
-                        .Cells(ioAuto, .Columns("C").Index).CellType = emptyCT
+                        .Cells(row, .Columns("C").Index).CellType = emptyCT
                     Else
-                        .Cells(ioAuto, .Columns("차트번호").Index).Value = Obj.Chart
-                        .Cells(ioAuto, .Columns("수진자명").Index).Value = Obj.Suname
-                        .Cells(ioAuto, .Columns("유형").Index).Value = Obj.Yuhyung
-                        .Cells(ioAuto, .Columns("진찰").Index).Value = Obj.Jinchal
+                        .Cells(row, .Columns("차트번호").Index).Value = Obj.Chart
+                        .Cells(row, .Columns("수진자명").Index).Value = Obj.Suname
+                        .Cells(row, .Columns("유형").Index).Value = Obj.Yuhyung
+                        .Cells(row, .Columns("진찰").Index).Value = Obj.Jinchal
                         ' A value of "1" means inpatient; anything else is shown as outpatient.
-                        .Cells(ioAuto, .Columns("외/입").Index).Value = If(Obj.Weibgu = "1", "입원", "외래")
-                        .Cells(ioAuto, .Columns("등록일자").Index).Value = sFormat(Obj.Ymd, "0000-00-00")
-                        .Cells(ioAuto, .Columns("종료일자").Index).Value = sFormat(Obj.Lymd, "0000-00-00")
+                        .Cells(row, .Columns("외/입").Index).Value = If(Obj.Weibgu = "1", "입원", "외래")
+                        .Cells(row, .Columns("등록일자").Index).Value = sFormat(Obj.Ymd, "0000-00-00")
+                        .Cells(row, .Columns("종료일자").Index).Value = sFormat(Obj.Lymd, "0000-00-00")
                     End If
 
-                    .Cells(ioAuto, .Columns("리스트종류").Index).Value = Obj._EtcName
-                    .Cells(ioAuto, .Columns("리스트등록일자").Index).Value = sFormat(Obj._Ymd, "0000-00-00")
-                    .Cells(ioAuto, .Columns("리스트종료일자").Index).Value = sFormat(Obj._Lymd, "0000-00-00")
-                    .Cells(ioAuto, .Columns("리스트코드").Index).Value = Obj._BaseEtc
-                    .Cells(ioAuto, .Columns("리스트분류코드").Index).Value = Obj._Base
-                    .Cells(ioAuto, .Columns("리스트분류명칭").Index).Value = Obj._BaseName
+                    .Cells(row, .Columns("리스트종류").Index).Value = Obj._EtcName
+                    .Cells(row, .Columns("리스트등록일자").Index).Value = sFormat(Obj._Ymd, "0000-00-00")
+                    .Cells(row, .Columns("리스트종료일자").Index).Value = sFormat(Obj._Lymd, "0000-00-00")
+                    .Cells(row, .Columns("리스트코드").Index).Value = Obj._BaseEtc
+                    .Cells(row, .Columns("리스트분류코드").Index).Value = Obj._Base
+                    .Cells(row, .Columns("리스트분류명칭").Index).Value = Obj._BaseName
                     compareAuto = Obj.Auto
 
                 Next
