@@ -296,8 +296,7 @@ FROM {gdTbl} " + GetGdWhereQuery(search, p_searchValue)
 
         If rows.Count = 0 Then Exit Sub
         ' One query fetches all visible rows instead of one query per row.
-        Dim ret As String() = rows.Select(Function(x) x.Item2.ToString).ToArray
-        Dim etc = GetGdDictEtcData(ret)
+        Dim etc = GetGdDictEtcData(rows.Select(Function(x) x.Item2.ToString).ToArray)
 
         If etc.Count = 0 Then Exit Sub
 
