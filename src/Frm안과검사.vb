@@ -326,8 +326,7 @@ Public Class Frm안과검사
     End Sub
 
     Private Sub tsmi탭기본설정_Click(sender As Object, e As EventArgs) Handles tsmi탭기본설정.Click
-        Dim str = sender.Tag
-        mySet.EyeExam_DefaultSelectionTabName = str
+        mySet.EyeExam_DefaultSelectionTabName = sender.Tag
         mySet.Save()
     End Sub
 
