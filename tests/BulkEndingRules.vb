@@ -1,4 +1,4 @@
-' The bulk ending of PT instruction orders (jobs.md #23, frm지시오더일괄종료) ends the chosen items on a day and cancels
+' The bulk ending of PT instruction orders (frm지시오더일괄종료) ends the chosen items on a day and cancels
 ' their schedules after it through PtScheduleRepository: only later ones, not yet given, of those items, once.
 Public Class BulkEndingRules
     <Fact>

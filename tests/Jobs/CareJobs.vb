@@ -1,4 +1,4 @@
-' Job tests of the injection, nutrition, dialysis, capture and endoscopy entries (jobs.md §1a, issue 22): each entry is
+' Job tests of the injection, nutrition, dialysis, capture and endoscopy entries: each entry is
 ' called as the host calls it, the screen is driven as a user would, and the rows it writes or lists are checked.
 Imports System.IO
 Imports System.Reflection

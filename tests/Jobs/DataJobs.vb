@@ -1,4 +1,4 @@
-' One test a job for the library entries of clsEMRGallevel that work on the data (jobs.md §1a #17, 28, 47; #9 is in LabJobs),
+' One test a job for the library entries of clsEMRGallevel that work on the data,
 ' called as the host calls them; the effect is read back from the database. Rows carry a fresh chart number and are
 ' deleted after; the monthly tables of January 1999 are made from the schema as the code makes them.
 Imports cspModCommon.modCommon

@@ -1,4 +1,4 @@
-' The optometry room, the eye exam and the glasses prescription (jobs.md §1c #40-42, Cls안과검사, Cls안경처방전출력),
+' The optometry room, the eye exam and the glasses prescription (Cls안과검사, Cls안경처방전출력),
 ' called as the host calls them and driven as a user would; the result is read back from the database or the PDF
 ' printer. Rows carry a fresh chart number and are deleted after.
 Imports System.Reflection

@@ -1,4 +1,4 @@
-' The lab and radiology jobs (jobs.md §1a #1-9, 1b ShowLsHistory), started as the host starts them, on two patients'
+' The lab and radiology jobs (with ShowLsHistory), started as the host starts them, on two patients'
 ' rows made as the EMR writes them (wj, gd03/gd05/gd09, ch, la, kgs, blwait): each job's result is read back from
 ' the database or the screen. The rows carry fresh chart numbers and the lab codes ZT*; all are deleted after.
 Imports System.Reflection

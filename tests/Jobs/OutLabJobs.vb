@@ -1,4 +1,4 @@
-' Job tests of the outside-lab screens (jobs.md §1a #10, #11) on the path that runs here: a lab whose dp row has
+' Job tests of the outside-lab screens on the path that runs here: a lab whose dp row has
 ' dp_yoyangkiho 34322582 meets the hospital in table outlablist, where the lab's side is the rows it updates. Each test
 ' makes its lab (a dp code of its own), its patients (fresh chart numbers) and the month tables of February 1999, and
 ' deletes its rows after.

@@ -1,4 +1,4 @@
-' The physical-therapy jobs (issue 20), each started as the host starts it and driven as its users drive it, on orders,
+' The physical-therapy jobs, each started as the host starts it and driven as its users drive it, on orders,
 ' order items and schedules (instrorder, instrorderlist, ptschedule) and wards (bsbase, it) the tests make; prints land
 ' as PDF pages of the default CUPS printer (~/PDF) and are read back with pdftotext.
 Imports System.Drawing

@@ -1,4 +1,4 @@
-' Job tests of the social work, results and surgery entries (jobs.md §1a #43-46, §1b ShowSearchPatient, §1c clsSusul),
+' Job tests of the social work, results and surgery entries (with ShowSearchPatient and clsSusul),
 ' called as the host calls them and driven as a user would; each checks the job's result on rows it makes (fresh chart
 ' numbers, the month tables of March 1999 for the results, today for the surgery lists that open on today) and deletes
 ' them after.

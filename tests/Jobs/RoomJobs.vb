@@ -1,4 +1,4 @@
-' The department rooms' rules that stand beside their job tests (jobs.md §1a): Lab's blood-bank tables and the pharmacy's
+' The department rooms' rules that stand beside their job tests: Lab's blood-bank tables and the pharmacy's
 ' right.
 Imports System.Windows.Forms
 Imports cspModCommon.modCommon

@@ -1,4 +1,4 @@
-' One test a job for the entries that open a screen (jobs.md §1a-1c), called as the host calls them: the screen opens.
+' One test a job for the entries that open a screen, called as the host calls them: the screen opens.
 Imports System.Windows.Forms
 Imports cspModCommon.modCommon
 
