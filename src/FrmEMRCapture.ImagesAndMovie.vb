@@ -363,8 +363,8 @@ Partial Public Class FrmEMRCapture
         End If
     End Sub
     Private Sub ImageEditorLoad(ByVal img As System.Drawing.Image)
-        Dim clsTest As Object = DllRef("cspEMRNewViewer.dll", "clsEMRNewViewer")
-        Dim objResult As Bitmap = clsTest.ImageEdit(img)
+        Dim viewer As Object = DllRef("cspEMRNewViewer.dll", "clsEMRNewViewer")
+        Dim objResult As Bitmap = viewer.ImageEdit(img)
     End Sub
     Private Sub ImageEdit(ByVal Chart As String, ByVal Yuhyung As String, ByVal Ymd As String, ByVal CapDir As String, ByVal jEtc As String, ByVal sprCap As Object, ByVal Col As Long, ByVal Row As Long)
         Dim inx As Integer

@@ -184,8 +184,8 @@ Partial Public Class FrmEMRLab
     Private Sub btnDemon_Click(sender As Object, e As EventArgs) Handles btnDemon.Click
 
         SlidePanel1.IsOpen = False
-        Dim OBJECT_TEST = DllReflection("cspBojo.dll", "clsBojo")
-        CallByName(OBJECT_TEST, "clickmessageShow", CallType.Method, True, LUsrR.ID)
+        Dim bojo = DllReflection("cspBojo.dll", "clsBojo")
+        CallByName(bojo, "clickmessageShow", CallType.Method, True, LUsrR.ID)
     End Sub
     Private Sub btnEquipMent_Click(sender As Object, e As EventArgs) Handles btnEquipMent.Click
 
@@ -202,22 +202,22 @@ Partial Public Class FrmEMRLab
         ' Setup241 "Y" opens the management viewer. Any other value opens the form list of the new
         ' viewer. Errors from either are logged, not raised.
         If UCase(WSREC.Setup241) = "Y" Then
-            Dim OBJECT_TEST = DllReflection("cspEMRManagement.dll", "clsEMRManagement")
+            Dim manager = DllReflection("cspEMRManagement.dll", "clsEMRManagement")
             Try
-                OBJECT_TEST.EMRViewer(Me, LUsrR, String.Empty, String.Empty)
-                OBJECT_TEST = Nothing
+                manager.EMRViewer(Me, LUsrR, String.Empty, String.Empty)
+                manager = Nothing
             Catch ex As Exception
                 ErrLog2(ex.Message, True)
             End Try
-            OBJECT_TEST = Nothing
+            manager = Nothing
         Else
-            Dim OBJECT_TEST = DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer")
+            Dim viewer = DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer")
             Try
-                OBJECT_TEST.EMRFormList(WSREC, WKSREC, myCon, LUsrR, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, , BasePath)
+                viewer.EMRFormList(WSREC, WKSREC, myCon, LUsrR, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, , BasePath)
             Catch ex As Exception
                 ErrLog2(ex.Message, True)
             End Try
-            OBJECT_TEST = Nothing
+            viewer = Nothing
         End If
 
 
@@ -367,8 +367,8 @@ Partial Public Class FrmEMRLab
 #Region "btnMessage_Click"
     Private Sub btnMessage_Click(sender As Object, e As EventArgs) Handles btnMessage.Click
 
-        Dim OBJECT_TEST = DllReflection("cspBojo.dll", "clsBojo")
-        OBJECT_TEST.OrderChangeInquiry(LUsrR)
+        Dim bojo = DllReflection("cspBojo.dll", "clsBojo")
+        bojo.OrderChangeInquiry(LUsrR)
     End Sub
 #End Region
 
