@@ -243,11 +243,11 @@ Partial Public Class FrmEMRLab
         With sprObj.Sheets(nSheet)
             Dim AutoCol As Integer = .Columns("Auto").Index
 
-            Dim rember = New cspModCommon.clsSpread.Remember(sprObj.Sheets(nSheet), AutoCol)
+            Dim remember = New cspModCommon.clsSpread.Remember(sprObj.Sheets(nSheet), AutoCol)
 
             Dim vChart As New List(Of String) ' 회차표 사용을 위한 리스트
 
-            rember.SortRows_Start(False)
+            remember.SortRows_Start(False)
 
             .RowCount = 0
             .RowCount = dRarr.Count
@@ -277,16 +277,16 @@ Partial Public Class FrmEMRLab
                     .Cells(nRow, .Columns("나이").Index).Value = Val(gRS.Nai)
                     .Cells(nRow, .Columns("생년월일").Index).Value = vbFormat((gRS.birthDay), "0000-00-00")
 
-                    Dim object01 As FarPoint.Win.Spread.Cell = .Cells(nRow, 0, nRow, .ColumnCount - 1)
+                    Dim rowCells As FarPoint.Win.Spread.Cell = .Cells(nRow, 0, nRow, .ColumnCount - 1)
                     Dim iTch02 As cspModCommon.CodeUtility.Itch = cspModCommon.CodeUtility.GetIbwonData(gRS.Chart, gRS.Ymd, "it_ibymd, it_teymd")
 
                     If gRS.Weibgu = "1" Then
                         If ymd = iTch02.ibYmd Then
-                            object01.BackColor = ClickColor.IbwonPatient
+                            rowCells.BackColor = ClickColor.IbwonPatient
                         End If
                         If String.IsNullOrEmpty(ymd) = False Then
                             If ymd = iTch02.teYmd Then
-                                object01.BackColor = ClickColor.TewonPatient
+                                rowCells.BackColor = ClickColor.TewonPatient
                             End If
                         End If
                     End If
@@ -295,25 +295,25 @@ Partial Public Class FrmEMRLab
                         Dim pr As Integer = dr.Item("printed")
                         Dim pt As Integer = dr.Item("unprinted")
                         If pr = 1 Then
-                            object01.BackColor = If(pt = 1, Color.FromArgb(255, 235, 255), Color.FromArgb(255, 200, 255))
+                            rowCells.BackColor = If(pt = 1, Color.FromArgb(255, 235, 255), Color.FromArgb(255, 200, 255))
                         End If
                     End If
 
                     If gRS.jupChk = "1" Then
                         If Blood = True Then
-                            object01.ForeColor = Color.Blue
+                            rowCells.ForeColor = Color.Blue
                         Else
-                            object01.BackColor = Color.FromArgb(255, 255, 192)
+                            rowCells.BackColor = Color.FromArgb(255, 255, 192)
                         End If
                     End If
 
-                    Dim obj04 As FarPoint.Win.Spread.Cell = .Cells(nRow, .Columns("유형").Index)
+                    Dim typeCell As FarPoint.Win.Spread.Cell = .Cells(nRow, .Columns("유형").Index)
                     If gRS.Weibgu = "1" Then
                         .Cells(nRow, .Columns("병실").Index).Value = vbFormat(Strings.Left(gRS.bsCode, 7), "000동 0000호")
                         .Cells(nRow, .Columns("외/입").Index).Value = "입원"
 
                         If gRS.teChk = "1" Then
-                            obj04.BackColor = Color.FromArgb(255, 192, 192)
+                            typeCell.BackColor = Color.FromArgb(255, 192, 192)
                         End If
 
                     Else
@@ -325,11 +325,11 @@ Partial Public Class FrmEMRLab
                         .Cells(nRow, .Columns("외/입").Index).Value = "외래"
                     End If
                     If gRS.spChk = "1" Then
-                        obj04.BackColor = Color.FromArgb(255, 128, 0)
+                        typeCell.BackColor = Color.FromArgb(255, 128, 0)
                     End If
 
                     If gRS.okChk = "1" Then
-                        object01.ForeColor = Color.Blue
+                        rowCells.ForeColor = Color.Blue
                     End If
                     If gRS.erChk = "1" AndAlso gRS.erChk = "1" Then
                         .Cells(nRow, .Columns("병실").Index).Value = "응급실"
@@ -372,9 +372,9 @@ Partial Public Class FrmEMRLab
                 Next
             End If
 
-            rember.SortRows_End(False)
-            rember.SortRows_SetActiveCell(False)
-            rember.SortRows_SetViewPortTopRow()
+            remember.SortRows_End(False)
+            remember.SortRows_SetActiveCell(False)
+            remember.SortRows_SetViewPortTopRow()
         End With
     End Sub
 
