@@ -85,7 +85,7 @@ Partial Public Class FrmEMRBesik
     Public Sub callFormUnload()
         ' Does nothing when no loading window handle was ever set.
         If LoadingHwnd = 0 Then Exit Sub
-        SendMessage(LoadingHwnd, 16, 0, 0)        'LOADING창 도스창 없애기
+        SendMessage(LoadingHwnd, WM_CLOSE, 0, 0)        'LOADING창 도스창 없애기
     End Sub
 
     Private Sub FrmBesik_Load(sender As Object, e As EventArgs) Handles Me.Load
