@@ -246,11 +246,11 @@ Partial Public Class FrmEMRJusa
             Case "0"
                 ' Mode 0 beeps only when the count grew since the last mode-0 check, then stores
                 ' the new count.
-                If tBcnt > _loadState Then
+                If tBcnt > _lastBeepRowCount Then
                     tmpBeep = True
                 End If
 
-                _loadState = sprList.ActiveSheet.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
+                _lastBeepRowCount = sprList.ActiveSheet.GetLastNonEmptyRow(FarPoint.Win.Spread.NonEmptyItemFlag.Data) + 1
 
             Case "1", "2", "3", "4", "5"
                 ' Beeps on every tick while at least N rows wait. Mode 3 with 4 rows beeps every
