@@ -196,7 +196,7 @@ Partial Public Class FrmEMRBesik
             Else
                 Dim bsCode As String
                 Dim FormName As String
-                Dim WKlass = DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer")
+                Dim viewer = DllReflection("cspEMRNewViewer.dll", "clsEMRNewViewer")
                 Dim Row As Integer = .ActiveRowIndex
                 Dim Buse As String = Replace(.GetText(Row, .Columns("병실").Index), "/", "")
                 Dim Chart As String = Trim(.GetText(Row, .Columns("차트번호").Index))
@@ -224,8 +224,8 @@ Partial Public Class FrmEMRBesik
                     ' EMRFormSave receives.
                     Jinchal = ibwonJinchalSeek(Chart, Ibymd, Ymd, Buse)
                     Try
-                        Call WKlass.EMRFormSave(WSREC, WKSREC, myCon, Saup, Gubun, Chart, Yuhyung, Jinchal, Ymd, Sayu, Name, Asa, "", Buse, Ibymd, eUsrR, bsCode, FormName, , BasePath)
-                        WKlass = Nothing
+                        Call viewer.EMRFormSave(WSREC, WKSREC, myCon, Saup, Gubun, Chart, Yuhyung, Jinchal, Ymd, Sayu, Name, Asa, "", Buse, Ibymd, eUsrR, bsCode, FormName, , BasePath)
+                        viewer = Nothing
                     Catch ex As Exception
                         DevComponents.DotNetBar.MessageBoxEx.Show(ex.Message)
                     End Try

@@ -428,12 +428,12 @@ Partial Public Class FrmEMRCapture
     End Sub
 
     Private Sub btnViewer_Click(sender As Object, e As EventArgs) Handles btnViewer.Click
-        Dim x As Object
+        Dim manager As Object
 
         ' The viewer is loaded by reflection and called late-bound.
-        x = DllReflection("cspEMRManagement.dll", "clsEMRManagement")
+        manager = DllReflection("cspEMRManagement.dll", "clsEMRManagement")
 
-        x.EMRViewer(WSREC, cusrR, Trim(txtChartNum.Text))
+        manager.EMRViewer(WSREC, cusrR, Trim(txtChartNum.Text))
 
     End Sub
 
