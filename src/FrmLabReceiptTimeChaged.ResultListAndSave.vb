@@ -29,9 +29,9 @@ Partial Public Class FrmLabReceiptTimeChaged
 
         ' Filter codes are the leading characters of the combo text: two for the department and
         ' one for the ward. An empty combo sends "00" or "0".
-        Dim xJinchal As String = CStr(Microsoft.VisualBasic.Left(cmbJinchal.Text, 2))
+        Dim xJinchal As String = Microsoft.VisualBasic.Left(cmbJinchal.Text, 2)
         If Trim(xJinchal) = "" Then xJinchal = "00"
-        Dim xByungdong As String = CStr(Microsoft.VisualBasic.Left(cmbByungDong.Text, 1))
+        Dim xByungdong As String = Microsoft.VisualBasic.Left(cmbByungDong.Text, 1)
         If Trim(xByungdong) = "" Then xByungdong = "0"
         Dim xSymd As String = Format(dtpSymd.Value, "yyyyMMdd")
         Dim xEymd As String = Format(dtpEymd.Value, "yyyyMMdd")
