@@ -503,10 +503,10 @@ Err_Renamed:
             tR.satisfyAverString = tatToString(tR.satisfyTotal / tR.satisfyCount)
             ' Each record was counted as either satisfied or non-satisfied, so the two percentages
             ' add up to 100. For example, 3 satisfied out of 4 gives 75 and 25.
-            tR.satisfyPer = RoundD(CInt(tR.satisfyCount) / CInt(tR.tatCount) * 100, 2, False, "")
+            tR.satisfyPer = RoundD(tR.satisfyCount / tR.tatCount * 100, 2, False, "")
             tR.nonSatisfyAver = RoundD(tR.nonSatisfyTotal / tR.nonSatisfyCount, 0, True, "")
             tR.nonSatisfyAverString = tatToString(tR.nonSatisfyTotal / tR.nonSatisfyCount)
-            tR.nonSatisfyPer = RoundD(CInt(tR.nonSatisfyCount) / CInt(tR.tatCount) * 100, 2, False, "")
+            tR.nonSatisfyPer = RoundD(tR.nonSatisfyCount / tR.tatCount * 100, 2, False, "")
             rtnList.Add(tR)
         Next
 
