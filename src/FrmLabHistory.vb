@@ -844,7 +844,7 @@ Public Class FrmLabHistory
                 Dim item As CheckedListBoxItem = cmbLabKind.Properties.Items(i)
 
                 If item.CheckState = CheckState.Checked Then
-                    sb.AppendLine($"{$"{CType(item, ListBoxItem).Value}"}      ")
+                    sb.AppendLine($"{item.Value}      ")
                     sb.AppendLine()
                 End If
             Next
