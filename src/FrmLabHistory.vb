@@ -653,7 +653,6 @@ Public Class FrmLabHistory
         Dim strSuname = Trim(lblSuname.Text)
         Dim strSex = Trim(lblSex.Text)
         Dim strNai = Trim(lblNai.Text)
-        Dim strJuminNo = Trim(lblJumin.Text)
         Dim strGubun As String = If(Trim(cmbLabs.SelectedValue) = "" OrElse Trim(cmbLabs.SelectedValue) = "00",
                           "전체", cmbLabs.SelectedValue)
 
@@ -849,12 +848,10 @@ Public Class FrmLabHistory
                 End If
             Next
 
-            Dim strText = sb.ToString()
-            Dim title = "◈ ◈ ◈ 검색에 포함된 서브코드 ◈ ◈ ◈"
             Dim sTips = New SuperToolTip()
             Dim args = New SuperToolTipSetupArgs()
 
-            args.Title.Text = title
+            args.Title.Text = "◈ ◈ ◈ 검색에 포함된 서브코드 ◈ ◈ ◈"
             args.Contents.Text = sb.ToString()
 
             sTips.Setup(args)
