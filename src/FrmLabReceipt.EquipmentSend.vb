@@ -533,7 +533,7 @@ ORDER BY la_barno ASC, la_bartype ASC, la_yscode ASC "
             With sprLabReceipt.ActiveSheet
                 Dim 병실병동 = If(sTabLabList.SelectedTabIndex = 0, "병실", "병동")
 
-                .Columns(String.Format("{0}", 병실병동)).Visible = Not optWe.Checked
+                .Columns(병실병동).Visible = Not optWe.Checked
 
                 ListRead()
             End With

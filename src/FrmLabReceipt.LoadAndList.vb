@@ -101,7 +101,7 @@ Partial Public Class FrmLabReceipt
         Me.Text = "채혈업무【 " & LUsrR.ID & "-" & LUsrR.Name & " 】"
         With sprLabReceipt.ActiveSheet
             Dim colName As String = If(sTabLabList.SelectedTabIndex = 0, "병실", "병동")
-            .Columns(String.Format("{0}", colName)).Visible = Not optWe.Checked
+            .Columns(colName).Visible = Not optWe.Checked
         End With
         LabRefreshTimer.Interval = 10000
         sTabChk = True
