@@ -278,9 +278,6 @@ Partial Public Class FrmLabReceipt
     End Sub
 
     Private Sub BarCodeCheck(LKey As GdKey)
-        Dim sRList As String = String.Format("{0},{1},{2},{3},{4},{5},{6},{7}", LKey.Saup, LKey.Weibgu, LKey.Chart, LKey.Yuhyung,
-        LKey.Jinchal, LKey.Ymd, LKey.Gubun, LKey.SebuGubun)
-
         Dim chtable As String
         ' Rows are flagged as printed before any barcode goes out, and discontinued rows (ch_dc =
         ' '1') are left as they are.

@@ -91,7 +91,6 @@ Partial Public Class FrmLabReceipt
     End Sub
 
     Private Sub txtH_KeyDown(sender As Object, e As KeyEventArgs) Handles txtH.KeyDown, txtM.KeyDown, txtS.KeyDown
-        Dim sText As DevExpress.XtraEditors.TextEdit = sender
         Select Case e.KeyCode
             Case Keys.Enter
                 ' Enter is sent on as a Tab keystroke so focus moves to the next box.
