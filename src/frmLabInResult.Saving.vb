@@ -54,9 +54,7 @@ Partial Public Class frmLabInResult
                     Dim lKeyRec As laRecord = New laRecord
                     Dim CellLink As Cell = .Cells(i, 0)
                     If CellLink.CellType IsNot Nothing AndAlso TypeOf CellLink.Tag Is laRecord Then
-                        Dim m_Key As laRecord = CellLink.Tag
-
-                        lKeyRec = m_Key
+                        lKeyRec = CellLink.Tag
                     End If
                     If Trim(lKeyRec.Key) <> "" Then
                         LaValueSave(gKey, i, laTbl, chTbl, jyTbl, endTrue, Tester, jiTbl, sheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data), allSave)
@@ -212,8 +210,7 @@ Partial Public Class frmLabInResult
                 For i As Integer = Row + 1 To lastRow
                     cellLinkKeyPrev = sheet.Cells(i, 0)
                     If cellLinkKeyPrev.CellType IsNot Nothing AndAlso TypeOf cellLinkKeyPrev.Tag Is laRecord Then
-                        Dim m_Key As laRecord = cellLinkKeyPrev.Tag
-                        Prev = m_Key
+                        Prev = cellLinkKeyPrev.Tag
                     End If
                     If Prev.barNo <> "" Then
                         PrevBar = Prev.barNo

@@ -280,8 +280,7 @@ Partial Public Class frmLabInResult
         Dim S As New GdKey
         With SheetView
             If TypeOf .Cells(Row, 0).Tag Is GdKey Then
-                Dim gg As GdKey = .Cells(Row, 0).Tag
-                S = gg
+                S = .Cells(Row, 0).Tag
             End If
 
             If S.gdAuto = 0 Then
