@@ -117,9 +117,7 @@ Partial Public Class frmhEMRTangjeAllPrint
     ''' showing.
     ''' </summary>
     Private Sub txtChart_TextChanged(sender As Object, e As EventArgs) Handles txtChart.TextChanged
-        Dim spd As SheetView = sprList.Sheets(0)
-
-        spd.RowCount = 0
+        sprList.Sheets(0).RowCount = 0
 
     End Sub
 
