@@ -1214,8 +1214,6 @@ DidNext:
             mySet.Save()
         End Sub
         Public Function ListPrint_GetOrientation() As FarPoint.Win.Spread.PrintOrientation
-            Dim printInfo As FarPoint.Win.Spread.PrintInfo = New FarPoint.Win.Spread.PrintInfo
-            printInfo.Orientation = FarPoint.Win.Spread.PrintOrientation.Portrait
             If Me.OptPortrait.Checked Then
                 Return FarPoint.Win.Spread.PrintOrientation.Portrait
             Else
