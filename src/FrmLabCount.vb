@@ -938,8 +938,7 @@ Public Class FrmLabCount
 
         ' Select Case True takes the first checked option: 전체 gives 0, 원내 gives 2, 위탁 gives 1, the
         ' InOut codes LabCount expects.
-        Dim tmp As Boolean = True
-        Select Case tmp
+        Select Case True
             Case opt전체.Checked
                 InOut = "0"
             Case opt원내.Checked
@@ -1012,8 +1011,7 @@ Public Class FrmLabCount
             Gubun = "3"
         End If
 
-        Dim tmp As Boolean = True
-        Select Case tmp
+        Select Case True
             Case opt전체.Checked
                 InOut = "0"
             Case opt원내.Checked
