@@ -247,8 +247,6 @@ Partial Public Class FrmNewBesikCount
         Dim query As New ListQuery2()
         query.SortIndex = sprList.ActiveSheetIndex
 
-        Dim XX = Me.chk중복표시.Checked
-
         ' The active sheet is emptied before the controller fills it again.
         sprList.Sheets(query.SortIndex).RowCount = 0
 
