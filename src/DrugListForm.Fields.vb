@@ -41,20 +41,12 @@ Partial Public Class DrugListForm
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets methods of this class attach to a control's events with a Handles clause.
-    ''' Replacing a field's object at run time moves those handlers to the new object.
-    ''' </summary>
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PanelEx12 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents ControlContainerItem1 As DevComponents.DotNetBar.ControlContainerItem
     Friend WithEvents FlyoutSetting As DevComponents.DotNetBar.Controls.Flyout
-    ''' <summary>
-    ''' A ToolStripItem has a single owner, so an item can be in only one of the two context menus
-    ''' at a time.
-    ''' </summary>
     Friend WithEvents ctmsOrder As ContextMenuStrip
     Friend WithEvents 취소 As ToolStripMenuItem
     Friend WithEvents 취소반품 As ToolStripMenuItem
@@ -79,10 +71,6 @@ Partial Public Class DrugListForm
     Friend WithEvents cmdLogout As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents pnlBody As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
-    ''' <summary>
-    ''' Each SheetView is its own sheet. Rows placed on one of these two sheets do not appear on the
-    ''' other.
-    ''' </summary>
     Friend WithEvents sprList_대기 As FarPoint.Win.Spread.SheetView
     Friend WithEvents sprList_완료 As FarPoint.Win.Spread.SheetView
     Friend WithEvents stabiAll As DevComponents.DotNetBar.SuperTabItem
@@ -127,10 +115,6 @@ Partial Public Class DrugListForm
     Friend WithEvents btnHiraDur As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnViewer As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
-    ''' <summary>
-    ''' BarManager places its bars inside these four dock controls, one per form edge. A bar docked
-    ''' to an edge needs the matching dock control to remain on the form.
-    ''' </summary>
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
     Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
@@ -145,41 +129,15 @@ Partial Public Class DrugListForm
     Friend WithEvents btnJoje As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnMsg As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents btnOrder As DevExpress.XtraEditors.SimpleButton
-    ''' <summary>
-    ''' A WinForms Splitter resizes the control docked just before it on the same edge. Each
-    ''' splitter therefore depends on the docking z-order of its panel, and reordering docked
-    ''' controls can attach a splitter to a different panel.
-    ''' </summary>
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
-    ''' <summary>
-    ''' A NavigationFrame shows only its selected NavigationPage, so the main and batch pages are
-    ''' never visible together.
-    ''' </summary>
     Friend WithEvents navFrame As DevExpress.XtraBars.Navigation.NavigationFrame
 
-    ''' <summary>
-    ''' This key is also a fixed literal. Editing it separates the code from any values held under
-    ''' the present text.
-    ''' </summary>
     Private Const THREE_MONTHS_TO_DAYS_KEY = "약국_3개월기간변경"
-    ''' <summary>
-    ''' Public, so code outside this assembly can read and change it.
-    ''' </summary>
     Public LoadingHwnd As Integer
-    ''' <summary>
-    ''' Friend makes this visible to all code in the same assembly, not only to this form.
-    ''' </summary>
     Friend LogAuto As Integer
 
-    ''' <summary>
-    ''' Starts at 0 until assigned.
-    ''' </summary>
     Private CustomLineCnt As Integer
 
-    ''' <summary>
-    ''' Starts at 0 until assigned, so a 0 here cannot tell an unset code from a code whose value is
-    ''' 0.
-    ''' </summary>
     Private AdtCode As Integer
 
 End Class
