@@ -36,16 +36,8 @@ Partial Public Class FrmBloodBase
     Friend WithEvents UserResizeControl1 As UserResizeControl.UserResizeControl
     Friend WithEvents spnlTools As DevExpress.Utils.Layout.StackPanel
 
-    ''' <summary>
-    ''' Dim at class level declares a Private field. It starts as False for every new instance of
-    ''' the form.
-    ''' </summary>
     Dim BaseChk As Boolean = False
 
-    ''' <summary>
-    ''' No control field may be used before InitializeComponent returns, because until then every
-    ''' one of them is Nothing.
-    ''' </summary>
     Public Sub New()
 
         ' 이 호출은 디자이너에 필요합니다.
