@@ -52,16 +52,8 @@ Partial Public Class FrmBloodIn
     Friend WithEvents LabelX28 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelX34 As DevComponents.DotNetBar.LabelX
 
-    ''' <summary>
-    ''' Dim at class level makes BarCode Private to this form. It starts as Nothing, not an empty
-    ''' string.
-    ''' </summary>
     Dim BarCode As String
 
-    ''' <summary>
-    ''' InitializeComponent creates every control field declared above. Until it runs they are
-    ''' Nothing, so any setup that touches them must come after this call.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
