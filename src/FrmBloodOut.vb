@@ -14,22 +14,12 @@ Partial Public Class FrmBloodOut
 
     Friend WithEvents UserResizeControl1 As UserResizeControl.UserResizeControl
 
-    ''' <summary>
-    ''' Public, so code outside the form can set or read it; it starts as False.
-    ''' </summary>
     Public TestOk As Boolean
 
     Dim GKey As BoGdKey '그룹키 구조체
-    ''' <summary>
-    ''' Declared without bounds, so the array is Nothing until ReDim sizes it.
-    ''' </summary>
     Dim CalendarDays() As CalendarCell
     Dim BloodChk As Boolean = False
 
-    ''' <summary>
-    ''' InitializeComponent creates every control. Until it returns, the WithEvents fields are
-    ''' Nothing, so no code may use them before this call.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
