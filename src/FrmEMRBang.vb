@@ -57,27 +57,15 @@ Partial Public Class FrmEMRBang
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents Splitter8 As System.Windows.Forms.Splitter
 
-    ''' <summary>
-    ''' A field declared with Dim at class level is Private to this form. Fields declared Friend can
-    ''' be reached from anywhere in the assembly.
-    ''' </summary>
     Dim PendingText As String
     Dim _yearText As String
     Dim _dayText As String
     Dim _printTarget As Object
-    ''' <summary>
-    ''' These arrays stay Nothing until they are sized with ReDim or assigned. Indexing them before
-    ''' that throws.
-    ''' </summary>
     Dim Xpos() As Single
     Dim YPos() As Single
     Dim ppSize As Single
     Dim _printHeight As Single
     Dim _printWidth As Single
-    ''' <summary>
-    ''' Integer and Single fields start at 0 and Boolean fields start False. Any code that reads
-    ''' them before setting them sees those defaults.
-    ''' </summary>
     Dim inLine As Integer
     Dim outLine As Integer
     Dim labelfont As Integer
@@ -91,24 +79,14 @@ Partial Public Class FrmEMRBang
     Dim _endX As Integer
     Dim _endY As Integer
     Dim _akakChecked As Boolean
-    ''' <summary>
-    ''' BangChk and DprintChk start False every time a new instance of the form is created.
-    ''' </summary>
     Dim BangChk As Boolean
     Dim DprintChk As Boolean
     Friend LoadingHwnd As Integer
     Dim injuk As GallevelPrint
-    ''' <summary>
-    ''' NextCHk starts as Nothing, not an empty string. A VB comparison with "" treats the two as
-    ''' equal, but calling .Length or a String method on it throws.
-    ''' </summary>
     Dim NextCHk As String
     Friend ChartData As GdStruct
     Dim FormLoadChk As Boolean
     Dim FormLoad As Boolean
-    ''' <summary>
-    ''' LogAuto is Friend so that code outside this form can read or set it. It is 0 until assigned.
-    ''' </summary>
     Friend LogAuto As Integer
 
 End Class
