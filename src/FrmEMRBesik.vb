@@ -29,11 +29,6 @@ Imports miteNo.영양실.DacApi
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Handles clauses bind to these WithEvents fields by name, so renaming or removing a field
-    ''' breaks every handler that names it. This includes the Korean-named fields below, which are
-    ''' ordinary identifiers.
-    ''' </summary>
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
@@ -97,25 +92,14 @@ Imports miteNo.영양실.DacApi
     Friend WithEvents ExplorerBarGroupItem5 As DevComponents.DotNetBar.ExplorerBarGroupItem
     Friend WithEvents btn환자체크리스트 As DevComponents.DotNetBar.ButtonItem
 
-    ''' <summary>
-    ''' Assigning a new worker to this WithEvents field detaches any Handles-bound handlers from the
-    ''' old worker and attaches them to the new one, so it should be replaced by assignment rather
-    ''' than by keeping another reference.
-    ''' </summary>
     Private WithEvents bgworker As System.ComponentModel.BackgroundWorker
     Private newEAT As Boolean
-    ''' <summary>
-    ''' Friend rather than Private, so other types in the same assembly can read and set this value.
-    ''' </summary>
     Friend LogAuto As Integer
     Private Llchk As Boolean
     Private Ddchk As Boolean
     Private Kkchk As Boolean
     Private FormLoadChk As Boolean
     Private yForm As String
-    ''' <summary>
-    ''' Friend like LogAuto, so it can be reached from outside the form within the assembly.
-    ''' </summary>
     Friend LoadingHwnd As Integer
 
     Private LabelSetting As LabelPrintSetting
