@@ -89,17 +89,8 @@ Partial Public Class FrmEMRCapture
     Friend WithEvents btn화면저장 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btn화면초기화 As DevComponents.DotNetBar.ButtonItem
 
-    ''' <summary>
-    ''' Shared fields belong to the class, not to one form instance, so any open instance of this
-    ''' form reads and writes the same values. Closing the form and opening it again does not reset
-    ''' them.
-    ''' </summary>
     Friend Shared CSet As ModCapture.CapSet         'CapSet 환경설정
 
-    ''' <summary>
-    ''' These instance fields start at their default values each time a new form is created, so no
-    ''' recording state carries over from a form that was closed.
-    ''' </summary>
     Private AVIFile As String   '파일명
     Private AVIFileNO As Integer    '녹화시 파일번호
     Private onMovieSaving As Boolean
@@ -117,15 +108,8 @@ Partial Public Class FrmEMRCapture
     Private CapP As ModCapture.CapPrt
     Private EndoCompleteGubun As Boolean
     Friend Shared EXTNAME As String
-    ''' <summary>
-    ''' Unlike the shared records above, this value is kept per form instance.
-    ''' </summary>
     Friend cusrR As clsVarSetup.userRecord
     Private Const LAYOUT_KEY As String = "FrmEMRCaptureLayoutKey20240702"
-    ''' <summary>
-    ''' Its initializer runs once when the class is first used, not on every form open, so a value
-    ''' set by an earlier instance stays until it is assigned again.
-    ''' </summary>
     Friend Shared YYYY As String = ""
 
 End Class
