@@ -25,32 +25,13 @@ Partial Public Class FrmEMRJusa
     Friend WithEvents cmbDPrintWeibgu As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents cmbPPrintWeibgu As DevComponents.DotNetBar.Controls.ComboBoxEx
     Friend WithEvents stabiAdd As DevComponents.DotNetBar.SuperTabItem
-    ''' <summary>
-    ''' The unqualified GroupBox type resolves through an import of System.Windows.Forms. Importing
-    ''' another namespace that also defines GroupBox would make this declaration ambiguous.
-    ''' </summary>
     Friend WithEvents GroupBox11 As GroupBox
     Friend WithEvents btnPrintSave As DevComponents.DotNetBar.ButtonX
 
-    ''' <summary>
-    ''' This field is Public, so code outside the assembly can read and overwrite it. It starts at 0
-    ''' until assigned.
-    ''' </summary>
     Public LoadingHwnd As Int32
-    ''' <summary>
-    ''' Friend limits access to this assembly. The value starts at 0.
-    ''' </summary>
     Friend LogAuto As Integer
-    ''' <summary>
-    ''' A Const is fixed at build time and copied into each use. Changing the string changes what
-    ''' every use sees, and anything stored earlier under the old string will not match.
-    ''' </summary>
     Private Const LAYOUT_KEY As String = "FrmEMRJusaLayoutKey20240702"
 
-    ''' <summary>
-    ''' This string starts as Nothing. Calling an instance method such as Length or Trim on it
-    ''' throws NullReferenceException until it is assigned.
-    ''' </summary>
     Private chStr As String
 
 End Class
