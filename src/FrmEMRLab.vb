@@ -23,18 +23,9 @@ Partial Public Class FrmEMRLab
     Friend WithEvents 환자바코드출력 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Splitter8 As System.Windows.Forms.Splitter
 
-    ''' <summary>
-    ''' ValueChange and loadChk start False, and barCode starts as Nothing rather than an empty
-    ''' string. The VB = operator treats Nothing and "" as equal, but calling a member such as
-    ''' Length on Nothing throws.
-    ''' </summary>
     Private ValueChange As Boolean
     Private gKey As modEMRLab.GdKey
     Private barCode As String
-    ''' <summary>
-    ''' This starts at 0 until assigned. Because it is Friend, other classes in the same assembly
-    ''' can set it.
-    ''' </summary>
     Friend LoadingHwnd As Integer
     Friend LogAuto As Integer
 
