@@ -53,27 +53,12 @@ Partial Public Class FrmEMRWardPrint
     Friend WithEvents chkDrug2 As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents chkHyangjung2 As DevComponents.DotNetBar.Controls.CheckBoxX
 
-    ''' <summary>
-    ''' This has no initializer, so it holds only the default value of its type until some caller
-    ''' inside the assembly sets it.
-    ''' </summary>
     Friend wUsrR As cspVarSetup.clsVarSetup.userRecord
-    ''' <summary>
-    ''' This starts as False, the Visual Basic default for Boolean.
-    ''' </summary>
     Dim FormLoadchk As Boolean
-    ''' <summary>
-    ''' This starts as Nothing and has no initializer, so any read before the first assignment must
-    ''' check for Nothing.
-    ''' </summary>
     Private ListGdData As List(Of gdRecord)
 #Region "변수 선언 및 외부 참조"
     '20240410 Log 자동생성 추가
     Friend LogAuto As Int32
-    ''' <summary>
-    ''' This is Friend so other types in the assembly can set it before the form is used. Until then
-    ''' it is False, LogAuto is 0 and EMRSignAuto is Nothing.
-    ''' </summary>
     Friend Were As Boolean
     '20240528 
     Friend EMRSignAuto As String
