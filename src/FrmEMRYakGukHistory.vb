@@ -48,8 +48,7 @@ Partial Class FrmEMRYakGukHistory
     Friend WithEvents chkDCsearch As DevComponents.DotNetBar.Controls.CheckBoxX
     ''' <summary>
     ''' Context menu for the cancel, return, discard, record delete, reprint, stock send and row
-    ''' selection items. Each item is declared WithEvents so its Click handlers attach through
-    ''' Handles clauses.
+    ''' selection items.
     ''' </summary>
     Friend WithEvents ctmsCancel As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 취소 As System.Windows.Forms.ToolStripMenuItem
@@ -104,9 +103,6 @@ Partial Class FrmEMRYakGukHistory
     Friend WithEvents sprJoje_Sheet2 As FarPoint.Win.Spread.SheetView
     Friend WithEvents pnlSetting As System.Windows.Forms.Panel
     Friend WithEvents TxtChartH1 As cspControls.txtChartH
-    ''' <summary>
-    ''' These two are RadioButtons, so when they share a parent, checking one clears the other.
-    ''' </summary>
     Friend WithEvents opt진료일기준 As System.Windows.Forms.RadioButton
     Friend WithEvents opt조제일기준 As System.Windows.Forms.RadioButton
     Friend WithEvents chk향정 As DevComponents.DotNetBar.Controls.CheckBoxX
@@ -133,18 +129,10 @@ Partial Class FrmEMRYakGukHistory
     Friend WithEvents lb반품 As System.Windows.Forms.Label
     Friend WithEvents lb증량 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' This field is Friend, so other code in the assembly can read or set it. Unlike the controls
-    ''' above it is not WithEvents, so no Handles clause can attach to its events.
-    ''' </summary>
     Friend YakgukForm As DrugListForm
 
     Dim isProcessing As Boolean
 
     Dim _selectInfo As SelectInfo
-    ''' <summary>
-    ''' This stays Nothing until assigned. A CancellationTokenSource cannot be reset once cancelled,
-    ''' so each cancellable run needs a new instance.
-    ''' </summary>
     Dim cts As Threading.CancellationTokenSource
 End Class
