@@ -29,10 +29,6 @@ Partial Class FrmFoodmanagement
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Declared WithEvents, so Handles clauses bind to whatever instance is in the field; assigning
-    ''' a new instance moves those handlers to it and unhooks the old one.
-    ''' </summary>
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
