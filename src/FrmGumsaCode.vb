@@ -33,29 +33,16 @@ Partial Public Class FrmGumsaCode
     Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
     Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
     ''' <summary>
-    ''' This context menu has to exist before any control that uses it is wired up. The designer
+    ''' The designer
     ''' creates it and its 선택추가 item inside InitializeComponent.
     ''' </summary>
     Friend WithEvents CMSTAT As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 선택추가 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmbTATKind As DevExpressLib.ComboBoxEditL.ComboBoxEditL
 
-    ''' <summary>
-    ''' A class-level Dim is Private. The explicit False only repeats the Boolean default, so the
-    ''' field reads False until code sets it.
-    ''' </summary>
     Dim FormLoadChk As Boolean = False
-    ''' <summary>
-    ''' This list is Nothing until something assigns it. Enumerating it or reading Count before then
-    ''' throws, so callers must check for Nothing first.
-    ''' </summary>
     Private _kgsList As List(Of cspModels.Cs2002.Kgs)
 
-    ''' <summary>
-    ''' InitializeComponent must be the first call in the constructor. Every WithEvents control
-    ''' below is Nothing until it runs, so any code placed before it that touches a control fails
-    ''' with a null reference.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
