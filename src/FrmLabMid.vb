@@ -53,10 +53,6 @@ Partial Public Class FrmLabMid
 
     Private Chk As Boolean = False
 
-    ''' <summary>
-    ''' InitializeComponent must run first. Every WithEvents field below is Nothing until it creates
-    ''' and assigns the controls, and handlers declared with Handles attach only at that assignment.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
