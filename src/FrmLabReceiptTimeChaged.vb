@@ -31,10 +31,6 @@ Partial Public Class FrmLabReceiptTimeChaged
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses elsewhere in this partial class attach to these controls.
-    ''' Assigning a new instance to one of these fields moves its handlers to that instance.
-    ''' </summary>
     Friend WithEvents cmdStart As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
@@ -82,9 +78,6 @@ Partial Public Class FrmLabReceiptTimeChaged
     Friend WithEvents chkReTime As DevComponents.DotNetBar.Controls.CheckBoxX
     Friend WithEvents chkReYmd As DevComponents.DotNetBar.Controls.CheckBoxX
 
-    ''' <summary>
-    ''' Starts as False, the Boolean default, for each new form instance.
-    ''' </summary>
     Private _isLoaded As Boolean
 
 End Class
