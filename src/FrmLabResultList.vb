@@ -9,10 +9,6 @@ Imports System.Net.Http
 Partial Public Class FrmLabResultList
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    ''' <summary>
-    ''' InitializeComponent must run before any control field is touched, because every WithEvents
-    ''' field below stays Nothing until it assigns them.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -36,10 +32,6 @@ Partial Public Class FrmLabResultList
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to these controls. Assigning a new instance to a field
-    ''' moves its handlers to the new control.
-    ''' </summary>
     Friend WithEvents cmdStart As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
@@ -79,9 +71,5 @@ Partial Public Class FrmLabResultList
     Friend WithEvents sprResult_Sheet3 As FarPoint.Win.Spread.SheetView
     Friend WithEvents chkUnFolder As DevComponents.DotNetBar.Controls.CheckBoxX
 
-    ''' <summary>
-    ''' Initialized at declaration, so the list is empty rather than Nothing before any results are
-    ''' loaded.
-    ''' </summary>
     Private _resultInfo As New List(Of ResultInfoModel)
 End Class
