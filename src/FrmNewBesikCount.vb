@@ -9,10 +9,6 @@ Partial Public Class FrmNewBesikCount
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Controls are declared WithEvents so handlers can bind through Handles clauses. Assigning a
-    ''' new instance to one of these fields moves those handlers onto the new control.
-    ''' </summary>
     Friend WithEvents cmdExcel As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdStart As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdPrint As DevComponents.DotNetBar.ButtonX
@@ -46,7 +42,7 @@ Partial Public Class FrmNewBesikCount
     Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
     ''' <summary>
-    ''' Each SheetView is a separate object from the FpSpread that shows it. These fields are the
+    ''' These fields are the
     ''' sheet tabs of sprList, and the ones below are the tabs of sprListCount.
     ''' </summary>
     Friend WithEvents sprList_일자별 As FarPoint.Win.Spread.SheetView
