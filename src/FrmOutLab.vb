@@ -63,10 +63,6 @@ Partial Public Class FrmOutLab
 
     Private _uSite As String = ""
 
-    ''' <summary>
-    ''' InitializeComponent creates every WithEvents control, so they stay Nothing until it runs,
-    ''' and any setup that touches them must come after this call.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
