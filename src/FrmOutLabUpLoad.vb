@@ -12,11 +12,6 @@ Imports VideoGrabberNET4
 Partial Public Class FrmOutLabUpLoad
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to these controls. Assigning a new control to one of
-    ''' these fields moves its handlers to that control, so replace a control through its field
-    ''' rather than beside it.
-    ''' </summary>
     Friend WithEvents lblInfo As DevComponents.DotNetBar.LabelX
     Friend WithEvents Bar As DevComponents.DotNetBar.Controls.ProgressBarX
     Friend WithEvents dtpEymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
@@ -52,10 +47,6 @@ Partial Public Class FrmOutLabUpLoad
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents sTabOutLab As DevComponents.DotNetBar.SuperTabControl
     Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
-    ''' <summary>
-    ''' sprSCL and sprOutLab are separate grids, each with its own sheet field. Code that means one
-    ''' grid must not use the other's sheet.
-    ''' </summary>
     Friend WithEvents sprSCL As FarPoint.Win.Spread.FpSpread
     Friend WithEvents sprSCL_Sheet1 As FarPoint.Win.Spread.SheetView
     Friend WithEvents sprOutLab As FarPoint.Win.Spread.FpSpread
