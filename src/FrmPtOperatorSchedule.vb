@@ -26,10 +26,6 @@ Partial Public Class FrmPtOperatorSchedule
     Dim FormLoadChk As Boolean = False
     Public ptOPERATOR As String
 
-    ''' <summary>
-    ''' InitializeComponent must run first, since every WithEvents field above stays Nothing until
-    ''' it does.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
