@@ -39,13 +39,7 @@ Partial Public Class FrmPtOrderList
     Friend WithEvents btnBatchCancel As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents txtJujung As DevComponents.DotNetBar.Controls.RichTextBoxEx
 
-    ''' <summary>
-    ''' This field is Public, so code outside the form can set it as well as read it.
-    ''' </summary>
     Public JinchalShow As Boolean '진찰 보여주기 flag
     Dim _currentInstrOrder As modEMRGallevel.InstrOrderRecord
-    ''' <summary>
-    ''' Like any Boolean field, this starts as False until something assigns it.
-    ''' </summary>
     Dim FormLoadChk As Boolean
 End Class
