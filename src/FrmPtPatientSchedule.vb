@@ -21,9 +21,6 @@ Partial Public Class FrmPtPatientSchedule
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets event handlers attach to these controls through Handles clauses.
-    ''' </summary>
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
     Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
     Friend WithEvents cmdPrinter As DevComponents.DotNetBar.ButtonX
