@@ -10,10 +10,6 @@ Partial Public Class FrmPtProgress
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses bind to these controls. Reassigning a field detaches those
-    ''' handlers from the old instance and attaches them to the new one.
-    ''' </summary>
     Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
     Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
     Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
@@ -53,10 +49,6 @@ Partial Public Class FrmPtProgress
 
     Private _globalData As GdStruct
 
-    ''' <summary>
-    ''' InitializeComponent must run first. Until it assigns them, every WithEvents control field is
-    ''' Nothing and any Handles bindings on it are not attached.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
