@@ -60,9 +60,6 @@ Partial Public Class FrmPtScheduleList
     Friend WithEvents ctmsList As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 환자기록보기ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    ''' <summary>
-    ''' Fields declared with Dim at class level are Private to this form.
-    ''' </summary>
     Dim ScheduleData As GdStruct
 
     Dim _progressRecord As modEMRGallevel.PtProgressRecord
