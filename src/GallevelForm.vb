@@ -45,10 +45,6 @@ Partial Public Class GallevelForm
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents btnSprYs As DevComponents.DotNetBar.ButtonItem
-    ''' <summary>
-    ''' Identifiers in non-Latin script are legal in Visual Basic, and handlers must name them with
-    ''' exactly this spelling.
-    ''' </summary>
     Friend WithEvents 추가 As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents Bar1 As DevComponents.DotNetBar.Controls.ProgressBarX
     Friend WithEvents Bar As DevComponents.DotNetBar.Controls.ProgressBarX
@@ -62,9 +58,6 @@ Partial Public Class GallevelForm
     Friend WithEvents pBar As DevComponents.DotNetBar.Controls.ProgressBarX
     Friend WithEvents txtMyung As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents txtCode As DevComponents.DotNetBar.Controls.TextBoxX
-    ''' <summary>
-    ''' Each extra SheetView field is Nothing until assigned, just like Sheet1.
-    ''' </summary>
     Friend WithEvents sprList_Sheet2 As FarPoint.Win.Spread.SheetView
     Friend WithEvents sprList_Sheet3 As FarPoint.Win.Spread.SheetView
     Friend WithEvents sprList_Sheet4 As FarPoint.Win.Spread.SheetView
@@ -76,23 +69,12 @@ Partial Public Class GallevelForm
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 
-    ''' <summary>
-    ''' Dim at class level makes these fields Private. Until assigned, TblName is Nothing,
-    ''' DoEventsIndex is 0, and SearchCancel and FormLoadChk are False.
-    ''' </summary>
     Dim TblName As String
     Dim DoEventsIndex As Integer
     Dim SearchCancel As Boolean
 
 
-    ''' <summary>
-    ''' Friend exposes these fields to any code in the same assembly, not only to this form.
-    ''' </summary>
     Friend Grid As GdStruct
     Friend CurrentUser As cspVarSetup.clsVarSetup.userRecord
-    ''' <summary>
-    ''' A Const is fixed at compile time, so any change to this text makes it a different key to
-    ''' whatever looks it up.
-    ''' </summary>
     Private Const LAYOUT_KEY As String = "frmGallevelGaeLayoutKey20240702"
 End Class
