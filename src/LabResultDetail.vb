@@ -269,10 +269,6 @@ Public Class PatientRequest
     <DataMember(Name:="hospitalCode")>
     Public Property HospitalCode As String = ""
 
-    ''' <summary>
-    ''' This has no initializer, so it stays Nothing until it is assigned, and it is then
-    ''' serialized as null.
-    ''' </summary>
     <DataMember(Name:="patientInfos")>
     Public Property PatientInfos As List(Of PatientInfo)
 End Class
