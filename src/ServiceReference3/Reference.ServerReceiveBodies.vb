@@ -1,8 +1,7 @@
 Namespace ServiceReference3
     
     ''' <summary>
-    ''' Body of the request for orders the server has received. The DataContract namespace has to
-    ''' match the service's, or the service will not match these members and they arrive unset.
+    ''' Body of the request for orders the server has received.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
@@ -11,17 +10,9 @@ Namespace ServiceReference3
     Public Class SRequestServerReceiveRequestBody
         Inherits Object
         
-        ''' <summary>
-        ''' EmitDefaultValue false means a Nothing member is left out of the message, so the service
-        ''' sees it as absent. An empty string is not the default value, so it is still sent.
-        ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
         Public sCid As String
         
-        ''' <summary>
-        ''' Order fixes the element sequence on the wire. Renumbering or inserting a member changes
-        ''' the message the service has to accept.
-        ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=1)>  _
         Public date1 As String
         
