@@ -14,10 +14,6 @@ Namespace ServiceReference4
      System.Runtime.Serialization.DataContractAttribute(Namespace:="http://tempuri.org/")>  _
     Public Class SRequestServerReceiveRequestBody
         
-        ''' <summary>
-        ''' With EmitDefaultValue false, a Nothing string is left out of the message instead of
-        ''' being sent as nil. An empty string is still sent.
-        ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=0)>  _
         Public sCid As String
         
@@ -30,10 +26,6 @@ Namespace ServiceReference4
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=false, Order:=3)>  _
         Public status As String
         
-        ''' <summary>
-        ''' An instance made with this constructor sends no members until its fields are set,
-        ''' because every field starts as Nothing.
-        ''' </summary>
         Public Sub New()
             MyBase.New
         End Sub
@@ -58,7 +50,7 @@ Namespace ServiceReference4
     Public Class SRequestServerReceiveHospitalRequestBody
 
         ''' <summary>
-        ''' Order sets the element sequence on the wire. Here sHosNum takes slot 1, so date1, date2
+        ''' Here sHosNum takes slot 1, so date1, date2
         ''' and status move to 2, 3 and 4 compared with the other bodies.
         ''' </summary>
         <System.Runtime.Serialization.DataMemberAttribute(EmitDefaultValue:=False, Order:=0)> _
