@@ -82,19 +82,11 @@ Partial Public Class frmGallevelResult
     ''' </summary>
     Private Const LAYOUT_KEY As String = "JinwonResultLayoutKey20230504"
 
-    ''' <summary>
-    ''' Because this is typed as Object and Option Strict is Off, member calls on it are late-bound.
-    ''' A misspelled or missing member shows up only at run time, not at compile time.
-    ''' </summary>
     Public Public_Main As Object
 
 
     'global_mod 변수 사용 불가로 여기(Class)에 선언
     Public mUsrR As cspVarSetup.clsVarSetup.userRecord
-    ''' <summary>
-    ''' These are Friend rather than Private so that other types in the same assembly can fill them
-    ''' before the form is used.
-    ''' </summary>
     Friend ExamInfo As cspCalculateStructure.clsCalculateStructure.jrRecord
     Friend Patient As cspCalculateStructure.clsCalculateStructure.wjtRecord
     '--------------------------------------------------------------------
