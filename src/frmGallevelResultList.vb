@@ -29,10 +29,6 @@ Partial Public Class frmGallevelResultList
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets handlers attach to these controls through Handles clauses. Assigning a
-    ''' different control to one of these fields moves those handlers to the new control.
-    ''' </summary>
     Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
     Friend WithEvents lab_Chart As DevComponents.DotNetBar.LabelX
@@ -67,10 +63,6 @@ Partial Public Class frmGallevelResultList
     Friend WithEvents TxtChartH1 As cspControls.txtChartH
     Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
 
-    ''' <summary>
-    ''' Friend fields like this can be set by other code in the same assembly before the form is
-    ''' shown.
-    ''' </summary>
     Friend InOutDivision As String
 
     Friend mUsrR As cspVarSetup.clsVarSetup.userRecord
