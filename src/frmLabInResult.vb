@@ -22,11 +22,6 @@ Partial Public Class frmLabInResult
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Each WithEvents field keeps its Handles-clause handlers. Assigning a new control to it moves
-    ''' those handlers from the old object to the new one, and setting it to Nothing leaves the
-    ''' events unhandled.
-    ''' </summary>
     Friend WithEvents pnlTop As DevComponents.DotNetBar.PanelEx
     Friend WithEvents cmdExit As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnSave As DevComponents.DotNetBar.ButtonX
@@ -93,16 +88,9 @@ Partial Public Class frmLabInResult
     Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
 
-    ''' <summary>
-    ''' These strings stay Nothing, not empty, until they are assigned. Comparing one with "" in
-    ''' Visual Basic still treats Nothing as empty, but calling a string method on it throws.
-    ''' </summary>
     Friend Oper, LabMid, LabMidMyung As String
     Friend gKey As modEMRLab.GdKey
 
-    ''' <summary>
-    ''' It starts at 0 until it is assigned.
-    ''' </summary>
     Dim BS200EMessageID As Integer
     '할당된 Equip 저장
     Friend Eqs As Equips
