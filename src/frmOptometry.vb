@@ -58,21 +58,10 @@ Partial Public Class frmOptometry
     Friend WithEvents sprP_외래환자분류 As FarPoint.Win.Spread.SheetView
     Friend WithEvents tabi외래환자분류 As DevComponents.DotNetBar.TabItem
 
-    ''' <summary>
-    ''' Shared, so every frmOptometry instance reads and writes this one reference, and the last
-    ''' assignment replaces whichever form it held before. It is Nothing until something assigns it.
-    ''' </summary>
     Public Shared Current As frmOptometry
-    ''' <summary>
-    ''' A Public field, so code outside the form can read or replace the model at any time. It is
-    ''' Nothing until assigned.
-    ''' </summary>
     Public OptometryData As cspModCommon.OptometryModel
     Private smNet As cspModCommon.ZalriLixNetworks
     Private _userRecord As cspVarSetup.clsVarSetup.userRecord
-    ''' <summary>
-    ''' Boolean fields start as False, so LoadChk and isEyeExamCall read False until code sets them.
-    ''' </summary>
     Private LoadChk As Boolean
     Private _currentOrder As frmOptometry.Order
     Private isEyeExamCall As Boolean
