@@ -21,15 +21,8 @@ Partial Public Class frmSocialWork
     Friend WithEvents pnlLbody As Panel
     Friend WithEvents Splitter5 As Splitter
 
-    ''' <summary>
-    ''' Dim at class level declares Private fields, visible only inside this class.
-    ''' </summary>
     Dim _currentOrder As Order '오더리스트 인스턴스
     Dim mySet As Setting
-    ''' <summary>
-    ''' Friend fields can be read and written by any code in the same assembly, not only by this
-    ''' form, so their values may be set from outside before or after the form loads.
-    ''' </summary>
     Friend _currentUser As cspVarSetup.clsVarSetup.userRecord '사용자정보
     Friend CertR As cspVarSetup.clsVarSetup.EMRCertRecord '인증정보
     Friend EMRSignAuto As String
