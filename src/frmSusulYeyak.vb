@@ -79,23 +79,11 @@ Partial Public Class frmSusulYeyak
     Friend WithEvents txtAsst1 As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents btnReserveList As DevComponents.DotNetBar.ButtonX
 
-    ''' <summary>
-    ''' These Friend fields sit outside the designer's control list, so any code in the same
-    ''' assembly can read or set them, not just this form.
-    ''' </summary>
     Friend CertR As cspVarSetup.clsVarSetup.EMRCertRecord
 
-    ''' <summary>
-    ''' Private fields are reachable from every partial file of this class, but from nothing outside
-    ''' it.
-    ''' </summary>
     Private _userRecord As cspVarSetup.clsVarSetup.userRecord
     Friend EMRSIGNAUTO As String
     Friend Jinchal As String
-    ''' <summary>
-    ''' Whether this record is a structure or a class decides whether this field can be Nothing
-    ''' before it is assigned.
-    ''' </summary>
     Private _injukRecord As modSusul.InjukRecord
 
 End Class
