@@ -68,17 +68,9 @@ Partial Public Class frmhEMRGumsa
     Friend WithEvents Panel4 As Panel
     Friend WithEvents TableLayoutPanel1 As TableLayoutPanel
 
-    ''' <summary>
-    ''' Dim at class level makes these Private to this form. FormLoadChk starts as False and NextCHk
-    ''' as Nothing until code assigns them.
-    ''' </summary>
     Dim FormLoadChk As Boolean
     Dim NextCHk As String
 
-    ''' <summary>
-    ''' These are Friend, so any code in the same assembly can read or assign them, not only this
-    ''' form. Until assigned, ReturnResult is Nothing and LoadingHwnd and LogAuto are 0.
-    ''' </summary>
     Friend GdInfo As GdStruct
     Friend ReturnResult As String
     Friend LoadingHwnd As Integer
