@@ -85,39 +85,20 @@ Partial Public Class frmhEMRMulri
     ''' </summary>
     Dim GijunCode As String
 
-    ''' <summary>
-    ''' These strings start as Nothing until assigned, so calling a String method on one before then
-    ''' throws rather than returning a result.
-    ''' </summary>
     Dim UserMyung As String
     Dim UserBuseo As String
     Dim Jakup As String
     Dim NextCHk As String
 
-    ''' <summary>
-    ''' Stays Nothing until an instance is assigned, so no member may be called on it before that.
-    ''' </summary>
     Private injuk As GallevelPrint
 
     '내부스프레드에서 가져온 스트럭쳐값이들어있다
     Friend CurrentRecord As GdStruct
 
 
-    ''' <summary>
-    ''' Friend makes this readable and writable from any code in the assembly, not only this form,
-    ''' so its value can change outside this class. It starts at 0 until something assigns it.
-    ''' </summary>
     Friend LoadingHwnd As Integer
-    ''' <summary>
-    ''' The array stays Nothing until one is assigned, so indexing it or reading its Length before
-    ''' then throws a NullReferenceException.
-    ''' </summary>
     Private Neyong() As NeyongPrint
 
-    ''' <summary>
-    ''' Also Friend and starting at 0, so other code in the assembly may set it before or after this
-    ''' form reads it.
-    ''' </summary>
     Friend LogAuto As Integer
 
 #End Region
