@@ -43,33 +43,14 @@ Partial Public Class frmhEMRTangJe
     Friend WithEvents sprCheopSibeom As FarPoint.Win.Spread.FpSpread
     Friend WithEvents sprCheopSibeom_Sheet1 As FarPoint.Win.Spread.SheetView
 
-    ''' <summary>
-    ''' The array has no bounds here, so it is Nothing until it is ReDim'd or assigned. Code that
-    ''' reads it must check for Nothing before using Length or an index. Being Public, it can be
-    ''' replaced from outside the form.
-    ''' </summary>
     Public Dinjuk() As DGallevelPrint
-    ''' <summary>
-    ''' Class-level Dim is Private and starts as False.
-    ''' </summary>
     Dim FormLoadChk As Boolean
-    ''' <summary>
-    ''' Starts as Nothing, not an empty string. VB's = operator treats Nothing and "" as equal, but
-    ''' String methods called on Nothing throw.
-    ''' </summary>
     Dim NextCHk As String
     Dim injuk As GallevelPrint
 
-    ''' <summary>
-    ''' Neyong and SuNeyong have the same element type but are separate arrays. Both are Nothing
-    ''' until sized, and a ReDim without Preserve clears the existing elements.
-    ''' </summary>
     Dim Neyong() As NeyongPrint
     Dim SuNeyong() As NeyongPrint
     Friend GdState As GdStruct
-    ''' <summary>
-    ''' Both Int32 fields start at 0, so 0 cannot be told apart from a field that was never set.
-    ''' </summary>
     Friend LoadingHwnd As Int32
     Friend LogAuto As Int32
 
