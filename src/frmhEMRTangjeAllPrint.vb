@@ -9,10 +9,6 @@ Partial Public Class frmhEMRTangjeAllPrint
     'Windows Form 디자이너에 필요합니다.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Assigning a WithEvents field attaches its Handles event handlers, and reassigning it moves
-    ''' them to the new object.
-    ''' </summary>
     Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
     Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
@@ -60,10 +56,6 @@ Partial Public Class frmhEMRTangjeAllPrint
     Friend WithEvents ctms As ContextMenuStrip
     Friend WithEvents 탕약정보확인 As ToolStripMenuItem
 
-    ''' <summary>
-    ''' Each form instance gets its own PrintOptionRecord when it is created, so the field is never
-    ''' Nothing before the constructor body runs.
-    ''' </summary>
     Friend PrintOptions As PrintOptionRecord = New PrintOptionRecord
     Friend inWeibGu As String
     Dim _apTable As String
@@ -71,10 +63,6 @@ Partial Public Class frmhEMRTangjeAllPrint
     Dim PrinterName As String
     Dim FormLoadChk As Boolean = False
 
-    ''' <summary>
-    ''' InitializeComponent must run before any other code here, because every WithEvents control
-    ''' field is Nothing until it assigns them.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
