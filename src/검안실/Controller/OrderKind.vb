@@ -1,6 +1,6 @@
 Namespace 검안실.Controller
 ''' <summary>
-''' Friend keeps this enum inside its assembly; 묶음 is 1, and any other number cast to OrderKind
+''' 묶음 is 1, and any other number cast to OrderKind
 ''' names no member.
 ''' </summary>
 Friend Enum OrderKind As Integer
