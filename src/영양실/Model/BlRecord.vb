@@ -1,8 +1,4 @@
 Namespace 영양실.Model
-''' <summary>
-''' A Structure is copied on assignment and when passed ByVal, so changing a field of an element
-''' read from a List or passed ByVal changes only the copy, and the stored element stays as it was.
-''' </summary>
 Public Structure blRecord
     Dim Chk As String
     Dim Gubun As String
@@ -16,10 +12,6 @@ Public Structure blRecord
     Dim Changed As String
     Dim prevChange As String
     Dim prevChk As String
-    ''' <summary>
-    ''' Auto is the only numeric field and defaults to 0; every String field defaults to Nothing
-    ''' until assigned.
-    ''' </summary>
     Dim Auto As Integer
     Dim Ymd As String
     Dim Saup As String
