@@ -33,8 +33,7 @@ Partial Public Class FrmGumsaCode
     Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
     Friend WithEvents LabelX18 As DevComponents.DotNetBar.LabelX
     ''' <summary>
-    ''' The designer
-    ''' creates it and its 선택추가 item inside InitializeComponent.
+    ''' The designer creates it and its 선택추가 item inside InitializeComponent.
     ''' </summary>
     Friend WithEvents CMSTAT As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 선택추가 As System.Windows.Forms.ToolStripMenuItem

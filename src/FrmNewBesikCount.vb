@@ -42,8 +42,7 @@ Partial Public Class FrmNewBesikCount
     Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
     Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
     ''' <summary>
-    ''' These fields are the
-    ''' sheet tabs of sprList, and the ones below are the tabs of sprListCount.
+    ''' These fields are the sheet tabs of sprList, and the ones below are the tabs of sprListCount.
     ''' </summary>
     Friend WithEvents sprList_일자별 As FarPoint.Win.Spread.SheetView
     Friend WithEvents sprList_차트별 As FarPoint.Win.Spread.SheetView
