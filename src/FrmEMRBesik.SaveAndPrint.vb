@@ -627,8 +627,8 @@ Partial Public Class FrmEMRBesik
     Private Sub btnDemon_Click(sender As Object, e As EventArgs) Handles btnDemon.Click
         ' The helper class is loaded from cspBojo.dll at runtime and called late-bound, so
         ' clickmessageShow is resolved only when the button is pressed.
-        Dim bojo As Object = DllReflection("cspBojo.dll", "clsBojo")
-        bojo.clickmessageShow(True, eUsrR.ID)
+        Dim frmBojo As Object = DllReflection("cspBojo.dll", "clsBojo")
+        frmBojo.clickmessageShow(True, eUsrR.ID)
     End Sub
 
     Private Sub btnFoodManagement_Click(sender As Object, e As EventArgs) Handles btnFoodManagement.Click

@@ -184,8 +184,8 @@ Partial Public Class FrmEMRLab
     Private Sub btnDemon_Click(sender As Object, e As EventArgs) Handles btnDemon.Click
 
         SlidePanel1.IsOpen = False
-        Dim bojo = DllReflection("cspBojo.dll", "clsBojo")
-        CallByName(bojo, "clickmessageShow", CallType.Method, True, LUsrR.ID)
+        Dim OBJECT_TEST = DllReflection("cspBojo.dll", "clsBojo")
+        CallByName(OBJECT_TEST, "clickmessageShow", CallType.Method, True, LUsrR.ID)
     End Sub
     Private Sub btnEquipMent_Click(sender As Object, e As EventArgs) Handles btnEquipMent.Click
 

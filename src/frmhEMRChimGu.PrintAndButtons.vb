@@ -555,7 +555,7 @@ Partial Public Class frmhEMRChimGu
     Private Sub btnMsg_Click(sender As Object, e As EventArgs) Handles btnMsg.Click
         ' cspBojo.dll is loaded by reflection and called late-bound, so a missing member only
         ' fails at run time.
-        With modCommon.DllReflection("cspBojo.dll", "clsBojo")
+        With DirectCast(modCommon.DllReflection("cspBojo.dll", "clsBojo"), Object)
             .clickmessageShow(True, CurrentUser.ID)
         End With
 
