@@ -113,32 +113,38 @@ Partial Public Class FrmNewBesikCount
                     If Trim(fsR.Yuhyung) = "05" Then GoTo NextRecord
                 End If
 
-                ' Meal index 1 to 4 selects the b, l, d or k columns. bN picks the bgubun column
-                ' over the gubun column.
+                ' Meal index 1 to 4 selects the b, l, d or k columns and is the meal slot fs_bld. bN
+                ' picks the guardian columns (bgubun, bname) over the patient's (gubun, name).
                 Dim foodSearch = Sub(s As Integer, bN As Boolean)
                                      If bN Then
                                          Select Case s
                                              Case 1
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_b_bgubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_b_bgubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_b_bname") & ""))
                                              Case 2
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_l_bgubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_l_bgubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_l_bname") & ""))
                                              Case 3
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_d_bgubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_d_bgubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_d_bname") & ""))
                                              Case 4
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_k_bgubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_k_bgubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_k_bname") & ""))
                                          End Select
                                      Else
                                          Select Case s
                                              Case 1
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_b_gubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_b_gubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_b_name") & ""))
                                              Case 2
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_l_gubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_l_gubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_l_name") & ""))
                                              Case 3
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_d_gubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_d_gubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_d_name") & ""))
                                              Case 4
-                                                 fsR.bName = Trim(CStr(dRow.Item("bl_k_gubun") & ""))
+                                                 fsR.Gubun = Trim(CStr(dRow.Item("bl_k_gubun") & "")) : fsR.bName = Trim(CStr(dRow.Item("bl_k_name") & ""))
                                          End Select
                                      End If
+                                     ' The served flag is the meal's own; the first two digits of the code are
+                                     ' the diet kind (01 to 08) that the 식이구분별 sheet counts.
+                                     fsR.BLD = CStr(s)
+                                     fsR.Chk = Trim(CStr(dRow.Item(CStr(Choose(s, "bl_b_chk", "bl_l_chk", "bl_d_chk", "bl_k_chk"))) & ""))
+                                     fsR.boho = If(bN, "1", "0")
+                                     fsR.lGubun = Strings.Left(fsR.Gubun, 2)
                                  End Sub
 
                 ' A cancel value of "1" drops both entries for that meal.

@@ -169,6 +169,37 @@ Public Class CareJobs
             Exec("DELETE FROM doctor WHERE doctor_code = @p0", a)
         End Try
     End Sub
+    ' Besik's 배식집계 on the new meal layout (Setup202 'Y', besiklist): a patient's day with the same diet at breakfast
+    ' (served) and lunch (not served) is counted on 식이별집계 under the diet's name, once per meal.
+    <Fact>
+    Public Sub BesikNewCountCountsEachMealOfADay()
+        Dim a = NewChart(), diet = "시험식" & Right(a, 4)
+        Exec("INSERT INTO besiklist (bl_saup, bl_ymd, bl_chart, bl_suname, bl_sex, bl_nai, bl_bscode, bl_b_gubun, bl_b_name, bl_b_chk, bl_l_gubun, bl_l_name, bl_l_chk) " &
+             "VALUES ('01', @p0, @p1, '영양시험', 'M', '70', '301000101', '0101', @p2, '1', '0101', @p2, '0')", Today, a, diet)
+        Exec("INSERT INTO ich (ch_chart, ch_yuhyung, ch_ibymd, ch_startymd, ch_endymd, ch_jabo) VALUES (@p0, '04', @p1, @p1, '', '0')", a, Today)
+        Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_myung) VALUES (@p0, '01', '시험의사')", a)
+        Dim setup = (WSREC.Setup202, WSREC.Setup203)
+        WSREC.Setup202 = "Y" : WSREC.Setup203 = "20200101"
+        Try
+            Dim counted As String = ""
+            OnScreen(Sub()
+                         Plugin().Besik(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Click(Open("FrmEMRBesik"), "btnNewCount")
+                         Dim frm = Open("FrmNewBesikCount")
+                         Dim spr = Part(Of FpSpread)(frm, "sprListCount")
+                         spr.ActiveSheetIndex = 4
+                         Dim s = spr.ActiveSheet
+                         Dim r = RowOf(s, s.Columns("식이").Index, diet)
+                         If r >= 0 Then counted = String.Join(" ", {"아침배식", "아침미배식", "점심배식", "점심미배식"}.Select(Function(c) s.GetText(r, s.Columns(c).Index)))
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("1 0 0 1", counted)
+        Finally
+            WSREC.Setup202 = setup.Item1 : WSREC.Setup203 = setup.Item2
+            Exec("DELETE FROM besiklist WHERE bl_chart = @p0", a)
+            Exec("DELETE FROM ich WHERE ch_chart = @p0", a)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", a)
+        End Try
+    End Sub
     ' Besik on the new meal layout (Setup202 'Y', besiklist): the day's orders show with their calories and notes; a
     ' breakfast marked 처리완료 is saved as served by the user, and the list prints.
     <Fact>
