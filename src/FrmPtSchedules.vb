@@ -588,7 +588,7 @@ Public Class FrmPtSchedules
                     sCol = colSeek(psr.Ymd)
                 End If
 
-                sRow = rowSeek(psr.sTime, 0, sCol, index)
+                If sCol <> -1 Then sRow = rowSeek(psr.sTime, 0, sCol, index)
 
                 ' Bookings with no matching column or slot are skipped silently, so the board can
                 ' show fewer entries than the query returned.
