@@ -22,13 +22,18 @@ Public Class OpSub
         Dim frm As Form = Application.OpenForms("FrmOpSub")
         Dim opform As miteNo.Op.[Sub].FrmOpSub = Application.OpenForms("FrmOpSub")
 
-        ' Only one FrmOpSub stays open. A later call renames and focuses it but keeps the op it
-        ' was first built with.
+        ' Only one FrmOpSub stays open. One open on another operation is closed and built anew for
+        ' this one; on the same operation a later call renames and focuses it under this user.
+        If opform IsNot Nothing AndAlso CType(opform, miteNo.Op.[Sub].Controller.IOpSub).Op.auto <> op.auto Then
+            opform.Close()
+            opform = Nothing
+        End If
         If opform Is Nothing Then
             opform = New miteNo.Op.[Sub].FrmOpSub(op, susulMyung)
             miteNo.Op.[Sub].Controller.OpSubController.Ins.mUsrR = usrR
             opform.Show()
         Else
+            miteNo.Op.[Sub].Controller.OpSubController.Ins.mUsrR = usrR
             opform.SetOpName(susulMyung)
             opform.Activate()
         End If

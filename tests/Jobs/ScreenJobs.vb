@@ -34,4 +34,25 @@ Public Class ScreenJobs
         Dim run = OnScreen(Sub() Call New miteNo.OpSub(User(), 0).FormLoad(""))
         Assert.Contains("수술정보가 없습니다.!!", run.Messages)
     End Sub
+    ' The operation record opened for a second operation while the first one's is open shows the second's patient.
+    <Fact> Public Sub OpSubOpenedForAnotherOperationShowsThatOperation()
+        Dim charts = {NewChart(), NewChart()}
+        Dim ops = charts.Select(Function(c) CLng(Exec("INSERT INTO operation (op_saup, op_chart, op_suname, op_weibgu, op_sex, op_age, op_gubun, op_susulmyung, op_dc) " &
+                                                     "VALUES ('01', @p0, '수술환자', '2', 'M', '56', '1', '충수절제술', '0')", c))).ToArray()
+        Try
+            Dim shown As New List(Of String)
+            OnScreen(Sub()
+                         For Each o In ops
+                             Call New miteNo.OpSub(User(), o).FormLoad("충수절제술")
+                             Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "FrmOpSub").ToList()
+                             shown.Add(open.Count & " " & AllControls(open.Last()).First(Function(c) c.Name = "txtChart").Text)
+                         Next
+                     End Sub)
+            Assert.Equal({"1 " & charts(0), "1 " & charts(1)}, shown.ToArray())
+        Finally
+            For Each o In ops
+                Exec("DELETE FROM operation WHERE op_auto = @p0", o)
+            Next
+        End Try
+    End Sub
 End Class
