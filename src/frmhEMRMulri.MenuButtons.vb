@@ -284,8 +284,9 @@ AND ch_gubun = '02'
 AND ch_gdauto = {Rec.auto}
 AND ch_dc <> '1' ")
             ' These ch_auto values limit both the charge-row update and the hptlist update
-            ' (through pl_chauto), so only rows tied to this visit are reset.
-            Dim str = rs.Select(Function(x) x.auto.ToString).ToArray
+            ' (through pl_chauto), so only rows tied to this visit are reset. With none, NULL keeps
+            ' the IN lists valid and matches no row.
+            Dim str = rs.Select(Function(x) x.auto.ToString).DefaultIfEmpty("NULL").ToArray
 
             ' The three statements run as one batch. They set the visit back to waiting (gd_chk
             ' and gd_okchk '0'), clear the status and values of its '02' charge rows, and clear

@@ -332,6 +332,28 @@ Public Class OrientalJobs
         End Try
     End Sub
 
+    ' The oriental PT room's 대기상태로 on a visit whose only line is cancelled (ch_dc '1') sets the visit back to
+    ' waiting: hgd02 gd_chk/okchk.
+    <Fact>
+    Public Sub HMulriSetsAVisitWithoutOpenLinesBackToWaiting()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "대기환자", True, "2", "02")("02")
+            Exec("UPDATE hgd02 SET gd_chk = '1', gd_okchk = '2' WHERE gd_auto = @p0", k.gd)
+            Exec($"UPDATE hch{Month} SET ch_dc = '1' WHERE ch_auto = @p0", k.ch)
+            OnScreen(Sub()
+                         Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("frmhEMRMulri")
+                         CType(Field(f, "ctmsList"), ContextMenuStrip).Tag = New cspModCommon.GdModel With {.auto = k.gd, .ymd = Today, .chart = chart}
+                         Invoke(f, "대기상태로ToolStripMenuItem_Click", f, EventArgs.Empty)
+                     End Sub)
+            Assert.Equal("0|0", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd02 WHERE gd_auto = @p0", k.gd))
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
+
     ' The oriental exam room saves the picked patient's ticked line: hch ch_chk and hgd03 gd_chk/okchk.
     <Fact>
     Public Sub HGumsaSavesAPickedPatientsLines()
