@@ -68,8 +68,8 @@ Partial Public Class DrugListForm
             Dim line05 As String = m.etc5?.Trim()
 
             ' etc1 holds one layout item per CRLF-separated line, etc2 the rotation, and etc5
-            ' the maximum drug line count. etc5 must be numeric because CInt converts it
-            ' below.
+            ' the maximum drug line count. A blank or non-numeric etc5 counts as 0, which prints
+            ' all lines.
             Dim ts As New List(Of CustomNamePrintModel)
             If line01 <> "" Then
                 ts = GetAttrCode_FromStr(line01)
@@ -85,7 +85,7 @@ Partial Public Class DrugListForm
                         If i = 0 And (InPrint And chboxInPrint Or OnlyYakBongTuPrint) Then
                             If prtR(0).gdpR.Length > 0 Then
                                 For ii = 0 To prtR(0).gdpR.Length - 1
-                                    CustomPrint(prtR(0).gdpR(ii), ts, line02, CInt(line05), prtR(0))
+                                    CustomPrint(prtR(0).gdpR(ii), ts, line02, CInt(Val(line05)), prtR(0))
                                 Next
                             End If
                         End If

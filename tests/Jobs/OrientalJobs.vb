@@ -623,6 +623,44 @@ Public Class OrientalJobs
             DeletePatient(chart)
         End Try
     End Sub
+    ' With the custom medicine envelope on and its maximum line count (bl_etc5) left blank, the envelope prints every
+    ' drug line, and the slip prints and the drugs are dispensed.
+    <Fact>
+    Public Sub YakGukPrintsTheEnvelopeWhenItsLineCountIsBlank()
+        Start()
+        Dim chart = NewChart(), saved = WSREC, before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "봉투환자", False, "2", "01")("01")
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            Exec("INSERT INTO ys (ys_code, ys_myung, ys_etc2, ys_hcode, ys_hmcode) VALUES ('TY01', '시험정', '0', '03', '0301')")
+            Exec("INSERT INTO baselist (bl_gubun, bl_etc1, bl_etc2, bl_etc5) VALUES ('CustomYakBongTuPrint', @p0, '0', '')", "{차트번호},10,20,12")
+            WSREC.YakukPrt = "Y" : WSREC.YakukPrint_InForm = "5"
+            Dim start = Date.Now
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("DrugListForm")
+                         Field(f, "chkYakBongTuUse").Checked = True : Field(f, "chkYBTInPrint").Checked = True : Field(f, "txtYakBongTuPrint").Text = "PDF"
+                         PickFromQueue(f, chart)
+                         Dim sv = CType(Field(f, "sprOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If sv.Cells(r, 1).Tag IsNot Nothing Then sv.Cells(r, 1).Value = True
+                         Next
+                         Click(f, "btnPrint")
+                         For i = 1 To 20
+                             Application.DoEvents()
+                             Threading.Thread.Sleep(50)
+                         Next
+                     End Sub, DialogResult.Yes)
+            Assert.Equal("1", Scalar($"SELECT ch_chk FROM ch{Month} WHERE ch_auto = @p0", k.ch))
+            Assert.NotEmpty(PrintedText(start, "처방전", chart, "TY01"))
+        Finally
+            WSREC = saved
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            Exec("DELETE FROM baselist WHERE bl_gubun = 'CustomYakBongTuPrint'")
+            Exec("DELETE FROM ys WHERE ys_code = 'TY01'")
+            DeletePatient(chart)
+        End Try
+    End Sub
     ' The pharmacy history's stock sheet (재고현황) counts a psychotropic drug's dispensing as used; its
     ' cancelled-and-discarded lines in the period add nothing back.
     <Fact>
