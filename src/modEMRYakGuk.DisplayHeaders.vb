@@ -130,13 +130,13 @@ Partial Module modEMRYakGuk
 
             Dim compareIlto As Boolean = False       '일수 변경 확인
             Dim compareHaesu As Boolean = False      '회수 변경 확인
-            Dim compareYonggi As Boolean = False     '용기 변경 확인
+            Dim compareYonggi As Boolean = False     '총투 변경 확인
             ' Only neighbouring records are compared, so a flag is set if any consecutive pair
             ' differs. The loop needs at least two records, which the check above ensures.
             For k As Integer = 0 To records.Count - 2
                 If Not records(k).Ilto = records(k + 1).Ilto Then compareIlto = True
                 If Not records(k).Haesu = records(k + 1).Haesu Then compareHaesu = True
-                If Not records(k).Ilto = records(k + 1).Ilto Then compareYonggi = True
+                If Not records(k).Chongto = records(k + 1).Chongto Then compareYonggi = True
 
             Next
             '같지 않으면 색깔

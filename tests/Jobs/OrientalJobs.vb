@@ -585,6 +585,36 @@ Public Class OrientalJobs
             DeletePatient(chart)
         End Try
     End Sub
+    ' The pharmacy's summary row of an order given twice with the same daily dose but another total marks the total
+    ' column (14) in blue, and leaves the daily dose column (12) plain.
+    <Fact>
+    Public Sub YakGukMarksAChangedTotalOnTheOrdersSummaryRow()
+        Start()
+        Dim chart = NewChart(), before = CLng(Scalar("SELECT IFNULL(MAX(ll_auto), 0) FROM loginlog"))
+        Try
+            Dim k = Patient(chart, "약국환자", False, "2", "01")("01")
+            Exec($"INSERT INTO ch{Month} (ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, ch_yscode, ch_myung, ch_hcode, ch_ilto, ch_haesu, ch_chongto, ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate) " &
+                 $"SELECT ch_saup, ch_weibgu, ch_chart, ch_yuhyung, ch_jinchal, ch_ymd, ch_gubun, ch_sebugubun, ch_gdauto, ch_jrauto, ch_jyauto, ch_yscode, ch_myung, ch_hcode, ch_ilto, ch_haesu, '2', ch_chk, ch_dc, ch_outage, ch_ordernumber, ch_orderday, ch_indate FROM ch{Month} WHERE ch_auto = @p0", k.ch)
+            Dim total As Drawing.Color = Nothing, dose As Drawing.Color = Nothing, found As Boolean
+            OnScreen(Sub()
+                         Plugin().YakGuk(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("DrugListForm")
+                         PickFromQueue(f, chart)
+                         Dim sv = CType(Field(f, "sprOrder"), FarPoint.Win.Spread.FpSpread).Sheets(0)
+                         For r = 0 To sv.RowCount - 1
+                             If TypeOf sv.Cells(r, 1).Tag Is String AndAlso CStr(sv.Cells(r, 1).Tag) = "odr_1" Then
+                                 found = True : total = sv.Cells(r, 14).ForeColor : dose = sv.Cells(r, 12).ForeColor
+                             End If
+                         Next
+                     End Sub)
+            Assert.True(found)
+            Assert.Equal(Drawing.Color.Blue, total)
+            Assert.NotEqual(Drawing.Color.Blue, dose)
+        Finally
+            Exec("DELETE FROM loginlog WHERE ll_auto > @p0", before)
+            DeletePatient(chart)
+        End Try
+    End Sub
     ' With the custom medicine envelope on, an envelope layout line without a font size is left out: the slip still
     ' prints and the drugs are dispensed.
     <Fact>
