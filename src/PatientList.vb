@@ -87,6 +87,7 @@ Public Class PatientList
         Next
         _spread.Dock = DockStyle.Fill
         AddHandler _spread.CellDoubleClick, AddressOf Spread_CellDoubleClick
+        AddHandler _spread.CellClick, AddressOf Spread_CellClick
         AddHandler _spread.ActiveSheetChanged, AddressOf Spread_ActiveSheetChanged
 
         Me.Controls.Add(_spread)
@@ -282,9 +283,7 @@ Public Class PatientList
         If row < 0 OrElse row >= sheet.RowCount Then Return
         Dim r = TryCast(sheet.Cells(row, 0).Tag, VisitRow)
         If r Is Nothing Then Return
-        Dim model As New cspModCommon.GdModel With {
-            .auto = r.gd_auto, .saup = r.gd_saup, .weibgu = r.gd_weibgu, .chart = r.gd_chart, .yuhyung = r.gd_yuhyung,
-            .jinchal = r.gd_jinchal, .ymd = r.gd_ymd, .gubun = r.gd_gubun, .sebugubun = r.gd_sebugubun, .suname = r.gd_suname}
+        Dim model = VisitModel(r)
         Dim gd As New GdStruct With {
             .Auto = r.gd_auto, .Saup = Trim(r.gd_saup & ""), .Weibgu = Trim(r.gd_weibgu & ""), .Chart = Trim(r.gd_chart & ""),
             .Yuhyung = Trim(r.gd_yuhyung & ""), .Jinchal = Trim(r.gd_jinchal & ""), .Ymd = Trim(r.gd_ymd & ""),
@@ -300,6 +299,19 @@ Public Class PatientList
         If e.ColumnHeader Then Return
         SelectRow(_spread.ActiveSheet, e.Row)
     End Sub
+
+    ' A right-click hands the right-click menu the visit of the row (auto 0 off a row), as the screens' menu items read it.
+    Private Sub Spread_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs)
+        If e.Button <> MouseButtons.Right OrElse e.ColumnHeader OrElse Ctms Is Nothing Then Return
+        Dim r = If(e.Row >= 0 AndAlso e.Row < _spread.ActiveSheet.RowCount, TryCast(_spread.ActiveSheet.Cells(e.Row, 0).Tag, VisitRow), Nothing)
+        Ctms.Tag = If(r Is Nothing, New cspModCommon.GdModel, VisitModel(r))
+    End Sub
+
+    Private Shared Function VisitModel(r As VisitRow) As cspModCommon.GdModel
+        Return New cspModCommon.GdModel With {
+            .auto = r.gd_auto, .saup = r.gd_saup, .weibgu = r.gd_weibgu, .chart = r.gd_chart, .yuhyung = r.gd_yuhyung,
+            .jinchal = r.gd_jinchal, .ymd = r.gd_ymd, .gubun = r.gd_gubun, .sebugubun = r.gd_sebugubun, .suname = r.gd_suname}
+    End Function
 
     Private Sub Spread_ActiveSheetChanged(sender As Object, e As EventArgs)
         RaiseEvent ActiveSheetChanged(_spread.ActiveSheetIndex)

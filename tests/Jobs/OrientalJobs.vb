@@ -344,7 +344,12 @@ Public Class OrientalJobs
             OnScreen(Sub()
                          Plugin().hMulri(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
                          Dim f = OpenForm("frmhEMRMulri")
-                         CType(Field(f, "ctmsList"), ContextMenuStrip).Tag = New cspModCommon.GdModel With {.auto = k.gd, .ymd = Today, .chart = chart}
+                         ' The visit is done (gd_chk 1), so it is on the second sheet; a right-click on its row opens the menu.
+                         Dim list = Field(f, "PatientList1")
+                         list.ActiveSheetIndex = 1
+                         Dim sv As FarPoint.Win.Spread.SheetView = list.Sv, row = 0
+                         While sv.Cells(row, 0).Text <> chart : row += 1 : End While
+                         Invoke(list, "Spread_CellClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Right, False, False))
                          Invoke(f, "대기상태로ToolStripMenuItem_Click", f, EventArgs.Empty)
                      End Sub)
             Assert.Equal("0|0", Scalar("SELECT CONCAT(gd_chk, '|', gd_okchk) FROM hgd02 WHERE gd_auto = @p0", k.gd))
