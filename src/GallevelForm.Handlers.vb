@@ -286,10 +286,10 @@ Partial Public Class GallevelForm
     End Sub
 
     ''' <summary>
-    ''' Every key pressed in the grid removes the active row.
+    ''' The Delete key pressed in the grid removes the active row.
     ''' </summary>
     Private Sub spr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CodeGrid.KeyDown
-        줄삭제_Click(Nothing, Nothing)
+        If e.KeyCode = Keys.Delete Then 줄삭제_Click(Nothing, Nothing)
     End Sub
 
     Private Sub CodeSelect()

@@ -310,6 +310,38 @@ Public Class ResultJobs
         End Try
     End Sub
 
+    ' Moving in the picked code list with the arrow keys leaves its codes; the Delete key takes out the active row.
+    <Fact>
+    Public Sub GallevelGaeCodeListKeepsItsCodesWhenMovedInByKey()
+        Start()
+        Dim med = "M" & Right(NewChart(), 6), doctor = "D" & Right(med, 3)
+        Try
+            Exec("INSERT INTO doctor (doctor_code, doctor_saup, doctor_ymd, doctor_jungji, doctor_kwamok, doctor_myung) VALUES (@p0, '01', '19990101', '', '01', '시험의사')", doctor)
+            Exec("INSERT INTO yj (ys_code, jk_kormyung, ys_hcode, ys_mcode) VALUES (@p0, '시험내복약', '03', '01')", med)
+            Dim picked As String() = Nothing, moved As String() = Nothing, deleted As String() = Nothing
+            OnScreen(Sub()
+                         Plugin().GallevelGae(User())
+                         Dim f = Screen("GallevelForm")
+                         Ctl(f, "cmbJogun").SelectedIndex = 1
+                         Dim grid = CType(Ctl(f, "CodeGrid"), FpSpread), codes = grid.Sheets(0)
+                         Dim listed As Func(Of String()) = Function() Enumerable.Range(0, codes.RowCount).Select(Function(r) Trim(codes.Cells(r, 0).Text)).Where(Function(c) c <> "").ToArray()
+                         picked = listed()
+                         codes.SetActiveCell(Array.IndexOf(picked, med), 0)
+                         Raise(f, "spr_KeyDown", grid, New KeyEventArgs(Keys.Down))
+                         moved = listed()
+                         codes.SetActiveCell(Array.IndexOf(moved, med), 0)
+                         Raise(f, "spr_KeyDown", grid, New KeyEventArgs(Keys.Delete))
+                         deleted = listed()
+                     End Sub)
+            Assert.Contains(med, picked)
+            Assert.Equal(picked, moved)
+            Assert.Equal(picked.Where(Function(c) c <> med), deleted)
+        Finally
+            Exec("DELETE FROM yj WHERE ys_code = @p0", med)
+            Exec("DELETE FROM doctor WHERE doctor_code = @p0", doctor)
+        End Try
+    End Sub
+
     ' The lab room's statistics (지원실 03, which a master user (부서 99) may pick) list the test lines of its visits with their quantity.
     <Fact>
     Public Sub GallevelGaeCountsTheLabRoomsTestLines()
