@@ -161,7 +161,7 @@ Partial Public Class frmGallevelResultList
                             If IsDate(Format(Val(gsFinishymd), "0000-00-00")) Then .Cells(R2, .Columns("검사일자").Index).Value = Format(Val(gsFinishymd), "0000-00-00")
                             .Cells(R2, .Columns("검체").Index).Value = LabBaseNameSeek("B", la.SampleType) '20141226
                             .Cells(R2, .Columns("검사코드").Index).Value = la.subCode
-                            If Trim(la.Sutak) = "1" Then .Cells(R2, .Columns("위탁").Index).Value = "위탁"
+                            If Trim(la.Etc2) = "1" Then .Cells(R2, .Columns("위탁").Index).Value = "위탁"
                             .Cells(R2, .Columns("USER").Index).Value = la.USERNAME : .Cells(R2, .Columns("검사담당").Index).Value = la.Tester
                             .Cells(R2, .Columns("equipno").Index).Value = la.equipNO : .Cells(R2, .Columns("gdauto").Index).Value = gd.Auto : .Cells(R2, .Columns("laauto").Index).Value = la.Auto : .Cells(R2, .Columns("lachk").Index).Value = la.Chk
 

@@ -221,6 +221,35 @@ Public Class ResultJobs
         End Try
     End Sub
 
+    ' A result of an outsourced test (its la row's flag la_etc2 "1", as the receipt writes it) shows 위탁 in its column;
+    ' one done in the house leaves the column empty.
+    <Fact>
+    Public Sub GallevelResultListMarksTheOutsourcedResults()
+        MonthTables()
+        Dim c1 = NewChart(), c2 = NewChart()
+        Try
+            LabResult(c1, Ymd, "6.5")
+            LabResult(c2, Ymd, "7.2")
+            Exec("UPDATE la199903 SET la_etc2 = '1' WHERE la_key LIKE @p0", "%," & c1 & ",%")
+            Dim marks As New Dictionary(Of String, String)
+            OnScreen(Sub()
+                         Plugin().GallevelResultList(User(), False, "")
+                         Dim f = Screen("frmGallevelResultList")
+                         Ctl(f, "dt_Symd").Value = New Date(1999, 3, 15)
+                         Ctl(f, "dt_Eymd").Value = New Date(1999, 3, 15)
+                         Ctl(f, "btn_mSearch").PerformClick()
+                         Dim sv = CType(Ctl(f, "spr_GamsaResult"), FpSpread).Sheets(0)
+                         For Each c In {c1, c2}
+                             marks(c) = Trim(sv.Cells(RowOf(sv, "차트번호", c) + 1, sv.Columns("위탁").Index).Text)
+                         Next
+                     End Sub)
+            Assert.Equal("위탁", marks(c1))
+            Assert.Equal("", marks(c2))
+        Finally
+            DeleteLab(c1, c2)
+        End Try
+    End Sub
+
     ' A start day after the end day is refused before anything is listed.
     <Fact>
     Public Sub GallevelResultListRefusesARangeThatEndsBeforeItStarts()
