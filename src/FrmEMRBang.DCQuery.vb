@@ -366,7 +366,7 @@ Partial Public Class FrmEMRBang
 #End Region
 
 #Region " Ib ChK "
-    Public Function IbChk(ByVal Teymd As String) As Boolean
+    Public Function IbChk(ByRef Teymd As String) As Boolean
         Dim dt As DataTable = Nothing
         Dim dt2 As DataTable = Nothing
         Dim Sql As String = ""

@@ -1015,6 +1015,29 @@ Public Class LabJobs
             Clean(c1)
         End Try
     End Sub
+    ' An inpatient discharged on the 3rd, whose X-ray of the 5th is opened by chart number in the radiology room: the
+    ' warning names the discharge date.
+    <Fact>
+    Public Sub BangsaWarnsOfTheDischargeDateOfADischargedInpatient()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            XrayVisit(c1, "1", "퇴원환자")
+            Exec("INSERT INTO it (it_chart, it_ibymd, it_teymd) VALUES (@p0, '19990101', '19990103')", c1)
+            Dim run = OnScreen(Sub()
+                                   Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f = OpenForm("FrmEMRBang")
+                                   Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                                   Field(f, "PatientList1").Weibgu = "1"
+                                   Handler(f, "txtChartNum_Set_ChartLoaded", c1)
+                               End Sub)
+            Assert.Contains("1999년 01월 03일에 이미 퇴원했거나 입퇴원 미등록 환자입니다.!!!", run.Messages)
+        Finally
+            Exec("DELETE FROM it WHERE it_chart = @p0", c1)
+            Clean(c1)
+        End Try
+    End Sub
     ' An outpatient's received X-rays saved with only the last one ticked: the reception desk's row says the
     ' exams are partly done (부분완료).
     <Fact>
