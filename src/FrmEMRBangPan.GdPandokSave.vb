@@ -236,6 +236,14 @@ Partial Public Class FrmEMRBangPan
 
         If gdChk = "1" And gdOkchk = "2" Then
 
+            If UCase(WSREC.Setup240) = "Y" And Mid(UCase(WSREC.Setup232), 9, 1) = "Y" Then
+                TkiRtfO = EMRSignRequest_Check()
+
+                If TkiRtfO = "" Then
+                    Msg("서명이 취소되어 저장을 계속할 수 없습니다. 다시 저장하세요!", MessageBoxButtons.OK, 1, "")
+                    Exit Sub
+                End If
+            End If
             If UCase(WSREC.Setup240) = "Y" And Mid(UCase(WSREC.Setup232), 9, 1) = "Y" And Dir(TkiRtfO) <> "" Then
                 Try
                     SQL = " SELECT * FROM gd09 "

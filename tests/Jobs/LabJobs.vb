@@ -1139,4 +1139,33 @@ Public Class LabJobs
             DropUser(id)
         End Try
     End Sub
+    ' A reading saved as done (저장) at a hospital that signs the reading desk's records (Setup240 Y, Setup232 position
+    ' 9 Y): the save asks for the signature and goes on: the patient's gd09 row is read.
+    <Fact>
+    Public Sub BangPanSavesASignedReading()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup240 = WSREC.Setup240, setup232 = WSREC.Setup232
+        Try
+            Dim r1 = Taken(XrayVisit(c1, "2", "서명환자"), c1, "2", "서명환자")
+            WSREC.Setup240 = "Y" : WSREC.Setup232 = "NNNNNNNNY"
+            OnScreen(Sub()
+                         Plugin().BangPan(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f = OpenForm("FrmEMRBangPan")
+                         Field(f, "dtpTDBDate").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                         Dim pl = Field(f, "PatientList1")
+                         pl.ListLoad(Ymd)
+                         pl.CallCellDoubleClick(RowOf(CType(pl.Sv, FarPoint.Win.Spread.SheetView), 0, c1))
+                         Dim his = CType(Field(f, "HistorySpread"), FarPoint.Win.Spread.FpSpread)
+                         Handler(f, "sprHis_CellDoubleClick", his, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(his.Sheets(0), 1, "ZTX01"), 1, 0, 0, MouseButtons.Left, False, False))
+                         Field(f, "txtChReport").Text = "【흉부 정면】" & vbCrLf & "이상 소견 없음"
+                         Field(f, "cmdIN").PerformClick()
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Assert.Equal("1/2", $"{Scalar("SELECT gd_chk FROM gd09 WHERE gd_auto = @p0", r1)}/{Scalar("SELECT gd_okchk FROM gd09 WHERE gd_auto = @p0", r1)}")
+        Finally
+            WSREC.Setup240 = setup240 : WSREC.Setup232 = setup232
+            Clean(c1)
+        End Try
+    End Sub
 End Class
