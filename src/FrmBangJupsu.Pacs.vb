@@ -92,7 +92,7 @@ Partial Public Class FrmBangJupsu
             Try
                 mySqlU = " UPDATE mwl SET "
                 mySqlU = mySqlU & " trigger_dttm = '" & Format(Now, "yyyyMMddHHmmss") & "', "
-                mySqlU = mySqlU & " scheduled_dttm = '" & CStr(Pacstime) & "' "
+                mySqlU = mySqlU & " scheduled_dttm = '" & Format(Pacstime, If(UCase(Trim(WSREC.Setup19)) = "B", "yyyyMMddHHmmss", "yyyy-MM-dd HH:mm:ss")) & "' "
 
                 mySqlU = mySqlU & " WHERE accession_no = " & "'" & AccessNumber & "' "
                 Call My_EXECUTE(myCon, mySqlU, WSREC.DBDir)

@@ -1015,6 +1015,49 @@ Public Class LabJobs
             Clean(c1)
         End Try
     End Sub
+    ' A received X-ray moved to the next day at 14:30 (접수수정) at a hospital whose archive is INFINITY with a text
+    ' scheduled time (Setup19 B), its work list entry already taken by the archive: the entry's scheduled time is
+    ' written as the entry was made, yyyyMMddHHmmss.
+    <Fact>
+    Public Sub BangsaReceptionChangeReschedulesTheInfinityWorkList()
+        Start()
+        Tables()
+        Dim c1 = NewChart(), setup19 = WSREC.Setup19, jaboyn = WSREC.Jaboyn
+        Try
+            Dim g1 = XrayVisit(c1, "2", "수정환자")
+            Exec("INSERT INTO ak (ak_accessnumber, ak_chart, ak_jyauto, ak_linknumber, ak_saup, ak_ymd) VALUES (@p1, @p0, @p2, 1, '01', @p3)", c1, Ymd & "00001", g1 * 10 + 1, Ymd)
+            Exec("INSERT INTO mc (mc_code, mc_etc1) VALUES ('ZTX01', 'CR')")
+            WSREC.Setup19 = "B" : WSREC.Jaboyn = True
+            ReceiveTheFirstXray(c1)
+            Dim access = CStr(Scalar("SELECT ak_accessnumber FROM ak WHERE ak_chart = @p0", c1))
+            Exec("UPDATE mwl SET replica_dttm = 'Y' WHERE accession_no = @p0", access)
+            OnScreen(Sub()
+                         Plugin().Bangsa(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Handler(OpenForm("FrmEMRBang"), "cmdJupsu_Click", Nothing, EventArgs.Empty)
+                         Dim j = OpenForm("FrmBangJupsu")
+                         Field(j, "tabList").SelectedTabIndex = 1
+                         Field(j, "OrderDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing)
+                         Dim list = CType(Field(j, "sprList"), FarPoint.Win.Spread.FpSpread)
+                         list.ActiveSheetIndex = 1
+                         Dim row = RowOf(list.Sheets(1), 0, c1)
+                         Assert.True(row >= 0, "received list")
+                         Handler(j, "sprList_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
+                         Field(j, "ExamDatePicker").Value = Date.ParseExact(Ymd, "yyyyMMdd", Nothing).AddDays(1)
+                         Field(j, "HoursBox").Text = "14" : Field(j, "MinutesBox").Text = "30" : Field(j, "txtJSs").Text = "00"
+                         Handler(j, "cmdJupsuUpdate_Click", Nothing, EventArgs.Empty)
+                     End Sub)
+            Assert.Equal("19990106", Scalar("SELECT gd_jupymd FROM gd05 WHERE gd_auto = @p0", g1))
+            Assert.Equal("19990106143000", Scalar("SELECT scheduled_dttm FROM mwl WHERE accession_no = @p0", access))
+        Finally
+            WSREC.Setup19 = setup19 : WSREC.Jaboyn = jaboyn
+            Exec("DELETE FROM mwl WHERE patient_id = @p0", c1)
+            Exec("ALTER TABLE mwl MODIFY Scheduled_dttm VARCHAR(20) NULL DEFAULT ''")
+            Exec("DELETE FROM ak WHERE ak_chart = @p0", c1)
+            Exec("DELETE FROM mc WHERE mc_code = 'ZTX01'")
+            Clean(c1)
+        End Try
+    End Sub
+
     ' An inpatient discharged on the 3rd, whose X-ray of the 5th is opened by chart number in the radiology room: the
     ' warning names the discharge date.
     <Fact>
