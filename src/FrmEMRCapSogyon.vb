@@ -443,6 +443,10 @@ Public Class FrmEMRCapSogyon
         ' The result reflects only the empty-findings check, not whether the write below
         ' succeeded.
         SogyonSave = True
+        ' A serial that no stored report of this chart, capture date and kind holds yet is taken
+        ' again now, so a report another workstation saved meanwhile under it is not replaced.
+        strSQL = " SELECT 1 FROM caso WHERE caso_yeonno = @Yeonno AND caso_chart = @Chart AND caso_ymd = @Ymd AND caso_etc = @CapEtc "
+        If Not DpQueryFirst(Of Boolean)(myCon, strSQL, New With {.Yeonno = Sop.Yeonno, .Chart = Sop.Chart, .Ymd = Sop.Ymd, .CapEtc = Sop.CapEtc}, WSREC.DBDir) Then Sop.Yeonno = YeonMax(Microsoft.VisualBasic.Left(Sop.Ymd, 4))
         '캡쳐소견
         With Sop
             ' If a row with the same key exists, MySQL REPLACE deletes it and inserts this one.

@@ -361,6 +361,60 @@ Public Class CareJobs
         End Try
     End Sub
 
+    ''' <summary>The capture screen opened on a new patient <paramref name="chart"/> of today, its device set up and a frame
+    ''' captured, then 소견서 opened on it and worked with <paramref name="act"/>; every message is answered Yes. The findings
+    ''' saved stay for the caller to read and delete.</summary>
+    Private Shared Sub OnSogyon(chart As String, act As Action(Of Form))
+        Patient(chart, "소견시험", "6505051234567")
+        Exec("INSERT INTO bh (bh_chart, bh_chymd, bh_yuhyung) VALUES (@p0, @p1, '01')", chart, Today)
+        Dim kinds = WSREC.CapEtc
+        WSREC.CapEtc = "위내시경,대장내시경"
+        Dim kept = Rows("SELECT * FROM caset WHERE caset_comname = @p0", COMNAME)
+        Try
+            OnScreen(Sub()
+                         Plugin().Capture(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0, "01", "2", chart, "01", "", Today)
+                         Dim frm = Open("FrmEMRCapture")
+                         OnModal("FrmEMRCapdeviceSet", Sub() Click(frm, "BtnCapSet"),
+                                 Sub(f)
+                                     Part(Of Object)(f, "CmbEtc").SelectedItem = "대장내시경"
+                                     Part(Of Object)(f, "CmbType").SelectedItem = "JPG"
+                                     Click(f, "BtnSave")
+                                 End Sub)
+                         Click(frm, "BtnCapture")
+                         OnModal("FrmEMRCapSogyon", Sub() Click(frm, "BtnSogyon"), act)
+                     End Sub, DialogResult.Yes)
+        Finally
+            WSREC.CapEtc = kinds
+            Exec($"DELETE FROM cap{Left(Today, 4)} WHERE cap_chart = @p0", chart)
+            Exec("DELETE FROM bh WHERE bh_chart = @p0", chart)
+            Exec("DELETE FROM wj WHERE wj_chart = @p0", chart)
+            Exec("DELETE FROM caset WHERE caset_comname = @p0", COMNAME)
+            For Each r As DataRow In kept.Rows
+                Exec("INSERT INTO caset (" & String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)) & ") VALUES (" &
+                     String.Join(", ", kept.Columns.Cast(Of DataColumn)().Select(Function(k) "@p" & k.Ordinal)) & ")", r.ItemArray)
+            Next
+        End Try
+    End Sub
+
+    ' Capture: a new finding is saved under a serial of its own when another workstation, open on a new finding at the
+    ' same time, saved its finding first under the serial both screens showed; the other finding stays.
+    <Fact>
+    Public Sub CaptureNewFindingSavedSecondTakesTheNextSerial()
+        Dim chart = NewChart(), other = NewChart(), shown = ""
+        Try
+            OnSogyon(chart, Sub(f)
+                                shown = Replace(Part(Of Control)(f, "TxtYeonNo").Text, "-", "")
+                                Exec("INSERT INTO caso (caso_yeonno, caso_chart, caso_ymd, caso_etc, caso_sogyon) VALUES (@p0, @p1, @p2, '위내시경', '위염')", shown, other, Today)
+                                Part(Of Control)(f, "TxtSogyon").Text = "용종 없음"
+                                Click(f, "BtnSave")
+                            End Sub)
+            Assert.Equal("위염", Scalar("SELECT caso_sogyon FROM caso WHERE caso_yeonno = @p0", shown))
+            Assert.Equal(CLng(shown) + 1, CLng(Scalar("SELECT caso_yeonno FROM caso WHERE caso_chart = @p0 AND caso_sogyon = '용종 없음'", chart)))
+        Finally
+            Exec("DELETE FROM caso WHERE caso_chart IN (@p0, @p1)", chart, other)
+        End Try
+    End Sub
+
     ' ShowVideoCapture (called by the endoscopy desk) opens the capture screen on the patient of its dto, and with no dto
     ' on no patient.
     <Fact>
