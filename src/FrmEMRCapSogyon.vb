@@ -734,7 +734,8 @@ Public Class FrmEMRCapSogyon
         Dim strYeonno As String = Replace(Trim(Spd.Cells(Spd.ActiveRowIndex, 0).Text), "-", "") '연번
         If Trim(strYeonno) = "" Or Not IsNumeric(strYeonno) Then Exit Sub
         Call SoRead(strYeonno)
-        Call SogyonDisplay()
+        ' A report deleted meanwhile leaves Sop cleared (serial "0"), so the screen is cleared too.
+        If Val(Sop.Yeonno) = 0 Then Call SogyonClear() Else Call SogyonDisplay()
         Call SoFind()
         Spd = Nothing
     End Sub

@@ -415,6 +415,32 @@ Public Class CareJobs
         End Try
     End Sub
 
+    ' Capture: double-clicking a listed finding that another workstation has deleted meanwhile says it is gone and leaves
+    ' the finding screen empty.
+    <Fact>
+    Public Sub CaptureFindingDeletedMeanwhileLeavesTheScreenEmpty()
+        Dim chart = NewChart(), other = NewChart(), serial = Left(Today, 4) & "9" & Right(other, 5)
+        Exec("INSERT INTO caso (caso_yeonno, caso_chart, caso_ymd, caso_etc, caso_balymd, caso_sogyon) VALUES (@p0, @p1, @p2, '위내시경', @p2, '위염')", serial, other, Today)
+        Try
+            Dim failure As String = Nothing, shown As String = Nothing
+            OnSogyon(chart, Sub(f)
+                                Dim list = Part(Of FpSpread)(f, "SprSo")
+                                list.Sheets(0).SetActiveCell(RowOf(list.Sheets(0), 0, Format(Val(serial), "0000-000000")), 0)
+                                Exec("DELETE FROM caso WHERE caso_yeonno = @p0", serial)
+                                Try
+                                    f.GetType().GetMethod("SprSo_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {list, New CellClickEventArgs(Nothing, list.Sheets(0).ActiveRowIndex, 0, 0, 0, MouseButtons.Left, False, False)})
+                                Catch ex As TargetInvocationException
+                                    failure = ex.InnerException.Message
+                                End Try
+                                shown = Part(Of Control)(f, "TxtYeonNo").Text
+                            End Sub)
+            Assert.Null(failure)
+            Assert.Equal("", shown)
+        Finally
+            Exec("DELETE FROM caso WHERE caso_chart = @p0", other)
+        End Try
+    End Sub
+
     ' ShowVideoCapture (called by the endoscopy desk) opens the capture screen on the patient of its dto, and with no dto
     ' on no patient.
     <Fact>
