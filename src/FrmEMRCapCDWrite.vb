@@ -119,9 +119,10 @@ Public Class FrmEMRCapCDWrite
     End Sub
 
     Private Sub BtnStart_Click(sender As System.Object, e As System.EventArgs) Handles BtnStart.Click
-        ' The staged files below are deleted straight after Burn returns, without checking its
-        ' result.
+        ' Burn reports no result, so the staged files below are deleted only when the user confirms
+        ' the disc was written; after a failed or cancelled burn they stay for the next try.
         Burner.Burn(Me.Handle)
+        If Msg("CD 기록이 완료되었습니까? 완료되었으면 기록 폴더의 파일을 삭제합니다.", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
 
         '한번굽고 폴더파일 제거
         Dim sourceDirectory As New System.IO.DirectoryInfo(StagingArea)
@@ -130,7 +131,7 @@ Public Class FrmEMRCapCDWrite
         Dim files() As System.IO.FileInfo = sourceDirectory.GetFiles("*", IO.SearchOption.AllDirectories)
 
         For i As Integer = 0 To files.Length - 1
-            files(i).Delete()  '확인 없이 파일을 삭제한다. 
+            files(i).Delete()  '기록 완료 확인 후 파일을 삭제한다. 
         Next i
 
         With SprCDDrive.Sheets(0)
