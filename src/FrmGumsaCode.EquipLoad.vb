@@ -283,16 +283,14 @@ Partial Public Class FrmGumsaCode
             cbo.Editable = True
             cbo.Items = cboTxt
 
-            ' Row is reused as the loop variable, so every row of the sheet, not only the passed
-            ' row, gets this list in columns 7 and 8, and a later call replaces it.
-            For Row = 0 To .RowCount - 1
-                ' Keeps the screen responsive while up to 999 rows change cell type.
-                Application.DoEvents()
+            ' Only the passed row gets this list in columns 7 and 8, so each loaded row keeps the
+            ' list of its own test.
+            ' Keeps the screen responsive while the rows load one by one.
+            Application.DoEvents()
 
-                .Cells(Row, 7).CellType = cbo
+            .Cells(Row, 7).CellType = cbo
 
-                .Cells(Row, 8).CellType = cbo
-            Next
+            .Cells(Row, 8).CellType = cbo
         End With
 
         dt = Nothing

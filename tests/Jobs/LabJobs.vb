@@ -863,6 +863,43 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' The equipment tab (검사코드등록, 장비) loads each row's preset results (labbase D, list 0) into that row's own
+    ' lists in columns 7 and 8, so two tests of one equipment each show their own results.
+    <Fact>
+    Public Sub GumsaCodeListsEachEquipmentRowsOwnResults()
+        Start()
+        Const eq = 96
+        Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+        Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
+        Exec("DELETE FROM labbase WHERE lb_index = 'D' AND lb_code LIKE 'ZT%'")
+        Exec("INSERT INTO equipment (eq_no, eq_name) VALUES (@p0, '시험장비')", eq)
+        Exec("INSERT INTO eqvalue (ev_equipno, ev_link, ev_code, ev_subcode, ev_dup, ev_submyung) VALUES (@p0, 1, 'ZTA', 'ZTA', 1, 'A'), (@p0, 2, 'ZTB', 'ZTB', 1, 'B')", eq)
+        Exec("INSERT INTO labbase (lb_index, lb_gubun, lb_code, lb_subcode, lb_dup, lb_myung) VALUES ('D', '0', 'ZTA', 'ZTA', 1, '양성'), ('D', '0', 'ZTB', 'ZTB', 1, 'High')")
+        Try
+            Dim lists As New List(Of String)
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f As New miteNo.FrmGumsaCode()
+                         f.Show()
+                         Field(f, "sTabCode").SelectedTabIndex = 1
+                         Dim cmb = Field(f, "cmbEquip")
+                         cmb.SelectedIndex = cmb.Items.IndexOf("96 시험장비")
+                         Dim sv = CType(Field(f, "sprEqSub"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                         For r = 0 To 1
+                             For c = 7 To 8
+                                 Dim cbo = TryCast(sv.Cells(r, c).CellType, FarPoint.Win.Spread.CellType.ComboBoxCellType)
+                                 lists.Add(If(cbo Is Nothing, "", String.Join(",", cbo.Items)))
+                             Next
+                         Next
+                     End Sub)
+            Assert.Equal({"양성", "양성", "High", "High"}, lists.ToArray())
+        Finally
+            Exec("DELETE FROM labbase WHERE lb_index = 'D' AND lb_code LIKE 'ZT%'")
+            Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+            Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
+        End Try
+    End Sub
+
     ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
     ' patient's name; the other patient's history is not shown.
     <Fact>
