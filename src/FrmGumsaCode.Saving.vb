@@ -18,18 +18,18 @@ Partial Public Class FrmGumsaCode
         ' The tab index picks the data set, so these cases must follow the tab order of sTabCode.
         Select Case sTabCode.SelectedTabIndex
             Case 0
-                GsSave()
+                Transaction(myCon, AddressOf GsSave)
             Case 1
-                EqSave()
+                Transaction(myCon, AddressOf EqSave)
             Case 2
-                ErSave()
+                Transaction(myCon, AddressOf ErSave)
             Case 3
-                IFSave()
+                Transaction(myCon, AddressOf IFSave)
             Case 4
                 EqFormulaSave()
             Case 5
 
-                User코드색상등록1.Save()
+                Transaction(myCon, Sub() User코드색상등록1.Save())
             Case 6
                 TATSave()
         End Select
@@ -145,8 +145,8 @@ Partial Public Class FrmGumsaCode
         '전번호저장
         Try
             ' Every eqvalue row of this equipment is removed before the grid is written back. An
-            ' empty grid leaves the equipment with no rows, and a failing row stops the loop with
-            ' only the earlier rows rewritten.
+            ' empty grid leaves the equipment with no rows. The save runs in one transaction, so a
+            ' failing row rolls the delete back and every stored row stays.
             Sqls = " DELETE FROM eqvalue "
             Sqls &= " WHERE ev_equipno = " & EqId & " "
             My_EXECUTE(myCon, Sqls, WSREC.DBDir)
@@ -265,7 +265,7 @@ Partial Public Class FrmGumsaCode
                     My_EXECUTE(myCon, Sqls, WSREC.DBDir)
                 Catch ex As Exception
                     ErrLog2(Sqls, True)
-                    Exit Sub
+                    Throw
                 End Try
 
                 ' Writes the link number back to the test code, so kgs points at this eqvalue row.
@@ -279,7 +279,7 @@ Partial Public Class FrmGumsaCode
                         My_EXECUTE(myCon, Sqls, WSREC.DBDir)
                     Catch ex As Exception
                         ErrLog2(Sqls, True)
-                        Exit Sub
+                        Throw
                     End Try
                 End If
             End If
@@ -483,7 +483,7 @@ Partial Public Class FrmGumsaCode
                     My_EXECUTE(myCon, Sqls, WSREC.DBDir)
                 Catch ex As Exception
                     ErrLog2(Sqls, True)
-                    Exit Sub
+                    Throw
                 End Try
             End If
         Next Row
@@ -569,7 +569,7 @@ Partial Public Class FrmGumsaCode
                     My_EXECUTE(myCon, Sqls, WSREC.DBDir)
                 Catch ex As Exception
                     ErrLog2(Sqls, True)
-                    Exit Sub
+                    Throw
                 End Try
             End If
         Next Row

@@ -900,6 +900,37 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' Saving the equipment tab rewrites its rows as one whole: a row that can't be stored (a link number past the
+    ' program's range, 3000000000) cancels the save with a message, and every stored row stays.
+    <Fact>
+    Public Sub GumsaCodeKeepsTheEquipmentRowsWhenARowFailsToSave()
+        Start()
+        Const eq = 95
+        Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+        Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
+        Exec("INSERT INTO equipment (eq_no, eq_name) VALUES (@p0, '시험장비')", eq)
+        Exec("INSERT INTO eqvalue (ev_equipno, ev_link, ev_submyung) VALUES (@p0, 1, 'WBC'), (@p0, 2, 'RBC'), (@p0, 3, 'PLT')", eq)
+        Try
+            Dim run = OnScreen(Sub()
+                                   Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                                   Dim f As New miteNo.FrmGumsaCode()
+                                   f.Show()
+                                   Field(f, "sTabCode").SelectedTabIndex = 1
+                                   Dim cmb = Field(f, "cmbEquip")
+                                   cmb.SelectedIndex = cmb.Items.IndexOf("95 시험장비")
+                                   Dim sv = CType(Field(f, "sprEqSub"), FarPoint.Win.Spread.FpSpread).ActiveSheet
+                                   sv.Cells(1, 0).Value = "3000000000"
+                                   Field(f, "cmdSave").PerformClick()
+                               End Sub)
+            Assert.NotEmpty(run.Messages)
+            Dim ev = Rows("SELECT ev_link, ev_submyung FROM eqvalue WHERE ev_equipno = @p0 ORDER BY ev_link", eq)
+            Assert.Equal({"1/WBC", "2/RBC", "3/PLT"}, ev.Rows.Cast(Of DataRow).Select(Function(r) $"{r(0)}/{r(1)}").ToArray())
+        Finally
+            Exec("DELETE FROM eqvalue WHERE ev_equipno = @p0", eq)
+            Exec("DELETE FROM equipment WHERE eq_no = @p0", eq)
+        End Try
+    End Sub
+
     ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
     ' patient's name; the other patient's history is not shown.
     <Fact>
