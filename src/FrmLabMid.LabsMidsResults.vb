@@ -523,13 +523,6 @@ Partial Public Class FrmLabMid
             Exit Sub
         End Try
 
-        ' When list 0 is empty the method returns here, and list 1 is not shown even if rows with
-        ' lb_gubun '1' exist.
-        If adoTable.Rows.Count = 0 Then
-            adoTable = Nothing
-            Exit Sub
-        End If
-
         '기본 ITEM 출력
         '-------------------------------------------------------------------------------
 

@@ -931,6 +931,37 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' The result presets of the lab set-up (검사분류등록, 실시간관리): a test with values only in list 1 shows them there,
+    ' and saving the tab keeps them (numbered again from 1).
+    <Fact>
+    Public Sub LabMidShowsAndKeepsAResultListOfItsSecondListOnly()
+        Start()
+        Try
+            LabCodes()
+            Exec("DELETE FROM labbase WHERE lb_index = 'D' AND lb_code LIKE 'ZT%'")
+            Exec("INSERT INTO labbase (lb_index, lb_gubun, lb_code, lb_subcode, lb_dup, lb_myung, lb_enable) VALUES ('D', '1', 'ZTGLU', 'ZTGLU', 2, '양성', '1')")
+            Dim text = ""
+            OnScreen(Sub()
+                         Plugin().Lab(myCon, WSREC, CType(WKSREC, KwaSuRec()), User(), BasePath, 0)
+                         Dim f As New miteNo.FrmLabMid()
+                         f.Show()
+                         Field(f, "tabLab").SelectedTabIndex = 3
+                         Handler(f, "LabCodeLoad", "ZTM")
+                         Dim codes = CType(Field(f, "sprLabCode1"), FarPoint.Win.Spread.FpSpread)
+                         Dim row = RowOf(codes.ActiveSheet, 2, "ZTGLU")
+                         codes.ActiveSheet.SetActiveCell(row, 0)
+                         Handler(f, "sprLabCode1_CellDoubleClick", codes, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, row, 0, 0, 0, MouseButtons.Left, False, False))
+                         text = Trim(CType(Field(f, "sprLabRlt1"), FarPoint.Win.Spread.FpSpread).ActiveSheet.GetText(0, 0))
+                         Field(f, "cmdSave").PerformClick()
+                     End Sub)
+            Assert.Equal("양성", text)
+            Assert.Equal("1/양성", Scalar("SELECT CONCAT(lb_dup, '/', lb_myung) FROM labbase WHERE lb_index = 'D' AND lb_gubun = '1' AND lb_code = 'ZTGLU'"))
+        Finally
+            Exec("DELETE FROM labbase WHERE lb_index = 'D' AND lb_code LIKE 'ZT%'")
+            Clean()
+        End Try
+    End Sub
+
     ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
     ' patient's name; the other patient's history is not shown.
     <Fact>
