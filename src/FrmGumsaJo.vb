@@ -251,9 +251,9 @@ Public Class FrmGumsaJo
                     End If
 
                     ' Val drops leading zeros, and the mask puts them back. For example,
-                    ' "0123451234567" becomes "012345-1234567". An empty value becomes
-                    ' "000000-0000000".
-                    .Cells(chartno, 6).Value = Format(Val(tempjumin), "000000-0000000")
+                    ' "0123451234567" becomes "012345-1234567". An empty value stays empty, so a
+                    ' patient without a number is not read as the seventh digit 0.
+                    .Cells(chartno, 6).Value = If(Trim(tempjumin) = "", "", Format(Val(tempjumin), "000000-0000000"))
                     GumsaData.Jumin = Trim(tempjumin)
                     ' Column 5 joins gd_gubun and gd_sebugubun. The double-click splits it back as
                     ' the first two and last two characters, so each part must be two characters

@@ -962,6 +962,32 @@ Public Class LabJobs
         End Try
     End Sub
 
+    ' The exam list (FrmGumsaJo) hands back a picked patient without a stored ID number as male, its default.
+    <Fact>
+    Public Sub GumsaJoPicksAPatientWithoutAnIDNumberAsMale()
+        Start()
+        Tables()
+        Dim c1 = NewChart()
+        Try
+            LabCodes()
+            LabVisit(c1, "2")
+            Dim sex = ""
+            OnScreen(Sub()
+                         Dim f As New miteNo.FrmGumsaJo()
+                         Dim data = GetType(miteNo.FrmGumsaJo).GetField("GumsaData", BindingFlags.Instance Or BindingFlags.NonPublic)
+                         data.SetValue(f, New miteNo.GdStruct With {.Gubun = "03"})
+                         f.GDRead("03", Ymd)
+                         f.DataQuery("날짜")
+                         Dim list = CType(Field(f, "sprChSearch"), FarPoint.Win.Spread.FpSpread)
+                         Handler(f, "SprChSearch_CellDoubleClick", list, New FarPoint.Win.Spread.CellClickEventArgs(Nothing, RowOf(list.ActiveSheet, 3, c1), 0, 0, 0, MouseButtons.Left, False, False))
+                         sex = CType(data.GetValue(f), miteNo.GdStruct).Sex
+                     End Sub)
+            Assert.Equal("M", sex)
+        Finally
+            Clean(c1)
+        End Try
+    End Sub
+
     ' The change history of one lab row (EMR History menu): the ls rows of that la row, newest first, with the
     ' patient's name; the other patient's history is not shown.
     <Fact>
