@@ -285,7 +285,7 @@ Module modOutLabBizment
         Dim httpX As New MSSOAPLib30.SoapClient30
 
         httpX.ClientProperty("ServerHTTPRequest") = True
-        httpX.MSSoapInit("http://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
+        httpX.MSSoapInit("https://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
 
         HLabLibMapServerSendParse = True
         retStr = httpX.HLabLibMapServerSendParse(szData)
@@ -299,7 +299,7 @@ Module modOutLabBizment
         Dim httpX As New MSSOAPLib30.SoapClient30
 
         httpX.ClientProperty("ServerHTTPRequest") = True
-        httpX.MSSoapInit("http://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
+        httpX.MSSoapInit("https://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
         retMsg = httpX.HLabLibMapServerReceiveParse(yoyangKiho, ocsGroup, sDate, eDate, "4")
         httpX = Nothing
         If UCase(retMsg) = "FALSE" Then
@@ -315,7 +315,7 @@ Module modOutLabBizment
         Dim httpX As New MSSOAPLib30.SoapClient30
 
         httpX.ClientProperty("ServerHTTPRequest") = True
-        httpX.MSSoapInit("http://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
+        httpX.MSSoapInit("https://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
         retMsg = httpX.HResultServerReceiveParse(yoyangKiho, sDate, eDate, "4")
         httpX = Nothing
         If UCase(retMsg) = "FALSE" Then
@@ -331,7 +331,7 @@ Module modOutLabBizment
         Dim httpX As New MSSOAPLib30.SoapClient30
 
         httpX.ClientProperty("ServerHTTPRequest") = True
-        httpX.MSSoapInit("http://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
+        httpX.MSSoapInit("https://medi.bizment.kr/ELabService/elablibservice.asmx?WSDL", "", "", "")
 
         HRequestServerSendParse = True
         retStr = httpX.HRequestServerSendParse(szData)
