@@ -300,10 +300,11 @@ Public Class PatientList
         SelectRow(_spread.ActiveSheet, e.Row)
     End Sub
 
-    ' A right-click hands the right-click menu the visit of the row (auto 0 off a row), as the screens' menu items read it.
+    ' A right-click hands the right-click menu the visit of the row (auto 0 off a row or on the header), as the screens'
+    ' menu items read it.
     Private Sub Spread_CellClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs)
-        If e.Button <> MouseButtons.Right OrElse e.ColumnHeader OrElse Ctms Is Nothing Then Return
-        Dim r = If(e.Row >= 0 AndAlso e.Row < _spread.ActiveSheet.RowCount, TryCast(_spread.ActiveSheet.Cells(e.Row, 0).Tag, VisitRow), Nothing)
+        If e.Button <> MouseButtons.Right OrElse Ctms Is Nothing Then Return
+        Dim r = If(Not e.ColumnHeader AndAlso e.Row >= 0 AndAlso e.Row < _spread.ActiveSheet.RowCount, TryCast(_spread.ActiveSheet.Cells(e.Row, 0).Tag, VisitRow), Nothing)
         Ctms.Tag = If(r Is Nothing, New cspModCommon.GdModel, VisitModel(r))
     End Sub
 
